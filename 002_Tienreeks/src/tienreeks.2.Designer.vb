@@ -1,0 +1,4 @@
+Partial Class tienreeks
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,5 @@
+Partial Class tienreeks
+
+    Inherits System.Windows.Forms.Form
+
+End Class

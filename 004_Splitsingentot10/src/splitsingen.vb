@@ -1,0 +1,4 @@
+Partial Public Class splitsingen
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,694 @@
+Partial Public Class structuurreeksen_lat
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' This handles a click on letter button lb5. The If chain maps the current value of a step
+    ''' counter to the slot this letter completes. A matching branch advances that counter, writes
+    ''' the letter into one of the slot labels b1 to b8, and shows goedx plus one of goed1 to goed4.
+    ''' No match counts as a wrong click.
+    ''' </summary>
+    Private Sub lb5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb5.Click
+        ' Order matters: lbTel1 is tested first, then lbTel2 and so on up to lbTel10, and only the
+        ' first matching branch runs. A later counter is advanced only when no earlier counter
+        ' holds one of its values, so reordering the blocks changes which counter a click moves.
+        If lbTel1.Text = "3" Then
+            ' Each successor value is a literal, not computed, so every step's next value is fixed
+            ' here: 3 becomes 4. In every branch of both handlers, the last digit of the matched
+            ' value is the number of the slot filled. For example, 3 fills b3, 24 fills b4 and 56
+            ' fills b6.
+            lbTel1.Text = "4"
+            b3.Text = "g"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel1.Text = "15" Then
+            lbTel1.Text = "16"
+            b5.Text = "k"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel1.Text = "24" Then
+            lbTel1.Text = "25"
+            b4.Text = "w"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel1.Text = "34" Then
+            lbTel1.Text = "35"
+            b4.Text = "w"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel1.Text = "45" Then
+            lbTel1.Text = "46"
+            b5.Text = "d"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel1.Text = "55" Then
+            lbTel1.Text = "56"
+            b5.Text = "d"
+            goed1.Visible = True
+            goedx.Visible = True
+
+        ElseIf lbTel2.Text = "5" Then
+            lbTel2.Text = "6"
+            b5.Text = "d"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel2.Text = "15" Then
+            lbTel2.Text = "16"
+            b5.Text = "l"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel2.Text = "23" Then
+            lbTel2.Text = "24"
+            b3.Text = "l"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel2.Text = "34" Then
+            lbTel2.Text = "35"
+            b4.Text = "w"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel2.Text = "42" Then
+            lbTel2.Text = "43"
+            b2.Text = "k"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel2.Text = "53" Then
+            lbTel2.Text = "54"
+            b3.Text = "l"
+            goed1.Visible = True
+            goedx.Visible = True
+
+        ElseIf lbTel3.Text = "3" Then
+            lbTel3.Text = "4"
+            b3.Text = "k"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel3.Text = "14" Then
+            lbTel3.Text = "15"
+            b4.Text = "w"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel3.Text = "21" Then
+            lbTel3.Text = "22"
+            b1.Text = "d"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel3.Text = "32" Then
+            lbTel3.Text = "33"
+            b2.Text = "k"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel3.Text = "41" Then
+            lbTel3.Text = "42"
+            b1.Text = "k"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel3.Text = "54" Then
+            lbTel3.Text = "55"
+            b4.Text = "w"
+            goed2.Visible = True
+            goedx.Visible = True
+
+        ElseIf lbTel4.Text = "4" Then
+            lbTel4.Text = "5"
+            b4.Text = "w"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel4.Text = "15" Then
+            lbTel4.Text = "16"
+            b5.Text = "j"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel4.Text = "23" Then
+            lbTel4.Text = "24"
+            b3.Text = "l"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel4.Text = "34" Then
+            lbTel4.Text = "35"
+            b4.Text = "w"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel4.Text = "44" Then
+            lbTel4.Text = "45"
+            b4.Text = "l"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel4.Text = "53" Then
+            lbTel4.Text = "54"
+            b3.Text = "l"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel4.Text = "56" Then
+            lbTel4.Text = "57"
+            b6.Text = "l"
+            goed2.Visible = True
+            goedx.Visible = True
+
+        ElseIf lbTel5.Text = "4" Then
+            lbTel5.Text = "5"
+            b4.Text = "w"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel5.Text = "16" Then
+            lbTel5.Text = "17"
+            b6.Text = "m"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel5.Text = "24" Then
+            lbTel5.Text = "25"
+            b4.Text = "r"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel5.Text = "33" Then
+            lbTel5.Text = "34"
+            b3.Text = "l"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel5.Text = "36" Then
+            lbTel5.Text = "37"
+            b6.Text = "l"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel5.Text = "42" Then
+            lbTel5.Text = "43"
+            b2.Text = "r"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel5.Text = "56" Then
+            lbTel5.Text = "57"
+            b6.Text = "l"
+            goed2.Visible = True
+            goedx.Visible = True
+
+        ElseIf lbTel6.Text = "3" Then
+            ' In both handlers, lbTel6 to lbTel10 repeat the tables of lbTel1 to lbTel5 value for
+            ' value and letter for letter. A changed answer therefore needs the same change for
+            ' the counter five places on. The only difference is the 38 step in the lb6 handler,
+            ' which shows goed3 for lbTel3 and goed4 for lbTel8.
+            lbTel6.Text = "4"
+            b3.Text = "g"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel6.Text = "15" Then
+            lbTel6.Text = "16"
+            b5.Text = "k"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel6.Text = "24" Then
+            lbTel6.Text = "25"
+            b4.Text = "w"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel6.Text = "34" Then
+            lbTel6.Text = "35"
+            b4.Text = "w"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel6.Text = "45" Then
+            lbTel6.Text = "46"
+            b5.Text = "d"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel6.Text = "55" Then
+            lbTel6.Text = "56"
+            b5.Text = "d"
+            goed1.Visible = True
+            goedx.Visible = True
+
+        ElseIf lbTel7.Text = "5" Then
+            lbTel7.Text = "6"
+            b5.Text = "d"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel7.Text = "15" Then
+            lbTel7.Text = "16"
+            b5.Text = "l"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel7.Text = "23" Then
+            lbTel7.Text = "24"
+            b3.Text = "l"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel7.Text = "34" Then
+            lbTel7.Text = "35"
+            b4.Text = "w"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel7.Text = "42" Then
+            lbTel7.Text = "43"
+            b2.Text = "k"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel7.Text = "53" Then
+            lbTel7.Text = "54"
+            b3.Text = "l"
+            goed1.Visible = True
+            goedx.Visible = True
+
+        ElseIf lbTel8.Text = "3" Then
+            lbTel8.Text = "4"
+            b3.Text = "k"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel8.Text = "14" Then
+            lbTel8.Text = "15"
+            b4.Text = "w"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel8.Text = "21" Then
+            lbTel8.Text = "22"
+            b1.Text = "d"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel8.Text = "32" Then
+            lbTel8.Text = "33"
+            b2.Text = "k"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel8.Text = "41" Then
+            lbTel8.Text = "42"
+            b1.Text = "k"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel8.Text = "54" Then
+            lbTel8.Text = "55"
+            b4.Text = "w"
+            goed2.Visible = True
+            goedx.Visible = True
+
+        ElseIf lbTel9.Text = "4" Then
+            lbTel9.Text = "5"
+            b4.Text = "w"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel9.Text = "15" Then
+            lbTel9.Text = "16"
+            b5.Text = "j"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel9.Text = "23" Then
+            lbTel9.Text = "24"
+            b3.Text = "l"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel9.Text = "34" Then
+            lbTel9.Text = "35"
+            b4.Text = "w"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel9.Text = "44" Then
+            lbTel9.Text = "45"
+            b4.Text = "l"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel9.Text = "53" Then
+            lbTel9.Text = "54"
+            b3.Text = "l"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel9.Text = "56" Then
+            lbTel9.Text = "57"
+            b6.Text = "l"
+            goed2.Visible = True
+            goedx.Visible = True
+
+        ElseIf lbTel10.Text = "4" Then
+            lbTel10.Text = "5"
+            b4.Text = "w"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel10.Text = "16" Then
+            lbTel10.Text = "17"
+            b6.Text = "m"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel10.Text = "24" Then
+            lbTel10.Text = "25"
+            b4.Text = "r"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel10.Text = "33" Then
+            lbTel10.Text = "34"
+            b3.Text = "l"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel10.Text = "36" Then
+            lbTel10.Text = "37"
+            b6.Text = "l"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel10.Text = "42" Then
+            lbTel10.Text = "43"
+            b2.Text = "r"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel10.Text = "56" Then
+            lbTel10.Text = "57"
+            b6.Text = "l"
+            goed2.Visible = True
+            goedx.Visible = True
+        Else
+            ' This is reached only when no counter holds any of this button's values. Counters and
+            ' slots are left unchanged, so the child stays at the same step and can try another
+            ' letter.
+            fout1.Visible = True
+            foutx.Visible = True
+            ' The highlight marks this button as tried. Neither handler ever restores the colour
+            ' or sets a mark's Visible back to False.
+            lb5.BackColor = Color.LightSkyBlue
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' This handles a click on letter button lb6 and is built like the lb5 handler: the same
+    ''' counter order, literal successors and digit-to-slot pairing, with this button's own values.
+    ''' For any one counter, the two handlers share no value, so at each step at most one of lb5 and
+    ''' lb6 is right. The same number can appear under different counters, such as 56 for lbTel4 in
+    ''' lb5 and for lbTel1 in lb6. The counter that holds it decides which button is right.
+    ''' </summary>
+    Private Sub lb6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb6.Click
+        If lbTel1.Text = "2" Then
+            lbTel1.Text = "3"
+            b2.Text = "d"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel1.Text = "12" Then
+            lbTel1.Text = "13"
+            b2.Text = "d"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel1.Text = "21" Then
+            lbTel1.Text = "22"
+            b1.Text = "b"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel1.Text = "31" Then
+            lbTel1.Text = "32"
+            b1.Text = "b"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel1.Text = "42" Then
+            lbTel1.Text = "43"
+            b2.Text = "t"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel1.Text = "56" Then
+            lbTel1.Text = "57"
+            b6.Text = "m"
+            goed2.Visible = True
+            goedx.Visible = True
+
+        ElseIf lbTel2.Text = "6" Then
+            lbTel2.Text = "7"
+            b6.Text = "w"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel2.Text = "14" Then
+            lbTel2.Text = "15"
+            b4.Text = "h"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel2.Text = "25" Then
+            lbTel2.Text = "26"
+            b5.Text = "r"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel2.Text = "31" Then
+            lbTel2.Text = "32"
+            b1.Text = "b"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel2.Text = "47" Then
+            lbTel2.Text = "48"
+            b7.Text = "z"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel2.Text = "52" Then
+            lbTel2.Text = "53"
+            b2.Text = "b"
+            goed2.Visible = True
+            goedx.Visible = True
+
+        ElseIf lbTel3.Text = "4" Then
+            lbTel3.Text = "5"
+            b4.Text = "m"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel3.Text = "17" Then
+            lbTel3.Text = "18"
+            b7.Text = "k"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel3.Text = "22" Then
+            lbTel3.Text = "23"
+            b2.Text = "t"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel3.Text = "38" Then
+            ' This step jumps from 38 straight to 41, so lbTel3 never holds 39 or 40 after it. The
+            ' next right click must match 41, where the lb5 handler fills b1 with "k". It also
+            ' shows goed3 rather than the goed1 or goed2 of the other steps.
+            lbTel3.Text = "41"
+            b8.Text = "h"
+            goed3.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel3.Text = "44" Then
+            lbTel3.Text = "45"
+            b4.Text = "m"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel3.Text = "52" Then
+            lbTel3.Text = "53"
+            b2.Text = "t"
+            goed2.Visible = True
+            goedx.Visible = True
+
+        ElseIf lbTel4.Text = "7" Then
+            lbTel4.Text = "8"
+            b7.Text = "z"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel4.Text = "13" Then
+            lbTel4.Text = "14"
+            b3.Text = "s"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel4.Text = "25" Then
+            lbTel4.Text = "26"
+            b5.Text = "n"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel4.Text = "32" Then
+            lbTel4.Text = "33"
+            b2.Text = "j"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel4.Text = "42" Then
+            lbTel4.Text = "43"
+            b2.Text = "d"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel4.Text = "55" Then
+            lbTel4.Text = "56"
+            b5.Text = "h"
+            goed1.Visible = True
+            goedx.Visible = True
+
+        ElseIf lbTel5.Text = "3" Then
+            lbTel5.Text = "4"
+            b3.Text = "k"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel5.Text = "13" Then
+            lbTel5.Text = "14"
+            b3.Text = "k"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel5.Text = "25" Then
+            lbTel5.Text = "26"
+            b5.Text = "d"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel5.Text = "31" Then
+            lbTel5.Text = "32"
+            b1.Text = "g"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel5.Text = "46" Then
+            lbTel5.Text = "47"
+            b6.Text = "k"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel5.Text = "55" Then
+            lbTel5.Text = "56"
+            b5.Text = "k"
+            goed1.Visible = True
+            goedx.Visible = True
+
+        ElseIf lbTel6.Text = "2" Then
+            lbTel6.Text = "3"
+            b2.Text = "d"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel6.Text = "12" Then
+            lbTel6.Text = "13"
+            b2.Text = "d"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel6.Text = "21" Then
+            lbTel6.Text = "22"
+            b1.Text = "b"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel6.Text = "31" Then
+            lbTel6.Text = "32"
+            b1.Text = "b"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel6.Text = "42" Then
+            lbTel6.Text = "43"
+            b2.Text = "t"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel6.Text = "56" Then
+            lbTel6.Text = "57"
+            b6.Text = "m"
+            goed2.Visible = True
+            goedx.Visible = True
+
+        ElseIf lbTel7.Text = "6" Then
+            lbTel7.Text = "7"
+            b6.Text = "w"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel7.Text = "14" Then
+            lbTel7.Text = "15"
+            b4.Text = "h"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel7.Text = "25" Then
+            lbTel7.Text = "26"
+            b5.Text = "r"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel7.Text = "31" Then
+            lbTel7.Text = "32"
+            b1.Text = "b"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel7.Text = "47" Then
+            lbTel7.Text = "48"
+            b7.Text = "z"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel7.Text = "52" Then
+            lbTel7.Text = "53"
+            b2.Text = "b"
+            goed2.Visible = True
+            goedx.Visible = True
+
+        ElseIf lbTel8.Text = "4" Then
+            lbTel8.Text = "5"
+            b4.Text = "m"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel8.Text = "17" Then
+            lbTel8.Text = "18"
+            b7.Text = "k"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel8.Text = "22" Then
+            lbTel8.Text = "23"
+            b2.Text = "t"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel8.Text = "38" Then
+            ' This is the same jump from 38 to 41 as for lbTel3, but it shows goed4 instead of
+            ' goed3.
+            lbTel8.Text = "41"
+            b8.Text = "h"
+            goed4.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel8.Text = "44" Then
+            lbTel8.Text = "45"
+            b4.Text = "m"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel8.Text = "52" Then
+            lbTel8.Text = "53"
+            b2.Text = "t"
+            goed2.Visible = True
+            goedx.Visible = True
+
+        ElseIf lbTel9.Text = "7" Then
+            lbTel9.Text = "8"
+            b7.Text = "z"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel9.Text = "13" Then
+            lbTel9.Text = "14"
+            b3.Text = "s"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel9.Text = "25" Then
+            lbTel9.Text = "26"
+            b5.Text = "n"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel9.Text = "32" Then
+            lbTel9.Text = "33"
+            b2.Text = "j"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel9.Text = "42" Then
+            lbTel9.Text = "43"
+            b2.Text = "d"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel9.Text = "55" Then
+            lbTel9.Text = "56"
+            b5.Text = "h"
+            goed1.Visible = True
+            goedx.Visible = True
+
+        ElseIf lbTel10.Text = "3" Then
+            lbTel10.Text = "4"
+            b3.Text = "k"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel10.Text = "13" Then
+            lbTel10.Text = "14"
+            b3.Text = "k"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel10.Text = "25" Then
+            lbTel10.Text = "26"
+            b5.Text = "d"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel10.Text = "31" Then
+            lbTel10.Text = "32"
+            b1.Text = "g"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel10.Text = "46" Then
+            lbTel10.Text = "47"
+            b6.Text = "k"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel10.Text = "55" Then
+            lbTel10.Text = "56"
+            b5.Text = "k"
+            goed1.Visible = True
+            goedx.Visible = True
+        Else
+            ' This is the same wrong-click path as in the lb5 handler: counters and slots stay as
+            ' they are, and only this button is highlighted.
+            fout1.Visible = True
+            foutx.Visible = True
+            lb6.BackColor = Color.LightSkyBlue
+        End If
+    End Sub
+
+End Class

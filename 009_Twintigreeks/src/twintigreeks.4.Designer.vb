@@ -1,0 +1,4 @@
+Partial Class twintigreeks
+    Inherits System.Windows.Forms.Form
+
+End Class

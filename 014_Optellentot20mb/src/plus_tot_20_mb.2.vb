@@ -1,0 +1,4 @@
+Partial Class plus_tot_20_mb
+    Inherits System.Windows.Forms.Form
+
+End Class

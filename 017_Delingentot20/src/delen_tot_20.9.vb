@@ -1,0 +1,670 @@
+Option Explicit On 
+Imports System.Data.SqlServerCe
+Imports System
+Imports System.Convert
+Imports System.Drawing.Point
+Imports System.Drawing.Color
+
+Partial Public Class delen_tot_20
+
+    ''' <summary>
+    ''' Handles the digit 3 button. The counters lbTel1 to lbTel8 are checked in order, and the
+    ''' first one whose exact text matches moves on one step. That step gets "3" written into its
+    ''' answer field and shows a goed marker along with goedx. Because this is one If/ElseIf chain,
+    ''' a click advances at most one step, even when the next step also expects a 3.
+    ''' </summary>
+    Private Sub Klik3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Klik3.Click
+
+        ' Matching is by exact string, so a counter text like "015" or " 15" matches nothing and
+        ' falls through to the wrong-answer branch. Counters are tested in the order lbTel1,
+        ' lbTel2, lbTel3, and so on. If two counters hold matching values at the same time, only
+        ' the earlier one advances; "17" and "28", for example, appear under both lbTel1 and
+        ' lbTel2.
+        If lbTel1.Text = "15" Then
+            lbTel1.Text = "16"
+            deler1.Text = "3"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel1.Text = "17" Then
+            lbTel1.Text = "18"
+            fac1.Text = "3"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel1.Text = "26" Then
+            lbTel1.Text = "27"
+            quot1.Text = "3"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel1.Text = "28" Then
+            ' The counter jumps from 28 to 31, not 29. No handler shown here ever matches 29 or
+            ' 30, so the next expected step after this press is 31. The same skip happens at 48 to
+            ' 51 here and in the lbTel2 branches, and at 58 to 61 for the digit 4 button.
+            lbTel1.Text = "31"
+            fac2.Text = "3"
+            goed3.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel1.Text = "46" Then
+            lbTel1.Text = "47"
+            quot1.Text = "3"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel1.Text = "48" Then
+            lbTel1.Text = "51"
+            fac2.Text = "3"
+            goed3.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel2.Text = "23" Then
+            lbTel2.Text = "24"
+            deler1b.Text = "3"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel2.Text = "28" Then
+            lbTel2.Text = "31"
+            fac2.Text = "3"
+            goed3.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel2.Text = "43" Then
+            lbTel2.Text = "44"
+            deler1b.Text = "3"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel2.Text = "48" Then
+            lbTel2.Text = "51"
+            fac2.Text = "3"
+            goed3.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel2.Text = "16" Then
+            lbTel2.Text = "17"
+            quot1b.Text = "3"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel2.Text = "17" Then
+            lbTel2.Text = "18"
+            fac1.Text = "3"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel3.Text = "3" Then
+            lbTel3.Text = "4"
+            deler0c.Text = "3"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel3.Text = "7" Then
+            lbTel3.Text = "8"
+            deler1c.Text = "3"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel3.Text = "12" Then
+            ' The counter skips from 12 to 21, so this button moves the exercise past steps 13 to
+            ' 20. The same nine-step skip happens at 52 to 61.
+            lbTel3.Text = "21"
+            quot2c.Text = "3"
+            goed3.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel3.Text = "43" Then
+            lbTel3.Text = "44"
+            deler0c.Text = "3"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel3.Text = "47" Then
+            lbTel3.Text = "48"
+            deler1c.Text = "3"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel3.Text = "52" Then
+            lbTel3.Text = "61"
+            quot2c.Text = "3"
+            goed3.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel3.Text = "84" Then
+            lbTel3.Text = "85"
+            quot0c.Text = "3"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel3.Text = "88" Then
+            ' Steps 88 and 89 both expect a 3, filling quot1c and then deler2c over two separate
+            ' presses. The digit 4 button uses the same pair of fields at steps 8 and 9.
+            lbTel3.Text = "89"
+            quot1c.Text = "3"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel3.Text = "89" Then
+            lbTel3.Text = "90"
+            deler2c.Text = "3"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel4.Text = "4" Then
+            lbTel4.Text = "5"
+            quot1d.Text = "3"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel4.Text = "7" Then
+            lbTel4.Text = "8"
+            deler2d.Text = "3"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel4.Text = "9" Then
+            lbTel4.Text = "10"
+            fac1d.Text = "3"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel4.Text = "16" Then
+            lbTel4.Text = "17"
+            quot3d.Text = "3"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel4.Text = "17" Then
+            lbTel4.Text = "18"
+            fac3d.Text = "3"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel4.Text = "21" Then
+            lbTel4.Text = "22"
+            deler1d.Text = "3"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel4.Text = "28" Then
+            lbTel4.Text = "29"
+            quot2d.Text = "3"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel4.Text = "30" Then
+            lbTel4.Text = "31"
+            fac2d.Text = "3"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel4.Text = "35" Then
+            lbTel4.Text = "36"
+            deler3d.Text = "3"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel4.Text = "38" Then
+            lbTel4.Text = "39"
+            fac4d.Text = "3"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel4.Text = "81" Then
+            lbTel4.Text = "82"
+            deler1d.Text = "3"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel4.Text = "88" Then
+            lbTel4.Text = "89"
+            quot2d.Text = "3"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel4.Text = "90" Then
+            lbTel4.Text = "91"
+            fac2d.Text = "3"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel4.Text = "95" Then
+            lbTel4.Text = "96"
+            deler3d.Text = "3"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel4.Text = "98" Then
+            lbTel4.Text = "99"
+            fac4d.Text = "3"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel4.Text = "104" Then
+            lbTel4.Text = "105"
+            quot1d.Text = "3"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel4.Text = "107" Then
+            lbTel4.Text = "108"
+            deler2d.Text = "3"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel4.Text = "109" Then
+            lbTel4.Text = "110"
+            fac1d.Text = "3"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel4.Text = "116" Then
+            lbTel4.Text = "117"
+            quot3d.Text = "3"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel4.Text = "117" Then
+            lbTel4.Text = "118"
+            fac3d.Text = "3"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel5.Text = "1" Then
+            lbTel5.Text = "2"
+            deler1e.Text = "3"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel5.Text = "6" Then
+            lbTel5.Text = "7"
+            fac2e.Text = "3"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel5.Text = "12" Then
+            lbTel5.Text = "13"
+            quot2e.Text = "3"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel5.Text = "14" Then
+            lbTel5.Text = "15"
+            fac4e.Text = "3"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel5.Text = "44" Then
+            lbTel5.Text = "45"
+            quot1e.Text = "3"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel5.Text = "45" Then
+            lbTel5.Text = "46"
+            fac1e.Text = "3"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel5.Text = "51" Then
+            lbTel5.Text = "52"
+            deler2e.Text = "3"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel5.Text = "53" Then
+            lbTel5.Text = "54"
+            fac3e.Text = "3"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel5.Text = "24" Then
+            lbTel5.Text = "25"
+            quot3e.Text = "3"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel5.Text = "25" Then
+            lbTel5.Text = "26"
+            fac5e.Text = "3"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel5.Text = "31" Then
+            lbTel5.Text = "32"
+            deler4e.Text = "3"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel5.Text = "33" Then
+            lbTel5.Text = "34"
+            fac7e.Text = "3"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel5.Text = "61" Then
+            lbTel5.Text = "62"
+            deler3e.Text = "3"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel5.Text = "66" Then
+            lbTel5.Text = "67"
+            fac6e.Text = "3"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel5.Text = "72" Then
+            lbTel5.Text = "73"
+            quot4e.Text = "3"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel5.Text = "74" Then
+            lbTel5.Text = "75"
+            fac8e.Text = "3"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel7.Text = "21" Then
+            lbTel7.Text = "31"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel7.Text = "141" Then
+            lbTel7.Text = "151"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel7.Text = "241" Then
+            lbTel7.Text = "251"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel7.Text = "331" Then
+            lbTel7.Text = "341"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel8.Text = "10" Then
+            lbTel8.Text = "11"
+            verschil1c.Text = "3"
+            goed3.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel8.Text = "19" Then
+            lbTel8.Text = "20"
+            verschil1c.Text = "3"
+            goed3.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel8.Text = "20" Then
+            lbTel8.Text = "21"
+            verschil1c.Text = "3"
+            goed3.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel8.Text = "23" Then
+            lbTel8.Text = "24"
+            verschil1c.Text = "3"
+            goed3.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel8.Text = "27" Then
+            lbTel8.Text = "28"
+            verschil1c.Text = "3"
+            goed3.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel8.Text = "33" Then
+            lbTel8.Text = "34"
+            verschil1c.Text = "3"
+            goed3.Visible = True
+            goedx.Visible = True
+        Else
+            ' This branch runs when no counter is at a step that expects a 3. No counter changes
+            ' here, so the exercise stays on the same step and the child can try another digit.
+            ' This handler only ever makes markers visible and never hides them.
+            fout1.Visible = True
+            foutx.Visible = True
+        End If
+
+        ' The sound file is set only when aan is visible, and the empty Else does nothing. This
+        ' check runs after both the right-answer and wrong-answer branches, so it uses the same
+        ' file in either case. Nothing here checks that the file exists at that absolute path.
+        If aan.Visible = True Then
+            audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"
+        Else
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Handles the digit 4 button with the same rules as the digit 3 handler. Counters are checked
+    ''' in order from lbTel1 to lbTel8 and compared as exact strings. The first match advances, and
+    ''' anything unmatched shows fout1 and foutx without moving the counter.
+    ''' </summary>
+    Private Sub Klik4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Klik4.Click
+
+        ' lbTel1 at "2" and lbTel2 at "2" both write prod1e. While lbTel1 is "2", the lbTel2
+        ' branch cannot run.
+        If lbTel1.Text = "2" Then
+            lbTel1.Text = "3"
+            prod1e.Text = "4"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel1.Text = "4" Then
+            lbTel1.Text = "5"
+            deeltal1e.Text = "4"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel1.Text = "25" Then
+            lbTel1.Text = "26"
+            deler1.Text = "4"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel1.Text = "27" Then
+            lbTel1.Text = "28"
+            fac1.Text = "4"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel1.Text = "56" Then
+            lbTel1.Text = "57"
+            quot1.Text = "4"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel1.Text = "58" Then
+            ' The counter jumps from 58 to 61, so steps 59 and 60 are never reached from this
+            ' button.
+            lbTel1.Text = "61"
+            fac2.Text = "4"
+            goed3.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel2.Text = "2" Then
+            lbTel2.Text = "3"
+            prod1e.Text = "4"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel2.Text = "5" Then
+            lbTel2.Text = "6"
+            deeltal1be.Text = "4"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel2.Text = "53" Then
+            lbTel2.Text = "54"
+            deler1b.Text = "4"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel2.Text = "58" Then
+            lbTel2.Text = "61"
+            fac2.Text = "4"
+            goed3.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel2.Text = "26" Then
+            lbTel2.Text = "27"
+            quot1b.Text = "4"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel2.Text = "27" Then
+            lbTel2.Text = "28"
+            fac1.Text = "4"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel3.Text = "102" Then
+            lbTel3.Text = "103"
+            deeltal0ce.Text = "4"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel3.Text = "106" Then
+            lbTel3.Text = "107"
+            deeltal1ce.Text = "4"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel3.Text = "111" Then
+            lbTel3.Text = "112"
+            deeltal2ce.Text = "4"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel3.Text = "4" Then
+            lbTel3.Text = "5"
+            quot0c.Text = "4"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel3.Text = "8" Then
+            ' Steps 8 and 9 both expect a 4, filling quot1c and then deler2c over two presses. The
+            ' digit 3 button uses the same pair of fields at steps 88 and 89.
+            lbTel3.Text = "9"
+            quot1c.Text = "4"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel3.Text = "9" Then
+            lbTel3.Text = "10"
+            deler2c.Text = "4"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel4.Text = "101" Then
+            lbTel4.Text = "102"
+            deler1d.Text = "4"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel4.Text = "108" Then
+            lbTel4.Text = "109"
+            quot2d.Text = "4"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel4.Text = "110" Then
+            lbTel4.Text = "111"
+            fac2d.Text = "4"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel4.Text = "115" Then
+            lbTel4.Text = "116"
+            deler3d.Text = "4"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel4.Text = "118" Then
+            lbTel4.Text = "119"
+            fac4d.Text = "4"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel4.Text = "84" Then
+            lbTel4.Text = "85"
+            quot1d.Text = "4"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel4.Text = "87" Then
+            lbTel4.Text = "88"
+            deler2d.Text = "4"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel4.Text = "89" Then
+            lbTel4.Text = "90"
+            fac1d.Text = "4"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel4.Text = "96" Then
+            ' Steps 96 and 97 both expect a 4, writing quot3d and then fac3d over two presses.
+            lbTel4.Text = "97"
+            quot3d.Text = "4"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel4.Text = "97" Then
+            lbTel4.Text = "98"
+            fac3d.Text = "4"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel5.Text = "41" Then
+            lbTel5.Text = "42"
+            deler1e.Text = "4"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel5.Text = "46" Then
+            lbTel5.Text = "47"
+            fac2e.Text = "4"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel5.Text = "52" Then
+            lbTel5.Text = "53"
+            quot2e.Text = "4"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel5.Text = "54" Then
+            lbTel5.Text = "55"
+            fac4e.Text = "4"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel5.Text = "84" Then
+            lbTel5.Text = "85"
+            quot1e.Text = "4"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel5.Text = "85" Then
+            lbTel5.Text = "86"
+            fac1e.Text = "4"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel5.Text = "91" Then
+            lbTel5.Text = "92"
+            deler2e.Text = "4"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel5.Text = "93" Then
+            lbTel5.Text = "94"
+            fac3e.Text = "4"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel5.Text = "101" Then
+            lbTel5.Text = "102"
+            deler3e.Text = "4"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel5.Text = "106" Then
+            lbTel5.Text = "107"
+            fac6e.Text = "4"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel5.Text = "112" Then
+            lbTel5.Text = "113"
+            quot4e.Text = "4"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel5.Text = "114" Then
+            lbTel5.Text = "115"
+            fac8e.Text = "4"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel5.Text = "64" Then
+            lbTel5.Text = "65"
+            quot3e.Text = "4"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel5.Text = "65" Then
+            lbTel5.Text = "66"
+            fac5e.Text = "4"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel5.Text = "71" Then
+            lbTel5.Text = "72"
+            deler4e.Text = "4"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel5.Text = "73" Then
+            lbTel5.Text = "74"
+            fac7e.Text = "4"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel7.Text = "41" Then
+            lbTel7.Text = "51"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel7.Text = "81" Then
+            lbTel7.Text = "91"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel7.Text = "301" Then
+            lbTel7.Text = "311"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel7.Text = "311" Then
+            lbTel7.Text = "321"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel7.Text = "341" Then
+            lbTel7.Text = "351"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel8.Text = "7" Then
+            lbTel8.Text = "8"
+            verschil1c.Text = "4"
+            goed3.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel8.Text = "18" Then
+            lbTel8.Text = "19"
+            verschil1c.Text = "4"
+            goed3.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel8.Text = "22" Then
+            lbTel8.Text = "23"
+            verschil1c.Text = "4"
+            goed3.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel8.Text = "34" Then
+            lbTel8.Text = "35"
+            verschil1c.Text = "4"
+            goed3.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel8.Text = "37" Then
+            lbTel8.Text = "38"
+            verschil1c.Text = "4"
+            goed3.Visible = True
+            goedx.Visible = True
+        Else
+            fout1.Visible = True
+            foutx.Visible = True
+        End If
+
+        ' The same rule applies as in the digit 3 handler: the file is set only when aan is
+        ' visible, whether or not the answer matched.
+        If aan.Visible = True Then
+            audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"
+        Else
+        End If
+    End Sub
+
+End Class

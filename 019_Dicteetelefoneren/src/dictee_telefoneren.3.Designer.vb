@@ -1,0 +1,4 @@
+Partial Class dictee_telefoneren
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class honderdveldTE
+    Inherits System.Windows.Forms.Form
+
+End Class

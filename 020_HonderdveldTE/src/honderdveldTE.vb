@@ -1,0 +1,4 @@
+Partial Public Class honderdveldTE
+    Inherits System.Windows.Forms.Form
+
+End Class

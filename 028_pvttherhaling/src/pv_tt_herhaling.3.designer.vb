@@ -1,0 +1,4 @@
+Partial Class pv_tt_herhaling
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,186 @@
+Partial Public Class pv_tt_herhaling
+    Inherits System.Windows.Forms.Form
+
+    Private Sub mnAuteur_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnAuteur.Click
+        ' The author panel opens only while the name panel or Panel1 is showing; otherwise the
+        ' click does nothing.
+        If naampanel.Visible = True Then
+            btSluiten.Visible = True
+            infopanel.Visible = True
+            auteurspanel.Visible = True
+        ElseIf Panel1.Visible = True Then
+            btSluiten.Visible = True
+            infopanel.Visible = True
+            auteurspanel.Visible = True
+        End If
+    End Sub
+
+    Private Sub btSluiten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+
+        Timer80.Enabled = True
+
+        ' Both sides are strings, so this is a text comparison: "1+" counts as at least "1", while
+        ' empty text matches neither branch and leaves the panels open.
+        If lbTel1.Text >= "1" Then
+
+            btSluiten.Visible = False
+            infopanel.Visible = False
+            auteurspanel.Visible = False
+
+        ElseIf lbTel1.Text = "0" Then
+
+            btSluiten.Visible = False
+            infopanel.Visible = False
+            auteurspanel.Visible = False
+
+        End If
+    End Sub
+
+    Private Sub btSluit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        ' Matches are exact and case-sensitive, so only these spellings are rejected; other
+        ' capitalisation or added spaces pass. The last name only has to be non-empty.
+        If tbNaam.Text <> "" And tbNaam.Text <> "zot" And tbNaam.Text <> "gek" And tbNaam.Text <> "ezel" And tbNaam.Text <> "x" And tbNaam.Text <> "nar" And tbNaam.Text <> "domoor" And tbNaam.Text <> "dommerik" And tbNaam.Text <> "Zot" And tbNaam.Text <> "Gek" And tbNaam.Text <> "Ezel" And tbNaam.Text <> "Nar" And tbNaam.Text <> "Domoor" And tbNaam.Text <> "Dommerik" And tbNaam.Text <> "xxx" And tbNaam.Text <> "clown" And tbNaam.Text <> "Clown" And tbNaam.Text <> "kwibus" And tbNaam.Text <> "Kwibus" And tbNaam.Text <> "aap" And tbNaam.Text <> "Aap" And tbNaam.Text <> "kalf" And tbNaam.Text <> "Kalf" And tbNaam.Text <> "koe" And tbNaam.Text <> "Koe" And tbNaam.Text <> "geit" And tbFam.Text <> "" And tbFam.Text <> "" Then
+
+            btSluit.Visible = False
+            naampanel.Visible = False
+            Panel0.Visible = False
+            ' The info panel moves only after a name has been accepted.
+            infopanel.Location = New Point(213, 81)
+            ' The "+" is kept because btSluiten_Click compares this label as text.
+            lbTel1.Text = "1+"
+            lbTel2.Text = "0"
+            lbTel3.Text = "0"
+            lbTel4.Text = "0"
+            ' The greeting uses the first name only.
+            lbEv2.Text = tbNaam.Text + " !"
+        Else
+            btOK.Visible = True
+            Raad.Visible = True
+        End If
+    End Sub
+
+    Private Sub btOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Raad.Visible = False
+        btOK.Visible = False
+        ' Focus moves to the last name only once a first name exists.
+        If tbNaam.Text <> "" Then
+            tbFam.Focus()
+        End If
+    End Sub
+
+    Private Sub mnWebstek_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnWebstek.Click
+        ' The address comes from the textbox text as typed.
+        Cyrono.Navigate(tbCyrono.Text)
+        btCyronoStop.Visible = True
+        webpanel.Visible = True
+    End Sub
+
+    Private Sub btCyronoStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        btCyronoStop.Visible = False
+        webpanel.Visible = False
+        Timer80.Enabled = True
+
+    End Sub
+
+    Private Sub webstek_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles webstek.Click
+        Cyrono.Navigate(tbCyrono.Text)
+        btCyronoStop.Visible = True
+        webpanel.Visible = True
+    End Sub
+
+    Private Sub btAan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btAan.Click
+        ' The two buttons swap so only one is visible at a time.
+        btUit.Visible = True
+        btAan.Visible = False
+        uit.Visible = True
+        aan.Visible = False
+        Timer80.Enabled = True
+    End Sub
+
+    Private Sub btUit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btUit.Click
+        btAan.Visible = True
+        btUit.Visible = False
+        uit.Visible = False
+        aan.Visible = True
+        Timer80.Enabled = True
+    End Sub
+
+    Private Sub btUitleg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btUitleg.Click
+        uitleg.Visible = True
+        auteurspanel.Visible = True
+    End Sub
+
+    Private Sub btgesloten_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        uitleg.Visible = False
+        Timer80.Enabled = True
+        auteurspanel.Visible = False
+    End Sub
+
+    Private Sub mnRapport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ProcessRapport.Start()
+    End Sub
+End Class
+
+
+Module Module_1
+    ''' <summary>
+    ''' Module-level counters keep their values across calls and are never reset in this module.
+    ''' </summary>
+    Public Goed, Fout, Totaal, op As Short
+    Public Datum, ThisMoment As Date
+
+    Function DatumScore() As Date
+        ' Now is read twice, so ThisMoment and Datum can differ by a few ticks.
+        ThisMoment = Now()
+        Datum = Now()
+        Return Datum
+    End Function
+    Function GoedScore() As Short
+        ' Each call adds one; at 32767 the next call throws an OverflowException.
+        Goed = Goed + 1
+        Return Goed
+    End Function
+
+    Function FoutScore() As Short
+        Fout = Fout + 1
+        Return Fout
+    End Function
+    Function TotaalScore() As Short
+        ' Totaal always equals Goed; the error count is not included.
+        Totaal = Goed
+        Return Totaal
+    End Function
+    Function OpScore() As Short
+        ' Short plus Short stays Short, so a sum above 32767 raises an OverflowException.
+        op = (Goed + Fout)
+        Return op
+    End Function
+
+    Public Sub resultaat_invoegen(ByVal proef As String, ByVal achternaam As String, ByVal voornaam As String, ByVal goed As Integer, ByVal fout As Integer, ByVal voldoende As String)
+
+
+        ' The file path is fixed, so Open throws if the database is missing. Using closes the
+        ' connection even when the insert fails.
+        Using conn As New SqlServerCe.SqlCeConnection("Data Source=C:\Cyrono-cd\Databanken\taalpunten.sdf;Persist Security Info=False;")
+            conn.Open()
+
+            Dim cmd As New SqlServerCe.SqlCeCommand("INSERT INTO Resultaten (proef, datum, goed, fout, voldoende, achternaam, voornaam) VALUES(@proef, @datum, @goed, @fout, @voldoende, @achternaam, @voornaam)", conn)
+
+            cmd.Parameters.AddWithValue("@proef", proef)
+            cmd.Parameters.AddWithValue("@goed", goed)
+            cmd.Parameters.AddWithValue("@fout", fout)
+            ' The stored date is taken at insert time, not from Datum.
+            cmd.Parameters.AddWithValue("@datum", DateTime.Now)
+            cmd.Parameters.AddWithValue("@achternaam", achternaam)
+            cmd.Parameters.AddWithValue("@voornaam", voornaam)
+            cmd.Parameters.AddWithValue("@voldoende", voldoende)
+
+            cmd.ExecuteNonQuery()
+
+        End Using
+    End Sub
+
+End Module

@@ -1,0 +1,4 @@
+Partial Class deelwoord3
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class deelwoord6
+    Inherits System.Windows.Forms.Form
+
+End Class

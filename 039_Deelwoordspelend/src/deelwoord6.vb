@@ -1,0 +1,471 @@
+Imports Microsoft.VisualBasic.FileIO
+Imports System.Data.SqlServerCe
+Partial Public Class deelwoord6
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' This polling tick re-applies the fixed panel layout every time and acts on state kept in
+    ''' label texts and Visible flags. Those flags are set elsewhere and cleared here.
+    ''' </summary>
+    Private Sub Timer100_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer100.Tick
+        evaluatiepanel.Location = New Point(10, 30)
+        webpanel.Location = New Point(10, 0)
+        naampanel.Location = New Point(0, 0)
+        auteurspanel.Location = New Point(0, 0)
+        lbEv1.Location = New Point(599, 2)
+        lbEv2.Location = New Point(599, 302)
+        lbEv3.Location = New Point(599, 423)
+        lbEv1.Size = New Size(379, 300)
+        lbEv2.Size = New Size(379, 127)
+        lbEv3.Size = New Size(379, 175)
+        ' While the name box is empty, focus is pulled back to it on every tick, away from any
+        ' answer field.
+        If tbNaam.Text = "" Then tbNaam.Focus()
+        ' Any lbTel label holding "1+" requests a new round. Everything below puts the form back
+        ' to its starting state, including all four scores, before the branch after it lays out
+        ' the chosen exercise.
+        If lbTel1.Text = "1+" Or lbTel2.Text = "1+" Or lbTel3.Text = "1+" Or lbTel4.Text = "1+" Then
+            mnInfo.Visible = False
+            btAan.Visible = True
+            aan.Visible = True
+            btUit.Visible = False
+            uit.Visible = False
+            Panel0.Visible = True
+            btUitleg.Visible = True
+            btVerbeter.Visible = True
+            btWissen.Visible = False
+            Panel1.Visible = False
+            Panel2.Visible = False
+            Panel3.Visible = False
+            auteurspanel.Visible = False
+            uitleg.Visible = False
+            lb1a.ForeColor = Color.Blue
+            lb2a.ForeColor = Color.Blue
+            lb3a.ForeColor = Color.Blue
+            lb4a.ForeColor = Color.Blue
+            lb5a.ForeColor = Color.Blue
+            lb6a.ForeColor = Color.Blue
+            lb7a.ForeColor = Color.Blue
+            lb8a.ForeColor = Color.Blue
+            lb9a.ForeColor = Color.Blue
+            lb10a.ForeColor = Color.Blue
+            lb1.BackColor = Color.LemonChiffon
+            lb2.BackColor = Color.LemonChiffon
+            lb3.BackColor = Color.LemonChiffon
+            lb4.BackColor = Color.LemonChiffon
+            lb5.BackColor = Color.LemonChiffon
+            lb6.BackColor = Color.LemonChiffon
+            lb7.BackColor = Color.LemonChiffon
+            lb8.BackColor = Color.LemonChiffon
+            lb9.BackColor = Color.LemonChiffon
+            lb10.BackColor = Color.LemonChiffon
+            ' PaleGoldenrod marks tb1 as the field Timer80 gives the cursor to. The other fields
+            ' get LemonChiffon so they are not picked.
+            tb1.BackColor = Color.PaleGoldenrod
+            tb2.BackColor = Color.LemonChiffon
+            tb3.BackColor = Color.LemonChiffon
+            tb4.BackColor = Color.LemonChiffon
+            tb5.BackColor = Color.LemonChiffon
+            tb6.BackColor = Color.LemonChiffon
+            tb7.BackColor = Color.LemonChiffon
+            tb8.BackColor = Color.LemonChiffon
+            tb9.BackColor = Color.LemonChiffon
+            tb10.BackColor = Color.LemonChiffon
+            tb1.Location = New Point(5, 5)
+            tb2.Location = New Point(5, 5)
+            tb3.Location = New Point(5, 5)
+            tb4.Location = New Point(5, 5)
+            tb5.Location = New Point(5, 5)
+            tb6.Location = New Point(5, 5)
+            tb7.Location = New Point(5, 5)
+            tb8.Location = New Point(5, 5)
+            tb9.Location = New Point(5, 5)
+            tb10.Location = New Point(5, 5)
+            lb1a.Location = New Point(3, 0)
+            lb2a.Location = New Point(3, 0)
+            lb3a.Location = New Point(3, 0)
+            lb4a.Location = New Point(3, 0)
+            lb5a.Location = New Point(3, 0)
+            lb6a.Location = New Point(3, 0)
+            lb7a.Location = New Point(3, 0)
+            lb8a.Location = New Point(3, 0)
+            lb9a.Location = New Point(3, 0)
+            lb10a.Location = New Point(3, 0)
+            ' At 1x1 the controls stay Visible but are barely seen until a branch below gives them
+            ' a real location and size.
+            tb1.Size = New Size(1, 1)
+            tb2.Size = New Size(1, 1)
+            tb3.Size = New Size(1, 1)
+            tb4.Size = New Size(1, 1)
+            tb5.Size = New Size(1, 1)
+            tb6.Size = New Size(1, 1)
+            tb7.Size = New Size(1, 1)
+            tb8.Size = New Size(1, 1)
+            tb9.Size = New Size(1, 1)
+            tb10.Size = New Size(1, 1)
+            lb1a.Size = New Size(1, 1)
+            lb2a.Size = New Size(1, 1)
+            lb3a.Size = New Size(1, 1)
+            lb4a.Size = New Size(1, 1)
+            lb5a.Size = New Size(1, 1)
+            lb6a.Size = New Size(1, 1)
+            lb7a.Size = New Size(1, 1)
+            lb8a.Size = New Size(1, 1)
+            lb9a.Size = New Size(1, 1)
+            lb10a.Size = New Size(1, 1)
+            ' The first row is not cleared here. Branch 1 rewrites lb1 and lb1a, and branch 4
+            ' rewrites lb1b.
+            lb2a.Text = ""
+            lb3a.Text = ""
+            lb4a.Text = ""
+            lb5a.Text = ""
+            lb6a.Text = ""
+            lb7a.Text = ""
+            lb8a.Text = ""
+            lb9a.Text = ""
+            lb10a.Text = ""
+            lb2.Text = ""
+            lb3.Text = ""
+            lb4.Text = ""
+            lb5.Text = ""
+            lb6.Text = ""
+            lb7.Text = ""
+            lb8.Text = ""
+            lb9.Text = ""
+            lb10.Text = ""
+            lb2b.Text = ""
+            lb3b.Text = ""
+            lb4b.Text = ""
+            lb5b.Text = ""
+            lb6b.Text = ""
+            lb7b.Text = ""
+            lb8b.Text = ""
+            lb9b.Text = ""
+            lb10b.Text = ""
+            tb1.Text = ""
+            tb2.Text = ""
+            tb3.Text = ""
+            tb4.Text = ""
+            tb5.Text = ""
+            tb6.Text = ""
+            tb7.Text = ""
+            tb8.Text = ""
+            tb9.Text = ""
+            tb10.Text = ""
+            stam1a.Text = ""
+            uitgang1a.Text = ""
+            pv1a.Text = ""
+            stam1a.BackColor = Color.LightYellow
+            uitgang1a.BackColor = Color.LightYellow
+            pv1a.BackColor = Color.LightYellow
+            uitgang1x.Visible = True
+            pv1.Text = ""
+            pv2.Text = ""
+            raad1.Visible = False
+            raad2.Visible = False
+            raad3.Visible = False
+            raad4.Visible = False
+            raad4a.Visible = False
+            raad4b.Visible = False
+            fout0.Visible = False
+            fout1.Visible = False
+            goed1.Visible = False
+            goed2.Visible = False
+            goed3.Visible = False
+            lbGoed.Text = "0"
+            lbFout.Text = "0"
+            lbTot.Text = "0"
+            lbOp.Text = "0"
+            Goed = 0
+            Fout = 0
+            Totaal = 0
+            op = 0
+            evaluatiepanel.Visible = False
+            picBlij.Visible = False
+            picFier.Visible = False
+            picSip.Visible = False
+        End If
+
+        ' Rewriting the label from "1+" to "1" consumes the start request, so the reset above does
+        ' not run again on the next tick. If several labels hold "1+", only the first in this
+        ' order is handled now. The reset then runs again on the next tick for the next one.
+        If lbTel1.Text = "1+" Then
+            lbTel1.Text = "1"
+            mnInfo.Visible = True
+            btUitleg.Visible = False
+            btVerbeter.Visible = False
+            ' The name is copied into the hints only when the round starts, so later edits to
+            ' tbNaam do not show. An empty name gives hints that start with ", ".
+            raad0.Text = tbNaam.Text + ", denk erom : noemvorm of infinitief + d, zoals  lachend."
+            raad1.Text = "Flink zo, " + tbNaam.Text + " !   Doe zo voort."
+            raad2.Text = "Fijn zo, " + tbNaam.Text + " !   Doe zo voort."
+            raad4.Text = "Klik nu juist, " + tbNaam.Text + " !"
+            Panel1.Visible = True
+            titel.Visible = True
+            lb2.Visible = False
+            lb3.Visible = False
+            lb4.Visible = False
+            lb5.Visible = False
+            lb6.Visible = False
+            lb7.Visible = False
+            lb8.Visible = False
+            lb9.Visible = False
+            lb10.Visible = False
+            lb2a.Visible = False
+            lb3a.Visible = False
+            lb4a.Visible = False
+            lb5a.Visible = False
+            lb6a.Visible = False
+            lb7a.Visible = False
+            lb8a.Visible = False
+            lb9a.Visible = False
+            lb10a.Visible = False
+            lb1a.Location = New Point(447, 10)
+            lb1a.Size = New Size(115, 25)
+            lb2a.Location = New Point(45, 55)
+            lb2a.Size = New Size(134, 25)
+            lb3a.Location = New Point(109, 100)
+            lb3a.Size = New Size(142, 25)
+            lb4a.Location = New Point(125, 145)
+            lb4a.Size = New Size(114, 25)
+            lb5a.Location = New Point(234, 190)
+            lb5a.Size = New Size(99, 25)
+            lb6a.Location = New Point(45, 235)
+            lb6a.Size = New Size(84, 25)
+            lb7a.Location = New Point(147, 280)
+            lb7a.Size = New Size(97, 25)
+            lb8a.Location = New Point(114, 325)
+            lb8a.Size = New Size(120, 25)
+            lb9a.Location = New Point(45, 370)
+            lb9a.Size = New Size(91, 25)
+            lb10a.Location = New Point(225, 415)
+            lb10a.Size = New Size(104, 25)
+            lb1.Text = "   1. De  onderwijzer  bekijkt  de  stoute  jongen  bestraffend ."
+            lb1a.Text = "bestraffend"
+        ElseIf lbTel2.Text = "1+" Then
+            lbTel2.Text = "1"
+            raad0.Text = tbNaam.Text + ", kijk bij twijfel naar de voorbeelden bovenaan."
+            raad1.Text = "Knap, " + tbNaam.Text + " !   Doe zo voort."
+            raad2.Text = "Mooi, " + tbNaam.Text + " !   Doe zo voort."
+            raad3.Text = "   Verbeter je fout, " + tbNaam.Text + " !   Kijk bovenaan."
+            pv1a.Location = New Point(457, 330)
+            pv1a.Size = New Size(115, 19)
+            Panel2.Visible = True
+            stam1a.Focus()
+            zin.Text = "   1. De  onderwijzer  bekijkt  de  stoute  jongen  bestraffend ."
+            infini.Text = "bestraffen"
+        ElseIf lbTel3.Text = "1+" Then
+            lbTel3.Text = "1"
+            raad0.Text = tbNaam.Text + ", kijk bij twijfel naar de voorbeelden bovenaan."
+            raad1.Text = "Prima, " + tbNaam.Text + " !   Doe zo voort."
+            raad2.Text = "Bravo, " + tbNaam.Text + " !   Doe zo voort."
+            raad3.Text = "   Verbeter je fout, " + tbNaam.Text + " !   Kijk bovenaan."
+            pv1a.Location = New Point(132, 330)
+            pv1a.Size = New Size(92, 19)
+            Panel2.Visible = True
+            stam1a.Focus()
+            zin.Text = " 1. De  deur  openend  begroet  moeder  de  bezoekers  hartelijk."
+            infini.Text = "openen"
+        ElseIf lbTel4.Text = "1+" Then
+            lbTel4.Text = "1"
+            raad0.Text = tbNaam.Text + ", denk erom : noemvorm of infinitief + d, zoals  lachend."
+            raad1.Text = "Uitstekend, " + tbNaam.Text + " !   Doe zo voort."
+            raad2.Text = "Schitterend, " + tbNaam.Text + " !   Doe zo voort."
+            raad3.Text = "Kijk links bovenaan, " + tbNaam.Text + ", en schrijf het deelwoord nu juist."
+            tb1.Location = New Point(447, 90)
+            tb1.Size = New Size(115, 25)
+            Panel3.Visible = True
+            tb1.Focus()
+            lb1b.Text = "   1. De  onderwijzer  bekijkt  de  stoute  jongen  bestraffend ."
+            infinitief.Text = "bestraffen"
+            pv1.Text = ""
+            pv2.Text = ""
+        End If
+
+        ' This must run before the goedx/foutx block below hides those flags, or no sound would
+        ' ever play. The sound plays only while aan is visible, and goedx is checked first if both
+        ' flags are up.
+        If goedx.Visible = True And aan.Visible = True Then
+            audio1.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"
+        ElseIf foutx.Visible = True And aan.Visible = True Then
+            audio1.URL = "C:\Cyrono-cd\Geluiden\Media\fout3.wav"
+        End If
+
+        ' The goedx branch below hides btWissen again on the same tick, so it wins over this line.
+        If fout1.Visible = True Then
+            btWissen.Visible = True
+        End If
+
+        ' goedx and foutx are one-shot flags that are hidden as soon as they are seen. Each raised
+        ' flag therefore updates the score labels on one tick only.
+        If goedx.Visible = True Then
+            goedx.Visible = False
+            fout1.Visible = False
+            fout0.Visible = False
+            btWissen.Visible = False
+            lbGoed.Text = GoedScore()
+            lbTot.Text = TotaalScore()
+            lbOp.Text = OpScore()
+        ElseIf foutx.Visible = True Then
+            foutx.Visible = False
+            raad1.Visible = False
+            raad2.Visible = False
+            raad3.Visible = True
+            goed1.Visible = False
+            goed2.Visible = False
+            goed3.Visible = False
+            lbFout.Text = FoutScore()
+            lbTot.Text = TotaalScore()
+            lbOp.Text = OpScore()
+        End If
+
+        ' Only one praise branch runs, in the order goed2, goed1, goed3. goed3 clears infini,
+        ' while the other two clear pv1 and pv2.
+        If goed2.Visible = True Then
+            raad1.Visible = False
+            raad2.Visible = True
+            raad3.Visible = False
+            raad4.Visible = False
+            raad4a.Visible = False
+            raad4b.Visible = False
+            Timer2000.Enabled = True
+            infinitief.Text = ""
+            pv1.Text = ""
+            pv2.Text = ""
+        ElseIf goed1.Visible = True Then
+            raad1.Visible = True
+            raad2.Visible = False
+            raad3.Visible = False
+            raad4.Visible = False
+            raad4a.Visible = False
+            raad4b.Visible = False
+            Timer2000.Enabled = True
+            infinitief.Text = ""
+            pv1.Text = ""
+            pv2.Text = ""
+        ElseIf goed3.Visible = True Then
+            raad2.Visible = True
+            raad1.Visible = False
+            raad3.Visible = False
+            raad4.Visible = False
+            raad4a.Visible = False
+            raad4b.Visible = False
+            Timer2000.Enabled = True
+            infini.Text = ""
+            infinitief.Text = ""
+        End If
+        ' This runs after the praise branches, so raad4, raad4a and raad4b can show on the same
+        ' tick as praise.
+        If fout0.Visible = True Then
+            raad4.Visible = True
+            raad4a.Visible = True
+            raad4b.Visible = True
+        End If
+
+        ' Clearing the PaleGoldenrod and LightSkyBlue marks after a right answer leaves no tb
+        ' field for Timer80 to focus.
+        If goed1.Visible = True Or goed2.Visible = True Or goed3.Visible = True Then
+            tb1.BackColor = Color.LemonChiffon
+            tb2.BackColor = Color.LemonChiffon
+            tb3.BackColor = Color.LemonChiffon
+            tb4.BackColor = Color.LemonChiffon
+            tb5.BackColor = Color.LemonChiffon
+            tb6.BackColor = Color.LemonChiffon
+            tb7.BackColor = Color.LemonChiffon
+            tb8.BackColor = Color.LemonChiffon
+            tb9.BackColor = Color.LemonChiffon
+            tb10.BackColor = Color.LemonChiffon
+        End If
+
+        ' A label counts as active when it holds "1" or "1+", anything but "0". lbTel2 and lbTel3
+        ' share one set of help texts and take priority over lbTel4. When all are "0", the texts
+        ' keep their last values.
+        If lbTel2.Text <> "0" Or lbTel3.Text <> "0" Then
+            uit1.Text = "De cursor knippert in het vak naast   AL.  Typ in dat  vak  de  noemvorm of infinitief van het werkwoord dat je in het blauwe vak ziet."
+            uit2.Text = "Als   je   het   woord   ingetikt  hebt  én  nagekeken,  druk je op de ALT-toets samen met de letter  V   of   je  klikt op de verbeterknop.  Als het vakje blauw wordt, is het woord verkeerd geschreven en moet je verbeteren en controleren voor je verder kunt."
+            uit3.Text = "Je  kunt  het  invulvak  leegmaken  door  op  de Alt-toets te drukken samen met de letter  G  of   door   op    de   onderste    knop   te   klikken.   Je   kunt   ook   verbeteren   zonder het invulvak leeg te maken."
+            uit4.Text = "Als  het  woord  juist  is, verschijnt  het  volgende  vakje.  Vul  zo alle vakjes in en als laatste  vakje  het  onvoltooid deelwoord in de zin.  Controleer  telkens  met  de  ALT-toets  samen  met  de  letter  V   of  klik op de verbeterknop."
+            uit5.Text = "Als   je   het   onvoltooid   deelwoord  correct  in  de  zin  hebt  ingevuld,  verschijnt  er  een nieuwe zin."
+            uit6.Text = "Als  je  in  een  invulvakje een fout antwoord intikt met meer letters dan het juiste antwoord  wordt  het  begin   van  het  woord  onzichtbaar.  Door enkele keren op de linkerpijltoets  te  drukken  kun je het begin van het woord weer zichtbaar maken."
+            uit7.Text = "Als   je   bij   vergissing   op   de   ALT-toets   drukte,   kun   je   niet   meer   intikken. Door   links   bovenaan   op   de   ESC-toets   te   drukken,   kun   je  weer  intikken."
+        ElseIf lbTel4.Text <> "0" Then
+            uit1.Text = "Rechts   bovenaan  zie  je de infinitief  of  noemvorm  van  het   onvoltooid deelwoord  dat  je  moet  invullen  in  het  lege  vakje  in  de  zin."
+            uit2.Text = "Als je het  woord  ingetikt  hebt  én  nagekeken,  druk  je  op  de  ALT-toets samen  met  de letter V  of  je klikt op de verbeterknop."
+            uit3.Text = "Als    het    vakje    blauw    wordt,   is   het   woord    verkeerd    geschreven   en    moet    je verbeteren  en  controleren  voor  je  verder  kunt.   Links  bovenaan  zie  je  dan  het goede  antwoord."
+            uit4.Text = "Je  kunt  het  invulvak  leegmaken  door  op  de Alt-toets te drukken samen met de letter  G  of   door   op    de   onderste    knop   te   klikken.   Je   kunt   ook   verbeteren   zonder het invulvak leeg te maken."
+            uit5.Text = "Als   het   antwoord  nu   juist   is,   verschijnt  de  volgende  zin  en  kun  je  verder werken."
+            uit6.Text = "Als  je  in  een  invulvakje een fout antwoord intikt met meer letters dan het juiste antwoord  wordt  het  begin   van  het  woord  onzichtbaar.  Door enkele keren op de linkerpijltoets  te  drukken  kun je het begin van het woord weer zichtbaar maken."
+            uit7.Text = "Als   je   bij   vergissing   op   de   ALT-toets   drukte,   kun   je   niet   meer   intikken. Door   links   bovenaan   op   de   ESC-toets   te   drukken,   kun   je  weer  intikken."
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' It disables itself first, so each enable moves the cursor only once.
+    ''' </summary>
+    Private Sub Timer80_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer80.Tick
+        Timer80.Enabled = False
+        ' LightYellow marks a field not yet filled, and stam1a, uitgang1a and pv1a are tried in
+        ' that order.
+        If stam1a.BackColor = Color.LightYellow Then
+            stam1a.Focus()
+        ElseIf uitgang1a.BackColor = Color.LightYellow Then
+            uitgang1a.Focus()
+        ElseIf pv1a.BackColor = Color.LightYellow Then
+            pv1a.Focus()
+        End If
+        If tb1.BackColor = Color.PaleGoldenrod Then
+            tb1.Focus()
+        ElseIf tb2.BackColor = Color.PaleGoldenrod Then
+            tb2.Focus()
+        ElseIf tb3.BackColor = Color.PaleGoldenrod Then
+            tb3.Focus()
+        ElseIf tb4.BackColor = Color.PaleGoldenrod Then
+            tb4.Focus()
+        ElseIf tb5.BackColor = Color.PaleGoldenrod Then
+            tb5.Focus()
+        ElseIf tb6.BackColor = Color.PaleGoldenrod Then
+            tb6.Focus()
+        ElseIf tb7.BackColor = Color.PaleGoldenrod Then
+            tb7.Focus()
+        ElseIf tb8.BackColor = Color.PaleGoldenrod Then
+            tb8.Focus()
+        ElseIf tb9.BackColor = Color.PaleGoldenrod Then
+            tb9.Focus()
+        ElseIf tb10.BackColor = Color.PaleGoldenrod Then
+            tb10.Focus()
+        End If
+        ' Focus() calls later in this method override earlier ones, so the order of these groups
+        ' sets the priority. A LightSkyBlue field, which the help text calls a wrong word, wins
+        ' over a PaleGoldenrod one, which wins over a LightYellow one. Within each group the first
+        ' matching field in order wins.
+        If stam1a.BackColor = Color.LightSkyBlue Then
+            stam1a.Focus()
+        ElseIf uitgang1a.BackColor = Color.LightSkyBlue Then
+            uitgang1a.Focus()
+        ElseIf pv1a.BackColor = Color.LightSkyBlue Then
+            pv1a.Focus()
+        End If
+        If tb1.BackColor = Color.LightSkyBlue Then
+            tb1.Focus()
+        ElseIf tb2.BackColor = Color.LightSkyBlue Then
+            tb2.Focus()
+        ElseIf tb3.BackColor = Color.LightSkyBlue Then
+            tb3.Focus()
+        ElseIf tb4.BackColor = Color.LightSkyBlue Then
+            tb4.Focus()
+        ElseIf tb5.BackColor = Color.LightSkyBlue Then
+            tb5.Focus()
+        ElseIf tb6.BackColor = Color.LightSkyBlue Then
+            tb6.Focus()
+        ElseIf tb7.BackColor = Color.LightSkyBlue Then
+            tb7.Focus()
+        ElseIf tb8.BackColor = Color.LightSkyBlue Then
+            tb8.Focus()
+        ElseIf tb9.BackColor = Color.LightSkyBlue Then
+            tb9.Focus()
+        ElseIf tb10.BackColor = Color.LightSkyBlue Then
+            tb10.Focus()
+        End If
+    End Sub
+End Class

@@ -1,0 +1,4 @@
+Partial Class deelwoord8
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class persoonsvormen
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class werkwoordvormen
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class productenveld_1
+    Inherits System.Windows.Forms.Form
+
+End Class

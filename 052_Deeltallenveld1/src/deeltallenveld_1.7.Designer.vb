@@ -1,0 +1,4 @@
+Partial Class deeltallenveld_1
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,57 @@
+Partial Class honderdveld_deeltallen
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lb73 As System.Windows.Forms.Label
+    Friend WithEvents lb72 As System.Windows.Forms.Label
+    Friend WithEvents lb71 As System.Windows.Forms.Label
+    Friend WithEvents lb70 As System.Windows.Forms.Label
+    Friend WithEvents lb69 As System.Windows.Forms.Label
+    Friend WithEvents lb68 As System.Windows.Forms.Label
+    Friend WithEvents lb67 As System.Windows.Forms.Label
+    Friend WithEvents lb66 As System.Windows.Forms.Label
+    Friend WithEvents lb65 As System.Windows.Forms.Label
+    Friend WithEvents lb64 As System.Windows.Forms.Label
+    Friend WithEvents lb63 As System.Windows.Forms.Label
+    Friend WithEvents lb62 As System.Windows.Forms.Label
+    Friend WithEvents lb61 As System.Windows.Forms.Label
+    Friend WithEvents lb60 As System.Windows.Forms.Label
+    Friend WithEvents lb59 As System.Windows.Forms.Label
+    Friend WithEvents lb58 As System.Windows.Forms.Label
+    Friend WithEvents lb57 As System.Windows.Forms.Label
+    Friend WithEvents lb56 As System.Windows.Forms.Label
+    Friend WithEvents lb55 As System.Windows.Forms.Label
+    Friend WithEvents lb54 As System.Windows.Forms.Label
+    Friend WithEvents lb53 As System.Windows.Forms.Label
+    Friend WithEvents lb52 As System.Windows.Forms.Label
+    Friend WithEvents lb51 As System.Windows.Forms.Label
+    Friend WithEvents lb50 As System.Windows.Forms.Label
+    Friend WithEvents lb49 As System.Windows.Forms.Label
+    Friend WithEvents lb48 As System.Windows.Forms.Label
+    Friend WithEvents lb47 As System.Windows.Forms.Label
+    Friend WithEvents lb46 As System.Windows.Forms.Label
+    Friend WithEvents lb45 As System.Windows.Forms.Label
+    Friend WithEvents lb44 As System.Windows.Forms.Label
+    Friend WithEvents lb43 As System.Windows.Forms.Label
+    Friend WithEvents lb42 As System.Windows.Forms.Label
+    Friend WithEvents lb41 As System.Windows.Forms.Label
+    Friend WithEvents lb39 As System.Windows.Forms.Label
+    Friend WithEvents lb38 As System.Windows.Forms.Label
+    Friend WithEvents lb37 As System.Windows.Forms.Label
+    Friend WithEvents lb36 As System.Windows.Forms.Label
+    Friend WithEvents lb35 As System.Windows.Forms.Label
+    Friend WithEvents lb34 As System.Windows.Forms.Label
+    Friend WithEvents lb33 As System.Windows.Forms.Label
+    Friend WithEvents lb32 As System.Windows.Forms.Label
+    Friend WithEvents lb31 As System.Windows.Forms.Label
+    Friend WithEvents lb30 As System.Windows.Forms.Label
+    Friend WithEvents lb29 As System.Windows.Forms.Label
+    Friend WithEvents lb28 As System.Windows.Forms.Label
+    Friend WithEvents lb27 As System.Windows.Forms.Label
+    Friend WithEvents lb26 As System.Windows.Forms.Label
+    Friend WithEvents lb25 As System.Windows.Forms.Label
+    Friend WithEvents lb24 As System.Windows.Forms.Label
+    Friend WithEvents lb23 As System.Windows.Forms.Label
+    Friend WithEvents lb22 As System.Windows.Forms.Label
+    Friend WithEvents lb21 As System.Windows.Forms.Label
+    Friend WithEvents lb20 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class honderdveld_deeltallen
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class maalplus
+    Inherits System.Windows.Forms.Form
+
+End Class

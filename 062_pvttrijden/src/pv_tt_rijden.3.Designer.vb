@@ -1,0 +1,4 @@
+Partial Class pv_tt_rijden
+    Inherits System.Windows.Forms.Form
+
+End Class

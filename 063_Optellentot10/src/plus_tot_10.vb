@@ -1,0 +1,111 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Public Class plus_tot_10
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' This partial class is marked DesignerGenerated, so the Windows Forms designer can rewrite
+    ''' these declarations. Hand edits here can be lost; change controls through the designer.
+    ''' </summary>
+    Private components As System.ComponentModel.IContainer
+    Friend WithEvents b4 As System.Windows.Forms.Label
+    Friend WithEvents r3 As System.Windows.Forms.Label
+    Friend WithEvents r4 As System.Windows.Forms.Label
+    Friend WithEvents r2 As System.Windows.Forms.Label
+    Friend WithEvents r1 As System.Windows.Forms.Label
+    Friend WithEvents termen1a As System.Windows.Forms.Panel
+    Friend WithEvents hokrget2 As System.Windows.Forms.Label
+    Friend WithEvents hokrget1 As System.Windows.Forms.Label
+    Friend WithEvents hokrplus1 As System.Windows.Forms.Label
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2b As System.Windows.Forms.Panel
+    Friend WithEvents droef11 As System.Windows.Forms.PictureBox
+    Friend WithEvents gewoon13 As System.Windows.Forms.PictureBox
+    Friend WithEvents lief9 As System.Windows.Forms.PictureBox
+    Friend WithEvents clown8 As System.Windows.Forms.PictureBox
+    Friend WithEvents samen As System.Windows.Forms.Label
+    Friend WithEvents blij10 As System.Windows.Forms.PictureBox
+    Friend WithEvents gelijk As System.Windows.Forms.Label
+    Friend WithEvents get4 As System.Windows.Forms.Label
+    Friend WithEvents plus As System.Windows.Forms.Label
+    Friend WithEvents get3 As System.Windows.Forms.Label
+    Friend WithEvents Panel2a As System.Windows.Forms.Panel
+    Friend WithEvents meer As System.Windows.Forms.Label
+    Friend WithEvents droef10 As System.Windows.Forms.PictureBox
+    Friend WithEvents gewoon12 As System.Windows.Forms.PictureBox
+    Friend WithEvents lief8 As System.Windows.Forms.PictureBox
+    Friend WithEvents blij9 As System.Windows.Forms.PictureBox
+    Friend WithEvents clown7 As System.Windows.Forms.PictureBox
+    Friend WithEvents get2 As System.Windows.Forms.Label
+    Friend WithEvents tel2 As System.Windows.Forms.Label
+    Friend WithEvents Panel1a As System.Windows.Forms.Panel
+    Friend WithEvents clown6 As System.Windows.Forms.PictureBox
+    Friend WithEvents blij8 As System.Windows.Forms.PictureBox
+    Friend WithEvents lief7 As System.Windows.Forms.PictureBox
+    Friend WithEvents gewoon11 As System.Windows.Forms.PictureBox
+    Friend WithEvents tel1 As System.Windows.Forms.Label
+    Friend WithEvents droef9 As System.Windows.Forms.PictureBox
+    Friend WithEvents get1 As System.Windows.Forms.Label
+    Friend WithEvents clown1 As System.Windows.Forms.PictureBox
+    Friend WithEvents clown2 As System.Windows.Forms.PictureBox
+    Friend WithEvents clown3 As System.Windows.Forms.PictureBox
+    Friend WithEvents clown4 As System.Windows.Forms.PictureBox
+    Friend WithEvents clown5 As System.Windows.Forms.PictureBox
+    Friend WithEvents lief6 As System.Windows.Forms.PictureBox
+    Friend WithEvents lief1 As System.Windows.Forms.PictureBox
+    Friend WithEvents lief2 As System.Windows.Forms.PictureBox
+    Friend WithEvents lief3 As System.Windows.Forms.PictureBox
+    Friend WithEvents lief4 As System.Windows.Forms.PictureBox
+    Friend WithEvents lief5 As System.Windows.Forms.PictureBox
+    Friend WithEvents gewoon6 As System.Windows.Forms.PictureBox
+    Friend WithEvents gewoon1 As System.Windows.Forms.PictureBox
+    Friend WithEvents gewoon2 As System.Windows.Forms.PictureBox
+    Friend WithEvents gewoon3 As System.Windows.Forms.PictureBox
+    Friend WithEvents gewoon4 As System.Windows.Forms.PictureBox
+    Friend WithEvents gewoon5 As System.Windows.Forms.PictureBox
+    Friend WithEvents droef6 As System.Windows.Forms.PictureBox
+    Friend WithEvents gewoon7 As System.Windows.Forms.PictureBox
+    Friend WithEvents droef1 As System.Windows.Forms.PictureBox
+    Friend WithEvents droef2 As System.Windows.Forms.PictureBox
+    Friend WithEvents droef3 As System.Windows.Forms.PictureBox
+    Friend WithEvents droef4 As System.Windows.Forms.PictureBox
+    Friend WithEvents droef5 As System.Windows.Forms.PictureBox
+    Friend WithEvents droef7 As System.Windows.Forms.PictureBox
+    Friend WithEvents gewoon8 As System.Windows.Forms.PictureBox
+    Friend WithEvents blij1 As System.Windows.Forms.PictureBox
+    Friend WithEvents blij2 As System.Windows.Forms.PictureBox
+    Friend WithEvents blij3 As System.Windows.Forms.PictureBox
+    Friend WithEvents blij4 As System.Windows.Forms.PictureBox
+    Friend WithEvents blij5 As System.Windows.Forms.PictureBox
+    Friend WithEvents blij6 As System.Windows.Forms.PictureBox
+    Friend WithEvents blij7 As System.Windows.Forms.PictureBox
+    Friend WithEvents droef8 As System.Windows.Forms.PictureBox
+    Friend WithEvents gewoon9 As System.Windows.Forms.PictureBox
+    Friend WithEvents gewoon10 As System.Windows.Forms.PictureBox
+    Friend WithEvents evaluatiepanel As System.Windows.Forms.Panel
+    Friend WithEvents picBlij As System.Windows.Forms.PictureBox
+    Friend WithEvents picFier As System.Windows.Forms.PictureBox
+    Friend WithEvents picSip As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents lbEv1 As System.Windows.Forms.Label
+    Friend WithEvents lbEv3 As System.Windows.Forms.Label
+    Friend WithEvents tijd As System.Windows.Forms.Label
+    Friend WithEvents tempo As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Panelx As System.Windows.Forms.Panel
+    Friend WithEvents Naam1 As System.Windows.Forms.Label
+    Friend WithEvents Naam4 As System.Windows.Forms.Label
+    Friend WithEvents Naam0 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Naam3 As System.Windows.Forms.Label
+    Friend WithEvents Naam5 As System.Windows.Forms.Label
+    Friend WithEvents Naam2 As System.Windows.Forms.Label
+    Friend WithEvents Panely As System.Windows.Forms.Panel
+    Friend WithEvents pic As System.Windows.Forms.PictureBox
+    Friend WithEvents voldoende As System.Windows.Forms.Label
+    Friend WithEvents infopanel As System.Windows.Forms.Panel
+    Friend WithEvents lbInfo1 As System.Windows.Forms.Label
+    Friend WithEvents lbInfo3 As System.Windows.Forms.Label
+    Friend WithEvents lbInfo2 As System.Windows.Forms.Label
+    Friend WithEvents lbInfo4 As System.Windows.Forms.Label
+    Friend WithEvents KlikX As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,1032 @@
+Partial Class TEplusEmb
+    Inherits System.Windows.Forms.Form
+
+    'Opmerking: de volgende procedure is vereist door de Windows-vormontwerper
+    'Kan worden gewijzigd met de Windows-vormontwerper.  
+    'Gebruik niet de code-editor om deze te wijzigen.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart2()
+        '
+        'Label54
+        '
+        Me.Label54.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lbOp
+        '
+        Me.lbOp.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.lbOp.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.lbOp.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbOp.ForeColor = System.Drawing.Color.Blue
+        Me.lbOp.Location = New System.Drawing.Point(772, 2)
+        Me.lbOp.Name = "lbOp"
+        Me.lbOp.Size = New System.Drawing.Size(69, 34)
+        Me.lbOp.TabIndex = 3694
+        Me.lbOp.Text = "100"
+        Me.lbOp.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lbTel1
+        '
+        Me.lbTel1.AutoSize = True
+        Me.lbTel1.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.lbTel1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lbTel1.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbTel1.Location = New System.Drawing.Point(0, 9)
+        Me.lbTel1.Name = "lbTel1"
+        Me.lbTel1.Size = New System.Drawing.Size(15, 16)
+        Me.lbTel1.TabIndex = 3697
+        Me.lbTel1.Text = "0"
+        Me.lbTel1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lbTel1.Visible = False
+        '
+        'Label52
+        '
+        Me.Label52.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.Label52.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label52.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label52.ForeColor = System.Drawing.Color.Blue
+        Me.Label52.Location = New System.Drawing.Point(724, 2)
+        Me.Label52.Name = "Label52"
+        Me.Label52.Size = New System.Drawing.Size(47, 34)
+        Me.Label52.TabIndex = 3693
+        Me.Label52.Text = "op"
+        Me.Label52.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lbTel2
+        '
+        Me.lbTel2.AutoSize = True
+        Me.lbTel2.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.lbTel2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lbTel2.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbTel2.Location = New System.Drawing.Point(50, 9)
+        Me.lbTel2.Name = "lbTel2"
+        Me.lbTel2.Size = New System.Drawing.Size(15, 16)
+        Me.lbTel2.TabIndex = 3696
+        Me.lbTel2.Text = "0"
+        Me.lbTel2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lbTel2.Visible = False
+        '
+        'lbTel3
+        '
+        Me.lbTel3.AutoSize = True
+        Me.lbTel3.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.lbTel3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lbTel3.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbTel3.Location = New System.Drawing.Point(146, 9)
+        Me.lbTel3.Name = "lbTel3"
+        Me.lbTel3.Size = New System.Drawing.Size(15, 16)
+        Me.lbTel3.TabIndex = 3695
+        Me.lbTel3.Text = "0"
+        Me.lbTel3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lbTel3.Visible = False
+        '
+        'Label55
+        '
+        Me.Label55.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.Label55.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label55.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label55.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label55.Location = New System.Drawing.Point(2, 2)
+        Me.Label55.Name = "Label55"
+        Me.Label55.Size = New System.Drawing.Size(123, 34)
+        Me.Label55.TabIndex = 3687
+        Me.Label55.Text = "G o e d :"
+        Me.Label55.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lbTot
+        '
+        Me.lbTot.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.lbTot.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.lbTot.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbTot.ForeColor = System.Drawing.Color.Blue
+        Me.lbTot.Location = New System.Drawing.Point(655, 2)
+        Me.lbTot.Name = "lbTot"
+        Me.lbTot.Size = New System.Drawing.Size(67, 34)
+        Me.lbTot.TabIndex = 3692
+        Me.lbTot.Text = "100"
+        Me.lbTot.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lbGoed
+        '
+        Me.lbGoed.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.lbGoed.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.lbGoed.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbGoed.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.lbGoed.Location = New System.Drawing.Point(126, 2)
+        Me.lbGoed.Name = "lbGoed"
+        Me.lbGoed.Size = New System.Drawing.Size(64, 34)
+        Me.lbGoed.TabIndex = 3688
+        Me.lbGoed.Text = "100"
+        Me.lbGoed.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label53
+        '
+        Me.Label53.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.Label53.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label53.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label53.ForeColor = System.Drawing.Color.Blue
+        Me.Label53.Location = New System.Drawing.Point(506, 2)
+        Me.Label53.Name = "Label53"
+        Me.Label53.Size = New System.Drawing.Size(148, 34)
+        Me.Label53.TabIndex = 3691
+        Me.Label53.Text = "T o t a a l :"
+        Me.Label53.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lbFout
+        '
+        Me.lbFout.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.lbFout.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.lbFout.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbFout.ForeColor = System.Drawing.Color.Red
+        Me.lbFout.Location = New System.Drawing.Point(365, 2)
+        Me.lbFout.Name = "lbFout"
+        Me.lbFout.Size = New System.Drawing.Size(73, 34)
+        Me.lbFout.TabIndex = 3690
+        Me.lbFout.Text = "100"
+        Me.lbFout.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Panel3
+        '
+        Me.Panel3.BackColor = System.Drawing.Color.Black
+        Me.Panel3.Controls.Add(Me.Panel03)
+        Me.Panel3.Location = New System.Drawing.Point(13, 32)
+        Me.Panel3.Name = "Panel3"
+        Me.Panel3.Size = New System.Drawing.Size(870, 590)
+        Me.Panel3.TabIndex = 5161
+        '
+        'Panel03
+        '
+        Me.Panel03.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Panel03.Controls.Add(Me.Panel3c4)
+        Me.Panel03.Controls.Add(Me.Panel3c3)
+        Me.Panel03.Controls.Add(Me.Panel3c2)
+        Me.Panel03.Controls.Add(Me.Panel3c1)
+        Me.Panel03.Controls.Add(Me.Oef40)
+        Me.Panel03.Controls.Add(Me.Oef39)
+        Me.Panel03.Controls.Add(Me.Oef38)
+        Me.Panel03.Controls.Add(Me.Oef37)
+        Me.Panel03.Controls.Add(Me.Oef30)
+        Me.Panel03.Controls.Add(Me.Oef29)
+        Me.Panel03.Controls.Add(Me.Oef28)
+        Me.Panel03.Controls.Add(Me.Oef27)
+        Me.Panel03.Controls.Add(Me.Oef20)
+        Me.Panel03.Controls.Add(Me.Oef19)
+        Me.Panel03.Controls.Add(Me.Oef18)
+        Me.Panel03.Controls.Add(Me.Oef17)
+        Me.Panel03.Controls.Add(Me.Oef10)
+        Me.Panel03.Controls.Add(Me.Oef9)
+        Me.Panel03.Controls.Add(Me.Oef8)
+        Me.Panel03.Controls.Add(Me.Oef7)
+        Me.Panel03.Controls.Add(Me.Oef36)
+        Me.Panel03.Controls.Add(Me.Oef35)
+        Me.Panel03.Controls.Add(Me.Oef34)
+        Me.Panel03.Controls.Add(Me.Oef33)
+        Me.Panel03.Controls.Add(Me.Oef32)
+        Me.Panel03.Controls.Add(Me.Oef26)
+        Me.Panel03.Controls.Add(Me.Oef25)
+        Me.Panel03.Controls.Add(Me.Oef24)
+        Me.Panel03.Controls.Add(Me.Oef23)
+        Me.Panel03.Controls.Add(Me.Oef22)
+        Me.Panel03.Controls.Add(Me.Oef16)
+        Me.Panel03.Controls.Add(Me.Oef15)
+        Me.Panel03.Controls.Add(Me.Oef14)
+        Me.Panel03.Controls.Add(Me.Oef13)
+        Me.Panel03.Controls.Add(Me.Oef12)
+        Me.Panel03.Controls.Add(Me.Oef6)
+        Me.Panel03.Controls.Add(Me.Oef5)
+        Me.Panel03.Controls.Add(Me.Oef4)
+        Me.Panel03.Controls.Add(Me.Oef3)
+        Me.Panel03.Controls.Add(Me.Oef2)
+        Me.Panel03.Controls.Add(Me.Oef31)
+        Me.Panel03.Controls.Add(Me.Oef21)
+        Me.Panel03.Controls.Add(Me.Oef11)
+        Me.Panel03.Controls.Add(Me.Oef1)
+        Me.Panel03.Controls.Add(Me.fout1c)
+        Me.Panel03.Controls.Add(Me.Panel10)
+        Me.Panel03.Controls.Add(Me.goed1c)
+        Me.Panel03.Controls.Add(Me.goed2c)
+        Me.Panel03.Controls.Add(Me.goed3c)
+        Me.Panel03.Controls.Add(Me.Panel3a)
+        Me.Panel03.Controls.Add(Me.raad3a)
+        Me.Panel03.Controls.Add(Me.raad2a)
+        Me.Panel03.Controls.Add(Me.raad1a)
+        Me.Panel03.Controls.Add(Me.info1)
+        Me.Panel03.Cursor = System.Windows.Forms.Cursors.No
+        Me.Panel03.Location = New System.Drawing.Point(3, 3)
+        Me.Panel03.Name = "Panel03"
+        Me.Panel03.Size = New System.Drawing.Size(864, 584)
+        Me.Panel03.TabIndex = 4370
+        '
+        'Panel3c4
+        '
+        Me.Panel3c4.Controls.Add(Me.Is40)
+        Me.Panel3c4.Controls.Add(Me.Is39)
+        Me.Panel3c4.Controls.Add(Me.Is38)
+        Me.Panel3c4.Controls.Add(Me.Is37)
+        Me.Panel3c4.Controls.Add(Me.Is36)
+        Me.Panel3c4.Controls.Add(Me.Is35)
+        Me.Panel3c4.Controls.Add(Me.Is34)
+        Me.Panel3c4.Controls.Add(Me.Is33)
+        Me.Panel3c4.Controls.Add(Me.Is32)
+        Me.Panel3c4.Controls.Add(Me.Is31)
+        Me.Panel3c4.Location = New System.Drawing.Point(638, 82)
+        Me.Panel3c4.Name = "Panel3c4"
+        Me.Panel3c4.Size = New System.Drawing.Size(42, 371)
+        Me.Panel3c4.TabIndex = 4592
+        '
+        'Is40
+        '
+        Me.Is40.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Is40.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Is40.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Is40.ForeColor = System.Drawing.Color.Blue
+        Me.Is40.Location = New System.Drawing.Point(0, 337)
+        Me.Is40.Name = "Is40"
+        Me.Is40.Size = New System.Drawing.Size(40, 30)
+        Me.Is40.TabIndex = 4550
+        Me.Is40.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Is39
+        '
+        Me.Is39.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Is39.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Is39.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Is39.ForeColor = System.Drawing.Color.Blue
+        Me.Is39.Location = New System.Drawing.Point(0, 302)
+        Me.Is39.Name = "Is39"
+        Me.Is39.Size = New System.Drawing.Size(40, 30)
+        Me.Is39.TabIndex = 4549
+        Me.Is39.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Is38
+        '
+        Me.Is38.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Is38.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Is38.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Is38.ForeColor = System.Drawing.Color.Blue
+        Me.Is38.Location = New System.Drawing.Point(0, 267)
+        Me.Is38.Name = "Is38"
+        Me.Is38.Size = New System.Drawing.Size(40, 30)
+        Me.Is38.TabIndex = 4548
+        Me.Is38.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Is37
+        '
+        Me.Is37.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Is37.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Is37.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Is37.ForeColor = System.Drawing.Color.Blue
+        Me.Is37.Location = New System.Drawing.Point(0, 232)
+        Me.Is37.Name = "Is37"
+        Me.Is37.Size = New System.Drawing.Size(40, 30)
+        Me.Is37.TabIndex = 4547
+        Me.Is37.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Is36
+        '
+        Me.Is36.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Is36.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Is36.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Is36.ForeColor = System.Drawing.Color.Blue
+        Me.Is36.Location = New System.Drawing.Point(0, 197)
+        Me.Is36.Name = "Is36"
+        Me.Is36.Size = New System.Drawing.Size(40, 30)
+        Me.Is36.TabIndex = 4546
+        Me.Is36.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Is35
+        '
+        Me.Is35.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Is35.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Is35.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Is35.ForeColor = System.Drawing.Color.Blue
+        Me.Is35.Location = New System.Drawing.Point(0, 142)
+        Me.Is35.Name = "Is35"
+        Me.Is35.Size = New System.Drawing.Size(40, 30)
+        Me.Is35.TabIndex = 4545
+        Me.Is35.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Is34
+        '
+        Me.Is34.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Is34.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Is34.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Is34.ForeColor = System.Drawing.Color.Blue
+        Me.Is34.Location = New System.Drawing.Point(0, 107)
+        Me.Is34.Name = "Is34"
+        Me.Is34.Size = New System.Drawing.Size(40, 30)
+        Me.Is34.TabIndex = 4544
+        Me.Is34.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Is33
+        '
+        Me.Is33.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Is33.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Is33.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Is33.ForeColor = System.Drawing.Color.Blue
+        Me.Is33.Location = New System.Drawing.Point(0, 72)
+        Me.Is33.Name = "Is33"
+        Me.Is33.Size = New System.Drawing.Size(40, 30)
+        Me.Is33.TabIndex = 4543
+        Me.Is33.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Is32
+        '
+        Me.Is32.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Is32.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Is32.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Is32.ForeColor = System.Drawing.Color.Blue
+        Me.Is32.Location = New System.Drawing.Point(0, 37)
+        Me.Is32.Name = "Is32"
+        Me.Is32.Size = New System.Drawing.Size(40, 30)
+        Me.Is32.TabIndex = 4542
+        Me.Is32.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Is31
+        '
+        Me.Is31.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Is31.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Is31.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Is31.ForeColor = System.Drawing.Color.Blue
+        Me.Is31.Location = New System.Drawing.Point(0, 2)
+        Me.Is31.Name = "Is31"
+        Me.Is31.Size = New System.Drawing.Size(40, 30)
+        Me.Is31.TabIndex = 4541
+        Me.Is31.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Panel3c3
+        '
+        Me.Panel3c3.Controls.Add(Me.Is30)
+        Me.Panel3c3.Controls.Add(Me.Is29)
+        Me.Panel3c3.Controls.Add(Me.Is28)
+        Me.Panel3c3.Controls.Add(Me.Is27)
+        Me.Panel3c3.Controls.Add(Me.Is26)
+        Me.Panel3c3.Controls.Add(Me.Is25)
+        Me.Panel3c3.Controls.Add(Me.Is24)
+        Me.Panel3c3.Controls.Add(Me.Is23)
+        Me.Panel3c3.Controls.Add(Me.Is22)
+        Me.Panel3c3.Controls.Add(Me.Is21)
+        Me.Panel3c3.Location = New System.Drawing.Point(466, 81)
+        Me.Panel3c3.Name = "Panel3c3"
+        Me.Panel3c3.Size = New System.Drawing.Size(42, 371)
+        Me.Panel3c3.TabIndex = 4591
+        '
+        'Is30
+        '
+        Me.Is30.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Is30.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Is30.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Is30.ForeColor = System.Drawing.Color.Blue
+        Me.Is30.Location = New System.Drawing.Point(0, 338)
+        Me.Is30.Name = "Is30"
+        Me.Is30.Size = New System.Drawing.Size(40, 30)
+        Me.Is30.TabIndex = 4545
+        Me.Is30.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Is29
+        '
+        Me.Is29.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Is29.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Is29.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Is29.ForeColor = System.Drawing.Color.Blue
+        Me.Is29.Location = New System.Drawing.Point(0, 303)
+        Me.Is29.Name = "Is29"
+        Me.Is29.Size = New System.Drawing.Size(40, 30)
+        Me.Is29.TabIndex = 4544
+        Me.Is29.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Is28
+        '
+        Me.Is28.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Is28.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Is28.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Is28.ForeColor = System.Drawing.Color.Blue
+        Me.Is28.Location = New System.Drawing.Point(0, 268)
+        Me.Is28.Name = "Is28"
+        Me.Is28.Size = New System.Drawing.Size(40, 30)
+        Me.Is28.TabIndex = 4543
+        Me.Is28.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Is27
+        '
+        Me.Is27.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Is27.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Is27.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Is27.ForeColor = System.Drawing.Color.Blue
+        Me.Is27.Location = New System.Drawing.Point(0, 233)
+        Me.Is27.Name = "Is27"
+        Me.Is27.Size = New System.Drawing.Size(40, 30)
+        Me.Is27.TabIndex = 4542
+        Me.Is27.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Is26
+        '
+        Me.Is26.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Is26.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Is26.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Is26.ForeColor = System.Drawing.Color.Blue
+        Me.Is26.Location = New System.Drawing.Point(0, 198)
+        Me.Is26.Name = "Is26"
+        Me.Is26.Size = New System.Drawing.Size(40, 30)
+        Me.Is26.TabIndex = 4541
+        Me.Is26.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Is25
+        '
+        Me.Is25.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Is25.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Is25.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Is25.ForeColor = System.Drawing.Color.Blue
+        Me.Is25.Location = New System.Drawing.Point(0, 143)
+        Me.Is25.Name = "Is25"
+        Me.Is25.Size = New System.Drawing.Size(40, 30)
+        Me.Is25.TabIndex = 4540
+        Me.Is25.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Is24
+        '
+        Me.Is24.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Is24.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Is24.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Is24.ForeColor = System.Drawing.Color.Blue
+        Me.Is24.Location = New System.Drawing.Point(0, 108)
+        Me.Is24.Name = "Is24"
+        Me.Is24.Size = New System.Drawing.Size(40, 30)
+        Me.Is24.TabIndex = 4539
+        Me.Is24.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Is23
+        '
+        Me.Is23.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Is23.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Is23.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Is23.ForeColor = System.Drawing.Color.Blue
+        Me.Is23.Location = New System.Drawing.Point(0, 73)
+        Me.Is23.Name = "Is23"
+        Me.Is23.Size = New System.Drawing.Size(40, 30)
+        Me.Is23.TabIndex = 4538
+        Me.Is23.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Is22
+        '
+        Me.Is22.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Is22.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Is22.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Is22.ForeColor = System.Drawing.Color.Blue
+        Me.Is22.Location = New System.Drawing.Point(0, 38)
+        Me.Is22.Name = "Is22"
+        Me.Is22.Size = New System.Drawing.Size(40, 30)
+        Me.Is22.TabIndex = 4537
+        Me.Is22.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Is21
+        '
+        Me.Is21.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Is21.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Is21.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Is21.ForeColor = System.Drawing.Color.Blue
+        Me.Is21.Location = New System.Drawing.Point(0, 2)
+        Me.Is21.Name = "Is21"
+        Me.Is21.Size = New System.Drawing.Size(40, 30)
+        Me.Is21.TabIndex = 4536
+        Me.Is21.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Panel3c2
+        '
+        Me.Panel3c2.Controls.Add(Me.Is20)
+        Me.Panel3c2.Controls.Add(Me.Is19)
+        Me.Panel3c2.Controls.Add(Me.Is18)
+        Me.Panel3c2.Controls.Add(Me.Is17)
+        Me.Panel3c2.Controls.Add(Me.Is16)
+        Me.Panel3c2.Controls.Add(Me.Is15)
+        Me.Panel3c2.Controls.Add(Me.Is14)
+        Me.Panel3c2.Controls.Add(Me.Is13)
+        Me.Panel3c2.Controls.Add(Me.Is12)
+        Me.Panel3c2.Controls.Add(Me.Is11)
+        Me.Panel3c2.Location = New System.Drawing.Point(299, 82)
+        Me.Panel3c2.Name = "Panel3c2"
+        Me.Panel3c2.Size = New System.Drawing.Size(42, 371)
+        Me.Panel3c2.TabIndex = 4590
+        '
+        'Is20
+        '
+        Me.Is20.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Is20.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Is20.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Is20.ForeColor = System.Drawing.Color.Blue
+        Me.Is20.Location = New System.Drawing.Point(0, 337)
+        Me.Is20.Name = "Is20"
+        Me.Is20.Size = New System.Drawing.Size(40, 30)
+        Me.Is20.TabIndex = 4540
+        Me.Is20.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Is19
+        '
+        Me.Is19.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Is19.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Is19.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Is19.ForeColor = System.Drawing.Color.Blue
+        Me.Is19.Location = New System.Drawing.Point(0, 302)
+        Me.Is19.Name = "Is19"
+        Me.Is19.Size = New System.Drawing.Size(40, 30)
+        Me.Is19.TabIndex = 4539
+        Me.Is19.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Is18
+        '
+        Me.Is18.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Is18.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Is18.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Is18.ForeColor = System.Drawing.Color.Blue
+        Me.Is18.Location = New System.Drawing.Point(0, 267)
+        Me.Is18.Name = "Is18"
+        Me.Is18.Size = New System.Drawing.Size(40, 30)
+        Me.Is18.TabIndex = 4538
+        Me.Is18.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Is17
+        '
+        Me.Is17.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Is17.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Is17.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Is17.ForeColor = System.Drawing.Color.Blue
+        Me.Is17.Location = New System.Drawing.Point(0, 232)
+        Me.Is17.Name = "Is17"
+        Me.Is17.Size = New System.Drawing.Size(40, 30)
+        Me.Is17.TabIndex = 4537
+        Me.Is17.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Is16
+        '
+        Me.Is16.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Is16.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Is16.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Is16.ForeColor = System.Drawing.Color.Blue
+        Me.Is16.Location = New System.Drawing.Point(0, 197)
+        Me.Is16.Name = "Is16"
+        Me.Is16.Size = New System.Drawing.Size(40, 30)
+        Me.Is16.TabIndex = 4536
+        Me.Is16.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Is15
+        '
+        Me.Is15.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Is15.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Is15.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Is15.ForeColor = System.Drawing.Color.Blue
+        Me.Is15.Location = New System.Drawing.Point(0, 142)
+        Me.Is15.Name = "Is15"
+        Me.Is15.Size = New System.Drawing.Size(40, 30)
+        Me.Is15.TabIndex = 4535
+        Me.Is15.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Is14
+        '
+        Me.Is14.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Is14.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Is14.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Is14.ForeColor = System.Drawing.Color.Blue
+        Me.Is14.Location = New System.Drawing.Point(0, 107)
+        Me.Is14.Name = "Is14"
+        Me.Is14.Size = New System.Drawing.Size(40, 30)
+        Me.Is14.TabIndex = 4534
+        Me.Is14.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Is13
+        '
+        Me.Is13.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Is13.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Is13.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Is13.ForeColor = System.Drawing.Color.Blue
+        Me.Is13.Location = New System.Drawing.Point(0, 72)
+        Me.Is13.Name = "Is13"
+        Me.Is13.Size = New System.Drawing.Size(40, 30)
+        Me.Is13.TabIndex = 4533
+        Me.Is13.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Is12
+        '
+        Me.Is12.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Is12.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Is12.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Is12.ForeColor = System.Drawing.Color.Blue
+        Me.Is12.Location = New System.Drawing.Point(0, 37)
+        Me.Is12.Name = "Is12"
+        Me.Is12.Size = New System.Drawing.Size(40, 30)
+        Me.Is12.TabIndex = 4532
+        Me.Is12.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Is11
+        '
+        Me.Is11.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Is11.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Is11.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Is11.ForeColor = System.Drawing.Color.Blue
+        Me.Is11.Location = New System.Drawing.Point(0, 2)
+        Me.Is11.Name = "Is11"
+        Me.Is11.Size = New System.Drawing.Size(40, 30)
+        Me.Is11.TabIndex = 4531
+        Me.Is11.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Panel3c1
+        '
+        Me.Panel3c1.Controls.Add(Me.Is10)
+        Me.Panel3c1.Controls.Add(Me.Is9)
+        Me.Panel3c1.Controls.Add(Me.Is8)
+        Me.Panel3c1.Controls.Add(Me.Is7)
+        Me.Panel3c1.Controls.Add(Me.Is6)
+        Me.Panel3c1.Controls.Add(Me.Is5)
+        Me.Panel3c1.Controls.Add(Me.Is4)
+        Me.Panel3c1.Controls.Add(Me.Is3)
+        Me.Panel3c1.Controls.Add(Me.Is2)
+        Me.Panel3c1.Controls.Add(Me.Is01)
+        Me.Panel3c1.Location = New System.Drawing.Point(129, 82)
+        Me.Panel3c1.Name = "Panel3c1"
+        Me.Panel3c1.Size = New System.Drawing.Size(42, 371)
+        Me.Panel3c1.TabIndex = 4589
+        '
+        'Is10
+        '
+        Me.Is10.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Is10.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Is10.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Is10.ForeColor = System.Drawing.Color.Blue
+        Me.Is10.Location = New System.Drawing.Point(0, 338)
+        Me.Is10.Name = "Is10"
+        Me.Is10.Size = New System.Drawing.Size(40, 30)
+        Me.Is10.TabIndex = 4535
+        Me.Is10.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Is9
+        '
+        Me.Is9.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Is9.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Is9.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Is9.ForeColor = System.Drawing.Color.Blue
+        Me.Is9.Location = New System.Drawing.Point(0, 302)
+        Me.Is9.Name = "Is9"
+        Me.Is9.Size = New System.Drawing.Size(40, 30)
+        Me.Is9.TabIndex = 4534
+        Me.Is9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Is8
+        '
+        Me.Is8.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Is8.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Is8.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Is8.ForeColor = System.Drawing.Color.Blue
+        Me.Is8.Location = New System.Drawing.Point(0, 267)
+        Me.Is8.Name = "Is8"
+        Me.Is8.Size = New System.Drawing.Size(40, 30)
+        Me.Is8.TabIndex = 4533
+        Me.Is8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Is7
+        '
+        Me.Is7.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Is7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Is7.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Is7.ForeColor = System.Drawing.Color.Blue
+        Me.Is7.Location = New System.Drawing.Point(0, 232)
+        Me.Is7.Name = "Is7"
+        Me.Is7.Size = New System.Drawing.Size(40, 30)
+        Me.Is7.TabIndex = 4532
+        Me.Is7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Is6
+        '
+        Me.Is6.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Is6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Is6.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Is6.ForeColor = System.Drawing.Color.Blue
+        Me.Is6.Location = New System.Drawing.Point(0, 197)
+        Me.Is6.Name = "Is6"
+        Me.Is6.Size = New System.Drawing.Size(40, 30)
+        Me.Is6.TabIndex = 4531
+        Me.Is6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Is5
+        '
+        Me.Is5.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Is5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Is5.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Is5.ForeColor = System.Drawing.Color.Blue
+        Me.Is5.Location = New System.Drawing.Point(0, 142)
+        Me.Is5.Name = "Is5"
+        Me.Is5.Size = New System.Drawing.Size(40, 30)
+        Me.Is5.TabIndex = 4530
+        Me.Is5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Is4
+        '
+        Me.Is4.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Is4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Is4.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Is4.ForeColor = System.Drawing.Color.Blue
+        Me.Is4.Location = New System.Drawing.Point(0, 107)
+        Me.Is4.Name = "Is4"
+        Me.Is4.Size = New System.Drawing.Size(40, 30)
+        Me.Is4.TabIndex = 4529
+        Me.Is4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Is3
+        '
+        Me.Is3.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Is3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Is3.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Is3.ForeColor = System.Drawing.Color.Blue
+        Me.Is3.Location = New System.Drawing.Point(0, 72)
+        Me.Is3.Name = "Is3"
+        Me.Is3.Size = New System.Drawing.Size(40, 30)
+        Me.Is3.TabIndex = 4528
+        Me.Is3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Is2
+        '
+        Me.Is2.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Is2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Is2.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Is2.ForeColor = System.Drawing.Color.Blue
+        Me.Is2.Location = New System.Drawing.Point(0, 37)
+        Me.Is2.Name = "Is2"
+        Me.Is2.Size = New System.Drawing.Size(40, 30)
+        Me.Is2.TabIndex = 4527
+        Me.Is2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Is01
+        '
+        Me.Is01.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Is01.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Is01.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Is01.ForeColor = System.Drawing.Color.Blue
+        Me.Is01.Location = New System.Drawing.Point(0, 2)
+        Me.Is01.Name = "Is01"
+        Me.Is01.Size = New System.Drawing.Size(40, 30)
+        Me.Is01.TabIndex = 4526
+        Me.Is01.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Oef40
+        '
+        Me.Oef40.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Oef40.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Oef40.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Oef40.ForeColor = System.Drawing.Color.Black
+        Me.Oef40.Location = New System.Drawing.Point(517, 419)
+        Me.Oef40.Name = "Oef40"
+        Me.Oef40.Size = New System.Drawing.Size(120, 30)
+        Me.Oef40.TabIndex = 4588
+        Me.Oef40.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Oef39
+        '
+        Me.Oef39.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Oef39.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Oef39.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Oef39.ForeColor = System.Drawing.Color.Black
+        Me.Oef39.Location = New System.Drawing.Point(517, 384)
+        Me.Oef39.Name = "Oef39"
+        Me.Oef39.Size = New System.Drawing.Size(120, 30)
+        Me.Oef39.TabIndex = 4587
+        Me.Oef39.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Oef38
+        '
+        Me.Oef38.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Oef38.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Oef38.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Oef38.ForeColor = System.Drawing.Color.Black
+        Me.Oef38.Location = New System.Drawing.Point(517, 349)
+        Me.Oef38.Name = "Oef38"
+        Me.Oef38.Size = New System.Drawing.Size(120, 30)
+        Me.Oef38.TabIndex = 4586
+        Me.Oef38.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Oef37
+        '
+        Me.Oef37.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Oef37.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Oef37.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Oef37.ForeColor = System.Drawing.Color.Black
+        Me.Oef37.Location = New System.Drawing.Point(518, 314)
+        Me.Oef37.Name = "Oef37"
+        Me.Oef37.Size = New System.Drawing.Size(120, 30)
+        Me.Oef37.TabIndex = 4585
+        Me.Oef37.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Oef30
+        '
+        Me.Oef30.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Oef30.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Oef30.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Oef30.ForeColor = System.Drawing.Color.Black
+        Me.Oef30.Location = New System.Drawing.Point(350, 419)
+        Me.Oef30.Name = "Oef30"
+        Me.Oef30.Size = New System.Drawing.Size(120, 30)
+        Me.Oef30.TabIndex = 4584
+        Me.Oef30.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Oef29
+        '
+        Me.Oef29.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Oef29.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Oef29.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Oef29.ForeColor = System.Drawing.Color.Black
+        Me.Oef29.Location = New System.Drawing.Point(350, 384)
+        Me.Oef29.Name = "Oef29"
+        Me.Oef29.Size = New System.Drawing.Size(120, 30)
+        Me.Oef29.TabIndex = 4583
+        Me.Oef29.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Oef28
+        '
+        Me.Oef28.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Oef28.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Oef28.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Oef28.ForeColor = System.Drawing.Color.Black
+        Me.Oef28.Location = New System.Drawing.Point(350, 349)
+        Me.Oef28.Name = "Oef28"
+        Me.Oef28.Size = New System.Drawing.Size(120, 30)
+        Me.Oef28.TabIndex = 4582
+        Me.Oef28.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Oef27
+        '
+        Me.Oef27.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Oef27.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Oef27.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Oef27.ForeColor = System.Drawing.Color.Black
+        Me.Oef27.Location = New System.Drawing.Point(348, 314)
+        Me.Oef27.Name = "Oef27"
+        Me.Oef27.Size = New System.Drawing.Size(120, 30)
+        Me.Oef27.TabIndex = 4581
+        Me.Oef27.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Oef20
+        '
+        Me.Oef20.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Oef20.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Oef20.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Oef20.ForeColor = System.Drawing.Color.Black
+        Me.Oef20.Location = New System.Drawing.Point(179, 419)
+        Me.Oef20.Name = "Oef20"
+        Me.Oef20.Size = New System.Drawing.Size(120, 30)
+        Me.Oef20.TabIndex = 4580
+        Me.Oef20.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Oef19
+        '
+        Me.Oef19.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Oef19.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Oef19.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Oef19.ForeColor = System.Drawing.Color.Black
+        Me.Oef19.Location = New System.Drawing.Point(179, 384)
+        Me.Oef19.Name = "Oef19"
+        Me.Oef19.Size = New System.Drawing.Size(120, 30)
+        Me.Oef19.TabIndex = 4579
+        Me.Oef19.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Oef18
+        '
+        Me.Oef18.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Oef18.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Oef18.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Oef18.ForeColor = System.Drawing.Color.Black
+        Me.Oef18.Location = New System.Drawing.Point(179, 349)
+        Me.Oef18.Name = "Oef18"
+        Me.Oef18.Size = New System.Drawing.Size(120, 30)
+        Me.Oef18.TabIndex = 4578
+        Me.Oef18.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Oef17
+        '
+        Me.Oef17.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Oef17.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Oef17.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Oef17.ForeColor = System.Drawing.Color.Black
+        Me.Oef17.Location = New System.Drawing.Point(179, 314)
+        Me.Oef17.Name = "Oef17"
+        Me.Oef17.Size = New System.Drawing.Size(120, 30)
+        Me.Oef17.TabIndex = 4577
+        Me.Oef17.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Oef10
+        '
+        Me.Oef10.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Oef10.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Oef10.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Oef10.ForeColor = System.Drawing.Color.Black
+        Me.Oef10.Location = New System.Drawing.Point(8, 419)
+        Me.Oef10.Name = "Oef10"
+        Me.Oef10.Size = New System.Drawing.Size(120, 30)
+        Me.Oef10.TabIndex = 4576
+        Me.Oef10.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Oef9
+        '
+        Me.Oef9.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Oef9.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Oef9.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Oef9.ForeColor = System.Drawing.Color.Black
+        Me.Oef9.Location = New System.Drawing.Point(8, 384)
+        Me.Oef9.Name = "Oef9"
+        Me.Oef9.Size = New System.Drawing.Size(120, 30)
+        Me.Oef9.TabIndex = 4575
+        Me.Oef9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Oef8
+        '
+        Me.Oef8.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Oef8.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Oef8.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Oef8.ForeColor = System.Drawing.Color.Black
+        Me.Oef8.Location = New System.Drawing.Point(8, 349)
+        Me.Oef8.Name = "Oef8"
+        Me.Oef8.Size = New System.Drawing.Size(120, 30)
+        Me.Oef8.TabIndex = 4574
+        Me.Oef8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Oef7
+        '
+        Me.Oef7.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Oef7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Oef7.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Oef7.ForeColor = System.Drawing.Color.Black
+        Me.Oef7.Location = New System.Drawing.Point(8, 314)
+        Me.Oef7.Name = "Oef7"
+        Me.Oef7.Size = New System.Drawing.Size(120, 30)
+        Me.Oef7.TabIndex = 4573
+        Me.Oef7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Oef36
+        '
+        Me.Oef36.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Oef36.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Oef36.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Oef36.ForeColor = System.Drawing.Color.Black
+        Me.Oef36.Location = New System.Drawing.Point(517, 279)
+        Me.Oef36.Name = "Oef36"
+        Me.Oef36.Size = New System.Drawing.Size(120, 30)
+        Me.Oef36.TabIndex = 4572
+        Me.Oef36.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Oef35
+        '
+        Me.Oef35.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Oef35.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Oef35.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Oef35.ForeColor = System.Drawing.Color.Black
+        Me.Oef35.Location = New System.Drawing.Point(519, 224)
+        Me.Oef35.Name = "Oef35"
+        Me.Oef35.Size = New System.Drawing.Size(120, 30)
+        Me.Oef35.TabIndex = 4571
+        Me.Oef35.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Oef34
+        '
+        Me.Oef34.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Oef34.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Oef34.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Oef34.ForeColor = System.Drawing.Color.Black
+        Me.Oef34.Location = New System.Drawing.Point(520, 189)
+        Me.Oef34.Name = "Oef34"
+        Me.Oef34.Size = New System.Drawing.Size(120, 30)
+        Me.Oef34.TabIndex = 4570
+        Me.Oef34.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Oef33
+        '
+        Me.Oef33.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Oef33.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Oef33.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Oef33.ForeColor = System.Drawing.Color.Black
+        Me.Oef33.Location = New System.Drawing.Point(519, 154)
+        Me.Oef33.Name = "Oef33"
+        Me.Oef33.Size = New System.Drawing.Size(120, 30)
+        Me.Oef33.TabIndex = 4569
+        Me.Oef33.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Oef32
+        '
+        Me.Oef32.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Oef32.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Oef32.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Oef32.ForeColor = System.Drawing.Color.Black
+        Me.Oef32.Location = New System.Drawing.Point(519, 119)
+        Me.Oef32.Name = "Oef32"
+        Me.Oef32.Size = New System.Drawing.Size(120, 30)
+        Me.Oef32.TabIndex = 4568
+        Me.Oef32.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Oef26
+        '
+        Me.Oef26.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Oef26.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Oef26.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Oef26.ForeColor = System.Drawing.Color.Black
+        Me.Oef26.Location = New System.Drawing.Point(348, 279)
+        Me.Oef26.Name = "Oef26"
+        Me.Oef26.Size = New System.Drawing.Size(120, 30)
+        Me.Oef26.TabIndex = 4567
+        Me.Oef26.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+    End Sub
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class walvis
+    Inherits System.Windows.Forms.Form
+
+End Class

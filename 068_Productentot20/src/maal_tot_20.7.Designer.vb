@@ -1,0 +1,4 @@
+Partial Class maal_tot_20
+    Inherits System.Windows.Forms.Form
+
+End Class

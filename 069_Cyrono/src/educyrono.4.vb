@@ -1,0 +1,4 @@
+Partial Public Class educyrono
+    Inherits System.Windows.Forms.Form
+
+End Class

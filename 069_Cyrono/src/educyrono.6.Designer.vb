@@ -1,0 +1,4 @@
+Partial Class educyrono
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,2305 @@
+Partial Class overige_producten
+    Inherits System.Windows.Forms.Form
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(overige_producten))
+        Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
+        Me.mn0 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mn1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mn2 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mn3 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mn4 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnStop = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnInfo = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnAuteur = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Rapport = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnWebstek = New System.Windows.Forms.ToolStripMenuItem()
+        Me.raad3 = New System.Windows.Forms.Label()
+        Me.raad2 = New System.Windows.Forms.Label()
+        Me.raad1 = New System.Windows.Forms.Label()
+        Me.raad0 = New System.Windows.Forms.Label()
+        Me.btStop = New System.Windows.Forms.Button()
+        Me.goedx = New System.Windows.Forms.PictureBox()
+        Me.foutx = New System.Windows.Forms.PictureBox()
+        Me.Timer100 = New System.Windows.Forms.Timer(Me.components)
+        Me.Timer1500 = New System.Windows.Forms.Timer(Me.components)
+        Me.auteur1 = New System.Windows.Forms.Label()
+        Me.webstek = New System.Windows.Forms.Label()
+        Me.Klik = New System.Windows.Forms.Panel()
+        Me.KlikX = New System.Windows.Forms.Label()
+        Me.klik12 = New System.Windows.Forms.Label()
+        Me.klik11 = New System.Windows.Forms.Label()
+        Me.klik10 = New System.Windows.Forms.Label()
+        Me.Klik9 = New System.Windows.Forms.Label()
+        Me.Klik8 = New System.Windows.Forms.Label()
+        Me.Klik7 = New System.Windows.Forms.Label()
+        Me.Klik6 = New System.Windows.Forms.Label()
+        Me.Klik5 = New System.Windows.Forms.Label()
+        Me.Klik4 = New System.Windows.Forms.Label()
+        Me.Klik3 = New System.Windows.Forms.Label()
+        Me.Klik2 = New System.Windows.Forms.Label()
+        Me.Klik1 = New System.Windows.Forms.Label()
+        Me.Klik0 = New System.Windows.Forms.Label()
+        Me.Panel2 = New System.Windows.Forms.Panel()
+        Me.titel = New System.Windows.Forms.Label()
+        Me.Panel2a = New System.Windows.Forms.Panel()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.Label7 = New System.Windows.Forms.Label()
+        Me.Panel12 = New System.Windows.Forms.Panel()
+        Me.prod1d2 = New System.Windows.Forms.Label()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.Label8 = New System.Windows.Forms.Label()
+        Me.Panel5 = New System.Windows.Forms.Panel()
+        Me.prod1d1 = New System.Windows.Forms.Label()
+        Me.goed1a = New System.Windows.Forms.PictureBox()
+        Me.fout1a = New System.Windows.Forms.PictureBox()
+        Me.goed3a = New System.Windows.Forms.PictureBox()
+        Me.goed2a = New System.Windows.Forms.PictureBox()
+        Me.Panel6 = New System.Windows.Forms.Panel()
+        Me.fac7d = New System.Windows.Forms.Label()
+        Me.fac8d = New System.Windows.Forms.Label()
+        Me.maal4c = New System.Windows.Forms.Label()
+        Me.Panel2a3 = New System.Windows.Forms.Panel()
+        Me.fac5d = New System.Windows.Forms.Label()
+        Me.fac6d = New System.Windows.Forms.Label()
+        Me.maal3c = New System.Windows.Forms.Label()
+        Me.Panel2a2 = New System.Windows.Forms.Panel()
+        Me.fac3d = New System.Windows.Forms.Label()
+        Me.fac4d = New System.Windows.Forms.Label()
+        Me.maal2c = New System.Windows.Forms.Label()
+        Me.Panel2a1 = New System.Windows.Forms.Panel()
+        Me.fac1d = New System.Windows.Forms.Label()
+        Me.fac2d = New System.Windows.Forms.Label()
+        Me.maal1c = New System.Windows.Forms.Label()
+        Me.audio = New AxWMPLib.AxWindowsMediaPlayer()
+        Me.uit = New System.Windows.Forms.Label()
+        Me.aan = New System.Windows.Forms.PictureBox()
+        Me.btUit = New System.Windows.Forms.Button()
+        Me.btAan = New System.Windows.Forms.Button()
+        Me.ProcessRapport = New System.Diagnostics.Process()
+        Me.punten = New System.Windows.Forms.Panel()
+        Me.lbTel11 = New System.Windows.Forms.Label()
+        Me.lbTel10 = New System.Windows.Forms.Label()
+        Me.lbTel8 = New System.Windows.Forms.Label()
+        Me.lbTel9 = New System.Windows.Forms.Label()
+        Me.lbTel5 = New System.Windows.Forms.Label()
+        Me.lbTel6 = New System.Windows.Forms.Label()
+        Me.lbTel7 = New System.Windows.Forms.Label()
+        Me.lbTel4 = New System.Windows.Forms.Label()
+        Me.Label54 = New System.Windows.Forms.Label()
+        Me.lbOp = New System.Windows.Forms.Label()
+        Me.lbTel1 = New System.Windows.Forms.Label()
+        Me.Label52 = New System.Windows.Forms.Label()
+        Me.lbTel2 = New System.Windows.Forms.Label()
+        Me.lbTel3 = New System.Windows.Forms.Label()
+        Me.Label55 = New System.Windows.Forms.Label()
+        Me.lbTot = New System.Windows.Forms.Label()
+        Me.lbGoed = New System.Windows.Forms.Label()
+        Me.Label53 = New System.Windows.Forms.Label()
+        Me.lbFout = New System.Windows.Forms.Label()
+        Me.lbKlik = New System.Windows.Forms.Label()
+        Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.Panel01 = New System.Windows.Forms.Panel()
+        Me.fout1 = New System.Windows.Forms.PictureBox()
+        Me.goed3 = New System.Windows.Forms.PictureBox()
+        Me.goed1 = New System.Windows.Forms.PictureBox()
+        Me.goed2 = New System.Windows.Forms.PictureBox()
+        Me.Panel1a = New System.Windows.Forms.Panel()
+        Me.e0 = New System.Windows.Forms.Label()
+        Me.t0 = New System.Windows.Forms.Label()
+        Me.lb2 = New System.Windows.Forms.Label()
+        Me.lb6 = New System.Windows.Forms.Label()
+        Me.lb7 = New System.Windows.Forms.Label()
+        Me.lb8 = New System.Windows.Forms.Label()
+        Me.lb10 = New System.Windows.Forms.Label()
+        Me.lb11 = New System.Windows.Forms.Label()
+        Me.lb12 = New System.Windows.Forms.Label()
+        Me.lb18 = New System.Windows.Forms.Label()
+        Me.lb19 = New System.Windows.Forms.Label()
+        Me.lb20 = New System.Windows.Forms.Label()
+        Me.lb14 = New System.Windows.Forms.Label()
+        Me.lb15 = New System.Windows.Forms.Label()
+        Me.lb16 = New System.Windows.Forms.Label()
+        Me.lb13 = New System.Windows.Forms.Label()
+        Me.lb17 = New System.Windows.Forms.Label()
+        Me.lb3 = New System.Windows.Forms.Label()
+        Me.lb4 = New System.Windows.Forms.Label()
+        Me.lb5 = New System.Windows.Forms.Label()
+        Me.lb9 = New System.Windows.Forms.Label()
+        Me.lb1 = New System.Windows.Forms.Label()
+        Me.evaluatiepanel = New System.Windows.Forms.Panel()
+        Me.picBlij = New System.Windows.Forms.PictureBox()
+        Me.picFier = New System.Windows.Forms.PictureBox()
+        Me.picSip = New System.Windows.Forms.PictureBox()
+        Me.PictureBox1 = New System.Windows.Forms.PictureBox()
+        Me.lbEv1 = New System.Windows.Forms.Label()
+        Me.lbEv2 = New System.Windows.Forms.Label()
+        Me.lbEv3 = New System.Windows.Forms.Label()
+        Me.webpanel = New System.Windows.Forms.Panel()
+        Me.AxWindowsMediaPlayer1 = New AxWMPLib.AxWindowsMediaPlayer()
+        Me.btCyronoStop = New System.Windows.Forms.Button()
+        Me.tbCyrono = New System.Windows.Forms.TextBox()
+        Me.Cyrono = New System.Windows.Forms.WebBrowser()
+        Me.naampanel = New System.Windows.Forms.Panel()
+        Me.tijd = New System.Windows.Forms.Label()
+        Me.tempo = New System.Windows.Forms.Label()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.Panelx = New System.Windows.Forms.Panel()
+        Me.btOK = New System.Windows.Forms.Button()
+        Me.btSluit = New System.Windows.Forms.Button()
+        Me.Raad = New System.Windows.Forms.Label()
+        Me.Naam1 = New System.Windows.Forms.Label()
+        Me.Naam4 = New System.Windows.Forms.Label()
+        Me.Naam0 = New System.Windows.Forms.Label()
+        Me.tbNaam = New System.Windows.Forms.TextBox()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.Naam3 = New System.Windows.Forms.Label()
+        Me.tbFam = New System.Windows.Forms.TextBox()
+        Me.Naam5 = New System.Windows.Forms.Label()
+        Me.Naam2 = New System.Windows.Forms.Label()
+        Me.Panely = New System.Windows.Forms.Panel()
+        Me.pic = New System.Windows.Forms.PictureBox()
+        Me.voldoende = New System.Windows.Forms.Label()
+        Me.auteurspanel = New System.Windows.Forms.Panel()
+        Me.infopanel = New System.Windows.Forms.Panel()
+        Me.btSluiten = New System.Windows.Forms.Button()
+        Me.lbInfo1 = New System.Windows.Forms.Label()
+        Me.lbInfo3 = New System.Windows.Forms.Label()
+        Me.lbInfo2 = New System.Windows.Forms.Label()
+        Me.lbInfo4 = New System.Windows.Forms.Label()
+        Me.MenuStrip1.SuspendLayout()
+        CType(Me.goedx, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.foutx, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.Klik.SuspendLayout()
+        Me.Panel2.SuspendLayout()
+        Me.Panel2a.SuspendLayout()
+        Me.Panel12.SuspendLayout()
+        Me.Panel5.SuspendLayout()
+        CType(Me.goed1a, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.fout1a, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.goed3a, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.goed2a, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.Panel6.SuspendLayout()
+        Me.Panel2a3.SuspendLayout()
+        Me.Panel2a2.SuspendLayout()
+        Me.Panel2a1.SuspendLayout()
+        CType(Me.audio, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.aan, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.punten.SuspendLayout()
+        Me.Panel1.SuspendLayout()
+        Me.Panel01.SuspendLayout()
+        CType(Me.fout1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.goed3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.goed1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.goed2, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.Panel1a.SuspendLayout()
+        Me.evaluatiepanel.SuspendLayout()
+        CType(Me.picBlij, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.picFier, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.picSip, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.webpanel.SuspendLayout()
+        CType(Me.AxWindowsMediaPlayer1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.naampanel.SuspendLayout()
+        Me.Panelx.SuspendLayout()
+        Me.Panely.SuspendLayout()
+        CType(Me.pic, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.auteurspanel.SuspendLayout()
+        Me.infopanel.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'MenuStrip1
+        '
+        Me.MenuStrip1.BackColor = System.Drawing.SystemColors.GradientActiveCaption
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mn0, Me.mnInfo})
+        Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
+        Me.MenuStrip1.Name = "MenuStrip1"
+        Me.MenuStrip1.Size = New System.Drawing.Size(1000, 27)
+        Me.MenuStrip1.TabIndex = 0
+        Me.MenuStrip1.Text = "MenuStrip1"
+        '
+        'mn0
+        '
+        Me.mn0.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mn1, Me.mn2, Me.mn3, Me.mn4, Me.mnStop})
+        Me.mn0.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.mn0.Name = "mn0"
+        Me.mn0.Size = New System.Drawing.Size(59, 23)
+        Me.mn0.Text = "Menu"
+        '
+        'mn1
+        '
+        Me.mn1.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.mn1.Name = "mn1"
+        Me.mn1.Size = New System.Drawing.Size(769, 22)
+        Me.mn1.Text = "1. Bij 52 maaltafelproducten  - die 1 of 2 keer voorkomen in de maaltafels -  op " & _
+            "de passende productgetallen klikken."
+        '
+        'mn2
+        '
+        Me.mn2.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.mn2.Name = "mn2"
+        Me.mn2.Size = New System.Drawing.Size(769, 22)
+        Me.mn2.Text = "2. Bij 52 maaltafelproducten   - die 1 of 2 keer voorkomen in de maaltafels -   d" & _
+            "e productgetallen vormen door te klikken."
+        '
+        'mn3
+        '
+        Me.mn3.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.mn3.Name = "mn3"
+        Me.mn3.Size = New System.Drawing.Size(769, 22)
+        Me.mn3.Text = "3. Bij oefeningen zoals   28  =  4 x ?  =  ? x ?   de ontbrekende factoren invull" & _
+            "en."
+        '
+        'mn4
+        '
+        Me.mn4.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.mn4.Name = "mn4"
+        Me.mn4.Size = New System.Drawing.Size(769, 22)
+        Me.mn4.Text = "4. Bij 52 maaltafelproducten   - die 1 of 2 keer voorkomen in de maaltafels -   d" & _
+            "e ontbrekende factor aanklikken."
+        '
+        'mnStop
+        '
+        Me.mnStop.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.mnStop.Name = "mnStop"
+        Me.mnStop.Size = New System.Drawing.Size(769, 22)
+        Me.mnStop.Text = "     Stoppen"
+        '
+        'mnInfo
+        '
+        Me.mnInfo.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnAuteur, Me.Rapport, Me.mnWebstek})
+        Me.mnInfo.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.mnInfo.Name = "mnInfo"
+        Me.mnInfo.Size = New System.Drawing.Size(50, 23)
+        Me.mnInfo.Text = "Info"
+        '
+        'mnAuteur
+        '
+        Me.mnAuteur.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.mnAuteur.Name = "mnAuteur"
+        Me.mnAuteur.Size = New System.Drawing.Size(188, 22)
+        Me.mnAuteur.Text = "Auteur"
+        '
+        'Rapport
+        '
+        Me.Rapport.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Rapport.Name = "Rapport"
+        Me.Rapport.Size = New System.Drawing.Size(188, 22)
+        Me.Rapport.Text = "Rapport"
+        '
+        'mnWebstek
+        '
+        Me.mnWebstek.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.mnWebstek.Name = "mnWebstek"
+        Me.mnWebstek.Size = New System.Drawing.Size(188, 22)
+        Me.mnWebstek.Text = "Webstek  REKENHOEK"
+        '
+        'raad3
+        '
+        Me.raad3.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.raad3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.raad3.Cursor = System.Windows.Forms.Cursors.No
+        Me.raad3.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.raad3.ForeColor = System.Drawing.Color.Black
+        Me.raad3.Location = New System.Drawing.Point(10, 570)
+        Me.raad3.Name = "raad3"
+        Me.raad3.Size = New System.Drawing.Size(895, 50)
+        Me.raad3.TabIndex = 4304
+        Me.raad3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.raad3.Visible = False
+        '
+        'raad2
+        '
+        Me.raad2.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.raad2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.raad2.Cursor = System.Windows.Forms.Cursors.No
+        Me.raad2.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.raad2.ForeColor = System.Drawing.Color.Blue
+        Me.raad2.Location = New System.Drawing.Point(10, 570)
+        Me.raad2.Name = "raad2"
+        Me.raad2.Size = New System.Drawing.Size(895, 50)
+        Me.raad2.TabIndex = 4303
+        Me.raad2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.raad2.Visible = False
+        '
+        'raad1
+        '
+        Me.raad1.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.raad1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.raad1.Cursor = System.Windows.Forms.Cursors.No
+        Me.raad1.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.raad1.ForeColor = System.Drawing.Color.Purple
+        Me.raad1.Location = New System.Drawing.Point(10, 570)
+        Me.raad1.Name = "raad1"
+        Me.raad1.Size = New System.Drawing.Size(895, 50)
+        Me.raad1.TabIndex = 4302
+        Me.raad1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.raad1.Visible = False
+        '
+        'raad0
+        '
+        Me.raad0.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.raad0.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.raad0.Cursor = System.Windows.Forms.Cursors.No
+        Me.raad0.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.raad0.ForeColor = System.Drawing.Color.Red
+        Me.raad0.Location = New System.Drawing.Point(10, 570)
+        Me.raad0.Name = "raad0"
+        Me.raad0.Size = New System.Drawing.Size(895, 50)
+        Me.raad0.TabIndex = 4301
+        Me.raad0.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'btStop
+        '
+        Me.btStop.BackColor = System.Drawing.Color.SandyBrown
+        Me.btStop.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btStop.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btStop.Location = New System.Drawing.Point(870, 632)
+        Me.btStop.Name = "btStop"
+        Me.btStop.Size = New System.Drawing.Size(120, 42)
+        Me.btStop.TabIndex = 4313
+        Me.btStop.Text = "Stoppen"
+        Me.btStop.UseVisualStyleBackColor = False
+        '
+        'goedx
+        '
+        Me.goedx.BackColor = System.Drawing.SystemColors.Control
+        Me.goedx.Image = CType(resources.GetObject("goedx.Image"), System.Drawing.Image)
+        Me.goedx.Location = New System.Drawing.Point(894, 644)
+        Me.goedx.Name = "goedx"
+        Me.goedx.Size = New System.Drawing.Size(10, 10)
+        Me.goedx.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.goedx.TabIndex = 4312
+        Me.goedx.TabStop = False
+        Me.goedx.Visible = False
+        '
+        'foutx
+        '
+        Me.foutx.BackColor = System.Drawing.SystemColors.Control
+        Me.foutx.Image = CType(resources.GetObject("foutx.Image"), System.Drawing.Image)
+        Me.foutx.Location = New System.Drawing.Point(924, 644)
+        Me.foutx.Name = "foutx"
+        Me.foutx.Size = New System.Drawing.Size(10, 10)
+        Me.foutx.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.foutx.TabIndex = 4311
+        Me.foutx.TabStop = False
+        Me.foutx.Visible = False
+        '
+        'Timer100
+        '
+        Me.Timer100.Enabled = True
+        Me.Timer100.Interval = 10
+        '
+        'Timer1500
+        '
+        Me.Timer1500.Interval = 1500
+        '
+        'auteur1
+        '
+        Me.auteur1.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.auteur1.Cursor = System.Windows.Forms.Cursors.No
+        Me.auteur1.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.auteur1.ForeColor = System.Drawing.Color.White
+        Me.auteur1.Location = New System.Drawing.Point(860, 2)
+        Me.auteur1.Name = "auteur1"
+        Me.auteur1.Size = New System.Drawing.Size(24, 24)
+        Me.auteur1.TabIndex = 4319
+        Me.auteur1.Text = "©"
+        Me.auteur1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'webstek
+        '
+        Me.webstek.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.webstek.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.webstek.Font = New System.Drawing.Font("Monotype Corsiva", 14.25!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.webstek.ForeColor = System.Drawing.Color.White
+        Me.webstek.Location = New System.Drawing.Point(885, 2)
+        Me.webstek.Name = "webstek"
+        Me.webstek.Size = New System.Drawing.Size(100, 24)
+        Me.webstek.TabIndex = 4318
+        Me.webstek.Text = "Jan Peeters"
+        Me.webstek.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        '
+        'Klik
+        '
+        Me.Klik.BackColor = System.Drawing.Color.Blue
+        Me.Klik.Controls.Add(Me.KlikX)
+        Me.Klik.Controls.Add(Me.klik12)
+        Me.Klik.Controls.Add(Me.klik11)
+        Me.Klik.Controls.Add(Me.klik10)
+        Me.Klik.Controls.Add(Me.Klik9)
+        Me.Klik.Controls.Add(Me.Klik8)
+        Me.Klik.Controls.Add(Me.Klik7)
+        Me.Klik.Controls.Add(Me.Klik6)
+        Me.Klik.Controls.Add(Me.Klik5)
+        Me.Klik.Controls.Add(Me.Klik4)
+        Me.Klik.Controls.Add(Me.Klik3)
+        Me.Klik.Controls.Add(Me.Klik2)
+        Me.Klik.Controls.Add(Me.Klik1)
+        Me.Klik.Controls.Add(Me.Klik0)
+        Me.Klik.Cursor = System.Windows.Forms.Cursors.No
+        Me.Klik.Location = New System.Drawing.Point(918, 122)
+        Me.Klik.Name = "Klik"
+        Me.Klik.Size = New System.Drawing.Size(67, 498)
+        Me.Klik.TabIndex = 4356
+        '
+        'KlikX
+        '
+        Me.KlikX.BackColor = System.Drawing.SystemColors.Highlight
+        Me.KlikX.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.KlikX.Cursor = System.Windows.Forms.Cursors.No
+        Me.KlikX.Font = New System.Drawing.Font("Arial", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.KlikX.ForeColor = System.Drawing.Color.White
+        Me.KlikX.Location = New System.Drawing.Point(2, 2)
+        Me.KlikX.Name = "KlikX"
+        Me.KlikX.Size = New System.Drawing.Size(63, 494)
+        Me.KlikX.TabIndex = 4376
+        Me.KlikX.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.KlikX.Visible = False
+        '
+        'klik12
+        '
+        Me.klik12.BackColor = System.Drawing.SystemColors.HotTrack
+        Me.klik12.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.klik12.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.klik12.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.klik12.ForeColor = System.Drawing.Color.White
+        Me.klik12.Location = New System.Drawing.Point(2, 458)
+        Me.klik12.Name = "klik12"
+        Me.klik12.Size = New System.Drawing.Size(63, 38)
+        Me.klik12.TabIndex = 4375
+        Me.klik12.Text = "100"
+        Me.klik12.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'klik11
+        '
+        Me.klik11.BackColor = System.Drawing.SystemColors.HotTrack
+        Me.klik11.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.klik11.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.klik11.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.klik11.ForeColor = System.Drawing.Color.White
+        Me.klik11.Location = New System.Drawing.Point(2, 420)
+        Me.klik11.Name = "klik11"
+        Me.klik11.Size = New System.Drawing.Size(63, 38)
+        Me.klik11.TabIndex = 4374
+        Me.klik11.Text = "11"
+        Me.klik11.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'klik10
+        '
+        Me.klik10.BackColor = System.Drawing.SystemColors.HotTrack
+        Me.klik10.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.klik10.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.klik10.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.klik10.ForeColor = System.Drawing.Color.White
+        Me.klik10.Location = New System.Drawing.Point(2, 382)
+        Me.klik10.Name = "klik10"
+        Me.klik10.Size = New System.Drawing.Size(63, 38)
+        Me.klik10.TabIndex = 4372
+        Me.klik10.Text = "10"
+        Me.klik10.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Klik9
+        '
+        Me.Klik9.BackColor = System.Drawing.SystemColors.HotTrack
+        Me.Klik9.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Klik9.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Klik9.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Klik9.ForeColor = System.Drawing.Color.White
+        Me.Klik9.Location = New System.Drawing.Point(2, 344)
+        Me.Klik9.Name = "Klik9"
+        Me.Klik9.Size = New System.Drawing.Size(63, 38)
+        Me.Klik9.TabIndex = 914
+        Me.Klik9.Text = "9"
+        Me.Klik9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Klik8
+        '
+        Me.Klik8.BackColor = System.Drawing.SystemColors.HotTrack
+        Me.Klik8.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Klik8.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Klik8.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Klik8.ForeColor = System.Drawing.Color.White
+        Me.Klik8.Location = New System.Drawing.Point(2, 306)
+        Me.Klik8.Name = "Klik8"
+        Me.Klik8.Size = New System.Drawing.Size(63, 38)
+        Me.Klik8.TabIndex = 913
+        Me.Klik8.Text = "8"
+        Me.Klik8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Klik7
+        '
+        Me.Klik7.BackColor = System.Drawing.SystemColors.HotTrack
+        Me.Klik7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Klik7.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Klik7.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Klik7.ForeColor = System.Drawing.Color.White
+        Me.Klik7.Location = New System.Drawing.Point(2, 268)
+        Me.Klik7.Name = "Klik7"
+        Me.Klik7.Size = New System.Drawing.Size(63, 38)
+        Me.Klik7.TabIndex = 912
+        Me.Klik7.Text = "7"
+        Me.Klik7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Klik6
+        '
+        Me.Klik6.BackColor = System.Drawing.SystemColors.HotTrack
+        Me.Klik6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Klik6.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Klik6.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Klik6.ForeColor = System.Drawing.Color.White
+        Me.Klik6.Location = New System.Drawing.Point(2, 230)
+        Me.Klik6.Name = "Klik6"
+        Me.Klik6.Size = New System.Drawing.Size(63, 38)
+        Me.Klik6.TabIndex = 911
+        Me.Klik6.Text = "6"
+        Me.Klik6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Klik5
+        '
+        Me.Klik5.BackColor = System.Drawing.SystemColors.HotTrack
+        Me.Klik5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Klik5.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Klik5.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Klik5.ForeColor = System.Drawing.Color.White
+        Me.Klik5.Location = New System.Drawing.Point(2, 192)
+        Me.Klik5.Name = "Klik5"
+        Me.Klik5.Size = New System.Drawing.Size(63, 38)
+        Me.Klik5.TabIndex = 910
+        Me.Klik5.Text = "5"
+        Me.Klik5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Klik4
+        '
+        Me.Klik4.BackColor = System.Drawing.SystemColors.HotTrack
+        Me.Klik4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Klik4.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Klik4.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Klik4.ForeColor = System.Drawing.Color.White
+        Me.Klik4.Location = New System.Drawing.Point(2, 154)
+        Me.Klik4.Name = "Klik4"
+        Me.Klik4.Size = New System.Drawing.Size(63, 38)
+        Me.Klik4.TabIndex = 909
+        Me.Klik4.Text = "4"
+        Me.Klik4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Klik3
+        '
+        Me.Klik3.BackColor = System.Drawing.SystemColors.HotTrack
+        Me.Klik3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Klik3.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Klik3.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Klik3.ForeColor = System.Drawing.Color.White
+        Me.Klik3.Location = New System.Drawing.Point(2, 116)
+        Me.Klik3.Name = "Klik3"
+        Me.Klik3.Size = New System.Drawing.Size(63, 38)
+        Me.Klik3.TabIndex = 908
+        Me.Klik3.Text = "3"
+        Me.Klik3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Klik2
+        '
+        Me.Klik2.BackColor = System.Drawing.SystemColors.HotTrack
+        Me.Klik2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Klik2.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Klik2.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Klik2.ForeColor = System.Drawing.Color.White
+        Me.Klik2.Location = New System.Drawing.Point(2, 78)
+        Me.Klik2.Name = "Klik2"
+        Me.Klik2.Size = New System.Drawing.Size(63, 38)
+        Me.Klik2.TabIndex = 907
+        Me.Klik2.Text = "2"
+        Me.Klik2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Klik1
+        '
+        Me.Klik1.BackColor = System.Drawing.SystemColors.HotTrack
+        Me.Klik1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Klik1.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Klik1.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Klik1.ForeColor = System.Drawing.Color.White
+        Me.Klik1.Location = New System.Drawing.Point(2, 40)
+        Me.Klik1.Name = "Klik1"
+        Me.Klik1.Size = New System.Drawing.Size(63, 38)
+        Me.Klik1.TabIndex = 906
+        Me.Klik1.Text = "1"
+        Me.Klik1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Klik0
+        '
+        Me.Klik0.BackColor = System.Drawing.SystemColors.HotTrack
+        Me.Klik0.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Klik0.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Klik0.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Klik0.ForeColor = System.Drawing.Color.White
+        Me.Klik0.Location = New System.Drawing.Point(2, 2)
+        Me.Klik0.Name = "Klik0"
+        Me.Klik0.Size = New System.Drawing.Size(63, 38)
+        Me.Klik0.TabIndex = 905
+        Me.Klik0.Text = "0"
+        Me.Klik0.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Panel2
+        '
+        Me.Panel2.BackColor = System.Drawing.Color.Black
+        Me.Panel2.Controls.Add(Me.titel)
+        Me.Panel2.Controls.Add(Me.Panel2a)
+        Me.Panel2.Cursor = System.Windows.Forms.Cursors.No
+        Me.Panel2.Location = New System.Drawing.Point(13, 32)
+        Me.Panel2.Name = "Panel2"
+        Me.Panel2.Size = New System.Drawing.Size(895, 530)
+        Me.Panel2.TabIndex = 4357
+        Me.Panel2.Visible = False
+        '
+        'titel
+        '
+        Me.titel.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.titel.Cursor = System.Windows.Forms.Cursors.No
+        Me.titel.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.titel.ForeColor = System.Drawing.Color.White
+        Me.titel.Location = New System.Drawing.Point(255, 32)
+        Me.titel.Name = "titel"
+        Me.titel.Size = New System.Drawing.Size(383, 45)
+        Me.titel.TabIndex = 4323
+        Me.titel.Text = "Factoren van plaats wisselen"
+        Me.titel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.titel.Visible = False
+        '
+        'Panel2a
+        '
+        Me.Panel2a.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Panel2a.Controls.Add(Me.Label6)
+        Me.Panel2a.Controls.Add(Me.Label7)
+        Me.Panel2a.Controls.Add(Me.Panel12)
+        Me.Panel2a.Controls.Add(Me.Label5)
+        Me.Panel2a.Controls.Add(Me.Label8)
+        Me.Panel2a.Controls.Add(Me.Panel5)
+        Me.Panel2a.Controls.Add(Me.goed1a)
+        Me.Panel2a.Controls.Add(Me.fout1a)
+        Me.Panel2a.Controls.Add(Me.goed3a)
+        Me.Panel2a.Controls.Add(Me.goed2a)
+        Me.Panel2a.Controls.Add(Me.Panel6)
+        Me.Panel2a.Controls.Add(Me.Panel2a3)
+        Me.Panel2a.Controls.Add(Me.Panel2a2)
+        Me.Panel2a.Controls.Add(Me.Panel2a1)
+        Me.Panel2a.Location = New System.Drawing.Point(3, 3)
+        Me.Panel2a.Name = "Panel2a"
+        Me.Panel2a.Size = New System.Drawing.Size(889, 524)
+        Me.Panel2a.TabIndex = 1
+        '
+        'Label6
+        '
+        Me.Label6.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label6.Font = New System.Drawing.Font("Arial", 24.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label6.ForeColor = System.Drawing.Color.Black
+        Me.Label6.Location = New System.Drawing.Point(148, 277)
+        Me.Label6.Name = "Label6"
+        Me.Label6.Size = New System.Drawing.Size(120, 48)
+        Me.Label6.TabIndex = 4386
+        Me.Label6.Text = "="
+        Me.Label6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label7
+        '
+        Me.Label7.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label7.Font = New System.Drawing.Font("Arial", 24.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label7.ForeColor = System.Drawing.Color.Black
+        Me.Label7.Location = New System.Drawing.Point(507, 277)
+        Me.Label7.Name = "Label7"
+        Me.Label7.Size = New System.Drawing.Size(120, 48)
+        Me.Label7.TabIndex = 4385
+        Me.Label7.Text = "="
+        Me.Label7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Panel12
+        '
+        Me.Panel12.BackColor = System.Drawing.Color.Black
+        Me.Panel12.Controls.Add(Me.prod1d2)
+        Me.Panel12.Location = New System.Drawing.Point(46, 277)
+        Me.Panel12.Name = "Panel12"
+        Me.Panel12.Size = New System.Drawing.Size(60, 47)
+        Me.Panel12.TabIndex = 4384
+        '
+        'prod1d2
+        '
+        Me.prod1d2.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.prod1d2.Font = New System.Drawing.Font("Arial", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.prod1d2.ForeColor = System.Drawing.Color.Red
+        Me.prod1d2.Location = New System.Drawing.Point(1, 1)
+        Me.prod1d2.Name = "prod1d2"
+        Me.prod1d2.Size = New System.Drawing.Size(58, 45)
+        Me.prod1d2.TabIndex = 3573
+        Me.prod1d2.Text = "10"
+        Me.prod1d2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label5
+        '
+        Me.Label5.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label5.Font = New System.Drawing.Font("Arial", 24.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label5.ForeColor = System.Drawing.Color.Black
+        Me.Label5.Location = New System.Drawing.Point(148, 142)
+        Me.Label5.Name = "Label5"
+        Me.Label5.Size = New System.Drawing.Size(120, 48)
+        Me.Label5.TabIndex = 4383
+        Me.Label5.Text = "="
+        Me.Label5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label8
+        '
+        Me.Label8.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label8.Font = New System.Drawing.Font("Arial", 24.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label8.ForeColor = System.Drawing.Color.Black
+        Me.Label8.Location = New System.Drawing.Point(506, 142)
+        Me.Label8.Name = "Label8"
+        Me.Label8.Size = New System.Drawing.Size(120, 48)
+        Me.Label8.TabIndex = 4380
+        Me.Label8.Text = "="
+        Me.Label8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Panel5
+        '
+        Me.Panel5.BackColor = System.Drawing.Color.Black
+        Me.Panel5.Controls.Add(Me.prod1d1)
+        Me.Panel5.Location = New System.Drawing.Point(46, 142)
+        Me.Panel5.Name = "Panel5"
+        Me.Panel5.Size = New System.Drawing.Size(60, 47)
+        Me.Panel5.TabIndex = 4379
+        '
+        'prod1d1
+        '
+        Me.prod1d1.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.prod1d1.Font = New System.Drawing.Font("Arial", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.prod1d1.ForeColor = System.Drawing.Color.Red
+        Me.prod1d1.Location = New System.Drawing.Point(1, 1)
+        Me.prod1d1.Name = "prod1d1"
+        Me.prod1d1.Size = New System.Drawing.Size(58, 45)
+        Me.prod1d1.TabIndex = 3573
+        Me.prod1d1.Text = "10"
+        Me.prod1d1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'goed1a
+        '
+        Me.goed1a.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.goed1a.Image = CType(resources.GetObject("goed1a.Image"), System.Drawing.Image)
+        Me.goed1a.Location = New System.Drawing.Point(190, 399)
+        Me.goed1a.Name = "goed1a"
+        Me.goed1a.Size = New System.Drawing.Size(64, 64)
+        Me.goed1a.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.goed1a.TabIndex = 4378
+        Me.goed1a.TabStop = False
+        Me.goed1a.Visible = False
+        '
+        'fout1a
+        '
+        Me.fout1a.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.fout1a.Font = New System.Drawing.Font("Arial", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.fout1a.Image = CType(resources.GetObject("fout1a.Image"), System.Drawing.Image)
+        Me.fout1a.Location = New System.Drawing.Point(422, 412)
+        Me.fout1a.Name = "fout1a"
+        Me.fout1a.Size = New System.Drawing.Size(38, 38)
+        Me.fout1a.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.fout1a.TabIndex = 4377
+        Me.fout1a.TabStop = False
+        Me.fout1a.Visible = False
+        '
+        'goed3a
+        '
+        Me.goed3a.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.goed3a.Image = CType(resources.GetObject("goed3a.Image"), System.Drawing.Image)
+        Me.goed3a.Location = New System.Drawing.Point(410, 399)
+        Me.goed3a.Name = "goed3a"
+        Me.goed3a.Size = New System.Drawing.Size(64, 64)
+        Me.goed3a.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.goed3a.TabIndex = 4376
+        Me.goed3a.TabStop = False
+        Me.goed3a.Visible = False
+        '
+        'goed2a
+        '
+        Me.goed2a.Image = CType(resources.GetObject("goed2a.Image"), System.Drawing.Image)
+        Me.goed2a.Location = New System.Drawing.Point(625, 399)
+        Me.goed2a.Name = "goed2a"
+        Me.goed2a.Size = New System.Drawing.Size(64, 64)
+        Me.goed2a.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.goed2a.TabIndex = 4375
+        Me.goed2a.TabStop = False
+        Me.goed2a.Visible = False
+        '
+        'Panel6
+        '
+        Me.Panel6.BackColor = System.Drawing.Color.Black
+        Me.Panel6.Controls.Add(Me.fac7d)
+        Me.Panel6.Controls.Add(Me.fac8d)
+        Me.Panel6.Controls.Add(Me.maal4c)
+        Me.Panel6.Location = New System.Drawing.Point(659, 277)
+        Me.Panel6.Name = "Panel6"
+        Me.Panel6.Size = New System.Drawing.Size(170, 47)
+        Me.Panel6.TabIndex = 1943
+        '
+        'fac7d
+        '
+        Me.fac7d.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.fac7d.Font = New System.Drawing.Font("Arial", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.fac7d.ForeColor = System.Drawing.Color.Blue
+        Me.fac7d.Location = New System.Drawing.Point(1, 1)
+        Me.fac7d.Name = "fac7d"
+        Me.fac7d.Size = New System.Drawing.Size(58, 45)
+        Me.fac7d.TabIndex = 3538
+        Me.fac7d.Text = "10"
+        Me.fac7d.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'fac8d
+        '
+        Me.fac8d.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.fac8d.Font = New System.Drawing.Font("Arial", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.fac8d.ForeColor = System.Drawing.Color.Red
+        Me.fac8d.Location = New System.Drawing.Point(111, 1)
+        Me.fac8d.Name = "fac8d"
+        Me.fac8d.Size = New System.Drawing.Size(58, 45)
+        Me.fac8d.TabIndex = 3537
+        Me.fac8d.Text = "10"
+        Me.fac8d.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'maal4c
+        '
+        Me.maal4c.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.maal4c.Font = New System.Drawing.Font("Arial", 24.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.maal4c.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.maal4c.Location = New System.Drawing.Point(59, 1)
+        Me.maal4c.Name = "maal4c"
+        Me.maal4c.Size = New System.Drawing.Size(52, 45)
+        Me.maal4c.TabIndex = 3536
+        Me.maal4c.Text = "x"
+        Me.maal4c.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Panel2a3
+        '
+        Me.Panel2a3.BackColor = System.Drawing.Color.Black
+        Me.Panel2a3.Controls.Add(Me.fac5d)
+        Me.Panel2a3.Controls.Add(Me.fac6d)
+        Me.Panel2a3.Controls.Add(Me.maal3c)
+        Me.Panel2a3.Location = New System.Drawing.Point(295, 277)
+        Me.Panel2a3.Name = "Panel2a3"
+        Me.Panel2a3.Size = New System.Drawing.Size(170, 47)
+        Me.Panel2a3.TabIndex = 1939
+        '
+        'fac5d
+        '
+        Me.fac5d.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.fac5d.Font = New System.Drawing.Font("Arial", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.fac5d.ForeColor = System.Drawing.Color.Red
+        Me.fac5d.Location = New System.Drawing.Point(1, 1)
+        Me.fac5d.Name = "fac5d"
+        Me.fac5d.Size = New System.Drawing.Size(58, 45)
+        Me.fac5d.TabIndex = 3535
+        Me.fac5d.Text = "10"
+        Me.fac5d.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'fac6d
+        '
+        Me.fac6d.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.fac6d.Font = New System.Drawing.Font("Arial", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.fac6d.ForeColor = System.Drawing.Color.Blue
+        Me.fac6d.Location = New System.Drawing.Point(111, 1)
+        Me.fac6d.Name = "fac6d"
+        Me.fac6d.Size = New System.Drawing.Size(58, 45)
+        Me.fac6d.TabIndex = 3534
+        Me.fac6d.Text = "10"
+        Me.fac6d.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'maal3c
+        '
+        Me.maal3c.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.maal3c.Font = New System.Drawing.Font("Arial", 24.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.maal3c.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.maal3c.Location = New System.Drawing.Point(59, 1)
+        Me.maal3c.Name = "maal3c"
+        Me.maal3c.Size = New System.Drawing.Size(52, 45)
+        Me.maal3c.TabIndex = 3533
+        Me.maal3c.Text = "x"
+        Me.maal3c.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Panel2a2
+        '
+        Me.Panel2a2.BackColor = System.Drawing.Color.Black
+        Me.Panel2a2.Controls.Add(Me.fac3d)
+        Me.Panel2a2.Controls.Add(Me.fac4d)
+        Me.Panel2a2.Controls.Add(Me.maal2c)
+        Me.Panel2a2.Location = New System.Drawing.Point(659, 142)
+        Me.Panel2a2.Name = "Panel2a2"
+        Me.Panel2a2.Size = New System.Drawing.Size(170, 47)
+        Me.Panel2a2.TabIndex = 1938
+        '
+        'fac3d
+        '
+        Me.fac3d.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.fac3d.Font = New System.Drawing.Font("Arial", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.fac3d.ForeColor = System.Drawing.Color.Red
+        Me.fac3d.Location = New System.Drawing.Point(1, 1)
+        Me.fac3d.Name = "fac3d"
+        Me.fac3d.Size = New System.Drawing.Size(58, 45)
+        Me.fac3d.TabIndex = 3532
+        Me.fac3d.Text = "10"
+        Me.fac3d.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'fac4d
+        '
+        Me.fac4d.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.fac4d.Font = New System.Drawing.Font("Arial", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.fac4d.ForeColor = System.Drawing.Color.Blue
+        Me.fac4d.Location = New System.Drawing.Point(111, 1)
+        Me.fac4d.Name = "fac4d"
+        Me.fac4d.Size = New System.Drawing.Size(58, 45)
+        Me.fac4d.TabIndex = 3531
+        Me.fac4d.Text = "10"
+        Me.fac4d.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'maal2c
+        '
+        Me.maal2c.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.maal2c.Font = New System.Drawing.Font("Arial", 24.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.maal2c.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.maal2c.Location = New System.Drawing.Point(59, 1)
+        Me.maal2c.Name = "maal2c"
+        Me.maal2c.Size = New System.Drawing.Size(52, 45)
+        Me.maal2c.TabIndex = 3530
+        Me.maal2c.Text = "x"
+        Me.maal2c.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Panel2a1
+        '
+        Me.Panel2a1.BackColor = System.Drawing.Color.Black
+        Me.Panel2a1.Controls.Add(Me.fac1d)
+        Me.Panel2a1.Controls.Add(Me.fac2d)
+        Me.Panel2a1.Controls.Add(Me.maal1c)
+        Me.Panel2a1.Location = New System.Drawing.Point(295, 142)
+        Me.Panel2a1.Name = "Panel2a1"
+        Me.Panel2a1.Size = New System.Drawing.Size(170, 47)
+        Me.Panel2a1.TabIndex = 1937
+        '
+        'fac1d
+        '
+        Me.fac1d.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.fac1d.Font = New System.Drawing.Font("Arial", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.fac1d.ForeColor = System.Drawing.Color.Blue
+        Me.fac1d.Location = New System.Drawing.Point(1, 1)
+        Me.fac1d.Name = "fac1d"
+        Me.fac1d.Size = New System.Drawing.Size(58, 45)
+        Me.fac1d.TabIndex = 3529
+        Me.fac1d.Text = "10"
+        Me.fac1d.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'fac2d
+        '
+        Me.fac2d.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.fac2d.Font = New System.Drawing.Font("Arial", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.fac2d.ForeColor = System.Drawing.Color.Red
+        Me.fac2d.Location = New System.Drawing.Point(111, 1)
+        Me.fac2d.Name = "fac2d"
+        Me.fac2d.Size = New System.Drawing.Size(58, 45)
+        Me.fac2d.TabIndex = 3528
+        Me.fac2d.Text = "?"
+        Me.fac2d.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'maal1c
+        '
+        Me.maal1c.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.maal1c.Font = New System.Drawing.Font("Arial", 24.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.maal1c.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.maal1c.Location = New System.Drawing.Point(59, 1)
+        Me.maal1c.Name = "maal1c"
+        Me.maal1c.Size = New System.Drawing.Size(52, 45)
+        Me.maal1c.TabIndex = 3527
+        Me.maal1c.Text = "x"
+        Me.maal1c.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'audio
+        '
+        Me.audio.Enabled = True
+        Me.audio.Location = New System.Drawing.Point(0, 25)
+        Me.audio.Name = "audio"
+        Me.audio.OcxState = CType(resources.GetObject("audio.OcxState"), System.Windows.Forms.AxHost.State)
+        Me.audio.Size = New System.Drawing.Size(1, 1)
+        Me.audio.TabIndex = 4380
+        '
+        'uit
+        '
+        Me.uit.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.uit.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.uit.Cursor = System.Windows.Forms.Cursors.No
+        Me.uit.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.uit.ForeColor = System.Drawing.Color.Red
+        Me.uit.Location = New System.Drawing.Point(502, 3)
+        Me.uit.Name = "uit"
+        Me.uit.Size = New System.Drawing.Size(24, 24)
+        Me.uit.TabIndex = 4384
+        Me.uit.Text = "X"
+        Me.uit.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.uit.Visible = False
+        '
+        'aan
+        '
+        Me.aan.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.aan.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.aan.Cursor = System.Windows.Forms.Cursors.No
+        Me.aan.Image = CType(resources.GetObject("aan.Image"), System.Drawing.Image)
+        Me.aan.Location = New System.Drawing.Point(502, 3)
+        Me.aan.Name = "aan"
+        Me.aan.Size = New System.Drawing.Size(24, 24)
+        Me.aan.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.aan.TabIndex = 4383
+        Me.aan.TabStop = False
+        '
+        'btUit
+        '
+        Me.btUit.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.btUit.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btUit.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btUit.ForeColor = System.Drawing.Color.White
+        Me.btUit.Location = New System.Drawing.Point(400, 0)
+        Me.btUit.Name = "btUit"
+        Me.btUit.Size = New System.Drawing.Size(100, 29)
+        Me.btUit.TabIndex = 4382
+        Me.btUit.Text = "Geluid  uit"
+        Me.btUit.UseVisualStyleBackColor = False
+        Me.btUit.Visible = False
+        '
+        'btAan
+        '
+        Me.btAan.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.btAan.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btAan.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btAan.ForeColor = System.Drawing.Color.White
+        Me.btAan.Location = New System.Drawing.Point(400, 0)
+        Me.btAan.Name = "btAan"
+        Me.btAan.Size = New System.Drawing.Size(100, 29)
+        Me.btAan.TabIndex = 4381
+        Me.btAan.Text = "Geluid aan"
+        Me.btAan.UseVisualStyleBackColor = False
+        '
+        'ProcessRapport
+        '
+        Me.ProcessRapport.StartInfo.Domain = ""
+        Me.ProcessRapport.StartInfo.FileName = "C:\Rekenhoek-cd\Rapport-w.exe"
+        Me.ProcessRapport.StartInfo.LoadUserProfile = False
+        Me.ProcessRapport.StartInfo.Password = Nothing
+        Me.ProcessRapport.StartInfo.StandardErrorEncoding = Nothing
+        Me.ProcessRapport.StartInfo.StandardOutputEncoding = Nothing
+        Me.ProcessRapport.StartInfo.UserName = ""
+        Me.ProcessRapport.SynchronizingObject = Me
+        '
+        'punten
+        '
+        Me.punten.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.punten.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.punten.Controls.Add(Me.lbTel11)
+        Me.punten.Controls.Add(Me.lbTel10)
+        Me.punten.Controls.Add(Me.lbTel8)
+        Me.punten.Controls.Add(Me.lbTel9)
+        Me.punten.Controls.Add(Me.lbTel5)
+        Me.punten.Controls.Add(Me.lbTel6)
+        Me.punten.Controls.Add(Me.lbTel7)
+        Me.punten.Controls.Add(Me.lbTel4)
+        Me.punten.Controls.Add(Me.Label54)
+        Me.punten.Controls.Add(Me.lbOp)
+        Me.punten.Controls.Add(Me.lbTel1)
+        Me.punten.Controls.Add(Me.Label52)
+        Me.punten.Controls.Add(Me.lbTel2)
+        Me.punten.Controls.Add(Me.lbTel3)
+        Me.punten.Controls.Add(Me.Label55)
+        Me.punten.Controls.Add(Me.lbTot)
+        Me.punten.Controls.Add(Me.lbGoed)
+        Me.punten.Controls.Add(Me.Label53)
+        Me.punten.Controls.Add(Me.lbFout)
+        Me.punten.Location = New System.Drawing.Point(10, 632)
+        Me.punten.Name = "punten"
+        Me.punten.Size = New System.Drawing.Size(854, 41)
+        Me.punten.TabIndex = 5129
+        '
+        'lbTel11
+        '
+        Me.lbTel11.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.lbTel11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lbTel11.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbTel11.Location = New System.Drawing.Point(595, 9)
+        Me.lbTel11.Name = "lbTel11"
+        Me.lbTel11.Size = New System.Drawing.Size(15, 16)
+        Me.lbTel11.TabIndex = 4363
+        Me.lbTel11.Text = "0"
+        Me.lbTel11.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lbTel11.Visible = False
+        '
+        'lbTel10
+        '
+        Me.lbTel10.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.lbTel10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lbTel10.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbTel10.Location = New System.Drawing.Point(543, 8)
+        Me.lbTel10.Name = "lbTel10"
+        Me.lbTel10.Size = New System.Drawing.Size(15, 16)
+        Me.lbTel10.TabIndex = 4362
+        Me.lbTel10.Text = "0"
+        Me.lbTel10.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lbTel10.Visible = False
+        '
+        'lbTel8
+        '
+        Me.lbTel8.AutoSize = True
+        Me.lbTel8.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.lbTel8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lbTel8.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbTel8.Location = New System.Drawing.Point(448, 9)
+        Me.lbTel8.Name = "lbTel8"
+        Me.lbTel8.Size = New System.Drawing.Size(15, 16)
+        Me.lbTel8.TabIndex = 3702
+        Me.lbTel8.Text = "0"
+        Me.lbTel8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lbTel8.Visible = False
+        '
+        'lbTel9
+        '
+        Me.lbTel9.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.lbTel9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lbTel9.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbTel9.Location = New System.Drawing.Point(494, 8)
+        Me.lbTel9.Name = "lbTel9"
+        Me.lbTel9.Size = New System.Drawing.Size(15, 16)
+        Me.lbTel9.TabIndex = 4361
+        Me.lbTel9.Text = "0"
+        Me.lbTel9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lbTel9.Visible = False
+        '
+        'lbTel5
+        '
+        Me.lbTel5.AutoSize = True
+        Me.lbTel5.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.lbTel5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lbTel5.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbTel5.Location = New System.Drawing.Point(246, 9)
+        Me.lbTel5.Name = "lbTel5"
+        Me.lbTel5.Size = New System.Drawing.Size(15, 16)
+        Me.lbTel5.TabIndex = 3701
+        Me.lbTel5.Text = "0"
+        Me.lbTel5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lbTel5.Visible = False
+        '
+        'lbTel6
+        '
+        Me.lbTel6.AutoSize = True
+        Me.lbTel6.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.lbTel6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lbTel6.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbTel6.Location = New System.Drawing.Point(348, 9)
+        Me.lbTel6.Name = "lbTel6"
+        Me.lbTel6.Size = New System.Drawing.Size(15, 16)
+        Me.lbTel6.TabIndex = 3700
+        Me.lbTel6.Text = "0"
+        Me.lbTel6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lbTel6.Visible = False
+        '
+        'lbTel7
+        '
+        Me.lbTel7.AutoSize = True
+        Me.lbTel7.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.lbTel7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lbTel7.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbTel7.Location = New System.Drawing.Point(398, 9)
+        Me.lbTel7.Name = "lbTel7"
+        Me.lbTel7.Size = New System.Drawing.Size(15, 16)
+        Me.lbTel7.TabIndex = 3699
+        Me.lbTel7.Text = "0"
+        Me.lbTel7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lbTel7.Visible = False
+        '
+        'lbTel4
+        '
+        Me.lbTel4.AutoSize = True
+        Me.lbTel4.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.lbTel4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lbTel4.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbTel4.Location = New System.Drawing.Point(196, 9)
+        Me.lbTel4.Name = "lbTel4"
+        Me.lbTel4.Size = New System.Drawing.Size(15, 16)
+        Me.lbTel4.TabIndex = 3698
+        Me.lbTel4.Text = "0"
+        Me.lbTel4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lbTel4.Visible = False
+        '
+        'Label54
+        '
+        Me.Label54.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.Label54.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label54.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label54.ForeColor = System.Drawing.Color.Red
+        Me.Label54.Location = New System.Drawing.Point(257, 2)
+        Me.Label54.Name = "Label54"
+        Me.Label54.Size = New System.Drawing.Size(112, 34)
+        Me.Label54.TabIndex = 3689
+        Me.Label54.Text = "F o u t :"
+        Me.Label54.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lbOp
+        '
+        Me.lbOp.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.lbOp.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.lbOp.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbOp.ForeColor = System.Drawing.Color.Blue
+        Me.lbOp.Location = New System.Drawing.Point(780, 2)
+        Me.lbOp.Name = "lbOp"
+        Me.lbOp.Size = New System.Drawing.Size(69, 34)
+        Me.lbOp.TabIndex = 3694
+        Me.lbOp.Text = "100"
+        Me.lbOp.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lbTel1
+        '
+        Me.lbTel1.AutoSize = True
+        Me.lbTel1.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.lbTel1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lbTel1.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbTel1.Location = New System.Drawing.Point(0, 9)
+        Me.lbTel1.Name = "lbTel1"
+        Me.lbTel1.Size = New System.Drawing.Size(15, 16)
+        Me.lbTel1.TabIndex = 3697
+        Me.lbTel1.Text = "0"
+        Me.lbTel1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lbTel1.Visible = False
+        '
+        'Label52
+        '
+        Me.Label52.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.Label52.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label52.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label52.ForeColor = System.Drawing.Color.Blue
+        Me.Label52.Location = New System.Drawing.Point(732, 2)
+        Me.Label52.Name = "Label52"
+        Me.Label52.Size = New System.Drawing.Size(47, 34)
+        Me.Label52.TabIndex = 3693
+        Me.Label52.Text = "op"
+        Me.Label52.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lbTel2
+        '
+        Me.lbTel2.AutoSize = True
+        Me.lbTel2.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.lbTel2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lbTel2.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbTel2.Location = New System.Drawing.Point(50, 9)
+        Me.lbTel2.Name = "lbTel2"
+        Me.lbTel2.Size = New System.Drawing.Size(15, 16)
+        Me.lbTel2.TabIndex = 3696
+        Me.lbTel2.Text = "0"
+        Me.lbTel2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lbTel2.Visible = False
+        '
+        'lbTel3
+        '
+        Me.lbTel3.AutoSize = True
+        Me.lbTel3.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.lbTel3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lbTel3.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbTel3.Location = New System.Drawing.Point(146, 9)
+        Me.lbTel3.Name = "lbTel3"
+        Me.lbTel3.Size = New System.Drawing.Size(15, 16)
+        Me.lbTel3.TabIndex = 3695
+        Me.lbTel3.Text = "0"
+        Me.lbTel3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lbTel3.Visible = False
+        '
+        'Label55
+        '
+        Me.Label55.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.Label55.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label55.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label55.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label55.Location = New System.Drawing.Point(2, 2)
+        Me.Label55.Name = "Label55"
+        Me.Label55.Size = New System.Drawing.Size(123, 34)
+        Me.Label55.TabIndex = 3687
+        Me.Label55.Text = "G o e d :"
+        Me.Label55.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lbTot
+        '
+        Me.lbTot.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.lbTot.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.lbTot.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbTot.ForeColor = System.Drawing.Color.Blue
+        Me.lbTot.Location = New System.Drawing.Point(663, 2)
+        Me.lbTot.Name = "lbTot"
+        Me.lbTot.Size = New System.Drawing.Size(67, 34)
+        Me.lbTot.TabIndex = 3692
+        Me.lbTot.Text = "100"
+        Me.lbTot.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lbGoed
+        '
+        Me.lbGoed.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.lbGoed.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.lbGoed.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbGoed.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.lbGoed.Location = New System.Drawing.Point(126, 2)
+        Me.lbGoed.Name = "lbGoed"
+        Me.lbGoed.Size = New System.Drawing.Size(64, 34)
+        Me.lbGoed.TabIndex = 3688
+        Me.lbGoed.Text = "100"
+        Me.lbGoed.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label53
+        '
+        Me.Label53.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.Label53.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label53.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label53.ForeColor = System.Drawing.Color.Blue
+        Me.Label53.Location = New System.Drawing.Point(514, 2)
+        Me.Label53.Name = "Label53"
+        Me.Label53.Size = New System.Drawing.Size(148, 34)
+        Me.Label53.TabIndex = 3691
+        Me.Label53.Text = "T o t a a l :"
+        Me.Label53.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lbFout
+        '
+        Me.lbFout.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.lbFout.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.lbFout.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbFout.ForeColor = System.Drawing.Color.Red
+        Me.lbFout.Location = New System.Drawing.Point(370, 2)
+        Me.lbFout.Name = "lbFout"
+        Me.lbFout.Size = New System.Drawing.Size(73, 34)
+        Me.lbFout.TabIndex = 3690
+        Me.lbFout.Text = "100"
+        Me.lbFout.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lbKlik
+        '
+        Me.lbKlik.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.lbKlik.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lbKlik.Cursor = System.Windows.Forms.Cursors.No
+        Me.lbKlik.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbKlik.ForeColor = System.Drawing.Color.Red
+        Me.lbKlik.Location = New System.Drawing.Point(912, 32)
+        Me.lbKlik.Name = "lbKlik"
+        Me.lbKlik.Size = New System.Drawing.Size(73, 80)
+        Me.lbKlik.TabIndex = 5130
+        Me.lbKlik.Text = "Klik op het juiste."
+        Me.lbKlik.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Panel1
+        '
+        Me.Panel1.BackColor = System.Drawing.Color.Black
+        Me.Panel1.Controls.Add(Me.Panel01)
+        Me.Panel1.Controls.Add(Me.lb2)
+        Me.Panel1.Controls.Add(Me.lb6)
+        Me.Panel1.Controls.Add(Me.lb7)
+        Me.Panel1.Controls.Add(Me.lb8)
+        Me.Panel1.Controls.Add(Me.lb10)
+        Me.Panel1.Controls.Add(Me.lb11)
+        Me.Panel1.Controls.Add(Me.lb12)
+        Me.Panel1.Controls.Add(Me.lb18)
+        Me.Panel1.Controls.Add(Me.lb19)
+        Me.Panel1.Controls.Add(Me.lb20)
+        Me.Panel1.Controls.Add(Me.lb14)
+        Me.Panel1.Controls.Add(Me.lb15)
+        Me.Panel1.Controls.Add(Me.lb16)
+        Me.Panel1.Controls.Add(Me.lb13)
+        Me.Panel1.Controls.Add(Me.lb17)
+        Me.Panel1.Controls.Add(Me.lb3)
+        Me.Panel1.Controls.Add(Me.lb4)
+        Me.Panel1.Controls.Add(Me.lb5)
+        Me.Panel1.Controls.Add(Me.lb9)
+        Me.Panel1.Controls.Add(Me.lb1)
+        Me.Panel1.Cursor = System.Windows.Forms.Cursors.No
+        Me.Panel1.Location = New System.Drawing.Point(13, 32)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(895, 530)
+        Me.Panel1.TabIndex = 5131
+        Me.Panel1.Visible = False
+        '
+        'Panel01
+        '
+        Me.Panel01.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.Panel01.Controls.Add(Me.fout1)
+        Me.Panel01.Controls.Add(Me.goed3)
+        Me.Panel01.Controls.Add(Me.goed1)
+        Me.Panel01.Controls.Add(Me.goed2)
+        Me.Panel01.Controls.Add(Me.Panel1a)
+        Me.Panel01.Location = New System.Drawing.Point(783, 3)
+        Me.Panel01.Name = "Panel01"
+        Me.Panel01.Size = New System.Drawing.Size(109, 524)
+        Me.Panel01.TabIndex = 2694
+        '
+        'fout1
+        '
+        Me.fout1.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.fout1.Cursor = System.Windows.Forms.Cursors.No
+        Me.fout1.Font = New System.Drawing.Font("Arial", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.fout1.Image = CType(resources.GetObject("fout1.Image"), System.Drawing.Image)
+        Me.fout1.Location = New System.Drawing.Point(33, 243)
+        Me.fout1.Name = "fout1"
+        Me.fout1.Size = New System.Drawing.Size(38, 38)
+        Me.fout1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.fout1.TabIndex = 4379
+        Me.fout1.TabStop = False
+        Me.fout1.Visible = False
+        '
+        'goed3
+        '
+        Me.goed3.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.goed3.Cursor = System.Windows.Forms.Cursors.No
+        Me.goed3.Image = CType(resources.GetObject("goed3.Image"), System.Drawing.Image)
+        Me.goed3.Location = New System.Drawing.Point(20, 228)
+        Me.goed3.Name = "goed3"
+        Me.goed3.Size = New System.Drawing.Size(64, 64)
+        Me.goed3.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.goed3.TabIndex = 4378
+        Me.goed3.TabStop = False
+        Me.goed3.Visible = False
+        '
+        'goed1
+        '
+        Me.goed1.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.goed1.Cursor = System.Windows.Forms.Cursors.No
+        Me.goed1.Image = CType(resources.GetObject("goed1.Image"), System.Drawing.Image)
+        Me.goed1.Location = New System.Drawing.Point(20, 141)
+        Me.goed1.Name = "goed1"
+        Me.goed1.Size = New System.Drawing.Size(64, 64)
+        Me.goed1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.goed1.TabIndex = 4377
+        Me.goed1.TabStop = False
+        Me.goed1.Visible = False
+        '
+        'goed2
+        '
+        Me.goed2.Cursor = System.Windows.Forms.Cursors.No
+        Me.goed2.Image = CType(resources.GetObject("goed2.Image"), System.Drawing.Image)
+        Me.goed2.Location = New System.Drawing.Point(20, 320)
+        Me.goed2.Name = "goed2"
+        Me.goed2.Size = New System.Drawing.Size(64, 64)
+        Me.goed2.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.goed2.TabIndex = 4376
+        Me.goed2.TabStop = False
+        Me.goed2.Visible = False
+        '
+        'Panel1a
+        '
+        Me.Panel1a.BackColor = System.Drawing.Color.Black
+        Me.Panel1a.Controls.Add(Me.e0)
+        Me.Panel1a.Controls.Add(Me.t0)
+        Me.Panel1a.Cursor = System.Windows.Forms.Cursors.No
+        Me.Panel1a.Location = New System.Drawing.Point(24, 11)
+        Me.Panel1a.Name = "Panel1a"
+        Me.Panel1a.Size = New System.Drawing.Size(56, 56)
+        Me.Panel1a.TabIndex = 4371
+        Me.Panel1a.Visible = False
+        '
+        'e0
+        '
+        Me.e0.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.e0.Cursor = System.Windows.Forms.Cursors.No
+        Me.e0.Font = New System.Drawing.Font("Arial", 27.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.e0.ForeColor = System.Drawing.Color.Magenta
+        Me.e0.Location = New System.Drawing.Point(28, 2)
+        Me.e0.Name = "e0"
+        Me.e0.Size = New System.Drawing.Size(26, 52)
+        Me.e0.TabIndex = 3515
+        Me.e0.Text = "8"
+        Me.e0.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        't0
+        '
+        Me.t0.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.t0.Cursor = System.Windows.Forms.Cursors.No
+        Me.t0.Font = New System.Drawing.Font("Arial", 27.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.t0.ForeColor = System.Drawing.Color.Purple
+        Me.t0.Location = New System.Drawing.Point(2, 2)
+        Me.t0.Name = "t0"
+        Me.t0.Size = New System.Drawing.Size(36, 52)
+        Me.t0.TabIndex = 3514
+        Me.t0.Text = "8"
+        Me.t0.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb2
+        '
+        Me.lb2.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb2.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb2.ForeColor = System.Drawing.Color.Blue
+        Me.lb2.Location = New System.Drawing.Point(199, 3)
+        Me.lb2.Name = "lb2"
+        Me.lb2.Size = New System.Drawing.Size(195, 104)
+        Me.lb2.TabIndex = 2692
+        Me.lb2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb6
+        '
+        Me.lb6.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb6.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb6.ForeColor = System.Drawing.Color.Blue
+        Me.lb6.Location = New System.Drawing.Point(199, 108)
+        Me.lb6.Name = "lb6"
+        Me.lb6.Size = New System.Drawing.Size(195, 104)
+        Me.lb6.TabIndex = 2690
+        Me.lb6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb7
+        '
+        Me.lb7.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb7.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb7.ForeColor = System.Drawing.Color.Blue
+        Me.lb7.Location = New System.Drawing.Point(395, 108)
+        Me.lb7.Name = "lb7"
+        Me.lb7.Size = New System.Drawing.Size(195, 104)
+        Me.lb7.TabIndex = 2689
+        Me.lb7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb8
+        '
+        Me.lb8.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb8.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb8.ForeColor = System.Drawing.Color.Blue
+        Me.lb8.Location = New System.Drawing.Point(591, 108)
+        Me.lb8.Name = "lb8"
+        Me.lb8.Size = New System.Drawing.Size(190, 104)
+        Me.lb8.TabIndex = 2688
+        Me.lb8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb10
+        '
+        Me.lb10.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb10.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb10.ForeColor = System.Drawing.Color.Blue
+        Me.lb10.Location = New System.Drawing.Point(199, 213)
+        Me.lb10.Name = "lb10"
+        Me.lb10.Size = New System.Drawing.Size(195, 104)
+        Me.lb10.TabIndex = 2687
+        Me.lb10.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb11
+        '
+        Me.lb11.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb11.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb11.ForeColor = System.Drawing.Color.Blue
+        Me.lb11.Location = New System.Drawing.Point(395, 213)
+        Me.lb11.Name = "lb11"
+        Me.lb11.Size = New System.Drawing.Size(195, 104)
+        Me.lb11.TabIndex = 2686
+        Me.lb11.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb12
+        '
+        Me.lb12.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb12.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb12.ForeColor = System.Drawing.Color.Blue
+        Me.lb12.Location = New System.Drawing.Point(591, 213)
+        Me.lb12.Name = "lb12"
+        Me.lb12.Size = New System.Drawing.Size(190, 104)
+        Me.lb12.TabIndex = 2685
+        Me.lb12.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb18
+        '
+        Me.lb18.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb18.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb18.ForeColor = System.Drawing.Color.Blue
+        Me.lb18.Location = New System.Drawing.Point(199, 423)
+        Me.lb18.Name = "lb18"
+        Me.lb18.Size = New System.Drawing.Size(195, 104)
+        Me.lb18.TabIndex = 2684
+        Me.lb18.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb19
+        '
+        Me.lb19.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb19.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb19.ForeColor = System.Drawing.Color.Blue
+        Me.lb19.Location = New System.Drawing.Point(395, 423)
+        Me.lb19.Name = "lb19"
+        Me.lb19.Size = New System.Drawing.Size(195, 104)
+        Me.lb19.TabIndex = 2683
+        Me.lb19.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb20
+        '
+        Me.lb20.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb20.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb20.ForeColor = System.Drawing.Color.Blue
+        Me.lb20.Location = New System.Drawing.Point(591, 423)
+        Me.lb20.Name = "lb20"
+        Me.lb20.Size = New System.Drawing.Size(190, 104)
+        Me.lb20.TabIndex = 2682
+        Me.lb20.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb14
+        '
+        Me.lb14.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb14.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb14.ForeColor = System.Drawing.Color.Blue
+        Me.lb14.Location = New System.Drawing.Point(199, 318)
+        Me.lb14.Name = "lb14"
+        Me.lb14.Size = New System.Drawing.Size(195, 104)
+        Me.lb14.TabIndex = 2681
+        Me.lb14.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb15
+        '
+        Me.lb15.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb15.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb15.ForeColor = System.Drawing.Color.Blue
+        Me.lb15.Location = New System.Drawing.Point(395, 318)
+        Me.lb15.Name = "lb15"
+        Me.lb15.Size = New System.Drawing.Size(195, 104)
+        Me.lb15.TabIndex = 2680
+        Me.lb15.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb16
+        '
+        Me.lb16.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb16.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb16.ForeColor = System.Drawing.Color.Blue
+        Me.lb16.Location = New System.Drawing.Point(591, 318)
+        Me.lb16.Name = "lb16"
+        Me.lb16.Size = New System.Drawing.Size(190, 104)
+        Me.lb16.TabIndex = 2679
+        Me.lb16.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb13
+        '
+        Me.lb13.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb13.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb13.ForeColor = System.Drawing.Color.Blue
+        Me.lb13.Location = New System.Drawing.Point(3, 318)
+        Me.lb13.Name = "lb13"
+        Me.lb13.Size = New System.Drawing.Size(195, 104)
+        Me.lb13.TabIndex = 2678
+        Me.lb13.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb17
+        '
+        Me.lb17.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb17.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb17.ForeColor = System.Drawing.Color.Blue
+        Me.lb17.Location = New System.Drawing.Point(3, 423)
+        Me.lb17.Name = "lb17"
+        Me.lb17.Size = New System.Drawing.Size(195, 104)
+        Me.lb17.TabIndex = 2677
+        Me.lb17.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb3
+        '
+        Me.lb3.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb3.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb3.ForeColor = System.Drawing.Color.Blue
+        Me.lb3.Location = New System.Drawing.Point(395, 3)
+        Me.lb3.Name = "lb3"
+        Me.lb3.Size = New System.Drawing.Size(195, 104)
+        Me.lb3.TabIndex = 2676
+        Me.lb3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb4
+        '
+        Me.lb4.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb4.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb4.ForeColor = System.Drawing.Color.Blue
+        Me.lb4.Location = New System.Drawing.Point(591, 3)
+        Me.lb4.Name = "lb4"
+        Me.lb4.Size = New System.Drawing.Size(190, 104)
+        Me.lb4.TabIndex = 2675
+        Me.lb4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb5
+        '
+        Me.lb5.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb5.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb5.ForeColor = System.Drawing.Color.Blue
+        Me.lb5.Location = New System.Drawing.Point(3, 108)
+        Me.lb5.Name = "lb5"
+        Me.lb5.Size = New System.Drawing.Size(195, 104)
+        Me.lb5.TabIndex = 2674
+        Me.lb5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb9
+        '
+        Me.lb9.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb9.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb9.ForeColor = System.Drawing.Color.Blue
+        Me.lb9.Location = New System.Drawing.Point(3, 213)
+        Me.lb9.Name = "lb9"
+        Me.lb9.Size = New System.Drawing.Size(195, 104)
+        Me.lb9.TabIndex = 2673
+        Me.lb9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb1
+        '
+        Me.lb1.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb1.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb1.ForeColor = System.Drawing.Color.Blue
+        Me.lb1.Location = New System.Drawing.Point(3, 3)
+        Me.lb1.Name = "lb1"
+        Me.lb1.Size = New System.Drawing.Size(195, 104)
+        Me.lb1.TabIndex = 2672
+        Me.lb1.Text = "9 x 5"
+        Me.lb1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'evaluatiepanel
+        '
+        Me.evaluatiepanel.BackColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.evaluatiepanel.Controls.Add(Me.picBlij)
+        Me.evaluatiepanel.Controls.Add(Me.picFier)
+        Me.evaluatiepanel.Controls.Add(Me.picSip)
+        Me.evaluatiepanel.Controls.Add(Me.PictureBox1)
+        Me.evaluatiepanel.Controls.Add(Me.lbEv1)
+        Me.evaluatiepanel.Controls.Add(Me.lbEv2)
+        Me.evaluatiepanel.Controls.Add(Me.lbEv3)
+        Me.evaluatiepanel.Location = New System.Drawing.Point(-950, 450)
+        Me.evaluatiepanel.Name = "evaluatiepanel"
+        Me.evaluatiepanel.Size = New System.Drawing.Size(980, 600)
+        Me.evaluatiepanel.TabIndex = 5153
+        '
+        'picBlij
+        '
+        Me.picBlij.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.picBlij.Image = CType(resources.GetObject("picBlij.Image"), System.Drawing.Image)
+        Me.picBlij.Location = New System.Drawing.Point(2, 2)
+        Me.picBlij.Name = "picBlij"
+        Me.picBlij.Size = New System.Drawing.Size(596, 596)
+        Me.picBlij.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.picBlij.TabIndex = 3658
+        Me.picBlij.TabStop = False
+        Me.picBlij.Visible = False
+        '
+        'picFier
+        '
+        Me.picFier.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.picFier.Image = CType(resources.GetObject("picFier.Image"), System.Drawing.Image)
+        Me.picFier.Location = New System.Drawing.Point(2, 2)
+        Me.picFier.Name = "picFier"
+        Me.picFier.Size = New System.Drawing.Size(596, 596)
+        Me.picFier.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.picFier.TabIndex = 3657
+        Me.picFier.TabStop = False
+        Me.picFier.Visible = False
+        '
+        'picSip
+        '
+        Me.picSip.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.picSip.Image = CType(resources.GetObject("picSip.Image"), System.Drawing.Image)
+        Me.picSip.Location = New System.Drawing.Point(2, 2)
+        Me.picSip.Name = "picSip"
+        Me.picSip.Size = New System.Drawing.Size(596, 596)
+        Me.picSip.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.picSip.TabIndex = 3656
+        Me.picSip.TabStop = False
+        Me.picSip.Visible = False
+        '
+        'PictureBox1
+        '
+        Me.PictureBox1.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.PictureBox1.Location = New System.Drawing.Point(2, 2)
+        Me.PictureBox1.Name = "PictureBox1"
+        Me.PictureBox1.Size = New System.Drawing.Size(532, 596)
+        Me.PictureBox1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox1.TabIndex = 3655
+        Me.PictureBox1.TabStop = False
+        '
+        'lbEv1
+        '
+        Me.lbEv1.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.lbEv1.Font = New System.Drawing.Font("Arial", 36.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbEv1.ForeColor = System.Drawing.Color.Red
+        Me.lbEv1.Location = New System.Drawing.Point(587, 3)
+        Me.lbEv1.Name = "lbEv1"
+        Me.lbEv1.Size = New System.Drawing.Size(378, 300)
+        Me.lbEv1.TabIndex = 3646
+        Me.lbEv1.TextAlign = System.Drawing.ContentAlignment.BottomCenter
+        '
+        'lbEv2
+        '
+        Me.lbEv2.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.lbEv2.Font = New System.Drawing.Font("Arial", 36.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbEv2.ForeColor = System.Drawing.Color.Red
+        Me.lbEv2.Location = New System.Drawing.Point(599, 302)
+        Me.lbEv2.Name = "lbEv2"
+        Me.lbEv2.Size = New System.Drawing.Size(378, 127)
+        Me.lbEv2.TabIndex = 3645
+        Me.lbEv2.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        '
+        'lbEv3
+        '
+        Me.lbEv3.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.lbEv3.Font = New System.Drawing.Font("Arial", 27.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbEv3.ForeColor = System.Drawing.Color.Blue
+        Me.lbEv3.Location = New System.Drawing.Point(599, 422)
+        Me.lbEv3.Name = "lbEv3"
+        Me.lbEv3.Size = New System.Drawing.Size(378, 175)
+        Me.lbEv3.TabIndex = 3644
+        Me.lbEv3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'webpanel
+        '
+        Me.webpanel.Controls.Add(Me.AxWindowsMediaPlayer1)
+        Me.webpanel.Controls.Add(Me.btCyronoStop)
+        Me.webpanel.Controls.Add(Me.tbCyrono)
+        Me.webpanel.Controls.Add(Me.Cyrono)
+        Me.webpanel.Location = New System.Drawing.Point(-930, 500)
+        Me.webpanel.Name = "webpanel"
+        Me.webpanel.Size = New System.Drawing.Size(1000, 708)
+        Me.webpanel.TabIndex = 5154
+        Me.webpanel.Visible = False
+        '
+        'AxWindowsMediaPlayer1
+        '
+        Me.AxWindowsMediaPlayer1.Enabled = True
+        Me.AxWindowsMediaPlayer1.Location = New System.Drawing.Point(1, 25)
+        Me.AxWindowsMediaPlayer1.Name = "AxWindowsMediaPlayer1"
+        Me.AxWindowsMediaPlayer1.OcxState = CType(resources.GetObject("AxWindowsMediaPlayer1.OcxState"), System.Windows.Forms.AxHost.State)
+        Me.AxWindowsMediaPlayer1.Size = New System.Drawing.Size(75, 23)
+        Me.AxWindowsMediaPlayer1.TabIndex = 3039
+        Me.AxWindowsMediaPlayer1.Visible = False
+        '
+        'btCyronoStop
+        '
+        Me.btCyronoStop.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btCyronoStop.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btCyronoStop.Location = New System.Drawing.Point(409, 1)
+        Me.btCyronoStop.Name = "btCyronoStop"
+        Me.btCyronoStop.Size = New System.Drawing.Size(75, 23)
+        Me.btCyronoStop.TabIndex = 3037
+        Me.btCyronoStop.Text = "Sluiten"
+        Me.btCyronoStop.UseVisualStyleBackColor = True
+        '
+        'tbCyrono
+        '
+        Me.tbCyrono.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbCyrono.Location = New System.Drawing.Point(1, 1)
+        Me.tbCyrono.Name = "tbCyrono"
+        Me.tbCyrono.Size = New System.Drawing.Size(408, 22)
+        Me.tbCyrono.TabIndex = 3036
+        Me.tbCyrono.Text = "http://www.rekenhoek.example/"
+        '
+        'Cyrono
+        '
+        Me.Cyrono.Location = New System.Drawing.Point(0, 24)
+        Me.Cyrono.MinimumSize = New System.Drawing.Size(20, 20)
+        Me.Cyrono.Name = "Cyrono"
+        Me.Cyrono.Size = New System.Drawing.Size(984, 708)
+        Me.Cyrono.TabIndex = 3035
+        '
+        'naampanel
+        '
+        Me.naampanel.Controls.Add(Me.tijd)
+        Me.naampanel.Controls.Add(Me.tempo)
+        Me.naampanel.Controls.Add(Me.Label1)
+        Me.naampanel.Controls.Add(Me.Panelx)
+        Me.naampanel.Controls.Add(Me.Panely)
+        Me.naampanel.Controls.Add(Me.voldoende)
+        Me.naampanel.Location = New System.Drawing.Point(-890, 550)
+        Me.naampanel.Name = "naampanel"
+        Me.naampanel.Size = New System.Drawing.Size(1000, 712)
+        Me.naampanel.TabIndex = 5155
+        '
+        'tijd
+        '
+        Me.tijd.AutoSize = True
+        Me.tijd.Location = New System.Drawing.Point(84, 678)
+        Me.tijd.Name = "tijd"
+        Me.tijd.Size = New System.Drawing.Size(13, 13)
+        Me.tijd.TabIndex = 5128
+        Me.tijd.Text = "+"
+        Me.tijd.Visible = False
+        '
+        'tempo
+        '
+        Me.tempo.AutoSize = True
+        Me.tempo.Location = New System.Drawing.Point(58, 678)
+        Me.tempo.Name = "tempo"
+        Me.tempo.Size = New System.Drawing.Size(10, 13)
+        Me.tempo.TabIndex = 5127
+        Me.tempo.Text = "-"
+        Me.tempo.Visible = False
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Location = New System.Drawing.Point(38, 676)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(13, 13)
+        Me.Label1.TabIndex = 5126
+        Me.Label1.Text = "+"
+        Me.Label1.Visible = False
+        '
+        'Panelx
+        '
+        Me.Panelx.BackColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.Panelx.Controls.Add(Me.btOK)
+        Me.Panelx.Controls.Add(Me.btSluit)
+        Me.Panelx.Controls.Add(Me.Raad)
+        Me.Panelx.Controls.Add(Me.Naam1)
+        Me.Panelx.Controls.Add(Me.Naam4)
+        Me.Panelx.Controls.Add(Me.Naam0)
+        Me.Panelx.Controls.Add(Me.tbNaam)
+        Me.Panelx.Controls.Add(Me.Label2)
+        Me.Panelx.Controls.Add(Me.Naam3)
+        Me.Panelx.Controls.Add(Me.tbFam)
+        Me.Panelx.Controls.Add(Me.Naam5)
+        Me.Panelx.Controls.Add(Me.Naam2)
+        Me.Panelx.Location = New System.Drawing.Point(616, 48)
+        Me.Panelx.Name = "Panelx"
+        Me.Panelx.Size = New System.Drawing.Size(364, 610)
+        Me.Panelx.TabIndex = 5125
+        '
+        'btOK
+        '
+        Me.btOK.AutoSize = True
+        Me.btOK.BackColor = System.Drawing.Color.SandyBrown
+        Me.btOK.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btOK.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btOK.Location = New System.Drawing.Point(146, 457)
+        Me.btOK.Name = "btOK"
+        Me.btOK.Size = New System.Drawing.Size(75, 39)
+        Me.btOK.TabIndex = 3725
+        Me.btOK.Text = "O K"
+        Me.btOK.UseVisualStyleBackColor = False
+        Me.btOK.Visible = False
+        '
+        'btSluit
+        '
+        Me.btSluit.AutoSize = True
+        Me.btSluit.BackColor = System.Drawing.Color.SandyBrown
+        Me.btSluit.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btSluit.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btSluit.Location = New System.Drawing.Point(146, 457)
+        Me.btSluit.Name = "btSluit"
+        Me.btSluit.Size = New System.Drawing.Size(75, 39)
+        Me.btSluit.TabIndex = 3724
+        Me.btSluit.Text = "O K"
+        Me.btSluit.UseVisualStyleBackColor = False
+        '
+        'Raad
+        '
+        Me.Raad.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.Raad.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Raad.Font = New System.Drawing.Font("Arial", 24.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Raad.ForeColor = System.Drawing.Color.Red
+        Me.Raad.Location = New System.Drawing.Point(2, 1)
+        Me.Raad.Name = "Raad"
+        Me.Raad.Size = New System.Drawing.Size(360, 606)
+        Me.Raad.TabIndex = 3723
+        Me.Raad.Text = "Eerst  je  roepnaam en  familienaam invullen !"
+        Me.Raad.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Raad.Visible = False
+        '
+        'Naam1
+        '
+        Me.Naam1.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.Naam1.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Naam1.ForeColor = System.Drawing.Color.Red
+        Me.Naam1.Location = New System.Drawing.Point(2, 2)
+        Me.Naam1.Name = "Naam1"
+        Me.Naam1.Size = New System.Drawing.Size(360, 110)
+        Me.Naam1.TabIndex = 3715
+        Me.Naam1.Text = "In   het   vakje   onder   r o e p n a a m knippert   de   cursor.   Typ    daari" & _
+            "n  je roepnaam."
+        Me.Naam1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Naam4
+        '
+        Me.Naam4.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.Naam4.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Naam4.ForeColor = System.Drawing.Color.Blue
+        Me.Naam4.Location = New System.Drawing.Point(2, 365)
+        Me.Naam4.Name = "Naam4"
+        Me.Naam4.Size = New System.Drawing.Size(360, 88)
+        Me.Naam4.TabIndex = 3709
+        Me.Naam4.Text = "Als   beide   vakjes   ingevuld   zijn,  klik  je  op  OK."
+        Me.Naam4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Naam0
+        '
+        Me.Naam0.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.Naam0.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Naam0.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Naam0.ForeColor = System.Drawing.Color.Black
+        Me.Naam0.Location = New System.Drawing.Point(2, 532)
+        Me.Naam0.Name = "Naam0"
+        Me.Naam0.Size = New System.Drawing.Size(180, 40)
+        Me.Naam0.TabIndex = 3710
+        Me.Naam0.Text = "roepnaam :"
+        Me.Naam0.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'tbNaam
+        '
+        Me.tbNaam.BackColor = System.Drawing.Color.Silver
+        Me.tbNaam.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbNaam.ForeColor = System.Drawing.Color.Blue
+        Me.tbNaam.Location = New System.Drawing.Point(2, 573)
+        Me.tbNaam.Name = "tbNaam"
+        Me.tbNaam.Size = New System.Drawing.Size(180, 35)
+        Me.tbNaam.TabIndex = 3711
+        Me.tbNaam.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'Label2
+        '
+        Me.Label2.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.Label2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label2.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label2.ForeColor = System.Drawing.Color.Black
+        Me.Label2.Location = New System.Drawing.Point(183, 532)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(179, 40)
+        Me.Label2.TabIndex = 3718
+        Me.Label2.Text = "familienaam :"
+        Me.Label2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Naam3
+        '
+        Me.Naam3.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.Naam3.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Naam3.ForeColor = System.Drawing.Color.Red
+        Me.Naam3.Location = New System.Drawing.Point(2, 213)
+        Me.Naam3.Name = "Naam3"
+        Me.Naam3.Size = New System.Drawing.Size(360, 160)
+        Me.Naam3.TabIndex = 3712
+        Me.Naam3.Text = "Druk  daarna  op  de   TAB-toets en  tik   in  het  vakje  waarin  de  cursor kn" & _
+            "ippert  je  familienaam."
+        Me.Naam3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'tbFam
+        '
+        Me.tbFam.BackColor = System.Drawing.Color.Silver
+        Me.tbFam.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbFam.ForeColor = System.Drawing.Color.Blue
+        Me.tbFam.Location = New System.Drawing.Point(183, 573)
+        Me.tbFam.Name = "tbFam"
+        Me.tbFam.Size = New System.Drawing.Size(180, 35)
+        Me.tbFam.TabIndex = 3717
+        '
+        'Naam5
+        '
+        Me.Naam5.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.Naam5.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Naam5.ForeColor = System.Drawing.Color.Blue
+        Me.Naam5.Location = New System.Drawing.Point(2, 452)
+        Me.Naam5.Name = "Naam5"
+        Me.Naam5.Size = New System.Drawing.Size(360, 79)
+        Me.Naam5.TabIndex = 3713
+        Me.Naam5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Naam2
+        '
+        Me.Naam2.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.Naam2.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Naam2.ForeColor = System.Drawing.Color.Blue
+        Me.Naam2.Location = New System.Drawing.Point(2, 111)
+        Me.Naam2.Name = "Naam2"
+        Me.Naam2.Size = New System.Drawing.Size(360, 102)
+        Me.Naam2.TabIndex = 3714
+        Me.Naam2.Text = "-  dat   is   de   naam   waarmee  je  ouders  je aanspreken of roepen  -"
+        Me.Naam2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Panely
+        '
+        Me.Panely.BackColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.Panely.Controls.Add(Me.pic)
+        Me.Panely.Location = New System.Drawing.Point(24, 48)
+        Me.Panely.Name = "Panely"
+        Me.Panely.Size = New System.Drawing.Size(595, 610)
+        Me.Panely.TabIndex = 0
+        '
+        'pic
+        '
+        Me.pic.Image = CType(resources.GetObject("pic.Image"), System.Drawing.Image)
+        Me.pic.Location = New System.Drawing.Point(2, 2)
+        Me.pic.Name = "pic"
+        Me.pic.Size = New System.Drawing.Size(590, 606)
+        Me.pic.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.pic.TabIndex = 3667
+        Me.pic.TabStop = False
+        '
+        'voldoende
+        '
+        Me.voldoende.AutoSize = True
+        Me.voldoende.Location = New System.Drawing.Point(47, 489)
+        Me.voldoende.Name = "voldoende"
+        Me.voldoende.Size = New System.Drawing.Size(13, 13)
+        Me.voldoende.TabIndex = 3735
+        Me.voldoende.Text = "+"
+        Me.voldoende.Visible = False
+        '
+        'auteurspanel
+        '
+        Me.auteurspanel.Controls.Add(Me.infopanel)
+        Me.auteurspanel.Location = New System.Drawing.Point(-860, 600)
+        Me.auteurspanel.Name = "auteurspanel"
+        Me.auteurspanel.Size = New System.Drawing.Size(1000, 674)
+        Me.auteurspanel.TabIndex = 5156
+        Me.auteurspanel.Visible = False
+        '
+        'infopanel
+        '
+        Me.infopanel.BackColor = System.Drawing.Color.Blue
+        Me.infopanel.Controls.Add(Me.btSluiten)
+        Me.infopanel.Controls.Add(Me.lbInfo1)
+        Me.infopanel.Controls.Add(Me.lbInfo3)
+        Me.infopanel.Controls.Add(Me.lbInfo2)
+        Me.infopanel.Controls.Add(Me.lbInfo4)
+        Me.infopanel.Location = New System.Drawing.Point(197, 102)
+        Me.infopanel.Name = "infopanel"
+        Me.infopanel.Size = New System.Drawing.Size(603, 503)
+        Me.infopanel.TabIndex = 5063
+        '
+        'btSluiten
+        '
+        Me.btSluiten.AutoSize = True
+        Me.btSluiten.BackColor = System.Drawing.SystemColors.ControlLight
+        Me.btSluiten.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btSluiten.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btSluiten.Location = New System.Drawing.Point(261, 446)
+        Me.btSluiten.Name = "btSluiten"
+        Me.btSluiten.Size = New System.Drawing.Size(97, 37)
+        Me.btSluiten.TabIndex = 3691
+        Me.btSluiten.Text = "Sluiten"
+        Me.btSluiten.UseVisualStyleBackColor = False
+        Me.btSluiten.Visible = False
+        '
+        'lbInfo1
+        '
+        Me.lbInfo1.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.lbInfo1.Font = New System.Drawing.Font("Arial", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbInfo1.ForeColor = System.Drawing.Color.Blue
+        Me.lbInfo1.Location = New System.Drawing.Point(3, 3)
+        Me.lbInfo1.Name = "lbInfo1"
+        Me.lbInfo1.Size = New System.Drawing.Size(597, 149)
+        Me.lbInfo1.TabIndex = 3693
+        Me.lbInfo1.Text = "Deze  wiskundesoftware  werd  door Jan  Peeters ontworpen  met    V i s u a l    " & _
+            "B a s i c   2005    en   geconverteerd  naar  V i s u a l   B a s i c  2010 va" & _
+            "n Microsoft."
+        Me.lbInfo1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lbInfo3
+        '
+        Me.lbInfo3.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.lbInfo3.Font = New System.Drawing.Font("Arial", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbInfo3.ForeColor = System.Drawing.Color.Blue
+        Me.lbInfo3.Location = New System.Drawing.Point(3, 263)
+        Me.lbInfo3.Name = "lbInfo3"
+        Me.lbInfo3.Size = New System.Drawing.Size(597, 141)
+        Me.lbInfo3.TabIndex = 3695
+        Me.lbInfo3.Text = "Meld   tekorten,   fouten,   suggesties, ...    via jan.peeters@rekenhoek.example"
+        Me.lbInfo3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lbInfo2
+        '
+        Me.lbInfo2.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.lbInfo2.Font = New System.Drawing.Font("Arial", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbInfo2.ForeColor = System.Drawing.Color.Blue
+        Me.lbInfo2.Location = New System.Drawing.Point(3, 152)
+        Me.lbInfo2.Name = "lbInfo2"
+        Me.lbInfo2.Size = New System.Drawing.Size(597, 113)
+        Me.lbInfo2.TabIndex = 3692
+        Me.lbInfo2.Text = "Deze  wiskundesofware  mag  vrij  gebruikt worden."
+        Me.lbInfo2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lbInfo4
+        '
+        Me.lbInfo4.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.lbInfo4.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbInfo4.ForeColor = System.Drawing.Color.Blue
+        Me.lbInfo4.Location = New System.Drawing.Point(3, 404)
+        Me.lbInfo4.Name = "lbInfo4"
+        Me.lbInfo4.Size = New System.Drawing.Size(597, 96)
+        Me.lbInfo4.TabIndex = 3694
+        Me.lbInfo4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'overige_producten
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.SystemColors.GradientInactiveCaption
+        Me.ClientSize = New System.Drawing.Size(1000, 681)
+        Me.ControlBox = False
+        Me.Controls.Add(Me.auteurspanel)
+        Me.Controls.Add(Me.naampanel)
+        Me.Controls.Add(Me.webpanel)
+        Me.Controls.Add(Me.evaluatiepanel)
+        Me.Controls.Add(Me.Panel1)
+        Me.Controls.Add(Me.lbKlik)
+        Me.Controls.Add(Me.punten)
+        Me.Controls.Add(Me.uit)
+        Me.Controls.Add(Me.aan)
+        Me.Controls.Add(Me.btUit)
+        Me.Controls.Add(Me.btAan)
+        Me.Controls.Add(Me.audio)
+        Me.Controls.Add(Me.Panel2)
+        Me.Controls.Add(Me.Klik)
+        Me.Controls.Add(Me.auteur1)
+        Me.Controls.Add(Me.webstek)
+        Me.Controls.Add(Me.btStop)
+        Me.Controls.Add(Me.goedx)
+        Me.Controls.Add(Me.foutx)
+        Me.Controls.Add(Me.raad3)
+        Me.Controls.Add(Me.raad2)
+        Me.Controls.Add(Me.raad1)
+        Me.Controls.Add(Me.raad0)
+        Me.Controls.Add(Me.MenuStrip1)
+        Me.MainMenuStrip = Me.MenuStrip1
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "overige_producten"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Producten zoals  28   =   4 x 7   =   7 x 4    en    64   =   8 x 8"
+        Me.MenuStrip1.ResumeLayout(False)
+        Me.MenuStrip1.PerformLayout()
+        CType(Me.goedx, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.foutx, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.Klik.ResumeLayout(False)
+        Me.Panel2.ResumeLayout(False)
+        Me.Panel2a.ResumeLayout(False)
+        Me.Panel12.ResumeLayout(False)
+        Me.Panel5.ResumeLayout(False)
+        CType(Me.goed1a, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.fout1a, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.goed3a, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.goed2a, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.Panel6.ResumeLayout(False)
+        Me.Panel2a3.ResumeLayout(False)
+        Me.Panel2a2.ResumeLayout(False)
+        Me.Panel2a1.ResumeLayout(False)
+        CType(Me.audio, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.aan, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.punten.ResumeLayout(False)
+        Me.punten.PerformLayout()
+        Me.Panel1.ResumeLayout(False)
+        Me.Panel01.ResumeLayout(False)
+        CType(Me.fout1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.goed3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.goed1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.goed2, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.Panel1a.ResumeLayout(False)
+        Me.evaluatiepanel.ResumeLayout(False)
+        CType(Me.picBlij, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.picFier, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.picSip, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.webpanel.ResumeLayout(False)
+        Me.webpanel.PerformLayout()
+        CType(Me.AxWindowsMediaPlayer1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.naampanel.ResumeLayout(False)
+        Me.naampanel.PerformLayout()
+        Me.Panelx.ResumeLayout(False)
+        Me.Panelx.PerformLayout()
+        Me.Panely.ResumeLayout(False)
+        CType(Me.pic, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.auteurspanel.ResumeLayout(False)
+        Me.infopanel.ResumeLayout(False)
+        Me.infopanel.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
+End Class

@@ -1,0 +1,2892 @@
+Partial Class deeltafels_3
+    Inherits System.Windows.Forms.Form
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(deeltafels_3))
+        Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
+        Me.mn0 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mn1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mn2 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mn3 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mn4 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mn5 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mn6 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mn7 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mn8 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnStop = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnInfo = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnAuteur = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Rapport = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnWebstek = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Timer100 = New System.Windows.Forms.Timer(Me.components)
+        Me.auteur1 = New System.Windows.Forms.Label()
+        Me.webstek = New System.Windows.Forms.Label()
+        Me.Timer2400 = New System.Windows.Forms.Timer(Me.components)
+        Me.audio = New AxWMPLib.AxWindowsMediaPlayer()
+        Me.uit = New System.Windows.Forms.Label()
+        Me.aan = New System.Windows.Forms.PictureBox()
+        Me.btUit = New System.Windows.Forms.Button()
+        Me.btAan = New System.Windows.Forms.Button()
+        Me.ProcessRapport = New System.Diagnostics.Process()
+        Me.Panel2 = New System.Windows.Forms.Panel()
+        Me.hulp = New System.Windows.Forms.Panel()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.Label16 = New System.Windows.Forms.Label()
+        Me.Label15 = New System.Windows.Forms.Label()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.Label7 = New System.Windows.Forms.Label()
+        Me.Label8 = New System.Windows.Forms.Label()
+        Me.Label11 = New System.Windows.Forms.Label()
+        Me.Label12 = New System.Windows.Forms.Label()
+        Me.Label13 = New System.Windows.Forms.Label()
+        Me.Label14 = New System.Windows.Forms.Label()
+        Me.lb2 = New System.Windows.Forms.Label()
+        Me.lb6 = New System.Windows.Forms.Label()
+        Me.lb7 = New System.Windows.Forms.Label()
+        Me.lb8 = New System.Windows.Forms.Label()
+        Me.lb10 = New System.Windows.Forms.Label()
+        Me.lb11 = New System.Windows.Forms.Label()
+        Me.lb12 = New System.Windows.Forms.Label()
+        Me.lb18 = New System.Windows.Forms.Label()
+        Me.lb19 = New System.Windows.Forms.Label()
+        Me.lb20 = New System.Windows.Forms.Label()
+        Me.lb14 = New System.Windows.Forms.Label()
+        Me.lb15 = New System.Windows.Forms.Label()
+        Me.lb16 = New System.Windows.Forms.Label()
+        Me.lb13 = New System.Windows.Forms.Label()
+        Me.lb17 = New System.Windows.Forms.Label()
+        Me.lb3 = New System.Windows.Forms.Label()
+        Me.lb4 = New System.Windows.Forms.Label()
+        Me.lb5 = New System.Windows.Forms.Label()
+        Me.lb9 = New System.Windows.Forms.Label()
+        Me.lb1 = New System.Windows.Forms.Label()
+        Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.lb20b = New System.Windows.Forms.Label()
+        Me.lb17b = New System.Windows.Forms.Label()
+        Me.lb18b = New System.Windows.Forms.Label()
+        Me.lb19b = New System.Windows.Forms.Label()
+        Me.info2 = New System.Windows.Forms.Label()
+        Me.Panel12 = New System.Windows.Forms.Panel()
+        Me.vb = New System.Windows.Forms.Label()
+        Me.fout1 = New System.Windows.Forms.PictureBox()
+        Me.goed1 = New System.Windows.Forms.PictureBox()
+        Me.goed2 = New System.Windows.Forms.PictureBox()
+        Me.goed3 = New System.Windows.Forms.PictureBox()
+        Me.lb16b = New System.Windows.Forms.Label()
+        Me.info1 = New System.Windows.Forms.Label()
+        Me.lb7b = New System.Windows.Forms.Label()
+        Me.lb14b = New System.Windows.Forms.Label()
+        Me.lb6b = New System.Windows.Forms.Label()
+        Me.lb8b = New System.Windows.Forms.Label()
+        Me.lb9b = New System.Windows.Forms.Label()
+        Me.lb15b = New System.Windows.Forms.Label()
+        Me.lb2b = New System.Windows.Forms.Label()
+        Me.lb10b = New System.Windows.Forms.Label()
+        Me.lb11b = New System.Windows.Forms.Label()
+        Me.lb3b = New System.Windows.Forms.Label()
+        Me.lb4b = New System.Windows.Forms.Label()
+        Me.lb5b = New System.Windows.Forms.Label()
+        Me.lb12b = New System.Windows.Forms.Label()
+        Me.lb13b = New System.Windows.Forms.Label()
+        Me.lb1b = New System.Windows.Forms.Label()
+        Me.lb10a2 = New System.Windows.Forms.Label()
+        Me.lb10a1 = New System.Windows.Forms.Label()
+        Me.lb9a2 = New System.Windows.Forms.Label()
+        Me.lb9a1 = New System.Windows.Forms.Label()
+        Me.lb8a2 = New System.Windows.Forms.Label()
+        Me.lb8a1 = New System.Windows.Forms.Label()
+        Me.lb7a2 = New System.Windows.Forms.Label()
+        Me.lb7a1 = New System.Windows.Forms.Label()
+        Me.lb6a2 = New System.Windows.Forms.Label()
+        Me.lb6a1 = New System.Windows.Forms.Label()
+        Me.lb5a2 = New System.Windows.Forms.Label()
+        Me.lb5a1 = New System.Windows.Forms.Label()
+        Me.lb4a2 = New System.Windows.Forms.Label()
+        Me.lb4a1 = New System.Windows.Forms.Label()
+        Me.lb3a2 = New System.Windows.Forms.Label()
+        Me.lb3a1 = New System.Windows.Forms.Label()
+        Me.lb2a2 = New System.Windows.Forms.Label()
+        Me.lb2a1 = New System.Windows.Forms.Label()
+        Me.lb1a2 = New System.Windows.Forms.Label()
+        Me.lb1a1 = New System.Windows.Forms.Label()
+        Me.lb4a = New System.Windows.Forms.Label()
+        Me.lb3a = New System.Windows.Forms.Label()
+        Me.lb6a = New System.Windows.Forms.Label()
+        Me.lb5a = New System.Windows.Forms.Label()
+        Me.lb10a = New System.Windows.Forms.Label()
+        Me.lb9a = New System.Windows.Forms.Label()
+        Me.lb8a = New System.Windows.Forms.Label()
+        Me.lb7a = New System.Windows.Forms.Label()
+        Me.lb2a = New System.Windows.Forms.Label()
+        Me.lb1a = New System.Windows.Forms.Label()
+        Me.Klik = New System.Windows.Forms.Panel()
+        Me.KlikX = New System.Windows.Forms.Label()
+        Me.klik10 = New System.Windows.Forms.Label()
+        Me.Klik9 = New System.Windows.Forms.Label()
+        Me.Klik8 = New System.Windows.Forms.Label()
+        Me.Klik7 = New System.Windows.Forms.Label()
+        Me.Klik6 = New System.Windows.Forms.Label()
+        Me.Klik5 = New System.Windows.Forms.Label()
+        Me.Klik4 = New System.Windows.Forms.Label()
+        Me.Klik3 = New System.Windows.Forms.Label()
+        Me.Klik2 = New System.Windows.Forms.Label()
+        Me.Klik1 = New System.Windows.Forms.Label()
+        Me.Klik0 = New System.Windows.Forms.Label()
+        Me.lbKlik = New System.Windows.Forms.Label()
+        Me.punten = New System.Windows.Forms.Panel()
+        Me.lbTel11 = New System.Windows.Forms.Label()
+        Me.lbTel10 = New System.Windows.Forms.Label()
+        Me.lbTel8 = New System.Windows.Forms.Label()
+        Me.lbTel9 = New System.Windows.Forms.Label()
+        Me.lbTel5 = New System.Windows.Forms.Label()
+        Me.lbTel6 = New System.Windows.Forms.Label()
+        Me.lbTel7 = New System.Windows.Forms.Label()
+        Me.lbTel4 = New System.Windows.Forms.Label()
+        Me.Label54 = New System.Windows.Forms.Label()
+        Me.lbOp = New System.Windows.Forms.Label()
+        Me.lbTel1 = New System.Windows.Forms.Label()
+        Me.Label52 = New System.Windows.Forms.Label()
+        Me.lbTel2 = New System.Windows.Forms.Label()
+        Me.lbTel3 = New System.Windows.Forms.Label()
+        Me.Label55 = New System.Windows.Forms.Label()
+        Me.lbTot = New System.Windows.Forms.Label()
+        Me.lbGoed = New System.Windows.Forms.Label()
+        Me.Label53 = New System.Windows.Forms.Label()
+        Me.lbFout = New System.Windows.Forms.Label()
+        Me.raad3 = New System.Windows.Forms.Label()
+        Me.raad2 = New System.Windows.Forms.Label()
+        Me.raad1 = New System.Windows.Forms.Label()
+        Me.raad0 = New System.Windows.Forms.Label()
+        Me.goed3a = New System.Windows.Forms.PictureBox()
+        Me.fout1a = New System.Windows.Forms.PictureBox()
+        Me.goed2a = New System.Windows.Forms.PictureBox()
+        Me.goed1a = New System.Windows.Forms.PictureBox()
+        Me.tb0 = New System.Windows.Forms.TextBox()
+        Me.goedx = New System.Windows.Forms.PictureBox()
+        Me.foutx = New System.Windows.Forms.PictureBox()
+        Me.btStop = New System.Windows.Forms.Button()
+        Me.auteurspanel = New System.Windows.Forms.Panel()
+        Me.infopanel = New System.Windows.Forms.Panel()
+        Me.btSluiten = New System.Windows.Forms.Button()
+        Me.lbInfo1 = New System.Windows.Forms.Label()
+        Me.lbInfo3 = New System.Windows.Forms.Label()
+        Me.lbInfo2 = New System.Windows.Forms.Label()
+        Me.lbInfo4 = New System.Windows.Forms.Label()
+        Me.naampanel = New System.Windows.Forms.Panel()
+        Me.tijd = New System.Windows.Forms.Label()
+        Me.tempo = New System.Windows.Forms.Label()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.Panelx = New System.Windows.Forms.Panel()
+        Me.btOK = New System.Windows.Forms.Button()
+        Me.btSluit = New System.Windows.Forms.Button()
+        Me.Raad = New System.Windows.Forms.Label()
+        Me.Naam1 = New System.Windows.Forms.Label()
+        Me.Naam4 = New System.Windows.Forms.Label()
+        Me.Naam0 = New System.Windows.Forms.Label()
+        Me.tbNaam = New System.Windows.Forms.TextBox()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.Naam3 = New System.Windows.Forms.Label()
+        Me.tbFam = New System.Windows.Forms.TextBox()
+        Me.Naam5 = New System.Windows.Forms.Label()
+        Me.Naam2 = New System.Windows.Forms.Label()
+        Me.Panely = New System.Windows.Forms.Panel()
+        Me.pic = New System.Windows.Forms.PictureBox()
+        Me.voldoende = New System.Windows.Forms.Label()
+        Me.webpanel = New System.Windows.Forms.Panel()
+        Me.AxWindowsMediaPlayer1 = New AxWMPLib.AxWindowsMediaPlayer()
+        Me.btCyronoStop = New System.Windows.Forms.Button()
+        Me.tbCyrono = New System.Windows.Forms.TextBox()
+        Me.Cyrono = New System.Windows.Forms.WebBrowser()
+        Me.evaluatiepanel = New System.Windows.Forms.Panel()
+        Me.picBlij = New System.Windows.Forms.PictureBox()
+        Me.picFier = New System.Windows.Forms.PictureBox()
+        Me.picSip = New System.Windows.Forms.PictureBox()
+        Me.PictureBox1 = New System.Windows.Forms.PictureBox()
+        Me.lbEv1 = New System.Windows.Forms.Label()
+        Me.lbEv2 = New System.Windows.Forms.Label()
+        Me.lbEv3 = New System.Windows.Forms.Label()
+        Me.MenuStrip1.SuspendLayout()
+        CType(Me.audio, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.aan, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.Panel2.SuspendLayout()
+        Me.hulp.SuspendLayout()
+        Me.Panel1.SuspendLayout()
+        Me.Panel12.SuspendLayout()
+        CType(Me.fout1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.goed1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.goed2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.goed3, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.Klik.SuspendLayout()
+        Me.punten.SuspendLayout()
+        CType(Me.goed3a, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.fout1a, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.goed2a, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.goed1a, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.goedx, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.foutx, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.auteurspanel.SuspendLayout()
+        Me.infopanel.SuspendLayout()
+        Me.naampanel.SuspendLayout()
+        Me.Panelx.SuspendLayout()
+        Me.Panely.SuspendLayout()
+        CType(Me.pic, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.webpanel.SuspendLayout()
+        CType(Me.AxWindowsMediaPlayer1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.evaluatiepanel.SuspendLayout()
+        CType(Me.picBlij, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.picFier, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.picSip, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'MenuStrip1
+        '
+        Me.MenuStrip1.BackColor = System.Drawing.SystemColors.GradientActiveCaption
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mn0, Me.mnInfo})
+        Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
+        Me.MenuStrip1.Name = "MenuStrip1"
+        Me.MenuStrip1.Size = New System.Drawing.Size(1000, 27)
+        Me.MenuStrip1.TabIndex = 0
+        Me.MenuStrip1.Text = "MenuStrip1"
+        '
+        'mn0
+        '
+        Me.mn0.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mn1, Me.mn2, Me.mn3, Me.mn4, Me.mn5, Me.mn6, Me.mn7, Me.mn8, Me.mnStop})
+        Me.mn0.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.mn0.Name = "mn0"
+        Me.mn0.Size = New System.Drawing.Size(59, 23)
+        Me.mn0.Text = "Menu"
+        '
+        'mn1
+        '
+        Me.mn1.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.mn1.Name = "mn1"
+        Me.mn1.Size = New System.Drawing.Size(641, 22)
+        Me.mn1.Text = "1.  De deeltafel van 3 en de omkeringen  koppelen aan de corresponderende vermenig" & _
+            "vuldigingen."
+        '
+        'mn2
+        '
+        Me.mn2.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.mn2.Name = "mn2"
+        Me.mn2.Size = New System.Drawing.Size(641, 22)
+        Me.mn2.Text = "2.  Bij de deeltafel van 3 en de omkeringen  op de passende quotiënten klikken."
+        '
+        'mn3
+        '
+        Me.mn3.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.mn3.Name = "mn3"
+        Me.mn3.Size = New System.Drawing.Size(641, 22)
+        Me.mn3.Text = "3.  De deeltafel van 4 en de omkeringen  koppelen aan de corresponderende vermenig" & _
+            "vuldigingen."
+        '
+        'mn4
+        '
+        Me.mn4.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.mn4.Name = "mn4"
+        Me.mn4.Size = New System.Drawing.Size(641, 22)
+        Me.mn4.Text = "4.  Bij de deeltafel van 4 en de omkeringen  op de passende quotiënten klikken."
+        '
+        'mn5
+        '
+        Me.mn5.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.mn5.Name = "mn5"
+        Me.mn5.Size = New System.Drawing.Size(641, 22)
+        Me.mn5.Text = "5.  De deeltafel van 6 en de omkeringen  koppelen aan de corresponderende vermenig" & _
+            "vuldigingen."
+        '
+        'mn6
+        '
+        Me.mn6.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.mn6.Name = "mn6"
+        Me.mn6.Size = New System.Drawing.Size(641, 22)
+        Me.mn6.Text = "6.  Bij de deeltafel van 6 en de omkeringen  op de passende quotiënten klikken."
+        '
+        'mn7
+        '
+        Me.mn7.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.mn7.Name = "mn7"
+        Me.mn7.Size = New System.Drawing.Size(641, 22)
+        Me.mn7.Text = "7.  Bij de deeltafels van 3 - 4 - 6  en de omkeringen  op de passende quotiënten " & _
+            "klikken."
+        '
+        'mn8
+        '
+        Me.mn8.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.mn8.Name = "mn8"
+        Me.mn8.Size = New System.Drawing.Size(641, 22)
+        Me.mn8.Text = "8.  Bij de deeltafels van 3 - 4 - 6  en de omkeringen  op de passende delers klik" & _
+            "ken."
+        '
+        'mnStop
+        '
+        Me.mnStop.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.mnStop.Name = "mnStop"
+        Me.mnStop.Size = New System.Drawing.Size(641, 22)
+        Me.mnStop.Text = "     Stoppen"
+        '
+        'mnInfo
+        '
+        Me.mnInfo.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnAuteur, Me.Rapport, Me.mnWebstek})
+        Me.mnInfo.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.mnInfo.Name = "mnInfo"
+        Me.mnInfo.Size = New System.Drawing.Size(50, 23)
+        Me.mnInfo.Text = "Info"
+        '
+        'mnAuteur
+        '
+        Me.mnAuteur.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.mnAuteur.Name = "mnAuteur"
+        Me.mnAuteur.Size = New System.Drawing.Size(188, 22)
+        Me.mnAuteur.Text = "Auteur"
+        '
+        'Rapport
+        '
+        Me.Rapport.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Rapport.Name = "Rapport"
+        Me.Rapport.Size = New System.Drawing.Size(188, 22)
+        Me.Rapport.Text = "Rapport"
+        '
+        'mnWebstek
+        '
+        Me.mnWebstek.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.mnWebstek.Name = "mnWebstek"
+        Me.mnWebstek.Size = New System.Drawing.Size(188, 22)
+        Me.mnWebstek.Text = "Webstek  CYRONO"
+        '
+        'Timer100
+        '
+        Me.Timer100.Enabled = True
+        Me.Timer100.Interval = 10
+        '
+        'auteur1
+        '
+        Me.auteur1.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.auteur1.Cursor = System.Windows.Forms.Cursors.No
+        Me.auteur1.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.auteur1.ForeColor = System.Drawing.Color.White
+        Me.auteur1.Location = New System.Drawing.Point(860, 2)
+        Me.auteur1.Name = "auteur1"
+        Me.auteur1.Size = New System.Drawing.Size(24, 24)
+        Me.auteur1.TabIndex = 4319
+        Me.auteur1.Text = "©"
+        Me.auteur1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'webstek
+        '
+        Me.webstek.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.webstek.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.webstek.Font = New System.Drawing.Font("Monotype Corsiva", 14.25!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.webstek.ForeColor = System.Drawing.Color.White
+        Me.webstek.Location = New System.Drawing.Point(885, 2)
+        Me.webstek.Name = "webstek"
+        Me.webstek.Size = New System.Drawing.Size(100, 24)
+        Me.webstek.TabIndex = 4318
+        Me.webstek.Text = "Piet Peeters"
+        Me.webstek.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        '
+        'Timer2400
+        '
+        Me.Timer2400.Interval = 2400
+        '
+        'audio
+        '
+        Me.audio.Enabled = True
+        Me.audio.Location = New System.Drawing.Point(0, 25)
+        Me.audio.Name = "audio"
+        Me.audio.OcxState = CType(resources.GetObject("audio.OcxState"), System.Windows.Forms.AxHost.State)
+        Me.audio.Size = New System.Drawing.Size(1, 1)
+        Me.audio.TabIndex = 4390
+        '
+        'uit
+        '
+        Me.uit.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.uit.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.uit.Cursor = System.Windows.Forms.Cursors.No
+        Me.uit.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.uit.ForeColor = System.Drawing.Color.Red
+        Me.uit.Location = New System.Drawing.Point(502, 3)
+        Me.uit.Name = "uit"
+        Me.uit.Size = New System.Drawing.Size(24, 24)
+        Me.uit.TabIndex = 4394
+        Me.uit.Text = "X"
+        Me.uit.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.uit.Visible = False
+        '
+        'aan
+        '
+        Me.aan.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.aan.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.aan.Cursor = System.Windows.Forms.Cursors.No
+        Me.aan.Image = CType(resources.GetObject("aan.Image"), System.Drawing.Image)
+        Me.aan.Location = New System.Drawing.Point(502, 3)
+        Me.aan.Name = "aan"
+        Me.aan.Size = New System.Drawing.Size(24, 24)
+        Me.aan.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.aan.TabIndex = 4393
+        Me.aan.TabStop = False
+        '
+        'btUit
+        '
+        Me.btUit.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.btUit.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btUit.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btUit.ForeColor = System.Drawing.Color.White
+        Me.btUit.Location = New System.Drawing.Point(400, 0)
+        Me.btUit.Name = "btUit"
+        Me.btUit.Size = New System.Drawing.Size(100, 29)
+        Me.btUit.TabIndex = 4392
+        Me.btUit.Text = "Geluid  uit"
+        Me.btUit.UseVisualStyleBackColor = False
+        Me.btUit.Visible = False
+        '
+        'btAan
+        '
+        Me.btAan.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.btAan.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btAan.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btAan.ForeColor = System.Drawing.Color.White
+        Me.btAan.Location = New System.Drawing.Point(400, 0)
+        Me.btAan.Name = "btAan"
+        Me.btAan.Size = New System.Drawing.Size(100, 29)
+        Me.btAan.TabIndex = 4391
+        Me.btAan.Text = "Geluid aan"
+        Me.btAan.UseVisualStyleBackColor = False
+        '
+        'ProcessRapport
+        '
+        Me.ProcessRapport.StartInfo.Domain = ""
+        Me.ProcessRapport.StartInfo.FileName = "C:\Cyrono-cd\Rapport-w.exe"
+        Me.ProcessRapport.StartInfo.LoadUserProfile = False
+        Me.ProcessRapport.StartInfo.Password = Nothing
+        Me.ProcessRapport.StartInfo.StandardErrorEncoding = Nothing
+        Me.ProcessRapport.StartInfo.StandardOutputEncoding = Nothing
+        Me.ProcessRapport.StartInfo.UserName = ""
+        Me.ProcessRapport.SynchronizingObject = Me
+        '
+        'Panel2
+        '
+        Me.Panel2.BackColor = System.Drawing.Color.Black
+        Me.Panel2.Controls.Add(Me.hulp)
+        Me.Panel2.Controls.Add(Me.lb2)
+        Me.Panel2.Controls.Add(Me.lb6)
+        Me.Panel2.Controls.Add(Me.lb7)
+        Me.Panel2.Controls.Add(Me.lb8)
+        Me.Panel2.Controls.Add(Me.lb10)
+        Me.Panel2.Controls.Add(Me.lb11)
+        Me.Panel2.Controls.Add(Me.lb12)
+        Me.Panel2.Controls.Add(Me.lb18)
+        Me.Panel2.Controls.Add(Me.lb19)
+        Me.Panel2.Controls.Add(Me.lb20)
+        Me.Panel2.Controls.Add(Me.lb14)
+        Me.Panel2.Controls.Add(Me.lb15)
+        Me.Panel2.Controls.Add(Me.lb16)
+        Me.Panel2.Controls.Add(Me.lb13)
+        Me.Panel2.Controls.Add(Me.lb17)
+        Me.Panel2.Controls.Add(Me.lb3)
+        Me.Panel2.Controls.Add(Me.lb4)
+        Me.Panel2.Controls.Add(Me.lb5)
+        Me.Panel2.Controls.Add(Me.lb9)
+        Me.Panel2.Controls.Add(Me.lb1)
+        Me.Panel2.Cursor = System.Windows.Forms.Cursors.No
+        Me.Panel2.Location = New System.Drawing.Point(13, 32)
+        Me.Panel2.Name = "Panel2"
+        Me.Panel2.Size = New System.Drawing.Size(869, 535)
+        Me.Panel2.TabIndex = 5131
+        Me.Panel2.Visible = False
+        '
+        'hulp
+        '
+        Me.hulp.Controls.Add(Me.Label2)
+        Me.hulp.Controls.Add(Me.Label1)
+        Me.hulp.Controls.Add(Me.Label16)
+        Me.hulp.Controls.Add(Me.Label15)
+        Me.hulp.Controls.Add(Me.Label4)
+        Me.hulp.Controls.Add(Me.Label5)
+        Me.hulp.Controls.Add(Me.Label7)
+        Me.hulp.Controls.Add(Me.Label8)
+        Me.hulp.Controls.Add(Me.Label11)
+        Me.hulp.Controls.Add(Me.Label12)
+        Me.hulp.Controls.Add(Me.Label13)
+        Me.hulp.Controls.Add(Me.Label14)
+        Me.hulp.Location = New System.Drawing.Point(259, 193)
+        Me.hulp.Name = "hulp"
+        Me.hulp.Size = New System.Drawing.Size(351, 256)
+        Me.hulp.TabIndex = 2695
+        Me.hulp.Visible = False
+        '
+        'Label2
+        '
+        Me.Label2.BackColor = System.Drawing.Color.Black
+        Me.Label2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label2.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label2.ForeColor = System.Drawing.Color.White
+        Me.Label2.Location = New System.Drawing.Point(272, 33)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(38, 220)
+        Me.Label2.TabIndex = 3679
+        Me.Label2.Text = "0 10 20 30 40 50 60 70 80 90 100"
+        Me.Label2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label1
+        '
+        Me.Label1.BackColor = System.Drawing.Color.LightSkyBlue
+        Me.Label1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label1.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label1.ForeColor = System.Drawing.Color.Blue
+        Me.Label1.Location = New System.Drawing.Point(2, 33)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(30, 220)
+        Me.Label1.TabIndex = 3678
+        Me.Label1.Text = "0 1 2 3 4 5 6 7 8 9 10"
+        Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label16
+        '
+        Me.Label16.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.Label16.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label16.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label16.ForeColor = System.Drawing.Color.Black
+        Me.Label16.Location = New System.Drawing.Point(2, 3)
+        Me.Label16.Name = "Label16"
+        Me.Label16.Size = New System.Drawing.Size(346, 30)
+        Me.Label16.TabIndex = 3677
+        Me.Label16.Text = ": 1 | : 2 |  :3 | :4 |  :5 |  :6 | :7 |  :8 | :9  | : 10|"
+        Me.Label16.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label15
+        '
+        Me.Label15.BackColor = System.Drawing.Color.Black
+        Me.Label15.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label15.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label15.ForeColor = System.Drawing.Color.White
+        Me.Label15.Location = New System.Drawing.Point(32, 33)
+        Me.Label15.Name = "Label15"
+        Me.Label15.Size = New System.Drawing.Size(30, 220)
+        Me.Label15.TabIndex = 3676
+        Me.Label15.Text = "0 2 4 6 8 10 12 14 16 18 20"
+        Me.Label15.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label4
+        '
+        Me.Label4.BackColor = System.Drawing.Color.LightSkyBlue
+        Me.Label4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label4.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label4.ForeColor = System.Drawing.Color.Blue
+        Me.Label4.Location = New System.Drawing.Point(62, 33)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(30, 220)
+        Me.Label4.TabIndex = 3668
+        Me.Label4.Text = "0 3 6 9 12 15 18 21 24 27 30"
+        Me.Label4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label5
+        '
+        Me.Label5.BackColor = System.Drawing.Color.Black
+        Me.Label5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label5.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label5.ForeColor = System.Drawing.Color.White
+        Me.Label5.Location = New System.Drawing.Point(92, 33)
+        Me.Label5.Name = "Label5"
+        Me.Label5.Size = New System.Drawing.Size(30, 220)
+        Me.Label5.TabIndex = 3669
+        Me.Label5.Text = "0 4 8 12 16 20 24 28 32 36 40"
+        Me.Label5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label7
+        '
+        Me.Label7.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.Label7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label7.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label7.ForeColor = System.Drawing.Color.Black
+        Me.Label7.Location = New System.Drawing.Point(310, 33)
+        Me.Label7.Name = "Label7"
+        Me.Label7.Size = New System.Drawing.Size(38, 220)
+        Me.Label7.TabIndex = 3675
+        Me.Label7.Text = "= 0 = 1 = 2 = 3 = 4 = 5 = 6 = 7 = 8 = 9 =10"
+        Me.Label7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label8
+        '
+        Me.Label8.BackColor = System.Drawing.Color.LightSkyBlue
+        Me.Label8.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label8.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label8.ForeColor = System.Drawing.Color.Blue
+        Me.Label8.Location = New System.Drawing.Point(122, 33)
+        Me.Label8.Name = "Label8"
+        Me.Label8.Size = New System.Drawing.Size(30, 220)
+        Me.Label8.TabIndex = 3670
+        Me.Label8.Text = " 0   5  10 15 20 25 30 35 40 45 50"
+        Me.Label8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label11
+        '
+        Me.Label11.BackColor = System.Drawing.Color.LightSkyBlue
+        Me.Label11.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label11.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label11.ForeColor = System.Drawing.Color.Blue
+        Me.Label11.Location = New System.Drawing.Point(242, 33)
+        Me.Label11.Name = "Label11"
+        Me.Label11.Size = New System.Drawing.Size(30, 220)
+        Me.Label11.TabIndex = 3674
+        Me.Label11.Text = " 0   9  18 27 36 45 54 63 72 81 90"
+        Me.Label11.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label12
+        '
+        Me.Label12.BackColor = System.Drawing.Color.Black
+        Me.Label12.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label12.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label12.ForeColor = System.Drawing.Color.White
+        Me.Label12.Location = New System.Drawing.Point(152, 33)
+        Me.Label12.Name = "Label12"
+        Me.Label12.Size = New System.Drawing.Size(30, 220)
+        Me.Label12.TabIndex = 3671
+        Me.Label12.Text = " 0   6  12 18 24 30 36 42 48 54 60"
+        Me.Label12.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label13
+        '
+        Me.Label13.BackColor = System.Drawing.Color.Black
+        Me.Label13.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label13.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label13.ForeColor = System.Drawing.Color.White
+        Me.Label13.Location = New System.Drawing.Point(212, 33)
+        Me.Label13.Name = "Label13"
+        Me.Label13.Size = New System.Drawing.Size(30, 220)
+        Me.Label13.TabIndex = 3673
+        Me.Label13.Text = " 0   8  16 24 32 40 48 56 64 72 80"
+        Me.Label13.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label14
+        '
+        Me.Label14.BackColor = System.Drawing.Color.LightSkyBlue
+        Me.Label14.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label14.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label14.ForeColor = System.Drawing.Color.Blue
+        Me.Label14.Location = New System.Drawing.Point(182, 33)
+        Me.Label14.Name = "Label14"
+        Me.Label14.Size = New System.Drawing.Size(30, 220)
+        Me.Label14.TabIndex = 3672
+        Me.Label14.Text = " 0   7  14 21 28 35 42 49 56 63 70"
+        Me.Label14.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb2
+        '
+        Me.lb2.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb2.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb2.ForeColor = System.Drawing.Color.Blue
+        Me.lb2.Location = New System.Drawing.Point(219, 3)
+        Me.lb2.Name = "lb2"
+        Me.lb2.Size = New System.Drawing.Size(215, 105)
+        Me.lb2.TabIndex = 2692
+        Me.lb2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb6
+        '
+        Me.lb6.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb6.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb6.ForeColor = System.Drawing.Color.Blue
+        Me.lb6.Location = New System.Drawing.Point(219, 109)
+        Me.lb6.Name = "lb6"
+        Me.lb6.Size = New System.Drawing.Size(215, 105)
+        Me.lb6.TabIndex = 2690
+        Me.lb6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb7
+        '
+        Me.lb7.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb7.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb7.ForeColor = System.Drawing.Color.Blue
+        Me.lb7.Location = New System.Drawing.Point(435, 109)
+        Me.lb7.Name = "lb7"
+        Me.lb7.Size = New System.Drawing.Size(215, 105)
+        Me.lb7.TabIndex = 2689
+        Me.lb7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb8
+        '
+        Me.lb8.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb8.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb8.ForeColor = System.Drawing.Color.Blue
+        Me.lb8.Location = New System.Drawing.Point(651, 109)
+        Me.lb8.Name = "lb8"
+        Me.lb8.Size = New System.Drawing.Size(215, 105)
+        Me.lb8.TabIndex = 2688
+        Me.lb8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb10
+        '
+        Me.lb10.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb10.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb10.ForeColor = System.Drawing.Color.Blue
+        Me.lb10.Location = New System.Drawing.Point(219, 215)
+        Me.lb10.Name = "lb10"
+        Me.lb10.Size = New System.Drawing.Size(215, 105)
+        Me.lb10.TabIndex = 2687
+        Me.lb10.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb11
+        '
+        Me.lb11.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb11.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb11.ForeColor = System.Drawing.Color.Blue
+        Me.lb11.Location = New System.Drawing.Point(435, 215)
+        Me.lb11.Name = "lb11"
+        Me.lb11.Size = New System.Drawing.Size(215, 105)
+        Me.lb11.TabIndex = 2686
+        Me.lb11.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb12
+        '
+        Me.lb12.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb12.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb12.ForeColor = System.Drawing.Color.Blue
+        Me.lb12.Location = New System.Drawing.Point(651, 215)
+        Me.lb12.Name = "lb12"
+        Me.lb12.Size = New System.Drawing.Size(215, 105)
+        Me.lb12.TabIndex = 2685
+        Me.lb12.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb18
+        '
+        Me.lb18.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb18.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb18.ForeColor = System.Drawing.Color.Blue
+        Me.lb18.Location = New System.Drawing.Point(219, 427)
+        Me.lb18.Name = "lb18"
+        Me.lb18.Size = New System.Drawing.Size(215, 105)
+        Me.lb18.TabIndex = 2684
+        Me.lb18.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb19
+        '
+        Me.lb19.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb19.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb19.ForeColor = System.Drawing.Color.Blue
+        Me.lb19.Location = New System.Drawing.Point(435, 427)
+        Me.lb19.Name = "lb19"
+        Me.lb19.Size = New System.Drawing.Size(215, 105)
+        Me.lb19.TabIndex = 2683
+        Me.lb19.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb20
+        '
+        Me.lb20.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb20.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb20.ForeColor = System.Drawing.Color.Blue
+        Me.lb20.Location = New System.Drawing.Point(651, 427)
+        Me.lb20.Name = "lb20"
+        Me.lb20.Size = New System.Drawing.Size(215, 105)
+        Me.lb20.TabIndex = 2682
+        Me.lb20.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb14
+        '
+        Me.lb14.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb14.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb14.ForeColor = System.Drawing.Color.Blue
+        Me.lb14.Location = New System.Drawing.Point(219, 321)
+        Me.lb14.Name = "lb14"
+        Me.lb14.Size = New System.Drawing.Size(215, 105)
+        Me.lb14.TabIndex = 2681
+        Me.lb14.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb15
+        '
+        Me.lb15.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb15.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb15.ForeColor = System.Drawing.Color.Blue
+        Me.lb15.Location = New System.Drawing.Point(435, 321)
+        Me.lb15.Name = "lb15"
+        Me.lb15.Size = New System.Drawing.Size(215, 105)
+        Me.lb15.TabIndex = 2680
+        Me.lb15.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb16
+        '
+        Me.lb16.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb16.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb16.ForeColor = System.Drawing.Color.Blue
+        Me.lb16.Location = New System.Drawing.Point(651, 321)
+        Me.lb16.Name = "lb16"
+        Me.lb16.Size = New System.Drawing.Size(215, 105)
+        Me.lb16.TabIndex = 2679
+        Me.lb16.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb13
+        '
+        Me.lb13.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb13.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb13.ForeColor = System.Drawing.Color.Blue
+        Me.lb13.Location = New System.Drawing.Point(3, 321)
+        Me.lb13.Name = "lb13"
+        Me.lb13.Size = New System.Drawing.Size(215, 105)
+        Me.lb13.TabIndex = 2678
+        Me.lb13.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb17
+        '
+        Me.lb17.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb17.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb17.ForeColor = System.Drawing.Color.Blue
+        Me.lb17.Location = New System.Drawing.Point(3, 427)
+        Me.lb17.Name = "lb17"
+        Me.lb17.Size = New System.Drawing.Size(215, 105)
+        Me.lb17.TabIndex = 2677
+        Me.lb17.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb3
+        '
+        Me.lb3.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb3.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb3.ForeColor = System.Drawing.Color.Blue
+        Me.lb3.Location = New System.Drawing.Point(435, 3)
+        Me.lb3.Name = "lb3"
+        Me.lb3.Size = New System.Drawing.Size(215, 105)
+        Me.lb3.TabIndex = 2676
+        Me.lb3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb4
+        '
+        Me.lb4.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb4.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb4.ForeColor = System.Drawing.Color.Blue
+        Me.lb4.Location = New System.Drawing.Point(651, 3)
+        Me.lb4.Name = "lb4"
+        Me.lb4.Size = New System.Drawing.Size(215, 105)
+        Me.lb4.TabIndex = 2675
+        Me.lb4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb5
+        '
+        Me.lb5.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb5.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb5.ForeColor = System.Drawing.Color.Blue
+        Me.lb5.Location = New System.Drawing.Point(3, 109)
+        Me.lb5.Name = "lb5"
+        Me.lb5.Size = New System.Drawing.Size(215, 105)
+        Me.lb5.TabIndex = 2674
+        Me.lb5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb9
+        '
+        Me.lb9.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb9.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb9.ForeColor = System.Drawing.Color.Blue
+        Me.lb9.Location = New System.Drawing.Point(3, 215)
+        Me.lb9.Name = "lb9"
+        Me.lb9.Size = New System.Drawing.Size(215, 105)
+        Me.lb9.TabIndex = 2673
+        Me.lb9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb1
+        '
+        Me.lb1.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb1.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb1.ForeColor = System.Drawing.Color.Blue
+        Me.lb1.Location = New System.Drawing.Point(3, 3)
+        Me.lb1.Name = "lb1"
+        Me.lb1.Size = New System.Drawing.Size(215, 105)
+        Me.lb1.TabIndex = 2672
+        Me.lb1.Text = "9 x 5"
+        Me.lb1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Panel1
+        '
+        Me.Panel1.BackColor = System.Drawing.Color.Black
+        Me.Panel1.Controls.Add(Me.lb20b)
+        Me.Panel1.Controls.Add(Me.lb17b)
+        Me.Panel1.Controls.Add(Me.lb18b)
+        Me.Panel1.Controls.Add(Me.lb19b)
+        Me.Panel1.Controls.Add(Me.info2)
+        Me.Panel1.Controls.Add(Me.Panel12)
+        Me.Panel1.Controls.Add(Me.lb16b)
+        Me.Panel1.Controls.Add(Me.info1)
+        Me.Panel1.Controls.Add(Me.lb7b)
+        Me.Panel1.Controls.Add(Me.lb14b)
+        Me.Panel1.Controls.Add(Me.lb6b)
+        Me.Panel1.Controls.Add(Me.lb8b)
+        Me.Panel1.Controls.Add(Me.lb9b)
+        Me.Panel1.Controls.Add(Me.lb15b)
+        Me.Panel1.Controls.Add(Me.lb2b)
+        Me.Panel1.Controls.Add(Me.lb10b)
+        Me.Panel1.Controls.Add(Me.lb11b)
+        Me.Panel1.Controls.Add(Me.lb3b)
+        Me.Panel1.Controls.Add(Me.lb4b)
+        Me.Panel1.Controls.Add(Me.lb5b)
+        Me.Panel1.Controls.Add(Me.lb12b)
+        Me.Panel1.Controls.Add(Me.lb13b)
+        Me.Panel1.Controls.Add(Me.lb1b)
+        Me.Panel1.Controls.Add(Me.lb10a2)
+        Me.Panel1.Controls.Add(Me.lb10a1)
+        Me.Panel1.Controls.Add(Me.lb9a2)
+        Me.Panel1.Controls.Add(Me.lb9a1)
+        Me.Panel1.Controls.Add(Me.lb8a2)
+        Me.Panel1.Controls.Add(Me.lb8a1)
+        Me.Panel1.Controls.Add(Me.lb7a2)
+        Me.Panel1.Controls.Add(Me.lb7a1)
+        Me.Panel1.Controls.Add(Me.lb6a2)
+        Me.Panel1.Controls.Add(Me.lb6a1)
+        Me.Panel1.Controls.Add(Me.lb5a2)
+        Me.Panel1.Controls.Add(Me.lb5a1)
+        Me.Panel1.Controls.Add(Me.lb4a2)
+        Me.Panel1.Controls.Add(Me.lb4a1)
+        Me.Panel1.Controls.Add(Me.lb3a2)
+        Me.Panel1.Controls.Add(Me.lb3a1)
+        Me.Panel1.Controls.Add(Me.lb2a2)
+        Me.Panel1.Controls.Add(Me.lb2a1)
+        Me.Panel1.Controls.Add(Me.lb1a2)
+        Me.Panel1.Controls.Add(Me.lb1a1)
+        Me.Panel1.Controls.Add(Me.lb4a)
+        Me.Panel1.Controls.Add(Me.lb3a)
+        Me.Panel1.Controls.Add(Me.lb6a)
+        Me.Panel1.Controls.Add(Me.lb5a)
+        Me.Panel1.Controls.Add(Me.lb10a)
+        Me.Panel1.Controls.Add(Me.lb9a)
+        Me.Panel1.Controls.Add(Me.lb8a)
+        Me.Panel1.Controls.Add(Me.lb7a)
+        Me.Panel1.Controls.Add(Me.lb2a)
+        Me.Panel1.Controls.Add(Me.lb1a)
+        Me.Panel1.Cursor = System.Windows.Forms.Cursors.No
+        Me.Panel1.Location = New System.Drawing.Point(13, 32)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(980, 535)
+        Me.Panel1.TabIndex = 5134
+        Me.Panel1.Visible = False
+        '
+        'lb20b
+        '
+        Me.lb20b.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.lb20b.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lb20b.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.lb20b.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb20b.ForeColor = System.Drawing.Color.Red
+        Me.lb20b.Location = New System.Drawing.Point(818, 491)
+        Me.lb20b.Name = "lb20b"
+        Me.lb20b.Size = New System.Drawing.Size(160, 42)
+        Me.lb20b.TabIndex = 2374
+        Me.lb20b.Text = "20"
+        Me.lb20b.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb17b
+        '
+        Me.lb17b.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.lb17b.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lb17b.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.lb17b.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb17b.ForeColor = System.Drawing.Color.Red
+        Me.lb17b.Location = New System.Drawing.Point(818, 369)
+        Me.lb17b.Name = "lb17b"
+        Me.lb17b.Size = New System.Drawing.Size(160, 42)
+        Me.lb17b.TabIndex = 2373
+        Me.lb17b.Text = "17"
+        Me.lb17b.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb18b
+        '
+        Me.lb18b.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.lb18b.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lb18b.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.lb18b.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb18b.ForeColor = System.Drawing.Color.Red
+        Me.lb18b.Location = New System.Drawing.Point(818, 410)
+        Me.lb18b.Name = "lb18b"
+        Me.lb18b.Size = New System.Drawing.Size(160, 42)
+        Me.lb18b.TabIndex = 2372
+        Me.lb18b.Text = "18"
+        Me.lb18b.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb19b
+        '
+        Me.lb19b.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.lb19b.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lb19b.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.lb19b.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb19b.ForeColor = System.Drawing.Color.Red
+        Me.lb19b.Location = New System.Drawing.Point(818, 451)
+        Me.lb19b.Name = "lb19b"
+        Me.lb19b.Size = New System.Drawing.Size(160, 42)
+        Me.lb19b.TabIndex = 2371
+        Me.lb19b.Text = "19"
+        Me.lb19b.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'info2
+        '
+        Me.info2.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.info2.Font = New System.Drawing.Font("Arial Narrow", 17.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.info2.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.info2.Location = New System.Drawing.Point(660, 67)
+        Me.info2.Name = "info2"
+        Me.info2.Size = New System.Drawing.Size(317, 56)
+        Me.info2.TabIndex = 2370
+        Me.info2.Text = "Voorbeeld :  bij 28 : 7  past  7 x 4, want   ik   deelde    7  keer  4  uit."
+        Me.info2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Panel12
+        '
+        Me.Panel12.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Panel12.Controls.Add(Me.vb)
+        Me.Panel12.Controls.Add(Me.fout1)
+        Me.Panel12.Controls.Add(Me.goed1)
+        Me.Panel12.Controls.Add(Me.goed2)
+        Me.Panel12.Controls.Add(Me.goed3)
+        Me.Panel12.Location = New System.Drawing.Point(526, 3)
+        Me.Panel12.Name = "Panel12"
+        Me.Panel12.Size = New System.Drawing.Size(132, 529)
+        Me.Panel12.TabIndex = 2363
+        '
+        'vb
+        '
+        Me.vb.BackColor = System.Drawing.Color.Black
+        Me.vb.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.vb.Font = New System.Drawing.Font("Arial", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.vb.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.vb.Location = New System.Drawing.Point(7, 9)
+        Me.vb.Name = "vb"
+        Me.vb.Size = New System.Drawing.Size(119, 111)
+        Me.vb.TabIndex = 4390
+        Me.vb.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'fout1
+        '
+        Me.fout1.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.fout1.Font = New System.Drawing.Font("Arial", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.fout1.Image = CType(resources.GetObject("fout1.Image"), System.Drawing.Image)
+        Me.fout1.Location = New System.Drawing.Point(44, 300)
+        Me.fout1.Name = "fout1"
+        Me.fout1.Size = New System.Drawing.Size(38, 38)
+        Me.fout1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.fout1.TabIndex = 4389
+        Me.fout1.TabStop = False
+        Me.fout1.Visible = False
+        '
+        'goed1
+        '
+        Me.goed1.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.goed1.Image = CType(resources.GetObject("goed1.Image"), System.Drawing.Image)
+        Me.goed1.Location = New System.Drawing.Point(31, 182)
+        Me.goed1.Name = "goed1"
+        Me.goed1.Size = New System.Drawing.Size(64, 64)
+        Me.goed1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.goed1.TabIndex = 4388
+        Me.goed1.TabStop = False
+        Me.goed1.Visible = False
+        '
+        'goed2
+        '
+        Me.goed2.Image = CType(resources.GetObject("goed2.Image"), System.Drawing.Image)
+        Me.goed2.Location = New System.Drawing.Point(31, 394)
+        Me.goed2.Name = "goed2"
+        Me.goed2.Size = New System.Drawing.Size(64, 64)
+        Me.goed2.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.goed2.TabIndex = 4384
+        Me.goed2.TabStop = False
+        Me.goed2.Visible = False
+        '
+        'goed3
+        '
+        Me.goed3.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.goed3.Image = CType(resources.GetObject("goed3.Image"), System.Drawing.Image)
+        Me.goed3.Location = New System.Drawing.Point(31, 283)
+        Me.goed3.Name = "goed3"
+        Me.goed3.Size = New System.Drawing.Size(64, 64)
+        Me.goed3.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.goed3.TabIndex = 4385
+        Me.goed3.TabStop = False
+        Me.goed3.Visible = False
+        '
+        'lb16b
+        '
+        Me.lb16b.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.lb16b.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lb16b.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.lb16b.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb16b.ForeColor = System.Drawing.Color.Red
+        Me.lb16b.Location = New System.Drawing.Point(818, 328)
+        Me.lb16b.Name = "lb16b"
+        Me.lb16b.Size = New System.Drawing.Size(160, 42)
+        Me.lb16b.TabIndex = 2362
+        Me.lb16b.Text = "16"
+        Me.lb16b.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'info1
+        '
+        Me.info1.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.info1.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.info1.ForeColor = System.Drawing.Color.Blue
+        Me.info1.Location = New System.Drawing.Point(660, 3)
+        Me.info1.Name = "info1"
+        Me.info1.Size = New System.Drawing.Size(317, 64)
+        Me.info1.TabIndex = 2361
+        Me.info1.Text = "Klik  op  de  passende  oefening."
+        Me.info1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb7b
+        '
+        Me.lb7b.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.lb7b.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lb7b.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.lb7b.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb7b.ForeColor = System.Drawing.Color.Red
+        Me.lb7b.Location = New System.Drawing.Point(659, 369)
+        Me.lb7b.Name = "lb7b"
+        Me.lb7b.Size = New System.Drawing.Size(160, 42)
+        Me.lb7b.TabIndex = 2360
+        Me.lb7b.Text = "7"
+        Me.lb7b.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb14b
+        '
+        Me.lb14b.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.lb14b.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lb14b.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.lb14b.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb14b.ForeColor = System.Drawing.Color.Red
+        Me.lb14b.Location = New System.Drawing.Point(818, 246)
+        Me.lb14b.Name = "lb14b"
+        Me.lb14b.Size = New System.Drawing.Size(160, 42)
+        Me.lb14b.TabIndex = 2359
+        Me.lb14b.Text = "14"
+        Me.lb14b.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb6b
+        '
+        Me.lb6b.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.lb6b.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lb6b.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.lb6b.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb6b.ForeColor = System.Drawing.Color.Red
+        Me.lb6b.Location = New System.Drawing.Point(659, 328)
+        Me.lb6b.Name = "lb6b"
+        Me.lb6b.Size = New System.Drawing.Size(160, 42)
+        Me.lb6b.TabIndex = 2358
+        Me.lb6b.Text = "6"
+        Me.lb6b.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb8b
+        '
+        Me.lb8b.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.lb8b.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lb8b.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.lb8b.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb8b.ForeColor = System.Drawing.Color.Red
+        Me.lb8b.Location = New System.Drawing.Point(659, 410)
+        Me.lb8b.Name = "lb8b"
+        Me.lb8b.Size = New System.Drawing.Size(160, 42)
+        Me.lb8b.TabIndex = 2357
+        Me.lb8b.Text = "8"
+        Me.lb8b.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb9b
+        '
+        Me.lb9b.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.lb9b.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lb9b.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.lb9b.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb9b.ForeColor = System.Drawing.Color.Red
+        Me.lb9b.Location = New System.Drawing.Point(659, 450)
+        Me.lb9b.Name = "lb9b"
+        Me.lb9b.Size = New System.Drawing.Size(160, 42)
+        Me.lb9b.TabIndex = 2356
+        Me.lb9b.Text = "9"
+        Me.lb9b.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb15b
+        '
+        Me.lb15b.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.lb15b.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lb15b.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.lb15b.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb15b.ForeColor = System.Drawing.Color.Red
+        Me.lb15b.Location = New System.Drawing.Point(818, 287)
+        Me.lb15b.Name = "lb15b"
+        Me.lb15b.Size = New System.Drawing.Size(160, 42)
+        Me.lb15b.TabIndex = 2355
+        Me.lb15b.Text = "15"
+        Me.lb15b.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb2b
+        '
+        Me.lb2b.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.lb2b.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lb2b.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.lb2b.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb2b.ForeColor = System.Drawing.Color.Red
+        Me.lb2b.Location = New System.Drawing.Point(659, 165)
+        Me.lb2b.Name = "lb2b"
+        Me.lb2b.Size = New System.Drawing.Size(160, 42)
+        Me.lb2b.TabIndex = 2354
+        Me.lb2b.Text = "2"
+        Me.lb2b.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb10b
+        '
+        Me.lb10b.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.lb10b.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lb10b.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.lb10b.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb10b.ForeColor = System.Drawing.Color.Red
+        Me.lb10b.Location = New System.Drawing.Point(659, 491)
+        Me.lb10b.Name = "lb10b"
+        Me.lb10b.Size = New System.Drawing.Size(160, 42)
+        Me.lb10b.TabIndex = 2353
+        Me.lb10b.Text = "10"
+        Me.lb10b.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb11b
+        '
+        Me.lb11b.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.lb11b.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lb11b.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.lb11b.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb11b.ForeColor = System.Drawing.Color.Red
+        Me.lb11b.Location = New System.Drawing.Point(818, 124)
+        Me.lb11b.Name = "lb11b"
+        Me.lb11b.Size = New System.Drawing.Size(160, 42)
+        Me.lb11b.TabIndex = 2352
+        Me.lb11b.Text = "11"
+        Me.lb11b.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb3b
+        '
+        Me.lb3b.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.lb3b.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lb3b.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.lb3b.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb3b.ForeColor = System.Drawing.Color.Red
+        Me.lb3b.Location = New System.Drawing.Point(659, 205)
+        Me.lb3b.Name = "lb3b"
+        Me.lb3b.Size = New System.Drawing.Size(160, 42)
+        Me.lb3b.TabIndex = 2351
+        Me.lb3b.Text = "3"
+        Me.lb3b.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb4b
+        '
+        Me.lb4b.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.lb4b.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lb4b.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.lb4b.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb4b.ForeColor = System.Drawing.Color.Red
+        Me.lb4b.Location = New System.Drawing.Point(659, 246)
+        Me.lb4b.Name = "lb4b"
+        Me.lb4b.Size = New System.Drawing.Size(160, 42)
+        Me.lb4b.TabIndex = 2350
+        Me.lb4b.Text = "4"
+        Me.lb4b.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb5b
+        '
+        Me.lb5b.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.lb5b.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lb5b.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.lb5b.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb5b.ForeColor = System.Drawing.Color.Red
+        Me.lb5b.Location = New System.Drawing.Point(659, 287)
+        Me.lb5b.Name = "lb5b"
+        Me.lb5b.Size = New System.Drawing.Size(160, 42)
+        Me.lb5b.TabIndex = 2349
+        Me.lb5b.Text = "5"
+        Me.lb5b.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb12b
+        '
+        Me.lb12b.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.lb12b.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lb12b.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.lb12b.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb12b.ForeColor = System.Drawing.Color.Red
+        Me.lb12b.Location = New System.Drawing.Point(818, 165)
+        Me.lb12b.Name = "lb12b"
+        Me.lb12b.Size = New System.Drawing.Size(160, 42)
+        Me.lb12b.TabIndex = 2348
+        Me.lb12b.Text = "12"
+        Me.lb12b.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb13b
+        '
+        Me.lb13b.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.lb13b.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lb13b.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.lb13b.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb13b.ForeColor = System.Drawing.Color.Red
+        Me.lb13b.Location = New System.Drawing.Point(818, 205)
+        Me.lb13b.Name = "lb13b"
+        Me.lb13b.Size = New System.Drawing.Size(160, 42)
+        Me.lb13b.TabIndex = 2347
+        Me.lb13b.Text = "13"
+        Me.lb13b.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb1b
+        '
+        Me.lb1b.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.lb1b.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lb1b.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.lb1b.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb1b.ForeColor = System.Drawing.Color.Red
+        Me.lb1b.Location = New System.Drawing.Point(659, 124)
+        Me.lb1b.Name = "lb1b"
+        Me.lb1b.Size = New System.Drawing.Size(160, 42)
+        Me.lb1b.TabIndex = 2346
+        Me.lb1b.Text = "1"
+        Me.lb1b.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb10a2
+        '
+        Me.lb10a2.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.lb10a2.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb10a2.ForeColor = System.Drawing.Color.Red
+        Me.lb10a2.Location = New System.Drawing.Point(264, 479)
+        Me.lb10a2.Name = "lb10a2"
+        Me.lb10a2.Size = New System.Drawing.Size(260, 53)
+        Me.lb10a2.TabIndex = 2345
+        Me.lb10a2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lb10a2.Visible = False
+        '
+        'lb10a1
+        '
+        Me.lb10a1.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.lb10a1.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb10a1.ForeColor = System.Drawing.Color.Black
+        Me.lb10a1.Location = New System.Drawing.Point(264, 427)
+        Me.lb10a1.Name = "lb10a1"
+        Me.lb10a1.Size = New System.Drawing.Size(260, 53)
+        Me.lb10a1.TabIndex = 2343
+        Me.lb10a1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lb10a1.Visible = False
+        '
+        'lb9a2
+        '
+        Me.lb9a2.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.lb9a2.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb9a2.ForeColor = System.Drawing.Color.Red
+        Me.lb9a2.Location = New System.Drawing.Point(3, 479)
+        Me.lb9a2.Name = "lb9a2"
+        Me.lb9a2.Size = New System.Drawing.Size(260, 53)
+        Me.lb9a2.TabIndex = 2342
+        Me.lb9a2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lb9a2.Visible = False
+        '
+        'lb9a1
+        '
+        Me.lb9a1.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.lb9a1.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb9a1.ForeColor = System.Drawing.Color.Black
+        Me.lb9a1.Location = New System.Drawing.Point(3, 427)
+        Me.lb9a1.Name = "lb9a1"
+        Me.lb9a1.Size = New System.Drawing.Size(260, 53)
+        Me.lb9a1.TabIndex = 2340
+        Me.lb9a1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lb9a1.Visible = False
+        '
+        'lb8a2
+        '
+        Me.lb8a2.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.lb8a2.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb8a2.ForeColor = System.Drawing.Color.Red
+        Me.lb8a2.Location = New System.Drawing.Point(264, 373)
+        Me.lb8a2.Name = "lb8a2"
+        Me.lb8a2.Size = New System.Drawing.Size(260, 53)
+        Me.lb8a2.TabIndex = 2339
+        Me.lb8a2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lb8a2.Visible = False
+        '
+        'lb8a1
+        '
+        Me.lb8a1.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.lb8a1.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb8a1.ForeColor = System.Drawing.Color.Black
+        Me.lb8a1.Location = New System.Drawing.Point(264, 321)
+        Me.lb8a1.Name = "lb8a1"
+        Me.lb8a1.Size = New System.Drawing.Size(260, 53)
+        Me.lb8a1.TabIndex = 2337
+        Me.lb8a1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lb8a1.Visible = False
+        '
+        'lb7a2
+        '
+        Me.lb7a2.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.lb7a2.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb7a2.ForeColor = System.Drawing.Color.Red
+        Me.lb7a2.Location = New System.Drawing.Point(3, 373)
+        Me.lb7a2.Name = "lb7a2"
+        Me.lb7a2.Size = New System.Drawing.Size(260, 53)
+        Me.lb7a2.TabIndex = 2336
+        Me.lb7a2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lb7a2.Visible = False
+        '
+        'lb7a1
+        '
+        Me.lb7a1.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.lb7a1.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb7a1.ForeColor = System.Drawing.Color.Black
+        Me.lb7a1.Location = New System.Drawing.Point(3, 321)
+        Me.lb7a1.Name = "lb7a1"
+        Me.lb7a1.Size = New System.Drawing.Size(260, 53)
+        Me.lb7a1.TabIndex = 2334
+        Me.lb7a1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lb7a1.Visible = False
+        '
+        'lb6a2
+        '
+        Me.lb6a2.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.lb6a2.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb6a2.ForeColor = System.Drawing.Color.Red
+        Me.lb6a2.Location = New System.Drawing.Point(264, 267)
+        Me.lb6a2.Name = "lb6a2"
+        Me.lb6a2.Size = New System.Drawing.Size(260, 53)
+        Me.lb6a2.TabIndex = 2333
+        Me.lb6a2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lb6a2.Visible = False
+        '
+        'lb6a1
+        '
+        Me.lb6a1.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.lb6a1.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb6a1.ForeColor = System.Drawing.Color.Black
+        Me.lb6a1.Location = New System.Drawing.Point(264, 215)
+        Me.lb6a1.Name = "lb6a1"
+        Me.lb6a1.Size = New System.Drawing.Size(260, 53)
+        Me.lb6a1.TabIndex = 2331
+        Me.lb6a1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lb6a1.Visible = False
+        '
+        'lb5a2
+        '
+        Me.lb5a2.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.lb5a2.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb5a2.ForeColor = System.Drawing.Color.Red
+        Me.lb5a2.Location = New System.Drawing.Point(3, 267)
+        Me.lb5a2.Name = "lb5a2"
+        Me.lb5a2.Size = New System.Drawing.Size(260, 53)
+        Me.lb5a2.TabIndex = 2330
+        Me.lb5a2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lb5a2.Visible = False
+        '
+        'lb5a1
+        '
+        Me.lb5a1.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.lb5a1.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb5a1.ForeColor = System.Drawing.Color.Black
+        Me.lb5a1.Location = New System.Drawing.Point(3, 215)
+        Me.lb5a1.Name = "lb5a1"
+        Me.lb5a1.Size = New System.Drawing.Size(260, 53)
+        Me.lb5a1.TabIndex = 2328
+        Me.lb5a1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lb5a1.Visible = False
+        '
+        'lb4a2
+        '
+        Me.lb4a2.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.lb4a2.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb4a2.ForeColor = System.Drawing.Color.Red
+        Me.lb4a2.Location = New System.Drawing.Point(264, 161)
+        Me.lb4a2.Name = "lb4a2"
+        Me.lb4a2.Size = New System.Drawing.Size(260, 53)
+        Me.lb4a2.TabIndex = 2327
+        Me.lb4a2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lb4a2.Visible = False
+        '
+        'lb4a1
+        '
+        Me.lb4a1.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.lb4a1.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb4a1.ForeColor = System.Drawing.Color.Black
+        Me.lb4a1.Location = New System.Drawing.Point(264, 109)
+        Me.lb4a1.Name = "lb4a1"
+        Me.lb4a1.Size = New System.Drawing.Size(260, 53)
+        Me.lb4a1.TabIndex = 2325
+        Me.lb4a1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lb4a1.Visible = False
+        '
+        'lb3a2
+        '
+        Me.lb3a2.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.lb3a2.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb3a2.ForeColor = System.Drawing.Color.Red
+        Me.lb3a2.Location = New System.Drawing.Point(3, 161)
+        Me.lb3a2.Name = "lb3a2"
+        Me.lb3a2.Size = New System.Drawing.Size(260, 53)
+        Me.lb3a2.TabIndex = 2324
+        Me.lb3a2.Text = "12  =  6  x  2"
+        Me.lb3a2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lb3a2.Visible = False
+        '
+        'lb3a1
+        '
+        Me.lb3a1.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.lb3a1.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb3a1.ForeColor = System.Drawing.Color.Black
+        Me.lb3a1.Location = New System.Drawing.Point(3, 109)
+        Me.lb3a1.Name = "lb3a1"
+        Me.lb3a1.Size = New System.Drawing.Size(260, 53)
+        Me.lb3a1.TabIndex = 2322
+        Me.lb3a1.Text = "12  :   6  =  2"
+        Me.lb3a1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lb3a1.Visible = False
+        '
+        'lb2a2
+        '
+        Me.lb2a2.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.lb2a2.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb2a2.ForeColor = System.Drawing.Color.Red
+        Me.lb2a2.Location = New System.Drawing.Point(264, 55)
+        Me.lb2a2.Name = "lb2a2"
+        Me.lb2a2.Size = New System.Drawing.Size(260, 53)
+        Me.lb2a2.TabIndex = 2321
+        Me.lb2a2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lb2a2.Visible = False
+        '
+        'lb2a1
+        '
+        Me.lb2a1.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.lb2a1.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb2a1.ForeColor = System.Drawing.Color.Black
+        Me.lb2a1.Location = New System.Drawing.Point(264, 3)
+        Me.lb2a1.Name = "lb2a1"
+        Me.lb2a1.Size = New System.Drawing.Size(260, 53)
+        Me.lb2a1.TabIndex = 2319
+        Me.lb2a1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lb2a1.Visible = False
+        '
+        'lb1a2
+        '
+        Me.lb1a2.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.lb1a2.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb1a2.ForeColor = System.Drawing.Color.Red
+        Me.lb1a2.Location = New System.Drawing.Point(3, 55)
+        Me.lb1a2.Name = "lb1a2"
+        Me.lb1a2.Size = New System.Drawing.Size(260, 53)
+        Me.lb1a2.TabIndex = 2318
+        Me.lb1a2.Text = "  6  =  1  x  6"
+        Me.lb1a2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lb1a2.Visible = False
+        '
+        'lb1a1
+        '
+        Me.lb1a1.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.lb1a1.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb1a1.ForeColor = System.Drawing.Color.Black
+        Me.lb1a1.Location = New System.Drawing.Point(3, 3)
+        Me.lb1a1.Name = "lb1a1"
+        Me.lb1a1.Size = New System.Drawing.Size(260, 53)
+        Me.lb1a1.TabIndex = 2316
+        Me.lb1a1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lb1a1.Visible = False
+        '
+        'lb4a
+        '
+        Me.lb4a.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.lb4a.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb4a.ForeColor = System.Drawing.Color.Blue
+        Me.lb4a.Location = New System.Drawing.Point(264, 109)
+        Me.lb4a.Name = "lb4a"
+        Me.lb4a.Size = New System.Drawing.Size(260, 105)
+        Me.lb4a.TabIndex = 2294
+        Me.lb4a.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb3a
+        '
+        Me.lb3a.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.lb3a.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb3a.ForeColor = System.Drawing.Color.Blue
+        Me.lb3a.Location = New System.Drawing.Point(3, 109)
+        Me.lb3a.Name = "lb3a"
+        Me.lb3a.Size = New System.Drawing.Size(260, 105)
+        Me.lb3a.TabIndex = 2293
+        Me.lb3a.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb6a
+        '
+        Me.lb6a.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.lb6a.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb6a.ForeColor = System.Drawing.Color.Blue
+        Me.lb6a.Location = New System.Drawing.Point(264, 215)
+        Me.lb6a.Name = "lb6a"
+        Me.lb6a.Size = New System.Drawing.Size(260, 105)
+        Me.lb6a.TabIndex = 2292
+        Me.lb6a.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb5a
+        '
+        Me.lb5a.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.lb5a.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb5a.ForeColor = System.Drawing.Color.Blue
+        Me.lb5a.Location = New System.Drawing.Point(3, 215)
+        Me.lb5a.Name = "lb5a"
+        Me.lb5a.Size = New System.Drawing.Size(260, 105)
+        Me.lb5a.TabIndex = 2291
+        Me.lb5a.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb10a
+        '
+        Me.lb10a.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.lb10a.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb10a.ForeColor = System.Drawing.Color.Blue
+        Me.lb10a.Location = New System.Drawing.Point(264, 427)
+        Me.lb10a.Name = "lb10a"
+        Me.lb10a.Size = New System.Drawing.Size(260, 105)
+        Me.lb10a.TabIndex = 2290
+        Me.lb10a.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb9a
+        '
+        Me.lb9a.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.lb9a.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb9a.ForeColor = System.Drawing.Color.Blue
+        Me.lb9a.Location = New System.Drawing.Point(3, 427)
+        Me.lb9a.Name = "lb9a"
+        Me.lb9a.Size = New System.Drawing.Size(260, 105)
+        Me.lb9a.TabIndex = 2289
+        Me.lb9a.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb8a
+        '
+        Me.lb8a.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.lb8a.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb8a.ForeColor = System.Drawing.Color.Blue
+        Me.lb8a.Location = New System.Drawing.Point(264, 321)
+        Me.lb8a.Name = "lb8a"
+        Me.lb8a.Size = New System.Drawing.Size(260, 105)
+        Me.lb8a.TabIndex = 2288
+        Me.lb8a.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb7a
+        '
+        Me.lb7a.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.lb7a.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb7a.ForeColor = System.Drawing.Color.Blue
+        Me.lb7a.Location = New System.Drawing.Point(3, 321)
+        Me.lb7a.Name = "lb7a"
+        Me.lb7a.Size = New System.Drawing.Size(260, 105)
+        Me.lb7a.TabIndex = 2287
+        Me.lb7a.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb2a
+        '
+        Me.lb2a.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.lb2a.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb2a.ForeColor = System.Drawing.Color.Blue
+        Me.lb2a.Location = New System.Drawing.Point(264, 3)
+        Me.lb2a.Name = "lb2a"
+        Me.lb2a.Size = New System.Drawing.Size(260, 105)
+        Me.lb2a.TabIndex = 2286
+        Me.lb2a.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb1a
+        '
+        Me.lb1a.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.lb1a.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb1a.ForeColor = System.Drawing.Color.Blue
+        Me.lb1a.Location = New System.Drawing.Point(3, 3)
+        Me.lb1a.Name = "lb1a"
+        Me.lb1a.Size = New System.Drawing.Size(260, 105)
+        Me.lb1a.TabIndex = 2285
+        Me.lb1a.Text = "10 + ?   =    20"
+        Me.lb1a.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Klik
+        '
+        Me.Klik.BackColor = System.Drawing.Color.Blue
+        Me.Klik.Controls.Add(Me.KlikX)
+        Me.Klik.Controls.Add(Me.klik10)
+        Me.Klik.Controls.Add(Me.Klik9)
+        Me.Klik.Controls.Add(Me.Klik8)
+        Me.Klik.Controls.Add(Me.Klik7)
+        Me.Klik.Controls.Add(Me.Klik6)
+        Me.Klik.Controls.Add(Me.Klik5)
+        Me.Klik.Controls.Add(Me.Klik4)
+        Me.Klik.Controls.Add(Me.Klik3)
+        Me.Klik.Controls.Add(Me.Klik2)
+        Me.Klik.Controls.Add(Me.Klik1)
+        Me.Klik.Controls.Add(Me.Klik0)
+        Me.Klik.Cursor = System.Windows.Forms.Cursors.No
+        Me.Klik.Location = New System.Drawing.Point(908, 123)
+        Me.Klik.Name = "Klik"
+        Me.Klik.Size = New System.Drawing.Size(65, 444)
+        Me.Klik.TabIndex = 5138
+        Me.Klik.Visible = False
+        '
+        'KlikX
+        '
+        Me.KlikX.BackColor = System.Drawing.SystemColors.HotTrack
+        Me.KlikX.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.KlikX.Cursor = System.Windows.Forms.Cursors.No
+        Me.KlikX.Font = New System.Drawing.Font("Arial", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.KlikX.ForeColor = System.Drawing.Color.White
+        Me.KlikX.Location = New System.Drawing.Point(2, 2)
+        Me.KlikX.Name = "KlikX"
+        Me.KlikX.Size = New System.Drawing.Size(61, 440)
+        Me.KlikX.TabIndex = 4373
+        Me.KlikX.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.KlikX.Visible = False
+        '
+        'klik10
+        '
+        Me.klik10.BackColor = System.Drawing.SystemColors.HotTrack
+        Me.klik10.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.klik10.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.klik10.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.klik10.ForeColor = System.Drawing.Color.White
+        Me.klik10.Location = New System.Drawing.Point(2, 402)
+        Me.klik10.Name = "klik10"
+        Me.klik10.Size = New System.Drawing.Size(61, 40)
+        Me.klik10.TabIndex = 4372
+        Me.klik10.Text = "10"
+        Me.klik10.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Klik9
+        '
+        Me.Klik9.BackColor = System.Drawing.SystemColors.HotTrack
+        Me.Klik9.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Klik9.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Klik9.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Klik9.ForeColor = System.Drawing.Color.White
+        Me.Klik9.Location = New System.Drawing.Point(2, 362)
+        Me.Klik9.Name = "Klik9"
+        Me.Klik9.Size = New System.Drawing.Size(61, 40)
+        Me.Klik9.TabIndex = 914
+        Me.Klik9.Text = "9"
+        Me.Klik9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Klik8
+        '
+        Me.Klik8.BackColor = System.Drawing.SystemColors.HotTrack
+        Me.Klik8.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Klik8.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Klik8.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Klik8.ForeColor = System.Drawing.Color.White
+        Me.Klik8.Location = New System.Drawing.Point(2, 322)
+        Me.Klik8.Name = "Klik8"
+        Me.Klik8.Size = New System.Drawing.Size(61, 40)
+        Me.Klik8.TabIndex = 913
+        Me.Klik8.Text = "8"
+        Me.Klik8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Klik7
+        '
+        Me.Klik7.BackColor = System.Drawing.SystemColors.HotTrack
+        Me.Klik7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Klik7.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Klik7.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Klik7.ForeColor = System.Drawing.Color.White
+        Me.Klik7.Location = New System.Drawing.Point(2, 282)
+        Me.Klik7.Name = "Klik7"
+        Me.Klik7.Size = New System.Drawing.Size(61, 40)
+        Me.Klik7.TabIndex = 912
+        Me.Klik7.Text = "7"
+        Me.Klik7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Klik6
+        '
+        Me.Klik6.BackColor = System.Drawing.SystemColors.HotTrack
+        Me.Klik6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Klik6.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Klik6.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Klik6.ForeColor = System.Drawing.Color.White
+        Me.Klik6.Location = New System.Drawing.Point(2, 242)
+        Me.Klik6.Name = "Klik6"
+        Me.Klik6.Size = New System.Drawing.Size(61, 40)
+        Me.Klik6.TabIndex = 911
+        Me.Klik6.Text = "6"
+        Me.Klik6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Klik5
+        '
+        Me.Klik5.BackColor = System.Drawing.SystemColors.HotTrack
+        Me.Klik5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Klik5.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Klik5.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Klik5.ForeColor = System.Drawing.Color.White
+        Me.Klik5.Location = New System.Drawing.Point(2, 202)
+        Me.Klik5.Name = "Klik5"
+        Me.Klik5.Size = New System.Drawing.Size(61, 40)
+        Me.Klik5.TabIndex = 910
+        Me.Klik5.Text = "5"
+        Me.Klik5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Klik4
+        '
+        Me.Klik4.BackColor = System.Drawing.SystemColors.HotTrack
+        Me.Klik4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Klik4.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Klik4.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Klik4.ForeColor = System.Drawing.Color.White
+        Me.Klik4.Location = New System.Drawing.Point(2, 162)
+        Me.Klik4.Name = "Klik4"
+        Me.Klik4.Size = New System.Drawing.Size(61, 40)
+        Me.Klik4.TabIndex = 909
+        Me.Klik4.Text = "4"
+        Me.Klik4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Klik3
+        '
+        Me.Klik3.BackColor = System.Drawing.SystemColors.HotTrack
+        Me.Klik3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Klik3.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Klik3.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Klik3.ForeColor = System.Drawing.Color.White
+        Me.Klik3.Location = New System.Drawing.Point(2, 122)
+        Me.Klik3.Name = "Klik3"
+        Me.Klik3.Size = New System.Drawing.Size(61, 40)
+        Me.Klik3.TabIndex = 908
+        Me.Klik3.Text = "3"
+        Me.Klik3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Klik2
+        '
+        Me.Klik2.BackColor = System.Drawing.SystemColors.HotTrack
+        Me.Klik2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Klik2.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Klik2.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Klik2.ForeColor = System.Drawing.Color.White
+        Me.Klik2.Location = New System.Drawing.Point(2, 82)
+        Me.Klik2.Name = "Klik2"
+        Me.Klik2.Size = New System.Drawing.Size(61, 40)
+        Me.Klik2.TabIndex = 907
+        Me.Klik2.Text = "2"
+        Me.Klik2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Klik1
+        '
+        Me.Klik1.BackColor = System.Drawing.SystemColors.HotTrack
+        Me.Klik1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Klik1.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Klik1.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Klik1.ForeColor = System.Drawing.Color.White
+        Me.Klik1.Location = New System.Drawing.Point(2, 42)
+        Me.Klik1.Name = "Klik1"
+        Me.Klik1.Size = New System.Drawing.Size(61, 40)
+        Me.Klik1.TabIndex = 906
+        Me.Klik1.Text = "1"
+        Me.Klik1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Klik0
+        '
+        Me.Klik0.BackColor = System.Drawing.SystemColors.HotTrack
+        Me.Klik0.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Klik0.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Klik0.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Klik0.ForeColor = System.Drawing.Color.White
+        Me.Klik0.Location = New System.Drawing.Point(2, 2)
+        Me.Klik0.Name = "Klik0"
+        Me.Klik0.Size = New System.Drawing.Size(61, 40)
+        Me.Klik0.TabIndex = 905
+        Me.Klik0.Text = "0"
+        Me.Klik0.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lbKlik
+        '
+        Me.lbKlik.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.lbKlik.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lbKlik.Cursor = System.Windows.Forms.Cursors.No
+        Me.lbKlik.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbKlik.ForeColor = System.Drawing.Color.Red
+        Me.lbKlik.Location = New System.Drawing.Point(893, 32)
+        Me.lbKlik.Name = "lbKlik"
+        Me.lbKlik.Size = New System.Drawing.Size(95, 80)
+        Me.lbKlik.TabIndex = 5137
+        Me.lbKlik.Text = "Klik op het juiste getal."
+        Me.lbKlik.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lbKlik.Visible = False
+        '
+        'punten
+        '
+        Me.punten.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.punten.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.punten.Controls.Add(Me.lbTel11)
+        Me.punten.Controls.Add(Me.lbTel10)
+        Me.punten.Controls.Add(Me.lbTel8)
+        Me.punten.Controls.Add(Me.lbTel9)
+        Me.punten.Controls.Add(Me.lbTel5)
+        Me.punten.Controls.Add(Me.lbTel6)
+        Me.punten.Controls.Add(Me.lbTel7)
+        Me.punten.Controls.Add(Me.lbTel4)
+        Me.punten.Controls.Add(Me.Label54)
+        Me.punten.Controls.Add(Me.lbOp)
+        Me.punten.Controls.Add(Me.lbTel1)
+        Me.punten.Controls.Add(Me.Label52)
+        Me.punten.Controls.Add(Me.lbTel2)
+        Me.punten.Controls.Add(Me.lbTel3)
+        Me.punten.Controls.Add(Me.Label55)
+        Me.punten.Controls.Add(Me.lbTot)
+        Me.punten.Controls.Add(Me.lbGoed)
+        Me.punten.Controls.Add(Me.Label53)
+        Me.punten.Controls.Add(Me.lbFout)
+        Me.punten.Location = New System.Drawing.Point(9, 632)
+        Me.punten.Name = "punten"
+        Me.punten.Size = New System.Drawing.Size(854, 41)
+        Me.punten.TabIndex = 5136
+        '
+        'lbTel11
+        '
+        Me.lbTel11.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.lbTel11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lbTel11.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbTel11.Location = New System.Drawing.Point(595, 9)
+        Me.lbTel11.Name = "lbTel11"
+        Me.lbTel11.Size = New System.Drawing.Size(15, 16)
+        Me.lbTel11.TabIndex = 4363
+        Me.lbTel11.Text = "0"
+        Me.lbTel11.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lbTel11.Visible = False
+        '
+        'lbTel10
+        '
+        Me.lbTel10.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.lbTel10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lbTel10.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbTel10.Location = New System.Drawing.Point(543, 8)
+        Me.lbTel10.Name = "lbTel10"
+        Me.lbTel10.Size = New System.Drawing.Size(15, 16)
+        Me.lbTel10.TabIndex = 4362
+        Me.lbTel10.Text = "0"
+        Me.lbTel10.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lbTel10.Visible = False
+        '
+        'lbTel8
+        '
+        Me.lbTel8.AutoSize = True
+        Me.lbTel8.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.lbTel8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lbTel8.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbTel8.Location = New System.Drawing.Point(448, 9)
+        Me.lbTel8.Name = "lbTel8"
+        Me.lbTel8.Size = New System.Drawing.Size(15, 16)
+        Me.lbTel8.TabIndex = 3702
+        Me.lbTel8.Text = "0"
+        Me.lbTel8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lbTel8.Visible = False
+        '
+        'lbTel9
+        '
+        Me.lbTel9.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.lbTel9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lbTel9.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbTel9.Location = New System.Drawing.Point(494, 8)
+        Me.lbTel9.Name = "lbTel9"
+        Me.lbTel9.Size = New System.Drawing.Size(15, 16)
+        Me.lbTel9.TabIndex = 4361
+        Me.lbTel9.Text = "0"
+        Me.lbTel9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lbTel9.Visible = False
+        '
+        'lbTel5
+        '
+        Me.lbTel5.AutoSize = True
+        Me.lbTel5.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.lbTel5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lbTel5.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbTel5.Location = New System.Drawing.Point(246, 9)
+        Me.lbTel5.Name = "lbTel5"
+        Me.lbTel5.Size = New System.Drawing.Size(15, 16)
+        Me.lbTel5.TabIndex = 3701
+        Me.lbTel5.Text = "0"
+        Me.lbTel5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lbTel5.Visible = False
+        '
+        'lbTel6
+        '
+        Me.lbTel6.AutoSize = True
+        Me.lbTel6.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.lbTel6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lbTel6.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbTel6.Location = New System.Drawing.Point(348, 9)
+        Me.lbTel6.Name = "lbTel6"
+        Me.lbTel6.Size = New System.Drawing.Size(15, 16)
+        Me.lbTel6.TabIndex = 3700
+        Me.lbTel6.Text = "0"
+        Me.lbTel6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lbTel6.Visible = False
+        '
+        'lbTel7
+        '
+        Me.lbTel7.AutoSize = True
+        Me.lbTel7.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.lbTel7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lbTel7.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbTel7.Location = New System.Drawing.Point(398, 9)
+        Me.lbTel7.Name = "lbTel7"
+        Me.lbTel7.Size = New System.Drawing.Size(15, 16)
+        Me.lbTel7.TabIndex = 3699
+        Me.lbTel7.Text = "0"
+        Me.lbTel7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lbTel7.Visible = False
+        '
+        'lbTel4
+        '
+        Me.lbTel4.AutoSize = True
+        Me.lbTel4.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.lbTel4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lbTel4.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbTel4.Location = New System.Drawing.Point(196, 9)
+        Me.lbTel4.Name = "lbTel4"
+        Me.lbTel4.Size = New System.Drawing.Size(15, 16)
+        Me.lbTel4.TabIndex = 3698
+        Me.lbTel4.Text = "0"
+        Me.lbTel4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lbTel4.Visible = False
+        '
+        'Label54
+        '
+        Me.Label54.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.Label54.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label54.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label54.ForeColor = System.Drawing.Color.Red
+        Me.Label54.Location = New System.Drawing.Point(257, 2)
+        Me.Label54.Name = "Label54"
+        Me.Label54.Size = New System.Drawing.Size(112, 34)
+        Me.Label54.TabIndex = 3689
+        Me.Label54.Text = "F o u t :"
+        Me.Label54.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lbOp
+        '
+        Me.lbOp.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.lbOp.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.lbOp.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbOp.ForeColor = System.Drawing.Color.Blue
+        Me.lbOp.Location = New System.Drawing.Point(780, 2)
+        Me.lbOp.Name = "lbOp"
+        Me.lbOp.Size = New System.Drawing.Size(69, 34)
+        Me.lbOp.TabIndex = 3694
+        Me.lbOp.Text = "100"
+        Me.lbOp.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lbTel1
+        '
+        Me.lbTel1.AutoSize = True
+        Me.lbTel1.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.lbTel1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lbTel1.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbTel1.Location = New System.Drawing.Point(0, 9)
+        Me.lbTel1.Name = "lbTel1"
+        Me.lbTel1.Size = New System.Drawing.Size(15, 16)
+        Me.lbTel1.TabIndex = 3697
+        Me.lbTel1.Text = "0"
+        Me.lbTel1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lbTel1.Visible = False
+        '
+        'Label52
+        '
+        Me.Label52.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.Label52.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label52.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label52.ForeColor = System.Drawing.Color.Blue
+        Me.Label52.Location = New System.Drawing.Point(732, 2)
+        Me.Label52.Name = "Label52"
+        Me.Label52.Size = New System.Drawing.Size(47, 34)
+        Me.Label52.TabIndex = 3693
+        Me.Label52.Text = "op"
+        Me.Label52.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lbTel2
+        '
+        Me.lbTel2.AutoSize = True
+        Me.lbTel2.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.lbTel2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lbTel2.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbTel2.Location = New System.Drawing.Point(50, 9)
+        Me.lbTel2.Name = "lbTel2"
+        Me.lbTel2.Size = New System.Drawing.Size(15, 16)
+        Me.lbTel2.TabIndex = 3696
+        Me.lbTel2.Text = "0"
+        Me.lbTel2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lbTel2.Visible = False
+        '
+        'lbTel3
+        '
+        Me.lbTel3.AutoSize = True
+        Me.lbTel3.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.lbTel3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lbTel3.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbTel3.Location = New System.Drawing.Point(146, 9)
+        Me.lbTel3.Name = "lbTel3"
+        Me.lbTel3.Size = New System.Drawing.Size(15, 16)
+        Me.lbTel3.TabIndex = 3695
+        Me.lbTel3.Text = "0"
+        Me.lbTel3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lbTel3.Visible = False
+        '
+        'Label55
+        '
+        Me.Label55.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.Label55.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label55.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label55.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label55.Location = New System.Drawing.Point(2, 2)
+        Me.Label55.Name = "Label55"
+        Me.Label55.Size = New System.Drawing.Size(123, 34)
+        Me.Label55.TabIndex = 3687
+        Me.Label55.Text = "G o e d :"
+        Me.Label55.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lbTot
+        '
+        Me.lbTot.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.lbTot.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.lbTot.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbTot.ForeColor = System.Drawing.Color.Blue
+        Me.lbTot.Location = New System.Drawing.Point(663, 2)
+        Me.lbTot.Name = "lbTot"
+        Me.lbTot.Size = New System.Drawing.Size(67, 34)
+        Me.lbTot.TabIndex = 3692
+        Me.lbTot.Text = "100"
+        Me.lbTot.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lbGoed
+        '
+        Me.lbGoed.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.lbGoed.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.lbGoed.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbGoed.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.lbGoed.Location = New System.Drawing.Point(126, 2)
+        Me.lbGoed.Name = "lbGoed"
+        Me.lbGoed.Size = New System.Drawing.Size(64, 34)
+        Me.lbGoed.TabIndex = 3688
+        Me.lbGoed.Text = "100"
+        Me.lbGoed.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label53
+        '
+        Me.Label53.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.Label53.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label53.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label53.ForeColor = System.Drawing.Color.Blue
+        Me.Label53.Location = New System.Drawing.Point(514, 2)
+        Me.Label53.Name = "Label53"
+        Me.Label53.Size = New System.Drawing.Size(148, 34)
+        Me.Label53.TabIndex = 3691
+        Me.Label53.Text = "T o t a a l :"
+        Me.Label53.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lbFout
+        '
+        Me.lbFout.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.lbFout.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.lbFout.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbFout.ForeColor = System.Drawing.Color.Red
+        Me.lbFout.Location = New System.Drawing.Point(370, 2)
+        Me.lbFout.Name = "lbFout"
+        Me.lbFout.Size = New System.Drawing.Size(73, 34)
+        Me.lbFout.TabIndex = 3690
+        Me.lbFout.Text = "100"
+        Me.lbFout.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'raad3
+        '
+        Me.raad3.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.raad3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.raad3.Cursor = System.Windows.Forms.Cursors.No
+        Me.raad3.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.raad3.ForeColor = System.Drawing.Color.Black
+        Me.raad3.Location = New System.Drawing.Point(10, 575)
+        Me.raad3.Name = "raad3"
+        Me.raad3.Size = New System.Drawing.Size(980, 50)
+        Me.raad3.TabIndex = 5142
+        Me.raad3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.raad3.Visible = False
+        '
+        'raad2
+        '
+        Me.raad2.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.raad2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.raad2.Cursor = System.Windows.Forms.Cursors.No
+        Me.raad2.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.raad2.ForeColor = System.Drawing.Color.Blue
+        Me.raad2.Location = New System.Drawing.Point(10, 575)
+        Me.raad2.Name = "raad2"
+        Me.raad2.Size = New System.Drawing.Size(980, 50)
+        Me.raad2.TabIndex = 5141
+        Me.raad2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.raad2.Visible = False
+        '
+        'raad1
+        '
+        Me.raad1.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.raad1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.raad1.Cursor = System.Windows.Forms.Cursors.No
+        Me.raad1.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.raad1.ForeColor = System.Drawing.Color.Purple
+        Me.raad1.Location = New System.Drawing.Point(10, 575)
+        Me.raad1.Name = "raad1"
+        Me.raad1.Size = New System.Drawing.Size(980, 50)
+        Me.raad1.TabIndex = 5140
+        Me.raad1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.raad1.Visible = False
+        '
+        'raad0
+        '
+        Me.raad0.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.raad0.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.raad0.Cursor = System.Windows.Forms.Cursors.No
+        Me.raad0.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.raad0.ForeColor = System.Drawing.Color.Red
+        Me.raad0.Location = New System.Drawing.Point(10, 575)
+        Me.raad0.Name = "raad0"
+        Me.raad0.Size = New System.Drawing.Size(980, 50)
+        Me.raad0.TabIndex = 5139
+        Me.raad0.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'goed3a
+        '
+        Me.goed3a.BackColor = System.Drawing.SystemColors.Control
+        Me.goed3a.Image = CType(resources.GetObject("goed3a.Image"), System.Drawing.Image)
+        Me.goed3a.Location = New System.Drawing.Point(20, 582)
+        Me.goed3a.Name = "goed3a"
+        Me.goed3a.Size = New System.Drawing.Size(42, 42)
+        Me.goed3a.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.goed3a.TabIndex = 5146
+        Me.goed3a.TabStop = False
+        Me.goed3a.Visible = False
+        '
+        'fout1a
+        '
+        Me.fout1a.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.fout1a.Font = New System.Drawing.Font("Arial", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.fout1a.Image = CType(resources.GetObject("fout1a.Image"), System.Drawing.Image)
+        Me.fout1a.Location = New System.Drawing.Point(20, 582)
+        Me.fout1a.Name = "fout1a"
+        Me.fout1a.Size = New System.Drawing.Size(38, 38)
+        Me.fout1a.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.fout1a.TabIndex = 5145
+        Me.fout1a.TabStop = False
+        Me.fout1a.Visible = False
+        '
+        'goed2a
+        '
+        Me.goed2a.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.goed2a.Image = CType(resources.GetObject("goed2a.Image"), System.Drawing.Image)
+        Me.goed2a.Location = New System.Drawing.Point(20, 582)
+        Me.goed2a.Name = "goed2a"
+        Me.goed2a.Size = New System.Drawing.Size(38, 38)
+        Me.goed2a.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.goed2a.TabIndex = 5144
+        Me.goed2a.TabStop = False
+        Me.goed2a.Visible = False
+        '
+        'goed1a
+        '
+        Me.goed1a.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.goed1a.Image = CType(resources.GetObject("goed1a.Image"), System.Drawing.Image)
+        Me.goed1a.Location = New System.Drawing.Point(20, 582)
+        Me.goed1a.Name = "goed1a"
+        Me.goed1a.Size = New System.Drawing.Size(38, 38)
+        Me.goed1a.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.goed1a.TabIndex = 5143
+        Me.goed1a.TabStop = False
+        Me.goed1a.Visible = False
+        '
+        'tb0
+        '
+        Me.tb0.BackColor = System.Drawing.Color.LemonChiffon
+        Me.tb0.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tb0.ForeColor = System.Drawing.Color.Blue
+        Me.tb0.Location = New System.Drawing.Point(904, 633)
+        Me.tb0.Name = "tb0"
+        Me.tb0.Size = New System.Drawing.Size(20, 20)
+        Me.tb0.TabIndex = 5149
+        Me.tb0.Text = "10"
+        Me.tb0.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'goedx
+        '
+        Me.goedx.BackColor = System.Drawing.SystemColors.Control
+        Me.goedx.Image = CType(resources.GetObject("goedx.Image"), System.Drawing.Image)
+        Me.goedx.Location = New System.Drawing.Point(892, 639)
+        Me.goedx.Name = "goedx"
+        Me.goedx.Size = New System.Drawing.Size(10, 10)
+        Me.goedx.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.goedx.TabIndex = 5148
+        Me.goedx.TabStop = False
+        Me.goedx.Visible = False
+        '
+        'foutx
+        '
+        Me.foutx.BackColor = System.Drawing.SystemColors.Control
+        Me.foutx.Image = CType(resources.GetObject("foutx.Image"), System.Drawing.Image)
+        Me.foutx.Location = New System.Drawing.Point(922, 639)
+        Me.foutx.Name = "foutx"
+        Me.foutx.Size = New System.Drawing.Size(10, 10)
+        Me.foutx.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.foutx.TabIndex = 5147
+        Me.foutx.TabStop = False
+        Me.foutx.Visible = False
+        '
+        'btStop
+        '
+        Me.btStop.BackColor = System.Drawing.Color.SandyBrown
+        Me.btStop.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btStop.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btStop.Location = New System.Drawing.Point(870, 632)
+        Me.btStop.Name = "btStop"
+        Me.btStop.Size = New System.Drawing.Size(120, 42)
+        Me.btStop.TabIndex = 5161
+        Me.btStop.Text = "Stoppen"
+        Me.btStop.UseVisualStyleBackColor = False
+        '
+        'auteurspanel
+        '
+        Me.auteurspanel.Controls.Add(Me.infopanel)
+        Me.auteurspanel.Location = New System.Drawing.Point(-860, 648)
+        Me.auteurspanel.Name = "auteurspanel"
+        Me.auteurspanel.Size = New System.Drawing.Size(1000, 674)
+        Me.auteurspanel.TabIndex = 5162
+        Me.auteurspanel.Visible = False
+        '
+        'infopanel
+        '
+        Me.infopanel.BackColor = System.Drawing.Color.Blue
+        Me.infopanel.Controls.Add(Me.btSluiten)
+        Me.infopanel.Controls.Add(Me.lbInfo1)
+        Me.infopanel.Controls.Add(Me.lbInfo3)
+        Me.infopanel.Controls.Add(Me.lbInfo2)
+        Me.infopanel.Controls.Add(Me.lbInfo4)
+        Me.infopanel.Location = New System.Drawing.Point(197, 102)
+        Me.infopanel.Name = "infopanel"
+        Me.infopanel.Size = New System.Drawing.Size(603, 503)
+        Me.infopanel.TabIndex = 5063
+        '
+        'btSluiten
+        '
+        Me.btSluiten.AutoSize = True
+        Me.btSluiten.BackColor = System.Drawing.SystemColors.ControlLight
+        Me.btSluiten.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btSluiten.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btSluiten.Location = New System.Drawing.Point(261, 446)
+        Me.btSluiten.Name = "btSluiten"
+        Me.btSluiten.Size = New System.Drawing.Size(97, 37)
+        Me.btSluiten.TabIndex = 3691
+        Me.btSluiten.Text = "Sluiten"
+        Me.btSluiten.UseVisualStyleBackColor = False
+        Me.btSluiten.Visible = False
+        '
+        'lbInfo1
+        '
+        Me.lbInfo1.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.lbInfo1.Font = New System.Drawing.Font("Arial", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbInfo1.ForeColor = System.Drawing.Color.Blue
+        Me.lbInfo1.Location = New System.Drawing.Point(3, 3)
+        Me.lbInfo1.Name = "lbInfo1"
+        Me.lbInfo1.Size = New System.Drawing.Size(597, 149)
+        Me.lbInfo1.TabIndex = 3693
+        Me.lbInfo1.Text = "Deze  wiskundesoftware  werd  door Piet  Peeters ontworpen  met    V i s u a l    B" & _
+            "a s i c   2005    en   geconverteerd  naar  V i s u a l   B a s i c  2010 v" & _
+            "an Microsoft."
+        Me.lbInfo1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lbInfo3
+        '
+        Me.lbInfo3.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.lbInfo3.Font = New System.Drawing.Font("Arial", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbInfo3.ForeColor = System.Drawing.Color.Blue
+        Me.lbInfo3.Location = New System.Drawing.Point(3, 263)
+        Me.lbInfo3.Name = "lbInfo3"
+        Me.lbInfo3.Size = New System.Drawing.Size(597, 141)
+        Me.lbInfo3.TabIndex = 3695
+        Me.lbInfo3.Text = "Meld   tekorten,   fouten,   suggesties, ...    via piet.peeters@mail.example"
+        Me.lbInfo3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lbInfo2
+        '
+        Me.lbInfo2.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.lbInfo2.Font = New System.Drawing.Font("Arial", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbInfo2.ForeColor = System.Drawing.Color.Blue
+        Me.lbInfo2.Location = New System.Drawing.Point(3, 152)
+        Me.lbInfo2.Name = "lbInfo2"
+        Me.lbInfo2.Size = New System.Drawing.Size(597, 113)
+        Me.lbInfo2.TabIndex = 3692
+        Me.lbInfo2.Text = "Deze  wiskundesofware  mag  vrij  gebruikt worden."
+        Me.lbInfo2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lbInfo4
+        '
+        Me.lbInfo4.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.lbInfo4.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbInfo4.ForeColor = System.Drawing.Color.Blue
+        Me.lbInfo4.Location = New System.Drawing.Point(3, 404)
+        Me.lbInfo4.Name = "lbInfo4"
+        Me.lbInfo4.Size = New System.Drawing.Size(597, 96)
+        Me.lbInfo4.TabIndex = 3694
+        Me.lbInfo4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'naampanel
+        '
+        Me.naampanel.Controls.Add(Me.tijd)
+        Me.naampanel.Controls.Add(Me.tempo)
+        Me.naampanel.Controls.Add(Me.Label3)
+        Me.naampanel.Controls.Add(Me.Panelx)
+        Me.naampanel.Controls.Add(Me.Panely)
+        Me.naampanel.Controls.Add(Me.voldoende)
+        Me.naampanel.Location = New System.Drawing.Point(-915, 612)
+        Me.naampanel.Name = "naampanel"
+        Me.naampanel.Size = New System.Drawing.Size(1000, 712)
+        Me.naampanel.TabIndex = 5163
+        '
+        'tijd
+        '
+        Me.tijd.AutoSize = True
+        Me.tijd.Location = New System.Drawing.Point(84, 678)
+        Me.tijd.Name = "tijd"
+        Me.tijd.Size = New System.Drawing.Size(13, 13)
+        Me.tijd.TabIndex = 5128
+        Me.tijd.Text = "+"
+        Me.tijd.Visible = False
+        '
+        'tempo
+        '
+        Me.tempo.AutoSize = True
+        Me.tempo.Location = New System.Drawing.Point(58, 678)
+        Me.tempo.Name = "tempo"
+        Me.tempo.Size = New System.Drawing.Size(10, 13)
+        Me.tempo.TabIndex = 5127
+        Me.tempo.Text = "-"
+        Me.tempo.Visible = False
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.Location = New System.Drawing.Point(38, 676)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(13, 13)
+        Me.Label3.TabIndex = 5126
+        Me.Label3.Text = "+"
+        Me.Label3.Visible = False
+        '
+        'Panelx
+        '
+        Me.Panelx.BackColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.Panelx.Controls.Add(Me.btOK)
+        Me.Panelx.Controls.Add(Me.btSluit)
+        Me.Panelx.Controls.Add(Me.Raad)
+        Me.Panelx.Controls.Add(Me.Naam1)
+        Me.Panelx.Controls.Add(Me.Naam4)
+        Me.Panelx.Controls.Add(Me.Naam0)
+        Me.Panelx.Controls.Add(Me.tbNaam)
+        Me.Panelx.Controls.Add(Me.Label6)
+        Me.Panelx.Controls.Add(Me.Naam3)
+        Me.Panelx.Controls.Add(Me.tbFam)
+        Me.Panelx.Controls.Add(Me.Naam5)
+        Me.Panelx.Controls.Add(Me.Naam2)
+        Me.Panelx.Location = New System.Drawing.Point(616, 48)
+        Me.Panelx.Name = "Panelx"
+        Me.Panelx.Size = New System.Drawing.Size(364, 610)
+        Me.Panelx.TabIndex = 5125
+        '
+        'btOK
+        '
+        Me.btOK.AutoSize = True
+        Me.btOK.BackColor = System.Drawing.Color.SandyBrown
+        Me.btOK.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btOK.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btOK.Location = New System.Drawing.Point(146, 457)
+        Me.btOK.Name = "btOK"
+        Me.btOK.Size = New System.Drawing.Size(75, 39)
+        Me.btOK.TabIndex = 3725
+        Me.btOK.Text = "O K"
+        Me.btOK.UseVisualStyleBackColor = False
+        Me.btOK.Visible = False
+        '
+        'btSluit
+        '
+        Me.btSluit.AutoSize = True
+        Me.btSluit.BackColor = System.Drawing.Color.SandyBrown
+        Me.btSluit.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btSluit.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btSluit.Location = New System.Drawing.Point(146, 457)
+        Me.btSluit.Name = "btSluit"
+        Me.btSluit.Size = New System.Drawing.Size(75, 39)
+        Me.btSluit.TabIndex = 3724
+        Me.btSluit.Text = "O K"
+        Me.btSluit.UseVisualStyleBackColor = False
+        '
+        'Raad
+        '
+        Me.Raad.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.Raad.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Raad.Font = New System.Drawing.Font("Arial", 24.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Raad.ForeColor = System.Drawing.Color.Red
+        Me.Raad.Location = New System.Drawing.Point(2, 1)
+        Me.Raad.Name = "Raad"
+        Me.Raad.Size = New System.Drawing.Size(360, 606)
+        Me.Raad.TabIndex = 3723
+        Me.Raad.Text = "Eerst  je  roepnaam en  familienaam invullen !"
+        Me.Raad.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Raad.Visible = False
+        '
+        'Naam1
+        '
+        Me.Naam1.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.Naam1.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Naam1.ForeColor = System.Drawing.Color.Red
+        Me.Naam1.Location = New System.Drawing.Point(2, 2)
+        Me.Naam1.Name = "Naam1"
+        Me.Naam1.Size = New System.Drawing.Size(360, 110)
+        Me.Naam1.TabIndex = 3715
+        Me.Naam1.Text = "In   het   vakje   onder   r o e p n a a m knippert   de   cursor.   Typ    daari" & _
+            "n  je roepnaam."
+        Me.Naam1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Naam4
+        '
+        Me.Naam4.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.Naam4.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Naam4.ForeColor = System.Drawing.Color.Blue
+        Me.Naam4.Location = New System.Drawing.Point(2, 365)
+        Me.Naam4.Name = "Naam4"
+        Me.Naam4.Size = New System.Drawing.Size(360, 88)
+        Me.Naam4.TabIndex = 3709
+        Me.Naam4.Text = "Als   beide   vakjes   ingevuld   zijn,  klik  je  op  OK."
+        Me.Naam4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Naam0
+        '
+        Me.Naam0.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.Naam0.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Naam0.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Naam0.ForeColor = System.Drawing.Color.Black
+        Me.Naam0.Location = New System.Drawing.Point(2, 532)
+        Me.Naam0.Name = "Naam0"
+        Me.Naam0.Size = New System.Drawing.Size(180, 40)
+        Me.Naam0.TabIndex = 3710
+        Me.Naam0.Text = "roepnaam :"
+        Me.Naam0.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'tbNaam
+        '
+        Me.tbNaam.BackColor = System.Drawing.Color.Silver
+        Me.tbNaam.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbNaam.ForeColor = System.Drawing.Color.Blue
+        Me.tbNaam.Location = New System.Drawing.Point(2, 573)
+        Me.tbNaam.Name = "tbNaam"
+        Me.tbNaam.Size = New System.Drawing.Size(180, 35)
+        Me.tbNaam.TabIndex = 3711
+        Me.tbNaam.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'Label6
+        '
+        Me.Label6.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.Label6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label6.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label6.ForeColor = System.Drawing.Color.Black
+        Me.Label6.Location = New System.Drawing.Point(183, 532)
+        Me.Label6.Name = "Label6"
+        Me.Label6.Size = New System.Drawing.Size(179, 40)
+        Me.Label6.TabIndex = 3718
+        Me.Label6.Text = "familienaam :"
+        Me.Label6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Naam3
+        '
+        Me.Naam3.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.Naam3.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Naam3.ForeColor = System.Drawing.Color.Red
+        Me.Naam3.Location = New System.Drawing.Point(2, 213)
+        Me.Naam3.Name = "Naam3"
+        Me.Naam3.Size = New System.Drawing.Size(360, 160)
+        Me.Naam3.TabIndex = 3712
+        Me.Naam3.Text = "Druk  daarna  op  de   TAB-toets en  tik   in  het  vakje  waarin  de  cursor k" & _
+            "nippert  je  familienaam."
+        Me.Naam3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'tbFam
+        '
+        Me.tbFam.BackColor = System.Drawing.Color.Silver
+        Me.tbFam.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbFam.ForeColor = System.Drawing.Color.Blue
+        Me.tbFam.Location = New System.Drawing.Point(183, 573)
+        Me.tbFam.Name = "tbFam"
+        Me.tbFam.Size = New System.Drawing.Size(180, 35)
+        Me.tbFam.TabIndex = 3717
+        '
+        'Naam5
+        '
+        Me.Naam5.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.Naam5.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Naam5.ForeColor = System.Drawing.Color.Blue
+        Me.Naam5.Location = New System.Drawing.Point(2, 452)
+        Me.Naam5.Name = "Naam5"
+        Me.Naam5.Size = New System.Drawing.Size(360, 79)
+        Me.Naam5.TabIndex = 3713
+        Me.Naam5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Naam2
+        '
+        Me.Naam2.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.Naam2.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Naam2.ForeColor = System.Drawing.Color.Blue
+        Me.Naam2.Location = New System.Drawing.Point(2, 111)
+        Me.Naam2.Name = "Naam2"
+        Me.Naam2.Size = New System.Drawing.Size(360, 102)
+        Me.Naam2.TabIndex = 3714
+        Me.Naam2.Text = "-  dat   is   de   naam   waarmee  je  ouders  je aanspreken of roepen  -"
+        Me.Naam2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Panely
+        '
+        Me.Panely.BackColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.Panely.Controls.Add(Me.pic)
+        Me.Panely.Location = New System.Drawing.Point(24, 48)
+        Me.Panely.Name = "Panely"
+        Me.Panely.Size = New System.Drawing.Size(595, 610)
+        Me.Panely.TabIndex = 0
+        '
+        'pic
+        '
+        Me.pic.Image = CType(resources.GetObject("pic.Image"), System.Drawing.Image)
+        Me.pic.Location = New System.Drawing.Point(2, 2)
+        Me.pic.Name = "pic"
+        Me.pic.Size = New System.Drawing.Size(590, 606)
+        Me.pic.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.pic.TabIndex = 3678
+        Me.pic.TabStop = False
+        '
+        'voldoende
+        '
+        Me.voldoende.AutoSize = True
+        Me.voldoende.Location = New System.Drawing.Point(47, 489)
+        Me.voldoende.Name = "voldoende"
+        Me.voldoende.Size = New System.Drawing.Size(13, 13)
+        Me.voldoende.TabIndex = 3735
+        Me.voldoende.Text = "+"
+        Me.voldoende.Visible = False
+        '
+        'webpanel
+        '
+        Me.webpanel.Controls.Add(Me.AxWindowsMediaPlayer1)
+        Me.webpanel.Controls.Add(Me.btCyronoStop)
+        Me.webpanel.Controls.Add(Me.tbCyrono)
+        Me.webpanel.Controls.Add(Me.Cyrono)
+        Me.webpanel.Location = New System.Drawing.Point(-955, 562)
+        Me.webpanel.Name = "webpanel"
+        Me.webpanel.Size = New System.Drawing.Size(1000, 708)
+        Me.webpanel.TabIndex = 5164
+        Me.webpanel.Visible = False
+        '
+        'AxWindowsMediaPlayer1
+        '
+        Me.AxWindowsMediaPlayer1.Enabled = True
+        Me.AxWindowsMediaPlayer1.Location = New System.Drawing.Point(1, 29)
+        Me.AxWindowsMediaPlayer1.Name = "AxWindowsMediaPlayer1"
+        Me.AxWindowsMediaPlayer1.OcxState = CType(resources.GetObject("AxWindowsMediaPlayer1.OcxState"), System.Windows.Forms.AxHost.State)
+        Me.AxWindowsMediaPlayer1.Size = New System.Drawing.Size(75, 23)
+        Me.AxWindowsMediaPlayer1.TabIndex = 3039
+        Me.AxWindowsMediaPlayer1.Visible = False
+        '
+        'btCyronoStop
+        '
+        Me.btCyronoStop.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btCyronoStop.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btCyronoStop.Location = New System.Drawing.Point(409, 1)
+        Me.btCyronoStop.Name = "btCyronoStop"
+        Me.btCyronoStop.Size = New System.Drawing.Size(75, 23)
+        Me.btCyronoStop.TabIndex = 3037
+        Me.btCyronoStop.Text = "Sluiten"
+        Me.btCyronoStop.UseVisualStyleBackColor = True
+        '
+        'tbCyrono
+        '
+        Me.tbCyrono.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbCyrono.Location = New System.Drawing.Point(1, 1)
+        Me.tbCyrono.Name = "tbCyrono"
+        Me.tbCyrono.Size = New System.Drawing.Size(408, 22)
+        Me.tbCyrono.TabIndex = 3036
+        Me.tbCyrono.Text = "http://www.software.example/"
+        '
+        'Cyrono
+        '
+        Me.Cyrono.Location = New System.Drawing.Point(0, 25)
+        Me.Cyrono.MinimumSize = New System.Drawing.Size(20, 20)
+        Me.Cyrono.Name = "Cyrono"
+        Me.Cyrono.Size = New System.Drawing.Size(984, 708)
+        Me.Cyrono.TabIndex = 3035
+        '
+        'evaluatiepanel
+        '
+        Me.evaluatiepanel.BackColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.evaluatiepanel.Controls.Add(Me.picBlij)
+        Me.evaluatiepanel.Controls.Add(Me.picFier)
+        Me.evaluatiepanel.Controls.Add(Me.picSip)
+        Me.evaluatiepanel.Controls.Add(Me.PictureBox1)
+        Me.evaluatiepanel.Controls.Add(Me.lbEv1)
+        Me.evaluatiepanel.Controls.Add(Me.lbEv2)
+        Me.evaluatiepanel.Controls.Add(Me.lbEv3)
+        Me.evaluatiepanel.Location = New System.Drawing.Point(-950, 450)
+        Me.evaluatiepanel.Name = "evaluatiepanel"
+        Me.evaluatiepanel.Size = New System.Drawing.Size(980, 600)
+        Me.evaluatiepanel.TabIndex = 5165
+        Me.evaluatiepanel.Visible = False
+        '
+        'picBlij
+        '
+        Me.picBlij.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.picBlij.Image = CType(resources.GetObject("picBlij.Image"), System.Drawing.Image)
+        Me.picBlij.Location = New System.Drawing.Point(2, 2)
+        Me.picBlij.Name = "picBlij"
+        Me.picBlij.Size = New System.Drawing.Size(596, 596)
+        Me.picBlij.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.picBlij.TabIndex = 3658
+        Me.picBlij.TabStop = False
+        Me.picBlij.Visible = False
+        '
+        'picFier
+        '
+        Me.picFier.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.picFier.Image = CType(resources.GetObject("picFier.Image"), System.Drawing.Image)
+        Me.picFier.Location = New System.Drawing.Point(2, 2)
+        Me.picFier.Name = "picFier"
+        Me.picFier.Size = New System.Drawing.Size(596, 596)
+        Me.picFier.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.picFier.TabIndex = 3657
+        Me.picFier.TabStop = False
+        Me.picFier.Visible = False
+        '
+        'picSip
+        '
+        Me.picSip.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.picSip.Image = CType(resources.GetObject("picSip.Image"), System.Drawing.Image)
+        Me.picSip.Location = New System.Drawing.Point(2, 2)
+        Me.picSip.Name = "picSip"
+        Me.picSip.Size = New System.Drawing.Size(596, 596)
+        Me.picSip.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.picSip.TabIndex = 3656
+        Me.picSip.TabStop = False
+        Me.picSip.Visible = False
+        '
+        'PictureBox1
+        '
+        Me.PictureBox1.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.PictureBox1.Location = New System.Drawing.Point(2, 2)
+        Me.PictureBox1.Name = "PictureBox1"
+        Me.PictureBox1.Size = New System.Drawing.Size(532, 596)
+        Me.PictureBox1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox1.TabIndex = 3655
+        Me.PictureBox1.TabStop = False
+        '
+        'lbEv1
+        '
+        Me.lbEv1.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.lbEv1.Font = New System.Drawing.Font("Arial", 36.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbEv1.ForeColor = System.Drawing.Color.Red
+        Me.lbEv1.Location = New System.Drawing.Point(587, 3)
+        Me.lbEv1.Name = "lbEv1"
+        Me.lbEv1.Size = New System.Drawing.Size(378, 300)
+        Me.lbEv1.TabIndex = 3646
+        Me.lbEv1.TextAlign = System.Drawing.ContentAlignment.BottomCenter
+        '
+        'lbEv2
+        '
+        Me.lbEv2.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.lbEv2.Font = New System.Drawing.Font("Arial", 36.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbEv2.ForeColor = System.Drawing.Color.Red
+        Me.lbEv2.Location = New System.Drawing.Point(599, 302)
+        Me.lbEv2.Name = "lbEv2"
+        Me.lbEv2.Size = New System.Drawing.Size(378, 127)
+        Me.lbEv2.TabIndex = 3645
+        Me.lbEv2.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        '
+        'lbEv3
+        '
+        Me.lbEv3.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.lbEv3.Font = New System.Drawing.Font("Arial", 27.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbEv3.ForeColor = System.Drawing.Color.Blue
+        Me.lbEv3.Location = New System.Drawing.Point(599, 422)
+        Me.lbEv3.Name = "lbEv3"
+        Me.lbEv3.Size = New System.Drawing.Size(378, 175)
+        Me.lbEv3.TabIndex = 3644
+        Me.lbEv3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'deeltafels_3
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.SystemColors.GradientInactiveCaption
+        Me.ClientSize = New System.Drawing.Size(1000, 681)
+        Me.ControlBox = False
+        Me.Controls.Add(Me.evaluatiepanel)
+        Me.Controls.Add(Me.webpanel)
+        Me.Controls.Add(Me.naampanel)
+        Me.Controls.Add(Me.auteurspanel)
+        Me.Controls.Add(Me.btStop)
+        Me.Controls.Add(Me.tb0)
+        Me.Controls.Add(Me.goedx)
+        Me.Controls.Add(Me.foutx)
+        Me.Controls.Add(Me.goed3a)
+        Me.Controls.Add(Me.fout1a)
+        Me.Controls.Add(Me.goed2a)
+        Me.Controls.Add(Me.goed1a)
+        Me.Controls.Add(Me.raad3)
+        Me.Controls.Add(Me.raad2)
+        Me.Controls.Add(Me.raad1)
+        Me.Controls.Add(Me.raad0)
+        Me.Controls.Add(Me.Klik)
+        Me.Controls.Add(Me.lbKlik)
+        Me.Controls.Add(Me.punten)
+        Me.Controls.Add(Me.Panel1)
+        Me.Controls.Add(Me.Panel2)
+        Me.Controls.Add(Me.uit)
+        Me.Controls.Add(Me.aan)
+        Me.Controls.Add(Me.btUit)
+        Me.Controls.Add(Me.btAan)
+        Me.Controls.Add(Me.audio)
+        Me.Controls.Add(Me.auteur1)
+        Me.Controls.Add(Me.webstek)
+        Me.Controls.Add(Me.MenuStrip1)
+        Me.MainMenuStrip = Me.MenuStrip1
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "deeltafels_3"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "De deeltafels van  3 - 4 - 6   en de omkeringen, bijvoorbeeld  40 : 4   =   10  " & _
+            " en  40 : 10   =   4."
+        Me.MenuStrip1.ResumeLayout(False)
+        Me.MenuStrip1.PerformLayout()
+        CType(Me.audio, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.aan, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.Panel2.ResumeLayout(False)
+        Me.hulp.ResumeLayout(False)
+        Me.Panel1.ResumeLayout(False)
+        Me.Panel12.ResumeLayout(False)
+        CType(Me.fout1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.goed1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.goed2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.goed3, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.Klik.ResumeLayout(False)
+        Me.punten.ResumeLayout(False)
+        Me.punten.PerformLayout()
+        CType(Me.goed3a, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.fout1a, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.goed2a, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.goed1a, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.goedx, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.foutx, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.auteurspanel.ResumeLayout(False)
+        Me.infopanel.ResumeLayout(False)
+        Me.infopanel.PerformLayout()
+        Me.naampanel.ResumeLayout(False)
+        Me.naampanel.PerformLayout()
+        Me.Panelx.ResumeLayout(False)
+        Me.Panelx.PerformLayout()
+        Me.Panely.ResumeLayout(False)
+        CType(Me.pic, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.webpanel.ResumeLayout(False)
+        Me.webpanel.PerformLayout()
+        CType(Me.AxWindowsMediaPlayer1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.evaluatiepanel.ResumeLayout(False)
+        CType(Me.picBlij, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.picFier, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.picSip, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+End Class

@@ -1,0 +1,4 @@
+Partial Class deel_rest
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,142 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Public Class pv_vt_rijden
+    Inherits System.Windows.Forms.Form
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents mnRapport As System.Windows.Forms.ToolStripMenuItem
+    ''' <summary>
+    ''' Process raises Exited only when its EnableRaisingEvents property is True. Handlers bound
+    ''' through WithEvents stay silent otherwise.
+    ''' </summary>
+    Friend WithEvents ProcessRapport As System.Diagnostics.Process
+    Friend WithEvents pv0 As System.Windows.Forms.Label
+    Friend WithEvents vb As System.Windows.Forms.Label
+    Friend WithEvents ik2 As System.Windows.Forms.Label
+    Friend WithEvents ik1 As System.Windows.Forms.Label
+    Friend WithEvents uitgang2x As System.Windows.Forms.Label
+    Friend WithEvents uitgang1x As System.Windows.Forms.Label
+    Friend WithEvents stam2x As System.Windows.Forms.Label
+    Friend WithEvents uitgang2a As System.Windows.Forms.TextBox
+    Friend WithEvents stam2a As System.Windows.Forms.TextBox
+    Friend WithEvents uitgang1a As System.Windows.Forms.TextBox
+    Friend WithEvents infini As System.Windows.Forms.Label
+    Friend WithEvents stam1a As System.Windows.Forms.TextBox
+    Friend WithEvents dus As System.Windows.Forms.Label
+    Friend WithEvents uitgang As System.Windows.Forms.Label
+    Friend WithEvents stam As System.Windows.Forms.Label
+    Friend WithEvents plus As System.Windows.Forms.Label
+    Friend WithEvents Panel2a As System.Windows.Forms.Panel
+    Friend WithEvents vorm3d As System.Windows.Forms.Label
+    Friend WithEvents vorm2d As System.Windows.Forms.Label
+    Friend WithEvents vorm1d As System.Windows.Forms.Label
+    Friend WithEvents vorm3c As System.Windows.Forms.Label
+    Friend WithEvents vorm2c As System.Windows.Forms.Label
+    Friend WithEvents vorm1c As System.Windows.Forms.Label
+    Friend WithEvents vorm2b As System.Windows.Forms.Label
+    Friend WithEvents vorm3b As System.Windows.Forms.Label
+    Friend WithEvents vorm1b As System.Windows.Forms.Label
+    Friend WithEvents vorm3a As System.Windows.Forms.Label
+    Friend WithEvents vorm2a As System.Windows.Forms.Label
+    Friend WithEvents vorm1a As System.Windows.Forms.Label
+    Friend WithEvents lb1 As System.Windows.Forms.Label
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents goed1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents goed2 As System.Windows.Forms.PictureBox
+    Friend WithEvents btWissen As System.Windows.Forms.Button
+    Friend WithEvents btVerbeter As System.Windows.Forms.Button
+    Friend WithEvents goed3 As System.Windows.Forms.PictureBox
+    Friend WithEvents webpanel As System.Windows.Forms.Panel
+    Friend WithEvents btCyronoStop As System.Windows.Forms.Button
+    Friend WithEvents tbCyrono As System.Windows.Forms.TextBox
+    ''' <summary>
+    ''' WebBrowser hosts a COM browser engine and needs the form to run on an STA thread. Windows
+    ''' Forms sets this up by default on the main thread.
+    ''' </summary>
+    Friend WithEvents Cyrono As System.Windows.Forms.WebBrowser
+    Friend WithEvents evaluatiepanel As System.Windows.Forms.Panel
+    Friend WithEvents picBlij As System.Windows.Forms.PictureBox
+    Friend WithEvents picFier As System.Windows.Forms.PictureBox
+    Friend WithEvents picSip As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents lbEv1 As System.Windows.Forms.Label
+    Friend WithEvents lbEv2 As System.Windows.Forms.Label
+    Friend WithEvents lbEv3 As System.Windows.Forms.Label
+    Friend WithEvents punten As System.Windows.Forms.Panel
+    Friend WithEvents lbTel8 As System.Windows.Forms.Label
+    Friend WithEvents lbTel5 As System.Windows.Forms.Label
+    Friend WithEvents lbTel6 As System.Windows.Forms.Label
+    Friend WithEvents lbTel7 As System.Windows.Forms.Label
+    Friend WithEvents lbTel4 As System.Windows.Forms.Label
+    Friend WithEvents Label54 As System.Windows.Forms.Label
+    Friend WithEvents lbOp As System.Windows.Forms.Label
+    Friend WithEvents lbTel1 As System.Windows.Forms.Label
+    Friend WithEvents Label52 As System.Windows.Forms.Label
+    Friend WithEvents lbTel2 As System.Windows.Forms.Label
+    Friend WithEvents lbTel3 As System.Windows.Forms.Label
+    Friend WithEvents Label55 As System.Windows.Forms.Label
+    Friend WithEvents lbTot As System.Windows.Forms.Label
+    Friend WithEvents lbGoed As System.Windows.Forms.Label
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents lbFout As System.Windows.Forms.Label
+    Friend WithEvents naampanel As System.Windows.Forms.Panel
+    Friend WithEvents Panelx As System.Windows.Forms.Panel
+    Friend WithEvents btOK As System.Windows.Forms.Button
+    Friend WithEvents btSluit As System.Windows.Forms.Button
+    Friend WithEvents Raad As System.Windows.Forms.Label
+    Friend WithEvents Naam1 As System.Windows.Forms.Label
+    Friend WithEvents Naam4 As System.Windows.Forms.Label
+    Friend WithEvents Naam0 As System.Windows.Forms.Label
+    Friend WithEvents tbNaam As System.Windows.Forms.TextBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Naam3 As System.Windows.Forms.Label
+    Friend WithEvents tbFam As System.Windows.Forms.TextBox
+    Friend WithEvents Naam5 As System.Windows.Forms.Label
+    Friend WithEvents Naam2 As System.Windows.Forms.Label
+    Friend WithEvents Panely As System.Windows.Forms.Panel
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents pic As System.Windows.Forms.PictureBox
+    Friend WithEvents voldoende As System.Windows.Forms.Label
+    Friend WithEvents auteurspanel As System.Windows.Forms.Panel
+    Friend WithEvents uitleg As System.Windows.Forms.Panel
+    Friend WithEvents btgesloten As System.Windows.Forms.Button
+    Friend WithEvents uit8 As System.Windows.Forms.Label
+    Friend WithEvents uit7 As System.Windows.Forms.Label
+    Friend WithEvents uit6 As System.Windows.Forms.Label
+    Friend WithEvents uit4 As System.Windows.Forms.Label
+    Friend WithEvents uit2 As System.Windows.Forms.Label
+    Friend WithEvents uit3 As System.Windows.Forms.Label
+    Friend WithEvents uit1 As System.Windows.Forms.Label
+    Friend WithEvents uit5 As System.Windows.Forms.Label
+    Friend WithEvents infopanel As System.Windows.Forms.Panel
+    Friend WithEvents btSluiten As System.Windows.Forms.Button
+    Friend WithEvents lbInfo1 As System.Windows.Forms.Label
+    Friend WithEvents lbInfo3 As System.Windows.Forms.Label
+    Friend WithEvents lbInfo2 As System.Windows.Forms.Label
+    Friend WithEvents lbInfo4 As System.Windows.Forms.Label
+
+    ''' <summary>
+    ''' InitializeComponent must run before any member touches a control, because every field
+    ''' declared below has no initializer and stays Nothing until something assigns it.
+    ''' </summary>
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        ' AndAlso short-circuits, so components.Dispose is never called when components is
+        ' Nothing. Disposing is True only on an explicit Dispose call, not from the finalizer, and
+        ' only then may other managed objects be touched.
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        ' The base call runs on both paths, whatever disposing is, so the form always releases its
+        ' own resources even when components is Nothing.
+        MyBase.Dispose(disposing)
+    End Sub
+
+End Class

@@ -1,0 +1,2454 @@
+Partial Class maaltafels_4_5_6
+    Inherits System.Windows.Forms.Form
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(maaltafels_4_5_6))
+        Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
+        Me.mn0 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mn1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mn2 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mn3 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mn4 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mn5 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mn6 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mn7 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mn8 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mn9 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mn10 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnStop = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnInfo = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnAuteur = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Rapport = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnWebstek = New System.Windows.Forms.ToolStripMenuItem()
+        Me.raad3 = New System.Windows.Forms.Label()
+        Me.raad2 = New System.Windows.Forms.Label()
+        Me.raad1 = New System.Windows.Forms.Label()
+        Me.raad0 = New System.Windows.Forms.Label()
+        Me.goedx = New System.Windows.Forms.PictureBox()
+        Me.foutx = New System.Windows.Forms.PictureBox()
+        Me.Timer100 = New System.Windows.Forms.Timer(Me.components)
+        Me.Timer1500 = New System.Windows.Forms.Timer(Me.components)
+        Me.auteur1 = New System.Windows.Forms.Label()
+        Me.webstek = New System.Windows.Forms.Label()
+        Me.lbKlik = New System.Windows.Forms.Label()
+        Me.Klik = New System.Windows.Forms.Panel()
+        Me.KlikX = New System.Windows.Forms.Label()
+        Me.klik10 = New System.Windows.Forms.Label()
+        Me.Klik9 = New System.Windows.Forms.Label()
+        Me.Klik8 = New System.Windows.Forms.Label()
+        Me.Klik7 = New System.Windows.Forms.Label()
+        Me.Klik6 = New System.Windows.Forms.Label()
+        Me.Klik5 = New System.Windows.Forms.Label()
+        Me.Klik4 = New System.Windows.Forms.Label()
+        Me.Klik3 = New System.Windows.Forms.Label()
+        Me.Klik2 = New System.Windows.Forms.Label()
+        Me.Klik1 = New System.Windows.Forms.Label()
+        Me.Klik0 = New System.Windows.Forms.Label()
+        Me.Panel2 = New System.Windows.Forms.Panel()
+        Me.Panel02 = New System.Windows.Forms.Panel()
+        Me.titel = New System.Windows.Forms.Label()
+        Me.hulp = New System.Windows.Forms.Label()
+        Me.goed1a = New System.Windows.Forms.PictureBox()
+        Me.goed2a = New System.Windows.Forms.PictureBox()
+        Me.is4 = New System.Windows.Forms.Label()
+        Me.is3 = New System.Windows.Forms.Label()
+        Me.is2 = New System.Windows.Forms.Label()
+        Me.is1 = New System.Windows.Forms.Label()
+        Me.weet = New System.Windows.Forms.Label()
+        Me.raad1x = New System.Windows.Forms.Label()
+        Me.oef = New System.Windows.Forms.Label()
+        Me.dus = New System.Windows.Forms.Label()
+        Me.stap2 = New System.Windows.Forms.Label()
+        Me.stap1 = New System.Windows.Forms.Label()
+        Me.raad2x = New System.Windows.Forms.Label()
+        Me.Panel5 = New System.Windows.Forms.Panel()
+        Me.T4 = New System.Windows.Forms.TextBox()
+        Me.Panel6 = New System.Windows.Forms.Panel()
+        Me.keer4 = New System.Windows.Forms.Label()
+        Me.fac8 = New System.Windows.Forms.Label()
+        Me.fac7 = New System.Windows.Forms.Label()
+        Me.Panel2a6 = New System.Windows.Forms.Panel()
+        Me.T3 = New System.Windows.Forms.TextBox()
+        Me.Panel2a5 = New System.Windows.Forms.Panel()
+        Me.T1 = New System.Windows.Forms.TextBox()
+        Me.Panel2a4 = New System.Windows.Forms.Panel()
+        Me.fac4 = New System.Windows.Forms.TextBox()
+        Me.fac3 = New System.Windows.Forms.TextBox()
+        Me.keer2 = New System.Windows.Forms.Label()
+        Me.Panel2a3 = New System.Windows.Forms.Panel()
+        Me.groep = New System.Windows.Forms.TextBox()
+        Me.teken = New System.Windows.Forms.TextBox()
+        Me.T2 = New System.Windows.Forms.TextBox()
+        Me.Panel2a2 = New System.Windows.Forms.Panel()
+        Me.fac5 = New System.Windows.Forms.TextBox()
+        Me.keer3 = New System.Windows.Forms.Label()
+        Me.fac6 = New System.Windows.Forms.Label()
+        Me.Panel2a1 = New System.Windows.Forms.Panel()
+        Me.keer1 = New System.Windows.Forms.Label()
+        Me.fac2 = New System.Windows.Forms.Label()
+        Me.fac1 = New System.Windows.Forms.Label()
+        Me.goed1 = New System.Windows.Forms.PictureBox()
+        Me.goed2 = New System.Windows.Forms.PictureBox()
+        Me.tb0 = New System.Windows.Forms.TextBox()
+        Me.btStop = New System.Windows.Forms.Button()
+        Me.uit = New System.Windows.Forms.Label()
+        Me.aan = New System.Windows.Forms.PictureBox()
+        Me.btUit = New System.Windows.Forms.Button()
+        Me.btAan = New System.Windows.Forms.Button()
+        Me.audio = New AxWMPLib.AxWindowsMediaPlayer()
+        Me.Timer80 = New System.Windows.Forms.Timer(Me.components)
+        Me.ProcessRapport = New System.Diagnostics.Process()
+        Me.punten = New System.Windows.Forms.Panel()
+        Me.lbTel11 = New System.Windows.Forms.Label()
+        Me.lbTel10 = New System.Windows.Forms.Label()
+        Me.lbTel8 = New System.Windows.Forms.Label()
+        Me.lbTel9 = New System.Windows.Forms.Label()
+        Me.lbTel5 = New System.Windows.Forms.Label()
+        Me.lbTel6 = New System.Windows.Forms.Label()
+        Me.lbTel7 = New System.Windows.Forms.Label()
+        Me.lbTel4 = New System.Windows.Forms.Label()
+        Me.Label54 = New System.Windows.Forms.Label()
+        Me.lbOp = New System.Windows.Forms.Label()
+        Me.lbTel1 = New System.Windows.Forms.Label()
+        Me.Label52 = New System.Windows.Forms.Label()
+        Me.lbTel2 = New System.Windows.Forms.Label()
+        Me.lbTel3 = New System.Windows.Forms.Label()
+        Me.Label55 = New System.Windows.Forms.Label()
+        Me.lbTot = New System.Windows.Forms.Label()
+        Me.lbGoed = New System.Windows.Forms.Label()
+        Me.Label53 = New System.Windows.Forms.Label()
+        Me.lbFout = New System.Windows.Forms.Label()
+        Me.lb1 = New System.Windows.Forms.Label()
+        Me.lb9 = New System.Windows.Forms.Label()
+        Me.lb5 = New System.Windows.Forms.Label()
+        Me.lb4 = New System.Windows.Forms.Label()
+        Me.lb3 = New System.Windows.Forms.Label()
+        Me.lb17 = New System.Windows.Forms.Label()
+        Me.lb13 = New System.Windows.Forms.Label()
+        Me.lb16 = New System.Windows.Forms.Label()
+        Me.lb15 = New System.Windows.Forms.Label()
+        Me.lb14 = New System.Windows.Forms.Label()
+        Me.lb20 = New System.Windows.Forms.Label()
+        Me.lb19 = New System.Windows.Forms.Label()
+        Me.lb18 = New System.Windows.Forms.Label()
+        Me.lb12 = New System.Windows.Forms.Label()
+        Me.lb11 = New System.Windows.Forms.Label()
+        Me.lb10 = New System.Windows.Forms.Label()
+        Me.lb8 = New System.Windows.Forms.Label()
+        Me.lb7 = New System.Windows.Forms.Label()
+        Me.lb6 = New System.Windows.Forms.Label()
+        Me.lb2 = New System.Windows.Forms.Label()
+        Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.evaluatiepanel = New System.Windows.Forms.Panel()
+        Me.picBlij = New System.Windows.Forms.PictureBox()
+        Me.picFier = New System.Windows.Forms.PictureBox()
+        Me.picSip = New System.Windows.Forms.PictureBox()
+        Me.PictureBox1 = New System.Windows.Forms.PictureBox()
+        Me.lbEv1 = New System.Windows.Forms.Label()
+        Me.lbEv2 = New System.Windows.Forms.Label()
+        Me.lbEv3 = New System.Windows.Forms.Label()
+        Me.webpanel = New System.Windows.Forms.Panel()
+        Me.AxWindowsMediaPlayer1 = New AxWMPLib.AxWindowsMediaPlayer()
+        Me.btCyronoStop = New System.Windows.Forms.Button()
+        Me.tbCyrono = New System.Windows.Forms.TextBox()
+        Me.Cyrono = New System.Windows.Forms.WebBrowser()
+        Me.naampanel = New System.Windows.Forms.Panel()
+        Me.tijd = New System.Windows.Forms.Label()
+        Me.tempo = New System.Windows.Forms.Label()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.Panelx = New System.Windows.Forms.Panel()
+        Me.btOK = New System.Windows.Forms.Button()
+        Me.btSluit = New System.Windows.Forms.Button()
+        Me.Raad = New System.Windows.Forms.Label()
+        Me.Naam1 = New System.Windows.Forms.Label()
+        Me.Naam4 = New System.Windows.Forms.Label()
+        Me.Naam0 = New System.Windows.Forms.Label()
+        Me.tbNaam = New System.Windows.Forms.TextBox()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.Naam3 = New System.Windows.Forms.Label()
+        Me.tbFam = New System.Windows.Forms.TextBox()
+        Me.Naam5 = New System.Windows.Forms.Label()
+        Me.Naam2 = New System.Windows.Forms.Label()
+        Me.Panely = New System.Windows.Forms.Panel()
+        Me.pic = New System.Windows.Forms.PictureBox()
+        Me.voldoende = New System.Windows.Forms.Label()
+        Me.auteurspanel = New System.Windows.Forms.Panel()
+        Me.infopanel = New System.Windows.Forms.Panel()
+        Me.btSluiten = New System.Windows.Forms.Button()
+        Me.lbInfo1 = New System.Windows.Forms.Label()
+        Me.lbInfo3 = New System.Windows.Forms.Label()
+        Me.lbInfo2 = New System.Windows.Forms.Label()
+        Me.lbInfo4 = New System.Windows.Forms.Label()
+        Me.fout1 = New System.Windows.Forms.PictureBox()
+        Me.MenuStrip1.SuspendLayout()
+        CType(Me.goedx, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.foutx, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.Klik.SuspendLayout()
+        Me.Panel2.SuspendLayout()
+        Me.Panel02.SuspendLayout()
+        CType(Me.goed1a, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.goed2a, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.Panel5.SuspendLayout()
+        Me.Panel6.SuspendLayout()
+        Me.Panel2a6.SuspendLayout()
+        Me.Panel2a5.SuspendLayout()
+        Me.Panel2a4.SuspendLayout()
+        Me.Panel2a3.SuspendLayout()
+        Me.Panel2a2.SuspendLayout()
+        Me.Panel2a1.SuspendLayout()
+        CType(Me.goed1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.goed2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.aan, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.audio, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.punten.SuspendLayout()
+        Me.Panel1.SuspendLayout()
+        Me.evaluatiepanel.SuspendLayout()
+        CType(Me.picBlij, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.picFier, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.picSip, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.webpanel.SuspendLayout()
+        CType(Me.AxWindowsMediaPlayer1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.naampanel.SuspendLayout()
+        Me.Panelx.SuspendLayout()
+        Me.Panely.SuspendLayout()
+        CType(Me.pic, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.auteurspanel.SuspendLayout()
+        Me.infopanel.SuspendLayout()
+        CType(Me.fout1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'MenuStrip1
+        '
+        Me.MenuStrip1.BackColor = System.Drawing.SystemColors.GradientActiveCaption
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mn0, Me.mnInfo})
+        Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
+        Me.MenuStrip1.Name = "MenuStrip1"
+        Me.MenuStrip1.Size = New System.Drawing.Size(1000, 27)
+        Me.MenuStrip1.TabIndex = 0
+        Me.MenuStrip1.Text = "MenuStrip1"
+        '
+        'mn0
+        '
+        Me.mn0.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mn1, Me.mn2, Me.mn3, Me.mn4, Me.mn5, Me.mn6, Me.mn7, Me.mn8, Me.mn9, Me.mn10, Me.mnStop})
+        Me.mn0.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.mn0.Name = "mn0"
+        Me.mn0.Size = New System.Drawing.Size(59, 23)
+        Me.mn0.Text = "Menu"
+        '
+        'mn1
+        '
+        Me.mn1.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.mn1.Name = "mn1"
+        Me.mn1.Size = New System.Drawing.Size(825, 22)
+        Me.mn1.Text = "  1. Bij 20 maaltafelproducten van 5 en de omkeringen op de passende productgeta" & _
+    "llen klikken."
+        '
+        'mn2
+        '
+        Me.mn2.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.mn2.Name = "mn2"
+        Me.mn2.Size = New System.Drawing.Size(825, 22)
+        Me.mn2.Text = "  2. Bij 20 maaltafelproducten van 5 en de omkeringen  de productgetallen vormen " & _
+    "door op de passende cijfers  te klikken."
+        '
+        'mn3
+        '
+        Me.mn3.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.mn3.Name = "mn3"
+        Me.mn3.Size = New System.Drawing.Size(825, 22)
+        Me.mn3.Text = "  3. Bij 20 maaltafelproducten van 6 en de omkeringen  de productgetallen vinden " & _
+    "door een groepje meer te nemen."
+        '
+        'mn4
+        '
+        Me.mn4.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.mn4.Name = "mn4"
+        Me.mn4.Size = New System.Drawing.Size(825, 22)
+        Me.mn4.Text = "  4. Bij 20 maaltafelproducten van 6 en de omkeringen  op de passende productgeta" & _
+    "llen klikken."
+        '
+        'mn5
+        '
+        Me.mn5.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.mn5.Name = "mn5"
+        Me.mn5.Size = New System.Drawing.Size(825, 22)
+        Me.mn5.Text = "  5. Bij 20 maaltafelproducten van 6 en de omkeringen  de productgetallen vormen " & _
+    "door op de passende cijfers  te klikken."
+        '
+        'mn6
+        '
+        Me.mn6.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.mn6.Name = "mn6"
+        Me.mn6.Size = New System.Drawing.Size(825, 22)
+        Me.mn6.Text = "  6. Bij 20 maaltafelproducten van 4 en de omkeringen  de productgetallen vinden " & _
+    "door een groepje minder te nemen."
+        '
+        'mn7
+        '
+        Me.mn7.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.mn7.Name = "mn7"
+        Me.mn7.Size = New System.Drawing.Size(825, 22)
+        Me.mn7.Text = "  7. Bij 20 maaltafelproducten van 4 en de omkeringen  op de passende productgeta" & _
+    "llen klikken."
+        '
+        'mn8
+        '
+        Me.mn8.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.mn8.Name = "mn8"
+        Me.mn8.Size = New System.Drawing.Size(825, 22)
+        Me.mn8.Text = "  8. Bij 20 maaltafelproducten van 4 en de omkeringen  de productgetallen vormen " & _
+    "door op de passende cijfers  te klikken."
+        '
+        'mn9
+        '
+        Me.mn9.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.mn9.Name = "mn9"
+        Me.mn9.Size = New System.Drawing.Size(825, 22)
+        Me.mn9.Text = "  9. Bij 40 maaltafelproducten van 4, 5 en 6 en de omkeringen   de productgetalle" & _
+    "n vormen door op de passende cijfers  te klikken."
+        '
+        'mn10
+        '
+        Me.mn10.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.mn10.Name = "mn10"
+        Me.mn10.Size = New System.Drawing.Size(825, 22)
+        Me.mn10.Text = "10. Bij 40 productgetallen van de maaltafels van 4, 5 en 6 en de omkeringen  de o" & _
+    "ntbrekende factor aanklikken."
+        '
+        'mnStop
+        '
+        Me.mnStop.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.mnStop.Name = "mnStop"
+        Me.mnStop.Size = New System.Drawing.Size(825, 22)
+        Me.mnStop.Text = "      Stoppen"
+        '
+        'mnInfo
+        '
+        Me.mnInfo.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnAuteur, Me.Rapport, Me.mnWebstek})
+        Me.mnInfo.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.mnInfo.Name = "mnInfo"
+        Me.mnInfo.Size = New System.Drawing.Size(50, 23)
+        Me.mnInfo.Text = "Info"
+        '
+        'mnAuteur
+        '
+        Me.mnAuteur.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.mnAuteur.Name = "mnAuteur"
+        Me.mnAuteur.Size = New System.Drawing.Size(188, 22)
+        Me.mnAuteur.Text = "Auteur"
+        '
+        'Rapport
+        '
+        Me.Rapport.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Rapport.Name = "Rapport"
+        Me.Rapport.Size = New System.Drawing.Size(188, 22)
+        Me.Rapport.Text = "Rapport"
+        '
+        'mnWebstek
+        '
+        Me.mnWebstek.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.mnWebstek.Name = "mnWebstek"
+        Me.mnWebstek.Size = New System.Drawing.Size(188, 22)
+        Me.mnWebstek.Text = "Webstek  CYRONO"
+        '
+        'raad3
+        '
+        Me.raad3.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.raad3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.raad3.Cursor = System.Windows.Forms.Cursors.No
+        Me.raad3.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.raad3.ForeColor = System.Drawing.Color.Black
+        Me.raad3.Location = New System.Drawing.Point(10, 575)
+        Me.raad3.Name = "raad3"
+        Me.raad3.Size = New System.Drawing.Size(980, 50)
+        Me.raad3.TabIndex = 4304
+        Me.raad3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.raad3.Visible = False
+        '
+        'raad2
+        '
+        Me.raad2.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.raad2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.raad2.Cursor = System.Windows.Forms.Cursors.No
+        Me.raad2.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.raad2.ForeColor = System.Drawing.Color.Blue
+        Me.raad2.Location = New System.Drawing.Point(10, 575)
+        Me.raad2.Name = "raad2"
+        Me.raad2.Size = New System.Drawing.Size(980, 50)
+        Me.raad2.TabIndex = 4303
+        Me.raad2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.raad2.Visible = False
+        '
+        'raad1
+        '
+        Me.raad1.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.raad1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.raad1.Cursor = System.Windows.Forms.Cursors.No
+        Me.raad1.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.raad1.ForeColor = System.Drawing.Color.Purple
+        Me.raad1.Location = New System.Drawing.Point(10, 575)
+        Me.raad1.Name = "raad1"
+        Me.raad1.Size = New System.Drawing.Size(980, 50)
+        Me.raad1.TabIndex = 4302
+        Me.raad1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.raad1.Visible = False
+        '
+        'raad0
+        '
+        Me.raad0.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.raad0.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.raad0.Cursor = System.Windows.Forms.Cursors.No
+        Me.raad0.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.raad0.ForeColor = System.Drawing.Color.Red
+        Me.raad0.Location = New System.Drawing.Point(10, 575)
+        Me.raad0.Name = "raad0"
+        Me.raad0.Size = New System.Drawing.Size(980, 50)
+        Me.raad0.TabIndex = 4301
+        Me.raad0.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'goedx
+        '
+        Me.goedx.BackColor = System.Drawing.SystemColors.Control
+        Me.goedx.Image = CType(resources.GetObject("goedx.Image"), System.Drawing.Image)
+        Me.goedx.Location = New System.Drawing.Point(910, 645)
+        Me.goedx.Name = "goedx"
+        Me.goedx.Size = New System.Drawing.Size(10, 10)
+        Me.goedx.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.goedx.TabIndex = 4312
+        Me.goedx.TabStop = False
+        Me.goedx.Visible = False
+        '
+        'foutx
+        '
+        Me.foutx.BackColor = System.Drawing.SystemColors.Control
+        Me.foutx.Image = CType(resources.GetObject("foutx.Image"), System.Drawing.Image)
+        Me.foutx.Location = New System.Drawing.Point(940, 645)
+        Me.foutx.Name = "foutx"
+        Me.foutx.Size = New System.Drawing.Size(10, 10)
+        Me.foutx.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.foutx.TabIndex = 4311
+        Me.foutx.TabStop = False
+        Me.foutx.Visible = False
+        '
+        'Timer100
+        '
+        Me.Timer100.Enabled = True
+        '
+        'Timer1500
+        '
+        Me.Timer1500.Interval = 1500
+        '
+        'auteur1
+        '
+        Me.auteur1.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.auteur1.Cursor = System.Windows.Forms.Cursors.No
+        Me.auteur1.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.auteur1.ForeColor = System.Drawing.Color.White
+        Me.auteur1.Location = New System.Drawing.Point(860, 2)
+        Me.auteur1.Name = "auteur1"
+        Me.auteur1.Size = New System.Drawing.Size(24, 24)
+        Me.auteur1.TabIndex = 4319
+        Me.auteur1.Text = "©"
+        Me.auteur1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'webstek
+        '
+        Me.webstek.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.webstek.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.webstek.Font = New System.Drawing.Font("Monotype Corsiva", 14.25!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.webstek.ForeColor = System.Drawing.Color.White
+        Me.webstek.Location = New System.Drawing.Point(885, 2)
+        Me.webstek.Name = "webstek"
+        Me.webstek.Size = New System.Drawing.Size(100, 24)
+        Me.webstek.TabIndex = 4318
+        Me.webstek.Text = "Alderix Ixnerio"
+        Me.webstek.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        '
+        'lbKlik
+        '
+        Me.lbKlik.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.lbKlik.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lbKlik.Cursor = System.Windows.Forms.Cursors.No
+        Me.lbKlik.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbKlik.ForeColor = System.Drawing.Color.Red
+        Me.lbKlik.Location = New System.Drawing.Point(891, 32)
+        Me.lbKlik.Name = "lbKlik"
+        Me.lbKlik.Size = New System.Drawing.Size(100, 80)
+        Me.lbKlik.TabIndex = 4321
+        Me.lbKlik.Text = "Klik op het juiste getal."
+        Me.lbKlik.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Klik
+        '
+        Me.Klik.BackColor = System.Drawing.Color.Blue
+        Me.Klik.Controls.Add(Me.KlikX)
+        Me.Klik.Controls.Add(Me.klik10)
+        Me.Klik.Controls.Add(Me.Klik9)
+        Me.Klik.Controls.Add(Me.Klik8)
+        Me.Klik.Controls.Add(Me.Klik7)
+        Me.Klik.Controls.Add(Me.Klik6)
+        Me.Klik.Controls.Add(Me.Klik5)
+        Me.Klik.Controls.Add(Me.Klik4)
+        Me.Klik.Controls.Add(Me.Klik3)
+        Me.Klik.Controls.Add(Me.Klik2)
+        Me.Klik.Controls.Add(Me.Klik1)
+        Me.Klik.Controls.Add(Me.Klik0)
+        Me.Klik.Cursor = System.Windows.Forms.Cursors.No
+        Me.Klik.Location = New System.Drawing.Point(911, 120)
+        Me.Klik.Name = "Klik"
+        Me.Klik.Size = New System.Drawing.Size(65, 444)
+        Me.Klik.TabIndex = 4356
+        '
+        'KlikX
+        '
+        Me.KlikX.BackColor = System.Drawing.SystemColors.Highlight
+        Me.KlikX.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.KlikX.Cursor = System.Windows.Forms.Cursors.No
+        Me.KlikX.Font = New System.Drawing.Font("Arial", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.KlikX.ForeColor = System.Drawing.Color.White
+        Me.KlikX.Location = New System.Drawing.Point(2, 2)
+        Me.KlikX.Name = "KlikX"
+        Me.KlikX.Size = New System.Drawing.Size(61, 440)
+        Me.KlikX.TabIndex = 4373
+        Me.KlikX.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.KlikX.Visible = False
+        '
+        'klik10
+        '
+        Me.klik10.BackColor = System.Drawing.SystemColors.HotTrack
+        Me.klik10.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.klik10.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.klik10.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.klik10.ForeColor = System.Drawing.Color.White
+        Me.klik10.Location = New System.Drawing.Point(2, 402)
+        Me.klik10.Name = "klik10"
+        Me.klik10.Size = New System.Drawing.Size(61, 40)
+        Me.klik10.TabIndex = 4372
+        Me.klik10.Text = "10"
+        Me.klik10.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Klik9
+        '
+        Me.Klik9.BackColor = System.Drawing.SystemColors.HotTrack
+        Me.Klik9.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Klik9.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Klik9.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Klik9.ForeColor = System.Drawing.Color.White
+        Me.Klik9.Location = New System.Drawing.Point(2, 362)
+        Me.Klik9.Name = "Klik9"
+        Me.Klik9.Size = New System.Drawing.Size(61, 40)
+        Me.Klik9.TabIndex = 914
+        Me.Klik9.Text = "9"
+        Me.Klik9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Klik8
+        '
+        Me.Klik8.BackColor = System.Drawing.SystemColors.HotTrack
+        Me.Klik8.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Klik8.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Klik8.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Klik8.ForeColor = System.Drawing.Color.White
+        Me.Klik8.Location = New System.Drawing.Point(2, 322)
+        Me.Klik8.Name = "Klik8"
+        Me.Klik8.Size = New System.Drawing.Size(61, 40)
+        Me.Klik8.TabIndex = 913
+        Me.Klik8.Text = "8"
+        Me.Klik8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Klik7
+        '
+        Me.Klik7.BackColor = System.Drawing.SystemColors.HotTrack
+        Me.Klik7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Klik7.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Klik7.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Klik7.ForeColor = System.Drawing.Color.White
+        Me.Klik7.Location = New System.Drawing.Point(2, 282)
+        Me.Klik7.Name = "Klik7"
+        Me.Klik7.Size = New System.Drawing.Size(61, 40)
+        Me.Klik7.TabIndex = 912
+        Me.Klik7.Text = "7"
+        Me.Klik7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Klik6
+        '
+        Me.Klik6.BackColor = System.Drawing.SystemColors.HotTrack
+        Me.Klik6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Klik6.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Klik6.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Klik6.ForeColor = System.Drawing.Color.White
+        Me.Klik6.Location = New System.Drawing.Point(2, 242)
+        Me.Klik6.Name = "Klik6"
+        Me.Klik6.Size = New System.Drawing.Size(61, 40)
+        Me.Klik6.TabIndex = 911
+        Me.Klik6.Text = "6"
+        Me.Klik6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Klik5
+        '
+        Me.Klik5.BackColor = System.Drawing.SystemColors.HotTrack
+        Me.Klik5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Klik5.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Klik5.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Klik5.ForeColor = System.Drawing.Color.White
+        Me.Klik5.Location = New System.Drawing.Point(2, 202)
+        Me.Klik5.Name = "Klik5"
+        Me.Klik5.Size = New System.Drawing.Size(61, 40)
+        Me.Klik5.TabIndex = 910
+        Me.Klik5.Text = "5"
+        Me.Klik5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Klik4
+        '
+        Me.Klik4.BackColor = System.Drawing.SystemColors.HotTrack
+        Me.Klik4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Klik4.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Klik4.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Klik4.ForeColor = System.Drawing.Color.White
+        Me.Klik4.Location = New System.Drawing.Point(2, 162)
+        Me.Klik4.Name = "Klik4"
+        Me.Klik4.Size = New System.Drawing.Size(61, 40)
+        Me.Klik4.TabIndex = 909
+        Me.Klik4.Text = "4"
+        Me.Klik4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Klik3
+        '
+        Me.Klik3.BackColor = System.Drawing.SystemColors.HotTrack
+        Me.Klik3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Klik3.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Klik3.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Klik3.ForeColor = System.Drawing.Color.White
+        Me.Klik3.Location = New System.Drawing.Point(2, 122)
+        Me.Klik3.Name = "Klik3"
+        Me.Klik3.Size = New System.Drawing.Size(61, 40)
+        Me.Klik3.TabIndex = 908
+        Me.Klik3.Text = "3"
+        Me.Klik3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Klik2
+        '
+        Me.Klik2.BackColor = System.Drawing.SystemColors.HotTrack
+        Me.Klik2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Klik2.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Klik2.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Klik2.ForeColor = System.Drawing.Color.White
+        Me.Klik2.Location = New System.Drawing.Point(2, 82)
+        Me.Klik2.Name = "Klik2"
+        Me.Klik2.Size = New System.Drawing.Size(61, 40)
+        Me.Klik2.TabIndex = 907
+        Me.Klik2.Text = "2"
+        Me.Klik2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Klik1
+        '
+        Me.Klik1.BackColor = System.Drawing.SystemColors.HotTrack
+        Me.Klik1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Klik1.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Klik1.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Klik1.ForeColor = System.Drawing.Color.White
+        Me.Klik1.Location = New System.Drawing.Point(2, 42)
+        Me.Klik1.Name = "Klik1"
+        Me.Klik1.Size = New System.Drawing.Size(61, 40)
+        Me.Klik1.TabIndex = 906
+        Me.Klik1.Text = "1"
+        Me.Klik1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Klik0
+        '
+        Me.Klik0.BackColor = System.Drawing.SystemColors.HotTrack
+        Me.Klik0.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Klik0.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Klik0.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Klik0.ForeColor = System.Drawing.Color.White
+        Me.Klik0.Location = New System.Drawing.Point(2, 2)
+        Me.Klik0.Name = "Klik0"
+        Me.Klik0.Size = New System.Drawing.Size(61, 40)
+        Me.Klik0.TabIndex = 905
+        Me.Klik0.Text = "0"
+        Me.Klik0.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Panel2
+        '
+        Me.Panel2.BackColor = System.Drawing.Color.Black
+        Me.Panel2.Controls.Add(Me.Panel02)
+        Me.Panel2.Cursor = System.Windows.Forms.Cursors.No
+        Me.Panel2.Location = New System.Drawing.Point(13, 32)
+        Me.Panel2.Name = "Panel2"
+        Me.Panel2.Size = New System.Drawing.Size(980, 535)
+        Me.Panel2.TabIndex = 4357
+        Me.Panel2.Visible = False
+        '
+        'Panel02
+        '
+        Me.Panel02.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Panel02.Controls.Add(Me.titel)
+        Me.Panel02.Controls.Add(Me.hulp)
+        Me.Panel02.Controls.Add(Me.goed1a)
+        Me.Panel02.Controls.Add(Me.goed2a)
+        Me.Panel02.Controls.Add(Me.is4)
+        Me.Panel02.Controls.Add(Me.is3)
+        Me.Panel02.Controls.Add(Me.is2)
+        Me.Panel02.Controls.Add(Me.is1)
+        Me.Panel02.Controls.Add(Me.weet)
+        Me.Panel02.Controls.Add(Me.raad1x)
+        Me.Panel02.Controls.Add(Me.oef)
+        Me.Panel02.Controls.Add(Me.dus)
+        Me.Panel02.Controls.Add(Me.stap2)
+        Me.Panel02.Controls.Add(Me.stap1)
+        Me.Panel02.Controls.Add(Me.raad2x)
+        Me.Panel02.Controls.Add(Me.Panel5)
+        Me.Panel02.Controls.Add(Me.Panel6)
+        Me.Panel02.Controls.Add(Me.Panel2a6)
+        Me.Panel02.Controls.Add(Me.Panel2a5)
+        Me.Panel02.Controls.Add(Me.Panel2a4)
+        Me.Panel02.Controls.Add(Me.Panel2a3)
+        Me.Panel02.Controls.Add(Me.Panel2a2)
+        Me.Panel02.Controls.Add(Me.Panel2a1)
+        Me.Panel02.Location = New System.Drawing.Point(3, 3)
+        Me.Panel02.Name = "Panel02"
+        Me.Panel02.Size = New System.Drawing.Size(974, 529)
+        Me.Panel02.TabIndex = 1
+        '
+        'titel
+        '
+        Me.titel.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.titel.Cursor = System.Windows.Forms.Cursors.No
+        Me.titel.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.titel.ForeColor = System.Drawing.Color.White
+        Me.titel.Location = New System.Drawing.Point(312, 13)
+        Me.titel.Name = "titel"
+        Me.titel.Size = New System.Drawing.Size(347, 45)
+        Me.titel.TabIndex = 4321
+        Me.titel.Text = "Ik doe een groepje minder."
+        Me.titel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.titel.Visible = False
+        '
+        'hulp
+        '
+        Me.hulp.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.hulp.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.hulp.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.hulp.ForeColor = System.Drawing.Color.White
+        Me.hulp.Location = New System.Drawing.Point(711, 182)
+        Me.hulp.Name = "hulp"
+        Me.hulp.Size = New System.Drawing.Size(201, 44)
+        Me.hulp.TabIndex = 2831
+        Me.hulp.Text = "4 x 6  wordt  6 x  ... 4"
+        Me.hulp.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.hulp.Visible = False
+        '
+        'goed1a
+        '
+        Me.goed1a.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.goed1a.Image = CType(resources.GetObject("goed1a.Image"), System.Drawing.Image)
+        Me.goed1a.Location = New System.Drawing.Point(356, 160)
+        Me.goed1a.Name = "goed1a"
+        Me.goed1a.Size = New System.Drawing.Size(56, 56)
+        Me.goed1a.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.goed1a.TabIndex = 2830
+        Me.goed1a.TabStop = False
+        Me.goed1a.Visible = False
+        '
+        'goed2a
+        '
+        Me.goed2a.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.goed2a.Image = CType(resources.GetObject("goed2a.Image"), System.Drawing.Image)
+        Me.goed2a.Location = New System.Drawing.Point(572, 162)
+        Me.goed2a.Name = "goed2a"
+        Me.goed2a.Size = New System.Drawing.Size(56, 56)
+        Me.goed2a.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.goed2a.TabIndex = 2829
+        Me.goed2a.TabStop = False
+        Me.goed2a.Visible = False
+        '
+        'is4
+        '
+        Me.is4.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.is4.Font = New System.Drawing.Font("Arial", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.is4.ForeColor = System.Drawing.Color.Magenta
+        Me.is4.Location = New System.Drawing.Point(560, 474)
+        Me.is4.Name = "is4"
+        Me.is4.Size = New System.Drawing.Size(48, 32)
+        Me.is4.TabIndex = 2828
+        Me.is4.Text = "="
+        Me.is4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'is3
+        '
+        Me.is3.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.is3.Font = New System.Drawing.Font("Arial", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.is3.ForeColor = System.Drawing.Color.Magenta
+        Me.is3.Location = New System.Drawing.Point(560, 398)
+        Me.is3.Name = "is3"
+        Me.is3.Size = New System.Drawing.Size(48, 32)
+        Me.is3.TabIndex = 2827
+        Me.is3.Text = "="
+        Me.is3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'is2
+        '
+        Me.is2.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.is2.Font = New System.Drawing.Font("Arial", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.is2.ForeColor = System.Drawing.Color.Magenta
+        Me.is2.Location = New System.Drawing.Point(560, 316)
+        Me.is2.Name = "is2"
+        Me.is2.Size = New System.Drawing.Size(48, 32)
+        Me.is2.TabIndex = 2826
+        Me.is2.Text = "="
+        Me.is2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'is1
+        '
+        Me.is1.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.is1.Font = New System.Drawing.Font("Arial", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.is1.ForeColor = System.Drawing.Color.Magenta
+        Me.is1.Location = New System.Drawing.Point(560, 234)
+        Me.is1.Name = "is1"
+        Me.is1.Size = New System.Drawing.Size(48, 32)
+        Me.is1.TabIndex = 2825
+        Me.is1.Text = "="
+        Me.is1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'weet
+        '
+        Me.weet.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.weet.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.weet.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.weet.ForeColor = System.Drawing.Color.Blue
+        Me.weet.Location = New System.Drawing.Point(30, 230)
+        Me.weet.Name = "weet"
+        Me.weet.Size = New System.Drawing.Size(199, 35)
+        Me.weet.TabIndex = 2824
+        Me.weet.Text = "I k    w e e t :"
+        Me.weet.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'raad1x
+        '
+        Me.raad1x.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.raad1x.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.raad1x.ForeColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.raad1x.Location = New System.Drawing.Point(81, 69)
+        Me.raad1x.Name = "raad1x"
+        Me.raad1x.Size = New System.Drawing.Size(810, 40)
+        Me.raad1x.TabIndex = 2823
+        Me.raad1x.Text = "6 x 8  =  ?"
+        Me.raad1x.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'oef
+        '
+        Me.oef.BackColor = System.Drawing.SystemColors.HotTrack
+        Me.oef.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.oef.Font = New System.Drawing.Font("Arial", 27.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.oef.ForeColor = System.Drawing.Color.White
+        Me.oef.Location = New System.Drawing.Point(432, 164)
+        Me.oef.Name = "oef"
+        Me.oef.Size = New System.Drawing.Size(124, 44)
+        Me.oef.TabIndex = 2822
+        Me.oef.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'dus
+        '
+        Me.dus.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.dus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.dus.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.dus.ForeColor = System.Drawing.Color.Blue
+        Me.dus.Location = New System.Drawing.Point(30, 470)
+        Me.dus.Name = "dus"
+        Me.dus.Size = New System.Drawing.Size(199, 35)
+        Me.dus.TabIndex = 2821
+        Me.dus.Text = "D     u     s  :"
+        Me.dus.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'stap2
+        '
+        Me.stap2.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.stap2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.stap2.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.stap2.ForeColor = System.Drawing.Color.Blue
+        Me.stap2.Location = New System.Drawing.Point(30, 390)
+        Me.stap2.Name = "stap2"
+        Me.stap2.Size = New System.Drawing.Size(199, 35)
+        Me.stap2.TabIndex = 2820
+        Me.stap2.Text = "Tweede stap :"
+        Me.stap2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'stap1
+        '
+        Me.stap1.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.stap1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.stap1.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.stap1.ForeColor = System.Drawing.Color.Blue
+        Me.stap1.Location = New System.Drawing.Point(30, 310)
+        Me.stap1.Name = "stap1"
+        Me.stap1.Size = New System.Drawing.Size(199, 35)
+        Me.stap1.TabIndex = 2819
+        Me.stap1.Text = "Eerste stap :"
+        Me.stap1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'raad2x
+        '
+        Me.raad2x.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.raad2x.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.raad2x.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.raad2x.Location = New System.Drawing.Point(81, 110)
+        Me.raad2x.Name = "raad2x"
+        Me.raad2x.Size = New System.Drawing.Size(810, 40)
+        Me.raad2x.TabIndex = 2818
+        Me.raad2x.Text = "Ik doe  5 x 8  =  8 x 5  =  40               40 - 8  =  32               4 x 8  =" & _
+    "  32"
+        Me.raad2x.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Panel5
+        '
+        Me.Panel5.BackColor = System.Drawing.Color.Black
+        Me.Panel5.Controls.Add(Me.T4)
+        Me.Panel5.Location = New System.Drawing.Point(740, 470)
+        Me.Panel5.Name = "Panel5"
+        Me.Panel5.Size = New System.Drawing.Size(50, 37)
+        Me.Panel5.TabIndex = 1944
+        '
+        'T4
+        '
+        Me.T4.BackColor = System.Drawing.Color.LemonChiffon
+        Me.T4.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.T4.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.T4.ForeColor = System.Drawing.Color.Red
+        Me.T4.Location = New System.Drawing.Point(1, 1)
+        Me.T4.Name = "T4"
+        Me.T4.Size = New System.Drawing.Size(48, 35)
+        Me.T4.TabIndex = 2837
+        Me.T4.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Panel6
+        '
+        Me.Panel6.BackColor = System.Drawing.Color.Black
+        Me.Panel6.Controls.Add(Me.keer4)
+        Me.Panel6.Controls.Add(Me.fac8)
+        Me.Panel6.Controls.Add(Me.fac7)
+        Me.Panel6.Location = New System.Drawing.Point(270, 470)
+        Me.Panel6.Name = "Panel6"
+        Me.Panel6.Size = New System.Drawing.Size(141, 37)
+        Me.Panel6.TabIndex = 1943
+        '
+        'keer4
+        '
+        Me.keer4.BackColor = System.Drawing.Color.Khaki
+        Me.keer4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.keer4.Font = New System.Drawing.Font("Arial", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.keer4.ForeColor = System.Drawing.Color.Magenta
+        Me.keer4.Location = New System.Drawing.Point(48, 1)
+        Me.keer4.Name = "keer4"
+        Me.keer4.Size = New System.Drawing.Size(43, 35)
+        Me.keer4.TabIndex = 2772
+        Me.keer4.Text = "x"
+        Me.keer4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'fac8
+        '
+        Me.fac8.BackColor = System.Drawing.Color.LemonChiffon
+        Me.fac8.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.fac8.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.fac8.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.fac8.ForeColor = System.Drawing.Color.Blue
+        Me.fac8.Location = New System.Drawing.Point(91, 1)
+        Me.fac8.Name = "fac8"
+        Me.fac8.Size = New System.Drawing.Size(48, 35)
+        Me.fac8.TabIndex = 2771
+        Me.fac8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'fac7
+        '
+        Me.fac7.BackColor = System.Drawing.Color.LemonChiffon
+        Me.fac7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.fac7.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.fac7.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.fac7.ForeColor = System.Drawing.Color.Blue
+        Me.fac7.Location = New System.Drawing.Point(1, 1)
+        Me.fac7.Name = "fac7"
+        Me.fac7.Size = New System.Drawing.Size(47, 35)
+        Me.fac7.TabIndex = 2770
+        Me.fac7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Panel2a6
+        '
+        Me.Panel2a6.BackColor = System.Drawing.Color.Black
+        Me.Panel2a6.Controls.Add(Me.T3)
+        Me.Panel2a6.Location = New System.Drawing.Point(740, 390)
+        Me.Panel2a6.Name = "Panel2a6"
+        Me.Panel2a6.Size = New System.Drawing.Size(50, 37)
+        Me.Panel2a6.TabIndex = 1942
+        '
+        'T3
+        '
+        Me.T3.BackColor = System.Drawing.Color.LemonChiffon
+        Me.T3.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.T3.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.T3.ForeColor = System.Drawing.Color.Red
+        Me.T3.Location = New System.Drawing.Point(1, 1)
+        Me.T3.Name = "T3"
+        Me.T3.Size = New System.Drawing.Size(48, 35)
+        Me.T3.TabIndex = 2836
+        Me.T3.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Panel2a5
+        '
+        Me.Panel2a5.BackColor = System.Drawing.Color.Black
+        Me.Panel2a5.Controls.Add(Me.T1)
+        Me.Panel2a5.Location = New System.Drawing.Point(740, 310)
+        Me.Panel2a5.Name = "Panel2a5"
+        Me.Panel2a5.Size = New System.Drawing.Size(50, 37)
+        Me.Panel2a5.TabIndex = 1941
+        '
+        'T1
+        '
+        Me.T1.BackColor = System.Drawing.Color.LemonChiffon
+        Me.T1.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.T1.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.T1.ForeColor = System.Drawing.Color.Red
+        Me.T1.Location = New System.Drawing.Point(1, 1)
+        Me.T1.Name = "T1"
+        Me.T1.Size = New System.Drawing.Size(48, 35)
+        Me.T1.TabIndex = 2832
+        Me.T1.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Panel2a4
+        '
+        Me.Panel2a4.BackColor = System.Drawing.Color.Black
+        Me.Panel2a4.Controls.Add(Me.fac4)
+        Me.Panel2a4.Controls.Add(Me.fac3)
+        Me.Panel2a4.Controls.Add(Me.keer2)
+        Me.Panel2a4.Location = New System.Drawing.Point(740, 230)
+        Me.Panel2a4.Name = "Panel2a4"
+        Me.Panel2a4.Size = New System.Drawing.Size(141, 37)
+        Me.Panel2a4.TabIndex = 1940
+        '
+        'fac4
+        '
+        Me.fac4.BackColor = System.Drawing.Color.LemonChiffon
+        Me.fac4.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.fac4.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.fac4.ForeColor = System.Drawing.Color.Red
+        Me.fac4.Location = New System.Drawing.Point(92, 1)
+        Me.fac4.Name = "fac4"
+        Me.fac4.Size = New System.Drawing.Size(48, 35)
+        Me.fac4.TabIndex = 2832
+        Me.fac4.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'fac3
+        '
+        Me.fac3.BackColor = System.Drawing.Color.LemonChiffon
+        Me.fac3.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.fac3.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.fac3.ForeColor = System.Drawing.Color.Red
+        Me.fac3.Location = New System.Drawing.Point(1, 1)
+        Me.fac3.Name = "fac3"
+        Me.fac3.Size = New System.Drawing.Size(48, 35)
+        Me.fac3.TabIndex = 2831
+        Me.fac3.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'keer2
+        '
+        Me.keer2.BackColor = System.Drawing.Color.Khaki
+        Me.keer2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.keer2.Font = New System.Drawing.Font("Arial", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.keer2.ForeColor = System.Drawing.Color.Magenta
+        Me.keer2.Location = New System.Drawing.Point(49, 1)
+        Me.keer2.Name = "keer2"
+        Me.keer2.Size = New System.Drawing.Size(44, 35)
+        Me.keer2.TabIndex = 2830
+        Me.keer2.Text = "x"
+        Me.keer2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Panel2a3
+        '
+        Me.Panel2a3.BackColor = System.Drawing.Color.Black
+        Me.Panel2a3.Controls.Add(Me.groep)
+        Me.Panel2a3.Controls.Add(Me.teken)
+        Me.Panel2a3.Controls.Add(Me.T2)
+        Me.Panel2a3.Location = New System.Drawing.Point(270, 390)
+        Me.Panel2a3.Name = "Panel2a3"
+        Me.Panel2a3.Size = New System.Drawing.Size(141, 37)
+        Me.Panel2a3.TabIndex = 1939
+        '
+        'groep
+        '
+        Me.groep.BackColor = System.Drawing.Color.LemonChiffon
+        Me.groep.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.groep.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.groep.ForeColor = System.Drawing.Color.Red
+        Me.groep.Location = New System.Drawing.Point(92, 1)
+        Me.groep.Name = "groep"
+        Me.groep.Size = New System.Drawing.Size(48, 35)
+        Me.groep.TabIndex = 2837
+        Me.groep.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'teken
+        '
+        Me.teken.BackColor = System.Drawing.Color.Khaki
+        Me.teken.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.teken.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.teken.Font = New System.Drawing.Font("Arial", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.teken.ForeColor = System.Drawing.Color.Red
+        Me.teken.Location = New System.Drawing.Point(49, 2)
+        Me.teken.Name = "teken"
+        Me.teken.Size = New System.Drawing.Size(44, 34)
+        Me.teken.TabIndex = 2836
+        Me.teken.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'T2
+        '
+        Me.T2.BackColor = System.Drawing.Color.LemonChiffon
+        Me.T2.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.T2.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.T2.ForeColor = System.Drawing.Color.Red
+        Me.T2.Location = New System.Drawing.Point(1, 1)
+        Me.T2.Name = "T2"
+        Me.T2.Size = New System.Drawing.Size(48, 35)
+        Me.T2.TabIndex = 2835
+        Me.T2.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Panel2a2
+        '
+        Me.Panel2a2.BackColor = System.Drawing.Color.Black
+        Me.Panel2a2.Controls.Add(Me.fac5)
+        Me.Panel2a2.Controls.Add(Me.keer3)
+        Me.Panel2a2.Controls.Add(Me.fac6)
+        Me.Panel2a2.Location = New System.Drawing.Point(270, 310)
+        Me.Panel2a2.Name = "Panel2a2"
+        Me.Panel2a2.Size = New System.Drawing.Size(141, 37)
+        Me.Panel2a2.TabIndex = 1938
+        '
+        'fac5
+        '
+        Me.fac5.BackColor = System.Drawing.Color.LemonChiffon
+        Me.fac5.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.fac5.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.fac5.ForeColor = System.Drawing.Color.Red
+        Me.fac5.Location = New System.Drawing.Point(1, 1)
+        Me.fac5.Name = "fac5"
+        Me.fac5.Size = New System.Drawing.Size(48, 35)
+        Me.fac5.TabIndex = 2833
+        Me.fac5.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'keer3
+        '
+        Me.keer3.BackColor = System.Drawing.Color.Khaki
+        Me.keer3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.keer3.Font = New System.Drawing.Font("Arial", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.keer3.ForeColor = System.Drawing.Color.Magenta
+        Me.keer3.Location = New System.Drawing.Point(48, 1)
+        Me.keer3.Name = "keer3"
+        Me.keer3.Size = New System.Drawing.Size(43, 35)
+        Me.keer3.TabIndex = 2832
+        Me.keer3.Text = "x"
+        Me.keer3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'fac6
+        '
+        Me.fac6.BackColor = System.Drawing.Color.LemonChiffon
+        Me.fac6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.fac6.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.fac6.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.fac6.ForeColor = System.Drawing.Color.Blue
+        Me.fac6.Location = New System.Drawing.Point(91, 1)
+        Me.fac6.Name = "fac6"
+        Me.fac6.Size = New System.Drawing.Size(48, 35)
+        Me.fac6.TabIndex = 2831
+        Me.fac6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Panel2a1
+        '
+        Me.Panel2a1.BackColor = System.Drawing.Color.Black
+        Me.Panel2a1.Controls.Add(Me.keer1)
+        Me.Panel2a1.Controls.Add(Me.fac2)
+        Me.Panel2a1.Controls.Add(Me.fac1)
+        Me.Panel2a1.Location = New System.Drawing.Point(270, 230)
+        Me.Panel2a1.Name = "Panel2a1"
+        Me.Panel2a1.Size = New System.Drawing.Size(141, 37)
+        Me.Panel2a1.TabIndex = 1937
+        '
+        'keer1
+        '
+        Me.keer1.BackColor = System.Drawing.Color.Khaki
+        Me.keer1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.keer1.Font = New System.Drawing.Font("Arial", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.keer1.ForeColor = System.Drawing.Color.Magenta
+        Me.keer1.Location = New System.Drawing.Point(48, 1)
+        Me.keer1.Name = "keer1"
+        Me.keer1.Size = New System.Drawing.Size(43, 35)
+        Me.keer1.TabIndex = 2728
+        Me.keer1.Text = "x"
+        Me.keer1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'fac2
+        '
+        Me.fac2.BackColor = System.Drawing.Color.LemonChiffon
+        Me.fac2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.fac2.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.fac2.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.fac2.ForeColor = System.Drawing.Color.Blue
+        Me.fac2.Location = New System.Drawing.Point(91, 1)
+        Me.fac2.Name = "fac2"
+        Me.fac2.Size = New System.Drawing.Size(48, 35)
+        Me.fac2.TabIndex = 2726
+        Me.fac2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'fac1
+        '
+        Me.fac1.BackColor = System.Drawing.Color.LemonChiffon
+        Me.fac1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.fac1.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.fac1.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.fac1.ForeColor = System.Drawing.Color.Blue
+        Me.fac1.Location = New System.Drawing.Point(1, 1)
+        Me.fac1.Name = "fac1"
+        Me.fac1.Size = New System.Drawing.Size(47, 35)
+        Me.fac1.TabIndex = 2725
+        Me.fac1.Text = "8"
+        Me.fac1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'goed1
+        '
+        Me.goed1.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.goed1.Image = CType(resources.GetObject("goed1.Image"), System.Drawing.Image)
+        Me.goed1.Location = New System.Drawing.Point(20, 582)
+        Me.goed1.Name = "goed1"
+        Me.goed1.Size = New System.Drawing.Size(38, 38)
+        Me.goed1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.goed1.TabIndex = 4358
+        Me.goed1.TabStop = False
+        Me.goed1.Visible = False
+        '
+        'goed2
+        '
+        Me.goed2.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.goed2.Image = CType(resources.GetObject("goed2.Image"), System.Drawing.Image)
+        Me.goed2.Location = New System.Drawing.Point(20, 582)
+        Me.goed2.Name = "goed2"
+        Me.goed2.Size = New System.Drawing.Size(38, 38)
+        Me.goed2.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.goed2.TabIndex = 4360
+        Me.goed2.TabStop = False
+        Me.goed2.Visible = False
+        '
+        'tb0
+        '
+        Me.tb0.BackColor = System.Drawing.Color.LemonChiffon
+        Me.tb0.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tb0.ForeColor = System.Drawing.Color.Blue
+        Me.tb0.Location = New System.Drawing.Point(914, 635)
+        Me.tb0.Name = "tb0"
+        Me.tb0.Size = New System.Drawing.Size(20, 20)
+        Me.tb0.TabIndex = 4388
+        Me.tb0.Text = "10"
+        Me.tb0.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'btStop
+        '
+        Me.btStop.BackColor = System.Drawing.Color.SandyBrown
+        Me.btStop.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btStop.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btStop.Location = New System.Drawing.Point(875, 630)
+        Me.btStop.Name = "btStop"
+        Me.btStop.Size = New System.Drawing.Size(120, 42)
+        Me.btStop.TabIndex = 4389
+        Me.btStop.Text = "Stoppen"
+        Me.btStop.UseVisualStyleBackColor = False
+        '
+        'uit
+        '
+        Me.uit.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.uit.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.uit.Cursor = System.Windows.Forms.Cursors.No
+        Me.uit.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.uit.ForeColor = System.Drawing.Color.Red
+        Me.uit.Location = New System.Drawing.Point(502, 3)
+        Me.uit.Name = "uit"
+        Me.uit.Size = New System.Drawing.Size(26, 26)
+        Me.uit.TabIndex = 4397
+        Me.uit.Tag = "24;24"
+        Me.uit.Text = "X"
+        Me.uit.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'aan
+        '
+        Me.aan.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.aan.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.aan.Cursor = System.Windows.Forms.Cursors.No
+        Me.aan.Image = CType(resources.GetObject("aan.Image"), System.Drawing.Image)
+        Me.aan.Location = New System.Drawing.Point(502, 3)
+        Me.aan.Name = "aan"
+        Me.aan.Size = New System.Drawing.Size(19, 19)
+        Me.aan.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.aan.TabIndex = 4396
+        Me.aan.TabStop = False
+        Me.aan.Tag = "24;24"
+        '
+        'btUit
+        '
+        Me.btUit.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.btUit.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btUit.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btUit.ForeColor = System.Drawing.Color.White
+        Me.btUit.Location = New System.Drawing.Point(400, 0)
+        Me.btUit.Name = "btUit"
+        Me.btUit.Size = New System.Drawing.Size(100, 29)
+        Me.btUit.TabIndex = 4395
+        Me.btUit.Text = "Geluid  uit"
+        Me.btUit.UseVisualStyleBackColor = False
+        '
+        'btAan
+        '
+        Me.btAan.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.btAan.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btAan.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btAan.ForeColor = System.Drawing.Color.White
+        Me.btAan.Location = New System.Drawing.Point(400, 0)
+        Me.btAan.Name = "btAan"
+        Me.btAan.Size = New System.Drawing.Size(100, 29)
+        Me.btAan.TabIndex = 4394
+        Me.btAan.Text = "Geluid aan"
+        Me.btAan.UseVisualStyleBackColor = False
+        '
+        'audio
+        '
+        Me.audio.Enabled = True
+        Me.audio.Location = New System.Drawing.Point(0, 25)
+        Me.audio.Name = "audio"
+        Me.audio.OcxState = CType(resources.GetObject("audio.OcxState"), System.Windows.Forms.AxHost.State)
+        Me.audio.Size = New System.Drawing.Size(1, 1)
+        Me.audio.TabIndex = 4393
+        '
+        'Timer80
+        '
+        Me.Timer80.Interval = 80
+        '
+        'ProcessRapport
+        '
+        Me.ProcessRapport.StartInfo.Domain = ""
+        Me.ProcessRapport.StartInfo.FileName = "C:\Cyrono-cd\Rapport-w.exe"
+        Me.ProcessRapport.StartInfo.LoadUserProfile = False
+        Me.ProcessRapport.StartInfo.Password = Nothing
+        Me.ProcessRapport.StartInfo.StandardErrorEncoding = Nothing
+        Me.ProcessRapport.StartInfo.StandardOutputEncoding = Nothing
+        Me.ProcessRapport.StartInfo.UserName = ""
+        Me.ProcessRapport.SynchronizingObject = Me
+        '
+        'punten
+        '
+        Me.punten.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.punten.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.punten.Controls.Add(Me.lbTel11)
+        Me.punten.Controls.Add(Me.lbTel10)
+        Me.punten.Controls.Add(Me.lbTel8)
+        Me.punten.Controls.Add(Me.lbTel9)
+        Me.punten.Controls.Add(Me.lbTel5)
+        Me.punten.Controls.Add(Me.lbTel6)
+        Me.punten.Controls.Add(Me.lbTel7)
+        Me.punten.Controls.Add(Me.lbTel4)
+        Me.punten.Controls.Add(Me.Label54)
+        Me.punten.Controls.Add(Me.lbOp)
+        Me.punten.Controls.Add(Me.lbTel1)
+        Me.punten.Controls.Add(Me.Label52)
+        Me.punten.Controls.Add(Me.lbTel2)
+        Me.punten.Controls.Add(Me.lbTel3)
+        Me.punten.Controls.Add(Me.Label55)
+        Me.punten.Controls.Add(Me.lbTot)
+        Me.punten.Controls.Add(Me.lbGoed)
+        Me.punten.Controls.Add(Me.Label53)
+        Me.punten.Controls.Add(Me.lbFout)
+        Me.punten.Location = New System.Drawing.Point(10, 632)
+        Me.punten.Name = "punten"
+        Me.punten.Size = New System.Drawing.Size(854, 41)
+        Me.punten.TabIndex = 5127
+        '
+        'lbTel11
+        '
+        Me.lbTel11.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.lbTel11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lbTel11.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbTel11.Location = New System.Drawing.Point(595, 9)
+        Me.lbTel11.Name = "lbTel11"
+        Me.lbTel11.Size = New System.Drawing.Size(15, 16)
+        Me.lbTel11.TabIndex = 4363
+        Me.lbTel11.Text = "0"
+        Me.lbTel11.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lbTel11.Visible = False
+        '
+        'lbTel10
+        '
+        Me.lbTel10.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.lbTel10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lbTel10.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbTel10.Location = New System.Drawing.Point(543, 8)
+        Me.lbTel10.Name = "lbTel10"
+        Me.lbTel10.Size = New System.Drawing.Size(15, 16)
+        Me.lbTel10.TabIndex = 4362
+        Me.lbTel10.Text = "0"
+        Me.lbTel10.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lbTel10.Visible = False
+        '
+        'lbTel8
+        '
+        Me.lbTel8.AutoSize = True
+        Me.lbTel8.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.lbTel8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lbTel8.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbTel8.Location = New System.Drawing.Point(448, 9)
+        Me.lbTel8.Name = "lbTel8"
+        Me.lbTel8.Size = New System.Drawing.Size(15, 16)
+        Me.lbTel8.TabIndex = 3702
+        Me.lbTel8.Text = "0"
+        Me.lbTel8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lbTel8.Visible = False
+        '
+        'lbTel9
+        '
+        Me.lbTel9.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.lbTel9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lbTel9.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbTel9.Location = New System.Drawing.Point(494, 8)
+        Me.lbTel9.Name = "lbTel9"
+        Me.lbTel9.Size = New System.Drawing.Size(15, 16)
+        Me.lbTel9.TabIndex = 4361
+        Me.lbTel9.Text = "0"
+        Me.lbTel9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lbTel9.Visible = False
+        '
+        'lbTel5
+        '
+        Me.lbTel5.AutoSize = True
+        Me.lbTel5.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.lbTel5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lbTel5.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbTel5.Location = New System.Drawing.Point(246, 9)
+        Me.lbTel5.Name = "lbTel5"
+        Me.lbTel5.Size = New System.Drawing.Size(15, 16)
+        Me.lbTel5.TabIndex = 3701
+        Me.lbTel5.Text = "0"
+        Me.lbTel5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lbTel5.Visible = False
+        '
+        'lbTel6
+        '
+        Me.lbTel6.AutoSize = True
+        Me.lbTel6.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.lbTel6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lbTel6.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbTel6.Location = New System.Drawing.Point(348, 9)
+        Me.lbTel6.Name = "lbTel6"
+        Me.lbTel6.Size = New System.Drawing.Size(15, 16)
+        Me.lbTel6.TabIndex = 3700
+        Me.lbTel6.Text = "0"
+        Me.lbTel6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lbTel6.Visible = False
+        '
+        'lbTel7
+        '
+        Me.lbTel7.AutoSize = True
+        Me.lbTel7.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.lbTel7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lbTel7.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbTel7.Location = New System.Drawing.Point(398, 9)
+        Me.lbTel7.Name = "lbTel7"
+        Me.lbTel7.Size = New System.Drawing.Size(15, 16)
+        Me.lbTel7.TabIndex = 3699
+        Me.lbTel7.Text = "0"
+        Me.lbTel7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lbTel7.Visible = False
+        '
+        'lbTel4
+        '
+        Me.lbTel4.AutoSize = True
+        Me.lbTel4.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.lbTel4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lbTel4.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbTel4.Location = New System.Drawing.Point(196, 9)
+        Me.lbTel4.Name = "lbTel4"
+        Me.lbTel4.Size = New System.Drawing.Size(15, 16)
+        Me.lbTel4.TabIndex = 3698
+        Me.lbTel4.Text = "0"
+        Me.lbTel4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lbTel4.Visible = False
+        '
+        'Label54
+        '
+        Me.Label54.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.Label54.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label54.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label54.ForeColor = System.Drawing.Color.Red
+        Me.Label54.Location = New System.Drawing.Point(257, 2)
+        Me.Label54.Name = "Label54"
+        Me.Label54.Size = New System.Drawing.Size(112, 34)
+        Me.Label54.TabIndex = 3689
+        Me.Label54.Text = "F o u t :"
+        Me.Label54.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lbOp
+        '
+        Me.lbOp.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.lbOp.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.lbOp.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbOp.ForeColor = System.Drawing.Color.Blue
+        Me.lbOp.Location = New System.Drawing.Point(780, 2)
+        Me.lbOp.Name = "lbOp"
+        Me.lbOp.Size = New System.Drawing.Size(69, 34)
+        Me.lbOp.TabIndex = 3694
+        Me.lbOp.Text = "100"
+        Me.lbOp.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lbTel1
+        '
+        Me.lbTel1.AutoSize = True
+        Me.lbTel1.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.lbTel1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lbTel1.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbTel1.Location = New System.Drawing.Point(0, 9)
+        Me.lbTel1.Name = "lbTel1"
+        Me.lbTel1.Size = New System.Drawing.Size(15, 16)
+        Me.lbTel1.TabIndex = 3697
+        Me.lbTel1.Text = "0"
+        Me.lbTel1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lbTel1.Visible = False
+        '
+        'Label52
+        '
+        Me.Label52.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.Label52.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label52.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label52.ForeColor = System.Drawing.Color.Blue
+        Me.Label52.Location = New System.Drawing.Point(732, 2)
+        Me.Label52.Name = "Label52"
+        Me.Label52.Size = New System.Drawing.Size(47, 34)
+        Me.Label52.TabIndex = 3693
+        Me.Label52.Text = "op"
+        Me.Label52.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lbTel2
+        '
+        Me.lbTel2.AutoSize = True
+        Me.lbTel2.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.lbTel2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lbTel2.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbTel2.Location = New System.Drawing.Point(50, 9)
+        Me.lbTel2.Name = "lbTel2"
+        Me.lbTel2.Size = New System.Drawing.Size(15, 16)
+        Me.lbTel2.TabIndex = 3696
+        Me.lbTel2.Text = "0"
+        Me.lbTel2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lbTel2.Visible = False
+        '
+        'lbTel3
+        '
+        Me.lbTel3.AutoSize = True
+        Me.lbTel3.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.lbTel3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lbTel3.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbTel3.Location = New System.Drawing.Point(146, 9)
+        Me.lbTel3.Name = "lbTel3"
+        Me.lbTel3.Size = New System.Drawing.Size(15, 16)
+        Me.lbTel3.TabIndex = 3695
+        Me.lbTel3.Text = "0"
+        Me.lbTel3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lbTel3.Visible = False
+        '
+        'Label55
+        '
+        Me.Label55.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.Label55.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label55.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label55.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label55.Location = New System.Drawing.Point(2, 2)
+        Me.Label55.Name = "Label55"
+        Me.Label55.Size = New System.Drawing.Size(123, 34)
+        Me.Label55.TabIndex = 3687
+        Me.Label55.Text = "G o e d :"
+        Me.Label55.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lbTot
+        '
+        Me.lbTot.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.lbTot.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.lbTot.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbTot.ForeColor = System.Drawing.Color.Blue
+        Me.lbTot.Location = New System.Drawing.Point(663, 2)
+        Me.lbTot.Name = "lbTot"
+        Me.lbTot.Size = New System.Drawing.Size(67, 34)
+        Me.lbTot.TabIndex = 3692
+        Me.lbTot.Text = "100"
+        Me.lbTot.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lbGoed
+        '
+        Me.lbGoed.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.lbGoed.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.lbGoed.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbGoed.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.lbGoed.Location = New System.Drawing.Point(126, 2)
+        Me.lbGoed.Name = "lbGoed"
+        Me.lbGoed.Size = New System.Drawing.Size(64, 34)
+        Me.lbGoed.TabIndex = 3688
+        Me.lbGoed.Text = "100"
+        Me.lbGoed.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label53
+        '
+        Me.Label53.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.Label53.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label53.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label53.ForeColor = System.Drawing.Color.Blue
+        Me.Label53.Location = New System.Drawing.Point(514, 2)
+        Me.Label53.Name = "Label53"
+        Me.Label53.Size = New System.Drawing.Size(148, 34)
+        Me.Label53.TabIndex = 3691
+        Me.Label53.Text = "T o t a a l :"
+        Me.Label53.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lbFout
+        '
+        Me.lbFout.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.lbFout.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.lbFout.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbFout.ForeColor = System.Drawing.Color.Red
+        Me.lbFout.Location = New System.Drawing.Point(370, 2)
+        Me.lbFout.Name = "lbFout"
+        Me.lbFout.Size = New System.Drawing.Size(73, 34)
+        Me.lbFout.TabIndex = 3690
+        Me.lbFout.Text = "100"
+        Me.lbFout.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb1
+        '
+        Me.lb1.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb1.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb1.ForeColor = System.Drawing.Color.Blue
+        Me.lb1.Location = New System.Drawing.Point(3, 3)
+        Me.lb1.Name = "lb1"
+        Me.lb1.Size = New System.Drawing.Size(215, 105)
+        Me.lb1.TabIndex = 2672
+        Me.lb1.Text = "9 x 5"
+        Me.lb1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb9
+        '
+        Me.lb9.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb9.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb9.ForeColor = System.Drawing.Color.Blue
+        Me.lb9.Location = New System.Drawing.Point(3, 215)
+        Me.lb9.Name = "lb9"
+        Me.lb9.Size = New System.Drawing.Size(215, 105)
+        Me.lb9.TabIndex = 2673
+        Me.lb9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb5
+        '
+        Me.lb5.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb5.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb5.ForeColor = System.Drawing.Color.Blue
+        Me.lb5.Location = New System.Drawing.Point(3, 109)
+        Me.lb5.Name = "lb5"
+        Me.lb5.Size = New System.Drawing.Size(215, 105)
+        Me.lb5.TabIndex = 2674
+        Me.lb5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb4
+        '
+        Me.lb4.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb4.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb4.ForeColor = System.Drawing.Color.Blue
+        Me.lb4.Location = New System.Drawing.Point(651, 3)
+        Me.lb4.Name = "lb4"
+        Me.lb4.Size = New System.Drawing.Size(215, 105)
+        Me.lb4.TabIndex = 2675
+        Me.lb4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb3
+        '
+        Me.lb3.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb3.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb3.ForeColor = System.Drawing.Color.Blue
+        Me.lb3.Location = New System.Drawing.Point(435, 3)
+        Me.lb3.Name = "lb3"
+        Me.lb3.Size = New System.Drawing.Size(215, 105)
+        Me.lb3.TabIndex = 2676
+        Me.lb3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb17
+        '
+        Me.lb17.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb17.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb17.ForeColor = System.Drawing.Color.Blue
+        Me.lb17.Location = New System.Drawing.Point(3, 427)
+        Me.lb17.Name = "lb17"
+        Me.lb17.Size = New System.Drawing.Size(215, 105)
+        Me.lb17.TabIndex = 2677
+        Me.lb17.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb13
+        '
+        Me.lb13.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb13.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb13.ForeColor = System.Drawing.Color.Blue
+        Me.lb13.Location = New System.Drawing.Point(3, 321)
+        Me.lb13.Name = "lb13"
+        Me.lb13.Size = New System.Drawing.Size(215, 105)
+        Me.lb13.TabIndex = 2678
+        Me.lb13.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb16
+        '
+        Me.lb16.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb16.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb16.ForeColor = System.Drawing.Color.Blue
+        Me.lb16.Location = New System.Drawing.Point(651, 321)
+        Me.lb16.Name = "lb16"
+        Me.lb16.Size = New System.Drawing.Size(215, 105)
+        Me.lb16.TabIndex = 2679
+        Me.lb16.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb15
+        '
+        Me.lb15.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb15.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb15.ForeColor = System.Drawing.Color.Blue
+        Me.lb15.Location = New System.Drawing.Point(435, 321)
+        Me.lb15.Name = "lb15"
+        Me.lb15.Size = New System.Drawing.Size(215, 105)
+        Me.lb15.TabIndex = 2680
+        Me.lb15.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb14
+        '
+        Me.lb14.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb14.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb14.ForeColor = System.Drawing.Color.Blue
+        Me.lb14.Location = New System.Drawing.Point(219, 321)
+        Me.lb14.Name = "lb14"
+        Me.lb14.Size = New System.Drawing.Size(215, 105)
+        Me.lb14.TabIndex = 2681
+        Me.lb14.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb20
+        '
+        Me.lb20.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb20.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb20.ForeColor = System.Drawing.Color.Blue
+        Me.lb20.Location = New System.Drawing.Point(651, 427)
+        Me.lb20.Name = "lb20"
+        Me.lb20.Size = New System.Drawing.Size(215, 105)
+        Me.lb20.TabIndex = 2682
+        Me.lb20.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb19
+        '
+        Me.lb19.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb19.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb19.ForeColor = System.Drawing.Color.Blue
+        Me.lb19.Location = New System.Drawing.Point(435, 427)
+        Me.lb19.Name = "lb19"
+        Me.lb19.Size = New System.Drawing.Size(215, 105)
+        Me.lb19.TabIndex = 2683
+        Me.lb19.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb18
+        '
+        Me.lb18.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb18.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb18.ForeColor = System.Drawing.Color.Blue
+        Me.lb18.Location = New System.Drawing.Point(219, 427)
+        Me.lb18.Name = "lb18"
+        Me.lb18.Size = New System.Drawing.Size(215, 105)
+        Me.lb18.TabIndex = 2684
+        Me.lb18.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb12
+        '
+        Me.lb12.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb12.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb12.ForeColor = System.Drawing.Color.Blue
+        Me.lb12.Location = New System.Drawing.Point(651, 215)
+        Me.lb12.Name = "lb12"
+        Me.lb12.Size = New System.Drawing.Size(215, 105)
+        Me.lb12.TabIndex = 2685
+        Me.lb12.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb11
+        '
+        Me.lb11.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb11.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb11.ForeColor = System.Drawing.Color.Blue
+        Me.lb11.Location = New System.Drawing.Point(435, 215)
+        Me.lb11.Name = "lb11"
+        Me.lb11.Size = New System.Drawing.Size(215, 105)
+        Me.lb11.TabIndex = 2686
+        Me.lb11.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb10
+        '
+        Me.lb10.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb10.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb10.ForeColor = System.Drawing.Color.Blue
+        Me.lb10.Location = New System.Drawing.Point(219, 215)
+        Me.lb10.Name = "lb10"
+        Me.lb10.Size = New System.Drawing.Size(215, 105)
+        Me.lb10.TabIndex = 2687
+        Me.lb10.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb8
+        '
+        Me.lb8.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb8.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb8.ForeColor = System.Drawing.Color.Blue
+        Me.lb8.Location = New System.Drawing.Point(651, 109)
+        Me.lb8.Name = "lb8"
+        Me.lb8.Size = New System.Drawing.Size(215, 105)
+        Me.lb8.TabIndex = 2688
+        Me.lb8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb7
+        '
+        Me.lb7.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb7.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb7.ForeColor = System.Drawing.Color.Blue
+        Me.lb7.Location = New System.Drawing.Point(435, 109)
+        Me.lb7.Name = "lb7"
+        Me.lb7.Size = New System.Drawing.Size(215, 105)
+        Me.lb7.TabIndex = 2689
+        Me.lb7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb6
+        '
+        Me.lb6.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb6.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb6.ForeColor = System.Drawing.Color.Blue
+        Me.lb6.Location = New System.Drawing.Point(219, 109)
+        Me.lb6.Name = "lb6"
+        Me.lb6.Size = New System.Drawing.Size(215, 105)
+        Me.lb6.TabIndex = 2690
+        Me.lb6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lb2
+        '
+        Me.lb2.BackColor = System.Drawing.Color.LemonChiffon
+        Me.lb2.Font = New System.Drawing.Font("Arial", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lb2.ForeColor = System.Drawing.Color.Blue
+        Me.lb2.Location = New System.Drawing.Point(219, 3)
+        Me.lb2.Name = "lb2"
+        Me.lb2.Size = New System.Drawing.Size(215, 105)
+        Me.lb2.TabIndex = 2692
+        Me.lb2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Panel1
+        '
+        Me.Panel1.BackColor = System.Drawing.Color.Black
+        Me.Panel1.Controls.Add(Me.lb2)
+        Me.Panel1.Controls.Add(Me.lb6)
+        Me.Panel1.Controls.Add(Me.lb7)
+        Me.Panel1.Controls.Add(Me.lb8)
+        Me.Panel1.Controls.Add(Me.lb10)
+        Me.Panel1.Controls.Add(Me.lb11)
+        Me.Panel1.Controls.Add(Me.lb12)
+        Me.Panel1.Controls.Add(Me.lb18)
+        Me.Panel1.Controls.Add(Me.lb19)
+        Me.Panel1.Controls.Add(Me.lb20)
+        Me.Panel1.Controls.Add(Me.lb14)
+        Me.Panel1.Controls.Add(Me.lb15)
+        Me.Panel1.Controls.Add(Me.lb16)
+        Me.Panel1.Controls.Add(Me.lb13)
+        Me.Panel1.Controls.Add(Me.lb17)
+        Me.Panel1.Controls.Add(Me.lb3)
+        Me.Panel1.Controls.Add(Me.lb4)
+        Me.Panel1.Controls.Add(Me.lb5)
+        Me.Panel1.Controls.Add(Me.lb9)
+        Me.Panel1.Controls.Add(Me.lb1)
+        Me.Panel1.Cursor = System.Windows.Forms.Cursors.No
+        Me.Panel1.Location = New System.Drawing.Point(13, 32)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(869, 535)
+        Me.Panel1.TabIndex = 4284
+        Me.Panel1.Visible = False
+        '
+        'evaluatiepanel
+        '
+        Me.evaluatiepanel.BackColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.evaluatiepanel.Controls.Add(Me.picBlij)
+        Me.evaluatiepanel.Controls.Add(Me.picFier)
+        Me.evaluatiepanel.Controls.Add(Me.picSip)
+        Me.evaluatiepanel.Controls.Add(Me.PictureBox1)
+        Me.evaluatiepanel.Controls.Add(Me.lbEv1)
+        Me.evaluatiepanel.Controls.Add(Me.lbEv2)
+        Me.evaluatiepanel.Controls.Add(Me.lbEv3)
+        Me.evaluatiepanel.Location = New System.Drawing.Point(-950, 450)
+        Me.evaluatiepanel.Name = "evaluatiepanel"
+        Me.evaluatiepanel.Size = New System.Drawing.Size(980, 600)
+        Me.evaluatiepanel.TabIndex = 5151
+        '
+        'picBlij
+        '
+        Me.picBlij.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.picBlij.Image = CType(resources.GetObject("picBlij.Image"), System.Drawing.Image)
+        Me.picBlij.Location = New System.Drawing.Point(2, 2)
+        Me.picBlij.Name = "picBlij"
+        Me.picBlij.Size = New System.Drawing.Size(596, 596)
+        Me.picBlij.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.picBlij.TabIndex = 3658
+        Me.picBlij.TabStop = False
+        Me.picBlij.Visible = False
+        '
+        'picFier
+        '
+        Me.picFier.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.picFier.Image = CType(resources.GetObject("picFier.Image"), System.Drawing.Image)
+        Me.picFier.Location = New System.Drawing.Point(2, 2)
+        Me.picFier.Name = "picFier"
+        Me.picFier.Size = New System.Drawing.Size(596, 596)
+        Me.picFier.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.picFier.TabIndex = 3657
+        Me.picFier.TabStop = False
+        Me.picFier.Visible = False
+        '
+        'picSip
+        '
+        Me.picSip.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.picSip.Image = CType(resources.GetObject("picSip.Image"), System.Drawing.Image)
+        Me.picSip.Location = New System.Drawing.Point(2, 2)
+        Me.picSip.Name = "picSip"
+        Me.picSip.Size = New System.Drawing.Size(596, 596)
+        Me.picSip.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.picSip.TabIndex = 3656
+        Me.picSip.TabStop = False
+        Me.picSip.Visible = False
+        '
+        'PictureBox1
+        '
+        Me.PictureBox1.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.PictureBox1.Location = New System.Drawing.Point(2, 2)
+        Me.PictureBox1.Name = "PictureBox1"
+        Me.PictureBox1.Size = New System.Drawing.Size(532, 596)
+        Me.PictureBox1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox1.TabIndex = 3655
+        Me.PictureBox1.TabStop = False
+        '
+        'lbEv1
+        '
+        Me.lbEv1.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.lbEv1.Font = New System.Drawing.Font("Arial", 36.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbEv1.ForeColor = System.Drawing.Color.Red
+        Me.lbEv1.Location = New System.Drawing.Point(587, 3)
+        Me.lbEv1.Name = "lbEv1"
+        Me.lbEv1.Size = New System.Drawing.Size(378, 300)
+        Me.lbEv1.TabIndex = 3646
+        Me.lbEv1.TextAlign = System.Drawing.ContentAlignment.BottomCenter
+        '
+        'lbEv2
+        '
+        Me.lbEv2.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.lbEv2.Font = New System.Drawing.Font("Arial", 36.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbEv2.ForeColor = System.Drawing.Color.Red
+        Me.lbEv2.Location = New System.Drawing.Point(599, 302)
+        Me.lbEv2.Name = "lbEv2"
+        Me.lbEv2.Size = New System.Drawing.Size(378, 127)
+        Me.lbEv2.TabIndex = 3645
+        Me.lbEv2.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        '
+        'lbEv3
+        '
+        Me.lbEv3.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.lbEv3.Font = New System.Drawing.Font("Arial", 27.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbEv3.ForeColor = System.Drawing.Color.Blue
+        Me.lbEv3.Location = New System.Drawing.Point(599, 422)
+        Me.lbEv3.Name = "lbEv3"
+        Me.lbEv3.Size = New System.Drawing.Size(378, 175)
+        Me.lbEv3.TabIndex = 3644
+        Me.lbEv3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'webpanel
+        '
+        Me.webpanel.Controls.Add(Me.AxWindowsMediaPlayer1)
+        Me.webpanel.Controls.Add(Me.btCyronoStop)
+        Me.webpanel.Controls.Add(Me.tbCyrono)
+        Me.webpanel.Controls.Add(Me.Cyrono)
+        Me.webpanel.Location = New System.Drawing.Point(-979, 555)
+        Me.webpanel.Name = "webpanel"
+        Me.webpanel.Size = New System.Drawing.Size(1000, 708)
+        Me.webpanel.TabIndex = 5152
+        Me.webpanel.Visible = False
+        '
+        'AxWindowsMediaPlayer1
+        '
+        Me.AxWindowsMediaPlayer1.Enabled = True
+        Me.AxWindowsMediaPlayer1.Location = New System.Drawing.Point(1, 29)
+        Me.AxWindowsMediaPlayer1.Name = "AxWindowsMediaPlayer1"
+        Me.AxWindowsMediaPlayer1.OcxState = CType(resources.GetObject("AxWindowsMediaPlayer1.OcxState"), System.Windows.Forms.AxHost.State)
+        Me.AxWindowsMediaPlayer1.Size = New System.Drawing.Size(75, 23)
+        Me.AxWindowsMediaPlayer1.TabIndex = 3039
+        Me.AxWindowsMediaPlayer1.Visible = False
+        '
+        'btCyronoStop
+        '
+        Me.btCyronoStop.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btCyronoStop.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btCyronoStop.Location = New System.Drawing.Point(409, 1)
+        Me.btCyronoStop.Name = "btCyronoStop"
+        Me.btCyronoStop.Size = New System.Drawing.Size(75, 23)
+        Me.btCyronoStop.TabIndex = 3037
+        Me.btCyronoStop.Text = "Sluiten"
+        Me.btCyronoStop.UseVisualStyleBackColor = True
+        '
+        'tbCyrono
+        '
+        Me.tbCyrono.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbCyrono.Location = New System.Drawing.Point(1, 1)
+        Me.tbCyrono.Name = "tbCyrono"
+        Me.tbCyrono.Size = New System.Drawing.Size(408, 22)
+        Me.tbCyrono.TabIndex = 3036
+        Me.tbCyrono.Text = "http://wiskunde.example/"
+        '
+        'Cyrono
+        '
+        Me.Cyrono.Location = New System.Drawing.Point(0, 24)
+        Me.Cyrono.MinimumSize = New System.Drawing.Size(20, 20)
+        Me.Cyrono.Name = "Cyrono"
+        Me.Cyrono.Size = New System.Drawing.Size(984, 708)
+        Me.Cyrono.TabIndex = 3035
+        '
+        'naampanel
+        '
+        Me.naampanel.Controls.Add(Me.tijd)
+        Me.naampanel.Controls.Add(Me.tempo)
+        Me.naampanel.Controls.Add(Me.Label4)
+        Me.naampanel.Controls.Add(Me.Panelx)
+        Me.naampanel.Controls.Add(Me.Panely)
+        Me.naampanel.Controls.Add(Me.voldoende)
+        Me.naampanel.Location = New System.Drawing.Point(-939, 605)
+        Me.naampanel.Name = "naampanel"
+        Me.naampanel.Size = New System.Drawing.Size(1000, 712)
+        Me.naampanel.TabIndex = 5153
+        '
+        'tijd
+        '
+        Me.tijd.AutoSize = True
+        Me.tijd.Location = New System.Drawing.Point(84, 678)
+        Me.tijd.Name = "tijd"
+        Me.tijd.Size = New System.Drawing.Size(13, 13)
+        Me.tijd.TabIndex = 5128
+        Me.tijd.Text = "+"
+        Me.tijd.Visible = False
+        '
+        'tempo
+        '
+        Me.tempo.AutoSize = True
+        Me.tempo.Location = New System.Drawing.Point(58, 678)
+        Me.tempo.Name = "tempo"
+        Me.tempo.Size = New System.Drawing.Size(10, 13)
+        Me.tempo.TabIndex = 5127
+        Me.tempo.Text = "-"
+        Me.tempo.Visible = False
+        '
+        'Label4
+        '
+        Me.Label4.AutoSize = True
+        Me.Label4.Location = New System.Drawing.Point(38, 676)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(13, 13)
+        Me.Label4.TabIndex = 5126
+        Me.Label4.Text = "+"
+        Me.Label4.Visible = False
+        '
+        'Panelx
+        '
+        Me.Panelx.BackColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.Panelx.Controls.Add(Me.btOK)
+        Me.Panelx.Controls.Add(Me.btSluit)
+        Me.Panelx.Controls.Add(Me.Raad)
+        Me.Panelx.Controls.Add(Me.Naam1)
+        Me.Panelx.Controls.Add(Me.Naam4)
+        Me.Panelx.Controls.Add(Me.Naam0)
+        Me.Panelx.Controls.Add(Me.tbNaam)
+        Me.Panelx.Controls.Add(Me.Label5)
+        Me.Panelx.Controls.Add(Me.Naam3)
+        Me.Panelx.Controls.Add(Me.tbFam)
+        Me.Panelx.Controls.Add(Me.Naam5)
+        Me.Panelx.Controls.Add(Me.Naam2)
+        Me.Panelx.Location = New System.Drawing.Point(616, 48)
+        Me.Panelx.Name = "Panelx"
+        Me.Panelx.Size = New System.Drawing.Size(364, 610)
+        Me.Panelx.TabIndex = 5125
+        '
+        'btOK
+        '
+        Me.btOK.AutoSize = True
+        Me.btOK.BackColor = System.Drawing.Color.SandyBrown
+        Me.btOK.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btOK.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btOK.Location = New System.Drawing.Point(146, 457)
+        Me.btOK.Name = "btOK"
+        Me.btOK.Size = New System.Drawing.Size(75, 39)
+        Me.btOK.TabIndex = 3725
+        Me.btOK.Text = "O K"
+        Me.btOK.UseVisualStyleBackColor = False
+        Me.btOK.Visible = False
+        '
+        'btSluit
+        '
+        Me.btSluit.AutoSize = True
+        Me.btSluit.BackColor = System.Drawing.Color.SandyBrown
+        Me.btSluit.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btSluit.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btSluit.Location = New System.Drawing.Point(146, 457)
+        Me.btSluit.Name = "btSluit"
+        Me.btSluit.Size = New System.Drawing.Size(75, 39)
+        Me.btSluit.TabIndex = 3724
+        Me.btSluit.Text = "O K"
+        Me.btSluit.UseVisualStyleBackColor = False
+        '
+        'Raad
+        '
+        Me.Raad.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.Raad.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Raad.Font = New System.Drawing.Font("Arial", 24.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Raad.ForeColor = System.Drawing.Color.Red
+        Me.Raad.Location = New System.Drawing.Point(2, 1)
+        Me.Raad.Name = "Raad"
+        Me.Raad.Size = New System.Drawing.Size(360, 606)
+        Me.Raad.TabIndex = 3723
+        Me.Raad.Text = "Eerst  je  roepnaam en  familienaam invullen !"
+        Me.Raad.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Raad.Visible = False
+        '
+        'Naam1
+        '
+        Me.Naam1.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.Naam1.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Naam1.ForeColor = System.Drawing.Color.Red
+        Me.Naam1.Location = New System.Drawing.Point(2, 2)
+        Me.Naam1.Name = "Naam1"
+        Me.Naam1.Size = New System.Drawing.Size(360, 110)
+        Me.Naam1.TabIndex = 3715
+        Me.Naam1.Text = "In   het   vakje   onder   r o e p n a a m knippert   de   cursor.   Typ    daarin " & _
+    " je roepnaam."
+        Me.Naam1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Naam4
+        '
+        Me.Naam4.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.Naam4.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Naam4.ForeColor = System.Drawing.Color.Blue
+        Me.Naam4.Location = New System.Drawing.Point(2, 365)
+        Me.Naam4.Name = "Naam4"
+        Me.Naam4.Size = New System.Drawing.Size(360, 88)
+        Me.Naam4.TabIndex = 3709
+        Me.Naam4.Text = "Als   beide   vakjes   ingevuld   zijn,  klik  je  op  OK."
+        Me.Naam4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Naam0
+        '
+        Me.Naam0.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.Naam0.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Naam0.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Naam0.ForeColor = System.Drawing.Color.Black
+        Me.Naam0.Location = New System.Drawing.Point(2, 532)
+        Me.Naam0.Name = "Naam0"
+        Me.Naam0.Size = New System.Drawing.Size(180, 40)
+        Me.Naam0.TabIndex = 3710
+        Me.Naam0.Text = "roepnaam :"
+        Me.Naam0.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'tbNaam
+        '
+        Me.tbNaam.BackColor = System.Drawing.Color.Silver
+        Me.tbNaam.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbNaam.ForeColor = System.Drawing.Color.Blue
+        Me.tbNaam.Location = New System.Drawing.Point(2, 573)
+        Me.tbNaam.Name = "tbNaam"
+        Me.tbNaam.Size = New System.Drawing.Size(180, 35)
+        Me.tbNaam.TabIndex = 3711
+        Me.tbNaam.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'Label5
+        '
+        Me.Label5.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.Label5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label5.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label5.ForeColor = System.Drawing.Color.Black
+        Me.Label5.Location = New System.Drawing.Point(183, 532)
+        Me.Label5.Name = "Label5"
+        Me.Label5.Size = New System.Drawing.Size(179, 40)
+        Me.Label5.TabIndex = 3718
+        Me.Label5.Text = "familienaam :"
+        Me.Label5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Naam3
+        '
+        Me.Naam3.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.Naam3.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Naam3.ForeColor = System.Drawing.Color.Red
+        Me.Naam3.Location = New System.Drawing.Point(2, 213)
+        Me.Naam3.Name = "Naam3"
+        Me.Naam3.Size = New System.Drawing.Size(360, 160)
+        Me.Naam3.TabIndex = 3712
+        Me.Naam3.Text = "Druk  daarna  op  de   TAB-toets en  tik   in  het  vakje  waarin  de  cursor kni" & _
+    "ppert  je  familienaam."
+        Me.Naam3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'tbFam
+        '
+        Me.tbFam.BackColor = System.Drawing.Color.Silver
+        Me.tbFam.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbFam.ForeColor = System.Drawing.Color.Blue
+        Me.tbFam.Location = New System.Drawing.Point(183, 573)
+        Me.tbFam.Name = "tbFam"
+        Me.tbFam.Size = New System.Drawing.Size(180, 35)
+        Me.tbFam.TabIndex = 3717
+        '
+        'Naam5
+        '
+        Me.Naam5.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.Naam5.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Naam5.ForeColor = System.Drawing.Color.Blue
+        Me.Naam5.Location = New System.Drawing.Point(2, 452)
+        Me.Naam5.Name = "Naam5"
+        Me.Naam5.Size = New System.Drawing.Size(360, 79)
+        Me.Naam5.TabIndex = 3713
+        Me.Naam5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Naam2
+        '
+        Me.Naam2.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.Naam2.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Naam2.ForeColor = System.Drawing.Color.Blue
+        Me.Naam2.Location = New System.Drawing.Point(2, 111)
+        Me.Naam2.Name = "Naam2"
+        Me.Naam2.Size = New System.Drawing.Size(360, 102)
+        Me.Naam2.TabIndex = 3714
+        Me.Naam2.Text = "-  dat   is   de   naam   waarmee  je  ouders  je aanspreken of roepen  -"
+        Me.Naam2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Panely
+        '
+        Me.Panely.BackColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.Panely.Controls.Add(Me.pic)
+        Me.Panely.Location = New System.Drawing.Point(24, 48)
+        Me.Panely.Name = "Panely"
+        Me.Panely.Size = New System.Drawing.Size(595, 610)
+        Me.Panely.TabIndex = 0
+        '
+        'pic
+        '
+        Me.pic.Image = CType(resources.GetObject("pic.Image"), System.Drawing.Image)
+        Me.pic.Location = New System.Drawing.Point(2, 2)
+        Me.pic.Name = "pic"
+        Me.pic.Size = New System.Drawing.Size(590, 606)
+        Me.pic.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.pic.TabIndex = 3679
+        Me.pic.TabStop = False
+        '
+        'voldoende
+        '
+        Me.voldoende.AutoSize = True
+        Me.voldoende.Location = New System.Drawing.Point(47, 489)
+        Me.voldoende.Name = "voldoende"
+        Me.voldoende.Size = New System.Drawing.Size(13, 13)
+        Me.voldoende.TabIndex = 3735
+        Me.voldoende.Text = "+"
+        Me.voldoende.Visible = False
+        '
+        'auteurspanel
+        '
+        Me.auteurspanel.Controls.Add(Me.infopanel)
+        Me.auteurspanel.Location = New System.Drawing.Point(-860, 650)
+        Me.auteurspanel.Name = "auteurspanel"
+        Me.auteurspanel.Size = New System.Drawing.Size(1000, 674)
+        Me.auteurspanel.TabIndex = 5154
+        Me.auteurspanel.Visible = False
+        '
+        'infopanel
+        '
+        Me.infopanel.BackColor = System.Drawing.Color.Blue
+        Me.infopanel.Controls.Add(Me.btSluiten)
+        Me.infopanel.Controls.Add(Me.lbInfo1)
+        Me.infopanel.Controls.Add(Me.lbInfo3)
+        Me.infopanel.Controls.Add(Me.lbInfo2)
+        Me.infopanel.Controls.Add(Me.lbInfo4)
+        Me.infopanel.Location = New System.Drawing.Point(197, 102)
+        Me.infopanel.Name = "infopanel"
+        Me.infopanel.Size = New System.Drawing.Size(603, 503)
+        Me.infopanel.TabIndex = 5063
+        '
+        'btSluiten
+        '
+        Me.btSluiten.AutoSize = True
+        Me.btSluiten.BackColor = System.Drawing.SystemColors.ControlLight
+        Me.btSluiten.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btSluiten.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btSluiten.Location = New System.Drawing.Point(261, 446)
+        Me.btSluiten.Name = "btSluiten"
+        Me.btSluiten.Size = New System.Drawing.Size(97, 37)
+        Me.btSluiten.TabIndex = 3691
+        Me.btSluiten.Text = "Sluiten"
+        Me.btSluiten.UseVisualStyleBackColor = False
+        Me.btSluiten.Visible = False
+        '
+        'lbInfo1
+        '
+        Me.lbInfo1.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.lbInfo1.Font = New System.Drawing.Font("Arial", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbInfo1.ForeColor = System.Drawing.Color.Blue
+        Me.lbInfo1.Location = New System.Drawing.Point(3, 3)
+        Me.lbInfo1.Name = "lbInfo1"
+        Me.lbInfo1.Size = New System.Drawing.Size(597, 149)
+        Me.lbInfo1.TabIndex = 3693
+        Me.lbInfo1.Text = "Deze  wiskundesoftware  werd  door Alderix  Ixnerio ontworpen  met    V i s u a l    " & _
+    "B a s i c   2005    en   geconverteerd  naar  V i s u a l   B a s i c  2010 van M" & _
+    "icrosoft."
+        Me.lbInfo1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lbInfo3
+        '
+        Me.lbInfo3.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.lbInfo3.Font = New System.Drawing.Font("Arial", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbInfo3.ForeColor = System.Drawing.Color.Blue
+        Me.lbInfo3.Location = New System.Drawing.Point(3, 263)
+        Me.lbInfo3.Name = "lbInfo3"
+        Me.lbInfo3.Size = New System.Drawing.Size(597, 141)
+        Me.lbInfo3.TabIndex = 3695
+        Me.lbInfo3.Text = "Meld   tekorten,   fouten,   suggesties, ...    via info@wiskunde.example"
+        Me.lbInfo3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lbInfo2
+        '
+        Me.lbInfo2.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.lbInfo2.Font = New System.Drawing.Font("Arial", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbInfo2.ForeColor = System.Drawing.Color.Blue
+        Me.lbInfo2.Location = New System.Drawing.Point(3, 152)
+        Me.lbInfo2.Name = "lbInfo2"
+        Me.lbInfo2.Size = New System.Drawing.Size(597, 113)
+        Me.lbInfo2.TabIndex = 3692
+        Me.lbInfo2.Text = "Deze  wiskundesofware  mag  vrij  gebruikt worden."
+        Me.lbInfo2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lbInfo4
+        '
+        Me.lbInfo4.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.lbInfo4.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbInfo4.ForeColor = System.Drawing.Color.Blue
+        Me.lbInfo4.Location = New System.Drawing.Point(3, 404)
+        Me.lbInfo4.Name = "lbInfo4"
+        Me.lbInfo4.Size = New System.Drawing.Size(597, 96)
+        Me.lbInfo4.TabIndex = 3694
+        Me.lbInfo4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'fout1
+        '
+        Me.fout1.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.fout1.Font = New System.Drawing.Font("Arial", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.fout1.Image = CType(resources.GetObject("fout1.Image"), System.Drawing.Image)
+        Me.fout1.Location = New System.Drawing.Point(20, 582)
+        Me.fout1.Name = "fout1"
+        Me.fout1.Size = New System.Drawing.Size(38, 38)
+        Me.fout1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.fout1.TabIndex = 5155
+        Me.fout1.TabStop = False
+        Me.fout1.Visible = False
+        '
+        'maaltafels_4_5_6
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.SystemColors.GradientInactiveCaption
+        Me.ClientSize = New System.Drawing.Size(1000, 681)
+        Me.ControlBox = False
+        Me.Controls.Add(Me.fout1)
+        Me.Controls.Add(Me.auteurspanel)
+        Me.Controls.Add(Me.naampanel)
+        Me.Controls.Add(Me.webpanel)
+        Me.Controls.Add(Me.evaluatiepanel)
+        Me.Controls.Add(Me.punten)
+        Me.Controls.Add(Me.uit)
+        Me.Controls.Add(Me.aan)
+        Me.Controls.Add(Me.btUit)
+        Me.Controls.Add(Me.btAan)
+        Me.Controls.Add(Me.audio)
+        Me.Controls.Add(Me.btStop)
+        Me.Controls.Add(Me.tb0)
+        Me.Controls.Add(Me.goed2)
+        Me.Controls.Add(Me.goed1)
+        Me.Controls.Add(Me.Panel2)
+        Me.Controls.Add(Me.Klik)
+        Me.Controls.Add(Me.lbKlik)
+        Me.Controls.Add(Me.auteur1)
+        Me.Controls.Add(Me.webstek)
+        Me.Controls.Add(Me.goedx)
+        Me.Controls.Add(Me.foutx)
+        Me.Controls.Add(Me.raad3)
+        Me.Controls.Add(Me.raad2)
+        Me.Controls.Add(Me.raad1)
+        Me.Controls.Add(Me.raad0)
+        Me.Controls.Add(Me.Panel1)
+        Me.Controls.Add(Me.MenuStrip1)
+        Me.MainMenuStrip = Me.MenuStrip1
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "maaltafels_4_5_6"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Maaltafels van  4, 5  en 6"
+        Me.MenuStrip1.ResumeLayout(False)
+        Me.MenuStrip1.PerformLayout()
+        CType(Me.goedx, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.foutx, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.Klik.ResumeLayout(False)
+        Me.Panel2.ResumeLayout(False)
+        Me.Panel02.ResumeLayout(False)
+        CType(Me.goed1a, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.goed2a, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.Panel5.ResumeLayout(False)
+        Me.Panel5.PerformLayout()
+        Me.Panel6.ResumeLayout(False)
+        Me.Panel2a6.ResumeLayout(False)
+        Me.Panel2a6.PerformLayout()
+        Me.Panel2a5.ResumeLayout(False)
+        Me.Panel2a5.PerformLayout()
+        Me.Panel2a4.ResumeLayout(False)
+        Me.Panel2a4.PerformLayout()
+        Me.Panel2a3.ResumeLayout(False)
+        Me.Panel2a3.PerformLayout()
+        Me.Panel2a2.ResumeLayout(False)
+        Me.Panel2a2.PerformLayout()
+        Me.Panel2a1.ResumeLayout(False)
+        CType(Me.goed1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.goed2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.aan, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.audio, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.punten.ResumeLayout(False)
+        Me.punten.PerformLayout()
+        Me.Panel1.ResumeLayout(False)
+        Me.evaluatiepanel.ResumeLayout(False)
+        CType(Me.picBlij, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.picFier, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.picSip, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.webpanel.ResumeLayout(False)
+        Me.webpanel.PerformLayout()
+        CType(Me.AxWindowsMediaPlayer1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.naampanel.ResumeLayout(False)
+        Me.naampanel.PerformLayout()
+        Me.Panelx.ResumeLayout(False)
+        Me.Panelx.PerformLayout()
+        Me.Panely.ResumeLayout(False)
+        CType(Me.pic, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.auteurspanel.ResumeLayout(False)
+        Me.infopanel.ResumeLayout(False)
+        Me.infopanel.PerformLayout()
+        CType(Me.fout1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
+End Class
