@@ -920,4 +920,8 @@ Partial Public Class walvis
             auteurspanel.Visible = False
         End If
     End Sub
+    Private Sub mnStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnStop.Click, btStop.Click
+        End
+    End Sub
+
 End Class

@@ -1,0 +1,12 @@
+Namespace My
+
+    Partial Friend Class MyApplication
+
+        <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
+        Protected Overrides Sub OnCreateMainForm()
+            Me.MainForm = Global.Deelwoord___gespeeld_gewerkt.deelwoord2
+        End Sub
+
+    End Class
+
+End Namespace

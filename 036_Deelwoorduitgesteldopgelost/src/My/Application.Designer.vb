@@ -1,0 +1,12 @@
+Namespace My
+
+    Partial Friend Class MyApplication
+
+        <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
+        Protected Overrides Sub OnCreateMainForm()
+            Me.MainForm = Global.Deelwoord___uitgesteld_opgelost.deelwoord3
+        End Sub
+
+    End Class
+
+End Namespace

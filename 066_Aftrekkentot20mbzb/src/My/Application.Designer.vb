@@ -1,0 +1,12 @@
+Namespace My
+
+    Partial Friend Class MyApplication
+
+        <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
+        Protected Overrides Sub OnCreateMainForm()
+            Me.MainForm = Global.Aftrekken_tot_20_mb_zb.min_tot_20_mb_zb
+        End Sub
+
+    End Class
+
+End Namespace

@@ -1,0 +1,12 @@
+Namespace My
+
+    Partial Friend Class MyApplication
+
+        <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
+        Protected Overrides Sub OnCreateMainForm()
+            Me.MainForm = Global.TE_TE_mb.TE_plus_TE_mb
+        End Sub
+
+    End Class
+
+End Namespace

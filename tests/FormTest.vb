@@ -1,0 +1,75 @@
+' What every part's tests share: a form is driven as a user drives it, and the results database is read back.
+Imports System.Data.SqlServerCe
+Imports System.Reflection
+Imports System.Windows.Forms
+
+<Assembly: Xunit.CollectionBehavior(DisableTestParallelization:=True)>
+
+Public Module FormTest
+
+    ''' <summary>Shows the form, as the program's start does, and lets it draw.</summary>
+    Public Function Open(Of T As {Form, New})() As T
+        Dim form As New T()
+        form.Show()
+        Application.DoEvents()
+        Return form
+    End Function
+
+    ''' <summary>A click on a menu entry, button, label or picture: the control's own Click event.</summary>
+    Public Sub Click(target As Object)
+        If TypeOf target Is ToolStripItem Then
+            CType(target, ToolStripItem).PerformClick()
+        Else
+            GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {EventArgs.Empty})
+        End If
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>One tick of a timer, as its interval's end gives it.</summary>
+    Public Sub Tick(timer As Timer)
+        GetType(Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(timer, {EventArgs.Empty})
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>
+    ''' Starts the installed program (C:\Cyrono-cd\...) as the launcher does, clicks the control there with the X
+    ''' mouse where it stands on a form of the same kind, and tells whether the program ended.
+    ''' </summary>
+    Public Function EndsOnClick(Of T As {Form, New})(program As String, pick As Func(Of T, Control)) As Boolean
+        Dim form = Open(Of T)()
+        Dim target As Control = pick(form)
+        Dim point = target.PointToScreen(New Point(target.Width \ 2, target.Height \ 2))
+        form.Close()
+        Using child = Process.Start("mono", """" & program & """")
+            For i As Integer = 1 To 100
+                Dim search = Process.Start(New ProcessStartInfo("xdotool", "search --onlyvisible --pid " & child.Id) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                Dim found = search.StandardOutput.ReadToEnd().Trim() <> ""
+                search.WaitForExit()
+                If found Then Exit For
+                Threading.Thread.Sleep(100)
+            Next
+            Threading.Thread.Sleep(1000)
+            Process.Start("xdotool", "mousemove " & point.X & " " & point.Y & " click 1").WaitForExit()
+            Dim ended = child.WaitForExit(10000)
+            If Not ended Then child.Kill()
+            Return ended
+        End Using
+    End Function
+
+    ''' <summary>The newest row of table Resultaten in C:\Cyrono-cd\Databanken\&lt;database&gt;, as field name = value.</summary>
+    Public Function LastResult(database As String) As Dictionary(Of String, Object)
+        Using connection As New SqlCeConnection("Data Source=C:\Cyrono-cd\Databanken\" & database)
+            connection.Open()
+            Using reader = New SqlCeCommand("SELECT * FROM Resultaten ORDER BY id DESC LIMIT 1", connection).ExecuteReader()
+                Dim row As New Dictionary(Of String, Object)()
+                If reader.Read() Then
+                    For i As Integer = 0 To reader.FieldCount - 1
+                        row(reader.GetName(i)) = reader.GetValue(i)
+                    Next
+                End If
+                Return row
+            End Using
+        End Using
+    End Function
+
+End Module
