@@ -1,5 +1,6 @@
 ' What every part's tests share: a form is driven as a user drives it, and the results database is read back.
 Imports System.Data.SqlServerCe
+Imports System.IO
 Imports System.Reflection
 Imports System.Windows.Forms
 
@@ -30,6 +31,37 @@ Public Module FormTest
         GetType(Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(timer, {EventArgs.Empty})
         Application.DoEvents()
     End Sub
+
+    ''' <summary>The ids of the running processes whose command line names the program.</summary>
+    Public Function Running(program As String) As List(Of Integer)
+        Dim ids As New List(Of Integer)()
+        For Each dir As String In Directory.GetDirectories("/proc")
+            Dim id As Integer
+            If Integer.TryParse(Path.GetFileName(dir), id) Then
+                Try
+                    If File.ReadAllText(dir & "/cmdline").Contains(program) Then ids.Add(id)
+                Catch ex As IOException
+                End Try
+            End If
+        Next
+        Return ids
+    End Function
+
+    ''' <summary>Clicks the control and tells whether a program whose command line names <paramref name="program"/> started; it is stopped again.</summary>
+    Public Function StartsOnClick(target As Object, program As String) As Boolean
+        Dim before = Running(program)
+        Click(target)
+        Dim started As New List(Of Integer)()
+        For i As Integer = 1 To 50
+            started = Running(program).Except(before).ToList()
+            If started.Count > 0 Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        For Each id In started
+            Process.GetProcessById(id).Kill()
+        Next
+        Return started.Count > 0
+    End Function
 
     ''' <summary>
     ''' Starts the installed program (C:\Cyrono-cd\...) as the launcher does, clicks the control there with the X
