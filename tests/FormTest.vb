@@ -64,28 +64,54 @@ Public Module FormTest
     End Function
 
     ''' <summary>
-    ''' Starts the installed program (C:\Cyrono-cd\...) as the launcher does, clicks the control there with the X
-    ''' mouse where it stands on a form of the same kind, and tells whether the program ended.
+    ''' Starts the installed program (C:\Cyrono-cd\...) as the launcher does, takes the steps there with the X mouse and
+    ''' keyboard, and tells whether the program ended. A step gives a control, clicked where it stands on a form of the
+    ''' same kind, or xdotool's words for keys ("type Tim", "key Tab"); the last step is the stop.
     ''' </summary>
-    Public Function EndsOnClick(Of T As {Form, New})(program As String, pick As Func(Of T, Control)) As Boolean
+    Public Function EndsOnClick(Of T As {Form, New})(program As String, ParamArray steps As Func(Of T, Object)()) As Boolean
         Dim form = Open(Of T)()
-        Dim target As Control = pick(form)
-        Dim point = target.PointToScreen(New Point(target.Width \ 2, target.Height \ 2))
-        form.Close()
+        Dim settle = Stopwatch.StartNew()
+        While settle.ElapsedMilliseconds < 1000  ' its timers lay the form out as they do in the program
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        End While
+        Dim actions As New List(Of String)()
+        For Each stepOf In steps
+            Dim target = stepOf(form)
+            If TypeOf target Is Control Then
+                Dim c = CType(target, Control)
+                Dim point = c.PointToScreen(New Point(c.Width \ 2, c.Height \ 2))
+                actions.Add("mousemove " & point.X & " " & point.Y & " click 1")
+            Else
+                actions.Add(CStr(target))
+            End If
+        Next
+        For Each open As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            open.Close()
+        Next
+        Dim before = Windows()
         Using child = Process.Start("mono", """" & program & """")
             For i As Integer = 1 To 100
-                Dim search = Process.Start(New ProcessStartInfo("xdotool", "search --onlyvisible --pid " & child.Id) With {.UseShellExecute = False, .RedirectStandardOutput = True})
-                Dim found = search.StandardOutput.ReadToEnd().Trim() <> ""
-                search.WaitForExit()
-                If found Then Exit For
+                If Windows().Except(before).Any() Then Exit For
                 Threading.Thread.Sleep(100)
             Next
-            Threading.Thread.Sleep(1000)
-            Process.Start("xdotool", "mousemove " & point.X & " " & point.Y & " click 1").WaitForExit()
+            Threading.Thread.Sleep(1500)
+            For Each action In actions
+                Process.Start("xdotool", action).WaitForExit()
+                Threading.Thread.Sleep(500)
+            Next
             Dim ended = child.WaitForExit(10000)
             If Not ended Then child.Kill()
             Return ended
         End Using
+    End Function
+
+    ''' <summary>The ids of the windows shown on the X display.</summary>
+    Private Function Windows() As String()
+        Dim search = Process.Start(New ProcessStartInfo("xdotool", "search --onlyvisible --name .") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim ids = search.StandardOutput.ReadToEnd().Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        search.WaitForExit()
+        Return ids
     End Function
 
     ''' <summary>The newest row of table Resultaten in C:\Cyrono-cd\Databanken\&lt;database&gt;, as field name = value.</summary>

@@ -402,7 +402,7 @@ Partial Public Class delen_tot_20
             lbTel6.Text = "3"
             goed2.Visible = True
             goedx.Visible = True
-        ElseIf lbTel6.Text = "16" Then
+        ElseIf lbTel6.Text = "16-" Then
             lbTel6.Text = "17"
             goed1.Visible = True
             goedx.Visible = True

@@ -1129,8 +1129,8 @@ Partial Public Class delen_tot_20
             lab14.BackColor = Color.Aqua
             lab14.ForeColor = Color.Red
         ElseIf lbTel6.Text = "16" Then
-            ' After the fifteenth pair the counter jumps to "50", which matches no branch here.
-            ' Steps 17 to 31 therefore run only if other code sets the counter to those values.
+            ' After the fifteenth pair the counter jumps to "50"; Timer3000 then sets up the second
+            ' series and "16-", the step that l13 answers.
             lbTel6.Text = "50"
             l7.Text = ""
             lab15.Text = "   10  : 2 = 5    10 = 2 x 5"

@@ -1,6 +1,38 @@
 Partial Public Class delen_tot_20
     Inherits System.Windows.Forms.Form
 
+    ''' <summary>
+    ''' Timer100 starts this one-shot after every right answer. It clears the tick and the praise, so
+    ''' the number buttons can be used again, and at the end value of series 1 to 5 and 7 it starts
+    ''' Timer1000, which shows the evaluation and stores the result.
+    ''' </summary>
+    Private Sub Timer1500_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1500.Tick
+        Timer1500.Enabled = False
+
+        If goed1.Visible = True Then
+            goed1.Visible = False
+            raad1.Visible = False
+            KlikX.Visible = False
+        ElseIf goed2.Visible = True Then
+            goed2.Visible = False
+            raad2.Visible = False
+            KlikX.Visible = False
+        ElseIf goed3.Visible = True Then
+            goed3.Visible = False
+            raad2.Visible = False
+            KlikX.Visible = False
+            If lbTel8.Text <> "0" Then verschil1c.Text = "?"
+        End If
+
+        ' Step 201 ends the first twenty tasks of series 7; "201-" is the step that opens the next
+        ' twenty.
+        If lbTel7.Text = "201" Then lbTel7.Text = "201-"
+
+        If lbTel1.Text = "61" Or lbTel2.Text = "61" Or lbTel3.Text = "121" Or lbTel4.Text = "121" Or lbTel5.Text = "121" Or lbTel7.Text = "401" Then
+            Timer1000.Enabled = True
+        End If
+    End Sub
+
     Private Sub Timer1000_Tick(sender As Object, e As System.EventArgs) Handles Timer1000.Tick
         ' Disabling the timer first makes this tick a one-shot. Whatever shows goed1, goed2 or
         ' goed3 must enable Timer1000 again before the feedback is cleared.

@@ -4,6 +4,866 @@ Partial Class delen_tot_20
 
     Private components As System.ComponentModel.IContainer
 
+    'NOTE: The following procedure is required by the Windows Form Designer
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
+        Me.btStop = New System.Windows.Forms.Button()
+        Me.goedx = New System.Windows.Forms.PictureBox()
+        Me.foutx = New System.Windows.Forms.PictureBox()
+        Me.mn0 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mn1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mn2 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mn3 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mn4 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnStop = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnInfo = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnAuteur = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnWebstek = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Timer100 = New System.Windows.Forms.Timer(Me.components)
+        Me.Timer1000 = New System.Windows.Forms.Timer(Me.components)
+        Me.auteur1 = New System.Windows.Forms.Label()
+        Me.webstek = New System.Windows.Forms.Label()
+        Me.mn5 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mn6 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mn7 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mn8 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.raad3 = New System.Windows.Forms.Label()
+        Me.raad2 = New System.Windows.Forms.Label()
+        Me.raad1 = New System.Windows.Forms.Label()
+        Me.raad0 = New System.Windows.Forms.Label()
+        Me.lbKlik = New System.Windows.Forms.Label()
+        Me.Klik = New System.Windows.Forms.Panel()
+        Me.KlikX = New System.Windows.Forms.Label()
+        Me.deel = New System.Windows.Forms.Label()
+        Me.min = New System.Windows.Forms.Label()
+        Me.Klik9 = New System.Windows.Forms.Label()
+        Me.Klik8 = New System.Windows.Forms.Label()
+        Me.Klik7 = New System.Windows.Forms.Label()
+        Me.Klik6 = New System.Windows.Forms.Label()
+        Me.Klik5 = New System.Windows.Forms.Label()
+        Me.Klik4 = New System.Windows.Forms.Label()
+        Me.Klik3 = New System.Windows.Forms.Label()
+        Me.Klik2 = New System.Windows.Forms.Label()
+        Me.Klik1 = New System.Windows.Forms.Label()
+        Me.Klik0 = New System.Windows.Forms.Label()
+        Me.lbTijd2 = New System.Windows.Forms.Label()
+        Me.lbTijd1 = New System.Windows.Forms.Label()
+        Me.lbSec = New System.Windows.Forms.Label()
+        Me.tChrono = New System.Windows.Forms.Timer(Me.components)
+        Me.goed3 = New System.Windows.Forms.PictureBox()
+        Me.fout1 = New System.Windows.Forms.PictureBox()
+        Me.goed2 = New System.Windows.Forms.PictureBox()
+        Me.goed1 = New System.Windows.Forms.PictureBox()
+        Me.Panel0 = New System.Windows.Forms.Panel()
+        Me.lab4 = New System.Windows.Forms.Label()
+        Me.lab5 = New System.Windows.Forms.Label()
+        Me.lab2 = New System.Windows.Forms.Label()
+        Me.lab3 = New System.Windows.Forms.Label()
+        Me.lab1 = New System.Windows.Forms.Label()
+        Me.lab17 = New System.Windows.Forms.Label()
+        Me.lab18 = New System.Windows.Forms.Label()
+        Me.lab20 = New System.Windows.Forms.Label()
+        Me.lab19 = New System.Windows.Forms.Label()
+        Me.lab16 = New System.Windows.Forms.Label()
+        Me.lab12 = New System.Windows.Forms.Label()
+        Me.lab13 = New System.Windows.Forms.Label()
+        Me.lab15 = New System.Windows.Forms.Label()
+        Me.lab14 = New System.Windows.Forms.Label()
+        Me.lab11 = New System.Windows.Forms.Label()
+        Me.lab7 = New System.Windows.Forms.Label()
+        Me.lab8 = New System.Windows.Forms.Label()
+        Me.lab10 = New System.Windows.Forms.Label()
+        Me.lab9 = New System.Windows.Forms.Label()
+        Me.lab6 = New System.Windows.Forms.Label()
+        Me.Panel08 = New System.Windows.Forms.Panel()
+        Me.oefx = New System.Windows.Forms.Label()
+        Me.oef0 = New System.Windows.Forms.Label()
+        Me.v40 = New System.Windows.Forms.Label()
+        Me.v39 = New System.Windows.Forms.Label()
+        Me.v38 = New System.Windows.Forms.Label()
+        Me.v37 = New System.Windows.Forms.Label()
+        Me.v36 = New System.Windows.Forms.Label()
+        Me.v35 = New System.Windows.Forms.Label()
+        Me.v34 = New System.Windows.Forms.Label()
+        Me.v33 = New System.Windows.Forms.Label()
+        Me.v32 = New System.Windows.Forms.Label()
+        Me.v31 = New System.Windows.Forms.Label()
+        Me.v30 = New System.Windows.Forms.Label()
+        Me.v29 = New System.Windows.Forms.Label()
+        Me.v28 = New System.Windows.Forms.Label()
+        Me.v27 = New System.Windows.Forms.Label()
+        Me.v26 = New System.Windows.Forms.Label()
+        Me.v25 = New System.Windows.Forms.Label()
+        Me.v24 = New System.Windows.Forms.Label()
+        Me.v23 = New System.Windows.Forms.Label()
+        Me.v22 = New System.Windows.Forms.Label()
+        Me.v21 = New System.Windows.Forms.Label()
+        Me.v20 = New System.Windows.Forms.Label()
+        Me.v19 = New System.Windows.Forms.Label()
+        Me.v18 = New System.Windows.Forms.Label()
+        Me.v17 = New System.Windows.Forms.Label()
+        Me.v16 = New System.Windows.Forms.Label()
+        Me.v15 = New System.Windows.Forms.Label()
+        Me.v14 = New System.Windows.Forms.Label()
+        Me.v13 = New System.Windows.Forms.Label()
+        Me.v12 = New System.Windows.Forms.Label()
+        Me.v11 = New System.Windows.Forms.Label()
+        Me.p10 = New System.Windows.Forms.Label()
+        Me.p9 = New System.Windows.Forms.Label()
+        Me.p8 = New System.Windows.Forms.Label()
+        Me.p7 = New System.Windows.Forms.Label()
+        Me.p6 = New System.Windows.Forms.Label()
+        Me.p5 = New System.Windows.Forms.Label()
+        Me.p4 = New System.Windows.Forms.Label()
+        Me.p3 = New System.Windows.Forms.Label()
+        Me.p2 = New System.Windows.Forms.Label()
+        Me.p1 = New System.Windows.Forms.Label()
+        Me.Panel4a1 = New System.Windows.Forms.Panel()
+        Me.verschil1c = New System.Windows.Forms.Label()
+        Me.oef40 = New System.Windows.Forms.Label()
+        Me.oef39 = New System.Windows.Forms.Label()
+        Me.oef38 = New System.Windows.Forms.Label()
+        Me.oef37 = New System.Windows.Forms.Label()
+        Me.oef36 = New System.Windows.Forms.Label()
+        Me.oef35 = New System.Windows.Forms.Label()
+        Me.oef34 = New System.Windows.Forms.Label()
+        Me.oef33 = New System.Windows.Forms.Label()
+        Me.oef32 = New System.Windows.Forms.Label()
+        Me.oef31 = New System.Windows.Forms.Label()
+        Me.oef30 = New System.Windows.Forms.Label()
+        Me.oef29 = New System.Windows.Forms.Label()
+        Me.oef28 = New System.Windows.Forms.Label()
+        Me.oef27 = New System.Windows.Forms.Label()
+        Me.oef26 = New System.Windows.Forms.Label()
+        Me.oef25 = New System.Windows.Forms.Label()
+        Me.oef24 = New System.Windows.Forms.Label()
+        Me.oef23 = New System.Windows.Forms.Label()
+        Me.oef22 = New System.Windows.Forms.Label()
+        Me.oef21 = New System.Windows.Forms.Label()
+        Me.oef11 = New System.Windows.Forms.Label()
+        Me.oef12 = New System.Windows.Forms.Label()
+        Me.oef13 = New System.Windows.Forms.Label()
+        Me.oef14 = New System.Windows.Forms.Label()
+        Me.oef15 = New System.Windows.Forms.Label()
+        Me.oef20 = New System.Windows.Forms.Label()
+        Me.oef19 = New System.Windows.Forms.Label()
+        Me.oef18 = New System.Windows.Forms.Label()
+        Me.oef17 = New System.Windows.Forms.Label()
+        Me.oef16 = New System.Windows.Forms.Label()
+        Me.oef10 = New System.Windows.Forms.Label()
+        Me.oef9 = New System.Windows.Forms.Label()
+        Me.oef8 = New System.Windows.Forms.Label()
+        Me.oef7 = New System.Windows.Forms.Label()
+        Me.oef6 = New System.Windows.Forms.Label()
+        Me.oef5 = New System.Windows.Forms.Label()
+        Me.oef4 = New System.Windows.Forms.Label()
+        Me.oef3 = New System.Windows.Forms.Label()
+        Me.oef2 = New System.Windows.Forms.Label()
+        Me.oef1 = New System.Windows.Forms.Label()
+        Me.audio = New AxWMPLib.AxWindowsMediaPlayer()
+        Me.btUit = New System.Windows.Forms.Button()
+        Me.btAan = New System.Windows.Forms.Button()
+        Me.mnRapport = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ProcessRapport = New System.Diagnostics.Process()
+        Me.punten = New System.Windows.Forms.Panel()
+        Me.lbTel8 = New System.Windows.Forms.Label()
+        Me.lbTel = New System.Windows.Forms.Label()
+        Me.lbTel5 = New System.Windows.Forms.Label()
+        Me.lbTel6 = New System.Windows.Forms.Label()
+        Me.lbTel7 = New System.Windows.Forms.Label()
+        Me.lbTel4 = New System.Windows.Forms.Label()
+        Me.Label54 = New System.Windows.Forms.Label()
+        Me.lbOp = New System.Windows.Forms.Label()
+        Me.lbTel1 = New System.Windows.Forms.Label()
+        Me.Label52 = New System.Windows.Forms.Label()
+        Me.lbTel2 = New System.Windows.Forms.Label()
+        Me.lbTel3 = New System.Windows.Forms.Label()
+        Me.Label55 = New System.Windows.Forms.Label()
+        Me.lbTot = New System.Windows.Forms.Label()
+        Me.lbGoed = New System.Windows.Forms.Label()
+        Me.Label53 = New System.Windows.Forms.Label()
+        Me.lbFout = New System.Windows.Forms.Label()
+        Me.uit = New System.Windows.Forms.Label()
+        Me.aan = New System.Windows.Forms.PictureBox()
+        Me.Panel05 = New System.Windows.Forms.Panel()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.is8e = New System.Windows.Forms.Label()
+        Me.is6e = New System.Windows.Forms.Label()
+        Me.is4e = New System.Windows.Forms.Label()
+        Me.is2e = New System.Windows.Forms.Label()
+        Me.Panel29 = New System.Windows.Forms.Panel()
+        Me.prod4ee = New System.Windows.Forms.Label()
+        Me.prod4et = New System.Windows.Forms.Label()
+        Me.Panel28 = New System.Windows.Forms.Panel()
+        Me.prod2ee = New System.Windows.Forms.Label()
+        Me.prod2et = New System.Windows.Forms.Label()
+        Me.Panel27 = New System.Windows.Forms.Panel()
+        Me.prod3ee = New System.Windows.Forms.Label()
+        Me.prod3et = New System.Windows.Forms.Label()
+        Me.Panel25 = New System.Windows.Forms.Panel()
+        Me.prod1ee = New System.Windows.Forms.Label()
+        Me.prod1et = New System.Windows.Forms.Label()
+        Me.want4e = New System.Windows.Forms.Label()
+        Me.want3e = New System.Windows.Forms.Label()
+        Me.want2e = New System.Windows.Forms.Label()
+        Me.want1e = New System.Windows.Forms.Label()
+        Me.Panel23 = New System.Windows.Forms.Panel()
+        Me.fac8e = New System.Windows.Forms.Label()
+        Me.maal4e = New System.Windows.Forms.Label()
+        Me.fac7e = New System.Windows.Forms.Label()
+        Me.Panel21 = New System.Windows.Forms.Panel()
+        Me.fac4e = New System.Windows.Forms.Label()
+        Me.maal3e = New System.Windows.Forms.Label()
+        Me.fac3e = New System.Windows.Forms.Label()
+        Me.Panel19 = New System.Windows.Forms.Panel()
+        Me.fac6e = New System.Windows.Forms.Label()
+        Me.maal2e = New System.Windows.Forms.Label()
+        Me.fac5e = New System.Windows.Forms.Label()
+        Me.Panel17 = New System.Windows.Forms.Panel()
+        Me.fac2e = New System.Windows.Forms.Label()
+        Me.maal1e = New System.Windows.Forms.Label()
+        Me.fac1e = New System.Windows.Forms.Label()
+        Me.is7e = New System.Windows.Forms.Label()
+        Me.is5e = New System.Windows.Forms.Label()
+        Me.is3e = New System.Windows.Forms.Label()
+        Me.is1e = New System.Windows.Forms.Label()
+        Me.Panel15 = New System.Windows.Forms.Panel()
+        Me.elk2e = New System.Windows.Forms.Label()
+        Me.quot4e = New System.Windows.Forms.Label()
+        Me.Panel13 = New System.Windows.Forms.Panel()
+        Me.elk1e = New System.Windows.Forms.Label()
+        Me.quot2e = New System.Windows.Forms.Label()
+        Me.Panel12 = New System.Windows.Forms.Panel()
+        Me.keer2e = New System.Windows.Forms.Label()
+        Me.quot3e = New System.Windows.Forms.Label()
+        Me.Panel11 = New System.Windows.Forms.Panel()
+        Me.keer1e = New System.Windows.Forms.Label()
+        Me.quot1e = New System.Windows.Forms.Label()
+        Me.Panel10 = New System.Windows.Forms.Panel()
+        Me.deeltal4ee = New System.Windows.Forms.Label()
+        Me.deeltal4et = New System.Windows.Forms.Label()
+        Me.deel2e = New System.Windows.Forms.Label()
+        Me.deler4e = New System.Windows.Forms.Label()
+        Me.Panel9 = New System.Windows.Forms.Panel()
+        Me.deeltal2ee = New System.Windows.Forms.Label()
+        Me.deeltal2et = New System.Windows.Forms.Label()
+        Me.deel1e = New System.Windows.Forms.Label()
+        Me.deler2e = New System.Windows.Forms.Label()
+        Me.Panel8 = New System.Windows.Forms.Panel()
+        Me.deeltal3ee = New System.Windows.Forms.Label()
+        Me.deeltal3et = New System.Windows.Forms.Label()
+        Me.in2e = New System.Windows.Forms.Label()
+        Me.deler3e = New System.Windows.Forms.Label()
+        Me.Panel7 = New System.Windows.Forms.Panel()
+        Me.deeltal1ee = New System.Windows.Forms.Label()
+        Me.deeltal1et = New System.Windows.Forms.Label()
+        Me.in1e = New System.Windows.Forms.Label()
+        Me.deler1e = New System.Windows.Forms.Label()
+        Me.oef1e = New System.Windows.Forms.Label()
+        Me.Panel03 = New System.Windows.Forms.Panel()
+        Me.Panel2b = New System.Windows.Forms.Panel()
+        Me.is2c = New System.Windows.Forms.Label()
+        Me.is1c = New System.Windows.Forms.Label()
+        Me.deeltal0ce = New System.Windows.Forms.Label()
+        Me.quot0c = New System.Windows.Forms.Label()
+        Me.deeltal0ct = New System.Windows.Forms.Label()
+        Me.deler0c = New System.Windows.Forms.Label()
+        Me.stap3 = New System.Windows.Forms.Label()
+        Me.stap2 = New System.Windows.Forms.Label()
+        Me.stap1 = New System.Windows.Forms.Label()
+        Me.Panel39 = New System.Windows.Forms.Panel()
+        Me.keer1c = New System.Windows.Forms.Label()
+        Me.quot2c = New System.Windows.Forms.Label()
+        Me.Panel38 = New System.Windows.Forms.Panel()
+        Me.deeltal2ce = New System.Windows.Forms.Label()
+        Me.deeltal2ct = New System.Windows.Forms.Label()
+        Me.deel2c = New System.Windows.Forms.Label()
+        Me.deler2c = New System.Windows.Forms.Label()
+        Me.Panel37 = New System.Windows.Forms.Panel()
+        Me.ieder1c = New System.Windows.Forms.Label()
+        Me.quot1c = New System.Windows.Forms.Label()
+        Me.Panel2b1 = New System.Windows.Forms.Panel()
+        Me.deler1c = New System.Windows.Forms.Label()
+        Me.deel1c = New System.Windows.Forms.Label()
+        Me.deeltal1ce = New System.Windows.Forms.Label()
+        Me.deeltal1ct = New System.Windows.Forms.Label()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.is3d = New System.Windows.Forms.Label()
+        Me.want1d = New System.Windows.Forms.Label()
+        Me.is2d = New System.Windows.Forms.Label()
+        Me.Panel34 = New System.Windows.Forms.Panel()
+        Me.blij10d = New System.Windows.Forms.PictureBox()
+        Me.prod2d1 = New System.Windows.Forms.Label()
+        Me.prod2de = New System.Windows.Forms.Label()
+        Me.prod2dt = New System.Windows.Forms.Label()
+        Me.Panel33 = New System.Windows.Forms.Panel()
+        Me.blij6d = New System.Windows.Forms.PictureBox()
+        Me.prod1d1 = New System.Windows.Forms.Label()
+        Me.prod1de = New System.Windows.Forms.Label()
+        Me.prod1dt = New System.Windows.Forms.Label()
+        Me.Panel32 = New System.Windows.Forms.Panel()
+        Me.blij9d = New System.Windows.Forms.PictureBox()
+        Me.fac4d1 = New System.Windows.Forms.Label()
+        Me.fac4d = New System.Windows.Forms.Label()
+        Me.maal2d = New System.Windows.Forms.Label()
+        Me.fac3d = New System.Windows.Forms.Label()
+        Me.Panel31 = New System.Windows.Forms.Panel()
+        Me.blij5d = New System.Windows.Forms.PictureBox()
+        Me.fac2d1 = New System.Windows.Forms.Label()
+        Me.fac2d = New System.Windows.Forms.Label()
+        Me.maal1d = New System.Windows.Forms.Label()
+        Me.fac1d = New System.Windows.Forms.Label()
+        Me.Panel2c2 = New System.Windows.Forms.Panel()
+        Me.blij4d = New System.Windows.Forms.PictureBox()
+        Me.quot2d1 = New System.Windows.Forms.Label()
+        Me.ieder1d = New System.Windows.Forms.Label()
+        Me.quot2d = New System.Windows.Forms.Label()
+        Me.Panel20 = New System.Windows.Forms.Panel()
+        Me.keer2d = New System.Windows.Forms.Label()
+        Me.quot3d = New System.Windows.Forms.Label()
+        Me.Panel30 = New System.Windows.Forms.Panel()
+        Me.blij3d = New System.Windows.Forms.PictureBox()
+        Me.deeltal2d1 = New System.Windows.Forms.Label()
+        Me.deler2d = New System.Windows.Forms.Label()
+        Me.deel2d = New System.Windows.Forms.Label()
+        Me.deeltal2de = New System.Windows.Forms.Label()
+        Me.deeltal2dt = New System.Windows.Forms.Label()
+        Me.Panel2c1 = New System.Windows.Forms.Panel()
+        Me.blij8d = New System.Windows.Forms.PictureBox()
+        Me.blij7d = New System.Windows.Forms.PictureBox()
+        Me.deler3d1 = New System.Windows.Forms.Label()
+        Me.deeltal3d1 = New System.Windows.Forms.Label()
+        Me.deler3d = New System.Windows.Forms.Label()
+        Me.deel3d = New System.Windows.Forms.Label()
+        Me.deeltal3de = New System.Windows.Forms.Label()
+        Me.deeltal3dt = New System.Windows.Forms.Label()
+        Me.blij35 = New System.Windows.Forms.PictureBox()
+        Me.blij34 = New System.Windows.Forms.PictureBox()
+        Me.blij33 = New System.Windows.Forms.PictureBox()
+        Me.blij32 = New System.Windows.Forms.PictureBox()
+        Me.blij31 = New System.Windows.Forms.PictureBox()
+        Me.blij30 = New System.Windows.Forms.PictureBox()
+        Me.blij29 = New System.Windows.Forms.PictureBox()
+        Me.blij28 = New System.Windows.Forms.PictureBox()
+        Me.blij27 = New System.Windows.Forms.PictureBox()
+        Me.blij26 = New System.Windows.Forms.PictureBox()
+        Me.blij25 = New System.Windows.Forms.PictureBox()
+        Me.blij24 = New System.Windows.Forms.PictureBox()
+        Me.blij23 = New System.Windows.Forms.PictureBox()
+        Me.blij22 = New System.Windows.Forms.PictureBox()
+        Me.blij21 = New System.Windows.Forms.PictureBox()
+        Me.blij20 = New System.Windows.Forms.PictureBox()
+        Me.blij19 = New System.Windows.Forms.PictureBox()
+        Me.blij18 = New System.Windows.Forms.PictureBox()
+        Me.blij17 = New System.Windows.Forms.PictureBox()
+        Me.blij16 = New System.Windows.Forms.PictureBox()
+        Me.blij15 = New System.Windows.Forms.PictureBox()
+        Me.blij14 = New System.Windows.Forms.PictureBox()
+        Me.blij13 = New System.Windows.Forms.PictureBox()
+        Me.blij12 = New System.Windows.Forms.PictureBox()
+        Me.blij11 = New System.Windows.Forms.PictureBox()
+        Me.blij10 = New System.Windows.Forms.PictureBox()
+        Me.blij9 = New System.Windows.Forms.PictureBox()
+        Me.blij8 = New System.Windows.Forms.PictureBox()
+        Me.blij7 = New System.Windows.Forms.PictureBox()
+        Me.blij6 = New System.Windows.Forms.PictureBox()
+        Me.blij5 = New System.Windows.Forms.PictureBox()
+        Me.blij4 = New System.Windows.Forms.PictureBox()
+        Me.blij3 = New System.Windows.Forms.PictureBox()
+        Me.blij2 = New System.Windows.Forms.PictureBox()
+        Me.blij1 = New System.Windows.Forms.PictureBox()
+        Me.is1d = New System.Windows.Forms.Label()
+        Me.Panel36 = New System.Windows.Forms.Panel()
+        Me.keer1d = New System.Windows.Forms.Label()
+        Me.quot1d = New System.Windows.Forms.Label()
+        Me.Panel35 = New System.Windows.Forms.Panel()
+        Me.blij2d = New System.Windows.Forms.PictureBox()
+        Me.blij1d = New System.Windows.Forms.PictureBox()
+        Me.deeltal1d1 = New System.Windows.Forms.Label()
+        Me.deler1d1 = New System.Windows.Forms.Label()
+        Me.deeltal1de = New System.Windows.Forms.Label()
+        Me.deeltal1dt = New System.Windows.Forms.Label()
+        Me.deel1d = New System.Windows.Forms.Label()
+        Me.deler1d = New System.Windows.Forms.Label()
+        Me.vb7a = New System.Windows.Forms.Label()
+        Me.vb6a = New System.Windows.Forms.Label()
+        Me.vb5a = New System.Windows.Forms.Label()
+        Me.vb4a = New System.Windows.Forms.Label()
+        Me.vb1a = New System.Windows.Forms.Label()
+        Me.vb3a = New System.Windows.Forms.Label()
+        Me.vb2a = New System.Windows.Forms.Label()
+        Me.v7 = New System.Windows.Forms.Label()
+        Me.h5 = New System.Windows.Forms.Label()
+        Me.h4 = New System.Windows.Forms.Label()
+        Me.h3 = New System.Windows.Forms.Label()
+        Me.h2 = New System.Windows.Forms.Label()
+        Me.v5 = New System.Windows.Forms.Label()
+        Me.v6 = New System.Windows.Forms.Label()
+        Me.v4 = New System.Windows.Forms.Label()
+        Me.v2 = New System.Windows.Forms.Label()
+        Me.v3 = New System.Windows.Forms.Label()
+        Me.h1 = New System.Windows.Forms.Label()
+        Me.v1 = New System.Windows.Forms.Label()
+        Me.Panel01 = New System.Windows.Forms.Panel()
+        Me.Panel1a1 = New System.Windows.Forms.Panel()
+        Me.is1 = New System.Windows.Forms.Label()
+        Me.deeltal1e = New System.Windows.Forms.Label()
+        Me.deeltal1t = New System.Windows.Forms.Label()
+        Me.quot1 = New System.Windows.Forms.Label()
+        Me.deler1 = New System.Windows.Forms.Label()
+        Me.deel1 = New System.Windows.Forms.Label()
+        Me.Panel1b2 = New System.Windows.Forms.Panel()
+        Me.fac2 = New System.Windows.Forms.Label()
+        Me.fac1 = New System.Windows.Forms.Label()
+        Me.maal1 = New System.Windows.Forms.Label()
+        Me.Panel1b1 = New System.Windows.Forms.Panel()
+        Me.prod1e = New System.Windows.Forms.Label()
+        Me.prod1t = New System.Windows.Forms.Label()
+        Me.Panel1b3 = New System.Windows.Forms.Panel()
+        Me.keer1b = New System.Windows.Forms.Label()
+        Me.gelijk1b = New System.Windows.Forms.Label()
+        Me.deeltal1be = New System.Windows.Forms.Label()
+        Me.deeltal1bt = New System.Windows.Forms.Label()
+        Me.quot1b = New System.Windows.Forms.Label()
+        Me.deler1b = New System.Windows.Forms.Label()
+        Me.in1b = New System.Windows.Forms.Label()
+        Me.Panel1a7 = New System.Windows.Forms.Panel()
+        Me.is7 = New System.Windows.Forms.Label()
+        Me.deeltal7e = New System.Windows.Forms.Label()
+        Me.deeltal7t = New System.Windows.Forms.Label()
+        Me.quot7 = New System.Windows.Forms.Label()
+        Me.deler7 = New System.Windows.Forms.Label()
+        Me.deel7 = New System.Windows.Forms.Label()
+        Me.Panel1a6 = New System.Windows.Forms.Panel()
+        Me.is6 = New System.Windows.Forms.Label()
+        Me.deeltal6e = New System.Windows.Forms.Label()
+        Me.deeltal6t = New System.Windows.Forms.Label()
+        Me.quot6 = New System.Windows.Forms.Label()
+        Me.deler6 = New System.Windows.Forms.Label()
+        Me.deel6 = New System.Windows.Forms.Label()
+        Me.Panel1a5 = New System.Windows.Forms.Panel()
+        Me.is5 = New System.Windows.Forms.Label()
+        Me.deeltal5e = New System.Windows.Forms.Label()
+        Me.deeltal5t = New System.Windows.Forms.Label()
+        Me.quot5 = New System.Windows.Forms.Label()
+        Me.deler5 = New System.Windows.Forms.Label()
+        Me.deel5 = New System.Windows.Forms.Label()
+        Me.Panel1a4 = New System.Windows.Forms.Panel()
+        Me.is4 = New System.Windows.Forms.Label()
+        Me.deeltal4e = New System.Windows.Forms.Label()
+        Me.deeltal4t = New System.Windows.Forms.Label()
+        Me.quot4 = New System.Windows.Forms.Label()
+        Me.deler4 = New System.Windows.Forms.Label()
+        Me.deel4 = New System.Windows.Forms.Label()
+        Me.Panel1a3 = New System.Windows.Forms.Panel()
+        Me.is3 = New System.Windows.Forms.Label()
+        Me.deeltal3e = New System.Windows.Forms.Label()
+        Me.deeltal3t = New System.Windows.Forms.Label()
+        Me.quot3 = New System.Windows.Forms.Label()
+        Me.deler3 = New System.Windows.Forms.Label()
+        Me.deel3 = New System.Windows.Forms.Label()
+        Me.Panel1a2 = New System.Windows.Forms.Panel()
+        Me.is2 = New System.Windows.Forms.Label()
+        Me.deeltal2e = New System.Windows.Forms.Label()
+        Me.deeltal2t = New System.Windows.Forms.Label()
+        Me.quot2 = New System.Windows.Forms.Label()
+        Me.deler2 = New System.Windows.Forms.Label()
+        Me.deel2 = New System.Windows.Forms.Label()
+        Me.r6 = New System.Windows.Forms.Label()
+        Me.r5 = New System.Windows.Forms.Label()
+        Me.b6a0 = New System.Windows.Forms.Label()
+        Me.b4a0 = New System.Windows.Forms.Label()
+        Me.b2a0 = New System.Windows.Forms.Label()
+        Me.b7a0 = New System.Windows.Forms.Label()
+        Me.b5a0 = New System.Windows.Forms.Label()
+        Me.b3a0 = New System.Windows.Forms.Label()
+        Me.b1a0 = New System.Windows.Forms.Label()
+        Me.clown35 = New System.Windows.Forms.PictureBox()
+        Me.clown34 = New System.Windows.Forms.PictureBox()
+        Me.clown33 = New System.Windows.Forms.PictureBox()
+        Me.clown32 = New System.Windows.Forms.PictureBox()
+        Me.clown31 = New System.Windows.Forms.PictureBox()
+        Me.clown30 = New System.Windows.Forms.PictureBox()
+        Me.clown29 = New System.Windows.Forms.PictureBox()
+        Me.clown28 = New System.Windows.Forms.PictureBox()
+        Me.clown27 = New System.Windows.Forms.PictureBox()
+        Me.clown26 = New System.Windows.Forms.PictureBox()
+        Me.clown25 = New System.Windows.Forms.PictureBox()
+        Me.clown24 = New System.Windows.Forms.PictureBox()
+        Me.clown23 = New System.Windows.Forms.PictureBox()
+        Me.clown22 = New System.Windows.Forms.PictureBox()
+        Me.clown21 = New System.Windows.Forms.PictureBox()
+        Me.clown20 = New System.Windows.Forms.PictureBox()
+        Me.clown19 = New System.Windows.Forms.PictureBox()
+        Me.clown18 = New System.Windows.Forms.PictureBox()
+        Me.clown17 = New System.Windows.Forms.PictureBox()
+        Me.clown16 = New System.Windows.Forms.PictureBox()
+        Me.clown15 = New System.Windows.Forms.PictureBox()
+        Me.clown14 = New System.Windows.Forms.PictureBox()
+        Me.clown13 = New System.Windows.Forms.PictureBox()
+        Me.clown12 = New System.Windows.Forms.PictureBox()
+        Me.clown11 = New System.Windows.Forms.PictureBox()
+        Me.clown10 = New System.Windows.Forms.PictureBox()
+        Me.clown9 = New System.Windows.Forms.PictureBox()
+        Me.clown8 = New System.Windows.Forms.PictureBox()
+        Me.clown7 = New System.Windows.Forms.PictureBox()
+        Me.clown6 = New System.Windows.Forms.PictureBox()
+        Me.clown5 = New System.Windows.Forms.PictureBox()
+        Me.clown4 = New System.Windows.Forms.PictureBox()
+        Me.clown3 = New System.Windows.Forms.PictureBox()
+        Me.clown2 = New System.Windows.Forms.PictureBox()
+        Me.clown1 = New System.Windows.Forms.PictureBox()
+        Me.b7c = New System.Windows.Forms.Label()
+        Me.b7a = New System.Windows.Forms.Label()
+        Me.b7b = New System.Windows.Forms.Label()
+        Me.b7d = New System.Windows.Forms.Label()
+        Me.b6c = New System.Windows.Forms.Label()
+        Me.b6a = New System.Windows.Forms.Label()
+        Me.b6b = New System.Windows.Forms.Label()
+        Me.b6d = New System.Windows.Forms.Label()
+        Me.b5c = New System.Windows.Forms.Label()
+        Me.b5a = New System.Windows.Forms.Label()
+        Me.b5b = New System.Windows.Forms.Label()
+        Me.b5d = New System.Windows.Forms.Label()
+        Me.b3c = New System.Windows.Forms.Label()
+        Me.b3a = New System.Windows.Forms.Label()
+        Me.b3b = New System.Windows.Forms.Label()
+        Me.b3d = New System.Windows.Forms.Label()
+        Me.b4c = New System.Windows.Forms.Label()
+        Me.b4a = New System.Windows.Forms.Label()
+        Me.b4b = New System.Windows.Forms.Label()
+        Me.b4d = New System.Windows.Forms.Label()
+        Me.b2c = New System.Windows.Forms.Label()
+        Me.b2a = New System.Windows.Forms.Label()
+        Me.b2b = New System.Windows.Forms.Label()
+        Me.b2d = New System.Windows.Forms.Label()
+        Me.b1c = New System.Windows.Forms.Label()
+        Me.b1a = New System.Windows.Forms.Label()
+        Me.b1b = New System.Windows.Forms.Label()
+        Me.b1d = New System.Windows.Forms.Label()
+        Me.r3 = New System.Windows.Forms.Label()
+        Me.r4 = New System.Windows.Forms.Label()
+        Me.r2 = New System.Windows.Forms.Label()
+        Me.r1 = New System.Windows.Forms.Label()
+        Me.Panel6 = New System.Windows.Forms.Panel()
+        Me.Panel00 = New System.Windows.Forms.Panel()
+        Me.titel = New System.Windows.Forms.Label()
+        Me.Panel4a = New System.Windows.Forms.Panel()
+        Me.l16 = New System.Windows.Forms.Label()
+        Me.info = New System.Windows.Forms.Label()
+        Me.l7 = New System.Windows.Forms.Label()
+        Me.l14 = New System.Windows.Forms.Label()
+        Me.l6 = New System.Windows.Forms.Label()
+        Me.l8 = New System.Windows.Forms.Label()
+        Me.l9 = New System.Windows.Forms.Label()
+        Me.l15 = New System.Windows.Forms.Label()
+        Me.l2 = New System.Windows.Forms.Label()
+        Me.l10 = New System.Windows.Forms.Label()
+        Me.l11 = New System.Windows.Forms.Label()
+        Me.l3 = New System.Windows.Forms.Label()
+        Me.l4 = New System.Windows.Forms.Label()
+        Me.l5 = New System.Windows.Forms.Label()
+        Me.l12 = New System.Windows.Forms.Label()
+        Me.l13 = New System.Windows.Forms.Label()
+        Me.l1 = New System.Windows.Forms.Label()
+        Me.info1a = New System.Windows.Forms.Label()
+        Me.raad3a = New System.Windows.Forms.Label()
+        Me.webpanel = New System.Windows.Forms.Panel()
+        Me.AxWindowsMediaPlayer1 = New AxWMPLib.AxWindowsMediaPlayer()
+        Me.btCyronoStop = New System.Windows.Forms.Button()
+        Me.tbCyrono = New System.Windows.Forms.TextBox()
+        Me.Cyrono = New System.Windows.Forms.WebBrowser()
+        Me.evaluatiepanel = New System.Windows.Forms.Panel()
+        Me.evaluatiepanel1a = New System.Windows.Forms.Panel()
+        Me.Ev3 = New System.Windows.Forms.Label()
+        Me.Ev2 = New System.Windows.Forms.Label()
+        Me.Ev1 = New System.Windows.Forms.Label()
+        Me.Ev6 = New System.Windows.Forms.Label()
+        Me.Ev5 = New System.Windows.Forms.Label()
+        Me.Ev4 = New System.Windows.Forms.Label()
+        Me.picBlij = New System.Windows.Forms.PictureBox()
+        Me.picFier = New System.Windows.Forms.PictureBox()
+        Me.picSip = New System.Windows.Forms.PictureBox()
+        Me.PictureBox1 = New System.Windows.Forms.PictureBox()
+        Me.lbEv1 = New System.Windows.Forms.Label()
+        Me.lbEv2 = New System.Windows.Forms.Label()
+        Me.lbEv3 = New System.Windows.Forms.Label()
+        Me.naampanel = New System.Windows.Forms.Panel()
+        Me.tijd = New System.Windows.Forms.Label()
+        Me.tempo = New System.Windows.Forms.Label()
+        Me.Label7 = New System.Windows.Forms.Label()
+        Me.Panelx = New System.Windows.Forms.Panel()
+        Me.btOK = New System.Windows.Forms.Button()
+        Me.btSluit = New System.Windows.Forms.Button()
+        Me.Raad = New System.Windows.Forms.Label()
+        Me.Naam1 = New System.Windows.Forms.Label()
+        Me.Naam4 = New System.Windows.Forms.Label()
+        Me.Naam0 = New System.Windows.Forms.Label()
+        Me.tbNaam = New System.Windows.Forms.TextBox()
+        Me.Label8 = New System.Windows.Forms.Label()
+        Me.Naam3 = New System.Windows.Forms.Label()
+        Me.tbFam = New System.Windows.Forms.TextBox()
+        Me.Naam5 = New System.Windows.Forms.Label()
+        Me.Naam2 = New System.Windows.Forms.Label()
+        Me.Panely = New System.Windows.Forms.Panel()
+        Me.pic = New System.Windows.Forms.PictureBox()
+        Me.voldoende = New System.Windows.Forms.Label()
+        Me.auteurspanel = New System.Windows.Forms.Panel()
+        Me.infopanel = New System.Windows.Forms.Panel()
+        Me.btSluiten = New System.Windows.Forms.Button()
+        Me.lbInfo1 = New System.Windows.Forms.Label()
+        Me.lbInfo3 = New System.Windows.Forms.Label()
+        Me.lbInfo2 = New System.Windows.Forms.Label()
+        Me.lbInfo4 = New System.Windows.Forms.Label()
+        Me.Timer1500 = New System.Windows.Forms.Timer(Me.components)
+        Me.Timer3000 = New System.Windows.Forms.Timer(Me.components)
+
+        '
+        'MenuStrip1
+        '
+        Me.MenuStrip1.BackColor = System.Drawing.SystemColors.GradientActiveCaption
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mn0, Me.mnInfo})
+        Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
+        Me.MenuStrip1.Name = "MenuStrip1"
+        Me.MenuStrip1.Size = New System.Drawing.Size(1000, 27)
+        Me.MenuStrip1.TabIndex = 0
+        '
+        'mn0
+        '
+        Me.mn0.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mn1, Me.mn2, Me.mn3, Me.mn4, Me.mn5, Me.mn6, Me.mn7, Me.mn8, Me.mnStop})
+        Me.mn0.Name = "mn0"
+        Me.mn0.Text = "Menu"
+        Me.mn1.Name = "mn1"
+        Me.mn1.Text = "1.  Verdelingsdelingen met verzamelingen."
+        Me.mn2.Name = "mn2"
+        Me.mn2.Text = "2.  Verhoudingsdelingen met verzamelingen."
+        Me.mn3.Name = "mn3"
+        Me.mn3.Text = "3.  Verdelings- en verhoudingsdelingen met rij plaatjes."
+        Me.mn4.Name = "mn4"
+        Me.mn4.Text = "4.  Deler en quotiënt omwisselen met rij plaatjes."
+        Me.mn5.Name = "mn5"
+        Me.mn5.Text = "5.  Oefeningen zoals 15 - 3 - 3 - 3 - 3 - 3 = 0 met de delingen 15 : 5 en 3 in 15."
+        Me.mn6.Name = "mn6"
+        Me.mn6.Text = "6.  Delingen koppelen aan de passende producten."
+        Me.mn7.Name = "mn7"
+        Me.mn7.Text = "7.  Oefeningen zoals 15 : 3 en 15 - 3 in confrontatie."
+        Me.mn8.Name = "mn8"
+        Me.mn8.Text = "8.  Veertig quotiënten invullen met tijdopname."
+        Me.mnStop.Name = "mnStop"
+        Me.mnStop.Text = "     Stoppen"
+        '
+        'mnInfo
+        '
+        Me.mnInfo.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnAuteur, Me.mnRapport, Me.mnWebstek})
+        Me.mnInfo.Name = "mnInfo"
+        Me.mnInfo.Text = "Info"
+        Me.mnAuteur.Name = "mnAuteur"
+        Me.mnAuteur.Text = "Auteur"
+        Me.mnRapport.Name = "mnRapport"
+        Me.mnRapport.Text = "Rapport"
+        Me.mnWebstek.Name = "mnWebstek"
+        Me.mnWebstek.Text = "Webstek  CYRONO"
+        '
+        'btStop
+        '
+        Me.btStop.BackColor = System.Drawing.Color.SandyBrown
+        Me.btStop.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btStop.Location = New System.Drawing.Point(740, 0)
+        Me.btStop.Name = "btStop"
+        Me.btStop.Size = New System.Drawing.Size(100, 29)
+        Me.btStop.Text = "Stoppen"
+        Me.btStop.UseVisualStyleBackColor = False
+        '
+        'Timer100
+        '
+        Me.Timer100.Enabled = True
+        '
+        'Timer1000
+        '
+        Me.Timer1000.Interval = 1000
+        '
+        'auteur1
+        '
+        Me.auteur1.Location = New System.Drawing.Point(860, 2)
+        Me.auteur1.Name = "auteur1"
+        Me.auteur1.Size = New System.Drawing.Size(24, 24)
+        Me.auteur1.Text = "©"
+        '
+        'webstek
+        '
+        Me.webstek.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.webstek.Location = New System.Drawing.Point(885, 2)
+        Me.webstek.Name = "webstek"
+        Me.webstek.Size = New System.Drawing.Size(100, 24)
+        Me.webstek.Text = "Webstek"
+        '
+        'raad3
+        '
+        Me.raad3.Font = New System.Drawing.Font("Arial", 20.25!)
+        Me.raad3.ForeColor = System.Drawing.Color.Red
+        Me.raad3.Location = New System.Drawing.Point(13, 565)
+        Me.raad3.Name = "raad3"
+        Me.raad3.Size = New System.Drawing.Size(878, 50)
+        Me.raad3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.raad3.Visible = False
+        '
+        'raad2
+        '
+        Me.raad2.Font = New System.Drawing.Font("Arial", 20.25!)
+        Me.raad2.ForeColor = System.Drawing.Color.Purple
+        Me.raad2.Location = New System.Drawing.Point(13, 565)
+        Me.raad2.Name = "raad2"
+        Me.raad2.Size = New System.Drawing.Size(878, 50)
+        Me.raad2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.raad2.Visible = False
+        '
+        'raad1
+        '
+        Me.raad1.Font = New System.Drawing.Font("Arial", 20.25!)
+        Me.raad1.ForeColor = System.Drawing.Color.Purple
+        Me.raad1.Location = New System.Drawing.Point(13, 565)
+        Me.raad1.Name = "raad1"
+        Me.raad1.Size = New System.Drawing.Size(878, 50)
+        Me.raad1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.raad1.Visible = False
+        '
+        'raad0
+        '
+        Me.raad0.Font = New System.Drawing.Font("Arial", 20.25!)
+        Me.raad0.ForeColor = System.Drawing.Color.Blue
+        Me.raad0.Location = New System.Drawing.Point(13, 565)
+        Me.raad0.Name = "raad0"
+        Me.raad0.Size = New System.Drawing.Size(878, 50)
+        Me.raad0.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lbKlik
+        '
+        Me.lbKlik.ForeColor = System.Drawing.Color.Red
+        Me.lbKlik.Location = New System.Drawing.Point(900, 32)
+        Me.lbKlik.Name = "lbKlik"
+        Me.lbKlik.Size = New System.Drawing.Size(90, 62)
+        Me.lbKlik.Text = "Klik op het juiste antwoord."
+        Me.lbKlik.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Klik
+        '
+        Me.Klik.BackColor = System.Drawing.Color.Blue
+        Me.Klik.Controls.Add(Me.KlikX)
+        Me.Klik.Controls.Add(Me.deel)
+        Me.Klik.Controls.Add(Me.min)
+        Me.Klik.Controls.Add(Me.Klik9)
+        Me.Klik.Controls.Add(Me.Klik8)
+        Me.Klik.Controls.Add(Me.Klik7)
+        Me.Klik.Controls.Add(Me.Klik6)
+        Me.Klik.Controls.Add(Me.Klik5)
+        Me.Klik.Controls.Add(Me.Klik4)
+        Me.Klik.Controls.Add(Me.Klik3)
+        Me.Klik.Controls.Add(Me.Klik2)
+        Me.Klik.Controls.Add(Me.Klik1)
+        Me.Klik.Controls.Add(Me.Klik0)
+        Me.Klik.Location = New System.Drawing.Point(916, 96)
+        Me.Klik.Name = "Klik"
+        Me.Klik.Size = New System.Drawing.Size(65, 508)
+        '
+        'KlikX
+        '
+        Me.KlikX.BackColor = System.Drawing.SystemColors.Highlight
+        Me.KlikX.Cursor = System.Windows.Forms.Cursors.No
+        Me.KlikX.Location = New System.Drawing.Point(2, 2)
+        Me.KlikX.Name = "KlikX"
+        Me.KlikX.Size = New System.Drawing.Size(61, 504)
+        Me.KlikX.Visible = False
+        '
+        'deel
+        '
+        Me.deel.BackColor = System.Drawing.SystemColors.HotTrack
+        Me.deel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.deel.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.deel.Font = New System.Drawing.Font("Tahoma", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.deel.ForeColor = System.Drawing.Color.White
+        Me.deel.Location = New System.Drawing.Point(2, 422)
+        Me.deel.Name = "deel"
+        Me.deel.Size = New System.Drawing.Size(61, 42)
+        Me.deel.Text = ":"
+        Me.deel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'min
+        '
+        Me.min.BackColor = System.Drawing.SystemColors.HotTrack
+        Me.min.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.min.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.min.Font = New System.Drawing.Font("Tahoma", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.min.ForeColor = System.Drawing.Color.White
+        Me.min.Location = New System.Drawing.Point(2, 464)
+        Me.min.Name = "min"
+        Me.min.Size = New System.Drawing.Size(61, 42)
+        Me.min.Text = "-"
+        Me.min.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Klik9
+        '
+        Me.Klik9.BackColor = System.Drawing.SystemColors.HotTrack
+        Me.Klik9.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Klik9.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Klik9.Font = New System.Drawing.Font("Tahoma", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Klik9.ForeColor = System.Drawing.Color.White
+        Me.Klik9.Location = New System.Drawing.Point(2, 380)
+        Me.Klik9.Name = "Klik9"
+        Me.Klik9.Size = New System.Drawing.Size(61, 42)
+        Me.Klik9.Text = "9"
+        Me.Klik9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Klik8
+        '
+        Me.Klik8.BackColor = System.Drawing.SystemColors.HotTrack
+        Me.Klik8.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Klik8.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Klik8.Font = New System.Drawing.Font("Tahoma", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Klik8.ForeColor = System.Drawing.Color.White
+        Me.Klik8.Location = New System.Drawing.Point(2, 338)
+        Me.Klik8.Name = "Klik8"
+        Me.Klik8.Size = New System.Drawing.Size(61, 42)
+        Me.Klik8.Text = "8"
+        Me.Klik8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Klik7
+        '
+        Me.Klik7.BackColor = System.Drawing.SystemColors.HotTrack
+        Me.Klik7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Klik7.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Klik7.Font = New System.Drawing.Font("Tahoma", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Klik7.ForeColor = System.Drawing.Color.White
+        Me.Klik7.Location = New System.Drawing.Point(2, 296)
+        Me.Klik7.Name = "Klik7"
+        Me.Klik7.Size = New System.Drawing.Size(61, 42)
+        Me.Klik7.Text = "7"
+        Me.Klik7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Klik6
+        '
+        Me.Klik6.BackColor = System.Drawing.SystemColors.HotTrack
+        Me.Klik6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Klik6.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Klik6.Font = New System.Drawing.Font("Tahoma", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Klik6.ForeColor = System.Drawing.Color.White
+        Me.Klik6.Location = New System.Drawing.Point(2, 254)
+        Me.Klik6.Name = "Klik6"
+        InitializeComponentPart2()
+        InitializeComponentPart3()
+        InitializeComponentPart4()
+        InitializeComponentPart5()
+        InitializeComponentPart6()
+        InitializeComponentPart7()
+        InitializeComponentPart8()
+    End Sub
+
+
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents btStop As System.Windows.Forms.Button
     Friend WithEvents goedx As System.Windows.Forms.PictureBox
