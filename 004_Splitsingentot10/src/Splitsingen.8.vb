@@ -391,6 +391,104 @@ Partial Public Class splitsingen
         End If
     End Sub
 
+    Private Sub Klik9l_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik9l.Click
+        getal1.Text = "9"
+        If lbTel6.Text = "2" And getal2.Text = "0" Then
+            klik9.Visible = True
+            goed1.Visible = True
+            goedx.Visible = True
+            raad0.Text = "9    is    9  en  0"
+            Paars1.Visible = True
+            Paars2.Visible = True
+            Paars3.Visible = True
+            Paars4.Visible = True
+            Paars5.Visible = True
+            Paars6.Visible = True
+            Paars7.Visible = True
+            Paars8.Visible = True
+            Paars9.Visible = True
+        ElseIf lbTel6.Text = "2" And getal2.Text <> "0" And getal2.Text <> "" Then
+            fout2.Visible = True
+            foutx.Visible = True
+        ElseIf lbTel6.Text = "21" Then
+            lbTel6.Text = "22"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel6.Text > 13 And getal2.Text <> "0" And getal2.Text <> "" Then
+            getal1.Text = ""
+            fout1.Visible = True
+            foutx.Visible = True
+
+        ElseIf lbTel7.Text = "2" And getal2.Text = "1" Then
+            klik9.Visible = True
+            goed1.Visible = True
+            goedx.Visible = True
+            raad0.Text = "10    is    9  en  1"
+            Paars1.Visible = True
+            Paars2.Visible = True
+            Paars3.Visible = True
+            Paars4.Visible = True
+            Paars5.Visible = True
+            Paars6.Visible = True
+            Paars7.Visible = True
+            Paars8.Visible = True
+            Paars9.Visible = True
+            Blauw10.Visible = True
+        ElseIf lbTel7.Text = "2" And getal2.Text <> "1" And getal2.Text <> "" Then
+            fout2.Visible = True
+            foutx.Visible = True
+        ElseIf lbTel7.Text = "18" Then
+            lbTel7.Text = "19"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel7.Text > 14 And getal2.Text <> "1" And getal2.Text <> "" Then
+            getal1.Text = ""
+            fout1.Visible = True
+            foutx.Visible = True
+
+        ElseIf lbTel8.Text > 1 And getal2.Text <> "" Then
+            getal1.Text = ""
+            fout1.Visible = True
+            foutx.Visible = True
+        End If
+    End Sub
+
+    Private Sub Klik10l_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik10l.Click
+        getal1.Text = "10"
+        If lbTel7.Text = "2" And getal2.Text = "0" Then
+            klik10.Visible = True
+            goed1.Visible = True
+            goedx.Visible = True
+            raad0.Text = "10    is    10  en  0"
+            Paars1.Visible = True
+            Paars2.Visible = True
+            Paars3.Visible = True
+            Paars4.Visible = True
+            Paars5.Visible = True
+            Paars6.Visible = True
+            Paars7.Visible = True
+            Paars8.Visible = True
+            Paars9.Visible = True
+            Paars10.Visible = True
+        ElseIf lbTel7.Text = "2" And getal2.Text <> "0" And getal2.Text <> "" Then
+            fout2.Visible = True
+            foutx.Visible = True
+        ElseIf lbTel7.Text = "22" Then
+            lbTel7.Text = "23"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel7.Text > 14 And getal2.Text <> "0" And getal2.Text <> "" Then
+            getal1.Text = ""
+            fout1.Visible = True
+            foutx.Visible = True
+
+        ElseIf lbTel8.Text > 1 And getal2.Text <> "" Then
+            getal1.Text = ""
+            fout1.Visible = True
+            foutx.Visible = True
+        End If
+    End Sub
+
 #End Region
 
 End Class

@@ -143,7 +143,7 @@ Partial Public Class splitsingen
         ProcessRapport.Start()
     End Sub
 
-    Private Sub klik10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub klik10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles klik10.Click
 
     End Sub
 End Class

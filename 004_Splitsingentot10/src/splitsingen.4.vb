@@ -139,4 +139,67 @@ Partial Public Class splitsingen
         End If
 
     End Sub
+
+    Private Sub Klik0r_Click(sender As System.Object, e As System.EventArgs) Handles Klik0r.Click
+        getal2.Text = "0"
+        If lbTel1.Text = "2" And getal1.Text = "4" Then
+            klik4.Visible = True : goed1.Visible = True : goedx.Visible = True : raad0.Text = "4    is    4  en  0" : Paars1.Visible = True : Paars2.Visible = True : Paars3.Visible = True : Paars4.Visible = True
+        ElseIf lbTel1.Text = "2" And getal1.Text <> "4" And getal1.Text <> "" Then
+            getal2.Text = "" : fout2.Visible = True : foutx.Visible = True
+        ElseIf lbTel1.Text = "7" Then
+            lbTel1.Text = "8" : goed2.Visible = True : goedx.Visible = True
+        ElseIf lbTel1.Text > 2 And getal1.Text <> "4" And getal1.Text <> "" Then
+            getal2.Text = "" : fout2.Visible = True : foutx.Visible = True
+        ElseIf lbTel2.Text = "2" And getal1.Text = "5" Then
+            klik5.Visible = True : goed1.Visible = True : goedx.Visible = True : raad0.Text = "5    is    5  en  0" : Paars1.Visible = True : Paars2.Visible = True : Paars3.Visible = True : Paars4.Visible = True : Paars5.Visible = True
+        ElseIf lbTel2.Text = "2" And getal1.Text <> "5" And getal1.Text <> "" Then
+            getal2.Text = "" : fout2.Visible = True : foutx.Visible = True
+        ElseIf lbTel2.Text = "6" Then
+            lbTel2.Text = "7" : goed2.Visible = True : goedx.Visible = True
+        ElseIf lbTel2.Text > 2 And getal1.Text <> "5" And getal1.Text <> "" Then
+            getal2.Text = "" : fout2.Visible = True : foutx.Visible = True
+        ElseIf lbTel3.Text = "2" And getal1.Text = "6" Then
+            klik6.Visible = True : goed1.Visible = True : goedx.Visible = True : raad0.Text = "6    is    6  en  0" : Paars1.Visible = True : Paars2.Visible = True : Paars3.Visible = True : Paars4.Visible = True : Paars5.Visible = True : Paars6.Visible = True
+        ElseIf lbTel3.Text = "2" And getal1.Text <> "6" And getal1.Text <> "" Then
+            getal2.Text = "" : fout2.Visible = True : foutx.Visible = True
+        ElseIf lbTel3.Text = "7" Then
+            lbTel3.Text = "8" : goed2.Visible = True : goedx.Visible = True
+        ElseIf lbTel3.Text > 2 And getal1.Text <> "6" And getal1.Text <> "" Then
+            getal2.Text = "" : fout2.Visible = True : foutx.Visible = True
+        ElseIf lbTel4.Text = "2" And getal1.Text = "7" Then
+            klik7.Visible = True : goed1.Visible = True : goedx.Visible = True : raad0.Text = "7    is    7  en  0" : Paars1.Visible = True : Paars2.Visible = True : Paars3.Visible = True : Paars4.Visible = True : Paars5.Visible = True : Paars6.Visible = True : Paars7.Visible = True
+        ElseIf lbTel4.Text = "2" And getal1.Text <> "7" And getal1.Text <> "" Then
+            getal2.Text = "" : fout2.Visible = True : foutx.Visible = True
+        ElseIf lbTel4.Text = "3" Then
+            lbTel4.Text = "4" : goed2.Visible = True : goedx.Visible = True
+        ElseIf lbTel4.Text > 2 And getal1.Text <> "7" And getal1.Text <> "" Then
+            getal2.Text = "" : fout2.Visible = True : foutx.Visible = True
+        ElseIf lbTel5.Text = "2" And getal1.Text = "8" Then
+            klik8.Visible = True : goed1.Visible = True : goedx.Visible = True : raad0.Text = "8    is    8  en  0" : Paars1.Visible = True : Paars2.Visible = True : Paars3.Visible = True : Paars4.Visible = True : Paars5.Visible = True : Paars6.Visible = True : Paars7.Visible = True : Paars8.Visible = True
+        ElseIf lbTel5.Text = "2" And getal1.Text <> "8" And getal1.Text <> "" Then
+            getal2.Text = "" : fout2.Visible = True : foutx.Visible = True
+        ElseIf lbTel5.Text = "7" Then
+            lbTel5.Text = "8" : goed2.Visible = True : goedx.Visible = True
+        ElseIf lbTel5.Text > 2 And getal1.Text <> "8" And getal1.Text <> "" Then
+            getal2.Text = "" : fout2.Visible = True : foutx.Visible = True
+        ElseIf lbTel6.Text = "2" And getal1.Text = "9" Then
+            klik9.Visible = True : goed1.Visible = True : goedx.Visible = True : raad0.Text = "9    is    9  en  0" : Paars1.Visible = True : Paars2.Visible = True : Paars3.Visible = True : Paars4.Visible = True : Paars5.Visible = True : Paars6.Visible = True : Paars7.Visible = True : Paars8.Visible = True : Paars9.Visible = True
+        ElseIf lbTel6.Text = "2" And getal1.Text <> "9" And getal1.Text <> "" Then
+            getal2.Text = "" : fout2.Visible = True : foutx.Visible = True
+        ElseIf lbTel6.Text = "12" Then
+            lbTel6.Text = "13" : goed2.Visible = True : goedx.Visible = True
+        ElseIf lbTel6.Text > 2 And getal1.Text <> "9" And getal1.Text <> "" Then
+            getal2.Text = "" : fout2.Visible = True : foutx.Visible = True
+        ElseIf lbTel7.Text = "2" And getal1.Text = "10" Then
+            klik10.Visible = True : goed1.Visible = True : goedx.Visible = True : raad0.Text = "10    is    10  en  0" : Paars1.Visible = True : Paars2.Visible = True : Paars3.Visible = True : Paars4.Visible = True : Paars5.Visible = True : Paars6.Visible = True : Paars7.Visible = True : Paars8.Visible = True : Paars9.Visible = True : Paars10.Visible = True
+        ElseIf lbTel7.Text = "2" And getal1.Text <> "10" And getal1.Text <> "" Then
+            getal2.Text = "" : fout2.Visible = True : foutx.Visible = True
+        ElseIf lbTel7.Text = "11" Then
+            lbTel7.Text = "12" : goed2.Visible = True : goedx.Visible = True
+        ElseIf lbTel7.Text > 2 And getal1.Text <> "10" And getal1.Text <> "" Then
+            getal2.Text = "" : fout2.Visible = True : foutx.Visible = True
+        ElseIf lbTel8.Text > 1 And getal1.Text <> "" Then
+            getal2.Text = "" : fout2.Visible = True : foutx.Visible = True
+        End If
+    End Sub
 End Class
