@@ -4,8 +4,6 @@ Imports System.IO
 Imports System.Reflection
 Imports System.Windows.Forms
 
-<Assembly: Xunit.CollectionBehavior(DisableTestParallelization:=True)>
-
 Public Module FormTest
 
     ''' <summary>Shows the form, as the program's start does, and lets it draw.</summary>

@@ -133,7 +133,7 @@ Partial Public Class enkel_dubbel_2
         Timer80.Enabled = True
     End Sub
 
-    Private Sub tb8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tb8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tb8.Click
 
         Timer80.Enabled = True
     End Sub
@@ -373,7 +373,7 @@ Partial Public Class enkel_dubbel_2
     ''' This undoes mnAuteur_Click and also re-enables Timer80, which opening the panels does not
     ''' do.
     ''' </summary>
-    Private Sub btSluiten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btSluiten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSluiten.Click
         Timer80.Enabled = True
         btSluiten.Visible = False
         auteurspanel.Visible = False
@@ -385,7 +385,7 @@ Partial Public Class enkel_dubbel_2
     ''' non-empty family name. The comparison is exact and case-sensitive, so only the spellings
     ''' listed are refused.
     ''' </summary>
-    Private Sub btSluit_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btSluit_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSluit.Click
         If tbNaam.Text <> "" And tbNaam.Text <> "zot" And tbNaam.Text <> "gek" And tbNaam.Text <> "ezel" And tbNaam.Text <> "x" And tbNaam.Text <> "nar" And tbNaam.Text <> "domoor" And tbNaam.Text <> "dommerik" And tbNaam.Text <> "Zot" And tbNaam.Text <> "Gek" And tbNaam.Text <> "Ezel" And tbNaam.Text <> "Nar" And tbNaam.Text <> "Domoor" And tbNaam.Text <> "Dommerik" And tbNaam.Text <> "xxx" And tbNaam.Text <> "clown" And tbNaam.Text <> "Clown" And tbNaam.Text <> "kwibus" And tbNaam.Text <> "Kwibus" And tbNaam.Text <> "aap" And tbNaam.Text <> "Aap" And tbNaam.Text <> "kalf" And tbNaam.Text <> "Kalf" And tbNaam.Text <> "koe" And tbNaam.Text <> "Koe" And tbNaam.Text <> "geit" And tbFam.Text <> "" Then
             btSluit.Visible = False
             naampanel.Visible = False
@@ -406,7 +406,7 @@ Partial Public Class enkel_dubbel_2
     ''' <summary>
     ''' This hides the hint shown by a rejected name.
     ''' </summary>
-    Private Sub btOK_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btOK_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btOK.Click
         Raad.Visible = False
         btOK.Visible = False
 
@@ -433,7 +433,7 @@ Partial Public Class enkel_dubbel_2
     ''' This only hides the web panel and its button; the browser control itself is not told to
     ''' stop.
     ''' </summary>
-    Private Sub btCyronoStop_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btCyronoStop_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btCyronoStop.Click
         btCyronoStop.Visible = False
         webpanel.Visible = False
         Timer80.Enabled = True
@@ -484,7 +484,7 @@ Partial Public Class enkel_dubbel_2
         auteurspanel.Visible = True
     End Sub
 
-    Private Sub btgesloten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btgesloten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btgesloten.Click
         uitleg.Visible = False
         Timer80.Enabled = True
         auteurspanel.Visible = False
