@@ -280,13 +280,13 @@ Partial Public Class min_tot_20_zb
         punten.Visible = False
     End Sub
 
-    Private Sub btSluiten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btSluiten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSluiten.Click
         btSluiten.Visible = False
         auteurspanel.Visible = False
         punten.Visible = True
     End Sub
 
-    Private Sub btSluit_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btSluit_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSluit.Click
         ' The pupil may continue only with a non-empty first name that is not one of the listed
         ' words, plus a non-empty family name. Comparison is exact and case-sensitive, which is
         ' why lower-case and capitalised forms are listed separately. Any other spelling, such as
@@ -315,7 +315,7 @@ Partial Public Class min_tot_20_zb
         End If
     End Sub
 
-    Private Sub btOK_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btOK_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btOK.Click
         Raad.Visible = False
         btOK.Visible = False
         ' After the hint, focus moves to the family name only when a first name is filled in;
@@ -341,7 +341,7 @@ Partial Public Class min_tot_20_zb
     ''' Closes the web panel and brings punten back. Nothing here navigates Cyrono away from the
     ''' loaded page.
     ''' </summary>
-    Private Sub btCyronoStop_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btCyronoStop_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btCyronoStop.Click
         btCyronoStop.Visible = False
         webpanel.Visible = False
         punten.Visible = True

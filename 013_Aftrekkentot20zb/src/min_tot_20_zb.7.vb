@@ -7,7 +7,7 @@ Partial Public Class min_tot_20_zb
     ''' lbTel5) holds the step and on which goed mark is visible. It then hides that mark, so the
     ''' next tick sees only the next one.
     ''' </summary>
-    Private Sub Timer1600_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer1600_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1600.Tick
 
 
         ' One advance per arming. Left enabled, the hint chain below, which tests no goed mark,
