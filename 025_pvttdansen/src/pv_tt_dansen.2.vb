@@ -9,7 +9,7 @@ Partial Public Class pv_tt_dansen
     ''' reset and that branch run once per request. Only one branch runs per tick, so if two labels
     ''' held "1+", the reset would run again on the next tick for the second one.
     ''' </summary>
-    Private Sub Timer100_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer100_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer100.Tick
         ' These bounds are reapplied on every tick, so changing them in the designer has no
         ' lasting effect.
         evaluatiepanel.Location = New System.Drawing.Point(10, 30)
@@ -432,7 +432,7 @@ Partial Public Class pv_tt_dansen
     ''' first LightYellow box. A Focus call on a control that cannot take focus, such as a hidden
     ''' one, returns False and leaves the earlier focus in place.
     ''' </summary>
-    Private Sub Timer80_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer80_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer80.Tick
         Timer80.Enabled = False
         If stam1a.BackColor = Color.LightYellow Then
             stam1a.Focus()

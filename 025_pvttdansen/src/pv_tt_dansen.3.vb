@@ -9,7 +9,7 @@ Partial Public Class pv_tt_dansen
     ''' each round's section acts only when its own counter label (lbTel1 to lbTel4) holds a value
     ''' it tests. The end-of-round check runs last.
     ''' </summary>
-    Private Sub Timer2000_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer2000_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2000.Tick
         ' The timer is turned off first, so one enable gives exactly one pass through this
         ' handler.
         Timer2000.Enabled = False

@@ -2,7 +2,7 @@ Partial Public Class pv_tt_dansen
     Inherits Form
 
     'verbetering tel 2
-    Private Sub btVerbeter_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btVerbeter_Click(sender As System.Object, e As System.EventArgs) Handles btVerbeter.Click
 
         ' Each press checks one step only, because this is a single If/ElseIf chain and the first
         ' matching branch wins. The lbTel2 branches are tested before lbTel3, and lbTel3 before

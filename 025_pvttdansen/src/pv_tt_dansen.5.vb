@@ -6,7 +6,7 @@ Partial Public Class pv_tt_dansen
     ''' either round, so a click on an earlier or later row does nothing. It never changes lbTel1,
     ''' so the learner stays on the same question until lb1a is clicked.
     ''' </summary>
-    Private Sub lb1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb1.Click
         If lbTel1.Text = "1" Then
             lb1.BackColor = Color.LightSkyBlue
             fout0.Visible = True
@@ -28,7 +28,7 @@ Partial Public Class pv_tt_dansen
     ''' Rows two to ten repeat this pattern. Each first-round branch checks "N" and the matching
     ''' second-round branch checks "N+10". Only the hint words differ.
     ''' </summary>
-    Private Sub lb2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb2.Click
         If lbTel1.Text = "2" Then
             lb2.BackColor = Color.LightSkyBlue
             fout0.Visible = True
@@ -43,7 +43,7 @@ Partial Public Class pv_tt_dansen
             foutx.Visible = True
         End If
     End Sub
-    Private Sub lb3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb3.Click
 
         If lbTel1.Text = "3" Then
             lb3.BackColor = Color.LightSkyBlue
@@ -59,7 +59,7 @@ Partial Public Class pv_tt_dansen
             foutx.Visible = True
         End If
     End Sub
-    Private Sub lb4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb4.Click
         If lbTel1.Text = "4" Then
             lb4.BackColor = Color.LightSkyBlue
             fout0.Visible = True
@@ -74,7 +74,7 @@ Partial Public Class pv_tt_dansen
             foutx.Visible = True
         End If
     End Sub
-    Private Sub lb5_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb5_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb5.Click
         If lbTel1.Text = "5" Then
             lb5.BackColor = Color.LightSkyBlue
             fout0.Visible = True
@@ -89,7 +89,7 @@ Partial Public Class pv_tt_dansen
             foutx.Visible = True
         End If
     End Sub
-    Private Sub lb6_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb6_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb6.Click
         If lbTel1.Text = "6" Then
             lb6.BackColor = Color.LightSkyBlue
             fout0.Visible = True
@@ -104,7 +104,7 @@ Partial Public Class pv_tt_dansen
             foutx.Visible = True
         End If
     End Sub
-    Private Sub lb7_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb7_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb7.Click
         If lbTel1.Text = "7" Then
             lb7.BackColor = Color.LightSkyBlue
             fout0.Visible = True
@@ -119,7 +119,7 @@ Partial Public Class pv_tt_dansen
             foutx.Visible = True
         End If
     End Sub
-    Private Sub lb8_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb8_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb8.Click
         If lbTel1.Text = "8" Then
             lb8.BackColor = Color.LightSkyBlue
             fout0.Visible = True
@@ -134,7 +134,7 @@ Partial Public Class pv_tt_dansen
             foutx.Visible = True
         End If
     End Sub
-    Private Sub lb9_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb9_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb9.Click
         If lbTel1.Text = "9" Then
             lb9.BackColor = Color.LightSkyBlue
             fout0.Visible = True
@@ -149,7 +149,7 @@ Partial Public Class pv_tt_dansen
             foutx.Visible = True
         End If
     End Sub
-    Private Sub lb10_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb10_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb10.Click
         If lbTel1.Text = "10" Then
             lb10.BackColor = Color.LightSkyBlue
             fout0.Visible = True
@@ -169,7 +169,7 @@ Partial Public Class pv_tt_dansen
     ''' row, so an answered row ignores further clicks. After this runs, the LemonChiffon colour is
     ''' never reset to LightSkyBlue.
     ''' </summary>
-    Private Sub lb1a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb1a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb1a.Click
         If lbTel1.Text = "1" Then
             ' Advancing lbTel1 is what makes the next row accept clicks and makes this row stop
             ' responding. If it is left out, the exercise stays stuck on row one.
@@ -189,7 +189,7 @@ Partial Public Class pv_tt_dansen
         End If
 
     End Sub
-    Private Sub lb2a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb2a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb2a.Click
         If lbTel1.Text = "2" Then
             lbTel1.Text = "3"
             lb2.BackColor = Color.LemonChiffon
@@ -204,7 +204,7 @@ Partial Public Class pv_tt_dansen
             goedx.Visible = True
         End If
     End Sub
-    Private Sub lb3a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb3a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb3a.Click
         If lbTel1.Text = "3" Then
             lbTel1.Text = "4"
             lb3.BackColor = Color.LemonChiffon
@@ -220,7 +220,7 @@ Partial Public Class pv_tt_dansen
         End If
     End Sub
 
-    Private Sub lb4a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb4a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb4a.Click
         If lbTel1.Text = "4" Then
             lbTel1.Text = "5"
             lb4.BackColor = Color.LemonChiffon
@@ -236,7 +236,7 @@ Partial Public Class pv_tt_dansen
         End If
     End Sub
 
-    Private Sub lb5a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb5a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb5a.Click
         If lbTel1.Text = "5" Then
             lbTel1.Text = "6"
             lb5.BackColor = Color.LemonChiffon
@@ -251,7 +251,7 @@ Partial Public Class pv_tt_dansen
             goedx.Visible = True
         End If
     End Sub
-    Private Sub lb6a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb6a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb6a.Click
         If lbTel1.Text = "6" Then
             lbTel1.Text = "7"
             lb6.BackColor = Color.LemonChiffon
@@ -266,7 +266,7 @@ Partial Public Class pv_tt_dansen
             goedx.Visible = True
         End If
     End Sub
-    Private Sub lb7a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb7a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb7a.Click
         If lbTel1.Text = "7" Then
             lbTel1.Text = "8"
             lb7.BackColor = Color.LemonChiffon
@@ -281,7 +281,7 @@ Partial Public Class pv_tt_dansen
             goedx.Visible = True
         End If
     End Sub
-    Private Sub lb8a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb8a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb8a.Click
         If lbTel1.Text = "8" Then
             lbTel1.Text = "9"
             lb8.BackColor = Color.LemonChiffon
@@ -296,7 +296,7 @@ Partial Public Class pv_tt_dansen
             goedx.Visible = True
         End If
     End Sub
-    Private Sub lb9a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb9a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb9a.Click
         If lbTel1.Text = "9" Then
             lbTel1.Text = "10"
             lb9.BackColor = Color.LemonChiffon
@@ -311,7 +311,7 @@ Partial Public Class pv_tt_dansen
             goedx.Visible = True
         End If
     End Sub
-    Private Sub lb10a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb10a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb10a.Click
         If lbTel1.Text = "10" Then
             ' After the tenth right answer of round one, lbTel1 reads "11".
             lbTel1.Text = "11"

@@ -6,7 +6,7 @@ Partial Public Class pv_tt_dansen
     ''' lbTel4 holds one of its listed values, lbTel2 and lbTel3 are ignored. Text that matches no
     ''' branch, such as "0", clears nothing.
     ''' </summary>
-    Private Sub btWissen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btWissen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btWissen.Click
         Timer80.Enabled = True
         ' lbTel4 values "1" to "10", then "11-" to "20", map onto tb1 to tb10 in turn, so the
         ' second ten reuse the same boxes.
@@ -164,7 +164,7 @@ Partial Public Class pv_tt_dansen
 
     End Sub
 
-    Private Sub mnAuteur_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnAuteur_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnAuteur.Click
         ' The author panel opens only while the name panel or Panel1 is visible. Otherwise the
         ' click does nothing.
         If naampanel.Visible = True Then
@@ -178,7 +178,7 @@ Partial Public Class pv_tt_dansen
             auteurspanel.Visible = True
         End If
     End Sub
-    Private Sub btSluiten_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btSluiten_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSluiten.Click
         Timer80.Enabled = True
         ' Both branches hide the same three controls. Any lbTel1 text matching neither condition
         ' leaves them shown. The "1+" set after name entry passes the first check.
@@ -193,7 +193,7 @@ Partial Public Class pv_tt_dansen
         End If
 
     End Sub
-    Private Sub btSluit_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btSluit_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSluit.Click
 
         ' Proceeds only when the first name is filled in and matches none of the listed words, and
         ' the family name is filled in. And evaluates every comparison, with no short-circuit.
@@ -218,7 +218,7 @@ Partial Public Class pv_tt_dansen
 
         End If
     End Sub
-    Private Sub btOK_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btOK_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btOK.Click
         Raad.Visible = False
         btOK.Visible = False
         ' Focus moves to the family-name box only when a first name exists.
@@ -230,27 +230,27 @@ Partial Public Class pv_tt_dansen
 
     End Sub
 
-    Private Sub mnWebstek_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnWebstek_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnWebstek.Click
 
         ' Navigates to whatever address tbCyrono holds. webstek_Click_1 does the same.
         Cyrono.Navigate(tbCyrono.Text)
         btCyronoStop.Visible = True
         webpanel.Visible = True
     End Sub
-    Private Sub btCyronoStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btCyronoStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btCyronoStop.Click
         btCyronoStop.Visible = False
         webpanel.Visible = False
         Timer80.Enabled = True
 
     End Sub
 
-    Private Sub webstek_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub webstek_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles webstek.Click
         Cyrono.Navigate(tbCyrono.Text)
         btCyronoStop.Visible = True
         webpanel.Visible = True
     End Sub
 
-    Private Sub btAan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btAan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btAan.Click
 
         ' Toggle pair: exactly one of btAan and btUit, and one of uit and aan, is visible after
         ' each click.
@@ -260,7 +260,7 @@ Partial Public Class pv_tt_dansen
         aan.Visible = False
         Timer80.Enabled = True
     End Sub
-    Private Sub btUit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btUit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btUit.Click
 
 
         btAan.Visible = True
@@ -273,27 +273,27 @@ Partial Public Class pv_tt_dansen
     ''' <summary>
     ''' These handlers only re-enable Timer80 and change no text.
     ''' </summary>
-    Private Sub stam1a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub stam1a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles stam1a.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub uitgang1a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub uitgang1a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uitgang1a.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub stam2a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub stam2a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles stam2a.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub uitgang2a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub uitgang2a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uitgang2a.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub pv1a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub pv1a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pv1a.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub btUitleg_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btUitleg_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btUitleg.Click
         uitleg.Visible = True
         ' Help also shows auteurspanel. btgesloten_Click_1 hides both, so it closes the author
         ' panel too, even if that was opened from the menu.
@@ -301,18 +301,47 @@ Partial Public Class pv_tt_dansen
 
     End Sub
 
-    Private Sub btgesloten_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btgesloten_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btgesloten.Click
         uitleg.Visible = False
         Timer80.Enabled = True
         auteurspanel.Visible = False
 
     End Sub
-    Private Sub mnRapport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnRapport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnRapport.Click
         ' Starts whatever ProcessRapport.StartInfo holds. With no file name set, Start throws
         ' InvalidOperationException, and nothing here catches it.
         ProcessRapport.Start()
 
     End Sub
-
+    Private Sub mn1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn1.Click
+        lbTel1.Text = "1+"
+        lbTel2.Text = "0"
+        lbTel3.Text = "0"
+        lbTel4.Text = "0"
+    End Sub
+    Private Sub mn2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn2.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "1+"
+        lbTel3.Text = "0"
+        lbTel4.Text = "0"
+    End Sub
+    Private Sub mn3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn3.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "0"
+        lbTel3.Text = "1+"
+        lbTel4.Text = "0"
+    End Sub
+    Private Sub mn4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn4.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "0"
+        lbTel3.Text = "0"
+        lbTel4.Text = "1+"
+    End Sub
+    Private Sub mnStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnStop.Click
+        End
+    End Sub
+    Private Sub btStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btStop.Click
+        End
+    End Sub
 
 End Class
