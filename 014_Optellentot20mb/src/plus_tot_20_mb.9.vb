@@ -421,7 +421,7 @@ Partial Public Class plus_tot_20_mb
         ElseIf lbTel6.Text = "24" Then : lbTel6.Text = "25" : lbSom6.Text = "13" : Is24.Text = "13" : goed2c.Visible = True : goedx.Visible = True
         ElseIf lbTel6.Text = "34" Then : lbTel6.Text = "35" : lbSom6.Text = "13" : Is34.Text = "13" : goed2c.Visible = True : goedx.Visible = True
         ElseIf lbTel6.Text = "39" Then : lbTel6.Text = "40" : lbSom6.Text = "13" : Is39.Text = "13" : goed1c.Visible = True : goedx.Visible = True
-        ElseIf lbTel6.Text = "40" Then : lbSom6.Text = "13" : Is40.Text = "13" : goed2c.Visible = True : goedx.Visible = True
+        ElseIf lbTel6.Text = "40" Then : lbTel6.Text = "41" : lbSom6.Text = "13" : Is40.Text = "13" : goed2c.Visible = True : goedx.Visible = True
 
         Else
             ' This branch is reached when no counter holds a step that accepts 3. It shows every
