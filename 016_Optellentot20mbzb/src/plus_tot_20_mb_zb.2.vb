@@ -5,7 +5,7 @@ Partial Public Class plus_tot_20_mb_zb
     ''' Moves the cursor to the highlighted answer box once the timer fires; if no box is yellow or
     ''' sky blue, focus stays where it was.
     ''' </summary>
-    Private Sub Timer80_Tick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Timer80_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer80.Tick
         ' Disabling the timer first means each start gives exactly one tick; it must be enabled
         ' again to fire once more.
         Timer80.Enabled = False

@@ -6,7 +6,7 @@ Partial Public Class plus_tot_20_mb_zb
     ''' the next input box. It loads new sums at the start of each block of 20 steps in exercise 4,
     ''' and grades the series once a step counter reaches its end value.
     ''' </summary>
-    Private Sub Timer1000_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer1000_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1000.Tick
         ' Switched off first so one start of the timer gives exactly one step.
         Timer1000.Enabled = False
         ' Clears the feedback markers from the previous answer before the next input.

@@ -134,7 +134,7 @@ Partial Public Class plus_tot_20_mb_zb
     End Sub
 
 
-    Private Sub Timer3000_Tick(sender As System.Object, e As System.EventArgs)
+    Private Sub Timer3000_Tick(sender As System.Object, e As System.EventArgs) Handles Timer3000.Tick
         Timer3000.Enabled = False
         If lbTel2.Text = "22" Then
             Timer1000.Enabled = True
@@ -229,7 +229,7 @@ Partial Public Class plus_tot_20_mb_zb
         End If
     End Sub
 
-    Private Sub Timer4000_Tick(sender As System.Object, e As System.EventArgs)
+    Private Sub Timer4000_Tick(sender As System.Object, e As System.EventArgs) Handles Timer4000.Tick
         Timer4000.Enabled = False
         If lbTel3.Text = "22" Or lbTel5.Text = "22" Or lbTel6.Text = "22" Then
             Timer1000.Enabled = True

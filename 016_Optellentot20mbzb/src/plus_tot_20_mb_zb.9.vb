@@ -260,7 +260,7 @@ Partial Public Class plus_tot_20_mb_zb
         btSluiten.Visible = True
         auteurspanel.Visible = True
     End Sub
-    Private Sub btSluiten_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub btSluiten_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btSluiten.Click
         ' Closing the author panel also enables Timer80, as closing the web panel and the
         ' btAan/btUit toggle do.
         Timer80.Enabled = True
@@ -272,7 +272,7 @@ Partial Public Class plus_tot_20_mb_zb
     ''' words. The comparison is exact and case-sensitive, so only the spellings written here are
     ''' refused.
     ''' </summary>
-    Private Sub btSluit_Click_1(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub btSluit_Click_1(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btSluit.Click
         If tbNaam.Text <> "" And tbNaam.Text <> "zot" And tbNaam.Text <> "gek" And tbNaam.Text <> "ezel" And tbNaam.Text <> "x" _
             And tbNaam.Text <> "nar" And tbNaam.Text <> "domoor" And tbNaam.Text <> "dommerik" And tbNaam.Text <> "Zot" And tbNaam.Text <> "Gek" _
             And tbNaam.Text <> "Ezel" And tbNaam.Text <> "Nar" And tbNaam.Text <> "Domoor" And tbNaam.Text <> "Dommerik" And tbNaam.Text <> "xxx" _
@@ -293,7 +293,7 @@ Partial Public Class plus_tot_20_mb_zb
     ''' even when that first name itself was refused. With an empty first name, focus stays where it
     ''' is.
     ''' </summary>
-    Private Sub btOK_Click_1(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub btOK_Click_1(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btOK.Click
         Raad.Visible = False : btOK.Visible = False
         If tbNaam.Text <> "" Then tbFam.Focus()
     End Sub
@@ -307,7 +307,7 @@ Partial Public Class plus_tot_20_mb_zb
         btCyronoStop.Visible = True
         webpanel.Visible = True
     End Sub
-    Private Sub btCyronoStop_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub btCyronoStop_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btCyronoStop.Click
         btCyronoStop.Visible = False
         webpanel.Visible = False
         Timer80.Enabled = True
