@@ -6,7 +6,7 @@ Partial Public Class dictee_telefoneren
     ''' Puts the cursor back in the answer box marked as current by its highlight colour. Inside
     ''' this method, e is the EventArgs parameter, not the Label field e.
     ''' </summary>
-    Private Sub Timer80_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer80_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer80.Tick
         ' Switching the timer off first makes it one-shot. Each enable moves the cursor once, and
         ' no later tick pulls it away while the learner types elsewhere.
         Timer80.Enabled = False

@@ -8,7 +8,7 @@ Partial Public Class dictee_telefoneren
     ''' before lbTel4 and so on up to lbTel10, so if two counters both hold a matching value, only
     ''' the earlier counter advances.
     ''' </summary>
-    Private Sub i_Click(sender As System.Object, e As EventArgs)
+    Private Sub i_Click(sender As System.Object, e As EventArgs) Handles i.Click
 
         'letter i
 
@@ -332,7 +332,7 @@ Partial Public Class dictee_telefoneren
     ''' <summary>
     ''' Letter o, with the same first-match order and the same paired tables as the i handler.
     ''' </summary>
-    Private Sub o_Click(sender As System.Object, e As EventArgs)
+    Private Sub o_Click(sender As System.Object, e As EventArgs) Handles o.Click
 
         'letter o
 
@@ -483,7 +483,7 @@ Partial Public Class dictee_telefoneren
     ''' Letter u. No branch tests lbTel5 or lbTel9, so u is always marked wrong when only those
     ''' counters are at a matching point.
     ''' </summary>
-    Private Sub u_Click(sender As System.Object, e As EventArgs)
+    Private Sub u_Click(sender As System.Object, e As EventArgs) Handles u.Click
         If lbTel3.Text = "75" Then
             lbTel3.Text = "76"
             tb4.Text = "gebeu"
@@ -560,7 +560,7 @@ Partial Public Class dictee_telefoneren
     ''' "39" becomes "40" and tb2 shows "gemakkelij". The counters count button presses, not
     ''' characters.
     ''' </summary>
-    Private Sub ij_Click(sender As System.Object, e As EventArgs)
+    Private Sub ij_Click(sender As System.Object, e As EventArgs) Handles ij.Click
 
 
         ' No branch here tests lbTel6 or lbTel10, so ij is rejected whenever only those counters

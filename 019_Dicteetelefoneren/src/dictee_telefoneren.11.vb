@@ -5,7 +5,7 @@ Partial Public Class dictee_telefoneren
     ''' Inside these handlers the parameter named e hides the Label field e, so e here is the
     ''' EventArgs and not the label.
     ''' </summary>
-    Private Sub b_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub b_Click(sender As System.Object, e As System.EventArgs) Handles b.Click
         ' Each lbTel label's Text works as a step counter, compared as a string. "073" or "73 "
         ' would never match "73", so the counters must always be written as plain digits.
         If lbTel3.Text = "73" Then
@@ -99,7 +99,7 @@ Partial Public Class dictee_telefoneren
     ''' Same scheme as b_Click for the letter c. A match advances the counter by one and shows the
     ''' word so far in one of tb1 to tb5.
     ''' </summary>
-    Private Sub c_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub c_Click(sender As System.Object, e As System.EventArgs) Handles c.Click
         If lbTel3.Text = "115" Then
             lbTel3.Text = "116"
             ' The label receives the whole prefix, not just the new letter, so the text must match
@@ -207,7 +207,7 @@ Partial Public Class dictee_telefoneren
     ''' Letter d. Besides single steps, some branches finish a word part and move the counter past
     ''' the values in between.
     ''' </summary>
-    Private Sub d_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub d_Click(sender As System.Object, e As System.EventArgs) Handles d.Click
         If lbTel3.Text = "93" Then
             lbTel3.Text = "94"
             tb5.Text = "ond"
@@ -422,7 +422,7 @@ Partial Public Class dictee_telefoneren
     ''' Letter f. The "ff" in vrachtwagenchauff uses steps 166 to 167 and 167 to 168, which the
     ''' ElseIf keeps to one step per click.
     ''' </summary>
-    Private Sub f_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub f_Click(sender As System.Object, e As System.EventArgs) Handles f.Click
         If lbTel3.Text = "15" Then
             lbTel3.Text = "16"
             tb1.Text = "telef"

@@ -5,7 +5,7 @@ Partial Public Class dictee_telefoneren
     ''' Inside these handlers the parameter e hides the Label field e, so the label must be reached
     ''' as Me.e there.
     ''' </summary>
-    Private Sub g_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub g_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles g.Click
 
         ' The chain stops at the first counter that matches. If two counters hold listed steps at
         ' the same time, the one checked earlier advances (lbTel3 before lbTel7, lbTel4 before
@@ -322,7 +322,7 @@ Partial Public Class dictee_telefoneren
     ''' 155 gives "vrach" and 156, g at 159 gives "vrachtwag" and 160, and h at 163 gives
     ''' "vrachtwagench" and 164.
     ''' </summary>
-    Private Sub h_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub h_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles h.Click
 
         If lbTel3.Text = "116" Then
             lbTel3.Text = "117"
@@ -466,7 +466,7 @@ Partial Public Class dictee_telefoneren
 
     End Sub
 
-    Private Sub j_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub j_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles j.Click
 
         fout1b.Visible = True
         foutx.Visible = True
@@ -477,7 +477,7 @@ Partial Public Class dictee_telefoneren
     ''' Same layout as g_Click. lbTel6 and lbTel10 have no step for k, so while no other counter
     ''' holds a listed k step, every k shows the error pictures.
     ''' </summary>
-    Private Sub k_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub k_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles k.Click
 
         ' "35" and "36" are adjacent steps of one counter. Because of ElseIf, one click advances
         ' it only once: a k gives "gemak", and a second k gives "gemakk". With separate If blocks,

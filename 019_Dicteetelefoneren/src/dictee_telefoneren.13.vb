@@ -7,7 +7,7 @@ Partial Public Class dictee_telefoneren
     ''' lbTel7 share the same step table, as do lbTel4 and lbTel8, lbTel5 and lbTel9, and lbTel6 and
     ''' lbTel10. If both counters of a pair hold "13", only the earlier one moves.
     ''' </summary>
-    Private Sub l_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub l_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles l.Click
 
         ' An accepted step replaces the whole answer field with the word built so far, not just
         ' the new letter. For example, moving lbTel3 from 13 to 14 writes "tel".
@@ -301,7 +301,7 @@ Partial Public Class dictee_telefoneren
     ''' This handler uses the same scheme as l_Click with its own step table. On any one counter, no
     ''' step value appears in both handlers, so each step accepts exactly one of the two letters.
     ''' </summary>
-    Private Sub m_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub m_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles m.Click
 
         ' For example, lbTel3 at 33 moves to 34 and tb2 shows "gem". Later steps on the same
         ' counter extend that prefix into a longer word.

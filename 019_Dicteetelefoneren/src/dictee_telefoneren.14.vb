@@ -5,7 +5,7 @@ Partial Public Class dictee_telefoneren
     ''' Each accepted step here adds an n to the word on screen. Inside this method, e is the
     ''' EventArgs parameter, which hides the Label field e. Use Me.e to reach the label.
     ''' </summary>
-    Private Sub n_Click(sender As Object, e As EventArgs)
+    Private Sub n_Click(sender As Object, e As EventArgs) Handles n.Click
         ' The ElseIf chain runs at most one branch per click, testing lbTel3 through lbTel10 in
         ' that order. This is what makes double letters work. At lbTel5 "95", one click moves to
         ' "96" ("beman"), and only the next click moves "96" to "97" ("bemann"). Separate If
@@ -537,7 +537,7 @@ Partial Public Class dictee_telefoneren
     ''' tested, so p can never advance lbTel3, lbTel5, lbTel7 or lbTel9. As in n_Click, e here is
     ''' the EventArgs parameter, not the Label field.
     ''' </summary>
-    Private Sub p_Click(sender As Object, e As EventArgs)
+    Private Sub p_Click(sender As Object, e As EventArgs) Handles p.Click
         If lbTel4.Text = "176" Then
             ' "aardappelen" needs two p's in a row. One click moves 176 to 177 ("aardap"), and the
             ' next moves 177 to 178 ("aardapp"). The ElseIf keeps a single click from doing both.

@@ -7,7 +7,7 @@ Partial Public Class dictee_telefoneren
   ''' slot. Example: with lbTel3 at "19", a click sets it to "20" and tb1 to "telefoner". If nothing
   ''' matches, only the error pictures change.
   ''' </summary>
-  Private Sub r_Click(sender As System.Object, e As System.EventArgs)
+  Private Sub r_Click(sender As System.Object, e As System.EventArgs) Handles r.Click
     ' Only one branch runs per click. If lbTel3 and lbTel4 both read "53", only lbTel3 advances,
     ' and lbTel4 waits for the next r.
     If lbTel3.Text = "19" Then
@@ -406,7 +406,7 @@ Partial Public Class dictee_telefoneren
   ''' lbTel3 at "81" becomes "82" and tb4 shows "gebeurtenis". A second s moves it to "83" and tb4
   ''' to "gebeurteniss".
   ''' </summary>
-  Private Sub s_Click(sender As System.Object, e As System.EventArgs)
+  Private Sub s_Click(sender As System.Object, e As System.EventArgs) Handles s.Click
     If lbTel3.Text = "56" Then
       lbTel3.Text = "57" 's voeren
       tb3.Text = "eergis"
@@ -657,7 +657,7 @@ Partial Public Class dictee_telefoneren
   ''' letter handlers. Example: lbTel6 at "74" becomes "75" and tb4 shows "plat". The next t moves
   ''' it to "76" and tb4 to "platt".
   ''' </summary>
-  Private Sub t_Click(sender As System.Object, e As System.EventArgs)
+  Private Sub t_Click(sender As System.Object, e As System.EventArgs) Handles t.Click
     If lbTel3.Text = "11+" Then
       lbTel3.Text = "12" 't voeren
       tb1.Text = "t"

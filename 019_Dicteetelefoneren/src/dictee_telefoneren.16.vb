@@ -9,7 +9,7 @@ Partial Public Class dictee_telefoneren
     ''' order and only the first match advances, so a label that comes later waits until the earlier
     ''' ones stop matching.
     ''' </summary>
-    Private Sub v_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub v_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles v.Click
         ' The steps for lbTel3 and lbTel7 are the same, as are those for 4 and 8, 5 and 9, and 6
         ' and 10.
         If lbTel3.Text = "133" Then
@@ -143,7 +143,7 @@ Partial Public Class dictee_telefoneren
     ''' This works the same way as v_Click: the first label that matches moves one step on, and any
     ''' other click shows the error images.
     ''' </summary>
-    Private Sub w_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub w_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles w.Click
         If lbTel4.Text = "71" Then
             lbTel4.Text = "72"
             tb4.Text = "w"
@@ -170,7 +170,7 @@ Partial Public Class dictee_telefoneren
     ''' This works the same way as v_Click. The lbTel6 and lbTel10 entries cover four steps each, so
     ''' their order inside the chain must stay the same.
     ''' </summary>
-    Private Sub z_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub z_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles z.Click
         If lbTel3.Text = "96" Then
             lbTel3.Text = "97"
             tb5.Text = "onderz"
@@ -237,7 +237,7 @@ Partial Public Class dictee_telefoneren
     ''' Both sound buttons switch the visible indicator and turn Timer80 on, whichever way they
     ''' switch.
     ''' </summary>
-    Private Sub btAan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btAan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btAan.Click
         btUit.Visible = True
         btAan.Visible = False
         uit.Visible = True
@@ -246,7 +246,7 @@ Partial Public Class dictee_telefoneren
         tbx.Focus()
     End Sub
 
-    Private Sub btUit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btUit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btUit.Click
         btAan.Visible = True
         btUit.Visible = False
         uit.Visible = False
@@ -274,7 +274,7 @@ Partial Public Class dictee_telefoneren
     ''' <summary>
     ''' Timer80 is turned on even when the panels stay open.
     ''' </summary>
-    Private Sub btSluiten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btSluiten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSluiten.Click
         Timer80.Enabled = True
         ' This is a string comparison. "1+" sorts after "1", so the panels close once a name has
         ' been accepted. With "0" they close as well, and any other text leaves them open.
@@ -293,7 +293,7 @@ Partial Public Class dictee_telefoneren
     ''' A name is accepted only when the first name is not empty, is not one of the listed words,
     ''' and the family name is not empty.
     ''' </summary>
-    Private Sub btSluit_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btSluit_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSluit.Click
         ' The tests are exact and case-sensitive, which is why both the lowercase and the
         ' capitalised forms are listed. Any other spelling or casing passes.
         If tbNaam.Text <> "" And tbNaam.Text <> "zot" And tbNaam.Text <> "gek" And tbNaam.Text <> "ezel" And tbNaam.Text <> "x" And tbNaam.Text <> "nar" And tbNaam.Text <> "domoor" And tbNaam.Text <> "dommerik" And tbNaam.Text <> "Zot" And tbNaam.Text <> "Gek" And tbNaam.Text <> "Ezel" And tbNaam.Text <> "Nar" And tbNaam.Text <> "Domoor" And tbNaam.Text <> "Dommerik" And tbNaam.Text <> "xxx" And tbNaam.Text <> "clown" And tbNaam.Text <> "Clown" And tbNaam.Text <> "kwibus" And tbNaam.Text <> "Kwibus" And tbNaam.Text <> "aap" And tbNaam.Text <> "Aap" And tbNaam.Text <> "kalf" And tbNaam.Text <> "Kalf" And tbNaam.Text <> "koe" And tbNaam.Text <> "Koe" And tbNaam.Text <> "geit" And tbFam.Text <> "" Then
@@ -321,7 +321,7 @@ Partial Public Class dictee_telefoneren
         End If
     End Sub
 
-    Private Sub btOK_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btOK_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btOK.Click
         Raad.Visible = False
         btOK.Visible = False
         ' Focus moves to the family name only when a first name was typed, so an empty first name
@@ -351,13 +351,13 @@ Partial Public Class dictee_telefoneren
     ''' Hiding the panel does not stop the browser or change its page. A later visit navigates
     ''' again.
     ''' </summary>
-    Private Sub btCyronoStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btCyronoStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btCyronoStop.Click
         btCyronoStop.Visible = False
         webpanel.Visible = False
         Timer80.Enabled = True
     End Sub
 
-    Private Sub mnRapport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnRapport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnRapport.Click
         ProcessRapport.Start()
     End Sub
 
@@ -365,7 +365,7 @@ Partial Public Class dictee_telefoneren
     ''' The two help buttons switch between the uitleg and uitleg0 pages. auteurspanel stays visible
     ''' the whole time, because the pages are shown inside it.
     ''' </summary>
-    Private Sub btUitleg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btUitleg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btUitleg.Click
         uitleg0.Visible = False
         btUitleg0.Visible = False
         btUitleg.Visible = True
@@ -373,7 +373,7 @@ Partial Public Class dictee_telefoneren
         auteurspanel.Visible = True
     End Sub
 
-    Private Sub btUitleg0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btUitleg0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btUitleg0.Click
         uitleg.Visible = False
         btUitleg.Visible = False
         btUitleg0.Visible = True
@@ -384,13 +384,194 @@ Partial Public Class dictee_telefoneren
     ''' <summary>
     ''' Both close buttons hide the author panel and turn Timer80 on.
     ''' </summary>
-    Private Sub btgesloten_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btgesloten_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btgesloten.Click
         Timer80.Enabled = True
         auteurspanel.Visible = False
     End Sub
 
-    Private Sub btGesloten0_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btGesloten0_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btGesloten0.Click
         Timer80.Enabled = True
         auteurspanel.Visible = False
+    End Sub
+
+    Private Sub mn1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn1.Click
+        lbTel1.Text = "1+"
+        lbTel2.Text = "0"
+        lbTel3.Text = "0"
+        lbTel4.Text = "0"
+        lbTel5.Text = "0"
+        lbTel6.Text = "0"
+        lbTel7.Text = "0"
+        lbTel8.Text = "0"
+        lbTel9.Text = "0"
+        lbTel10.Text = "0"
+    End Sub
+
+    Private Sub mn2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn2.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "1+"
+        lbTel3.Text = "0"
+        lbTel4.Text = "0"
+        lbTel5.Text = "0"
+        lbTel6.Text = "0"
+        lbTel7.Text = "0"
+        lbTel8.Text = "0"
+        lbTel9.Text = "0"
+        lbTel10.Text = "0"
+    End Sub
+
+    Private Sub mn3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn3.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "0"
+        lbTel3.Text = "1+"
+        lbTel4.Text = "0"
+        lbTel5.Text = "0"
+        lbTel6.Text = "0"
+        lbTel7.Text = "0"
+        lbTel8.Text = "0"
+        lbTel9.Text = "0"
+        lbTel10.Text = "0"
+    End Sub
+
+    Private Sub mn4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn4.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "0"
+        lbTel3.Text = "0"
+        lbTel4.Text = "1+"
+        lbTel5.Text = "0"
+        lbTel6.Text = "0"
+        lbTel7.Text = "0"
+        lbTel8.Text = "0"
+        lbTel9.Text = "0"
+        lbTel10.Text = "0"
+    End Sub
+
+    Private Sub mn5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn5.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "0"
+        lbTel3.Text = "0"
+        lbTel4.Text = "0"
+        lbTel5.Text = "1+"
+        lbTel6.Text = "0"
+        lbTel7.Text = "0"
+        lbTel8.Text = "0"
+        lbTel9.Text = "0"
+        lbTel10.Text = "0"
+    End Sub
+
+    Private Sub mn6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn6.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "0"
+        lbTel3.Text = "0"
+        lbTel4.Text = "0"
+        lbTel5.Text = "0"
+        lbTel6.Text = "1+"
+        lbTel7.Text = "0"
+        lbTel8.Text = "0"
+        lbTel9.Text = "0"
+        lbTel10.Text = "0"
+    End Sub
+
+    Private Sub mn7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn7.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "0"
+        lbTel3.Text = "0"
+        lbTel4.Text = "0"
+        lbTel5.Text = "0"
+        lbTel6.Text = "0"
+        lbTel7.Text = "1+"
+        lbTel8.Text = "0"
+        lbTel9.Text = "0"
+        lbTel10.Text = "0"
+    End Sub
+
+    Private Sub mn8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn8.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "0"
+        lbTel3.Text = "0"
+        lbTel4.Text = "0"
+        lbTel5.Text = "0"
+        lbTel6.Text = "0"
+        lbTel7.Text = "0"
+        lbTel8.Text = "1+"
+        lbTel9.Text = "0"
+        lbTel10.Text = "0"
+    End Sub
+
+    Private Sub mn9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn9.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "0"
+        lbTel3.Text = "0"
+        lbTel4.Text = "0"
+        lbTel5.Text = "0"
+        lbTel6.Text = "0"
+        lbTel7.Text = "0"
+        lbTel8.Text = "0"
+        lbTel9.Text = "1+"
+        lbTel10.Text = "0"
+    End Sub
+
+    Private Sub mn10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn10.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "0"
+        lbTel3.Text = "0"
+        lbTel4.Text = "0"
+        lbTel5.Text = "0"
+        lbTel6.Text = "0"
+        lbTel7.Text = "0"
+        lbTel8.Text = "0"
+        lbTel9.Text = "0"
+        lbTel10.Text = "1+"
+    End Sub
+
+
+    ''' <summary>
+    ''' Grades the row of syllable boxes of the word just written (words 1 to 10 of exercises 3 to
+    ''' 10). Timer100 has already moved the counter one past that word when its last box was filled,
+    ''' so a counter at n grades word n - 1 in row ((n - 2) Mod 5) + 1. Exercises 7 to 10 use the
+    ''' words of 3 to 6, the syllables as btWoord_Click_2 shows them.
+    ''' </summary>
+    Private Sub btVerbeter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btVerbeter.Click
+        Timer80.Enabled = True
+        Dim woorden() As String = {"te le fo ne ren", "ge mak ke lij ke", "eer gis te ren", "ge beur te nis sen", "on der zoe ken", _
+            "be la che lijk", "on vol doen de", "be lang stel ling", "be han de ling", "ver me nig vul di ging", _
+            "ver schil len de", "ver schrik ke lij ke", "ver ve len de", "waar schijn lijk", "aan slui ting", _
+            "aan dach ti ge", "in lich tin gen", "vracht wa gen chauf feur", "aard ap pe len", "po li tie a gent", _
+            "ge nees mid de len", "on scha de lij ke", "blik sem af lei der", "be lang rijk ste", "be man nin gen", _
+            "be slis sin gen", "ge van ge nis straf", "ver za me lin gen", "ge heim zin ni ge", "ach ter vol gen", _
+            "ver be te ring", "vluch te lin gen", "voor zich ti ge", "plat te gron den", "za ter dag a vond", _
+            "zon dag na mid dag", "her in ne rin gen", "te leur stel lin gen", "lang za mer hand", "me de de lin gen bord"}
+        Dim tellers() As Label = {lbTel3, lbTel4, lbTel5, lbTel6, lbTel7, lbTel8, lbTel9, lbTel10}
+        For t As Integer = 0 To 7
+            Dim n As Integer
+            If Integer.TryParse(tellers(t).Text, n) AndAlso n >= 2 AndAlso n <= 11 Then
+                Dim gevraagd As String = woorden((t Mod 4) * 10 + n - 2)
+                Dim lettergrepen() As String = (gevraagd & "   ").Split(" "c)
+                Dim juist As Boolean = True
+                For k As Integer = 1 To 6
+                    Dim vak As Control = Me.Controls.Find("woord" & ((n - 2) Mod 5 + 1) & k, True)(0)
+                    If vak.Text <> lettergrepen(k - 1) Then
+                        vak.BackColor = Color.LightSkyBlue
+                        juist = False
+                    End If
+                Next
+                If juist And n Mod 2 = 0 Then
+                    goed1a.Visible = True
+                    goedx.Visible = True
+                ElseIf juist Then
+                    goed2a.Visible = True
+                    goedx.Visible = True
+                Else
+                    woordx.Text = gevraagd
+                    foutx.Visible = True
+                    fout1a.Visible = True
+                End If
+                Exit For
+            End If
+        Next
+    End Sub
+
+    Private Sub mnStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnStop.Click, btStop.Click
+        End
     End Sub
 End Class

@@ -114,7 +114,7 @@ Partial Public Class dictee_telefoneren
     ''' Loads one syllable puzzle. puz1x holds the whole word, Audio gets its recording, and puz1 to
     ''' puz6 hold its syllables out of order for the pupil to put back.
     ''' </summary>
-    Private Sub btOef_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btOef_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btOef.Click
 
         ' The reset runs only while the button still shows. It is hidden here, so a later call
         ' keeps the pupil's answers in puz1a to puz6a and loads the next word over them.

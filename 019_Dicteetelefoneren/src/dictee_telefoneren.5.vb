@@ -7,7 +7,7 @@ Partial Public Class dictee_telefoneren
     ''' written whole. Inside this handler and btWoord1_Click, e means the EventArgs parameter,
     ''' which hides the Label field e.
     ''' </summary>
-    Private Sub btWoord_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btWoord_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btWoord.Click
         ' Once hidden, the button cannot be clicked again until other code makes it visible.
         btWoord.Visible = False
         Timer5000.Enabled = True
@@ -281,7 +281,7 @@ Partial Public Class dictee_telefoneren
     ''' the lbTel5 group, pic4 gives "belangrijkste", which is the same word as step "4" in
     ''' syllables and step "71" written whole.
     ''' </summary>
-    Private Sub btWoord1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btWoord1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btWoord1.Click
         btWoord1.Visible = False
         fout1b.Visible = False
         ' woordy is made visible even when no chain below matches. In that case it shows whatever

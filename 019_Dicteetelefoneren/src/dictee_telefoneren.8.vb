@@ -38,7 +38,7 @@ Partial Public Class dictee_telefoneren
     ''' and fills the word box. Only the first matching branch runs, so at most one counter moves
     ''' per click.
     ''' </summary>
-    Private Sub a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles a.Click
 
         ' Each branch writes the box's full text up to and including this letter, replacing what
         ' was there. The box never depends on its previous contents.

@@ -7,7 +7,7 @@ Partial Public Class dictee_telefoneren
     ''' following step and writes the word typed so far. A step that is not listed falls through to
     ''' the wrong-answer branch at the end.
     ''' </summary>
-    Private Sub e_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub e_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles e.Click
         ' Branches are tested in order and only the first match runs, so one click advances at
         ' most one label by one step. If two labels held matching values at once, only the one
         ' earlier in this chain would move. Matching is an exact string compare, so text such as

@@ -7,7 +7,7 @@ Partial Public Class pv_tt_herhaling
     ''' whose counter text and answer both match runs. A right answer moves its counter on; a wrong
     ''' answer leaves the counter where it is, so the same step is checked again on the next click.
     ''' </summary>
-    Private Sub btVerbeter_Click(sender As Object, e As EventArgs)
+    Private Sub btVerbeter_Click(sender As Object, e As EventArgs) Handles btVerbeter.Click
         ' Enabled on every click, before any answer is checked, including clicks where no branch
         ' below matches. Setting Enabled to True on a Windows Forms timer that is already running
         ' does not restart its interval.

@@ -443,11 +443,10 @@ Partial Public Class pv_tt_herhaling
     End Sub
 
     ''' <summary>
-    ''' Right pick for a step on label 1. It has no Handles clause, so it runs only if it is
-    ''' attached with AddHandler. Each branch moves its counter one step on, e.g. "11-" becomes
+    ''' Right pick for a step on label 1. Each branch moves its counter one step on, e.g. "11-" becomes
     ''' "12". After that, lb1 and lb1a no longer match that counter, and lb2 and lb2a take over.
     ''' </summary>
-    Private Sub lb1a_Click(sender As Object, e As EventArgs)
+    Private Sub lb1a_Click(sender As Object, e As EventArgs) Handles lb1a.Click
 
         If lbTel1.Text = "1" Then
             ' It writes "2", not "2-", because lb2_Click_1 and lb2a_Click test the values without
@@ -507,7 +506,7 @@ Partial Public Class pv_tt_herhaling
     ''' Right pick for a step on label 2: "2" becomes "3", "12" becomes "13" and "22" becomes "23".
     ''' It shows goed2, while labels 1 and 3 show goed1.
     ''' </summary>
-    Private Sub lb2a_Click(sender As Object, e As EventArgs)
+    Private Sub lb2a_Click(sender As Object, e As EventArgs) Handles lb2a.Click
 
         If lbTel1.Text = "2" Then
             ' The new value "3" is what lb3_Click_1 and lb3a_Click test for, so this step hands
@@ -557,9 +556,8 @@ Partial Public Class pv_tt_herhaling
 
     ''' <summary>
     ''' Right pick for a step on label 3: "3" becomes "4", "13" becomes "14" and "23" becomes "24".
-    ''' It has no Handles clause, like the other handlers for the labels ending in "a".
     ''' </summary>
-    Private Sub lb3a_Click(sender As Object, e As EventArgs)
+    Private Sub lb3a_Click(sender As Object, e As EventArgs) Handles lb3a.Click
         If lbTel1.Text = "3" Then
             lbTel1.Text = "4"
             lb3.BackColor = Color.LemonChiffon
@@ -611,7 +609,7 @@ Partial Public Class pv_tt_herhaling
     ''' Right pick for a step on label 4: "4" becomes "5", "14" becomes "15" and "24" becomes "25".
     ''' Label 5 then becomes the active step.
     ''' </summary>
-    Private Sub lb4a_Click(sender As Object, e As EventArgs)
+    Private Sub lb4a_Click(sender As Object, e As EventArgs) Handles lb4a.Click
         If lbTel1.Text = "4" Then
             lbTel1.Text = "5"
             lb4.BackColor = Color.LemonChiffon

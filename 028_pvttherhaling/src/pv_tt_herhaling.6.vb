@@ -6,7 +6,7 @@ Partial Public Class pv_tt_herhaling
     ''' "16", after which only lb6a can advance that counter. Any other click leaves everything
     ''' unchanged, so a repeated click does nothing.
     ''' </summary>
-    Private Sub lb5a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb5a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb5a.Click
         ' lbTel1 is tested before lbTel2. If both counters sit on the same step, only lbTel1 moves
         ' on.
         If lbTel1.Text = "5" Then

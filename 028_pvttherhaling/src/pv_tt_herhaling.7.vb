@@ -9,7 +9,7 @@ Partial Public Class pv_tt_herhaling
     ''' Empties at most one answer box, chosen from the counter labels, and always switches Timer80
     ''' on.
     ''' </summary>
-    Private Sub btWissen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btWissen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btWissen.Click
         ' Timer80 is switched on before any check, so this happens even when no counter value
         ' matches and no box is cleared.
         Timer80.Enabled = True

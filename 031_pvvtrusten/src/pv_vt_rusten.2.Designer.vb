@@ -1713,7 +1713,7 @@ Partial Class pv_vt_rusten
         'ProcessRapport
         '
         Me.ProcessRapport.StartInfo.Domain = ""
-        Me.ProcessRapport.StartInfo.FileName = "C:\Leersoft-cd\Rapport-t.exe"
+        Me.ProcessRapport.StartInfo.FileName = "C:\Cyrono-cd\Rapport-t.exe"
         Me.ProcessRapport.StartInfo.LoadUserProfile = False
         Me.ProcessRapport.StartInfo.Password = Nothing
         Me.ProcessRapport.StartInfo.StandardErrorEncoding = Nothing

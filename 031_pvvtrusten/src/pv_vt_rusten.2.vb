@@ -8,7 +8,7 @@ Partial Public Class pv_vt_rusten
     ''' comes first, then lbTel3, then lbTel4. A later chain is only reached while every earlier
     ''' label holds a value none of its branches test for.
     ''' </summary>
-    Private Sub btVerbeter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btVerbeter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btVerbeter.Click
         '---------------------------------------------------------------------------------------------------------------------controles-----------------------------------------------------------
         Timer80.Enabled = True
         'VT-1 en VT-3

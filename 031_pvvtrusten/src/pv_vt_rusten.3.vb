@@ -214,7 +214,7 @@ Partial Public Class pv_vt_rusten
     ' Verleden Tijd Rusten
 
 
-    Private Sub lb1a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb1a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb1a.Click
         ' A right pick is the only thing that advances the counter, by exactly one step. So the
         ' branch for step n can fire only once per run: afterwards the counter no longer equals n.
         If lbTel1.Text = "1" Then   '1
@@ -240,7 +240,7 @@ Partial Public Class pv_vt_rusten
 
     End Sub
 
-    Private Sub lb2a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb2a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb2a.Click
         If lbTel1.Text = "2" Then   '2
             lbTel1.Text = "3"
             lb2.BackColor = Color.LemonChiffon
@@ -260,7 +260,7 @@ Partial Public Class pv_vt_rusten
 
     End Sub
 
-    Private Sub lb3a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb3a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb3a.Click
         If lbTel1.Text = "3" Then   '3
             lbTel1.Text = "4"
             lb3.BackColor = Color.LemonChiffon
@@ -279,7 +279,7 @@ Partial Public Class pv_vt_rusten
 
     End Sub
 
-    Private Sub lb4a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb4a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb4a.Click
         If lbTel1.Text = "4" Then   '4
             ' Worked step: at "4", a click here sets "5" and lb5/lb5a become the active row. A
             ' click on lb4 instead shows "Rustten we ?" and the counter stays "4".
@@ -301,7 +301,7 @@ Partial Public Class pv_vt_rusten
 
     End Sub
 
-    Private Sub lb5a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb5a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb5a.Click
         If lbTel1.Text = "5" Then   '5
             lbTel1.Text = "6"
             lb5.BackColor = Color.LemonChiffon
@@ -319,7 +319,7 @@ Partial Public Class pv_vt_rusten
 
     End Sub
 
-    Private Sub lb6a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb6a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb6a.Click
         If lbTel1.Text = "6" Then   '6
             lbTel1.Text = "7"
             lb6.BackColor = Color.LemonChiffon
@@ -338,7 +338,7 @@ Partial Public Class pv_vt_rusten
 
     End Sub
 
-    Private Sub lb7a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb7a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb7a.Click
         If lbTel1.Text = "7" Then   '7
             lbTel1.Text = "8"
             lb7.BackColor = Color.LemonChiffon
@@ -355,7 +355,7 @@ Partial Public Class pv_vt_rusten
         End If
     End Sub
 
-    Private Sub lb8a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb8a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb8a.Click
         If lbTel1.Text = "8" Then   '8
             lbTel1.Text = "9"
             lb8.BackColor = Color.LemonChiffon
@@ -373,7 +373,7 @@ Partial Public Class pv_vt_rusten
 
     End Sub
 
-    Private Sub lb9a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb9a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb9a.Click
         If lbTel1.Text = "9" Then   '9
             lbTel1.Text = "10"
             lb9.BackColor = Color.LemonChiffon
@@ -391,7 +391,7 @@ Partial Public Class pv_vt_rusten
 
     End Sub
 
-    Private Sub lb10a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb10a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb10a.Click
         If lbTel1.Text = "10" Then   '10
             ' The counter leaves the first round of ten here. The second round reuses the lb1 to
             ' lb10 rows with new sentences.

@@ -6,7 +6,7 @@ Partial Public Class pv_vt_rusten
     ''' holds any listed value the lbTel2/lbTel3 branches are never reached. Matching is exact text,
     ''' including any trailing "-", and a value not listed here clears nothing.
     ''' </summary>
-    Private Sub btWissen_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub btWissen_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btWissen.Click
         Timer80.Enabled = True
         ' Values 1 to 10 and 11 to 20 map to the same tb1 to tb10, so the ten boxes are walked
         ' twice.
@@ -184,7 +184,7 @@ Partial Public Class pv_vt_rusten
     ''' set at login counts as &gt;= "1". Text that is neither &gt;= "1" nor "0", such as an empty
     ''' label, leaves the panels open.
     ''' </summary>
-    Private Sub btSluiten_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub btSluiten_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btSluiten.Click
         Timer80.Enabled = True
         If lbTel1.Text >= "1" Then
             btSluiten.Visible = False
@@ -202,7 +202,7 @@ Partial Public Class pv_vt_rusten
     ''' non-empty. Matching is exact and case-sensitive, so only the spellings written here are
     ''' refused. A refusal shows the hint and btOK instead of closing the name panel.
     ''' </summary>
-    Private Sub btSluit_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub btSluit_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btSluit.Click
         ' wat is je naam?
         If tbNaam.Text <> "" And tbNaam.Text <> "zot" And tbNaam.Text <> "gek" And tbNaam.Text <> "ezel" And tbNaam.Text <> "x" And tbNaam.Text <> "nar" _
            And tbNaam.Text <> "domoor" And tbNaam.Text <> "dommerik" And tbNaam.Text <> "Zot" And tbNaam.Text <> "Gek" And tbNaam.Text <> "Ezel" _
@@ -224,7 +224,7 @@ Partial Public Class pv_vt_rusten
         End If
     End Sub
 
-    Private Sub btOK_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub btOK_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btOK.Click
         Raad.Visible = False
         btOK.Visible = False
         ' Focus moves to the family name only when a first name was entered. Otherwise it stays on
@@ -240,7 +240,7 @@ Partial Public Class pv_vt_rusten
         webpanel.Visible = True
     End Sub
 
-    Private Sub btCyronoStop_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub btCyronoStop_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btCyronoStop.Click
         btCyronoStop.Visible = False
         webpanel.Visible = False
         Timer80.Enabled = True
@@ -256,7 +256,7 @@ Partial Public Class pv_vt_rusten
     ''' btAan and btUit form a toggle. Exactly one button of the pair, and one of uit/aan, is
     ''' visible after either click.
     ''' </summary>
-    Private Sub btAan_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub btAan_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btAan.Click
         btUit.Visible = True
         btAan.Visible = False
         uit.Visible = True
@@ -264,7 +264,7 @@ Partial Public Class pv_vt_rusten
         Timer80.Enabled = True
     End Sub
 
-    Private Sub btUit_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub btUit_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btUit.Click
         btAan.Visible = True
         btUit.Visible = False
         uit.Visible = False
@@ -275,21 +275,57 @@ Partial Public Class pv_vt_rusten
     ''' <summary>
     ''' The explanation is shown together with auteurspanel. btgesloten must hide both again.
     ''' </summary>
-    Private Sub btUitleg_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub btUitleg_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btUitleg.Click
         uitleg.Visible = True
         auteurspanel.Visible = True
     End Sub
 
-    Private Sub btgesloten_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub btgesloten_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btgesloten.Click
         uitleg.Visible = False
         Timer80.Enabled = True
         auteurspanel.Visible = False
     End Sub
 
-    Private Sub mnRapport_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub mnRapport_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnRapport.Click
         ' Starts the process described by the component's StartInfo. Process.Start throws if no
         ' file name is set or the file cannot be run.
         ProcessRapport.Start()
+    End Sub
+
+    Private Sub mn1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mn1.Click
+        lbTel1.Text = "1+"
+        lbTel2.Text = "0"
+        lbTel3.Text = "0"
+        lbTel4.Text = "0"
+    End Sub
+
+    Private Sub mn2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mn2.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "1+"
+        lbTel3.Text = "0"
+        lbTel4.Text = "0"
+    End Sub
+
+    Private Sub mn3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mn3.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "0"
+        lbTel3.Text = "1+"
+        lbTel4.Text = "0"
+    End Sub
+
+    Private Sub mn4_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mn4.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "0"
+        lbTel3.Text = "0"
+        lbTel4.Text = "1+"
+    End Sub
+
+    Private Sub mnStop_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnStop.Click
+        End
+    End Sub
+
+    Private Sub btStop_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btStop.Click
+        End
     End Sub
 
 
