@@ -12,7 +12,7 @@ Partial Public Class deelwoord1
     ''' 6 pv1a. For example, "34" clears stam3a. These are whole-string matches, so "07" or an empty
     ''' label clears nothing. Timer80 is enabled even when nothing matches.
     ''' </summary>
-    Private Sub btWissen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btWissen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btWissen.Click
         Timer80.Enabled = True
         ' The lbTel4 checks come first, so when lbTel4 holds one of its listed values the stam,
         ' uitgang and pv boxes stay untouched, whatever lbTel2 and lbTel3 hold.
@@ -210,7 +210,7 @@ Partial Public Class deelwoord1
         End If
     End Sub
 
-    Private Sub btSluiten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btSluiten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSluiten.Click
         Timer80.Enabled = True
         ' Both branches hide the same controls. Nothing is hidden when lbTel1 is neither "0" nor
         ' at least "1" as text, for example when it is empty.
@@ -228,7 +228,7 @@ Partial Public Class deelwoord1
 
 
 #Region "Naam"
-    Private Sub btSluit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btSluit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSluit.Click
 
         ' Both first and last name must be non-empty. Each listed word is compared against the
         ' whole first name, so a name that only contains a listed word is accepted.
@@ -282,7 +282,7 @@ Partial Public Class deelwoord1
         End If
     End Sub
 
-    Private Sub btOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btOK.Click
         Raad.Visible = False
         btOK.Visible = False
         ' Focus moves to the last-name box only when a first name is present. Otherwise it stays
@@ -303,7 +303,7 @@ Partial Public Class deelwoord1
         webpanel.Visible = True
     End Sub
 
-    Private Sub btCyronoStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btCyronoStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btCyronoStop.Click
         btCyronoStop.Visible = False
         webpanel.Visible = False
         Timer80.Enabled = True
@@ -346,7 +346,7 @@ Partial Public Class deelwoord1
         auteurspanel.Visible = True
     End Sub
 
-    Private Sub btgesloten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btgesloten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btgesloten.Click
         uitleg.Visible = False
         Timer80.Enabled = True
         auteurspanel.Visible = False
@@ -354,7 +354,7 @@ Partial Public Class deelwoord1
 #End Region
 
 
-    Private Sub mnRapport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnRapport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnRapport.Click
 
         ' Each click calls Start again on the same Process component, using the StartInfo it
         ' already holds.

@@ -1798,7 +1798,7 @@ Partial Class deelwoord1
         'ProcessRapport
         '
         Me.ProcessRapport.StartInfo.Domain = ""
-        Me.ProcessRapport.StartInfo.FileName = "C:\Taalwerk-cd\Rapport-t.exe"
+        Me.ProcessRapport.StartInfo.FileName = "C:\Cyrono-cd\Rapport-t.exe"
         Me.ProcessRapport.StartInfo.LoadUserProfile = False
         Me.ProcessRapport.StartInfo.Password = Nothing
         Me.ProcessRapport.StartInfo.StandardErrorEncoding = Nothing

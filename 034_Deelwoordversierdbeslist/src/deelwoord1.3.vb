@@ -7,7 +7,7 @@ Partial Public Class deelwoord1
     ''' current step as text in a label and compares it as a string, so "1" and "01" would be
     ''' different steps.
     ''' </summary>
-    Private Sub btVerbeter_Click(sender As Object, e As EventArgs)
+    Private Sub btVerbeter_Click(sender As Object, e As EventArgs) Handles btVerbeter.Click
         ' The timer is started on every click, before any answer is checked, and also when no
         ' branch matches.
         Timer80.Enabled = True

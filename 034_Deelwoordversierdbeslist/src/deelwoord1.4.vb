@@ -6,7 +6,7 @@ Partial Public Class deelwoord1
     ''' handler checks two counter values. With any other counter value the click changes nothing,
     ''' which keeps rows other than the current one inert.
     ''' </summary>
-    Private Sub lb1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb1.Click
         ' The hint is a question split over raad4a (its opening) and raad4b (the participle and
         ' question mark). Each round has its own pair, so both labels must be set together.
         If lbTel1.Text = "1" Then
@@ -180,7 +180,7 @@ Partial Public Class deelwoord1
     ''' A correct pick on row 1. The counter is advanced first, as the branch's first step. After
     ''' that, later clicks on this row fail both tests and the next row becomes active.
     ''' </summary>
-    Private Sub lb1a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb1a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb1a.Click
         If lbTel1.Text = "1" Then
             lbTel1.Text = "2"
             ' LemonChiffon replaces any LightSkyBlue highlight left by an earlier wrong pick on
@@ -359,23 +359,23 @@ Partial Public Class deelwoord1
     ''' Setting Enabled to True starts Timer80. A Windows Forms timer that is already enabled keeps
     ''' its running interval, so repeated clicks do not restart the count.
     ''' </summary>
-    Private Sub stam1a_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub stam1a_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles stam1a.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub stam2a_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub stam2a_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles stam2a.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub stam3a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub stam3a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles stam3a.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub uitgang1a_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub uitgang1a_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uitgang1a.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub uitgang2a_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub uitgang2a_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uitgang2a.Click
         Timer80.Enabled = True
     End Sub
 
