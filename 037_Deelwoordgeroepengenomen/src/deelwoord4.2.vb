@@ -8,7 +8,7 @@ Partial Public Class deelwoord4
     ''' lbTel2 is tested first, then lbTel3, then lbTel4. A later counter is only looked at while
     ''' every earlier one holds a value that no branch here tests.
     ''' </summary>
-    Private Sub btVerbeter_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btVerbeter_Click(sender As System.Object, e As System.EventArgs) Handles btVerbeter.Click
         ' Timer80 is switched on before any check. It therefore starts on every click: after a
         ' right step, after a wrong one, and when no branch matches at all.
         Timer80.Enabled = True

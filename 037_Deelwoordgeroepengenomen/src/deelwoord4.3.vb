@@ -7,7 +7,7 @@ Partial Public Class deelwoord4
     ''' Wrong-part handler for word 1. It acts only while lbTel1 names sentence 1 or 11. It leaves
     ''' lbTel1 unchanged, so the pupil stays on the same sentence and can try again.
     ''' </summary>
-    Private Sub lb1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) 'stamtijd laatste klank
+    Private Sub lb1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb1.Click 'stamtijd laatste klank
         ' lbTel1 is compared as text, so only the exact strings match. A value such as "01" or "
         ' 1" falls through every branch.
         If lbTel1.Text = "1" Then
@@ -355,15 +355,15 @@ Partial Public Class deelwoord4
     ''' Clicking these answer parts only enables Timer80. Nothing is checked or cleared in these
     ''' handlers.
     ''' </summary>
-    Private Sub stam1a_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) 'stam1
+    Private Sub stam1a_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles stam1a.Click 'stam1
         Timer80.Enabled = True
     End Sub
 
-    Private Sub stam2a_Click(ByVal sender As Object, ByVal e As EventArgs) 'stam2
+    Private Sub stam2a_Click(ByVal sender As Object, ByVal e As EventArgs) Handles stam2a.Click 'stam2
         Timer80.Enabled = True
     End Sub
 
-    Private Sub ge2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) 'ge2
+    Private Sub ge2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ge2.Click 'ge2
         Timer80.Enabled = True
     End Sub
     Private Sub pv1a_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Pv1a.Click 'd/t
@@ -374,7 +374,7 @@ Partial Public Class deelwoord4
     ''' Clears at most one answer box per click. Timer80 is enabled first, whichever branch runs and
     ''' even when no branch matches.
     ''' </summary>
-    Private Sub btWissen_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub btWissen_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btWissen.Click
         Timer80.Enabled = True
 
         ' The ElseIf chain is ordered. lbTel4 is tested first and wins. lbTel2 and lbTel3 are

@@ -1,7 +1,7 @@
 Partial Public Class deelwoord4
     Inherits System.Windows.Forms.Form
 
-    Private Sub btSluiten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btSluiten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSluiten.Click
         ' Timer80 is re-enabled whenever a panel closes or the sound setting changes.
         Timer80.Enabled = True
         ' This is a text comparison, not a numeric one. The "1+" set by btSluit sorts after "1"
@@ -17,7 +17,7 @@ Partial Public Class deelwoord4
         End If
     End Sub
 
-    Private Sub btSluit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btSluit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSluit.Click
         ' Both first and last name must be non-empty. Only exact whole-text matches of the listed
         ' words are refused, so a listed word with surrounding spaces is accepted.
         If tbNaam.Text <> "" And tbNaam.Text <> "zot" And tbNaam.Text <> "gek" And tbNaam.Text <> "ezel" And tbNaam.Text <> "x" And tbNaam.Text <> "nar" And tbNaam.Text <> "domoor" And tbNaam.Text <> "dommerik" And tbNaam.Text <> "Zot" And tbNaam.Text <> "Gek" And tbNaam.Text <> "Ezel" And tbNaam.Text <> "Nar" And tbNaam.Text <> "Domoor" And tbNaam.Text <> "Dommerik" And tbNaam.Text <> "xxx" And tbNaam.Text <> "clown" And tbNaam.Text <> "Clown" And tbNaam.Text <> "kwibus" And tbNaam.Text <> "Kwibus" And tbNaam.Text <> "aap" And tbNaam.Text <> "Aap" And tbNaam.Text <> "kalf" And tbNaam.Text <> "Kalf" And tbNaam.Text <> "koe" And tbNaam.Text <> "Koe" And tbNaam.Text <> "geit" And tbFam.Text <> "" And tbFam.Text <> "" Then
@@ -37,7 +37,7 @@ Partial Public Class deelwoord4
         End If
     End Sub
 
-    Private Sub btOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btOK.Click
         Raad.Visible = False
         btOK.Visible = False
         ' Focus moves to the last name only when a first name is already filled in.
@@ -54,7 +54,7 @@ Partial Public Class deelwoord4
         webpanel.Visible = True
     End Sub
 
-    Private Sub btCyronoStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btCyronoStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btCyronoStop.Click
         btCyronoStop.Visible = False
         webpanel.Visible = False
         Timer80.Enabled = True
@@ -88,7 +88,7 @@ Partial Public Class deelwoord4
         auteurspanel.Visible = True
     End Sub
 
-    Private Sub btgesloten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btgesloten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btgesloten.Click
         uitleg.Visible = False
         Timer80.Enabled = True
         auteurspanel.Visible = False
