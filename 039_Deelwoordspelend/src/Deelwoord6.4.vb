@@ -12,7 +12,7 @@ Partial Public Class deelwoord6
     ''' Item 1 is in the first series and "11-" in the second. It never changes lbTel1, so the pupil
     ''' stays on the same item and can pick again.
     ''' </summary>
-    Private Sub lb1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb1.Click
         ' Each row label lbN serves item N in the first series and item N+10 in the second. For
         ' example, lb4 reacts to "4" and to "14".
         If lbTel1.Text = "1" Then
@@ -361,10 +361,10 @@ Partial Public Class deelwoord6
     ''' <summary>
     ''' This sub and the next one only turn Timer80 on. They leave the text boxes as they are.
     ''' </summary>
-    Private Sub stam1a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub stam1a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles stam1a.Click
         Timer80.Enabled = True
     End Sub
-    Private Sub uitgang1a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub uitgang1a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uitgang1a.Click
         Timer80.Enabled = True
     End Sub
     Private Sub pv1a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pv1a.Click
@@ -373,7 +373,7 @@ Partial Public Class deelwoord6
     ''' <summary>
     ''' Clears at most one text box per click, chosen by the step counters.
     ''' </summary>
-    Private Sub btWissen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btWissen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btWissen.Click
         Timer80.Enabled = True
         ' lbTel4 is checked first. Items 1–10 and "11-", 12–20 map to tb1–tb10. For example, "14"
         ' clears tb4.
@@ -500,7 +500,7 @@ Partial Public Class deelwoord6
     ''' <summary>
     ''' Hides the same three controls that mnAuteur_Click shows, and also turns Timer80 on.
     ''' </summary>
-    Private Sub btSluiten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btSluiten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSluiten.Click
         Timer80.Enabled = True
         ' This is a string comparison, not a numeric one. Any text that sorts at or after "1"
         ' passes, so "2", "10" and "21" all pass.

@@ -1596,7 +1596,7 @@ Partial Class deelwoord6
         'ProcessRapport
         '
         Me.ProcessRapport.StartInfo.Domain = ""
-        Me.ProcessRapport.StartInfo.FileName = "C:\Taalsoft-cd\Rapport-t.exe"
+        Me.ProcessRapport.StartInfo.FileName = "C:\Cyrono-cd\Rapport-t.exe"
         Me.ProcessRapport.StartInfo.LoadUserProfile = False
         Me.ProcessRapport.StartInfo.Password = Nothing
         Me.ProcessRapport.StartInfo.StandardErrorEncoding = Nothing

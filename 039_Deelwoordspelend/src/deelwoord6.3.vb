@@ -9,7 +9,7 @@ Partial Public Class deelwoord6
     ''' no branch names, such as "10" or "100". Only one of the three labels should hold a live step
     ''' at a time.
     ''' </summary>
-    Private Sub btVerbeter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btVerbeter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btVerbeter.Click
         ' Timer80 is enabled on every click before any answer is checked. This happens even when
         ' no branch below matches, such as with an empty list box or a step value like "10".
         Timer80.Enabled = True

@@ -2,7 +2,7 @@ Partial Class deelwoord6
     Inherits System.Windows.Forms.Form
 
 #Region "     Besluiten"
-    Private Sub btSluit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btSluit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSluit.Click
 
         ' The first name is accepted only when it is not empty and is none of the joke names
         ' listed here. The check is case-sensitive, so only the exact spellings written here are
@@ -26,7 +26,7 @@ Partial Class deelwoord6
             Raad.Visible = True
         End If
     End Sub
-    Private Sub btOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btOK.Click
         Raad.Visible = False
         btOK.Visible = False
         ' Focus moves to the last-name box only when a first name was given. With an empty first
@@ -44,7 +44,7 @@ Partial Class deelwoord6
         btCyronoStop.Visible = True
         webpanel.Visible = True
     End Sub
-    Private Sub btCyronoStop_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btCyronoStop_Click(sender As System.Object, e As System.EventArgs) Handles btCyronoStop.Click
         btCyronoStop.Visible = False
         webpanel.Visible = False
         ' Every handler that closes a panel or toggles sound re-enables Timer80.
@@ -82,7 +82,7 @@ Partial Class deelwoord6
         uitleg.Visible = True
         auteurspanel.Visible = True
     End Sub
-    Private Sub btgesloten_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btgesloten_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btgesloten.Click
         uitleg.Visible = False
         Timer80.Enabled = True
         auteurspanel.Visible = False
@@ -93,6 +93,39 @@ Partial Class deelwoord6
         ' ProcessRapport needs its StartInfo file name set before Start, or Process.Start throws
         ' InvalidOperationException.
         ProcessRapport.Start()
+    End Sub
+#End Region
+#Region "     Menu"
+    ' Each menu item marks its own counter "1+" and the others "0"; Timer100 then starts that exercise.
+    Private Sub mn1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn1.Click
+        lbTel1.Text = "1+"
+        lbTel2.Text = "0"
+        lbTel3.Text = "0"
+        lbTel4.Text = "0"
+    End Sub
+    Private Sub mn2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn2.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "1+"
+        lbTel3.Text = "0"
+        lbTel4.Text = "0"
+    End Sub
+    Private Sub mn3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn3.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "0"
+        lbTel3.Text = "1+"
+        lbTel4.Text = "0"
+    End Sub
+    Private Sub mn4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn4.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "0"
+        lbTel3.Text = "0"
+        lbTel4.Text = "1+"
+    End Sub
+    Private Sub mnStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnStop.Click
+        End
+    End Sub
+    Private Sub btStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btStop.Click
+        End
     End Sub
 #End Region
 End Class
