@@ -7,7 +7,7 @@ Partial Public Class deelwoord7
     ''' If/ElseIf chain, so at most one branch runs per click. A counter tested earlier wins over
     ''' one tested later whenever both hold a step value.
     ''' </summary>
-    Private Sub btVerbeter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btVerbeter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btVerbeter.Click
         ' Timer80 is enabled on every click, before any answer is compared and even when no branch
         ' matches.
         Timer80.Enabled = True

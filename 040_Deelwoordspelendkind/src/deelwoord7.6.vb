@@ -7,7 +7,7 @@ Partial Public Class deelwoord7
     ''' Wrong choice for item 1 of either round. It marks lb1 blue and shows the verb and ending as
     ''' feedback, but it leaves lbTel1 unchanged, so the item stays open until lb1a is clicked.
     ''' </summary>
-    Private Sub lb1_Click_1(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub lb1_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles lb1.Click
 
         ' lbTel1 holds the progress as text and is compared exactly. "1" to "10" are round one and
         ' "11-" to "20" are round two. The second round's first item is keyed "11-" with a hyphen,
@@ -326,13 +326,13 @@ Partial Public Class deelwoord7
             goedx.Visible = True
         End If
     End Sub
-    Private Sub stam1a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub stam1a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles stam1a.Click
         Timer80.Enabled = True
     End Sub
-    Private Sub uitgang1a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub uitgang1a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uitgang1a.Click
         Timer80.Enabled = True
     End Sub
-    Private Sub naamw1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub naamw1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles naamw1.Click
         Timer80.Enabled = True
     End Sub
     Private Sub pv1a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pv1a.Click
@@ -343,7 +343,7 @@ Partial Public Class deelwoord7
     ''' chain. lbTel2 and lbTel3 are consulted only when lbTel4 holds none of "1" to "10" or "11-"
     ''' to "20", so a set lbTel4 always takes precedence.
     ''' </summary>
-    Private Sub btWissen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btWissen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btWissen.Click
         Timer80.Enabled = True
         If lbTel4.Text = "1" Then
             tb1.Text = ""
@@ -488,7 +488,7 @@ Partial Public Class deelwoord7
     ''' <summary>
     ''' Hides the three controls that mnAuteur shows, and enables Timer80 like the other buttons.
     ''' </summary>
-    Private Sub btSluiten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btSluiten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSluiten.Click
         Timer80.Enabled = True
         ' This is a string comparison, not a numeric one. "2", "11-" and "21" all sort at or after
         ' "1", while "0" sorts before it, so only "0" reaches the second branch. Empty text, or

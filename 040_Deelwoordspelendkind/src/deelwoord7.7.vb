@@ -1,7 +1,7 @@
 Partial Public Class deelwoord7
     Inherits System.Windows.Forms.Form
 
-    Private Sub btSluit_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btSluit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btSluit.Click
         ' The panel closes only when the first name is filled in and is not one of the listed
         ' words, and the family name is filled in. Each listed word must match the whole name,
         ' which is why the words appear with and without a capital.
@@ -31,7 +31,7 @@ Partial Public Class deelwoord7
 
     End Sub
 
-    Private Sub btOK_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btOK_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btOK.Click
         Raad.Visible = False
         btOK.Visible = False
         ' Focus moves on to the family name only when a first name has been entered.
@@ -48,7 +48,7 @@ Partial Public Class deelwoord7
         webpanel.Visible = True
     End Sub
 
-    Private Sub btCyronoStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btCyronoStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btCyronoStop.Click
         btCyronoStop.Visible = False
         webpanel.Visible = False
         Timer80.Enabled = True
@@ -83,7 +83,7 @@ Partial Public Class deelwoord7
         auteurspanel.Visible = True
     End Sub
 
-    Private Sub btgesloten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btgesloten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btgesloten.Click
         uitleg.Visible = False
         Timer80.Enabled = True
         auteurspanel.Visible = False
@@ -93,6 +93,42 @@ Partial Public Class deelwoord7
         ' Start uses the StartInfo set on the component, and any failure to launch surfaces here
         ' as an exception.
         ProcessRapport.Start()
+    End Sub
+
+    Private Sub mn1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn1.Click
+        lbTel1.Text = "1+"
+        lbTel2.Text = "0"
+        lbTel3.Text = "0"
+        lbTel4.Text = "0"
+    End Sub
+
+    Private Sub mn2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn2.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "1+"
+        lbTel3.Text = "0"
+        lbTel4.Text = "0"
+    End Sub
+
+    Private Sub mn3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn3.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "0"
+        lbTel3.Text = "1+"
+        lbTel4.Text = "0"
+    End Sub
+
+    Private Sub mn4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn4.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "0"
+        lbTel3.Text = "0"
+        lbTel4.Text = "1+"
+    End Sub
+
+    Private Sub mnStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnStop.Click
+        End
+    End Sub
+
+    Private Sub btStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btStop.Click
+        End
     End Sub
 
 End Class
