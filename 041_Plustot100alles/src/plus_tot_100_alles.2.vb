@@ -10,7 +10,7 @@ Partial Public Class plus_tot_100_alles
     ''' feedback. Once an exercise is finished, it also shows the evaluation, plays a sound and
     ''' saves the result.
     ''' </summary>
-    Private Sub Timer1500_Tick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Timer1500_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer1500.Tick
         ' The timer is stopped first, so this step runs once each time the timer is started.
         Timer1500.Enabled = False
         raadx.Visible = False

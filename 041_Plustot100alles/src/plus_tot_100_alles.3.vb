@@ -7,7 +7,7 @@ Partial Public Class plus_tot_100_alles
     ''' matches. The counters are compared as exact text, so they are read as label values, not
     ''' numbers.
     ''' </summary>
-    Private Sub Timer3000_Tick(sender As System.Object, e As System.EventArgs)
+    Private Sub Timer3000_Tick(sender As System.Object, e As System.EventArgs) Handles Timer3000.Tick
         ' Switched off first so that each pause produces only one step.
         Timer3000.Enabled = False
 

@@ -7,7 +7,7 @@ Partial Public Class plus_tot_100_alles
     ''' are done and the units are expected. In this handler 0 is only ever a units answer, so every
     ''' branch takes an "N-" state and moves the counter to N+1.
     ''' </summary>
-    Private Sub Klik0_Click(sender As Object, e As EventArgs)
+    Private Sub Klik0_Click(sender As Object, e As EventArgs) Handles Klik0.Click
         If lbTel1.Text = "1-" Then
             ' A right units digit writes the digit into e0, shows goed2a and the general goedx
             ' picture, and moves the counter on. For example, "1-" becomes "2".
@@ -118,7 +118,7 @@ Partial Public Class plus_tot_100_alles
     ''' any other state the press counts as wrong, even if another counter would take a different
     ''' digit.
     ''' </summary>
-    Private Sub Klik1_Click(sender As Object, e As EventArgs)
+    Private Sub Klik1_Click(sender As Object, e As EventArgs) Handles Klik1.Click
         If lbTel3.Text = "12-" Then
             lbTel3.Text = "13" : e0.Text = "1" : goed2a.Visible = True : goedx.Visible = True ' 12
 
@@ -150,7 +150,7 @@ Partial Public Class plus_tot_100_alles
     ''' Handles the 2 key, which can be either a tens or a units answer. Plain "N" branches accept
     ''' it as tens, and "N-" branches accept it as units.
     ''' </summary>
-    Private Sub Klik2_Click(sender As Object, e As EventArgs)
+    Private Sub Klik2_Click(sender As Object, e As EventArgs) Handles Klik2.Click
         If lbTel1.Text = "8-" Then
             ' lbTel1 at "8-" checks the units, while the next branch checks the tens of step 9.
             ' The two never match the same text, so their order does not matter between them.
@@ -240,7 +240,7 @@ Partial Public Class plus_tot_100_alles
     ''' counter. A plain state and its "-" state are distinct strings, so only the right stage
     ''' matches.
     ''' </summary>
-    Private Sub Klik3_Click(sender As Object, e As EventArgs)
+    Private Sub Klik3_Click(sender As Object, e As EventArgs) Handles Klik3.Click
         If lbTel1.Text = "5-" Then
             lbTel1.Text = "6" : e0.Text = "3" : goed2a.Visible = True : goedx.Visible = True  ' 5
         ElseIf lbTel1.Text = "6" Then

@@ -5,7 +5,7 @@ Partial Public Class plus_tot_100_alles
     ''' Handles a press of the digit 4. At most one branch runs per press: the first label and value
     ''' that match are advanced, and nothing after them is looked at.
     ''' </summary>
-    Private Sub Klik4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik4.Click
         ' Labels are tested in order lbTel1 to lbTel10. If two labels both hold an accepted value,
         ' only the lower-numbered one moves on this press, and the other needs another press.
         If lbTel1.Text = "3" Then
@@ -176,7 +176,7 @@ Partial Public Class plus_tot_100_alles
     ''' with the digit in t0, "N-" becomes N+1 with the digit in e0, and the first match in label
     ''' order wins.
     ''' </summary>
-    Private Sub Klik5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik5.Click
         If lbTel1.Text = "2" Then
             lbTel1.Text = "2-"
             t0.Text = "5"
@@ -368,7 +368,7 @@ Partial Public Class plus_tot_100_alles
     ''' Handles a press of the digit 6. It is the only handler shown that also checks lbTel10, and
     ''' lbTel10 is tested only after every lbTel1 to lbTel9 branch has failed.
     ''' </summary>
-    Private Sub Klik6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik6.Click
         If lbTel1.Text = "8" Then
             lbTel1.Text = "8-"
             t0.Text = "6"

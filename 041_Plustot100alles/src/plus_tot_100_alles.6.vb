@@ -2,12 +2,11 @@ Partial Public Class plus_tot_100_alles
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Handles a press of the number 7. The Sub has no Handles clause, so it only runs if it is
-    ''' attached with AddHandler. The branches are tried top to bottom and only the first match
+    ''' Handles a press of the number 7. The branches are tried top to bottom and only the first match
     ''' acts. So lbTel1 takes priority over lbTel2, and so on, whenever several labels sit in a
     ''' state that 7 fits.
     ''' </summary>
-    Private Sub Klik7_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Klik7_Click(sender As System.Object, e As System.EventArgs) Handles Klik7.Click
         ' Tens step: appending "-" moves this label to its units step. The same label is not
         ' advanced to the next number yet.
         If lbTel1.Text = "4" Then
@@ -267,7 +266,7 @@ Partial Public Class plus_tot_100_alles
     ''' with 7 and lbTel2 "13-" with 7 only exist in Klik7_Click. A state that appears in neither
     ''' handler always shows the wrong sign for both digits.
     ''' </summary>
-    Private Sub Klik8_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Klik8_Click(sender As System.Object, e As System.EventArgs) Handles Klik8.Click
         If lbTel1.Text = "7" Then
             lbTel1.Text = "7-"
             t0.Text = "8"

@@ -7,7 +7,7 @@ Partial Public Class plus_tot_100_alles
     ''' several match at once. For example, with lbTel1 at "1" and lbTel3 at "1", only lbTel1
     ''' becomes "1-".
     ''' </summary>
-    Private Sub Klik9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik9.Click
         ' A bare value N means this step waits for a 9. A right click turns it into "N-", sets t0
         ' to 9 and shows goed1a.
         If lbTel1.Text = "1" Then
@@ -261,7 +261,7 @@ Partial Public Class plus_tot_100_alles
     ''' Reads only lbTel9. The other step labels are never checked here, so this button counts as
     ''' wrong unless lbTel9 holds one of these values.
     ''' </summary>
-    Private Sub klik10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub klik10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles klik10.Click
         If lbTel9.Text = "7" Then
             lbTel9.Text = "8"
             goed3a.Visible = True
@@ -309,14 +309,14 @@ Partial Public Class plus_tot_100_alles
     ''' <summary>
     ''' Never right in any state. Always shows the wrong pictures without reading any label.
     ''' </summary>
-    Private Sub klik11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub klik11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles klik11.Click
         fout1.Visible = True
         foutx.Visible = True
     End Sub
     ''' <summary>
     ''' Same as klik11: always wrong, whatever the state.
     ''' </summary>
-    Private Sub klik12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub klik12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles klik12.Click
         fout1.Visible = True
         foutx.Visible = True
     End Sub
@@ -327,7 +327,7 @@ Partial Public Class plus_tot_100_alles
     ''' other sum. For example, lb1 solved as 40+5 under lbTel11 "1" shows raadx, not 60+5, when
     ''' clicked later under "4".
     ''' </summary>
-    Private Sub lb1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb1.Click
         ' The texts must match exactly, including the two spaces on each side of "=". The solved
         ' state is read from Text alone, not from the colours.
         If lb1.Text = "40+5  =  45" Or lb1.Text = "60+5  =  65" Then
@@ -355,7 +355,7 @@ Partial Public Class plus_tot_100_alles
     ''' Same pattern as lb1_Click, with sums 54 and 56. Each lbN_Click repeats it with its own pair
     ''' of texts, so the texts in the solved test and in the branches must be edited together.
     ''' </summary>
-    Private Sub lb2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb2.Click
         If lb2.Text = "50+4  =  54" Or lb2.Text = "50+6  =  56" Then
             raadx.Visible = True
         ElseIf lbTel11.Text = "2" Then
@@ -375,7 +375,7 @@ Partial Public Class plus_tot_100_alles
             foutx.Visible = True
         End If
     End Sub
-    Private Sub lb3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb3.Click
         ' This card's pair is 54 and 65. A text changed in one branch but not in this test would
         ' leave the card open to being scored again.
         If lb3.Text = "4+50  =  54" Or lb3.Text = "5+60  =  65" Then
@@ -397,7 +397,7 @@ Partial Public Class plus_tot_100_alles
             foutx.Visible = True
         End If
     End Sub
-    Private Sub lb4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb4.Click
         If lb4.Text = "5+40  =  45" Or lb4.Text = "35+30  =  65" Then
             raadx.Visible = True
         ElseIf lbTel11.Text = "1" Then
@@ -417,7 +417,7 @@ Partial Public Class plus_tot_100_alles
             foutx.Visible = True
         End If
     End Sub
-    Private Sub lb5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb5.Click
         ' This card pairs 45 with 56, while lb1 pairs 45 with 65. Which two lbTel11 values a card
         ' accepts differs from card to card, so nothing can be assumed from its position.
         If lb5.Text = "25+20  =  45" Or lb5.Text = "6+50  =  56" Then
@@ -439,7 +439,7 @@ Partial Public Class plus_tot_100_alles
             foutx.Visible = True
         End If
     End Sub
-    Private Sub lb6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb6.Click
         If lb6.Text = "24+30  =  54" Or lb6.Text = "26+30  =  56" Then
             raadx.Visible = True
         ElseIf lbTel11.Text = "2" Then
@@ -459,7 +459,7 @@ Partial Public Class plus_tot_100_alles
             foutx.Visible = True
         End If
     End Sub
-    Private Sub lb7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb7.Click
         If lb7.Text = "28+26  =  54" Or lb7.Text = "20+36  =  56" Then
             raadx.Visible = True
         ElseIf lbTel11.Text = "2" Then
@@ -479,7 +479,7 @@ Partial Public Class plus_tot_100_alles
             foutx.Visible = True
         End If
     End Sub
-    Private Sub lb8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb8.Click
         If lb8.Text = "30+15  =  45" Or lb8.Text = "40+25  =  65" Then
             raadx.Visible = True
         ElseIf lbTel11.Text = "1" Then
@@ -499,7 +499,7 @@ Partial Public Class plus_tot_100_alles
             foutx.Visible = True
         End If
     End Sub
-    Private Sub lb9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb9.Click
         If lb9.Text = "2+52  =  54" Or lb9.Text = "63+2  =  65" Then
             raadx.Visible = True
         ElseIf lbTel11.Text = "2" Then
@@ -519,7 +519,7 @@ Partial Public Class plus_tot_100_alles
             foutx.Visible = True
         End If
     End Sub
-    Private Sub lb10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb10.Click
         If lb10.Text = "43+2  =  45" Or lb10.Text = "52+4  =  56" Then
             raadx.Visible = True
         ElseIf lbTel11.Text = "1" Then
@@ -539,7 +539,7 @@ Partial Public Class plus_tot_100_alles
             foutx.Visible = True
         End If
     End Sub
-    Private Sub lb11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb11.Click
         If lb11.Text = "22+32  =  54" Or lb11.Text = "3+53  =  56" Then
             raadx.Visible = True
         ElseIf lbTel11.Text = "2" Then
@@ -559,7 +559,7 @@ Partial Public Class plus_tot_100_alles
             foutx.Visible = True
         End If
     End Sub
-    Private Sub lb12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb12.Click
         If lb12.Text = "3+42  =  45" Or lb12.Text = "24+32  =  56" Then
             raadx.Visible = True
         ElseIf lbTel11.Text = "1" Then
@@ -579,7 +579,7 @@ Partial Public Class plus_tot_100_alles
             foutx.Visible = True
         End If
     End Sub
-    Private Sub lb13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb13.Click
         If lb13.Text = "23+22  =  45" Or lb13.Text = "49+16  =  65" Then
             raadx.Visible = True
         ElseIf lbTel11.Text = "1" Then
@@ -599,7 +599,7 @@ Partial Public Class plus_tot_100_alles
             foutx.Visible = True
         End If
     End Sub
-    Private Sub lb14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb14.Click
         If lb14.Text = "46+8  =  54" Or lb14.Text = "23+42  =  65" Then
             raadx.Visible = True
         ElseIf lbTel11.Text = "2" Then

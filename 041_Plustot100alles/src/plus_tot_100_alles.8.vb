@@ -6,7 +6,7 @@ Partial Public Class plus_tot_100_alles
     ''' sums to 45 (lb15, lb19, lb20), round 2 to 54 (lb16, lb17, lb18), round 3 to 56 (lb16, lb17,
     ''' lb19) and round 4 to 65 (lb15, lb18, lb20).
     ''' </summary>
-    Private Sub lb15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb15.Click
         ' The text compared here must match the texts written below exactly, spacing included. A
         ' card that already shows either solved sum only shows raadx, whatever the current round,
         ' and is never revealed again.
@@ -40,7 +40,7 @@ Partial Public Class plus_tot_100_alles
     ''' <summary>
     ''' This follows the same scheme as lb15_Click; the card is correct in rounds 2 and 3.
     ''' </summary>
-    Private Sub lb16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb16.Click
         If lb16.Text = "6+48  =  54" Or lb16.Text = "48+8  =  56" Then
             raadx.Visible = True
         Else
@@ -67,7 +67,7 @@ Partial Public Class plus_tot_100_alles
     ''' <summary>
     ''' This card is correct in rounds 2 and 3.
     ''' </summary>
-    Private Sub lb17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb17.Click
         If lb17.Text = "35+19  =  54" Or lb17.Text = "9+47  =  56" Then
             raadx.Visible = True
         Else
@@ -94,7 +94,7 @@ Partial Public Class plus_tot_100_alles
     ''' <summary>
     ''' This card is correct in rounds 2 and 4.
     ''' </summary>
-    Private Sub lb18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb18.Click
         If lb18.Text = "20+34  =  54" Or lb18.Text = "9+56  =  65" Then
             raadx.Visible = True
         Else
@@ -121,7 +121,7 @@ Partial Public Class plus_tot_100_alles
     ''' <summary>
     ''' This card is correct in rounds 1 and 3.
     ''' </summary>
-    Private Sub lb19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb19.Click
         If lb19.Text = "9+36  =  45" Or lb19.Text = "27+29  =  56" Then
             raadx.Visible = True
         Else
@@ -148,7 +148,7 @@ Partial Public Class plus_tot_100_alles
     ''' <summary>
     ''' This card is correct in rounds 1 and 4.
     ''' </summary>
-    Private Sub lb20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb20.Click
         If lb20.Text = "27+18  =  45" Or lb20.Text = "38+27  =  65" Then
             raadx.Visible = True
         Else
@@ -175,15 +175,15 @@ Partial Public Class plus_tot_100_alles
     ''' <summary>
     ''' The panel is shown together with its own close button, and btSluiten_Click hides both.
     ''' </summary>
-    Private Sub mnAuteur_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnAuteur_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnAuteur.Click
         btSluiten.Visible = True
         auteurspanel.Visible = True
     End Sub
-    Private Sub btSluiten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btSluiten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSluiten.Click
         btSluiten.Visible = False
         auteurspanel.Visible = False
     End Sub
-    Private Sub btSluit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btSluit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSluit.Click
         ' Both names are required. The first name is compared exactly and case-sensitively, so
         ' only the spellings listed are refused, and spaces around a word let it through. The
         ' surname is only checked for being empty.
@@ -229,7 +229,7 @@ Partial Public Class plus_tot_100_alles
             Raad.Visible = True
         End If
     End Sub
-    Private Sub btOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btOK.Click
         Raad.Visible = False
         btOK.Visible = False
         ' Focus moves to the surname box only when a first name has been entered.
@@ -237,21 +237,21 @@ Partial Public Class plus_tot_100_alles
             tbFam.Focus()
         End If
     End Sub
-    Private Sub mnWebstek_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnWebstek_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnWebstek.Click
         ' Navigate does not wait for the page, so the panel is shown before loading finishes. The
         ' address is whatever text tbCyrono holds.
         Cyrono.Navigate(tbCyrono.Text)
         btCyronoStop.Visible = True
         webpanel.Visible = True
     End Sub
-    Private Sub btCyronoStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btCyronoStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btCyronoStop.Click
         btCyronoStop.Visible = False
         webpanel.Visible = False
     End Sub
     ''' <summary>
     ''' This does the same as mnWebstek_Click.
     ''' </summary>
-    Private Sub webstek_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub webstek_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles webstek.Click
         Cyrono.Navigate(tbCyrono.Text)
         btCyronoStop.Visible = True
         webpanel.Visible = True
@@ -260,21 +260,35 @@ Partial Public Class plus_tot_100_alles
     ''' btAan and btUit swap so that exactly one of them is visible, and the aan and uit pictures
     ''' swap to match.
     ''' </summary>
-    Private Sub btAan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btAan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btAan.Click
         btUit.Visible = True
         btAan.Visible = False
         uit.Visible = True
         aan.Visible = False
     End Sub
-    Private Sub btUit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btUit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btUit.Click
         btAan.Visible = True
         btUit.Visible = False
         uit.Visible = False
         aan.Visible = True
     End Sub
-    Private Sub Rapport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Rapport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Rapport.Click
         ' This starts with the StartInfo held by the ProcessRapport component. Process.Start
         ' throws if no file name is set there.
         ProcessRapport.Start()
+    End Sub
+    ''' <summary>
+    ''' Menu item N sets its counter lbTelN to "1+", which Timer100 reads as the start of exercise
+    ''' N, and the other counters to "0".
+    ''' </summary>
+    Private Sub mn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn1.Click, mn2.Click, mn3.Click, mn4.Click, mn5.Click, mn6.Click, mn7.Click, mn8.Click, mn9.Click, mn10.Click, mn11.Click
+        Dim menu() As ToolStripMenuItem = {mn1, mn2, mn3, mn4, mn5, mn6, mn7, mn8, mn9, mn10, mn11}
+        Dim tellers() As Label = {lbTel1, lbTel2, lbTel3, lbTel4, lbTel5, lbTel6, lbTel7, lbTel8, lbTel9, lbTel10, lbTel11}
+        For i As Integer = 0 To 10
+            tellers(i).Text = If(menu(i) Is sender, "1+", "0")
+        Next
+    End Sub
+    Private Sub mnStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnStop.Click, btStop.Click
+        End
     End Sub
 End Class

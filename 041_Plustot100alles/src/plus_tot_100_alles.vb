@@ -11,7 +11,7 @@ Partial Public Class plus_tot_100_alles
     ''' steps for the counter values. Several steps depend on running before or after another, as
     ''' noted below.
     ''' </summary>
-    Private Sub Timer100_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer100_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer100.Tick
         ' These locations and sizes are applied again on every tick, so a change made to them
         ' anywhere else lasts only until the next tick. Change them here instead.
         evaluatiepanel.Location = New Point(10, 30)
