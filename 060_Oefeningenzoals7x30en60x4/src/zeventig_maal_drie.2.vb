@@ -6,7 +6,7 @@ Partial Public Class zeventig_maal_drie
     ''' exercise from the counters lbTel1 to lbTel4, and closes the drill with an evaluation once a
     ''' counter reaches its end value.
     ''' </summary>
-    Private Sub Timer1500_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer1500_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1500.Tick
 
         ' The timer is switched off first, so each tick runs only once; whatever shows the
         ' feedback has to enable the timer again.

@@ -6,7 +6,7 @@ Partial Public Class zeventig_maal_drie
     ''' lbTel1 is tested before lbTel2, lbTel3 and lbTel4. If two counters hold listed values at
     ''' once, only the earlier one advances, e.g. lbTel1 and lbTel2 both at "6" moves only lbTel1.
     ''' </summary>
-    Private Sub Klik0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik0.Click
         ' Branches that write no digit jump the counter to the next value ending in 1, e.g. "6" to
         ' "11" or "16" to "21", and show goed3 instead of goed1 or goed2.
         If lbTel1.Text = "6" Then
@@ -390,7 +390,7 @@ Partial Public Class zeventig_maal_drie
     ''' only in Klik0_Click, such as lbTel1 "6", falls through to the crosses here, and the reverse
     ''' holds for steps listed only here.
     ''' </summary>
-    Private Sub Klik1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik1.Click
         ' At lbTel1 "2" and "32" the 1 goes to prod1t, and at "4" and "34" it goes to prod2h. In
         ' each case the counter moves on by exactly one.
         If lbTel1.Text = "2" Then

@@ -6,7 +6,7 @@ Partial Public Class zeventig_maal_drie
     ''' the product and raises that counter by one. A key that matches no step changes no counter,
     ''' so the child retries the same step.
     ''' </summary>
-    Private Sub Klik2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik2.Click
 
         ' Branch order matters. lbTel1 is tested before lbTel2, lbTel3 and lbTel4, and some values
         ' occur for more than one counter, such as "12", "14", "22" and "24" for both lbTel1 and
@@ -176,7 +176,7 @@ Partial Public Class zeventig_maal_drie
     ''' first counter in branch order that matches advances by one, and anything else shows the
     ''' wrong marks.
     ''' </summary>
-    Private Sub Klik3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik3.Click
         'Delen 7 (7 = 2+5) door 3. Geldt voor oefen center. 3 ahv volgende cases : 
         If lbTel1.Text = "71" Then
             lbTel1.Text = "72" : fac2.Text = "3" : goed1.Visible = True : goedx.Visible = True
@@ -280,7 +280,7 @@ Partial Public Class zeventig_maal_drie
     ''' keys, a new step added to one handler is only reachable if no branch listed above it in this
     ''' handler matches the same counter value first.
     ''' </summary>
-    Private Sub Klik4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik4.Click
         'Delen 7 (7 = 3+4) door 4. Geldt voor oefen center. 4 ahv volgende cases : 
         If lbTel1.Text = "21" Then
             ' lbTel1 at "21", "51" or "81" all expect 4 as fac2, so the same digit can be the

@@ -10,7 +10,7 @@ Partial Public Class zeventig_maal_drie
     ''' wins when several hold a matching code. This handler never tests lbTel1, so 5 is only
     ''' accepted for lbTel2, lbTel3 or lbTel4 steps.
     ''' </summary>
-    Private Sub Klik5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik5.Click
         ' Codes are exact string compares, so "21" is not confused with "211" or "212". One label
         ' can step through related codes; for example lbTel2 "21", "23" and "25" take a 5 into
         ' fac1, prod1e and prod2t.
@@ -141,7 +141,7 @@ Partial Public Class zeventig_maal_drie
     ''' Same scheme for digit 6. lbTel1 is tested first here, so an lbTel1 match takes priority over
     ''' any lbTel2, lbTel3 or lbTel4 match.
     ''' </summary>
-    Private Sub Klik6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik6.Click
         If lbTel1.Text = "1" Then '<--- blad/groen (ev1)
             lbTel1.Text = "2"
             fac2.Text = "6"
@@ -261,7 +261,7 @@ Partial Public Class zeventig_maal_drie
     ''' Same scheme for digit 7. lbTel1 "11" and "91" both fill fac2, and "62"/"64" fill prod1t then
     ''' prod2h.
     ''' </summary>
-    Private Sub Klik7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik7.Click
         If lbTel1.Text = "11" Then
             lbTel1.Text = "12"
             fac2.Text = "7"
@@ -361,7 +361,7 @@ Partial Public Class zeventig_maal_drie
     ''' <summary>
     ''' Same scheme for digit 8. Here lbTel1 "3" and "5" fill prod1e and prod2t.
     ''' </summary>
-    Private Sub Klik8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik8.Click
         If lbTel1.Text = "3" Then
             lbTel1.Text = "4"
             prod1e.Text = "8"
@@ -467,7 +467,7 @@ Partial Public Class zeventig_maal_drie
     ''' <summary>
     ''' Digit 9 accepts the fewest codes. Every other state falls through to the wrong-markers.
     ''' </summary>
-    Private Sub Klik9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik9.Click
         If lbTel1.Text = "61" Then
             lbTel1.Text = "62"
             fac2.Text = "9"
@@ -522,12 +522,12 @@ Partial Public Class zeventig_maal_drie
     ''' <summary>
     ''' The close button is shown only while the author panel is open.
     ''' </summary>
-    Private Sub mnAuteur_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnAuteur_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnAuteur.Click
         btSluiten.Visible = True
         auteurspanel.Visible = True
     End Sub
 
-    Private Sub btSluiten_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btSluiten_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSluiten.Click
         btSluiten.Visible = False
         auteurspanel.Visible = False
     End Sub
@@ -537,7 +537,7 @@ Partial Public Class zeventig_maal_drie
     ''' family name. The compares are exact and case-sensitive, so other spellings or added spaces
     ''' pass. And evaluates every comparison; nothing short-circuits.
     ''' </summary>
-    Private Sub btSluit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btSluit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSluit.Click
         If tbNaam.Text <> "" And tbNaam.Text <> "zot" And tbNaam.Text <> "gek" And tbNaam.Text <> "ezel" And tbNaam.Text <> "x" And tbNaam.Text <> "nar" And tbNaam.Text <> "domoor" And tbNaam.Text <> "dommerik" And tbNaam.Text <> "Zot" And tbNaam.Text <> "Gek" And tbNaam.Text <> "Ezel" And tbNaam.Text <> "Nar" And tbNaam.Text <> "Domoor" And tbNaam.Text <> "Dommerik" And tbNaam.Text <> "xxx" And tbNaam.Text <> "clown" And tbNaam.Text <> "Clown" And tbNaam.Text <> "kwibus" And tbNaam.Text <> "Kwibus" And tbNaam.Text <> "aap" And tbNaam.Text <> "Aap" And tbNaam.Text <> "kalf" And tbNaam.Text <> "Kalf" And tbNaam.Text <> "koe" And tbNaam.Text <> "Koe" And tbNaam.Text <> "geit" And tbFam.Text <> "" Then
             btSluit.Visible = False
             naampanel.Visible = False
@@ -556,7 +556,7 @@ Partial Public Class zeventig_maal_drie
         End If
     End Sub
 
-    Private Sub btOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btOK.Click
         Raad.Visible = False
         btOK.Visible = False
         ' Focus moves to the family name only when a first name exists. With an empty first name,
@@ -565,7 +565,7 @@ Partial Public Class zeventig_maal_drie
             tbFam.Focus()
         End If
     End Sub
-    Private Sub mnWebstek_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnWebstek_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnWebstek.Click
 
         ' The address is read from tbCyrono at click time, so changing that text changes the page
         ' shown.
@@ -574,7 +574,7 @@ Partial Public Class zeventig_maal_drie
         webpanel.Visible = True
     End Sub
 
-    Private Sub btCyronoStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btCyronoStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btCyronoStop.Click
         btCyronoStop.Visible = False
         webpanel.Visible = False
     End Sub
@@ -582,12 +582,12 @@ Partial Public Class zeventig_maal_drie
     ''' <summary>
     ''' Same effect as mnWebstek_Click. Both open the web panel and its stop button together.
     ''' </summary>
-    Private Sub auteur2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub auteur2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles webstek.Click
         Cyrono.Navigate(tbCyrono.Text)
         btCyronoStop.Visible = True
         webpanel.Visible = True
     End Sub
-    Private Sub btAan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btAan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btAan.Click
 
         ' The on and off buttons and their aan and uit indicators are kept mutually exclusive.
         ' Each click shows one of each pair and hides the other.
@@ -596,7 +596,7 @@ Partial Public Class zeventig_maal_drie
         uit.Visible = True
         aan.Visible = False
     End Sub
-    Private Sub btUit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btUit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btUit.Click
 
         btAan.Visible = True
         btUit.Visible = False
@@ -604,11 +604,25 @@ Partial Public Class zeventig_maal_drie
         aan.Visible = True
     End Sub
 
-    Private Sub Rapport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Rapport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Rapport.Click
 
         ' Process.Start throws if ProcessRapport's StartInfo names no file or a file that cannot
         ' be started. This handler does not catch it.
         ProcessRapport.Start()
 
+    End Sub
+    ''' <summary>
+    ''' Menu item N sets its counter lbTelN to "1+", which Timer100 reads as the start of set N, and
+    ''' the other counters to "0".
+    ''' </summary>
+    Private Sub mn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn1.Click, mn2.Click, mn3.Click, mn4.Click
+        Dim menu() As ToolStripMenuItem = {mn1, mn2, mn3, mn4}
+        Dim tellers() As Label = {lbTel1, lbTel2, lbTel3, lbTel4}
+        For i As Integer = 0 To 3
+            tellers(i).Text = If(menu(i) Is sender, "1+", "0")
+        Next
+    End Sub
+    Private Sub mnStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnStop.Click, btStop.Click
+        End
     End Sub
 End Class

@@ -6,7 +6,7 @@ Partial Public Class zeventig_maal_drie
     ''' counter labels lbTel1 to lbTel4 carry progress as text. Each block below reads or clears
     ''' such a flag, so the order of the blocks matters.
     ''' </summary>
-    Private Sub Timer100_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer100_Tick(sender As Object, e As EventArgs) Handles Timer100.Tick
 
 
         ' Positions and sizes are forced on every tick, so designer changes to these panels and
