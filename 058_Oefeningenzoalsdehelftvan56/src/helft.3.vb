@@ -6,7 +6,7 @@ Partial Public Class helft
     ''' Shows the next division sum. The sum is chosen by the state text in lbTel2, where "N1" means
     ''' the sum in row N+1 is due. For example, "11" fills lb2a.
     ''' </summary>
-    Private Sub Timer3000_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer3000_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer3000.Tick
         ' Switching the timer off first makes each tick fire once, giving exactly one pause per
         ' answered sum.
         Timer3000.Enabled = False
@@ -133,7 +133,7 @@ Partial Public Class helft
     ''' Same sequence as Timer3000, but for the halving exercise counted in lbTel4. The state "N1"
     ''' shows "de helft van" a number in row N+1.
     ''' </summary>
-    Private Sub Timer4000_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer4000_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer4000.Tick
         ' One-shot, as in Timer3000.
         Timer4000.Enabled = False
         If lbTel4.Text = "201" Then Timer1500.Enabled = True
@@ -245,7 +245,7 @@ Partial Public Class helft
     ''' therefore hold text that none of these branches test, or a click would score the wrong
     ''' exercise.
     ''' </summary>
-    Private Sub Klik0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik0.Click
         ' "x5" is the last step of a sum in this exercise. The 0 closes it and moves on to
         ' "(x+1)1". At "95" the result is "101" and goed3 is shown instead of goed2.
         If lbTel1.Text = "5" Then
@@ -442,7 +442,7 @@ Partial Public Class helft
     ''' Handles the digit 1 button. The order of precedence is lbTel1, lbTel3, lbTel2, then lbTel4,
     ''' so a matching lbTel1 hides every later test.
     ''' </summary>
-    Private Sub Klik1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik1.Click
         If lbTel1.Text = "182" Then
             lbTel1.Text = "183"
             fac2.Text = "1"

@@ -3,10 +3,9 @@ Partial Public Class helft
 
     ''' <summary>
     ''' Handler for the digit 2 button. It looks for a counter whose step expects a 2, moves that
-    ''' counter on, writes "2" into that step's box and shows the matching correct picture. Without
-    ''' a Handles clause it runs only when attached with AddHandler.
+    ''' counter on, writes "2" into that step's box and shows the matching correct picture.
     ''' </summary>
-    Private Sub Klik2_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Klik2_Click(sender As System.Object, e As System.EventArgs) Handles Klik2.Click
         ' Counters are tested in this order: lbTel1, then lbTel3, lbTel2, lbTel4. If more than one
         ' holds a code listed here, only the first one advances, so an exercise that uses one
         ' counter must leave the others on codes this button does not list.
@@ -358,7 +357,7 @@ Partial Public Class helft
     ''' Same scheme as Klik2_Click, for the digit 3. Which counter is checked first, and the rule
     ''' that one click advances one step, are the same as there.
     ''' </summary>
-    Private Sub Klik3_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Klik3_Click(sender As System.Object, e As System.EventArgs) Handles Klik3.Click
         If lbTel1.Text = "2" Then
             lbTel1.Text = "3"
             fac2.Text = "3"
@@ -581,7 +580,7 @@ Partial Public Class helft
     ''' that is the right answer for that step; if it is listed under a second button, that digit is
     ''' accepted as well.
     ''' </summary>
-    Private Sub Klik4_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Klik4_Click(sender As System.Object, e As System.EventArgs) Handles Klik4.Click
         If lbTel1.Text = "21" Then
             lbTel1.Text = "22"
             fac1.Text = "4"

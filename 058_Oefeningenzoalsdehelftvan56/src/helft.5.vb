@@ -6,7 +6,7 @@ Partial Public Class helft
     ''' digit is the right answer. On a match it fills the answer label and moves the code to the
     ''' next step.
     ''' </summary>
-    Private Sub Klik5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik5.Click
         ' Labels are tested in order, lbTel1 first, and the first matching branch wins. If several
         ' labels hold listed codes at once, reordering the branches changes which step gets
         ' answered.
@@ -82,7 +82,7 @@ Partial Public Class helft
     ''' Same scheme for the digit 6. Its lbTel3 steps fill both the division labels and the product
     ''' labels.
     ''' </summary>
-    Private Sub Klik6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik6.Click
         'enkel cijferige getallen
         If lbTel1.Text = "1" Then
             lbTel1.Text = "2"
@@ -116,11 +116,6 @@ Partial Public Class helft
             goedx.Visible = True
         ElseIf lbTel3.Text = "15" Then
             lbTel3.Text = "16"
-            deel2e.Text = "6"
-            goed1.Visible = True
-            goedx.Visible = True
-        ElseIf lbTel3.Text = "95" Then
-            lbTel3.Text = "96"
             deel2e.Text = "6"
             goed1.Visible = True
             goedx.Visible = True
@@ -164,7 +159,7 @@ Partial Public Class helft
                foutx.Visible = True
         End If
     End Sub
-    Private Sub Klik7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik7.Click
         If lbTel1.Text = "71" Then
             lbTel1.Text = "72"
             fac1.Text = "7"
@@ -210,7 +205,7 @@ Partial Public Class helft
                foutx.Visible = True
         End If
     End Sub
-    Private Sub Klik8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik8.Click
         If lbTel1.Text = "11" Then
             lbTel1.Text = "12"
             fac1.Text = "8"
@@ -276,7 +271,7 @@ Partial Public Class helft
                foutx.Visible = True
         End If
     End Sub
-    Private Sub Klik9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik9.Click
         If lbTel1.Text = "51" Then
             lbTel1.Text = "52"
             fac1.Text = "9"
@@ -346,7 +341,7 @@ Partial Public Class helft
     ''' The digit 10 only answers lbTel1 steps and always fills fac1. At any other step it counts as
     ''' wrong.
     ''' </summary>
-    Private Sub Klik10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik10.Click
         If lbTel1.Text = "31" Then
             lbTel1.Text = "32"
             fac1.Text = "10"
@@ -381,17 +376,17 @@ Partial Public Class helft
     ''' <summary>
     ''' auteurspanel and btSluiten are always shown and hidden together.
     ''' </summary>
-    Private Sub mnAuteur_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnAuteur_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnAuteur.Click
         btSluiten.Visible = True
         auteurspanel.Visible = True
     End Sub
 
-    Private Sub btSluiten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btSluiten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSluiten.Click
         btSluiten.Visible = False
         auteurspanel.Visible = False
     End Sub
 
-    Private Sub btSluit_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btSluit_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSluit.Click
         ' Accepts only a non-empty first name that is not in this word list, plus a non-empty
         ' surname. The comparison is exact and case-sensitive, which is why capitalised forms are
         ' listed separately.
@@ -411,7 +406,7 @@ Partial Public Class helft
         End If
     End Sub
 
-    Private Sub btOK_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btOK_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btOK.Click
         Raad.Visible = False
         btOK.Visible = False
         ' Focus moves to the surname box only when a first name is present; otherwise it stays
@@ -421,7 +416,7 @@ Partial Public Class helft
         End If
     End Sub
 
-    Private Sub mnWebstek_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnWebstek_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnWebstek.Click
         ' This handler and auteur2_Click both navigate to whatever tbCyrono holds, so that text
         ' box sets the site for both.
         Cyrono.Navigate(tbCyrono.Text)
@@ -430,12 +425,12 @@ Partial Public Class helft
 
     End Sub
 
-    Private Sub btCyronoStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btCyronoStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btCyronoStop.Click
         btCyronoStop.Visible = False
         webpanel.Visible = False
     End Sub
 
-    Private Sub auteur2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub auteur2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles webstek.Click
         Cyrono.Navigate(tbCyrono.Text)
         btCyronoStop.Visible = True
         webpanel.Visible = True
@@ -445,23 +440,59 @@ Partial Public Class helft
     ''' The button pair and the aan/uit pair swap together, so after either click exactly one of
     ''' each pair is visible.
     ''' </summary>
-    Private Sub btAan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btAan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btAan.Click
         btUit.Visible = True
         btAan.Visible = False
         uit.Visible = True
         aan.Visible = False
     End Sub
 
-    Private Sub btUit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btUit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btUit.Click
         btAan.Visible = True
         btUit.Visible = False
         uit.Visible = False
         aan.Visible = True
     End Sub
 
-    Private Sub Rapport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Rapport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Rapport.Click
         ' Starts whatever ProcessRapport is configured with; Start throws if its StartInfo has no
         ' file name.
         ProcessRapport.Start()
+    End Sub
+
+    Private Sub mn1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn1.Click
+        lbTel1.Text = "1+"
+        lbTel2.Text = "0"
+        lbTel3.Text = "0"
+        lbTel4.Text = "0"
+    End Sub
+
+    Private Sub mn2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn2.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "1+"
+        lbTel3.Text = "0"
+        lbTel4.Text = "0"
+    End Sub
+
+    Private Sub mn3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn3.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "0"
+        lbTel3.Text = "1+"
+        lbTel4.Text = "0"
+    End Sub
+
+    Private Sub mn4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn4.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "0"
+        lbTel3.Text = "0"
+        lbTel4.Text = "1+"
+    End Sub
+
+    Private Sub mnStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnStop.Click
+        End
+    End Sub
+
+    Private Sub btStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btStop.Click
+        End
     End Sub
 End Class

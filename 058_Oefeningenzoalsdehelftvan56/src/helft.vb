@@ -3,7 +3,7 @@ Imports System.Data.SqlServerCe
 Partial Public Class helft
     Inherits System.Windows.Forms.Form
 
-    Private Sub Timer100_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer100_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer100.Tick
         ' These positions and sizes are forced on every tick, so any other placement of these
         ' controls is overwritten.
         evaluatiepanel.Location = New Point(10, 30) : webpanel.Location = New Point(10, 0) : naampanel.Location = New Point(0, 0) : auteurspanel.Location = New Point(0, 0)
