@@ -501,7 +501,7 @@ Partial Public Class walvis
     End Sub
 
 
-    Private Sub voor4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub voor4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles voor4.Click
         If lbTel10.Text = "8" Then
             lbTel10.Text = "8-"
             voor4.Visible = False
@@ -515,7 +515,7 @@ Partial Public Class walvis
     End Sub
 
 
-    Private Sub voor5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub voor5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles voor5.Click
         If lbTel10.Text = "11" Then
             lbTel10.Text = "11-"
             voor5.Visible = False
@@ -528,7 +528,7 @@ Partial Public Class walvis
         End If
     End Sub
 
-    Private Sub voor6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub voor6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles voor6.Click
         If lbTel10.Text = "6" Then
             lbTel10.Text = "6-"
             voor6.Visible = False
@@ -541,7 +541,7 @@ Partial Public Class walvis
         End If
     End Sub
 
-    Private Sub voor7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub voor7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles voor7.Click
         If lbTel10.Text = "5" Then
             lbTel10.Text = "5-"
             voor7.Visible = False
@@ -554,7 +554,7 @@ Partial Public Class walvis
         End If
     End Sub
 
-    Private Sub voor8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub voor8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles voor8.Click
         If lbTel10.Text = "14" Then
             lbTel10.Text = "14-"
             voor8.Visible = False
@@ -567,7 +567,7 @@ Partial Public Class walvis
         End If
     End Sub
 
-    Private Sub voor9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub voor9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles voor9.Click
         If lbTel10.Text = "15" Then
             lbTel10.Text = "15-"
             voor9.Visible = False
@@ -583,12 +583,12 @@ Partial Public Class walvis
     ''' <summary>
     ''' voor10 is never accepted. Every click shows the error mark, whatever lbTel10 holds.
     ''' </summary>
-    Private Sub voor10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub voor10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles voor10.Click
         fout1.Visible = True
         foutx.Visible = True
     End Sub
 
-    Private Sub voor11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub voor11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles voor11.Click
         If lbTel10.Text = "3" Then
             lbTel10.Text = "3-"
             voor11.Visible = False
@@ -699,7 +699,7 @@ Partial Public Class walvis
         End If
     End Sub
 
-    Private Sub na3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub na3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles na3.Click
         If lbTel10.Text = "3-" Then
             lbTel10.Text = "4"
             na3.Visible = False
@@ -713,7 +713,7 @@ Partial Public Class walvis
         End If
     End Sub
 
-    Private Sub na4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub na4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles na4.Click
         If lbTel10.Text = "13-" Then
             lbTel10.Text = "14"
             na4.Visible = False
@@ -727,7 +727,7 @@ Partial Public Class walvis
         End If
     End Sub
 
-    Private Sub na5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub na5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles na5.Click
         If lbTel10.Text = "6-" Then
             lbTel10.Text = "7"
             na5.Visible = False
@@ -740,7 +740,7 @@ Partial Public Class walvis
             foutx.Visible = True
         End If
     End Sub
-    Private Sub na6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub na6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles na6.Click
         If lbTel10.Text = "9-" Then
             lbTel10.Text = "10"
             na6.Visible = False
@@ -753,7 +753,7 @@ Partial Public Class walvis
             foutx.Visible = True
         End If
     End Sub
-    Private Sub na7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub na7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles na7.Click
         If lbTel10.Text = "10-" Then
             lbTel10.Text = "11"
             na7.Visible = False
@@ -766,7 +766,7 @@ Partial Public Class walvis
             foutx.Visible = True
         End If
     End Sub
-    Private Sub na8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub na8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles na8.Click
         ' After wijn + glas the counter reads "16". No voor handler tests for that value, so every
         ' later voor click shows the error mark.
         If lbTel10.Text = "15-" Then
@@ -781,7 +781,7 @@ Partial Public Class walvis
             foutx.Visible = True
         End If
     End Sub
-    Private Sub na9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub na9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles na9.Click
         If lbTel10.Text = "1-" Then
             lbTel10.Text = "2"
             na9.Visible = False
@@ -795,7 +795,7 @@ Partial Public Class walvis
         End If
     End Sub
 
-    Private Sub na10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub na10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles na10.Click
         If lbTel10.Text = "5-" Then
             lbTel10.Text = "6"
             na10.Visible = False
@@ -808,7 +808,7 @@ Partial Public Class walvis
             foutx.Visible = True
         End If
     End Sub
-    Private Sub na11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub na11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles na11.Click
         If lbTel10.Text = "14-" Then
             lbTel10.Text = "15"
             na11.Visible = False
@@ -907,7 +907,7 @@ Partial Public Class walvis
     ''' Any other counter text that sorts below "1" matches neither branch and leaves the panels as
     ''' they are.
     ''' </summary>
-    Private Sub btSluiten_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btSluiten_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSluiten.Click
         ' lbTel1 is read here only as a text value. Its step number plays no part in closing the
         ' panels beyond the comparison.
         If lbTel1.Text >= "1" Then

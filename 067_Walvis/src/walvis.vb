@@ -3,7 +3,7 @@ Imports System.Data.SqlServerCe
 Partial Public Class walvis
     Inherits Form
 
-    Private Sub Timer3600_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer3600_Tick(sender As Object, e As EventArgs) Handles Timer3600.Tick
         ' Disabled first, so each enable gives exactly one picture step and one cleanup pass.
         ' Nothing in this handler turns the timer back on.
         Timer3600.Enabled = False
