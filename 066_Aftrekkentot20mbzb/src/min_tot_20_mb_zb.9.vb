@@ -364,7 +364,7 @@ Partial Public Class min_tot_20_mb_zb
     ''' This starts Timer80 before hiding the panel and its close button. The two stay paired with
     ''' their visibility in mnAuteur_Click.
     ''' </summary>
-    Private Sub btSluiten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btSluiten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSluiten.Click
         Timer80.Enabled = True
         btSluiten.Visible = False
         auteurspanel.Visible = False
@@ -372,7 +372,7 @@ Partial Public Class min_tot_20_mb_zb
 
 #End Region
 #Region "nieuwspanel"
-    Private Sub btSluit_Click_1(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btSluit_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles btSluit.Click
 
         ' Both name boxes must be filled, and the first name must differ from every listed word.
         ' The comparison is exact and case-sensitive, so only the spellings listed here are
@@ -415,7 +415,7 @@ Partial Public Class min_tot_20_mb_zb
             Raad.Visible = True
         End If
     End Sub
-    Private Sub btOK_Click_1(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btOK_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles btOK.Click
 
         Raad.Visible = False
         btOK.Visible = False
@@ -482,7 +482,7 @@ Partial Public Class min_tot_20_mb_zb
     ''' Disabling itself first makes this a one-shot delay. Timer1200 then takes over once the hints
     ''' and right marks are hidden.
     ''' </summary>
-    Private Sub Timer4000_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer4000_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer4000.Tick
         Timer4000.Enabled = False
         Timer1200.Enabled = True
         raad1.Visible = False
@@ -497,7 +497,7 @@ Partial Public Class min_tot_20_mb_zb
     ''' This turns off Timer2400, not a timer of the name in the method, then hides the same hints
     ''' and marks as the 4000 tick.
     ''' </summary>
-    Private Sub Timer2000_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer2000_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2400.Tick
         Timer2400.Enabled = False
         Timer1200.Enabled = True
         raad1.Visible = False
