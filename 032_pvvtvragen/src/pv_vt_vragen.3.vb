@@ -6,7 +6,7 @@ Partial Public Class pv_vt_vragen
     ''' lbTel2, lbTel3 and lbTel4, tested in that order in one If chain, so at most one branch runs
     ''' per click. A click that matches no branch changes nothing but Timer80.
     ''' </summary>
-    Private Sub btVerbeter_Click(sender As Object, e As EventArgs)
+    Private Sub btVerbeter_Click(sender As Object, e As EventArgs) Handles btVerbeter.Click
         ' This runs on every click, before any check and whatever the outcome. It also runs on
         ' clicks that match no branch, such as an empty sentence box or a counter parked between
         ' verbs.

@@ -171,7 +171,7 @@ Partial Public Class pv_vt_vragen
         End If
     End Sub
 
-    Private Sub lb1a_Click(sender As Object, e As EventArgs)
+    Private Sub lb1a_Click(sender As Object, e As EventArgs) Handles lb1a.Click
         ' The lbNa labels are the correct picks for lbN. Only the branch that matches the current
         ' counter runs, and it advances the counter by one. That means an out-of-turn click on any
         ' other correct label has no effect.
@@ -348,19 +348,19 @@ Partial Public Class pv_vt_vragen
         End If
     End Sub
 
-    Private Sub stam1a_Click(sender As Object, e As EventArgs)
+    Private Sub stam1a_Click(sender As Object, e As EventArgs) Handles stam1a.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub uitgang1a_Click(sender As Object, e As EventArgs)
+    Private Sub uitgang1a_Click(sender As Object, e As EventArgs) Handles uitgang1a.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub stam2a_Click(sender As Object, e As EventArgs)
+    Private Sub stam2a_Click(sender As Object, e As EventArgs) Handles stam2a.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub uitgang2a_Click(sender As Object, e As EventArgs)
+    Private Sub uitgang2a_Click(sender As Object, e As EventArgs) Handles uitgang2a.Click
         Timer80.Enabled = True
     End Sub
 
