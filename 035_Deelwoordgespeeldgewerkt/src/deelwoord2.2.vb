@@ -5,7 +5,7 @@ Partial Public Class deelwoord2
     ''' Checks one step of the exercise per click. The text of lbTel2, lbTel3 and lbTel4 decides
     ''' which step is due, and the box for that step is compared with a fixed answer.
     ''' </summary>
-    Private Sub btVerbeter_Click(sender As Object, e As EventArgs)
+    Private Sub btVerbeter_Click(sender As Object, e As EventArgs) Handles btVerbeter.Click
 
         ' This is set before any check, so the timer starts on every click, even when no branch
         ' matches.

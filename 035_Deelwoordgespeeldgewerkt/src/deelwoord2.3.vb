@@ -1,7 +1,7 @@
 Partial Public Class deelwoord2
     Inherits System.Windows.Forms.Form
 
-    Private Sub lb1_Click_1(sender As System.Object, e As System.EventArgs)
+    Private Sub lb1_Click_1(sender As System.Object, e As System.EventArgs) Handles lb1.Click
 
         ' Any other value of lbTel1 leaves the form untouched, so a click on a pair that does not
         ' belong to the current sentence does nothing.
@@ -350,33 +350,33 @@ Partial Public Class deelwoord2
     ''' Each of these handlers only switches Timer80 on. None of them reads or changes lbTel1, so
     ''' they do not affect which sentence is current.
     ''' </summary>
-    Private Sub stam1a_Click_1(sender As System.Object, e As System.EventArgs)
+    Private Sub stam1a_Click_1(sender As System.Object, e As System.EventArgs) Handles stam1a.Click
 
         Timer80.Enabled = True
 
     End Sub
 
-    Private Sub stam2a_Click_1(sender As System.Object, e As System.EventArgs)
+    Private Sub stam2a_Click_1(sender As System.Object, e As System.EventArgs) Handles stam2a.Click
 
         Timer80.Enabled = True
 
     End Sub
 
-    Private Sub stam3a_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub stam3a_Click(sender As System.Object, e As System.EventArgs) Handles stam3a.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub uitgang1a_Click_1(sender As System.Object, e As System.EventArgs)
-
-        Timer80.Enabled = True
-    End Sub
-
-    Private Sub uitgang2a_Click_1(sender As System.Object, e As System.EventArgs)
+    Private Sub uitgang1a_Click_1(sender As System.Object, e As System.EventArgs) Handles uitgang1a.Click
 
         Timer80.Enabled = True
     End Sub
 
-    Private Sub ge2_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub uitgang2a_Click_1(sender As System.Object, e As System.EventArgs) Handles uitgang2a.Click
+
+        Timer80.Enabled = True
+    End Sub
+
+    Private Sub ge2_Click(sender As System.Object, e As System.EventArgs) Handles ge2.Click
         Timer80.Enabled = True
     End Sub
 

@@ -6,7 +6,7 @@ Partial Public Class deelwoord2
     ''' clear tb1 to tb10, and "12" to "20" reuse tb2 to tb10. The lbTel2/lbTel3 branches run only
     ''' when lbTel4 matches none of these.
     ''' </summary>
-    Private Sub btWissen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btWissen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btWissen.Click
         ' Enabled before any test, so the timer starts even when no box is cleared.
         Timer80.Enabled = True
         If lbTel4.Text = "1" Then
@@ -238,7 +238,7 @@ Partial Public Class deelwoord2
     ''' <summary>
     ''' The timer is enabled whatever lbTel1 holds.
     ''' </summary>
-    Private Sub btSluiten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btSluiten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSluiten.Click
         Timer80.Enabled = True
         ' lbTel1 is compared as text. "1+", set once a name is accepted, sorts at or above "1". A
         ' value sorting below "1" other than "0" hides nothing.
@@ -261,7 +261,7 @@ Partial Public Class deelwoord2
     ''' tbFam is not empty. The comparisons are exact and case-sensitive, so only the spellings
     ''' listed here are refused.
     ''' </summary>
-    Private Sub btSluit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btSluit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSluit.Click
         If tbNaam.Text <> "" And tbNaam.Text <> "zot" And tbNaam.Text <> "gek" And tbNaam.Text <> "ezel" _
         And tbNaam.Text <> "x" And tbNaam.Text <> "nar" And tbNaam.Text <> "domoor" And tbNaam.Text <> "dommerik" _
         And tbNaam.Text <> "Zot" And tbNaam.Text <> "Gek" And tbNaam.Text <> "Ezel" And tbNaam.Text <> "Nar" _
@@ -298,7 +298,7 @@ Partial Public Class deelwoord2
     ''' <summary>
     ''' Focus moves to the family-name box only when a first name is already filled in.
     ''' </summary>
-    Private Sub btOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btOK.Click
         Raad.Visible = False
         btOK.Visible = False
         If tbNaam.Text <> "" Then
@@ -318,7 +318,7 @@ Partial Public Class deelwoord2
 
     End Sub
 
-    Private Sub btCyronoStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btCyronoStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btCyronoStop.Click
         btCyronoStop.Visible = False
         webpanel.Visible = False
         Timer80.Enabled = True
@@ -363,7 +363,7 @@ Partial Public Class deelwoord2
 
     End Sub
 
-    Private Sub btgesloten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btgesloten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btgesloten.Click
         uitleg.Visible = False
         Timer80.Enabled = True
         auteurspanel.Visible = False
