@@ -7,7 +7,7 @@ Partial Public Class deeltallenveld_1
     ''' lbTel1 is checked before lbTel2, and so on. A matching branch writes 0 into its field, moves
     ''' its counter on and shows a tick. No match counts as a wrong answer.
     ''' </summary>
-    Private Sub Klik0_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik0_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik0.Click
         ' Most branches here finish a two-digit answer. For 10, the 1 button at step 13 fills Som1
         ' and moves to 14. This button at step 14 then fills Som2 with 0, moves to 15 and shows 10
         ' : 10 = 1.
@@ -372,7 +372,7 @@ Partial Public Class deeltallenveld_1
     ''' digit (Som1, deeltalT1 or deeltalT2) and show only goed1. The explanation appears when the
     ''' next digit completes the answer.
     ''' </summary>
-    Private Sub Klik1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik1.Click
 
 
         If lbTel1.Text = "13" Then

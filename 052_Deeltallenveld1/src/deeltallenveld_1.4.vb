@@ -5,7 +5,7 @@ Partial Public Class deeltallenveld_1
 
 
     'Een klik op de knop OM 2
-    Private Sub Klik2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik2.Click
 
         '--- Deeltallenveld, oranje --> rood-----------'''''''''
         If (lbTel1.Text = "43") Then
@@ -438,7 +438,7 @@ Partial Public Class deeltallenveld_1
 
 
     'Een klik op de knop OM 3
-    Private Sub Klik3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik3.Click
         '--- Deeltallenveld, oranje --> rood-----------'''''''''
         If (lbTel1.Text = "31") Then
             ' Same scheme as the 2 button, with the counter values of the steps whose answer is 3.
@@ -460,11 +460,6 @@ Partial Public Class deeltallenveld_1
 
         ElseIf (lbTel1.Text = "94") Then
             lbTel1.Text = "95"
-            Som1.Text = "3"
-            goed1.Visible = True
-
-        ElseIf (lbTel1.Text = "43") Then
-            lbTel1.Text = "44"
             Som1.Text = "3"
             goed1.Visible = True
 

@@ -8,7 +8,7 @@ Partial Public Class deeltallenveld_1
     ''' step, and shows a tick. Matching is plain string equality, so a counter must hold the
     ''' exact digits, with no padding or spaces.
     ''' </summary>
-    Private Sub Klik4_Click_1(sender As Object, e As EventArgs)
+    Private Sub Klik4_Click_1(sender As Object, e As EventArgs) Handles Klik4.Click
         ' Branches are tried top to bottom and only the first match runs, so lbTel1 takes
         ' priority over lbTel2, and so on down to lbTel7. If two counters hold listed values
         ' at the same time, the later counter's step is not reached from this button. A new
@@ -375,7 +375,7 @@ Partial Public Class deeltallenveld_1
     ''' Each counter value listed here should be a step whose answer is 5. A value that both
     ''' buttons listed for the same counter would accept either digit for that step.
     ''' </summary>
-    Private Sub Klik5_Click_1(sender As Object, e As EventArgs)
+    Private Sub Klik5_Click_1(sender As Object, e As EventArgs) Handles Klik5.Click
         If lbTel1.Text = "19" Then
             lbTel1.Text = "20"
             Som1.Text = "5"

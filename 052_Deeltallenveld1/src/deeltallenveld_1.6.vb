@@ -5,7 +5,7 @@ Partial Public Class deeltallenveld_1
     ''' Checks a click on the answer 6 against the current step. The steps are stored as text in the
     ''' lbTel1 to lbTel7 labels and compared as exact strings, so "7" and "07" are different steps.
     ''' </summary>
-    Private Sub Klik6_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik6_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik6.Click
         ' Only the first matching branch runs. Earlier counters take priority, so if lbTel1 is
         ' "55" then lbTel2 to lbTel7 are not checked on this click. Moving a branch to another
         ' place in the chain changes which step wins.

@@ -6,7 +6,7 @@ Partial Public Class deeltallenveld_1
     ''' first branch whose counter matches runs, so a counter earlier in the chain wins over a later
     ''' one with the same text. For example, lbTel4 at "63" is handled before lbTel5 at "63".
     ''' </summary>
-    Private Sub Klik7_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)  'hier de letterspecifieke leerstof
+    Private Sub Klik7_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik7.Click  'hier de letterspecifieke leerstof
 
         ' Counters are compared as plain strings, so a text like "07" or " 7" matches no branch
         ' and falls through to the error marks.

@@ -7,7 +7,7 @@ Partial Public Class deeltallenveld_1
     ''' Text is tested, so values must match exactly (no padding or spaces). The first matching
     ''' branch wins, and every other press falls through to the cross.
     ''' </summary>
-    Private Sub Klik8_Click_1(sender As Object, e As EventArgs)
+    Private Sub Klik8_Click_1(sender As Object, e As EventArgs) Handles Klik8.Click
         ' Counters are tested in the order lbTel1, lbTel2, … lbTel7. If two counters both hold a
         ' value listed here at once, only the earlier counter advances, so only one counter should
         ' be on a matching step at a time.

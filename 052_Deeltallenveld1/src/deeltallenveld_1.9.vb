@@ -16,7 +16,7 @@ Partial Public Class deeltallenveld_1
     ''' matching step gets its 9 filled in and a right picture shown, and the step moves on, so a
     ''' second click on the same step no longer matches that branch.
     ''' </summary>
-    Private Sub Klik9_Click_1(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Klik9_Click_1(ByVal sender As Object, ByVal e As EventArgs) Handles Klik9.Click
         ' Branches are tried top to bottom and only the first match runs. While lbTel1 holds a
         ' listed value, the later labels are never checked, and lbTel4 at "34" wins over lbTel5 at
         ' "34". Matches are exact text, so "1+" or a value with spaces falls through to the wrong
@@ -322,19 +322,98 @@ Partial Public Class deeltallenveld_1
 
     '****programmamenu****'
 
+    Private Sub mn1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn1.Click
+        lbTel1.Text = "1+"
+        lbTel2.Text = "0"
+        lbTel3.Text = "0"
+        lbTel4.Text = "0"
+        lbTel5.Text = "0"
+        lbTel6.Text = "0"
+        lbTel7.Text = "0"
+    End Sub
+
+    Private Sub mn2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn2.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "1+"
+        lbTel3.Text = "0"
+        lbTel4.Text = "0"
+        lbTel5.Text = "0"
+        lbTel6.Text = "0"
+        lbTel7.Text = "0"
+    End Sub
+
+    Private Sub mn3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn3.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "0"
+        lbTel3.Text = "1+"
+        lbTel4.Text = "0"
+        lbTel5.Text = "0"
+        lbTel6.Text = "0"
+        lbTel7.Text = "0"
+    End Sub
+
+    Private Sub mn4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn4.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "0"
+        lbTel3.Text = "0"
+        lbTel4.Text = "1+"
+        lbTel5.Text = "0"
+        lbTel6.Text = "0"
+        lbTel7.Text = "0"
+    End Sub
+
+    Private Sub mn5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn5.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "0"
+        lbTel3.Text = "0"
+        lbTel4.Text = "0"
+        lbTel5.Text = "1+"
+        lbTel6.Text = "0"
+        lbTel7.Text = "0"
+    End Sub
+
+    Private Sub mn6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn6.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "0"
+        lbTel3.Text = "0"
+        lbTel4.Text = "0"
+        lbTel5.Text = "0"
+        lbTel6.Text = "1+"
+        lbTel7.Text = "0"
+    End Sub
+
+    Private Sub mn7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn7.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "0"
+        lbTel3.Text = "0"
+        lbTel4.Text = "0"
+        lbTel5.Text = "0"
+        lbTel6.Text = "0"
+        lbTel7.Text = "1+"
+    End Sub
+
+    Private Sub mnStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnStop.Click
+        End
+    End Sub
+
+    Private Sub btStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btStop.Click
+        End
+    End Sub
+
+
     Private Sub mnAuteur_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnAuteur.Click
         ' This opens the author panel. btSluiten_Click hides the panel and its button again.
         btSluiten.Visible = True
         auteurspanel.Visible = True
 
     End Sub
-    Private Sub btSluiten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btSluiten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSluiten.Click
         btSluiten.Visible = False
         auteurspanel.Visible = False
 
     End Sub
 
-    Private Sub btSluit_Click_1(ByVal sender As System.Object, ByVal e As EventArgs)
+    Private Sub btSluit_Click_1(ByVal sender As System.Object, ByVal e As EventArgs) Handles btSluit.Click
         ' The name is accepted only when both fields are filled and the first name is none of the
         ' listed words. The test is exact and case sensitive, so only the spellings written here
         ' are refused, and a name of only spaces passes. And evaluates every comparison, which is
@@ -363,7 +442,7 @@ Partial Public Class deeltallenveld_1
         End If
     End Sub
 
-    Private Sub btOK_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btOK_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btOK.Click
         Raad.Visible = False
         btOK.Visible = False
 
@@ -388,7 +467,7 @@ Partial Public Class deeltallenveld_1
 
     End Sub
 
-    Private Sub btCyronoStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btCyronoStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btCyronoStop.Click
         btCyronoStop.Visible = False
         webpanel.Visible = False
     End Sub

@@ -212,4 +212,142 @@ Partial Public Class deeltallenveld_1
             lbEv3.Text = "Kies nu in het menu opnieuw  nummer 7."
         End If
     End Sub
+
+    Private Sub Timer100_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer100.Tick
+        naampanel.Location = New Point(0, 0)
+        evaluatiepanel.Location = New Point(10, 30)
+        webpanel.Location = New Point(0, 0)
+        auteurspanel.Location = New Point(0, 0)
+        If tbNaam.Text = "" Then
+            tbNaam.Focus()
+        End If
+
+        'nieuwe oefening: alles terug op beginwaarde
+        If lbTel1.Text = "1+" Or lbTel2.Text = "1+" Or lbTel3.Text = "1+" Or lbTel4.Text = "1+" Or lbTel5.Text = "1+" Or lbTel6.Text = "1+" Or lbTel7.Text = "1+" Then
+            raad0.Text = "Kijk  naar  het deeltallenveld, " + tbNaam.Text + "."
+            raad1.Text = "Fantastisch, " + tbNaam.Text + " !"
+            raad2.Text = "Fantastisch, " + tbNaam.Text + " !"
+            raad3.Text = "Fout, " + tbNaam.Text + "."
+            For i As Integer = 1 To 100
+                Panel1a.Controls("lb" & i).Text = ""
+                Panel1a.Controls("lb" & i).BackColor = Color.LemonChiffon
+            Next
+            Som1.Text = "" : Som2.Text = "" : Hon1.Text = "" : Hon2.Text = "" : Hon3.Text = ""
+            deeltalT1.Text = "" : deeltalE1.Text = "" : prod1.Text = "" : fac1.Text = "" : fac2.Text = ""
+            deeltalT2.Text = "" : deeltalE2.Text = "" : quot2.Text = "" : prod2.Text = "" : fac3.Text = "" : fac4.Text = ""
+            Panel1a1.Visible = True
+            Panel1a2.Visible = False
+            Panel1b1.Visible = False
+            Panel1b2.Visible = False
+            Panel1b3.Visible = False
+            Panel1b4.Visible = False
+            vraagteken.Visible = False
+            raad0.Visible = True
+            raad1.Visible = False
+            raad2.Visible = False
+            raad3.Visible = False
+            raad4.Visible = False
+            raadx.Visible = False
+            goed1.Visible = False
+            goed2.Visible = False
+            fout1.Visible = False
+            pic0.Visible = False
+            KlikX.Visible = False
+            lbGoed.Text = "0"
+            lbFout.Text = "0"
+            lbTot.Text = "0"
+            lbOp.Text = "0"
+            Goed = 0
+            Fout = 0
+            Totaal = 0
+            op = 0
+            evaluatiepanel.Visible = False
+            picBlij.Visible = False
+            picFier.Visible = False
+            picSip.Visible = False
+        End If
+
+        'oefeningen 1 tot 3: het eerste deeltal krijgt het vraagteken
+        If lbTel1.Text = "1+" Then
+            lbTel1.Text = "1"
+            titel.Text = "De deeltafels van 5 en 10 plus de omkeringen"
+            vraagteken.Location = New Point(398, 177) : vraagteken.Visible = True : lb40.BackColor = Color.Aqua
+        ElseIf lbTel2.Text = "1+" Then
+            lbTel2.Text = "1"
+            titel.Text = "De deeltafels van 2 en 3 plus de omkeringen"
+            vraagteken.Location = New Point(49, 134) : vraagteken.Visible = True : lb22.BackColor = Color.Aqua
+        ElseIf lbTel3.Text = "1+" Then
+            lbTel3.Text = "1"
+            titel.Text = "De deeltafels van 1 en 4 plus de omkeringen"
+            vraagteken.Location = New Point(6, 220) : vraagteken.Visible = True : lb41.BackColor = Color.Aqua
+            'oefeningen 4 tot 7: de eerste deling, 3 x de deler
+        ElseIf lbTel4.Text = "1+" Then
+            lbTel4.Text = "1"
+            titel.Text = "De deeltafel van 6 plus de omkeringen"
+            Panel1a1.Visible = False : Panel1b2.Visible = True
+            deler1.Text = ": 6" : quot1.Text = "3" : lb26.Text = "?" : lb26.BackColor = Color.Aqua
+        ElseIf lbTel5.Text = "1+" Then
+            lbTel5.Text = "1"
+            titel.Text = "De deeltafel van 7 plus de omkeringen"
+            Panel1a1.Visible = False : Panel1b2.Visible = True
+            deler1.Text = ": 7" : quot1.Text = "3" : lb27.Text = "?" : lb27.BackColor = Color.Aqua
+        ElseIf lbTel6.Text = "1+" Then
+            lbTel6.Text = "1"
+            titel.Text = "De deeltafel van 8 plus de omkeringen"
+            Panel1a1.Visible = False : Panel1b2.Visible = True
+            deler1.Text = ": 8" : quot1.Text = "3" : lb28.Text = "?" : lb28.BackColor = Color.Aqua
+        ElseIf lbTel7.Text = "1+" Then
+            lbTel7.Text = "1"
+            titel.Text = "De deeltafel van 9 plus de omkeringen"
+            Panel1a1.Visible = False : Panel1b2.Visible = True
+            deler1.Text = ": 9" : quot1.Text = "3" : lb29.Text = "?" : lb29.BackColor = Color.Aqua
+        End If
+
+        'score
+        If goedx.Visible = True Then
+            goedx.Visible = False
+            lbGoed.Text = CInt(GoedScore())
+            lbTot.Text = CInt(TotaalScore())
+            lbOp.Text = CInt(OpScore())
+        ElseIf foutx.Visible = True Then
+            foutx.Visible = False
+            raad1.Visible = False
+            raad2.Visible = False
+            goed1.Visible = False
+            lbFout.Text = CInt(FoutScore())
+            lbTot.Text = CInt(TotaalScore())
+            lbOp.Text = CInt(OpScore())
+        End If
+
+        'goed2: het deeltal is af; Timer4000 toont het volgende
+        If goed2.Visible = True Then
+            raad0.Visible = False
+            raad1.Visible = False
+            raad3.Visible = False
+            raad4.Visible = False
+            goed1.Visible = False
+            fout1.Visible = False
+            pic0.Visible = False
+            raad2.Visible = True
+            If lbTel1.Text <> "0" Or lbTel2.Text <> "0" Or lbTel3.Text <> "0" Then raadx.Visible = True
+            KlikX.Visible = True
+            Timer4000.Enabled = True
+        ElseIf goed1.Visible = True Then
+            raad0.Visible = False
+            raad3.Visible = False
+            raad4.Visible = False
+            fout1.Visible = False
+            pic0.Visible = False
+            raad1.Visible = True
+        ElseIf fout1.Visible = True Then
+            raad0.Visible = False
+            raad3.Visible = True
+        Else
+            raad0.Visible = True
+        End If
+        If pic0.Visible = True Then
+            raad0.Visible = False
+            raad4.Visible = True
+        End If
+    End Sub
 End Class
