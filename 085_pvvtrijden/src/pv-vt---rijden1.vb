@@ -4,7 +4,7 @@ Imports System.Data.SqlServerCe
 Partial Public Class pv_vt_rijden
     Inherits System.Windows.Forms.Form
 
-    Private Sub btWissen_Click(sender As Object, e As EventArgs)
+    Private Sub btWissen_Click(sender As Object, e As EventArgs) Handles btWissen.Click
         Timer80.Enabled = True
         ' lbTel4 is checked before lbTel2 and lbTel3, so any matching lbTel4 value wins and the
         ' other two labels are never looked at. Matches are on exact label text, so a key written
@@ -166,7 +166,7 @@ Partial Public Class pv_vt_rijden
         End If
     End Sub
 
-    Private Sub btSluiten_Click(sender As Object, e As EventArgs)
+    Private Sub btSluiten_Click(sender As Object, e As EventArgs) Handles btSluiten.Click
         Timer80.Enabled = True
         ' This is a text comparison, not a numeric one. Any lbTel1 text that sorts at or after
         ' "1", or that is exactly "0", closes the author panel. Any other text leaves it open.
@@ -181,7 +181,7 @@ Partial Public Class pv_vt_rijden
         End If
     End Sub
 
-    Private Sub btSluit_Click(sender As Object, e As EventArgs)
+    Private Sub btSluit_Click(sender As Object, e As EventArgs) Handles btSluit.Click
         ' The first name must be non-empty and must not be one of the listed words. Only the
         ' lower-case and capitalised spellings given here are refused, so other casings pass. The
         ' surname must also be non-empty. If either check fails, the hint and its OK button are
@@ -205,7 +205,7 @@ Partial Public Class pv_vt_rijden
         End If
     End Sub
 
-    Private Sub btOK_Click(sender As Object, e As EventArgs)
+    Private Sub btOK_Click(sender As Object, e As EventArgs) Handles btOK.Click
         Raad.Visible = False
         btOK.Visible = False
         ' Focus moves to the surname box only once a first name has been typed.
@@ -222,7 +222,7 @@ Partial Public Class pv_vt_rijden
         webpanel.Visible = True
     End Sub
 
-    Private Sub btCyronoStop_Click(sender As Object, e As EventArgs)
+    Private Sub btCyronoStop_Click(sender As Object, e As EventArgs) Handles btCyronoStop.Click
         btCyronoStop.Visible = False
         webpanel.Visible = False
         Timer80.Enabled = True
@@ -258,16 +258,52 @@ Partial Public Class pv_vt_rijden
     End Sub
 
 
-    Private Sub btgesloten_Click(sender As Object, e As EventArgs)
+    Private Sub btgesloten_Click(sender As Object, e As EventArgs) Handles btgesloten.Click
         uitleg.Visible = False
         Timer80.Enabled = True
         auteurspanel.Visible = False
     End Sub
 
-    Private Sub mnRapport_Click(sender As Object, e As EventArgs)
+    Private Sub mnRapport_Click(sender As Object, e As EventArgs) Handles mnRapport.Click
         ' This launches the process set up on the ProcessRapport component and returns without
         ' waiting for it to exit.
         ProcessRapport.Start()
+    End Sub
+
+    Private Sub mn1_Click(sender As Object, e As EventArgs) Handles mn1.Click
+        lbTel1.Text = "1+"
+        lbTel2.Text = "0"
+        lbTel3.Text = "0"
+        lbTel4.Text = "0"
+    End Sub
+
+    Private Sub mn2_Click(sender As Object, e As EventArgs) Handles mn2.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "1+"
+        lbTel3.Text = "0"
+        lbTel4.Text = "0"
+    End Sub
+
+    Private Sub mn3_Click(sender As Object, e As EventArgs) Handles mn3.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "0"
+        lbTel3.Text = "1+"
+        lbTel4.Text = "0"
+    End Sub
+
+    Private Sub mn4_Click(sender As Object, e As EventArgs) Handles mn4.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "0"
+        lbTel3.Text = "0"
+        lbTel4.Text = "1+"
+    End Sub
+
+    Private Sub mnStop_Click(sender As Object, e As EventArgs) Handles mnStop.Click
+        End
+    End Sub
+
+    Private Sub btStop_Click(sender As Object, e As EventArgs) Handles btStop.Click
+        End
     End Sub
 
 End Class

@@ -6,7 +6,7 @@ Partial Public Class pv_vt_rijden
     ''' as label text. So lbTel2 goes first. lbTel3 is looked at only when lbTel2 holds none of its
     ''' tested values, and lbTel4 only when neither of the other two does.
     ''' </summary>
-    Private Sub btVerbeter_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btVerbeter_Click(sender As System.Object, e As System.EventArgs) Handles btVerbeter.Click
         'Gaan we naar het volgende zelfde werkwoord
         Timer80.Enabled = True
 

@@ -9,7 +9,7 @@ Partial Public Class pv_vt_rijden
     ''' Wrong-word click for row 1. It leaves the counter unchanged, so the pupil stays on the same
     ''' sentence and can try again. A click while the counter belongs to another row does nothing.
     ''' </summary>
-    Private Sub lb1_Click_1(sender As Object, e As EventArgs)
+    Private Sub lb1_Click_1(sender As Object, e As EventArgs) Handles lb1.Click
         ' Because the test is plain string equality, the counter must be written exactly as these
         ' literals. A value like "01" or " 1" matches no branch.
         If lbTel1.Text = "1" Then
@@ -399,25 +399,22 @@ Partial Public Class pv_vt_rijden
     ''' These handlers only enable Timer80. What follows is decided by the timer's Tick handler, and
     ''' enabling a timer that is already running does not restart its interval.
     ''' </summary>
-    Private Sub stam1a_Click(sender As Object, e As EventArgs)
+    Private Sub stam1a_Click(sender As Object, e As EventArgs) Handles stam1a.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub uitgang1a_Click(sender As Object, e As EventArgs)
+    Private Sub uitgang1a_Click(sender As Object, e As EventArgs) Handles uitgang1a.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub stam2a_Click(sender As Object, e As EventArgs)
+    Private Sub stam2a_Click(sender As Object, e As EventArgs) Handles stam2a.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub uitgang2a_Click(sender As Object, e As EventArgs)
+    Private Sub uitgang2a_Click(sender As Object, e As EventArgs) Handles uitgang2a.Click
         Timer80.Enabled = True
     End Sub
 
-    ''' <summary>
-    ''' This is the only one of these timer-enabling handlers that carries a Handles clause.
-    ''' </summary>
     Private Sub pv1a_Click(sender As Object, e As EventArgs) Handles pv1a.Click
         Timer80.Enabled = True
     End Sub
