@@ -8,6 +8,7 @@ Partial Public Class min_tot_20_mb
         ' ten. For 15 - 7 that is 5 from the ones and 2 from the ten, leaving 8. Both texts must
         ' match exactly as strings, so a pair with no branch, or text with extra spaces, changes
         ' nothing.
+        panel1a1.Visible = True : Panel1a2.Visible = True : Panel1b1.Visible = True 'de getalbeelden bij klik om hulp
         If aftrektal1d1.Text = "15" And aftrekker1d1.Text = "7" Then
             ' Blocks of the ten are taken from the top down, so the marked run always ends at
             ' Rood10. Its length is aftrekker1d1 minus the ones digit, here 7 - 5 = 2.
