@@ -9,7 +9,7 @@ Partial Public Class TE_min_TE_mb
     ''' counter on, fills in the answer field and shows the ticks. Every other state counts as a
     ''' wrong answer.
     ''' </summary>
-    Private Sub Klik9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik9.Click
         ' Branch order matters: lbTel1 is tested before lbTel2, lbTel2 before lbTel3, and so on.
         ' If two counters ever hold a matching value at once, only the earlier one advances.
         ' Matching is exact text equality, so a counter text such as "044" or "44 " would match
@@ -272,7 +272,7 @@ Partial Public Class TE_min_TE_mb
     ''' one counter value must appear in only one key handler, or the same step would accept two
     ''' digits.
     ''' </summary>
-    Private Sub Klik0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik0.Click
         If lbTel1.Text = "6" Then
             lbTel1.Text = "7"
             goed2a.Visible = True
@@ -625,7 +625,7 @@ Partial Public Class TE_min_TE_mb
     ''' marks answers with goed1, goed2 and goed3 and errors with fout1, separately from the first
     ''' keypad's marks.
     ''' </summary>
-    Private Sub lb1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb1.Click
         ' lbTel7 is tested before lbTel8, so a value held by both counters advances only lbTel7.
         If lbTel7.Text = "4" Then
             lbTel7.Text = "5"
@@ -671,7 +671,7 @@ Partial Public Class TE_min_TE_mb
     ''' Key 2. The lbTel8 step 21 shows goed1 instead of goed2, because this step's answer belongs
     ''' to a different position.
     ''' </summary>
-    Private Sub lb2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb2.Click
         If lbTel7.Text = "2" Then
             lbTel7.Text = "3"
             goed2.Visible = True
@@ -720,7 +720,7 @@ Partial Public Class TE_min_TE_mb
     ''' Key 3. The counter values here must stay distinct from those in the lb1, lb2 and lb4
     ''' handlers, or one step would accept two keys.
     ''' </summary>
-    Private Sub lb3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb3.Click
         If lbTel7.Text = "9" Then
             lbTel7.Text = "10"
             goed3.Visible = True
@@ -764,7 +764,7 @@ Partial Public Class TE_min_TE_mb
     ''' <summary>
     ''' Key 4. lbTel8 step 29 advances to 30 and shows goed3.
     ''' </summary>
-    Private Sub lb4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb4.Click
         If lbTel7.Text = "1" Then
             lbTel7.Text = "2"
             goed1.Visible = True

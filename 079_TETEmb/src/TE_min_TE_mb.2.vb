@@ -10,7 +10,7 @@ Partial Public Class TE_min_TE_mb
     ''' exactly one counter reads "1+" and the other eight read "0". A new counter label must be
     ''' added to every handler to keep that rule.
     ''' </summary>
-    Private Sub mn1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub mn1_Click(sender As System.Object, e As System.EventArgs) Handles mn1.Click
         ' "1+" is display text, not a number, so this label's Text cannot be parsed as an integer.
         lbTel1.Text = "1+"
         lbTel2.Text = "0"
@@ -28,7 +28,7 @@ Partial Public Class TE_min_TE_mb
 
     End Sub
 
-    Private Sub mn2_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub mn2_Click(sender As System.Object, e As System.EventArgs) Handles mn2.Click
         lbTel1.Text = "0"
         lbTel2.Text = "1+"
         lbTel3.Text = "0"
@@ -45,7 +45,7 @@ Partial Public Class TE_min_TE_mb
 
     End Sub
 
-    Private Sub mn3_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub mn3_Click(sender As System.Object, e As System.EventArgs) Handles mn3.Click
         lbTel1.Text = "0"
         lbTel2.Text = "0"
         lbTel3.Text = "1+"
@@ -62,7 +62,7 @@ Partial Public Class TE_min_TE_mb
 
     End Sub
 
-    Private Sub mn4_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub mn4_Click(sender As System.Object, e As System.EventArgs) Handles mn4.Click
         lbTel1.Text = "0"
         lbTel2.Text = "0"
         lbTel3.Text = "0"
@@ -79,7 +79,7 @@ Partial Public Class TE_min_TE_mb
 
     End Sub
 
-    Private Sub mn5_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub mn5_Click(sender As System.Object, e As System.EventArgs) Handles mn5.Click
         lbTel1.Text = "0"
         lbTel2.Text = "0"
         lbTel3.Text = "0"
@@ -96,7 +96,7 @@ Partial Public Class TE_min_TE_mb
 
     End Sub
 
-    Private Sub mn6_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub mn6_Click(sender As System.Object, e As System.EventArgs) Handles mn6.Click
         lbTel1.Text = "0"
         lbTel2.Text = "0"
         lbTel3.Text = "0"
@@ -113,7 +113,7 @@ Partial Public Class TE_min_TE_mb
 
     End Sub
 
-    Private Sub mn7_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub mn7_Click(sender As System.Object, e As System.EventArgs) Handles mn7.Click
         lbTel1.Text = "0"
         lbTel2.Text = "0"
         lbTel3.Text = "0"
@@ -130,7 +130,7 @@ Partial Public Class TE_min_TE_mb
 
     End Sub
 
-    Private Sub mn8_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub mn8_Click(sender As System.Object, e As System.EventArgs) Handles mn8.Click
         lbTel1.Text = "0"
         lbTel2.Text = "0"
         lbTel3.Text = "0"
@@ -147,7 +147,7 @@ Partial Public Class TE_min_TE_mb
 
     End Sub
 
-    Private Sub mn9_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub mn9_Click(sender As System.Object, e As System.EventArgs) Handles mn9.Click
         lbTel1.Text = "0"
         lbTel2.Text = "0"
         lbTel3.Text = "0"
@@ -168,14 +168,14 @@ Partial Public Class TE_min_TE_mb
     ''' End stops the process at once. FormClosing and FormClosed do not run and the form is not
     ''' disposed, so any cleanup placed in those events is skipped on this path.
     ''' </summary>
-    Private Sub mnStop_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub mnStop_Click(sender As System.Object, e As System.EventArgs) Handles mnStop.Click
         End
     End Sub
 
     ''' <summary>
     ''' Gives the same immediate exit as mnStop_Click, with the same skipped closing events.
     ''' </summary>
-    Private Sub btStop_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btStop_Click(sender As System.Object, e As System.EventArgs) Handles btStop.Click
         End
     End Sub
 

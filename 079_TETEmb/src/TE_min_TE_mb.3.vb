@@ -5,7 +5,7 @@ Partial Public Class TE_min_TE_mb
     ''' Handler for one step: it stops its own timer first, so the reset below runs once per tick
     ''' until something enables Timer5000 again.
     ''' </summary>
-    Private Sub Timer5000_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer5000_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer5000.Tick
         Timer5000.Enabled = False
 
         ' Only after goed3 is the whole grid emptied: all 36 vak cells are hidden and blanked and

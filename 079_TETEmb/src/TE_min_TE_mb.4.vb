@@ -6,7 +6,7 @@ Partial Public Class TE_min_TE_mb
     ''' as text. The first matching branch in the chain wins, so at most one counter changes and one
     ''' answer field is filled per click.
     ''' </summary>
-    Private Sub Klik1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik1.Click
         ' These are exact string comparisons. A counter showing "014" or "14 " matches nothing,
         ' and the click counts as wrong. lbTel1 is tested first, so a match here hides any match
         ' the later counters would have on the same click.

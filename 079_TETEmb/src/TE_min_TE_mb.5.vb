@@ -7,7 +7,7 @@ Partial Public Class TE_min_TE_mb
 ''' answer label for that step gets "2", and its tick is shown. If no listed step matches, the pick
 ''' counts as wrong. Only one branch runs per click.
 ''' </summary>
-Private Sub Klik2_Click(sender As Object, e As EventArgs)
+Private Sub Klik2_Click(sender As Object, e As EventArgs) Handles Klik2.Click
      ' Order matters: lbTel1 is tested first, then lbTel2, 3, 4, 5, 6 and 9. When two labels both
      ' hold a listed value, only the earlier label moves on. For example, lbTel1 = "67" wins over
      ' lbTel2 = "67".

@@ -13,7 +13,7 @@ Partial Public Class TE_min_TE_mb
     ''' step's answer label, moves the counter on and shows a correct mark. This handler only ever
     ''' makes marks visible and never hides any.
     ''' </summary>
-    Private Sub Klik3_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Klik3_Click(sender As System.Object, e As System.EventArgs) Handles Klik3.Click
         ' Counters are compared as exact strings, so a value such as "08" or one with a trailing
         ' space matches nothing and falls through to the wrong-answer branch. Only the first
         ' matching test runs. One click therefore moves one counter by one step, and lbTel1 is

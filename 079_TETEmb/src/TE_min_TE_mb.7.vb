@@ -8,7 +8,7 @@ Partial Public Class TE_min_TE_mb
     ''' step and shows the right marks. Any other state shows the wrong marks and leaves every
     ''' counter as it was, so the pupil can try the same step again.
     ''' </summary>
-    Private Sub Klik4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik4.Click
         ' The tests run in listed order and only the first match is handled, so lbTel1 is
         ' tested before lbTel2 and so on. If two labels both hold a matching step, only the
         ' earlier label advances. Reordering the branches changes which exercise takes the

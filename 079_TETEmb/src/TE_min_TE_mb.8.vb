@@ -3,12 +3,11 @@ Partial Public Class TE_min_TE_mb
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Handler for the digit 5 button. It has no Handles clause, so it runs only if it is attached
-    ''' with AddHandler. The Label texts lbTel1 to lbTel9 hold the exercise position as text. Each
+    ''' Handler for the digit 5 button. The Label texts lbTel1 to lbTel9 hold the exercise position as text. Each
     ''' branch accepts 5 as the answer for one exact counter value, writes 5 into that step's field,
     ''' shows the tick pictures, and moves the counter on.
     ''' </summary>
-    Private Sub Klik5_Click(sender As Object, e As EventArgs)
+    Private Sub Klik5_Click(sender As Object, e As EventArgs) Handles Klik5.Click
         ' The ElseIf chain means one click advances at most one counter and one step. lbTel1 is
         ' tested first, then lbTel2, lbTel3, lbTel4, lbTel5, lbTel6 and lbTel9. If two counters
         ' hold matching values at once, only the earlier one in this order moves. Matching is
@@ -409,11 +408,10 @@ Partial Public Class TE_min_TE_mb
     End Sub
     ''' <summary>
     ''' Handler for the digit 6 button. It follows the same scheme as Klik5_Click over the same
-    ''' counters. It likewise has no Handles clause, so it runs only if it is attached with
-    ''' AddHandler. A counter value accepted here must not also be accepted in Klik5_Click, or the
+    ''' counters. A counter value accepted here must not also be accepted in Klik5_Click, or the
     ''' button earlier in the click sequence would take the step.
     ''' </summary>
-    Private Sub Klik6_Click(sender As Object, e As EventArgs)
+    Private Sub Klik6_Click(sender As Object, e As EventArgs) Handles Klik6.Click
         ' Here, too, the first counter in the chain whose value matches takes the click. Only one
         ' counter advances per click.
         If lbTel1.Text = "61" Then

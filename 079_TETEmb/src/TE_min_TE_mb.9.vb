@@ -8,7 +8,7 @@ Partial Public Class TE_min_TE_mb
     ''' 5, 6, 9. If two counters both hold a matching value, only the earlier one advances, so
     ''' moving a block changes which exercise wins.
     ''' </summary>
-    Private Sub Klik7_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Klik7_Click(sender As System.Object, e As System.EventArgs) Handles Klik7.Click
 
         ' These are exact string comparisons, so "07" or " 101" never match and fall through to
         ' the crosses. The new value is the step that the next press is checked against.
@@ -265,7 +265,7 @@ Partial Public Class TE_min_TE_mb
     ''' would make either digit count as right, and the handler tested first in the event order
     ''' would not matter.
     ''' </summary>
-    Private Sub Klik8_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Klik8_Click(sender As System.Object, e As System.EventArgs) Handles Klik8.Click
         If lbTel1.Text = "4" Then
             lbTel1.Text = "5"
             e2.Text = "8"
