@@ -543,10 +543,7 @@ Partial Public Class enkel_dubbel_1
         End If
     End Sub
 
-    ''' <summary>
-    ''' There is no Handles clause, so this runs only where AddHandler attaches it to an event.
-    ''' </summary>
-    Private Sub lb1x_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub lb1x_Click(sender As System.Object, e As System.EventArgs) Handles lb1x.Click
         ' Once answered, lb1x holds the full answer text, so a repeat click shows raadx instead of
         ' replaying the clip or showing the error picture. These strings, spaces included, must
         ' equal the texts assigned below, or a repeat click falls through to the error branch.

@@ -208,7 +208,7 @@ Partial Public Class enkel_dubbel_1
 
     End Sub
 
-    Private Sub lb9x_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb9x_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb9x.Click
 
         If lb9x.Text = "   mo   - len    Ik hoor oo." Or lb9x.Text = "   pa   - len      Ik hoor aa." Or lb9x.Text = "   bo   - ter      Ik hoor oo." Then
             raadx.Visible = True

@@ -166,13 +166,13 @@ Partial Public Class enkel_dubbel_1
         End If
     End Sub
 
-    Private Sub woord1_Click(sender As Object, e As EventArgs)
+    Private Sub woord1_Click(sender As Object, e As EventArgs) Handles woord1.Click
         ' woord1 is never a right answer; every click shows the wrong-answer cue.
         fout1.Visible = True
         foutx.Visible = True
     End Sub
 
-    Private Sub woord2_Click(sender As Object, e As EventArgs)
+    Private Sub woord2_Click(sender As Object, e As EventArgs) Handles woord2.Click
         ' lbTel7 is the step counter of the word exercise, held as text. Each correct click writes
         ' the word into that step's lbNb label and moves the counter up by one. Steps 2, 4, 6, 7,
         ' 10, 11, 14, 16, 17, 18 and 19 are answered here. Every other step, including the final
@@ -238,7 +238,7 @@ Partial Public Class enkel_dubbel_1
         End If
     End Sub
 
-    Private Sub woord3_Click(sender As Object, e As EventArgs)
+    Private Sub woord3_Click(sender As Object, e As EventArgs) Handles woord3.Click
         ' woord3 answers the steps that woord2 does not: 1, 3, 5, 8, 9, 12, 13, 15 and 20. The two
         ' handlers together cover every step from 1 to 20 exactly once, so a step added in one
         ' must not be added in the other.
@@ -293,7 +293,7 @@ Partial Public Class enkel_dubbel_1
         End If
     End Sub
 
-    Private Sub woord1a_Click(sender As Object, e As EventArgs)
+    Private Sub woord1a_Click(sender As Object, e As EventArgs) Handles woord1a.Click
         ' lbTel8 counts the letter exercise from 1 to 21. woord1a fills the single-consonant steps
         ' (1, 4, 7, 9, 11, 13, 17), and woord2a fills all the others with a double consonant. A
         ' step's answer exists in only one of the two handlers.
@@ -345,7 +345,7 @@ Partial Public Class enkel_dubbel_1
         End If
     End Sub
 
-    Private Sub woord2a_Click(sender As Object, e As EventArgs)
+    Private Sub woord2a_Click(sender As Object, e As EventArgs) Handles woord2a.Click
         If lbTel8.Text = "2" Then
             lbTel8.Text = "3"
             tb2e.BackColor = Color.LemonChiffon
@@ -438,83 +438,83 @@ Partial Public Class enkel_dubbel_1
     ''' Each letter box hands focus to tbx, so clicking a box leaves no caret in it; the letters are
     ''' set only by woord1a and woord2a.
     ''' </summary>
-    Private Sub tb1e_Click(sender As Object, e As EventArgs)
+    Private Sub tb1e_Click(sender As Object, e As EventArgs) Handles tb1e.Click
         tbx.Focus()
     End Sub
 
-    Private Sub tb2e_Click(sender As Object, e As EventArgs)
+    Private Sub tb2e_Click(sender As Object, e As EventArgs) Handles tb2e.Click
         tbx.Focus()
     End Sub
 
-    Private Sub tb3e_Click(sender As Object, e As EventArgs)
+    Private Sub tb3e_Click(sender As Object, e As EventArgs) Handles tb3e.Click
         tbx.Focus()
     End Sub
 
-    Private Sub tb4e_Click(sender As Object, e As EventArgs)
+    Private Sub tb4e_Click(sender As Object, e As EventArgs) Handles tb4e.Click
         tbx.Focus()
     End Sub
 
-    Private Sub tb5e_Click(sender As Object, e As EventArgs)
+    Private Sub tb5e_Click(sender As Object, e As EventArgs) Handles tb5e.Click
         tbx.Focus()
     End Sub
 
-    Private Sub tb6e_Click(sender As Object, e As EventArgs)
+    Private Sub tb6e_Click(sender As Object, e As EventArgs) Handles tb6e.Click
         tbx.Focus()
     End Sub
 
-    Private Sub tb7e_Click(sender As Object, e As EventArgs)
+    Private Sub tb7e_Click(sender As Object, e As EventArgs) Handles tb7e.Click
         tbx.Focus()
     End Sub
 
-    Private Sub tb8e_Click(sender As Object, e As EventArgs)
+    Private Sub tb8e_Click(sender As Object, e As EventArgs) Handles tb8e.Click
         tbx.Focus()
     End Sub
 
-    Private Sub tb9e_Click(sender As Object, e As EventArgs)
+    Private Sub tb9e_Click(sender As Object, e As EventArgs) Handles tb9e.Click
         tbx.Focus()
     End Sub
 
-    Private Sub tb10e_Click(sender As Object, e As EventArgs)
+    Private Sub tb10e_Click(sender As Object, e As EventArgs) Handles tb10e.Click
         tbx.Focus()
     End Sub
 
-    Private Sub tb11e_Click(sender As Object, e As EventArgs)
+    Private Sub tb11e_Click(sender As Object, e As EventArgs) Handles tb11e.Click
         tbx.Focus()
     End Sub
 
-    Private Sub tb12e_Click(sender As Object, e As EventArgs)
+    Private Sub tb12e_Click(sender As Object, e As EventArgs) Handles tb12e.Click
         tbx.Focus()
     End Sub
 
-    Private Sub tb13e_Click(sender As Object, e As EventArgs)
+    Private Sub tb13e_Click(sender As Object, e As EventArgs) Handles tb13e.Click
         tbx.Focus()
     End Sub
 
-    Private Sub tb14e_Click(sender As Object, e As EventArgs)
+    Private Sub tb14e_Click(sender As Object, e As EventArgs) Handles tb14e.Click
         tbx.Focus()
     End Sub
 
-    Private Sub tb15e_Click(sender As Object, e As EventArgs)
+    Private Sub tb15e_Click(sender As Object, e As EventArgs) Handles tb15e.Click
         tbx.Focus()
     End Sub
 
-    Private Sub tb16e_Click(sender As Object, e As EventArgs)
+    Private Sub tb16e_Click(sender As Object, e As EventArgs) Handles tb16e.Click
         tbx.Focus()
     End Sub
 
-    Private Sub tb17e_Click(sender As Object, e As EventArgs)
+    Private Sub tb17e_Click(sender As Object, e As EventArgs) Handles tb17e.Click
         tbx.Focus()
     End Sub
 
-    Private Sub tb18e_Click(sender As Object, e As EventArgs)
+    Private Sub tb18e_Click(sender As Object, e As EventArgs) Handles tb18e.Click
         tbx.Focus()
     End Sub
 
-    Private Sub tb19e_Click(sender As Object, e As EventArgs)
+    Private Sub tb19e_Click(sender As Object, e As EventArgs) Handles tb19e.Click
         tbx.Focus()
     End Sub
 
-    Private Sub tb20e_Click(sender As Object, e As EventArgs)
+    Private Sub tb20e_Click(sender As Object, e As EventArgs) Handles tb20e.Click
         tbx.Focus()
     End Sub
 
@@ -532,7 +532,7 @@ Partial Public Class enkel_dubbel_1
         End If
     End Sub
 
-    Private Sub btSluiten_Click(sender As Object, e As EventArgs)
+    Private Sub btSluiten_Click(sender As Object, e As EventArgs) Handles btSluiten.Click
         ' This is a string comparison, not a numeric one. "1+" (set after a valid name) sorts at
         ' or above "1", so it closes the panels. An empty lbTel1 sorts below "1" and is not "0",
         ' so it leaves them open.
@@ -547,7 +547,7 @@ Partial Public Class enkel_dubbel_1
         End If
     End Sub
 
-    Private Sub btSluit_Click_1(sender As Object, e As EventArgs)
+    Private Sub btSluit_Click_1(sender As Object, e As EventArgs) Handles btSluit.Click
         ' Names are matched exactly, so case and spaces count. Only the spellings listed are
         ' refused: "geit" is refused only in lower case, and "x" and "xxx" but not other runs of
         ' x. An empty family name is refused as well.
@@ -571,7 +571,7 @@ Partial Public Class enkel_dubbel_1
         End If
     End Sub
 
-    Private Sub btOK_Click_1(sender As Object, e As EventArgs)
+    Private Sub btOK_Click_1(sender As Object, e As EventArgs) Handles btOK.Click
         Raad.Visible = False
         btOK.Visible = False
         ' The caret moves to the family name only when a first name is present; with an empty
@@ -589,7 +589,7 @@ Partial Public Class enkel_dubbel_1
         webpanel.Visible = True
     End Sub
 
-    Private Sub btCyronoStop_Click_1(sender As Object, e As EventArgs)
+    Private Sub btCyronoStop_Click_1(sender As Object, e As EventArgs) Handles btCyronoStop.Click
         btCyronoStop.Visible = False
         webpanel.Visible = False
     End Sub
@@ -600,7 +600,7 @@ Partial Public Class enkel_dubbel_1
         webpanel.Visible = True
     End Sub
 
-    Private Sub btAan_Click(sender As Object, e As EventArgs)
+    Private Sub btAan_Click(sender As Object, e As EventArgs) Handles btAan.Click
         ' Exactly one of btAan and btUit, and one of aan and uit, is visible at any time; these
         ' two handlers swap them.
         btUit.Visible = True
@@ -609,15 +609,30 @@ Partial Public Class enkel_dubbel_1
         aan.Visible = False
     End Sub
 
-    Private Sub btUit_Click(sender As Object, e As EventArgs)
+    Private Sub btUit_Click(sender As Object, e As EventArgs) Handles btUit.Click
         btAan.Visible = True
         btUit.Visible = False
         uit.Visible = False
         aan.Visible = True
     End Sub
 
-    Private Sub mnRapport_Click(sender As Object, e As EventArgs)
+    Private Sub mnRapport_Click(sender As Object, e As EventArgs) Handles mnRapport.Click
         ProcessRapport.Start()
+    End Sub
+
+    Private Sub mn1_Click(sender As Object, e As EventArgs) Handles mn1.Click, mn2.Click, mn3.Click, mn4.Click, mn5.Click, mn6.Click, mn7.Click, mn8.Click
+        lbTel1.Text = If(sender Is mn1, "1+", "0")
+        lbTel2.Text = If(sender Is mn2, "1+", "0")
+        lbTel3.Text = If(sender Is mn3, "1+", "0")
+        lbTel4.Text = If(sender Is mn4, "1+", "0")
+        lbTel5.Text = If(sender Is mn5, "1+", "0")
+        lbTel6.Text = If(sender Is mn6, "1+", "0")
+        lbTel7.Text = If(sender Is mn7, "1+", "0")
+        lbTel8.Text = If(sender Is mn8, "1+", "0")
+    End Sub
+
+    Private Sub mnStop_Click(sender As Object, e As EventArgs) Handles mnStop.Click, btStop.Click
+        End
     End Sub
 
 End Class
