@@ -129,10 +129,6 @@ Partial Public Class deeltafels_3
             lbTel2.Text = "14"
             goed1a.Visible = True
             goedx.Visible = True
-        ElseIf lbTel2.Text = "14" Then
-            lbTel2.Text = "15"
-            goed2a.Visible = True
-            goedx.Visible = True
         ElseIf lbTel2.Text = "16" Then
             lbTel2.Text = "17"
             goed2a.Visible = True
@@ -227,8 +223,8 @@ Partial Public Class deeltafels_3
     End Sub
 
     Private Sub Klik4_Click_1(sender As Object, e As EventArgs) Handles Klik4.Click
-        ' lbTel2 goes from "14" to "15" on Klik0 or Klik3, and then from "15" to "16" here. Those
-        ' three steps span two buttons, so their order matters when reordering answers.
+        ' lbTel2 goes from "14" to "15" on Klik0, and then from "15" to "16" here. Those
+        ' steps span two buttons, so their order matters when reordering answers.
         If lbTel2.Text = "15" Then
             lbTel2.Text = "16"
             goed1a.Visible = True
