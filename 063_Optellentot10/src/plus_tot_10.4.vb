@@ -2,6 +2,201 @@ Partial Public Class plus_tot_10
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
+    ''' Same structure as Klik3, for the digit 0: the sums with 0 are 6 + 0 in set 1 and 5 + 0 in
+    ''' set 2. At step 33 a 0 for the first number shows raad5, as 5 does at step 13.
+    ''' </summary>
+    Private Sub Klik0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik0.Click
+        If lbTel1.Text = "32" Then
+            lbTel1.Text = "33"
+            hokpget.Text = "0"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel1.Text = "33" Then
+            hokrget1.Text = "?"
+            fout1.Visible = False
+            goed1.Visible = False
+            goed2.Visible = False
+            raad5.Visible = True
+        ElseIf lbTel1.Text = "34" Then
+            lbTel1.Text = "35"
+            hokrget2.Text = "0"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel1.Text = "36" Then
+            lbTel1.Text = "37"
+            hokrget3.Text = "0"
+            goed2.Visible = True
+            goedx.Visible = True
+
+        ElseIf lbTel2.Text = "62" Then
+            lbTel2.Text = "63"
+            get2.Text = "0"
+            clown8.Visible = True
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel2.Text = "63" Then
+            lbTel2.Text = "64"
+            get3.Text = "0"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel2.Text = "64" And get3.Text = "5" Then
+            lbTel2.Text = "65"
+            get4.Text = "0"
+            goed2.Visible = True
+            goedx.Visible = True
+
+        Else
+            fout1.Visible = True
+            foutx.Visible = True
+        End If
+        If aan.Visible = True Then
+            audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed1.wav"
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' No step of any set asks for a 1, so the 1 is always a wrong answer.
+    ''' </summary>
+    Private Sub Klik1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik1.Click
+        fout1.Visible = True
+        foutx.Visible = True
+        If aan.Visible = True Then
+            audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed1.wav"
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Same structure as Klik3, for the digit 2: 3 + 2 and 2 + 6 in set 1, 6 + 2 and 2 + 6 in set 2,
+    ''' 7 + 2 and 8 + 2 in set 3, 2 + 3, 5 + 2 and 2 + 4 in set 4 and 1 + 1 in set 5. At step 3 a 2
+    ''' for the first number shows raad5.
+    ''' </summary>
+    Private Sub Klik2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik2.Click
+        If lbTel1.Text = "2" Then
+            lbTel1.Text = "3"
+            hokpget.Text = "2"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel1.Text = "3" Then
+            hokrget1.Text = "?"
+            fout1.Visible = False
+            goed1.Visible = False
+            goed2.Visible = False
+            raad5.Visible = True
+        ElseIf lbTel1.Text = "4" Then
+            lbTel1.Text = "5"
+            hokrget2.Text = "2"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel1.Text = "6" Then
+            lbTel1.Text = "7"
+            hokrget3.Text = "2"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel1.Text = "41" Then
+            lbTel1.Text = "42"
+            hokbget.Text = "2"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel1.Text = "43" Then
+            lbTel1.Text = "44"
+            hokrget1.Text = "2"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel1.Text = "47" Then
+            lbTel1.Text = "48"
+            hokrget4.Text = "2"
+            goed1.Visible = True
+            goedx.Visible = True
+
+        ElseIf lbTel2.Text = "22" Then
+            lbTel2.Text = "23"
+            get2.Text = "2"
+            droef11.Visible = True
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel2.Text = "23" Then
+            lbTel2.Text = "24"
+            get3.Text = "2"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel2.Text = "24" And get3.Text = "6" Then
+            lbTel2.Text = "25"
+            get4.Text = "2"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel2.Text = "31" Then
+            lbTel2.Text = "32"
+            get1.Text = "2"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel2.Text = "33" Then
+            lbTel2.Text = "34"
+            get3.Text = "2"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel2.Text = "34" And get3.Text = "6" Then
+            lbTel2.Text = "35"
+            get4.Text = "2"
+            goed2.Visible = True
+            goedx.Visible = True
+
+        ElseIf lbTel3.Text = "42" Or lbTel3.Text = "82" Then
+            lbTel3.Text = Val(lbTel3.Text) + 1
+            lbTerm2.Text = "2"
+            goed2.Visible = True
+        ElseIf lbTel3.Text = "44" Or lbTel3.Text = "84" Then
+            lbTel3.Text = Val(lbTel3.Text) + 1
+            lbTerm3.Text = "2"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel3.Text = "47" Or lbTel3.Text = "87" Then
+            lbTel3.Text = Val(lbTel3.Text) + 1
+            lbSpl2.Text = "2"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel3.Text = "49" Or lbTel3.Text = "89" Then
+            lbTel3.Text = Val(lbTel3.Text) + 1
+            lbSpl3.Text = "2"
+            goed1.Visible = True
+            goedx.Visible = True
+
+        ElseIf lbTel4.Text = "13" Or lbTel4.Text = "53" Then
+            lbTel4.Text = Val(lbTel4.Text) + 1
+            spl4.Text = "2"
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel4.Text = "16" Or lbTel4.Text = "56" Then
+            lbTel4.Text = Val(lbTel4.Text) + 1
+            term4.Text = "2"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel4.Text = "32" Then
+            lbTel4.Text = "33"
+            spl3.Text = "2"
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel4.Text = "35" Then
+            lbTel4.Text = "36"
+            term3.Text = "2"
+            goed1.Visible = True
+            goedx.Visible = True
+
+        ElseIf lbTel5.Text = "19" Then
+            lbTel5.Text = "20"
+            somy.Text = "2"
+            E19.Text = "2"
+            goed0.Visible = True
+            goedx.Visible = True
+        Else
+            fout1.Visible = True
+            foutx.Visible = True
+        End If
+        If aan.Visible = True Then
+            audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed1.wav"
+        End If
+    End Sub
+
+    ''' <summary>
     ''' Every accepted press here writes "3". Branch order matters: lbTel1 is tested first, then
     ''' lbTel2 to lbTel5, and only the first match runs.
     ''' </summary>
