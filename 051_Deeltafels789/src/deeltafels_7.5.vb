@@ -26,10 +26,6 @@ Partial Public Class deeltafels_7
             lbTel6.Text = "19"
             goed2a.Visible = True
             goedx.Visible = True
-        ElseIf lbTel8.Text = "20" Then
-            lbTel8.Text = "21"
-            goed3a.Visible = True
-            goedx.Visible = True
         Else
             ' A wrong digit changes no counter. The pupil stays on the same step and can press
             ' again, and every counter keeps its text.
