@@ -6,7 +6,7 @@ Partial Public Class voetbalwedstrijd
     ''' branch runs. If several counters hold a value listed here at once, for example lbTel1,
     ''' lbTel2 and lbTel3 all at "29", only lbTel1 advances and the others keep waiting at 29.
     ''' </summary>
-    Private Sub lb5a_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub lb5a_Click(sender As System.Object, e As System.EventArgs) Handles lb5a.Click
         ' zegt of punten 1 bij de winnaar moeten
         'eerste groep
         If lbTel1.Text = "1" Then
@@ -140,7 +140,7 @@ Partial Public Class voetbalwedstrijd
     ''' This handler follows the same first-match order as lb5a_Click. Here lbTel2 "21", lbTel3 "21"
     ''' and lbTel4 "21" share a value, so the lowest group with that value wins.
     ''' </summary>
-    Private Sub lb6a_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub lb6a_Click(sender As System.Object, e As System.EventArgs) Handles lb6a.Click
         '1e groep
         If lbTel1.Text = "11" Then
             lbTel1.Text = "12"
@@ -268,7 +268,7 @@ Partial Public Class voetbalwedstrijd
         End If
     End Sub
     ' hier ook getal en keuze doorgeven
-    Private Sub lb7a_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub lb7a_Click(sender As System.Object, e As System.EventArgs) Handles lb7a.Click
         ' groep 1 
         If lbTel1.Text = "20" Then
             ' lbTel1 "20" and lbTel2 "20" both match this card. When both hold 20, lbTel1 advances
@@ -400,7 +400,7 @@ Partial Public Class voetbalwedstrijd
     ''' Branches again run in group order. lbTel5 and lbTel6 are only tested after every lbTel1 to
     ''' lbTel4 value here has failed to match.
     ''' </summary>
-    Private Sub lb8a_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub lb8a_Click(sender As System.Object, e As System.EventArgs) Handles lb8a.Click
         'groep 1
         If lbTel1.Text = "2" Then
             lbTel1.Text = "3"
@@ -511,7 +511,7 @@ Partial Public Class voetbalwedstrijd
     ''' lbTel1 "13" here follows lb10a_Click moving lbTel1 from "12" to "13". This card is the third
     ''' pick in that run.
     ''' </summary>
-    Private Sub lb9a_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub lb9a_Click(sender As System.Object, e As System.EventArgs) Handles lb9a.Click
         'groep 1
         If lbTel1.Text = "7" Then
             lbTel1.Text = "8"
@@ -628,7 +628,7 @@ Partial Public Class voetbalwedstrijd
         End If
     End Sub
     ' laatste keuze bijtelen
-    Private Sub lb10a_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub lb10a_Click(sender As System.Object, e As System.EventArgs) Handles lb10a.Click
         'groep 1
         If lbTel1.Text = "9" Then
             ' Group 6 runs "20" to "21" through lb6a_Click and then "21" to "22" through this

@@ -7,7 +7,7 @@ Partial Public Class voetbalwedstrijd
     ''' click writes the next step, so counters only move forward on correct answers. A wrong click
     ''' does not change any counter.
     ''' </summary>
-    Private Sub lb11a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb11a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb11a.Click
         ' The branches are tried in order, and the first counter that matches wins. If two
         ' counters happen to show matching steps at once, only the earlier counter (the lower
         ' lbTel number) advances.
@@ -172,7 +172,7 @@ Partial Public Class voetbalwedstrijd
     ''' <summary>
     ''' Same counter scheme as lb11a_Click, with its own set of accepted steps per counter.
     ''' </summary>
-    Private Sub lb12a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb12a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb12a.Click
         ' The branches are again tried in order, so on a tie the earlier counter (the lower lbTel
         ' number) takes the click.
         If lbTel1.Text = "5" Then
@@ -323,7 +323,7 @@ Partial Public Class voetbalwedstrijd
     ''' only accepts "N-" and moves it to "N+1". Any other state shows the wrong feedback and leaves
     ''' lbTel7 unchanged.
     ''' </summary>
-    Private Sub voor1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub voor1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles voor1.Click
         If lbTel7.Text = "4" Then
             lbTel7.Text = "4-"
             voor1.Visible = False
@@ -340,7 +340,7 @@ Partial Public Class voetbalwedstrijd
     ''' Worked example: with lbTel7 at "1", this click sets "1-" and puts "auto" in deel1. na9 then
     ''' accepts "1-", sets "2" and puts "bus" in deel2.
     ''' </summary>
-    Private Sub voor2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub voor2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles voor2.Click
         If lbTel7.Text = "1" Then
             lbTel7.Text = "1-"
             voor2.Visible = False
@@ -353,7 +353,7 @@ Partial Public Class voetbalwedstrijd
         End If
     End Sub
 
-    Private Sub voor3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub voor3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles voor3.Click
         If lbTel7.Text = "12" Then
             lbTel7.Text = "12-"
             voor3.Visible = False
@@ -366,7 +366,7 @@ Partial Public Class voetbalwedstrijd
         End If
     End Sub
 
-    Private Sub voor4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub voor4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles voor4.Click
         If lbTel7.Text = "8" Then
             lbTel7.Text = "8-"
             voor4.Visible = False
@@ -380,7 +380,7 @@ Partial Public Class voetbalwedstrijd
     End Sub
 
 
-    Private Sub voor5_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub voor5_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles voor5.Click
         If lbTel7.Text = "11" Then
             lbTel7.Text = "11-"
             voor5.Visible = False
@@ -393,7 +393,7 @@ Partial Public Class voetbalwedstrijd
         End If
     End Sub
 
-    Private Sub voor6_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub voor6_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles voor6.Click
         If lbTel7.Text = "6" Then
             lbTel7.Text = "6-"
             voor6.Visible = False
@@ -406,7 +406,7 @@ Partial Public Class voetbalwedstrijd
         End If
     End Sub
 
-    Private Sub voor7_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub voor7_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles voor7.Click
         If lbTel7.Text = "5" Then
             lbTel7.Text = "5-"
             voor7.Visible = False
@@ -419,7 +419,7 @@ Partial Public Class voetbalwedstrijd
         End If
     End Sub
 
-    Private Sub voor8_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub voor8_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles voor8.Click
         If lbTel7.Text = "14" Then
             lbTel7.Text = "14-"
             voor8.Visible = False
@@ -432,7 +432,7 @@ Partial Public Class voetbalwedstrijd
         End If
     End Sub
 
-    Private Sub voor9_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub voor9_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles voor9.Click
         If lbTel7.Text = "15" Then
             lbTel7.Text = "15-"
             voor9.Visible = False
@@ -449,12 +449,12 @@ Partial Public Class voetbalwedstrijd
     ''' No lbTel7 value is ever accepted here. This half always gives the wrong feedback and never
     ''' advances the sequence.
     ''' </summary>
-    Private Sub voor10_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub voor10_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles voor10.Click
         foutx.Visible = True
         fout1.Visible = True
     End Sub
 
-    Private Sub voor11_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub voor11_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles voor11.Click
         If lbTel7.Text = "3" Then
             lbTel7.Text = "3-"
             voor11.Visible = False
@@ -467,7 +467,7 @@ Partial Public Class voetbalwedstrijd
         End If
     End Sub
 
-    Private Sub voor12_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub voor12_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles voor12.Click
         If lbTel7.Text = "2" Then
             lbTel7.Text = "2-"
             voor12.Visible = False
@@ -480,7 +480,7 @@ Partial Public Class voetbalwedstrijd
         End If
     End Sub
 
-    Private Sub voor13_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub voor13_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles voor13.Click
         If lbTel7.Text = "9" Then
             lbTel7.Text = "9-"
             voor13.Visible = False
@@ -493,7 +493,7 @@ Partial Public Class voetbalwedstrijd
         End If
     End Sub
 
-    Private Sub voor14_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub voor14_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles voor14.Click
         If lbTel7.Text = "10" Then
             lbTel7.Text = "10-"
             voor14.Visible = False
@@ -510,7 +510,7 @@ Partial Public Class voetbalwedstrijd
         End If
     End Sub
 
-    Private Sub voor15_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub voor15_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles voor15.Click
         If lbTel7.Text = "7" Then
             lbTel7.Text = "7-"
             voor15.Visible = False
@@ -523,7 +523,7 @@ Partial Public Class voetbalwedstrijd
         End If
     End Sub
 
-    Private Sub voor16_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub voor16_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles voor16.Click
         If lbTel7.Text = "13" Then
             lbTel7.Text = "13-"
             voor16.Visible = False
@@ -540,7 +540,7 @@ Partial Public Class voetbalwedstrijd
     ''' Accepts only the text written by voor15 ("7-"), so "zieken" must be placed before "wagen". A
     ''' correct match moves the sequence on to word 8.
     ''' </summary>
-    Private Sub na1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub na1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles na1.Click
         If lbTel7.Text = "7-" Then
             lbTel7.Text = "8"
             na1.Visible = False
@@ -553,7 +553,7 @@ Partial Public Class voetbalwedstrijd
         End If
     End Sub
 
-    Private Sub na2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub na2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles na2.Click
         If lbTel7.Text = "2-" Then
             lbTel7.Text = "3"
             na2.Visible = False
@@ -566,7 +566,7 @@ Partial Public Class voetbalwedstrijd
         End If
     End Sub
 
-    Private Sub na3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub na3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles na3.Click
         If lbTel7.Text = "3-" Then
             lbTel7.Text = "4"
             na3.Visible = False
@@ -579,7 +579,7 @@ Partial Public Class voetbalwedstrijd
         End If
     End Sub
 
-    Private Sub na4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub na4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles na4.Click
         If lbTel7.Text = "13-" Then
             lbTel7.Text = "14"
             na4.Visible = False
@@ -592,7 +592,7 @@ Partial Public Class voetbalwedstrijd
         End If
     End Sub
 
-    Private Sub na5_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub na5_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles na5.Click
         If lbTel7.Text = "6-" Then
             lbTel7.Text = "7"
             na5.Visible = False
@@ -605,7 +605,7 @@ Partial Public Class voetbalwedstrijd
         End If
     End Sub
 
-    Private Sub na6_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub na6_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles na6.Click
         If lbTel7.Text = "9-" Then
             lbTel7.Text = "10"
             na6.Visible = False
@@ -618,7 +618,7 @@ Partial Public Class voetbalwedstrijd
         End If
     End Sub
 
-    Private Sub na7_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub na7_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles na7.Click
         If lbTel7.Text = "10-" Then
             lbTel7.Text = "11"
             na7.Visible = False
@@ -635,7 +635,7 @@ Partial Public Class voetbalwedstrijd
     ''' Closes word 15 ("televisie" + "toestel") and leaves lbTel7 at "16". No voor handler here
     ''' accepts "16".
     ''' </summary>
-    Private Sub na8_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub na8_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles na8.Click
         If lbTel7.Text = "15-" Then
             lbTel7.Text = "16"
             na8.Visible = False
@@ -648,7 +648,7 @@ Partial Public Class voetbalwedstrijd
         End If
     End Sub
 
-    Private Sub na9_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub na9_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles na9.Click
         If lbTel7.Text = "1-" Then
             lbTel7.Text = "2"
             na9.Visible = False
@@ -661,7 +661,7 @@ Partial Public Class voetbalwedstrijd
         End If
     End Sub
 
-    Private Sub na10_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub na10_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles na10.Click
         If lbTel7.Text = "5-" Then
             lbTel7.Text = "6"
             na10.Visible = False
@@ -674,7 +674,7 @@ Partial Public Class voetbalwedstrijd
         End If
     End Sub
 
-    Private Sub na11_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub na11_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles na11.Click
         If lbTel7.Text = "14-" Then
             lbTel7.Text = "15"
             na11.Visible = False
@@ -687,7 +687,7 @@ Partial Public Class voetbalwedstrijd
         End If
     End Sub
 
-    Private Sub na12_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub na12_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles na12.Click
         If lbTel7.Text = "12-" Then
             lbTel7.Text = "13"
             na12.Visible = False
@@ -700,7 +700,7 @@ Partial Public Class voetbalwedstrijd
         End If
     End Sub
 
-    Private Sub na13_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub na13_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles na13.Click
         If lbTel7.Text = "4-" Then
             lbTel7.Text = "5"
             na13.Visible = False
@@ -713,7 +713,7 @@ Partial Public Class voetbalwedstrijd
         End If
     End Sub
 
-    Private Sub na14_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub na14_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles na14.Click
         If lbTel7.Text = "8-" Then
             lbTel7.Text = "9"
             na14.Visible = False
@@ -726,7 +726,7 @@ Partial Public Class voetbalwedstrijd
         End If
     End Sub
 
-    Private Sub na15_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub na15_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles na15.Click
         If lbTel7.Text = "11-" Then
             lbTel7.Text = "12"
             na15.Visible = False
@@ -742,16 +742,16 @@ Partial Public Class voetbalwedstrijd
     ''' <summary>
     ''' Like voor10, this half has no accepting state and never changes lbTel7.
     ''' </summary>
-    Private Sub na16_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub na16_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles na16.Click
         foutx.Visible = True
         fout1.Visible = True
     End Sub
 
     ''' <summary>
-    ''' The author panel opens only while the name panel or Panel1 is visible. After a name is
-    ''' accepted, btSluit hides both, so from then on this menu item does nothing.
+    ''' The author panel opens only while the name panel or Panel1 (the words of exercises 1 to 6)
+    ''' is visible; during exercise 7 this menu item does nothing.
     ''' </summary>
-    Private Sub mnAuteur_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnAuteur_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnAuteur.Click
         If naampanel.Visible = True Then
             btSluiten.Visible = True
             infopanel.Visible = True
@@ -763,7 +763,7 @@ Partial Public Class voetbalwedstrijd
         End If
     End Sub
 
-    Private Sub btSluiten_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btSluiten_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSluiten.Click
         ' These are string comparisons, not numeric ones. "1+", "10" and any text sorting at or
         ' after "1" take the first branch, and "0" takes the second. Both branches close the same
         ' panels. An empty counter matches neither branch and leaves the panels open.
@@ -778,7 +778,7 @@ Partial Public Class voetbalwedstrijd
         End If
     End Sub
 
-    Private Sub btSluit_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btSluit_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSluit.Click
         ' The first name passes only if it matches none of the listed refused words. The
         ' comparisons are exact string comparisons, so only the spellings written here are
         ' refused; any other casing, or added spaces, passes. The family name only has to be
@@ -813,7 +813,7 @@ Partial Public Class voetbalwedstrijd
     End Sub
 
 
-    Private Sub btOK_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btOK_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btOK.Click
         Raad.Visible = False
         btOK.Visible = False
         ' Focus moves to the family name only when a first name was typed. With an empty first
@@ -822,21 +822,21 @@ Partial Public Class voetbalwedstrijd
             tbFam.Focus()
         End If
     End Sub
-    Private Sub mnWebstek_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub mnWebstek_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnWebstek.Click
         ' The address is read from tbCyrono at the moment of the click, so changing that text box
         ' changes the page that opens.
         Cyrono.Navigate(tbCyrono.Text)
         btCyronoStop.Visible = True
         webpanel.Visible = True
     End Sub
-    Private Sub btCyronoStop_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btCyronoStop_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btCyronoStop.Click
         btCyronoStop.Visible = False
         webpanel.Visible = False
     End Sub
     ''' <summary>
     ''' Same steps as mnWebstek_Click, so the button and the menu item open the same view.
     ''' </summary>
-    Private Sub webstek_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub webstek_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles webstek.Click
         Cyrono.Navigate(tbCyrono.Text)
         btCyronoStop.Visible = True
         webpanel.Visible = True
@@ -845,7 +845,7 @@ Partial Public Class voetbalwedstrijd
     ''' This handler only switches to the "uit" state. It sets both buttons and both indicators, so
     ''' exactly one of each pair stays visible.
     ''' </summary>
-    Private Sub btAan_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btAan_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btAan.Click
         btUit.Visible = True
         btAan.Visible = False
         uit.Visible = True
