@@ -290,11 +290,10 @@ Partial Public Class TE_plus_TE_mb
     End Sub
 
     ''' <summary>
-    ''' This has no Handles clause, so it runs only once it is attached with AddHandler. Each of lb1
-    ''' to lb10 checks lbTel7 first and falls back to lbTel8 only when lbTel7 matches none of its
-    ''' values.
+    ''' Each of lb1 to lb10 checks lbTel7 first and falls back to lbTel8 only when lbTel7 matches
+    ''' none of its values.
     ''' </summary>
-    Private Sub lb1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb1.Click
         'Buurvrouw1
         If lbTel7.Text = ("1") Then
             ' For both lbTel7 and lbTel8, every value from 1 to 9, 11 to 19 and 21 to 29 is
@@ -339,7 +338,7 @@ Partial Public Class TE_plus_TE_mb
 
     End Sub
 
-    Private Sub lb2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb2.Click
         'Brievenbus
         If lbTel7.Text = ("4") Then
             lbTel7.Text = ("5")
@@ -379,7 +378,7 @@ Partial Public Class TE_plus_TE_mb
         If aan.Visible = True Then audio.URL = ("C:\Cyrono-cd\Geluiden\Media\goed3.wav")
     End Sub
 
-    Private Sub lb3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb3.Click
         'Buurvrouw2
         If lbTel7.Text = ("2") Then
             lbTel7.Text = ("3")
@@ -419,7 +418,7 @@ Partial Public Class TE_plus_TE_mb
         If aan.Visible = True Then audio.URL = ("C:\Cyrono-cd\Geluiden\Media\goed3.wav")
     End Sub
 
-    Private Sub lb4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb4.Click
         'Deur
         If lbTel7.Text = ("17") Then
             lbTel7.Text = ("18")
@@ -449,7 +448,7 @@ Partial Public Class TE_plus_TE_mb
         If aan.Visible = True Then audio.URL = ("C:\Cyrono-cd\Geluiden\Media\goed3.wav")
     End Sub
 
-    Private Sub lb5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb5.Click
         'Buurvrouw3
         If lbTel7.Text = ("3") Then
             lbTel7.Text = ("4")
@@ -489,7 +488,7 @@ Partial Public Class TE_plus_TE_mb
         If aan.Visible = True Then audio.URL = ("C:\Cyrono-cd\Geluiden\Media\goed3.wav")
     End Sub
 
-    Private Sub lb6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb6.Click
         'Jo
         If lbTel7.Text = ("8") Then
             lbTel7.Text = ("9")
@@ -531,7 +530,7 @@ Partial Public Class TE_plus_TE_mb
         If aan.Visible = True Then audio.URL = ("C:\Cyrono-cd\Geluiden\Media\goed3.wav")
     End Sub
 
-    Private Sub lb7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb7.Click
         'Henk
         If lbTel7.Text = ("9") Then
             lbTel7.Text = ("10")
@@ -574,7 +573,7 @@ Partial Public Class TE_plus_TE_mb
 
     End Sub
 
-    Private Sub lb8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb8.Click
         'Untersocher
         If lbTel7.Text = ("6") Then
             lbTel7.Text = ("7")
@@ -615,7 +614,7 @@ Partial Public Class TE_plus_TE_mb
 
     End Sub
 
-    Private Sub lb9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb9.Click
         'Buurman
         If lbTel7.Text = ("5") Then
             ' Only step 5 of either label counts here. In the 11 to 19 and 21 to 29 runs, a click
@@ -637,7 +636,7 @@ Partial Public Class TE_plus_TE_mb
         If aan.Visible = True Then audio.URL = ("C:\Cyrono-cd\Geluiden\Media\goed3.wav")
     End Sub
 
-    Private Sub lb10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb10.Click
         'Bloemenvrouw1
         If lbTel7.Text = ("7") Then
             lbTel7.Text = ("8")

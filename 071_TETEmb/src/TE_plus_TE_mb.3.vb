@@ -114,7 +114,7 @@ Partial Public Class TE_plus_TE_mb
     ''' <summary>
     ''' This marks lbTel9 by the same one-of-nine rule as the handlers above.
     ''' </summary>
-    Private Sub mn9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mn9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn9.Click
         lbTel1.Text = "0"
         lbTel2.Text = "0"
         lbTel3.Text = "0"
