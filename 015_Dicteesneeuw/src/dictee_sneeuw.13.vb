@@ -289,7 +289,7 @@ Partial Public Class dictee_sneeuw
     ''' </summary>
     Private Sub puz9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles puz9.Click
         If lbTel1.Text = "178" Then
-            lbTel1.Text = "179" : puz8a.Text = "l" : fout1.Visible = False : raad3.Visible = False
+            lbTel1.Text = "179" : puz8a.Text = "r" : fout1.Visible = False : raad3.Visible = False
         Else
             fout1.Visible = True : foutx.Visible = True
         End If

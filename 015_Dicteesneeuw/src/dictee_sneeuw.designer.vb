@@ -1,5 +1,18 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class dictee_sneeuw
     Inherits System.Windows.Forms.Form
+
+    'Formulier overschrijft de verwijderingsprocedure om de componentenlijst op te schonen.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Vereist door de Windows-vormontwerpfunctie
+    Private components As System.ComponentModel.IContainer
 
     'OPMERKING: de volgende procedure is vereist door de Windows-vormontwerpfunctie
     'Kan worden gewijzigd via Windows-vormontwerpfunctie.  
