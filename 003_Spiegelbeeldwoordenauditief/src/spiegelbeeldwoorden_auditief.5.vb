@@ -756,7 +756,7 @@ Partial Public Class spiegelbeeldwoorden_auditief
     ''' The address is read from tbCyrono on every click, so changing that text box changes where
     ''' the next click goes.
     ''' </summary>
-    Private Sub mnWebstek_Click(sender As System.Object, e As System.EventArgs) Handles mnWebstek.Click
+    Private Sub mnWebstek_Click(sender As System.Object, e As System.EventArgs) Handles mnWebstek.Click, webstek.Click
         '---start opgeven van web adres----
         'webadres is in textbox Cyrono staat >tbCyrono
         Cyrono.Navigate(tbCyrono.Text)
@@ -767,6 +767,29 @@ Partial Public Class spiegelbeeldwoorden_auditief
         '------------------einde opgeven web adres---------------
 
 
+    End Sub
+
+    Private Sub btRapport_Click(sender As System.Object, e As System.EventArgs) Handles btRapport.Click
+        ProcessRapport.Start()
+    End Sub
+
+    Private Sub btAan_Click(sender As System.Object, e As System.EventArgs) Handles btAan.Click
+        btUit.Visible = True
+        btAan.Visible = False
+        uit.Visible = True
+        aan.Visible = False
+    End Sub
+
+    Private Sub btUit_Click(sender As System.Object, e As System.EventArgs) Handles btUit.Click
+        btAan.Visible = True
+        btUit.Visible = False
+        uit.Visible = False
+        aan.Visible = True
+    End Sub
+
+    Private Sub btCyronoStop_Click(sender As System.Object, e As System.EventArgs) Handles btCyronoStop.Click
+        btCyronoStop.Visible = False
+        webpanel.Visible = False
     End Sub
 
 End Class
