@@ -834,4 +834,43 @@ Partial Public Class spiegelbeeldwoorden
             auteurspanel.Visible = False      'dit paneel dient niet meer
         End If
     End Sub
+    Private Sub btSluit_Click(sender As Object, e As EventArgs) Handles btSluit.Click
+        If tbNaam.Text <> "" And tbFam.Text <> "" Then
+            naampanel.Visible = False
+            lbEv2.Text = tbNaam.Text & " !"
+            lbTel1.Text = "1+"
+        Else
+            btOK.Visible = True
+            Raad.Visible = True
+        End If
+    End Sub
+    Private Sub btOK_Click(sender As Object, e As EventArgs) Handles btOK.Click
+        Raad.Visible = False
+        btOK.Visible = False
+        If tbNaam.Text <> "" Then tbFam.Focus()
+    End Sub
+    Private Sub webstek_Click(sender As Object, e As EventArgs) Handles webstek.Click, mnWebstek.Click
+        Cyrono.Navigate(tbCyrono.Text)
+        btCyronoStop.Visible = True
+        webpanel.Visible = True
+    End Sub
+    Private Sub btAan_Click(sender As Object, e As EventArgs) Handles btAan.Click
+        btUit.Visible = True
+        btAan.Visible = False
+        uit.Visible = True
+        aan.Visible = False
+    End Sub
+    Private Sub btUit_Click(sender As Object, e As EventArgs) Handles btUit.Click
+        btAan.Visible = True
+        btUit.Visible = False
+        uit.Visible = False
+        aan.Visible = True
+    End Sub
+    Private Sub mnRapport_Click(sender As Object, e As EventArgs) Handles mnRapport.Click
+        ProcessRapport.Start()
+    End Sub
+    Private Sub btCyronoStop_Click(sender As Object, e As EventArgs) Handles btCyronoStop.Click
+        btCyronoStop.Visible = False
+        webpanel.Visible = False
+    End Sub
 End Class

@@ -7,7 +7,7 @@ Partial Public Class PuzzleForm
     ''' chain lets one click advance at most one slot, and AnswerSlot5 is tested before AnswerSlot7
     ''' and AnswerSlot8.
     ''' </summary>
-    Private Sub puz5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles puz5.Click
+    Private Sub puz5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PuzzleLabel5.Click
 
         ' Each step is the slot text compared as a string. "26-" and "26" are different states,
         ' and any change to the exact text makes the step unmatchable.

@@ -7,7 +7,7 @@ Partial Public Class PuzzleForm
     ''' listed value, writes that step's letter into one puzzle label, advances the counter and
     ''' updates the marks. sender and e are not used.
     ''' </summary>
-    Private Sub puz1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles puz1.Click
+    Private Sub puz1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Puzzle1Label.Click
 
         ' Everything below is one If/ElseIf chain, so a click runs at most one branch: the first
         ' one whose slot counter holds the listed value. Slot 1 is tested before slots 2, 4, 5, 7

@@ -7,7 +7,7 @@ Partial Public Class PuzzleForm
     ''' a fixed order: AnswerSlot1, 2, 4, 5, 7, then 8. Only the first matching branch runs. If
     ''' nothing matches, the click counts as wrong. The sound check at the end runs on every click.
     ''' </summary>
-    Private Sub puz2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles puz2.Click
+    Private Sub puz2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Puzzle2Label.Click
         ' The slot order is a precedence rule. If AnswerSlot1 holds a value listed here, such as
         ' "19", the AnswerSlot2 "19" branch is never reached in that click, even when AnswerSlot2
         ' also holds "19". Moving a slot's block changes which word advances.

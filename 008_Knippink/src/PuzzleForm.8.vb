@@ -12,7 +12,7 @@ Partial Public Class PuzzleForm
     ''' slot's block the tested values are all distinct, so their order there does not matter.
     ''' Moving a whole block does change which counter a click drives.
     ''' </summary>
-    Private Sub puz3_Click(sender As Object, e As EventArgs) Handles puz3.Click
+    Private Sub puz3_Click(sender As Object, e As EventArgs) Handles Puzzle3Label.Click
         ' Matching is exact string equality on the label text, so "5", " 5" and "05" are three
         ' different states. Counters must be written back in exactly this form, or later tests
         ' will not fire. Worked example: with AnswerSlot1 at "4", a click puts "p" in

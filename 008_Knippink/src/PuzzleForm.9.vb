@@ -8,7 +8,7 @@ Partial Public Class PuzzleForm
     ''' AnswerSlot1 at "2" writes "n", at "20" it writes "s", and at "89" it writes "k". After the
     ''' chain, the sound check at the end runs on every click.
     ''' </summary>
-    Private Sub puz4_Click(sender As System.Object, e As System.EventArgs) Handles puz4.Click
+    Private Sub puz4_Click(sender As System.Object, e As System.EventArgs) Handles Puzzle4Label.Click
         ' AnswerSlot1 is checked before every other slot, so it wins any tie. If AnswerSlot1,
         ' AnswerSlot2 and AnswerSlot7 all hold "11", only AnswerSlot1 advances, and PuzzleLabel3A
         ' gets "o" rather than "r". A slot whose text matches none of its steps, including an

@@ -68,7 +68,7 @@ Partial Public Class PuzzleForm
     Friend WithEvents punten As System.Windows.Forms.Panel
     ''' <summary>
     ''' These ten labels form the row that the level menu handlers write. The row runs from
-    ''' AnswerSlot1 to AnswerSlot10, with lbTel2, CountLabel3, CountLabel6 and CountLabel9 in
+    ''' AnswerSlot1 to AnswerSlot10, with AnswerSlot2, CountLabel3, CountLabel6 and CountLabel9 in
     ''' between. The number at the end of each name gives its place in the row, whatever the prefix
     ''' says.
     ''' </summary>
@@ -83,7 +83,6 @@ Partial Public Class PuzzleForm
     Friend WithEvents OperationCountLabel As System.Windows.Forms.Label
     Friend WithEvents AnswerSlot1 As System.Windows.Forms.Label
     Friend WithEvents Label52 As System.Windows.Forms.Label
-    Friend WithEvents lbTel2 As System.Windows.Forms.Label
     Friend WithEvents CountLabel3 As System.Windows.Forms.Label
     Friend WithEvents Label55 As System.Windows.Forms.Label
     Friend WithEvents TotalCountLabel As System.Windows.Forms.Label
@@ -96,9 +95,9 @@ Partial Public Class PuzzleForm
     ''' level handler sets every label it touches itself, so renaming a row label or changing the
     ''' marker text means editing all nine handlers.
     ''' </summary>
-    Private Sub mn1_Click(sender As Object, e As EventArgs) Handles mn1.Click
+    Private Sub mn1_Click(sender As Object, e As EventArgs) Handles MenuItem1.Click
         AnswerSlot1.Text = "1+"
-        lbTel2.Text = "0"
+        AnswerSlot2.Text = "0"
         CountLabel3.Text = "0"
         AnswerSlot4.Text = "0"
         AnswerSlot5.Text = "0"
@@ -110,11 +109,11 @@ Partial Public Class PuzzleForm
     End Sub
 
     ''' <summary>
-    ''' Level two marks the second place, lbTel2, and writes "0" to the rest of the row.
+    ''' Level two marks the second place, AnswerSlot2, and writes "0" to the rest of the row.
     ''' </summary>
-    Private Sub mn2_Click(sender As Object, e As EventArgs) Handles mn2.Click
+    Private Sub mn2_Click(sender As Object, e As EventArgs) Handles MenuItem2.Click
         AnswerSlot1.Text = "0"
-        lbTel2.Text = "1+"
+        AnswerSlot2.Text = "1+"
         CountLabel3.Text = "0"
         AnswerSlot4.Text = "0"
         AnswerSlot5.Text = "0"
@@ -128,9 +127,9 @@ Partial Public Class PuzzleForm
     ''' <summary>
     ''' Level three marks the third place, CountLabel3.
     ''' </summary>
-    Private Sub mn3_Click(sender As Object, e As EventArgs) Handles mn3.Click
+    Private Sub mn3_Click(sender As Object, e As EventArgs) Handles MenuItem3.Click
         AnswerSlot1.Text = "0"
-        lbTel2.Text = "0"
+        AnswerSlot2.Text = "0"
         CountLabel3.Text = "1+"
         AnswerSlot4.Text = "0"
         AnswerSlot5.Text = "0"
@@ -144,9 +143,9 @@ Partial Public Class PuzzleForm
     ''' <summary>
     ''' Level four marks the fourth place, AnswerSlot4.
     ''' </summary>
-    Private Sub mn4_Click(sender As Object, e As EventArgs) Handles mn4.Click
+    Private Sub mn4_Click(sender As Object, e As EventArgs) Handles MenuItem4.Click
         AnswerSlot1.Text = "0"
-        lbTel2.Text = "0"
+        AnswerSlot2.Text = "0"
         CountLabel3.Text = "0"
         AnswerSlot4.Text = "1+"
         AnswerSlot5.Text = "0"
@@ -160,9 +159,9 @@ Partial Public Class PuzzleForm
     ''' <summary>
     ''' Level five marks the fifth place, AnswerSlot5.
     ''' </summary>
-    Private Sub mn5_Click(sender As Object, e As EventArgs) Handles mn5.Click
+    Private Sub mn5_Click(sender As Object, e As EventArgs) Handles MenuItem5.Click
         AnswerSlot1.Text = "0"
-        lbTel2.Text = "0"
+        AnswerSlot2.Text = "0"
         CountLabel3.Text = "0"
         AnswerSlot4.Text = "0"
         AnswerSlot5.Text = "1+"
@@ -176,9 +175,9 @@ Partial Public Class PuzzleForm
     ''' <summary>
     ''' Level six marks the sixth place, CountLabel6.
     ''' </summary>
-    Private Sub mn6_Click(sender As Object, e As EventArgs) Handles mn6.Click
+    Private Sub mn6_Click(sender As Object, e As EventArgs) Handles MenuItem6.Click
         AnswerSlot1.Text = "0"
-        lbTel2.Text = "0"
+        AnswerSlot2.Text = "0"
         CountLabel3.Text = "0"
         AnswerSlot4.Text = "0"
         AnswerSlot5.Text = "0"
@@ -191,9 +190,9 @@ Partial Public Class PuzzleForm
     ''' <summary>
     ''' Level seven marks the seventh place, AnswerSlot7.
     ''' </summary>
-    Private Sub mn7_Click(sender As Object, e As EventArgs) Handles mn7.Click
+    Private Sub mn7_Click(sender As Object, e As EventArgs) Handles MenuItem7.Click
         AnswerSlot1.Text = "0"
-        lbTel2.Text = "0"
+        AnswerSlot2.Text = "0"
         CountLabel3.Text = "0"
         AnswerSlot4.Text = "0"
         AnswerSlot5.Text = "0"
@@ -207,9 +206,9 @@ Partial Public Class PuzzleForm
     ''' <summary>
     ''' Level eight marks the eighth place, AnswerSlot8.
     ''' </summary>
-    Private Sub mn8_Click(sender As Object, e As EventArgs) Handles mn8.Click
+    Private Sub mn8_Click(sender As Object, e As EventArgs) Handles MenuItem8.Click
         AnswerSlot1.Text = "0"
-        lbTel2.Text = "0"
+        AnswerSlot2.Text = "0"
         CountLabel3.Text = "0"
         AnswerSlot4.Text = "0"
         AnswerSlot5.Text = "0"
@@ -224,9 +223,9 @@ Partial Public Class PuzzleForm
     ''' Level nine marks the ninth place, CountLabel9. No menu handler here ever writes "1+" to the
     ''' tenth label, AnswerSlot10.
     ''' </summary>
-    Private Sub mn9_Click(sender As Object, e As EventArgs) Handles mn9.Click
+    Private Sub mn9_Click(sender As Object, e As EventArgs) Handles MenuItem9.Click
         AnswerSlot1.Text = "0"
-        lbTel2.Text = "0"
+        AnswerSlot2.Text = "0"
         CountLabel3.Text = "0"
         AnswerSlot4.Text = "0"
         AnswerSlot5.Text = "0"
