@@ -7,7 +7,7 @@ Partial Public Class plus_min_10
     ''' answer into that step's field and moves the counter on. Matching is plain string equality,
     ''' so the counters must hold bare integers such as "21", never "021" or " 21".
     ''' </summary>
-    Private Sub lb7x_Click(sender As Object, e As EventArgs)
+    Private Sub lb7x_Click(sender As Object, e As EventArgs) Handles lb7x.Click
         ' Branches are tested top to bottom and only the first match runs. lbTel5 steps therefore
         ' win over the hint and over every lbTel6 step, even when both counters hold a listed
         ' value.

@@ -1,7 +1,7 @@
 Partial Public Class plus_min_10
     Inherits System.Windows.Forms.Form
 
-    Private Sub btOef1a_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btOef1a_Click(sender As System.Object, e As System.EventArgs) Handles btOef1a.Click
         ' And binds tighter than Or, so this reads (Visible and lbTel1 > 0) or (Visible and lbTel4
         ' > 0). And and Or do not short-circuit, and comparing Text with 0 converts it to a
         ' number. So lbTel1 and lbTel4 must hold numeric text on every click, even when the button
@@ -95,7 +95,7 @@ Partial Public Class plus_min_10
         End If
     End Sub
 
-    Private Sub btOef1b_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btOef1b_Click(sender As System.Object, e As System.EventArgs) Handles btOef1b.Click
         ' This follows the same pattern as btOef1a: this block hides btOef1b, so the lbTel6 block
         ' below runs only if this one did not. It clears only the boxes that the lbTel6 tables
         ' fill with numbers and leaves the blank sign positions alone.

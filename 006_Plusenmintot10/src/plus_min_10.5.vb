@@ -133,20 +133,6 @@ Partial Public Class plus_min_10
             goed2a.Visible = True
             goedx.Visible = True
 
-        ElseIf lbTel2.Text = "35" Then
-
-            lbTel2.Text = "36"
-            lb5a.Text = "6"
-            goed1a.Visible = True
-            goedx.Visible = True
-
-        ElseIf lbTel2.Text = "38" Then
-
-            lbTel2.Text = "39"
-            lb13a.Text = "6"
-            goed2a.Visible = True
-            goedx.Visible = True
-
         ElseIf lbTel3.Text = "21" Then
 
             lbTel3.Text = "22"
@@ -172,7 +158,7 @@ Partial Public Class plus_min_10
         ElseIf lbTel3.Text = "36" Then
 
             lbTel3.Text = "37"
-            lb11a.Text = "9"
+            lb11a.Text = "10"
             goed2a.Visible = True
             goedx.Visible = True
 

@@ -9,7 +9,7 @@ Partial Public Class plus_min_10
     ''' steps). Only one branch runs per click, so changing a counter inside a branch takes effect
     ''' on the next click, not this one.
     ''' </summary>
-    Private Sub lb6x_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub lb6x_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lb6x.Click
 
 
         ' lbTel5 is tested before lbTel6, so any lbTel5 match wins whatever lbTel6 holds. For

@@ -7,7 +7,7 @@ Partial Public Class plus_min_10
     ''' lbTel6 checks, so when both counters hold a matching value, only lbTel5 advances. Changing
     ''' that order changes which box is filled.
     ''' </summary>
-    Private Sub lb8x_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub lb8x_Click(sender As System.Object, e As System.EventArgs) Handles lb8x.Click
         ' lbTel5 values come in blocks of fifty, and each block places a different digit into the
         ' same boxes. Steps 1–45 place "7", 51–95 place "8" and 101–145 place "9". For example,
         ' "54" is step 4 of the second block, so lb6 gets "8".
