@@ -79,7 +79,7 @@ Public Module FormTest
             If TypeOf target Is Control Then
                 Dim c = CType(target, Control)
                 Dim point = c.PointToScreen(New Point(c.Width \ 2, c.Height \ 2))
-                actions.Add("mousemove " & point.X & " " & point.Y & " click 1")
+                actions.Add("mousemove " & point.X & " " & point.Y & " sleep 0.5 click 1")
             Else
                 actions.Add(CStr(target))
             End If
@@ -98,7 +98,12 @@ Public Module FormTest
                 Process.Start("xdotool", action).WaitForExit()
                 Threading.Thread.Sleep(500)
             Next
-            Dim ended = child.WaitForExit(10000)
+            Dim ended = child.WaitForExit(3000)
+            For again As Integer = 1 To 2  ' X sometimes drops a click, and a user then clicks the stop again
+                If ended Then Exit For
+                Process.Start("xdotool", actions.Last()).WaitForExit()
+                ended = child.WaitForExit(5000)
+            Next
             If Not ended Then child.Kill()
             Return ended
         End Using

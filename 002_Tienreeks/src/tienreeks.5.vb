@@ -183,8 +183,7 @@ Partial Public Class tienreeks
             goedx.Visible = True
         ElseIf lbTel1.Text = "60-" Then
             lbTel1.Text = "60"
-            ' Unlike the neighbouring dash steps, this one writes "10" into lb10a instead of "-".
-            lb10a.Text = "10"
+            lb10a.Text = "-"
             goed3a.Visible = True
             goedx.Visible = True
         ElseIf lbTel1.Text = "62" Then

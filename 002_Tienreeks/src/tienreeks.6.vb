@@ -766,4 +766,174 @@ Partial Public Class tienreeks
 
     End Sub
 
+    Private Sub lb1_Click_1(sender As System.Object, e As System.EventArgs) Handles lb1.Click
+        If lbTel1.Text = "5" Then
+            lbTel1.Text = "6"
+            lb5a.Text = "5"
+            goed2a.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel2.Text = "5" Then
+            lbTel2.Text = "6"
+            lb5a.Text = "5"
+            goed2a.Visible = True
+            goedx.Visible = True
+        Else
+            fout1a.Visible = True
+            foutx.Visible = True
+        End If
+    End Sub
+
+    Private Sub lb2_Click_1(sender As System.Object, e As System.EventArgs) Handles lb2.Click
+        If lbTel1.Text = "6" Then
+            lbTel1.Text = "7"
+            lb6a.Text = "6"
+            goed1a.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel2.Text = "6" Then
+            lbTel2.Text = "7"
+            lb6a.Text = "4"
+            goed1a.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel6.Text = "0+" Then
+            lbTel6.Text = "1"
+            lb0a.Text = "4"
+            goed1a.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel6.Text = "16" Then
+            lbTel6.Text = "17"
+            lb6a.Text = "7"
+            goed1a.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel6.Text = "26" Then
+            lbTel6.Text = "27"
+            lb6a.Text = "4"
+            goed1a.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel6.Text = "32" Then
+            lbTel6.Text = "33"
+            lb2a.Text = "2"
+            goed1a.Visible = True
+            goedx.Visible = True
+        Else
+            fout1a.Visible = True
+            foutx.Visible = True
+        End If
+    End Sub
+
+    Private Sub lb3_Click_1(sender As System.Object, e As System.EventArgs) Handles lb3.Click
+        If lbTel1.Text = "4" Then
+            lbTel1.Text = "5"
+            lb4a.Text = "4"
+            goed1a.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel1.Text = "14" Then
+            lbTel1.Text = "15"
+            lb4a.Text = "4"
+            goed1a.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel1.Text = "30-" Then
+            lbTel1.Text = "30"
+            lb10a.Text = "10"
+            goed3a.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel1.Text = "64" Then
+            lbTel1.Text = "65"
+            lb6a.Text = "8"
+            goed1a.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel1.Text = "84" Then
+            lbTel1.Text = "85"
+            lb6a.Text = "8"
+            goed1a.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel1.Text = "92" Then
+            lbTel1.Text = "93"
+            lb4a.Text = "2"
+            goed1a.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel2.Text = "4" Then
+            lbTel2.Text = "5"
+            lb4a.Text = "6"
+            goed1a.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel2.Text = "16" Then
+            lbTel2.Text = "17"
+            lb6a.Text = "4"
+            goed1a.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel2.Text = "20" Then
+            lbTel2.Text = "21"
+            lb0a.Text = "10"
+            goed1a.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel2.Text = "61" Then
+            lbTel2.Text = "62"
+            lb3a.Text = "8"
+            goed2a.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel2.Text = "81" Then
+            lbTel2.Text = "82"
+            lb3a.Text = "8"
+            goed2a.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel2.Text = "94" Then
+            lbTel2.Text = "95"
+            lb6a.Text = "3"
+            goed1a.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel4.Text = "8" Then
+            lbTel4.Text = "9"
+            lb8a.Text = "8"
+            goed1a.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel4.Text = "16" Then
+            lbTel4.Text = "17"
+            lb6a.Text = "6"
+            goed1a.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel4.Text = "26" Then
+            lbTel4.Text = "27"
+            lb6a.Text = "6"
+            goed1a.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel5.Text = "2" Then
+            lbTel5.Text = "3"
+            lb2a.Text = "8"
+            goed1a.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel5.Text = "14" Then
+            lbTel5.Text = "15"
+            lb4a.Text = "7"
+            goed1a.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel5.Text = "24" Then
+            lbTel5.Text = "25"
+            lb4a.Text = "6"
+            goed1a.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel6.Text = "4" Then
+            lbTel6.Text = "5"
+            lb4a.Text = "6"
+            goed1a.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel6.Text = "20-" Then
+            lbTel6.Text = "20"
+            lb10a.Text = "2"
+            goed3a.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel6.Text = "28" Then
+            lbTel6.Text = "29"
+            lb8a.Text = "2"
+            goed1a.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel6.Text = "34" Then
+            lbTel6.Text = "35"
+            lb4a.Text = "4"
+            goed1a.Visible = True
+            goedx.Visible = True
+        Else
+            fout1a.Visible = True
+            foutx.Visible = True
+        End If
+    End Sub
 End Class

@@ -372,4 +372,189 @@ Partial Public Class tienreeks
         End If
 
     End Sub
+    Private Sub tb6a_TextChanged_1(sender As Object, e As EventArgs) Handles tb6a.TextChanged
+        tb6a.BackColor = LightYellow
+        If lbTel8.Text = "5" And tb6a.Text = "1" Then
+            lbTel8.Text = "6"
+            tb6a.BackColor = LemonChiffon
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel8.Text = "5" And tb6a.Text <> "1" And tb6a.Text <> "" Then
+            tb6a.BackColor = SkyBlue
+            tb6a.Text = ""
+            getal.Text = "1"
+            fout1.Visible = True
+            foutx.Visible = True
+        ElseIf lbTel8.Text = "16" And tb6a.Text = "8" Then
+            lbTel8.Text = "17"
+            tb6a.BackColor = LemonChiffon
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel8.Text = "16" And tb6a.Text <> "8" And tb6a.Text <> "" Then
+            tb6a.BackColor = SkyBlue
+            tb6a.Text = ""
+            getal.Text = "8"
+            fout1.Visible = True
+            foutx.Visible = True
+        ElseIf lbTel8.Text = "24" And tb6a.Text = "10" Then
+            lbTel8.Text = "25"
+            tb6a.BackColor = LemonChiffon
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel8.Text = "24" And tb6a.Text <> "1" And tb6a.Text <> "0" And tb6a.Text <> "" Then
+            tb6a.BackColor = SkyBlue
+            tb6a.Text = ""
+            getal.Text = "10"
+            fout1.Visible = True
+            foutx.Visible = True
+        ElseIf lbTel8.Text = "34" And tb6a.Text = "3" Then
+            lbTel8.Text = "35"
+            tb6a.BackColor = LemonChiffon
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel8.Text = "34" And tb6a.Text <> "3" And tb6a.Text <> "" Then
+            tb6a.BackColor = SkyBlue
+            tb6a.Text = ""
+            getal.Text = "3"
+            fout1.Visible = True
+            foutx.Visible = True
+        End If
+    End Sub
+    Private Sub tb7a_TextChanged_1(sender As Object, e As EventArgs) Handles tb7a.TextChanged
+        tb7a.BackColor = LightYellow
+        If lbTel8.Text = "6" And tb7a.Text = "3" Then
+            lbTel8.Text = "7"
+            tb7a.BackColor = LemonChiffon
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel8.Text = "6" And tb7a.Text <> "3" And tb7a.Text <> "" Then
+            tb7a.BackColor = SkyBlue
+            tb7a.Text = ""
+            getal.Text = "3"
+            fout1.Visible = True
+            foutx.Visible = True
+        ElseIf lbTel8.Text = "17" And tb7a.Text = "6" Then
+            lbTel8.Text = "18"
+            tb7a.BackColor = LemonChiffon
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel8.Text = "17" And tb7a.Text <> "6" And tb7a.Text <> "" Then
+            tb7a.BackColor = SkyBlue
+            tb7a.Text = ""
+            getal.Text = "6"
+            fout1.Visible = True
+            foutx.Visible = True
+        ElseIf lbTel8.Text = "25" And tb7a.Text = "5" Then
+            lbTel8.Text = "31"
+            tb7a.BackColor = LemonChiffon
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel8.Text = "25" And tb7a.Text <> "5" And tb7a.Text <> "" Then
+            tb7a.BackColor = SkyBlue
+            tb7a.Text = ""
+            getal.Text = "5"
+            fout1.Visible = True
+            foutx.Visible = True
+        ElseIf lbTel8.Text = "35" And tb7a.Text = "6" Then
+            lbTel8.Text = "36"
+            tb7a.BackColor = LemonChiffon
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel8.Text = "35" And tb7a.Text <> "6" And tb7a.Text <> "" Then
+            tb7a.BackColor = SkyBlue
+            tb7a.Text = ""
+            getal.Text = "6"
+            fout1.Visible = True
+            foutx.Visible = True
+        End If
+    End Sub
+    Private Sub tb8a_TextChanged_1(sender As Object, e As EventArgs) Handles tb8a.TextChanged
+        tb8a.BackColor = LightYellow
+        If lbTel8.Text = "7" And tb8a.Text = "5" Then
+            lbTel8.Text = "8"
+            tb8a.BackColor = LemonChiffon
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel8.Text = "7" And tb8a.Text <> "5" And tb8a.Text <> "" Then
+            tb8a.BackColor = SkyBlue
+            tb8a.Text = ""
+            getal.Text = "5"
+            fout1.Visible = True
+            foutx.Visible = True
+        ElseIf lbTel8.Text = "18" And tb8a.Text = "4" Then
+            lbTel8.Text = "19"
+            tb8a.BackColor = LemonChiffon
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel8.Text = "18" And tb8a.Text <> "4" And tb8a.Text <> "" Then
+            tb8a.BackColor = SkyBlue
+            tb8a.Text = ""
+            getal.Text = "4"
+            fout1.Visible = True
+            foutx.Visible = True
+        ElseIf lbTel8.Text = "36" And tb8a.Text = "9" Then
+            lbTel8.Text = "100"
+            tb8a.BackColor = LemonChiffon
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel8.Text = "36" And tb8a.Text <> "9" And tb8a.Text <> "" Then
+            tb8a.BackColor = SkyBlue
+            tb8a.Text = ""
+            getal.Text = "9"
+            fout1.Visible = True
+            foutx.Visible = True
+        End If
+    End Sub
+    Private Sub tb9a_TextChanged_1(sender As Object, e As EventArgs) Handles tb9a.TextChanged
+        tb9a.BackColor = LightYellow
+        If lbTel8.Text = "8" And tb9a.Text = "7" Then
+            lbTel8.Text = "9"
+            tb9a.BackColor = LemonChiffon
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel8.Text = "8" And tb9a.Text <> "7" And tb9a.Text <> "" Then
+            tb9a.BackColor = SkyBlue
+            tb9a.Text = ""
+            getal.Text = "7"
+            fout1.Visible = True
+            foutx.Visible = True
+        ElseIf lbTel8.Text = "19" And tb9a.Text = "2" Then
+            lbTel8.Text = "20"
+            tb9a.BackColor = LemonChiffon
+            goed1.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel8.Text = "19" And tb9a.Text <> "2" And tb9a.Text <> "" Then
+            tb9a.BackColor = SkyBlue
+            tb9a.Text = ""
+            getal.Text = "2"
+            fout1.Visible = True
+            foutx.Visible = True
+        End If
+    End Sub
+    Private Sub tb10a_TextChanged_1(sender As Object, e As EventArgs) Handles tb10a.TextChanged
+        tb10a.BackColor = LightYellow
+        If lbTel8.Text = "9" And tb10a.Text = "9" Then
+            lbTel8.Text = "11"
+            tb10a.BackColor = LemonChiffon
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel8.Text = "9" And tb10a.Text <> "9" And tb10a.Text <> "" Then
+            tb10a.BackColor = SkyBlue
+            tb10a.Text = ""
+            getal.Text = "9"
+            fout1.Visible = True
+            foutx.Visible = True
+        ElseIf lbTel8.Text = "20" And tb10a.Text = "0" Then
+            lbTel8.Text = "21"
+            tb10a.BackColor = LemonChiffon
+            goed2.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel8.Text = "20" And tb10a.Text <> "0" And tb10a.Text <> "" Then
+            tb10a.BackColor = SkyBlue
+            tb10a.Text = ""
+            getal.Text = "0"
+            fout1.Visible = True
+            foutx.Visible = True
+        End If
+    End Sub
 End Class

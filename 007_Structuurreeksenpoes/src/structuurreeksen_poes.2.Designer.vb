@@ -94,4 +94,36 @@ Partial Class structuurreeksen_poes
     Friend WithEvents lbInfo1 As System.Windows.Forms.Label
     Friend WithEvents lbInfo3 As System.Windows.Forms.Label
     Friend WithEvents lbInfo2 As System.Windows.Forms.Label
+    Friend WithEvents Cyrono As System.Windows.Forms.WebBrowser
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Naam0 As System.Windows.Forms.Label
+    Friend WithEvents Naam1 As System.Windows.Forms.Label
+    Friend WithEvents Naam2 As System.Windows.Forms.Label
+    Friend WithEvents Naam3 As System.Windows.Forms.Label
+    Friend WithEvents Naam4 As System.Windows.Forms.Label
+    Friend WithEvents Naam5 As System.Windows.Forms.Label
+    Friend WithEvents Panelx As System.Windows.Forms.Panel
+    Friend WithEvents Panely As System.Windows.Forms.Panel
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Raad As System.Windows.Forms.Label
+    Friend WithEvents auteur1 As System.Windows.Forms.Label
+    Friend WithEvents btCyronoStop As System.Windows.Forms.Button
+    Friend WithEvents btOK As System.Windows.Forms.Button
+    Friend WithEvents btSluit As System.Windows.Forms.Button
+    Friend WithEvents evaluatiepanel As System.Windows.Forms.Panel
+    Friend WithEvents lbEv1 As System.Windows.Forms.Label
+    Friend WithEvents lbEv2 As System.Windows.Forms.Label
+    Friend WithEvents lbEv3 As System.Windows.Forms.Label
+    Friend WithEvents lbInfo4 As System.Windows.Forms.Label
+    Friend WithEvents naampanel As System.Windows.Forms.Panel
+    Friend WithEvents pic As System.Windows.Forms.PictureBox
+    Friend WithEvents picBlij As System.Windows.Forms.PictureBox
+    Friend WithEvents picFier As System.Windows.Forms.PictureBox
+    Friend WithEvents picSip As System.Windows.Forms.PictureBox
+    Friend WithEvents tbCyrono As System.Windows.Forms.TextBox
+    Friend WithEvents tbFam As System.Windows.Forms.TextBox
+    Friend WithEvents tbNaam As System.Windows.Forms.TextBox
+    Friend WithEvents voldoende As System.Windows.Forms.Label
+    Friend WithEvents webpanel As System.Windows.Forms.Panel
+    Friend WithEvents webstek As System.Windows.Forms.Label
 End Class

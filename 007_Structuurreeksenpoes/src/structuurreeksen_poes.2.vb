@@ -558,20 +558,20 @@ Partial Public Class structuurreeksen_poes
         End If
 
         ' This must run after the block above, because voldoende.Text passed here was set there in
-        ' this same tick. Only Totaal "48" reaches storage. The stored label starts with the
+        ' this same tick. The stored label starts with the
         ' series number (1 to 6) and names the word family and the mode ("bekijken" for 1 to 3,
         ' "beluisteren" for 4 to 6).
-        If (lbTel1.Text) = "101" And Totaal = "48" Then
+        If (lbTel1.Text) = "101" And Totaal = "56" Then
             resultaat_invoegen("1-STRUCTUURREEKSEN-3-BOEL-DOEL-...--beginletter invullen na bekijken woord", tbFam.Text, tbNaam.Text, Goed, Fout, voldoende.Text)
-        ElseIf (lbTel2.Text) = "101" And Totaal = "48" Then
+        ElseIf (lbTel2.Text) = "101" And Totaal = "56" Then
             resultaat_invoegen("2-STRUCTUURREEKSEN-3-BUIS-HUIS-...--beginletter invullen na bekijken woord", tbFam.Text, tbNaam.Text, Goed, Fout, voldoende.Text)
-        ElseIf (lbTel3.Text) = "101" And Totaal = "48" Then
+        ElseIf (lbTel3.Text) = "101" And Totaal = "56" Then
             resultaat_invoegen("3-STRUCTUURREEKSEN-3-DEUG-TEUG-...--beginletter invullen na bekijken woord", tbFam.Text, tbNaam.Text, Goed, Fout, voldoende.Text)
-        ElseIf (lbTel4.Text) = "101" And Totaal = "48" Then
+        ElseIf (lbTel4.Text) = "101" And Totaal = "56" Then
             resultaat_invoegen("4-STRUCTUURREEKSEN-3-BOEL-DOEL-...--beginletter invullen na beluisteren woord", tbFam.Text, tbNaam.Text, Goed, Fout, voldoende.Text)
-        ElseIf (lbTel5.Text) = "101" And Totaal = "48" Then
+        ElseIf (lbTel5.Text) = "101" And Totaal = "56" Then
             resultaat_invoegen("5-STRUCTUURREEKSEN-3-BUIS-HUIS-...--beginletter invullen na beluisteren woord", tbFam.Text, tbNaam.Text, Goed, Fout, voldoende.Text)
-        ElseIf (lbTel6.Text) = "101" And Totaal = "48" Then
+        ElseIf (lbTel6.Text) = "101" And Totaal = "56" Then
             resultaat_invoegen("6-STRUCTUURREEKSEN-3-DEUG-TEUG-...--beginletter invullen na beluisteren woord", tbFam.Text, tbNaam.Text, Goed, Fout, voldoende.Text)
         End If
 

@@ -570,8 +570,7 @@ Partial Public Class structuurreeksen_poes
 
         ElseIf lbTel4.Text = "2" Then
 
-            ' These arms repeat the lbTel1 arms above, plus step 14, which lb3_Click also accepts
-            ' for lbTel4.
+            ' These arms repeat the lbTel1 arms above.
             lbTel4.Text = "3"
             b2.Text = "d"
             goed2.Visible = True
@@ -581,13 +580,6 @@ Partial Public Class structuurreeksen_poes
 
             lbTel4.Text = "13"
             b2.Text = "d"
-            goed2.Visible = True
-            goedx.Visible = True
-
-        ElseIf lbTel4.Text = "14" Then
-
-            lbTel4.Text = "15"
-            b4.Text = "k"
             goed2.Visible = True
             goedx.Visible = True
 

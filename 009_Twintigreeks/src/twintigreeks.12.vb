@@ -242,123 +242,123 @@ Partial Public Class twintigreeks
     End Sub
 
 
-    Private Sub tb1_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub tb1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb1.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub tb2_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub tb2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb2.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub tb3_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub tb3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb3.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub tb4_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub tb4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb4.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub tb5_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        Timer80.Enabled = True
-    End Sub
-
-
-    Private Sub tb6_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        Timer80.Enabled = True
-    End Sub
-
-    Private Sub tb7_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        Timer80.Enabled = True
-    End Sub
-
-    Private Sub tb8_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub tb5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb5.Click
         Timer80.Enabled = True
     End Sub
 
 
-    Private Sub tb9_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub tb6_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb6.Click
+        Timer80.Enabled = True
+    End Sub
+
+    Private Sub tb7_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb7.Click
+        Timer80.Enabled = True
+    End Sub
+
+    Private Sub tb8_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb8.Click
         Timer80.Enabled = True
     End Sub
 
 
-    Private Sub tb10_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub tb9_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb9.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub tb11_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        Timer80.Enabled = True
-    End Sub
-    Private Sub tb12_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+
+    Private Sub tb10_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb10.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub tb13_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub tb11_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb11.Click
+        Timer80.Enabled = True
+    End Sub
+    Private Sub tb12_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb12.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub tb14_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        Timer80.Enabled = True
-    End Sub
-    Private Sub tb15_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub tb13_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb13.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub tb16_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub tb14_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb14.Click
+        Timer80.Enabled = True
+    End Sub
+    Private Sub tb15_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb15.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub tb17_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub tb16_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb16.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub tb18_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub tb17_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb17.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub tb19_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub tb18_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb18.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub tb20_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub tb19_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb19.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub tb21_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub tb20_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb20.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub tb22_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub tb21_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb21.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub tb23_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub tb22_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb22.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub tb24_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub tb23_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb23.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub tb25_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub tb24_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb24.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub tb26_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub tb25_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb25.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub tb27_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub tb26_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb26.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub tb28_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub tb27_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb27.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub tb29_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub tb28_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb28.Click
         Timer80.Enabled = True
     End Sub
-    Private Sub tb30_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+
+    Private Sub tb29_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb29.Click
+        Timer80.Enabled = True
+    End Sub
+    Private Sub tb30_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb30.Click
         Timer80.Enabled = True
     End Sub
 
@@ -408,119 +408,119 @@ Partial Public Class twintigreeks
         Timer80.Enabled = True
     End Sub
 
-    Private Sub tb1b_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub tb1b_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb1b.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub tb2b_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub tb2b_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb2b.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub tb3b_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub tb3b_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb3b.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub tb4b_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub tb4b_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb4b.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub tb5b_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        Timer80.Enabled = True
-    End Sub
-
-
-    Private Sub tb6b_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        Timer80.Enabled = True
-    End Sub
-
-    Private Sub tb7b_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        Timer80.Enabled = True
-    End Sub
-
-    Private Sub tb8b_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        Timer80.Enabled = True
-    End Sub
-
-    Private Sub tb9b_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        Timer80.Enabled = True
-    End Sub
-
-    Private Sub tb10b_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        Timer80.Enabled = True
-    End Sub
-
-    Private Sub tb1x_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        Timer80.Enabled = True
-    End Sub
-
-    Private Sub tb2x_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        Timer80.Enabled = True
-    End Sub
-
-    Private Sub tb3x_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        Timer80.Enabled = True
-    End Sub
-
-    Private Sub tb4x_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        Timer80.Enabled = True
-    End Sub
-
-    Private Sub tb5x_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub tb5b_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb5b.Click
         Timer80.Enabled = True
     End Sub
 
 
-    Private Sub tb6x_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub tb6b_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb6b.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub tb7x_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub tb7b_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb7b.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub tb8x_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub tb8b_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb8b.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub tb9x_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub tb9b_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb9b.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub tb10x_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub tb10b_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb10b.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub tb11x_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        Timer80.Enabled = True
-    End Sub
-    Private Sub tb12x_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub tb1x_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb1x.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub tb13x_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub tb2x_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb2x.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub tb14x_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        Timer80.Enabled = True
-    End Sub
-    Private Sub tb15x_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub tb3x_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb3x.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub tb16x_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub tb4x_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb4x.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub tb17x_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub tb5x_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb5x.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub tb18x_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+
+    Private Sub tb6x_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb6x.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub tb19x_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub tb7x_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb7x.Click
+        Timer80.Enabled = True
+    End Sub
+
+    Private Sub tb8x_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb8x.Click
+        Timer80.Enabled = True
+    End Sub
+
+    Private Sub tb9x_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb9x.Click
+        Timer80.Enabled = True
+    End Sub
+
+    Private Sub tb10x_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb10x.Click
+        Timer80.Enabled = True
+    End Sub
+
+    Private Sub tb11x_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb11x.Click
+        Timer80.Enabled = True
+    End Sub
+    Private Sub tb12x_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb12x.Click
+        Timer80.Enabled = True
+    End Sub
+
+    Private Sub tb13x_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb13x.Click
+        Timer80.Enabled = True
+    End Sub
+
+    Private Sub tb14x_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb14x.Click
+        Timer80.Enabled = True
+    End Sub
+    Private Sub tb15x_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb15x.Click
+        Timer80.Enabled = True
+    End Sub
+
+    Private Sub tb16x_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb16x.Click
+        Timer80.Enabled = True
+    End Sub
+
+    Private Sub tb17x_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb17x.Click
+        Timer80.Enabled = True
+    End Sub
+
+    Private Sub tb18x_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb18x.Click
+        Timer80.Enabled = True
+    End Sub
+
+    Private Sub tb19x_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb19x.Click
         Timer80.Enabled = True
     End Sub
 #End Region

@@ -3,6 +3,200 @@ Partial Public Class twintigreeks
 
 #Region "1 - 10"
 
+    Private Sub lb1_Click(sender As Object, e As EventArgs) Handles lb1.Click
+        Timer80.Enabled = True
+        If lbTel1.Text = "2" Then
+            lbTel1.Text = "3"
+            lb2a.Text = "2"
+            lb1.Text = ""
+            goed2a.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel1.Text = "27" Then
+            lbTel1.Text = "28"
+            lb7a.Text = "7"
+            goed1a.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel1.Text = "63" Then
+            lbTel1.Text = "64"
+            lb3a.Text = "6"
+            goed1a.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel1.Text = "71" Then
+            lbTel1.Text = "72"
+            lb1a.Text = "1"
+            goed1a.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel2.Text = "19" Then
+            lbTel2.Text = "20"
+            lb19a.Text = "2"
+            lb1.Text = ""
+            goed1a.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel2.Text = "34" Then
+            lbTel2.Text = "35"
+            lb14a.Text = "7"
+            goed2a.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel2.Text = "68" Then
+            lbTel2.Text = "69"
+            lb8a.Text = "6"
+            goed2a.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel2.Text = "80" Then
+            lbTel2.Text = "81"
+            lb10a.Text = "1"
+            goed3a.Visible = True
+            goedx.Visible = True
+        Else
+            fout1a.Visible = True
+            foutx.Visible = True
+        End If
+
+    End Sub
+
+    Private Sub lb2_Click(sender As Object, e As EventArgs) Handles lb2.Click
+        Timer80.Enabled = True
+        If lbTel1.Text = "16" Then
+            lbTel1.Text = "17"
+            lb16a.Text = "16"
+            lb2.Text = ""
+            goed2a.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel1.Text = "33" Then
+            lbTel1.Text = "34"
+            lb13a.Text = "13"
+            goed1a.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel1.Text = "67" Then
+            lbTel1.Text = "68"
+            lb7a.Text = "14"
+            goed1a.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel1.Text = "74" Then
+            lbTel1.Text = "75"
+            lb4a.Text = "8"
+            goed2a.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel2.Text = "5" Then
+            lbTel2.Text = "6"
+            lb5a.Text = "16"
+            lb2.Text = ""
+            goed1a.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel2.Text = "28" Then
+            lbTel2.Text = "29"
+            lb8a.Text = "13"
+            goed2a.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel2.Text = "64" Then
+            lbTel2.Text = "65"
+            lb4a.Text = "14"
+            goed2a.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel2.Text = "77" Then
+            lbTel2.Text = "78"
+            lb7a.Text = "8"
+            goed1a.Visible = True
+            goedx.Visible = True
+        Else
+            fout1a.Visible = True
+            foutx.Visible = True
+        End If
+
+    End Sub
+
+    Private Sub lb3_Click(sender As Object, e As EventArgs) Handles lb3.Click
+        Timer80.Enabled = True
+        If lbTel1.Text = "4" Then
+            lbTel1.Text = "5"
+            lb4a.Text = "4"
+            lb3.Text = ""
+            goed2a.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel1.Text = "44" Then
+            lbTel1.Text = "45"
+            lb4a.Text = "4"
+            goed2a.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel1.Text = "68" Then
+            lbTel1.Text = "69"
+            lb8a.Text = "16"
+            goed2a.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel1.Text = "77" Then
+            lbTel1.Text = "78"
+            lb7a.Text = "14"
+            goed1a.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel2.Text = "17" Then
+            lbTel2.Text = "18"
+            lb17a.Text = "4"
+            lb3.Text = ""
+            goed1a.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel2.Text = "57" Then
+            lbTel2.Text = "58"
+            lb17a.Text = "4"
+            goed1a.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel2.Text = "63" Then
+            lbTel2.Text = "64"
+            lb3a.Text = "16"
+            goed1a.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel2.Text = "74" Then
+            lbTel2.Text = "75"
+            lb4a.Text = "14"
+            goed2a.Visible = True
+            goedx.Visible = True
+        Else
+            fout1a.Visible = True
+            foutx.Visible = True
+        End If
+
+    End Sub
+
+    Private Sub lb4_Click(sender As Object, e As EventArgs) Handles lb4.Click
+        Timer80.Enabled = True
+        If lbTel1.Text = "9" Then
+            lbTel1.Text = "10"
+            lb9a.Text = "9"
+            lb4.Text = ""
+            goed1a.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel1.Text = "70" Then
+            lbTel1.Text = "71"
+            lb10a.Text = "20"
+            goed3a.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel1.Text = "80" Then
+            lbTel1.Text = "81"
+            lb10a.Text = "19"
+            goed3a.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel2.Text = "12" Then
+            lbTel2.Text = "13"
+            lb12a.Text = "9"
+            lb4.Text = ""
+            goed2a.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel2.Text = "61" Then
+            lbTel2.Text = "62"
+            lb1a.Text = "20"
+            goed1a.Visible = True
+            goedx.Visible = True
+        ElseIf lbTel2.Text = "71" Then
+            lbTel2.Text = "72"
+            lb1a.Text = "19"
+            goed1a.Visible = True
+            goedx.Visible = True
+        Else
+            fout1a.Visible = True
+            foutx.Visible = True
+        End If
+
+    End Sub
+
     ''' <summary>
     ''' A tile can be the right answer at several steps in several sequences. The first matching
     ''' branch wins, so the order of the ElseIf tests decides which counter advances when more than

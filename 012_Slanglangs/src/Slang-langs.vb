@@ -12,7 +12,7 @@ Partial Public Class slang
     ''' and the counter moves to the next step. Only one branch can run per click, so a click
     ''' advances at most one counter by one step.
     ''' </summary>
-    Private Sub puz2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub puz2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles puz2.Click
 
         ' The counters are compared as exact strings, not numbers, so a value written with
         ' padding, spaces or leading zeros matches no branch. The lbTel1 values are tested first,

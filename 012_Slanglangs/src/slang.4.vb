@@ -35,7 +35,7 @@ Partial Public Class slang
     ''' sound and its shuffled letter tiles from whichever step counter label holds a matching
     ''' value. If no counter matches, the tiles, puz1x and the sound keep their previous values.
     ''' </summary>
-    Private Sub btOef_Click_1(sender As System.Object, e As System.EventArgs)
+    Private Sub btOef_Click_1(sender As System.Object, e As System.EventArgs) Handles btOef.Click
         ' Clearing runs only while btOef is still showing. The block hides btOef itself, so a
         ' later call skips clearing and only reloads the word.
         If btOef.Visible = True Then

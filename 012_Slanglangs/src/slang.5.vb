@@ -14,10 +14,9 @@ Partial Public Class slang
     ''' <summary>
     ''' Handles one letter click. It checks the step counters lbTel1, lbTel2, lbTel4 and lbTel5 in
     ''' that order, and the first branch whose value matches is the only one that runs. Each branch
-    ''' moves its counter one step on, writes the letter into one square and updates the marks. With
-    ''' no Handles clause, this runs only when attached through AddHandler or called directly.
+    ''' moves its counter one step on, writes the letter into one square and updates the marks.
     ''' </summary>
-    Private Sub puz1_Click(sender As Object, e As EventArgs)
+    Private Sub puz1_Click(sender As Object, e As EventArgs) Handles puz1.Click
 
         ' Counters are label texts compared as strings, so "2" matches but "02" or "2 " does not.
         ' Reordering the branches changes the result whenever two counters hold matched values at

@@ -8,7 +8,7 @@ Partial Public Class slang
     ''' lbTel labels. A press finds the first label whose text equals one of its scripted steps. It
     ''' moves that label on, writes one letter into one puz cell, and sets the sign controls.
     ''' </summary>
-    Private Sub puz3_Click(sender As Object, e As EventArgs)
+    Private Sub puz3_Click(sender As Object, e As EventArgs) Handles puz3.Click
         ' The counters are tested in a fixed order: lbTel1, lbTel2, lbTel4, lbTel5. If two labels
         ' both hold a listed step, the earlier label wins and the later one is left unchanged.
         ' Reordering these blocks changes which word advances. Within one label each listed step

@@ -8,7 +8,7 @@ Partial Public Class slang
     ''' counter held as text. A press that matches a listed step writes one letter into a grid cell
     ''' and advances that counter. Any other press shows the error markers.
     ''' </summary>
-    Private Sub puz4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub puz4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles puz4.Click
         ' Only the first matching branch runs. lbTel1 is tested before lbTel2, lbTel4 and lbTel5,
         ' so if two counters both hold listed values, only the earliest counter in that order
         ' advances. The tests compare exact strings, so "4" matches but " 4" or "04" does not.

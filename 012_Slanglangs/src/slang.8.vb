@@ -6,7 +6,7 @@ Partial Public Class slang
     ''' the current step as text, and a branch fires only when its counter holds exactly that text.
     ''' The first match in the chain wins, so one click advances at most one counter by one step.
     ''' </summary>
-    Private Sub puz5_Click(sender As Object, e As EventArgs)
+    Private Sub puz5_Click(sender As Object, e As EventArgs) Handles puz5.Click
 
         ' lbTel1 is tested first, so whenever it holds one of these values the lbTel2 and lbTel5
         ' branches are never reached, even if they would also match.
@@ -488,7 +488,7 @@ Partial Public Class slang
     ''' Same scheme as puz5_Click, for the puz6 button. lbTel1 is again checked before lbTel2, and
     ''' any value not listed falls to the wrong-answer branch.
     ''' </summary>
-    Private Sub puz6_Click(sender As Object, e As EventArgs)
+    Private Sub puz6_Click(sender As Object, e As EventArgs) Handles puz6.Click
 
         If lbTel1.Text = "61" Then
             lbTel1.Text = "62"

@@ -465,7 +465,7 @@ Partial Public Class slang
 
     End Sub
 
-    Private Sub btSluiten_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btSluiten_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSluiten.Click
         ' This is a string comparison, so "1+", set after the name is accepted, passes it. Any
         ' text other than "0" that sorts below "1", such as an empty text, leaves the panels open.
         If lbTel1.Text >= "1" Then
@@ -479,7 +479,7 @@ Partial Public Class slang
         End If
     End Sub
 
-    Private Sub btSluit_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btSluit_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSluit.Click
         ' Matches are exact, so only the spellings listed here are refused and other
         ' capitalisations pass. The first name must be non-empty and the surname must be non-empty
         ' too.
@@ -504,7 +504,7 @@ Partial Public Class slang
         End If
     End Sub
 
-    Private Sub btOK_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btOK_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btOK.Click
         Raad.Visible = False
         btOK.Visible = False
         ' Focus moves to the surname box only when a first name was given.
@@ -524,7 +524,7 @@ Partial Public Class slang
         webpanel.Visible = True
     End Sub
 
-    Private Sub btCyronoStop_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btCyronoStop_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btCyronoStop.Click
         btCyronoStop.Visible = False
         webpanel.Visible = False
     End Sub
@@ -534,14 +534,14 @@ Partial Public Class slang
     ''' The two buttons swap, so only one shows at a time, and the aan and uit indicators follow
     ''' them.
     ''' </summary>
-    Private Sub btAan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btAan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btAan.Click
         btUit.Visible = True
         btAan.Visible = False
         uit.Visible = True
         aan.Visible = False
     End Sub
 
-    Private Sub btUit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btUit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btUit.Click
         btAan.Visible = True
         btUit.Visible = False
         uit.Visible = False
@@ -549,7 +549,182 @@ Partial Public Class slang
 
     End Sub
 
-    Private Sub mnRapport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnRapport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnRapport.Click
         ProcessRapport.Start()
+    End Sub
+
+    Private Sub mn1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn1.Click
+        lbTel1.Text = "1+"
+        lbTel2.Text = "0"
+        lbTel3.Text = "0"
+        lbTel4.Text = "0"
+        lbTel5.Text = "0"
+        lbTel6.Text = "0"
+    End Sub
+
+    Private Sub mn2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn2.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "1+"
+        lbTel3.Text = "0"
+        lbTel4.Text = "0"
+        lbTel5.Text = "0"
+        lbTel6.Text = "0"
+    End Sub
+
+    Private Sub mn3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn3.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "0"
+        lbTel3.Text = "1+"
+        lbTel4.Text = "0"
+        lbTel5.Text = "0"
+        lbTel6.Text = "0"
+    End Sub
+
+    Private Sub mn4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn4.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "0"
+        lbTel3.Text = "0"
+        lbTel4.Text = "1+"
+        lbTel5.Text = "0"
+        lbTel6.Text = "0"
+    End Sub
+
+    Private Sub mn5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn5.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "0"
+        lbTel3.Text = "0"
+        lbTel4.Text = "0"
+        lbTel5.Text = "1+"
+        lbTel6.Text = "0"
+    End Sub
+
+    Private Sub mn6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn6.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "0"
+        lbTel3.Text = "0"
+        lbTel4.Text = "0"
+        lbTel5.Text = "0"
+        lbTel6.Text = "1+"
+    End Sub
+
+    Private Sub mnStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnStop.Click
+        End
+    End Sub
+
+    Private Sub btStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btStop.Click
+        End
+    End Sub
+
+    Private Sub Timer100_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer100.Tick
+        evaluatiepanel.Location = New Point(10, 30)
+        webpanel.Location = New Point(10, 0)
+        naampanel.Location = New Point(0, 0)
+        auteurspanel.Location = New Point(0, 0)
+
+        If tbNaam.Text = "" Then tbNaam.Focus()
+
+        'BEGIN van een oefening
+        If lbTel1.Text = "1+" Or lbTel2.Text = "1+" Or lbTel3.Text = "1+" Or lbTel4.Text = "1+" Or lbTel5.Text = "1+" Or lbTel6.Text = "1+" Then
+            raad1.Text = "juist, " & tbNaam.Text & " !  doe zo voort."
+            raad2.Text = "goed, " & tbNaam.Text & " !  lees de woorden."
+            raad0.Visible = True : raad1.Visible = False : raad2.Visible = False : raad3.Visible = False
+            goed1.Visible = False : goed2.Visible = False : goed3.Visible = False : goed1a.Visible = False : goed2a.Visible = False
+            fout1.Visible = False : fout1a.Visible = False : klikX.Visible = False : ballon.Visible = False : btOef.Visible = False
+            evaluatiepanel.Visible = False : picBlij.Visible = False : picFier.Visible = False : picSip.Visible = False
+            lbGoed.Text = "0" : lbFout.Text = "0" : lbTot.Text = "0" : lbOp.Text = "0"
+            Goed = 0 : Fout = 0 : Totaal = 0 : op = 0
+            puz1a.Text = "" : puz2a.Text = "" : puz3a.Text = "" : puz4a.Text = "" : puz5a.Text = "" : puz6a.Text = ""
+            puz1b.Text = "" : puz2b.Text = "" : puz3b.Text = "" : puz4b.Text = "" : puz5b.Text = "" : puz6b.Text = ""
+            puz1c.Text = "" : puz2c.Text = "" : puz3c.Text = "" : puz4c.Text = "" : puz5c.Text = "" : puz6c.Text = ""
+            puz5.Text = "" : puz6.Text = ""
+            Panel1.Visible = lbTel3.Text = "0" And lbTel6.Text = "0"
+            Panel2.Visible = Not Panel1.Visible
+            Panel2a.Visible = lbTel6.Text = "1+"
+            For Each c As Control In Panel2.Controls
+                If c.Name Like "lb*a#" Then c.Text = ""
+            Next
+            For Each c As Control In Panel2a.Controls
+                c.Text = ""
+            Next
+        End If
+
+        If lbTel1.Text = "1+" Then
+            lbTel1.Text = "1"
+            puz1x.Text = "langs"
+            audio.URL = "C:\Cyrono-cd\Geluiden\langs.mp3"
+            puz1.Text = "a" : puz2.Text = "n" : puz3.Text = "s" : puz4.Text = "g" : puz5.Text = "l"
+        ElseIf lbTel2.Text = "1+" Then
+            lbTel2.Text = "1"
+            puz1x.Text = "morst"
+            audio.URL = "C:\Cyrono-cd\Geluiden\morst.mp3"
+            puz1.Text = "o" : puz2.Text = "t" : puz3.Text = "m" : puz4.Text = "s" : puz5.Text = "r"
+        ElseIf lbTel3.Text = "1+" Then
+            lbTel3.Text = "1"
+            lb1a1.Text = "langs"
+            lb1.Text = "stang" : lb2.Text = "sleept" : lb3.Text = "strook" : lb4.Text = "proest"
+            lb5.Text = "smart" : lb6.Text = "slang" : lb7.Text = "stroop" : lb8.Text = "frats"
+            lb9.Text = "klemt" : lb10.Text = "stoort" : lb11.Text = "sport" : lb12.Text = "sterk"
+            lb13.Text = "morst" : lb14.Text = "strijk" : lb15.Text = "kermt" : lb16.Text = "slaapt"
+        ElseIf lbTel4.Text = "1+" Then
+            lbTel4.Text = "1"
+            puz1x.Text = "slot"
+            audio.URL = "C:\Cyrono-cd\Geluiden\slot.mp3"
+            puz1.Text = "l" : puz2.Text = "t" : puz3.Text = "o" : puz4.Text = "s"
+        ElseIf lbTel5.Text = "1+" Then
+            lbTel5.Text = "1"
+            puz1x.Text = "ronkt"
+            audio.URL = "C:\Cyrono-cd\Geluiden\ronkt.mp3"
+            puz1.Text = "o" : puz2.Text = "k" : puz3.Text = "r" : puz4.Text = "t" : puz5.Text = "n"
+        ElseIf lbTel6.Text = "1+" Then
+            lbTel6.Text = "1"
+            lb1x.Text = "part"
+            lb1.Text = "trog" : lb2.Text = "laks" : lb3.Text = "spil" : lb4.Text = "trok"
+            lb5.Text = "past" : lb6.Text = "slak" : lb7.Text = "kost" : lb8.Text = "steel"
+            lb9.Text = "krot" : lb10.Text = "gort" : lb11.Text = "trap" : lb12.Text = "pils"
+            lb13.Text = "spat" : lb14.Text = "langs" : lb15.Text = "prat" : lb16.Text = "kots"
+        End If
+
+        'VERBETERGELUID
+        If goedx.Visible = True And aan.Visible = True Then
+            audio1.URL = "C:\Cyrono-cd\Geluiden\Media\goed2.wav"
+        ElseIf foutx.Visible = True And aan.Visible = True Then
+            audio1.URL = "C:\Cyrono-cd\Geluiden\Media\fout2.wav"
+        End If
+
+        'PUNTEN
+        If goedx.Visible = True Then
+            goedx.Visible = False
+            fout1.Visible = False
+            fout1a.Visible = False
+            lbGoed.Text = GoedScore()
+            lbTot.Text = TotaalScore()
+            lbOp.Text = OpScore()
+        ElseIf foutx.Visible = True Then
+            foutx.Visible = False
+            raad1.Visible = False
+            raad2.Visible = False
+            raad3.Text = "fout, " & tbNaam.Text & ", kijk goed naar de letters."
+            raad3.Visible = True
+            lbFout.Text = FoutScore()
+            lbTot.Text = TotaalScore()
+            lbOp.Text = OpScore()
+        End If
+
+        'WACHTEN op het volgende woord
+        If goed1.Visible = True Or goed2.Visible = True Then
+            raad1.Visible = True : raad2.Visible = False : raad3.Visible = False
+            klikX.Visible = True
+            Timer2000.Enabled = True
+        ElseIf goed3.Visible = True Then
+            raad1.Visible = False : raad2.Visible = True : raad3.Visible = False
+            klikX.Visible = True
+            Timer4000.Enabled = True
+        ElseIf goed1a.Visible = True Or goed2a.Visible = True Then
+            raad1.Visible = goed1a.Visible : raad2.Visible = goed2a.Visible : raad3.Visible = False
+            ballon.Visible = True
+            Timer4000.Enabled = True
+        ElseIf btOef.Visible = True Then
+            klikX.Visible = True
+        End If
     End Sub
 End Class

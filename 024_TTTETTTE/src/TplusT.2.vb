@@ -41,7 +41,7 @@ Partial Public Class TplusT
     ''' counter whose text equals a listed value takes the press, and if two do, the earlier counter
     ''' in this chain wins. Tests compare exact label text, so "5" and "5-" are different states.
     ''' </summary>
-    Private Sub Klik7_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Klik7_Click(sender As System.Object, e As System.EventArgs) Handles Klik7.Click
         If lbTel2.Text = "32" Then
             ' In lbTel2 the ones digit comes first. At 32 a 7 fills somE1, and at the new value 33
             ' a further 7 fills somT2. Steps 39 and 27 fill somT3 and T4, which share the goed1b
@@ -247,7 +247,7 @@ Partial Public Class TplusT
     ''' example, at lbTel7 "12" an 8 gives "12-" with tien = 8, and a second 8 gives 13 with een =
     ''' 8. On lbTel2, step 2 is the ones digit and step 3 the tens, as 32 and 33 are for 7.
     ''' </summary>
-    Private Sub Klik8_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Klik8_Click(sender As System.Object, e As System.EventArgs) Handles Klik8.Click
         If lbTel2.Text = "2" Then
             lbTel2.Text = "3"
             somE1.Text = "8"
@@ -451,7 +451,7 @@ Partial Public Class TplusT
     ''' branch in these three handlers tests 41. Likewise lbTel2 ends at 90, a value none of them
     ''' tests.
     ''' </summary>
-    Private Sub Klik9_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Klik9_Click(sender As System.Object, e As System.EventArgs) Handles Klik9.Click
         If lbTel2.Text = "22" Then
             lbTel2.Text = "23"
             somE1.Text = "9"

@@ -5,7 +5,7 @@ Partial Public Class TplusT
     ''' Shows the next sum once a right or wrong choice has been marked. Both step counters are read
     ''' as text, so every comparison is an exact string match.
     ''' </summary>
-    Private Sub Timer3000_Tick(sender As System.Object, e As System.EventArgs)
+    Private Sub Timer3000_Tick(sender As System.Object, e As System.EventArgs) Handles Timer3000.Tick
 
         ' The timer switches itself off first, so each start gives one tick and shows one new sum.
         Timer3000.Enabled = False
@@ -282,7 +282,7 @@ Partial Public Class TplusT
     ''' lb1 is right only at lbTel1 "11-". Moving to "12" makes the next tick write "20 + 30" into
     ''' lb2a.
     ''' </summary>
-    Private Sub lb1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub lb1_Click(sender As System.Object, e As System.EventArgs) Handles lb1.Click
         If lbTel1.Text = "11-" Then
             lbTel1.Text = "12"
             goed1.Visible = True
@@ -298,7 +298,7 @@ Partial Public Class TplusT
     ''' branches of that tile cannot run. Here lbTel1 "1" moves to "2", and the tick then shows "60
     ''' + 30".
     ''' </summary>
-    Private Sub lb2_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub lb2_Click(sender As System.Object, e As System.EventArgs) Handles lb2.Click
         If lbTel1.Text = "1" Then
             lbTel1.Text = "2"
             goed1.Visible = True
@@ -319,7 +319,7 @@ Partial Public Class TplusT
         End If
     End Sub
 
-    Private Sub lb3_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub lb3_Click(sender As System.Object, e As System.EventArgs) Handles lb3.Click
         If lbTel1.Text = "8" Then
             lbTel1.Text = "9"
             goed2.Visible = True
@@ -345,7 +345,7 @@ Partial Public Class TplusT
         End If
     End Sub
 
-    Private Sub lb4_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub lb4_Click(sender As System.Object, e As System.EventArgs) Handles lb4.Click
         If lbTel1.Text = "4" Then
             lbTel1.Text = "5"
             goed2.Visible = True
@@ -361,7 +361,7 @@ Partial Public Class TplusT
         End If
     End Sub
 
-    Private Sub lb5_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub lb5_Click(sender As System.Object, e As System.EventArgs) Handles lb5.Click
         If lbTel1.Text = "7" Then
             lbTel1.Text = "8"
             goed1.Visible = True
@@ -391,7 +391,7 @@ Partial Public Class TplusT
     ''' At lbTel1 "10" the counter moves to "11" and shows goed3 instead of goed1 or goed2. "11"
     ''' differs from "11-", so the timer reset does not fire on this value.
     ''' </summary>
-    Private Sub lb6_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub lb6_Click(sender As System.Object, e As System.EventArgs) Handles lb6.Click
         If lbTel1.Text = "10" Then
             lbTel1.Text = "11"
             goed3.Visible = True
@@ -407,7 +407,7 @@ Partial Public Class TplusT
         End If
     End Sub
 
-    Private Sub lb7_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub lb7_Click(sender As System.Object, e As System.EventArgs) Handles lb7.Click
         If lbTel1.Text = "13" Then
             lbTel1.Text = "14"
             goed1.Visible = True
@@ -429,7 +429,7 @@ Partial Public Class TplusT
         End If
     End Sub
 
-    Private Sub lb8_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub lb8_Click(sender As System.Object, e As System.EventArgs) Handles lb8.Click
         If lbTel1.Text = "20" Then
             lbTel1.Text = "21"
             goed3.Visible = True
@@ -454,7 +454,7 @@ Partial Public Class TplusT
     ''' At lbTel1 "2" the sum shown is "60 + 30". Choosing lb9 moves the counter to "3", and the
     ''' next tick shows "90 + 10".
     ''' </summary>
-    Private Sub lb9_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub lb9_Click(sender As System.Object, e As System.EventArgs) Handles lb9.Click
         If lbTel1.Text = "2" Then
             lbTel1.Text = "3"
             goed2.Visible = True
@@ -470,7 +470,7 @@ Partial Public Class TplusT
         End If
     End Sub
 
-    Private Sub lb10_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub lb10_Click(sender As System.Object, e As System.EventArgs) Handles lb10.Click
         If lbTel1.Text = "5" Then
             lbTel1.Text = "6"
             goed1.Visible = True
@@ -482,7 +482,7 @@ Partial Public Class TplusT
         End If
     End Sub
 
-    Private Sub lb11_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub lb11_Click(sender As System.Object, e As System.EventArgs) Handles lb11.Click
         If lbTel1.Text = "16" Then
             lbTel1.Text = "17"
             goed2.Visible = True
@@ -499,7 +499,7 @@ Partial Public Class TplusT
         End If
     End Sub
 
-    Private Sub lb12_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub lb12_Click(sender As System.Object, e As System.EventArgs) Handles lb12.Click
         If lbTel1.Text = "6" Then
             lbTel1.Text = "7"
             goed2.Visible = True
@@ -516,7 +516,7 @@ Partial Public Class TplusT
         End If
     End Sub
 
-    Private Sub lb13_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub lb13_Click(sender As System.Object, e As System.EventArgs) Handles lb13.Click
         If lbTel1.Text = "9" Then
             lbTel1.Text = "10"
             goed1.Visible = True
@@ -538,7 +538,7 @@ Partial Public Class TplusT
         End If
     End Sub
 
-    Private Sub lb14_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub lb14_Click(sender As System.Object, e As System.EventArgs) Handles lb14.Click
         If lbTel1.Text = "14" Then
             lbTel1.Text = "15"
             goed2.Visible = True
@@ -560,7 +560,7 @@ Partial Public Class TplusT
         End If
     End Sub
 
-    Private Sub lb15_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub lb15_Click(sender As System.Object, e As System.EventArgs) Handles lb15.Click
         If lbTel1.Text = "19" Then
             lbTel1.Text = "20"
             goed1.Visible = True
@@ -586,7 +586,7 @@ Partial Public Class TplusT
     ''' On lbTel5 "20" the counter moves to "21" with goed3. A wrong choice here shows fout1c and
     ''' fout1b, not fout1 as the other tiles do.
     ''' </summary>
-    Private Sub lb16_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub lb16_Click(sender As System.Object, e As System.EventArgs) Handles lb16.Click
         If lbTel1.Text = "3" Then
             lbTel1.Text = "4"
             goed1.Visible = True
@@ -614,7 +614,7 @@ Partial Public Class TplusT
     ''' Digit button 1. The counters are tried in a fixed order: lbTel2, then lbTel4, then lbTel6.
     ''' The first value that matches writes "1" into one digit field and advances only that counter.
     ''' </summary>
-    Private Sub Klik1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Klik1_Click(sender As System.Object, e As System.EventArgs) Handles Klik1.Click
         If lbTel2.Text = "61" Then
             lbTel2.Text = "62"
             E2.Text = "1"
@@ -703,7 +703,7 @@ Partial Public Class TplusT
     ''' Digit button 2. The counters are tried in this order: lbTel2, lbTel3, lbTel4, lbTel6,
     ''' lbTel7. Only the first matching branch runs.
     ''' </summary>
-    Private Sub Klik2_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Klik2_Click(sender As System.Object, e As System.EventArgs) Handles Klik2.Click
 
         If lbTel2.Text = "21" Then
             lbTel2.Text = "22"
