@@ -264,7 +264,7 @@ Public Class SpiegelbeeldwoordenTests
     Public Sub StopEndsTheProgram()
         ' the name panel covers the window until a name is given
         Assert.True(EndsOnClick(Of spiegelbeeldwoorden)("C:\Cyrono-cd\taal\01-Spiegelbeeldwoorden-visueel.exe", Function(f) f.tbNaam, Function(f) "type Tim",
-                                                          Function(f) f.tbFam, Function(f) "type Peeters", Function(f) f.btSluit, Function(f) f.btStop))
+                                                          Function(f) "key Tab", Function(f) "type Peeters", Function(f) f.btSluit, Function(f) f.btStop))
     End Sub
 
 End Class

@@ -307,7 +307,7 @@ Public Class TienreeksTests
     <Fact>
     Public Sub StopEndsTheProgram()
         Assert.True(EndsOnClick(Of TR)("C:\Cyrono-cd\wiskunde\01-Tienreeks.exe", Function(f) f.tbNaam, Function(f) "type Tim",
-                                        Function(f) f.tbFam, Function(f) "type Test", Function(f) f.btSluit, Function(f) f.btStop))
+                                        Function(f) "key Tab", Function(f) "type Test", Function(f) f.btSluit, Function(f) f.btStop))
     End Sub
 
 End Class

@@ -187,7 +187,7 @@ Public Class SpiegelbeeldwoordenauditiefTests
     Public Sub StopEndsTheProgram()
         ' the name panel covers the window until a name is given
         Assert.True(EndsOnClick(Of Spiegelbeeldwoorden_auditief.spiegelbeeldwoorden_auditief)("C:\Cyrono-cd\taal\02-Spiegelbeeldwoorden-auditief.exe",
-            Function(f) f.tbNaam, Function(f) "type Tim", Function(f) f.tbFam, Function(f) "type Peeters", Function(f) f.btSluit, Function(f) f.btStop))
+            Function(f) f.tbNaam, Function(f) "type Tim", Function(f) "key Tab", Function(f) "type Peeters", Function(f) f.btSluit, Function(f) f.btStop))
     End Sub
 
 End Class

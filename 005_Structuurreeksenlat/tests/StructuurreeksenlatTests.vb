@@ -195,7 +195,7 @@ Public Class StructuurreeksenlatTests
     Public Sub StopEndsTheProgram()
         ' the name panel covers the window until a name is given
         Assert.True(EndsOnClick(Of Structuurreeksen_lat.structuurreeksen_lat)("C:\Cyrono-cd\taal\03-Structuurreeksen-lat.exe",
-            Function(f) f.tbNaam, Function(f) "type Tim", Function(f) f.tbFam, Function(f) "type Peeters", Function(f) f.btSluit, Function(f) f.btStop))
+            Function(f) f.tbNaam, Function(f) "type Tim", Function(f) "key Tab", Function(f) "type Peeters", Function(f) f.btSluit, Function(f) f.btStop))
     End Sub
 
 End Class

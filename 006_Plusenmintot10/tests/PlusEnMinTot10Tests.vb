@@ -236,7 +236,7 @@ Public Class PlusEnMinTot10Tests
     <Fact>
     Public Sub StopEndsTheProgram()
         Assert.True(EndsOnClick(Of plus_min_10)("C:\Cyrono-cd\wiskunde\05-Plus-en-min-tot-10.exe", Function(f) f.tbNaam, Function(f) "type Tim",
-                                                Function(f) f.tbFam, Function(f) "type Test", Function(f) f.btSluit, Function(f) f.btStop))
+                                                Function(f) "key Tab", Function(f) "type Test", Function(f) f.btSluit, Function(f) f.btStop))
     End Sub
 
 End Class

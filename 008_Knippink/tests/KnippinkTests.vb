@@ -247,7 +247,7 @@ Public Class KnippinkTests
     Public Sub StopEndsTheProgram()
         ' the name panel covers the window until a name is given
         Assert.True(EndsOnClick(Of Knip_pink.PuzzleForm)("C:\Cyrono-cd\taal\06-Knip-pink.exe", Function(f) f.NameTextBox, Function(f) "type Tim",
-                                                         Function(f) f.tbFam, Function(f) "type Peeters", Function(f) f.btSluit, Function(f) f.btStop))
+                                                         Function(f) "key Tab", Function(f) "type Peeters", Function(f) f.btSluit, Function(f) f.btStop))
     End Sub
 
 End Class

@@ -333,7 +333,7 @@ Public Class TwintigreeksTests
     <Fact>
     Public Sub StopEndsTheProgram()
         Assert.True(EndsOnClick(Of Global.Twintigreeks.twintigreeks)("C:\Cyrono-cd\wiskunde\06-Twintigreeks.exe", Function(f) f.tbNaam, Function(f) "type Tim",
-                                                                 Function(f) f.tbFam, Function(f) "type Peeters", Function(f) f.btSluit, Function(f) f.btStop))
+                                                                 Function(f) "key Tab", Function(f) "type Peeters", Function(f) f.btSluit, Function(f) f.btStop))
     End Sub
 
 End Class

@@ -269,7 +269,7 @@ Public Class PlaatjesdicteeTests
     Public Sub StopEndsTheProgram()
         ' the name panel covers the window until a name is given
         Assert.True(EndsOnClick(Of Plaatjesdictee_1.plaatjesdictee_1)("C:\Cyrono-cd\taal\07-Plaatjesdictee-zwaan.exe", Function(f) f.tbNaam, Function(f) "type Tim",
-                                                     Function(f) f.tbFam, Function(f) "type Peeters", Function(f) f.btSluit, Function(f) f.btStop))
+                                                     Function(f) "key Tab", Function(f) "type Peeters", Function(f) f.btSluit, Function(f) f.btStop))
     End Sub
 
 End Class

@@ -267,7 +267,7 @@ Public Class OptellenTot20ZbTests
     <Fact>
     Public Sub StopEndsTheProgram()
         Assert.True(EndsOnClick(Of plus_tot_20_zb)("C:\Cyrono-cd\wiskunde\08-Optellen-tot-20-zb.exe",
-                                                   Function(f) f.tbNaam, Function(f) "type Piet", Function(f) f.tbFam, Function(f) "type Jansen",
+                                                   Function(f) f.tbNaam, Function(f) "type Piet", Function(f) "key Tab", Function(f) "type Jansen",
                                                    Function(f) f.btSluit, Function(f) f.btStop))
     End Sub
 

@@ -279,7 +279,7 @@ Public Class SlanglangsTests
     <Fact>
     Public Sub StopEndsTheProgram()
         Assert.True(EndsOnClick(Of Slang_langs.slang)("C:\Cyrono-cd\taal\08-Slang-langs.exe", Function(f) f.tbNaam, Function(f) "type Tim",
-                                                        Function(f) f.tbFam, Function(f) "type Test", Function(f) f.btSluit, Function(f) f.btStop))
+                                                        Function(f) "key Tab", Function(f) "type Test", Function(f) f.btSluit, Function(f) f.btStop))
     End Sub
 
 End Class

@@ -273,7 +273,7 @@ Public Class AftrekkenTests
     <Fact>
     Public Sub StopEndsTheProgram()
         Assert.True(EndsOnClick(Of min_tot_20_zb)("C:\Cyrono-cd\wiskunde\09-Aftrekken-tot-20-zb.exe",
-                                                  Function(f) f.tbNaam, Function(f) "type Ann", Function(f) f.tbFam, Function(f) "type Peeters",
+                                                  Function(f) f.tbNaam, Function(f) "type Ann", Function(f) "key Tab", Function(f) "type Peeters",
                                                   Function(f) f.btSluit, Function(f) f.btStop))
     End Sub
 

@@ -323,7 +323,7 @@ Public Class DicteesneeuwTests
     Public Sub StopEndsTheProgram()
         ' the name panel covers the window until a name is given
         Assert.True(EndsOnClick(Of Dictee_sneeuw.dictee_sneeuw)("C:\Cyrono-cd\taal\12-Dictee-sneeuw.exe", Function(f) f.tbNaam, Function(f) "type Tim",
-                                                     Function(f) f.tbFam, Function(f) "type Peeters", Function(f) f.btSluit, Function(f) f.btStop))
+                                                     Function(f) "key Tab", Function(f) "type Peeters", Function(f) f.btSluit, Function(f) f.btStop))
     End Sub
 
 End Class

@@ -240,7 +240,7 @@ Public Class HonderdveldTETests
     Public Sub StopEndsTheProgram()
         ' the name panel covers the window until a name is given
         Assert.True(EndsOnClick(Of Honderdveld_TE.honderdveldTE)("C:\Cyrono-cd\wiskunde\16-Honderdveld-TE.exe", Function(f) f.tbNaam, Function(f) "type Tim",
-                                                     Function(f) f.tbFam, Function(f) "type Peeters", Function(f) f.btSluit, Function(f) f.btStop))
+                                                     Function(f) "key Tab", Function(f) "type Peeters", Function(f) f.btSluit, Function(f) f.btStop))
     End Sub
 
 End Class

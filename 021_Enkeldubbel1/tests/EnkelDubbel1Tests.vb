@@ -296,10 +296,10 @@ Public Class EnkelDubbel1Tests
     Public Sub StopButtonAndStopMenuEndTheProgram()
         Const Programma = "C:\Cyrono-cd\taal\17-Enkel-dubbel-1.exe"
         Assert.True(EndsOnClick(Of Enkel_dubbel_1.enkel_dubbel_1)(Programma, Function(f) f.tbNaam, Function(f) "type Tim",
-                                                              Function(f) f.tbFam, Function(f) "type Peeters", Function(f) f.btSluit, Function(f) f.btStop))
+                                                              Function(f) "key Tab", Function(f) "type Peeters", Function(f) f.btSluit, Function(f) f.btStop))
         ' Menu, then its last entry "Stoppen" (mnStop)
         Assert.True(EndsOnClick(Of Enkel_dubbel_1.enkel_dubbel_1)(Programma, Function(f) f.tbNaam, Function(f) "type Tim",
-                                                              Function(f) f.tbFam, Function(f) "type Peeters", Function(f) f.btSluit,
+                                                              Function(f) "key Tab", Function(f) "type Peeters", Function(f) f.btSluit,
                                                               Function(f) "mousemove " & f.MenuStrip1.PointToScreen(f.mn0.Bounds.Location).X + 10 & " " & f.MenuStrip1.PointToScreen(f.mn0.Bounds.Location).Y + 10 & " click 1",
                                                               Function(f) "key Up", Function(f) "key Return"))
     End Sub

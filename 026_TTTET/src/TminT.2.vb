@@ -6,7 +6,7 @@ Partial Public Class TminT
     ''' between questions is always a single tick. The tick reads the counters that the tile clicks
     ''' have set, then shows what belongs to the new count.
     ''' </summary>
-    Private Sub Timer3000_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer3000_Tick(sender As Object, e As EventArgs) Handles Timer3000.Tick
         Timer3000.Enabled = False
         ' The counts "11-" and "22" restart the question rows. Both series write into the same
         ' question labels, so either counter reaching one of these counts wipes all ten rows. The
@@ -212,7 +212,7 @@ Partial Public Class TminT
     ''' Any other click shows fout1 and foutx and leaves every counter as it was. That includes a
     ''' click while no question is waiting.
     ''' </summary>
-    Private Sub lb1_Click(sender As Object, e As EventArgs) ' GMSP
+    Private Sub lb1_Click(sender As Object, e As EventArgs) Handles lb1.Click ' GMSP
         ' Count "3" is the question "30 - 20".
         If lbTel1.Text = "3" Then
             lbTel1.Text = "4"
@@ -238,7 +238,7 @@ Partial Public Class TminT
         End If
     End Sub
 
-    Private Sub lb2_Click(sender As Object, e As EventArgs)
+    Private Sub lb2_Click(sender As Object, e As EventArgs) Handles lb2.Click
         If lbTel1.Text = "10" Then
             ' The result is "11" without the dash, which matches no branch in Timer3000_Tick.
             lbTel1.Text = "11"
@@ -272,7 +272,7 @@ Partial Public Class TminT
         End If
     End Sub
 
-    Private Sub lb3_Click(sender As Object, e As EventArgs)
+    Private Sub lb3_Click(sender As Object, e As EventArgs) Handles lb3.Click
         If lbTel1.Text = "8" Then
             lbTel1.Text = "9"
             goed2.Visible = True
@@ -299,7 +299,7 @@ Partial Public Class TminT
         End If
     End Sub
 
-    Private Sub lb4_Click(sender As Object, e As EventArgs)
+    Private Sub lb4_Click(sender As Object, e As EventArgs) Handles lb4.Click
         If lbTel1.Text = "2" Then
             lbTel1.Text = "3"
             goed2.Visible = True
@@ -323,7 +323,7 @@ Partial Public Class TminT
         End If
     End Sub
 
-    Private Sub lb5_Click(sender As Object, e As EventArgs)
+    Private Sub lb5_Click(sender As Object, e As EventArgs) Handles lb5.Click
         If lbTel5.Text = "9" Then
             lbTel5.Text = "10"
             goed1.Visible = True
@@ -341,7 +341,7 @@ Partial Public Class TminT
         End If
     End Sub
 
-    Private Sub lb6_Click(sender As Object, e As EventArgs)
+    Private Sub lb6_Click(sender As Object, e As EventArgs) Handles lb6.Click
         If lbTel1.Text = "1" Then
             lbTel1.Text = "2"
             goed1.Visible = True
@@ -367,7 +367,7 @@ Partial Public Class TminT
         End If
     End Sub
 
-    Private Sub lb7_Click(sender As Object, e As EventArgs)
+    Private Sub lb7_Click(sender As Object, e As EventArgs) Handles lb7.Click
         If lbTel1.Text = "6" Then
             lbTel1.Text = "7"
             goed2.Visible = True
@@ -384,7 +384,7 @@ Partial Public Class TminT
         End If
     End Sub
 
-    Private Sub lb8_Click(sender As Object, e As EventArgs)
+    Private Sub lb8_Click(sender As Object, e As EventArgs) Handles lb8.Click
         If lbTel1.Text = "4" Then
             lbTel1.Text = "5"
             goed2.Visible = True
@@ -395,7 +395,7 @@ Partial Public Class TminT
         End If
     End Sub
 
-    Private Sub lb9_Click(sender As Object, e As EventArgs)
+    Private Sub lb9_Click(sender As Object, e As EventArgs) Handles lb9.Click
         ' At "11-" the question is "90 - 50" and this tile reads "9 - 5" (see Timer3000_Tick).
         If lbTel1.Text = "11-" Then
             lbTel1.Text = "12"
@@ -420,7 +420,7 @@ Partial Public Class TminT
         End If
     End Sub
 
-    Private Sub lb10_Click(sender As Object, e As EventArgs)
+    Private Sub lb10_Click(sender As Object, e As EventArgs) Handles lb10.Click
         If lbTel1.Text = "18" Then
             lbTel1.Text = "19"
             goed2.Visible = True
@@ -438,7 +438,7 @@ Partial Public Class TminT
         End If
     End Sub
 
-    Private Sub lb11_Click(sender As Object, e As EventArgs) ' GMSP
+    Private Sub lb11_Click(sender As Object, e As EventArgs) Handles lb11.Click ' GMSP
         If lbTel1.Text = "7" Then
             lbTel1.Text = "8"
             goed1.Visible = True
@@ -462,7 +462,7 @@ Partial Public Class TminT
         End If
     End Sub
 
-    Private Sub lb12_Click(sender As Object, e As EventArgs) ' GMSP
+    Private Sub lb12_Click(sender As Object, e As EventArgs) Handles lb12.Click ' GMSP
         If lbTel1.Text = "9" Then
             lbTel1.Text = "10"
             goed1.Visible = True
@@ -492,7 +492,7 @@ Partial Public Class TminT
         End If
     End Sub
 
-    Private Sub lb13_Click(sender As Object, e As EventArgs)
+    Private Sub lb13_Click(sender As Object, e As EventArgs) Handles lb13.Click
         If lbTel5.Text = "4" Then
             lbTel5.Text = "5"
             goed2.Visible = True
@@ -510,7 +510,7 @@ Partial Public Class TminT
         End If
     End Sub
 
-    Private Sub lb14_Click(sender As Object, e As EventArgs) ' GMSP
+    Private Sub lb14_Click(sender As Object, e As EventArgs) Handles lb14.Click ' GMSP
         If lbTel1.Text = "15" Then
             lbTel1.Text = "16"
             goed1.Visible = True
@@ -528,7 +528,7 @@ Partial Public Class TminT
         End If
     End Sub
 
-    Private Sub lb15_Click(sender As Object, e As EventArgs)
+    Private Sub lb15_Click(sender As Object, e As EventArgs) Handles lb15.Click
         If lbTel1.Text = "5" Then
             lbTel1.Text = "6"
             goed1.Visible = True
@@ -539,7 +539,7 @@ Partial Public Class TminT
         End If
     End Sub
 
-    Private Sub lb16_Click(sender As Object, e As EventArgs)
+    Private Sub lb16_Click(sender As Object, e As EventArgs) Handles lb16.Click
         If lbTel1.Text = "13" Then
             lbTel1.Text = "14"
             goed1.Visible = True
@@ -565,7 +565,7 @@ Partial Public Class TminT
     ''' somtien1, een1, someen1, tien or een. If no count matches, all three fout1 marks and foutx
     ''' are shown.
     ''' </summary>
-    Private Sub Klik1_Click(sender As Object, e As EventArgs)
+    Private Sub Klik1_Click(sender As Object, e As EventArgs) Handles Klik1.Click
         ' Kijk welke tel
         If lbTel3.Text = "25" Then
             ' lbTel3 and lbTel4 count on by one after a correct digit, so the same count cannot be

@@ -39,7 +39,7 @@ Partial Public Class TminT
     ''' lbTel3, lbTel4, lbTel6 and lbTel7. If two counters both held a matching value, only the
     ''' first one listed would move.
     ''' </summary>
-    Private Sub Klik5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) 
+    Private Sub Klik5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik5.Click
         ' Counters are compared as exact text, so "5", "05" and "5-" are three different states. A
         ' step's key must be written exactly as the previous step leaves the label.
         If lbTel2.Text = "5" Then
@@ -228,7 +228,7 @@ Partial Public Class TminT
     ''' in only one digit handler. If two handlers had the same key, both digits would be accepted
     ''' for that step.
     ''' </summary>
-    Private Sub Klik6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) 
+    Private Sub Klik6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik6.Click
         If lbTel2.Text = "15" Then
             lbTel2.Text = "16"
             T3.Text = "6"
@@ -362,7 +362,7 @@ Partial Public Class TminT
     ''' <summary>
     ''' Handler for the digit 7, with the same scheme as the digit 5.
     ''' </summary>
-    Private Sub Klik7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) 
+    Private Sub Klik7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik7.Click
         ' The tick shown is tied to the branch, not to the answer label. Here T3 gets goed2b,
         ' while "35" and "65" give T3 goed1b. Keep each label and tick pair together when editing
         ' a step.
@@ -473,7 +473,7 @@ Partial Public Class TminT
     ''' <summary>
     ''' Handler for the digit 8, with the same scheme as the digit 5.
     ''' </summary>
-    Private Sub Klik8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) 
+    Private Sub Klik8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik8.Click
         If lbTel2.Text = "45" Then
             lbTel2.Text = "46"
             T3.Text = "8"
@@ -570,7 +570,7 @@ Partial Public Class TminT
     ''' <summary>
     ''' Handler for the digit 9, with the same scheme as the digit 5.
     ''' </summary>
-    Private Sub Klik9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) 
+    Private Sub Klik9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik9.Click
         If lbTel2.Text = "55" Then
             lbTel2.Text = "56"
             T3.Text = "9"
@@ -624,8 +624,7 @@ Partial Public Class TminT
             goedx.Visible = True
             'TE7
         ElseIf lbTel7.Text = "5-" Then
-            ' This finishes the lbTel7 exercise started at "5". The tens digit for "5" is not set
-            ' in these handlers, so "5-" must be reached some other way.
+            ' This finishes the lbTel7 exercise started at "5", whose tens digit Klik2 takes.
             lbTel7.Text = "6"
             een.Text = "9"
             goed2c.Visible = True

@@ -243,14 +243,14 @@ Public Class HerhalingTests
     <Fact>
     Public Sub StopButtonEndsTheProgram()
         Assert.True(EndsOnClick(Of Herhaling)("C:\Cyrono-cd\taal\22-pv-tt-herhaling.exe",
-            Function(f) f.tbNaam, Function(f) "type Tim", Function(f) f.tbFam, Function(f) "type Test", Function(f) f.btSluit,
+            Function(f) f.tbNaam, Function(f) "type Tim", Function(f) "key Tab", Function(f) "type Test", Function(f) f.btSluit,
             Function(f) f.btStop))
     End Sub
 
     <Fact>
     Public Sub StopInTheMenuEndsTheProgram()
         Assert.True(EndsOnClick(Of Herhaling)("C:\Cyrono-cd\taal\22-pv-tt-herhaling.exe",
-            Function(f) f.tbNaam, Function(f) "type Tim", Function(f) f.tbFam, Function(f) "type Test", Function(f) f.btSluit,
+            Function(f) f.tbNaam, Function(f) "type Tim", Function(f) "key Tab", Function(f) "type Test", Function(f) f.btSluit,
             Function(f) MenuClick(f.MenuStrip1, f.mn0),
             Function(f) MenuClick(f.mn0.DropDown, f.mnStop)))
     End Sub

@@ -289,14 +289,14 @@ Public Class DeelwoordspelendTests
     <Fact>
     Public Sub StopButtonEndsTheProgram()
         Assert.True(EndsOnClick(Of Spelend)("C:\Cyrono-cd\taal\33-Deelwoord---spelend.exe",
-            Function(f) f.tbNaam, Function(f) "type Tim", Function(f) f.tbFam, Function(f) "type Test", Function(f) f.btSluit,
+            Function(f) f.tbNaam, Function(f) "type Tim", Function(f) "key Tab", Function(f) "type Test", Function(f) f.btSluit,
             Function(f) f.btStop))
     End Sub
 
     <Fact>
     Public Sub StopInTheMenuEndsTheProgram()
         Assert.True(EndsOnClick(Of Spelend)("C:\Cyrono-cd\taal\33-Deelwoord---spelend.exe",
-            Function(f) f.tbNaam, Function(f) "type Tim", Function(f) f.tbFam, Function(f) "type Test", Function(f) f.btSluit,
+            Function(f) f.tbNaam, Function(f) "type Tim", Function(f) "key Tab", Function(f) "type Test", Function(f) f.btSluit,
             Function(f) MenuClick(f.MenuStrip1, f.mn0),
             Function(f) MenuClick(f.mn0.DropDown, f.mnStop)))
     End Sub

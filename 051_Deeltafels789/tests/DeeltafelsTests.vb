@@ -265,7 +265,7 @@ Public Class DeeltafelsTests
     Public Sub StopEndsTheProgram()
         ' the name panel covers the window until a name is given
         Assert.True(EndsOnClick(Of deeltafels_7)("C:\Cyrono-cd\wiskunde\46-Deeltafels-7-8-9.exe", Function(f) f.tbNaam, Function(f) "type Tim",
-                                                  Function(f) f.tbFam, Function(f) "type Peeters", Function(f) f.btSluit, Function(f) f.btStop))
+                                                  Function(f) "key Tab", Function(f) "type Peeters", Function(f) f.btSluit, Function(f) f.btStop))
     End Sub
 
 End Class

@@ -264,14 +264,14 @@ Public Class Deeltallenveld1Tests
     <Fact>
     Public Sub StopButtonEndsTheProgram()
         Assert.True(EndsOnClick(Of Deeltallenveld_1.deeltallenveld_1)("C:\Cyrono-cd\wiskunde\47-Deeltallenveld-1.exe",
-            Function(f) f.tbNaam, Function(f) "type Tim", Function(f) f.tbFam, Function(f) "type Test", Function(f) f.btSluit,
+            Function(f) f.tbNaam, Function(f) "type Tim", Function(f) "key Tab", Function(f) "type Test", Function(f) f.btSluit,
             Function(f) f.btStop))
     End Sub
 
     <Fact>
     Public Sub StopInTheMenuEndsTheProgram()
         Assert.True(EndsOnClick(Of Deeltallenveld_1.deeltallenveld_1)("C:\Cyrono-cd\wiskunde\47-Deeltallenveld-1.exe",
-            Function(f) f.tbNaam, Function(f) "type Tim", Function(f) f.tbFam, Function(f) "type Test", Function(f) f.btSluit,
+            Function(f) f.tbNaam, Function(f) "type Tim", Function(f) "key Tab", Function(f) "type Test", Function(f) f.btSluit,
             Function(f) MenuClick(f.MenuStrip1, f.mn0),
             Function(f) MenuClick(f.mn0.DropDown, f.mnStop)))
     End Sub

@@ -233,7 +233,7 @@ Public Class HonderdveldDeeltallenTests
     Public Sub StopEndsTheProgram()
         ' the name panel covers the window until a name is given
         Assert.True(EndsOnClick(Of Honderdveld_deeltallen.honderdveld_deeltallen)("C:\Cyrono-cd\wiskunde\49-Honderdveld-deeltallen.exe",
-            Function(f) f.tbNaam, Function(f) "type Tim", Function(f) f.tbFam, Function(f) "type Peeters", Function(f) f.btSluit, Function(f) f.btStop))
+            Function(f) f.tbNaam, Function(f) "type Tim", Function(f) "key Tab", Function(f) "type Peeters", Function(f) f.btSluit, Function(f) f.btStop))
     End Sub
 
 End Class

@@ -199,7 +199,7 @@ Public Class MaalplusTests
     <Fact>
     Public Sub StopEndsTheProgram()
         Assert.True(EndsOnClick(Of maalplus)("C:\Cyrono-cd\wiskunde\51-Oefeningen-zoals-23.exe",
-            Function(f) "type Tim", Function(f) f.tbFam, Function(f) "type Peeters", Function(f) f.btSluit, Function(f) f.btStop))
+            Function(f) "type Tim", Function(f) "key Tab", Function(f) "type Peeters", Function(f) f.btSluit, Function(f) f.btStop))
     End Sub
 
 End Class

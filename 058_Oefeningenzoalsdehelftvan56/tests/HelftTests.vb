@@ -296,7 +296,7 @@ Public Class HelftTests
     Public Sub StopEndsTheProgram()
         ' the name panel covers the window until a name is given
         Assert.True(EndsOnClick(Of helft)("C:\Cyrono-cd\wiskunde\55-Oefeningen-zoals-de-helft-van-56.exe", Function(f) f.tbNaam, Function(f) "type Tim",
-                                          Function(f) f.tbFam, Function(f) "type Peeters", Function(f) f.btSluit, Function(f) f.btStop))
+                                          Function(f) "key Tab", Function(f) "type Peeters", Function(f) f.btSluit, Function(f) f.btStop))
     End Sub
 
 End Class

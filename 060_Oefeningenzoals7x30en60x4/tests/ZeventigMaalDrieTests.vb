@@ -234,7 +234,7 @@ Public Class ZeventigMaalDrieTests
     Public Sub StopEndsTheProgram()
         ' the name panel covers the window until a name is given
         Assert.True(EndsOnClick(Of zeventig_maal_drie)("C:\Cyrono-cd\wiskunde\58-Oefeningen-zoals-7x30-en-60x4.exe", Function(f) f.tbNaam, Function(f) "type Tim",
-                                                        Function(f) f.tbFam, Function(f) "type Peeters", Function(f) f.btSluit, Function(f) f.btStop))
+                                                        Function(f) "key Tab", Function(f) "type Peeters", Function(f) f.btSluit, Function(f) f.btStop))
     End Sub
 
 End Class

@@ -256,7 +256,7 @@ Public Class OptellenTot10Tests
     Public Sub StopEndsTheProgram()
         ' the name panel covers the window until a name is given
         Assert.True(EndsOnClick(Of Optellen_tot_10.plus_tot_10)("C:\Cyrono-cd\wiskunde\03-Optellen-tot-10.exe", Function(f) f.tbNaam, Function(f) "type Tim",
-                                                                 Function(f) f.tbFam, Function(f) "type Peeters", Function(f) f.btSluit, Function(f) f.btStop))
+                                                                 Function(f) "key Tab", Function(f) "type Peeters", Function(f) f.btSluit, Function(f) f.btStop))
     End Sub
 
 End Class

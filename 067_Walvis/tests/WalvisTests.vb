@@ -213,7 +213,7 @@ Public Class WalvisTests
     Public Sub StopEndsTheProgram()
         ' the name panel covers the window until a name is given
         Assert.True(EndsOnClick(Of Wal_vis.walvis)("C:\Cyrono-cd\taal\09-Wal-vis.exe", Function(f) f.tbNaam, Function(f) "type Tim",
-                                                     Function(f) f.tbFam, Function(f) "type Peeters", Function(f) f.btSluit, Function(f) f.btStop))
+                                                     Function(f) "key Tab", Function(f) "type Peeters", Function(f) f.btSluit, Function(f) f.btStop))
     End Sub
 
 End Class

@@ -227,7 +227,7 @@ Public Class VoetbalwedstrijdTests
     Public Sub StopEndsTheProgram()
         ' the name panel covers the window until a name is given
         Assert.True(EndsOnClick(Of Voetbal_wedstrijd.voetbalwedstrijd)("C:\Cyrono-cd\taal\13-Voetbal-wedstrijd.exe", Function(f) f.tbNaam, Function(f) "type Tim",
-                                                                       Function(f) f.tbFam, Function(f) "type Peeters", Function(f) f.btSluit, Function(f) f.btStop))
+                                                                       Function(f) "key Tab", Function(f) "type Peeters", Function(f) f.btSluit, Function(f) f.btStop))
     End Sub
 
 End Class

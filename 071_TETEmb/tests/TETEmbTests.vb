@@ -269,7 +269,7 @@ Public Class TETEmbTests
     <Fact>
     Public Sub StopEndsTheProgram()
         Assert.True(EndsOnClick(Of TE_TE_mb.TE_plus_TE_mb)("C:\Cyrono-cd\wiskunde\32-TE+TE-mb.exe", Function(f) f.tbNaam, Function(f) "type Tim",
-                                                            Function(f) f.tbFam, Function(f) "type Peeters", Function(f) f.btSluit, Function(f) f.btStop))
+                                                            Function(f) "key Tab", Function(f) "type Peeters", Function(f) f.btSluit, Function(f) f.btStop))
     End Sub
 
 End Class

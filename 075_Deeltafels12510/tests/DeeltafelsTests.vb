@@ -225,7 +225,7 @@ Public Class DeeltafelsTests
     Public Sub StopEndsTheProgram()
         ' the name panel covers the window until a name is given
         Assert.True(EndsOnClick(Of deeltafels_1)("C:\Cyrono-cd\wiskunde\44-Deeltafels-1-2-5-10.exe", Function(f) f.tbNaam, Function(f) "type Tim",
-                                                  Function(f) f.tbFam, Function(f) "type Peeters", Function(f) f.btSluit, Function(f) f.btStop))
+                                                  Function(f) "key Tab", Function(f) "type Peeters", Function(f) f.btSluit, Function(f) f.btStop))
     End Sub
 
 End Class

@@ -265,7 +265,7 @@ Public Class AftrekkenTests
     Public Sub StopEndsTheProgram()
         ' the name panel covers the window until a name is given
         Assert.True(EndsOnClick(Of min_tot_10)("C:\Cyrono-cd\wiskunde\04-Aftrekken-tot-10.exe", Function(f) f.tbNaam, Function(f) "type Tim",
-                                                 Function(f) f.tbFam, Function(f) "type Test", Function(f) f.btSluit, Function(f) f.btStop))
+                                                 Function(f) "key Tab", Function(f) "type Test", Function(f) f.btSluit, Function(f) f.btStop))
     End Sub
 
 End Class

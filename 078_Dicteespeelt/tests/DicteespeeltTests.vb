@@ -275,7 +275,7 @@ Public Class DicteespeeltTests
     Public Sub StopEndsTheProgram()
         ' the name panel covers the window until a name is given
         Assert.True(EndsOnClick(Of Dictee_speelt.dictee_speelt)("C:\Cyrono-cd\taal\11-Dictee-speelt.exe", Function(f) f.tbNaam, Function(f) "type Tim",
-                                                                 Function(f) f.tbFam, Function(f) "type Peeters", Function(f) f.btSluit, Function(f) f.btStop))
+                                                                 Function(f) "key Tab", Function(f) "type Peeters", Function(f) f.btSluit, Function(f) f.btStop))
     End Sub
 
 End Class

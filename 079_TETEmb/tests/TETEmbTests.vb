@@ -260,7 +260,7 @@ Public Class TETEmbTests
     Public Sub StopEndsTheProgram()
         ' the name panel covers the window until a name is given
         Assert.True(EndsOnClick(Of TE_TE_mb.TE_min_TE_mb)("C:\Cyrono-cd\wiskunde\33-TE-TE-mb.exe", Function(f) f.tbNaam, Function(f) "type Tim",
-                                                           Function(f) f.tbFam, Function(f) "type Peeters", Function(f) f.btSluit, Function(f) f.btStop))
+                                                           Function(f) "key Tab", Function(f) "type Peeters", Function(f) f.btSluit, Function(f) f.btStop))
     End Sub
 
 End Class

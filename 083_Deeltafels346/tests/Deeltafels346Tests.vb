@@ -265,7 +265,7 @@ Public Class Deeltafels346Tests
     Public Sub StopEndsTheProgram()
         ' the name panel covers the window until a name is given
         Assert.True(EndsOnClick(Of deeltafels_3)("C:\Cyrono-cd\wiskunde\45-Deeltafels-3-4-6.exe", Function(f) f.tbNaam, Function(f) "type Tim",
-                                                  Function(f) f.tbFam, Function(f) "type Peeters", Function(f) f.btSluit, Function(f) f.btStop))
+                                                  Function(f) "key Tab", Function(f) "type Peeters", Function(f) f.btSluit, Function(f) f.btStop))
     End Sub
 
 End Class
