@@ -63,7 +63,7 @@ Public Module FormTest
 
     ''' <summary>
     ''' Starts the installed program (C:\Cyrono-cd\...) as the launcher does, takes the steps there with the X mouse and
-    ''' keyboard, and tells whether the program ended. A step gives a control, clicked where it stands on a form of the
+    ''' keyboard, and tells whether the program ended by itself (exit code 0). A step gives a control, clicked where it stands on a form of the
     ''' same kind, or xdotool's words for keys ("type Tim", "key Tab"); the last step is the stop.
     ''' </summary>
     Public Function EndsOnClick(Of T As {Form, New})(program As String, ParamArray steps As Func(Of T, Object)()) As Boolean
@@ -105,7 +105,7 @@ Public Module FormTest
                 ended = child.WaitForExit(5000)
             Next
             If Not ended Then child.Kill()
-            Return ended
+            Return ended AndAlso child.ExitCode = 0  ' a crash ends it too, but not with 0
         End Using
     End Function
 

@@ -10,4 +10,9 @@ Public Class LauncherTests
         form.Close()
     End Sub
 
+    <Fact>
+    Public Sub TheSuiteStartsAndAfsluitenEndsIt()
+        Assert.True(EndsOnClick(Of educyrono)("C:\Cyrono-cd\Cyrono.exe", Function(f) f.btsluiten))
+    End Sub
+
 End Class
