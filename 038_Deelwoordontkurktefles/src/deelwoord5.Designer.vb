@@ -2501,7 +2501,7 @@ Partial Class deelwoord5
         'ProcessRapport
         '
         Me.ProcessRapport.StartInfo.Domain = ""
-        Me.ProcessRapport.StartInfo.FileName = "C:\Taalhuis-cd\Rapport-t.exe"
+        Me.ProcessRapport.StartInfo.FileName = "C:\Cyrono-cd\Rapport-t.exe"
         Me.ProcessRapport.StartInfo.LoadUserProfile = False
         Me.ProcessRapport.StartInfo.Password = Nothing
         Me.ProcessRapport.StartInfo.StandardErrorEncoding = Nothing
