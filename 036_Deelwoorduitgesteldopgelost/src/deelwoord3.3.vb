@@ -9,7 +9,7 @@ Partial Public Class deelwoord3
     ''' lbTel4. While a later counter is in use, the earlier ones must hold a value that no branch
     ''' tests, such as "100", or their branches would run first.
     ''' </summary>
-    Private Sub btVerbeter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btVerbeter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btVerbeter.Click
         ' Switched on before any check, so this runs on every click, also when the counters match
         ' no branch and nothing else changes.
         Timer80.Enabled = True

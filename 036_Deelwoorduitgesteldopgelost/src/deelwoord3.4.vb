@@ -2,7 +2,7 @@ Imports System.Data.SqlServerCe
 Partial Public Class deelwoord3
     Inherits System.Windows.Forms.Form
 
-    Private Sub lb1_Click_1(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub lb1_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles lb1.Click
         If lbTel1.Text = "1" Then
             lb1.BackColor = Color.LightSkyBlue
             fout0.Visible = True
@@ -339,33 +339,33 @@ Partial Public Class deelwoord3
         End If
     End Sub
 
-    Private Sub stam1a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub stam1a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles stam1a.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub voor1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub voor1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles voor1.Click
         Timer80.Enabled = True
     End Sub
-    Private Sub stam2a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub stam2a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles stam2a.Click
         Timer80.Enabled = True
     End Sub
-    Private Sub uitgang1a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub uitgang1a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uitgang1a.Click
         Timer80.Enabled = True
     End Sub
-    Private Sub voor2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub voor2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles voor2.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub voor3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub voor3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles voor3.Click
         Timer80.Enabled = True
     End Sub
-    Private Sub ge2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ge2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ge2.Click
         Timer80.Enabled = True
     End Sub
-    Private Sub stam3a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub stam3a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles stam3a.Click
         Timer80.Enabled = True
     End Sub
-    Private Sub uitgang2a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub uitgang2a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uitgang2a.Click
         Timer80.Enabled = True
     End Sub
     ''' <summary>
