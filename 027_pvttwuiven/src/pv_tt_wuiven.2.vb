@@ -9,7 +9,7 @@ Partial Public Class pv_tt_wuiven
     ''' runs through one If/ElseIf chain, and only the first branch whose condition holds is acted
     ''' on. So a click grades exactly one step or does nothing.
     ''' </summary>
-    Private Sub btVerbeter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btVerbeter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btVerbeter.Click
         ' The timer is switched on before any test. It therefore runs after every click, including
         ' a click that matches no branch, such as a blank box in the lbTel4 chain.
         Timer80.Enabled = True

@@ -6,7 +6,7 @@ Partial Public Class pv_tt_wuiven
     ''' current one, so clicks on earlier or later sentences do nothing. The counter is left
     ''' unchanged, so the pupil can try again.
     ''' </summary>
-    Private Sub lb1_Click_1(sender As Object, e As EventArgs)
+    Private Sub lb1_Click_1(sender As Object, e As EventArgs) Handles lb1.Click
         ' The round-one key is "1" and the round-two key is "11-". The plain "11" written after
         ' sentence 10 matches neither branch.
         If lbTel1.Text = "1" Then
@@ -30,7 +30,7 @@ Partial Public Class pv_tt_wuiven
         End If
     End Sub
 
-    Private Sub lb2_Click_1(sender As Object, e As EventArgs)
+    Private Sub lb2_Click_1(sender As Object, e As EventArgs) Handles lb2.Click
         If lbTel1.Text = "2" Then
             lb2.BackColor = Color.LightSkyBlue
             fout0.Visible = True
@@ -48,7 +48,7 @@ Partial Public Class pv_tt_wuiven
         End If
     End Sub
 
-    Private Sub lb3_Click_1(sender As Object, e As EventArgs)
+    Private Sub lb3_Click_1(sender As Object, e As EventArgs) Handles lb3.Click
         If lbTel1.Text = "3" Then
             lb3.BackColor = Color.LightSkyBlue
             fout0.Visible = True
@@ -66,7 +66,7 @@ Partial Public Class pv_tt_wuiven
         End If
     End Sub
 
-    Private Sub lb4_Click_1(sender As Object, e As EventArgs)
+    Private Sub lb4_Click_1(sender As Object, e As EventArgs) Handles lb4.Click
         If lbTel1.Text = "4" Then
             lb4.BackColor = Color.LightSkyBlue
             fout0.Visible = True
@@ -84,7 +84,7 @@ Partial Public Class pv_tt_wuiven
         End If
     End Sub
 
-    Private Sub lb5_Click_1(sender As Object, e As EventArgs)
+    Private Sub lb5_Click_1(sender As Object, e As EventArgs) Handles lb5.Click
         If lbTel1.Text = "5" Then
             lb5.BackColor = Color.LightSkyBlue
             fout0.Visible = True
@@ -102,7 +102,7 @@ Partial Public Class pv_tt_wuiven
         End If
     End Sub
 
-    Private Sub lb6_Click_1(sender As Object, e As EventArgs)
+    Private Sub lb6_Click_1(sender As Object, e As EventArgs) Handles lb6.Click
         If lbTel1.Text = "6" Then
             lb6.BackColor = Color.LightSkyBlue
             fout0.Visible = True
@@ -120,7 +120,7 @@ Partial Public Class pv_tt_wuiven
         End If
     End Sub
 
-    Private Sub lb7_Click_1(sender As Object, e As EventArgs)
+    Private Sub lb7_Click_1(sender As Object, e As EventArgs) Handles lb7.Click
         If lbTel1.Text = "7" Then
             lb7.BackColor = Color.LightSkyBlue
             fout0.Visible = True
@@ -138,7 +138,7 @@ Partial Public Class pv_tt_wuiven
         End If
     End Sub
 
-    Private Sub lb8_Click_1(sender As Object, e As EventArgs)
+    Private Sub lb8_Click_1(sender As Object, e As EventArgs) Handles lb8.Click
         If lbTel1.Text = "8" Then
             lb8.BackColor = Color.LightSkyBlue
             fout0.Visible = True
@@ -156,7 +156,7 @@ Partial Public Class pv_tt_wuiven
         End If
     End Sub
 
-    Private Sub lb9_Click_1(sender As Object, e As EventArgs)
+    Private Sub lb9_Click_1(sender As Object, e As EventArgs) Handles lb9.Click
         If lbTel1.Text = "9" Then
             lb9.BackColor = Color.LightSkyBlue
             fout0.Visible = True
@@ -174,7 +174,7 @@ Partial Public Class pv_tt_wuiven
         End If
     End Sub
 
-    Private Sub lb10_Click_1(sender As Object, e As EventArgs)
+    Private Sub lb10_Click_1(sender As Object, e As EventArgs) Handles lb10.Click
         If lbTel1.Text = "10" Then
             lb10.BackColor = Color.LightSkyBlue
             fout0.Visible = True
@@ -197,7 +197,7 @@ Partial Public Class pv_tt_wuiven
     ''' one step, so each sentence can be scored once per round. A second click finds the key
     ''' already moved on and is ignored.
     ''' </summary>
-    Private Sub lb1a_Click(sender As Object, e As EventArgs)
+    Private Sub lb1a_Click(sender As Object, e As EventArgs) Handles lb1a.Click
         If lbTel1.Text = "1" Then
             lbTel1.Text = "2"
             ' LemonChiffon marks the sentence as done. It replaces the LightSkyBlue that a wrong
@@ -219,7 +219,7 @@ Partial Public Class pv_tt_wuiven
         End If
     End Sub
 
-    Private Sub lb2a_Click(sender As Object, e As EventArgs)
+    Private Sub lb2a_Click(sender As Object, e As EventArgs) Handles lb2a.Click
         If lbTel1.Text = "2" Then
             lbTel1.Text = "3"
             lb2.BackColor = Color.LemonChiffon
@@ -235,7 +235,7 @@ Partial Public Class pv_tt_wuiven
         End If
     End Sub
 
-    Private Sub lb3a_Click(sender As Object, e As EventArgs)
+    Private Sub lb3a_Click(sender As Object, e As EventArgs) Handles lb3a.Click
         If lbTel1.Text = "3" Then
             lbTel1.Text = "4"
             lb3.BackColor = Color.LemonChiffon
@@ -251,7 +251,7 @@ Partial Public Class pv_tt_wuiven
         End If
     End Sub
 
-    Private Sub lb4a_Click(sender As Object, e As EventArgs)
+    Private Sub lb4a_Click(sender As Object, e As EventArgs) Handles lb4a.Click
         If lbTel1.Text = "4" Then
             lbTel1.Text = "5"
             lb4.BackColor = Color.LemonChiffon
@@ -270,7 +270,7 @@ Partial Public Class pv_tt_wuiven
         End If
     End Sub
 
-    Private Sub lb5a_Click(sender As Object, e As EventArgs)
+    Private Sub lb5a_Click(sender As Object, e As EventArgs) Handles lb5a.Click
         If lbTel1.Text = "5" Then
             lbTel1.Text = "6"
             lb5.BackColor = Color.LemonChiffon
@@ -286,7 +286,7 @@ Partial Public Class pv_tt_wuiven
         End If
     End Sub
 
-    Private Sub lb6a_Click(sender As Object, e As EventArgs)
+    Private Sub lb6a_Click(sender As Object, e As EventArgs) Handles lb6a.Click
         If lbTel1.Text = "6" Then
             lbTel1.Text = "7"
             lb6.BackColor = Color.LemonChiffon
@@ -302,7 +302,7 @@ Partial Public Class pv_tt_wuiven
         End If
     End Sub
 
-    Private Sub lb7a_Click(sender As Object, e As EventArgs)
+    Private Sub lb7a_Click(sender As Object, e As EventArgs) Handles lb7a.Click
         If lbTel1.Text = "7" Then
             lbTel1.Text = "8"
             lb7.BackColor = Color.LemonChiffon
@@ -318,7 +318,7 @@ Partial Public Class pv_tt_wuiven
         End If
     End Sub
 
-    Private Sub lb8a_Click(sender As Object, e As EventArgs)
+    Private Sub lb8a_Click(sender As Object, e As EventArgs) Handles lb8a.Click
         If lbTel1.Text = "8" Then
             lbTel1.Text = "9"
             lb8.BackColor = Color.LemonChiffon
@@ -334,7 +334,7 @@ Partial Public Class pv_tt_wuiven
         End If
     End Sub
 
-    Private Sub lb9a_Click(sender As Object, e As EventArgs)
+    Private Sub lb9a_Click(sender As Object, e As EventArgs) Handles lb9a.Click
         If lbTel1.Text = "9" Then
             lbTel1.Text = "10"
             lb9.BackColor = Color.LemonChiffon
@@ -355,7 +355,7 @@ Partial Public Class pv_tt_wuiven
     ''' after round two. In this file, "21" matches no handler, so every click is ignored after
     ''' round two.
     ''' </summary>
-    Private Sub lb10a_Click(sender As Object, e As EventArgs)
+    Private Sub lb10a_Click(sender As Object, e As EventArgs) Handles lb10a.Click
         If lbTel1.Text = "10" Then
             lbTel1.Text = "11"
             lb10.BackColor = Color.LemonChiffon
@@ -375,23 +375,23 @@ Partial Public Class pv_tt_wuiven
     ''' This and the four handlers below only start Timer80. Setting Enabled to True while the timer
     ''' already runs does not restart it, so repeated clicks do not shift its next tick.
     ''' </summary>
-    Private Sub stam1a_Click(sender As Object, e As EventArgs)
+    Private Sub stam1a_Click(sender As Object, e As EventArgs) Handles stam1a.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub uitgang1a_Click(sender As Object, e As EventArgs)
+    Private Sub uitgang1a_Click(sender As Object, e As EventArgs) Handles uitgang1a.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub stam2a_Click(sender As Object, e As EventArgs)
+    Private Sub stam2a_Click(sender As Object, e As EventArgs) Handles stam2a.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub uitgang2a_Click(sender As Object, e As EventArgs)
+    Private Sub uitgang2a_Click(sender As Object, e As EventArgs) Handles uitgang2a.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub pv1a_Click(sender As Object, e As EventArgs)
+    Private Sub pv1a_Click(sender As Object, e As EventArgs) Handles pv1a.Click
         Timer80.Enabled = True
     End Sub
 

@@ -2,7 +2,7 @@ Partial Public Class pv_tt_wuiven
     Inherits System.Windows.Forms.Form
 
     
-    Private Sub Timer2000_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer2000_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2000.Tick
         ' Stopping the timer first means each enable gives a single pass, so the screen moves on
         ' once per answer.
         Timer2000.Enabled = False
