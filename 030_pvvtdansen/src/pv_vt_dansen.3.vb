@@ -17,7 +17,7 @@ Partial Public Class pv_vt_dansen
     ''' those twenty verbs in tb1 to tb10, going round the ten boxes twice. A right answer moves the
     ''' step text on. A wrong one leaves it as it is, so the next click grades the same box again.
     ''' </summary>
-    Private Sub btVerbeter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btVerbeter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btVerbeter.Click
         ' This is set before any test, so it runs on every click. That includes clicks that match
         ' no branch and clicks on an empty lbTel4 box.
         Timer80.Enabled = True

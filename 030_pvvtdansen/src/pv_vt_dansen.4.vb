@@ -199,7 +199,7 @@ Partial Public Class pv_vt_dansen
     ''' counter has moved, this handler no longer matches, so a second click on the same answer does
     ''' nothing.
     ''' </summary>
-    Private Sub lb1a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb1a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb1a.Click
 
         If lbTel1.Text = "1" Then
             ' The counter advances first. The remaining lines only change visuals and do not read
@@ -225,7 +225,7 @@ Partial Public Class pv_vt_dansen
         End If
 
     End Sub
-    Private Sub lb2a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb2a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb2a.Click
 
         If lbTel1.Text = "2" Then
             lbTel1.Text = "3"
@@ -243,7 +243,7 @@ Partial Public Class pv_vt_dansen
         End If
 
     End Sub
-    Private Sub lb3a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb3a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb3a.Click
 
         If lbTel1.Text = "3" Then
             lbTel1.Text = "4"
@@ -262,7 +262,7 @@ Partial Public Class pv_vt_dansen
         End If
 
     End Sub
-    Private Sub lb4a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb4a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb4a.Click
         If lbTel1.Text = "4" Then
             lbTel1.Text = "5"
             lb4.BackColor = Color.LemonChiffon
@@ -282,7 +282,7 @@ Partial Public Class pv_vt_dansen
         End If
 
     End Sub
-    Private Sub lb5a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb5a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb5a.Click
 
         If lbTel1.Text = "5" Then
             lbTel1.Text = "6"
@@ -300,7 +300,7 @@ Partial Public Class pv_vt_dansen
         End If
 
     End Sub
-    Private Sub lb6a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb6a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb6a.Click
 
         If lbTel1.Text = "6" Then
             lbTel1.Text = "7"
@@ -318,7 +318,7 @@ Partial Public Class pv_vt_dansen
         End If
 
     End Sub
-    Private Sub lb7a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb7a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb7a.Click
 
         If lbTel1.Text = "7" Then
             lbTel1.Text = "8"
@@ -336,7 +336,7 @@ Partial Public Class pv_vt_dansen
         End If
 
     End Sub
-    Private Sub lb8a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb8a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb8a.Click
 
         If lbTel1.Text = "8" Then
             lbTel1.Text = "9"
@@ -354,7 +354,7 @@ Partial Public Class pv_vt_dansen
         End If
 
     End Sub
-    Private Sub lb9a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb9a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb9a.Click
 
         If lbTel1.Text = "9" Then
             lbTel1.Text = "10"
@@ -372,7 +372,7 @@ Partial Public Class pv_vt_dansen
         End If
 
     End Sub
-    Private Sub lb10a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb10a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb10a.Click
 
         If lbTel1.Text = "10" Then
             ' After sentence 10 the counter goes to "11", and the second group of sentences (11 to
