@@ -1,7 +1,7 @@
 Partial Public Class pv_vt_herhaling
     Inherits System.Windows.Forms.Form
 
-    Private Sub Timer100_Tick(sender As System.Object, e As System.EventArgs)
+    Private Sub Timer100_Tick(sender As System.Object, e As System.EventArgs) Handles Timer100.Tick
         '------------------------verberg en initialiseer voor aanvang ---------------------------------
         evaluatiepanel.Location = New Point(10, 30)
         webpanel.Location = New Point(10, 0)

@@ -8,7 +8,7 @@ Partial Public Class pv_vt_herhaling
     ''' exercise. Each block reads only its own counter label, so several blocks can act in one tick
     ''' if more than one counter holds a value that matches.
     ''' </summary>
-    Private Sub Timer2000_Tick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Timer2000_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer2000.Tick
         ' Disabled first so the handler runs once per start. The next pause only happens if the
         ' timer is enabled again.
         Timer2000.Enabled = False

@@ -6,7 +6,7 @@ Partial Public Class pv_vt_herhaling
     ''' counters lbTel3 to lbTel7 are read in that order, and their label text is compared with
     ''' string literals. The first counter that matches decides which field is checked.
     ''' </summary>
-    Private Sub btVerbeter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btVerbeter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btVerbeter.Click
         ' Timer80 is switched on before any test. It therefore runs on every click, including
         ' clicks where no branch below matches and nothing is judged.
         Timer80.Enabled = True

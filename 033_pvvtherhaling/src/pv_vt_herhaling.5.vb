@@ -5,10 +5,9 @@ Partial Public Class pv_vt_herhaling
     ''' Wrong-word click for slot 1. It never changes either counter, so the pupil stays on the same
     ''' sentence and can try again. Repeating the click just writes the same hint again. The hint is
     ''' the past-tense form in raad4a followed by the rest of the question in raad4b. For example,
-    ''' with lbTel1 = "11-" it reads "Wachtte" / "opa ?". These handlers have no Handles clause, so
-    ''' they run only when attached with AddHandler.
+    ''' with lbTel1 = "11-" it reads "Wachtte" / "opa ?".
     ''' </summary>
-    Private Sub lb1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb1.Click
 
         ' The drill's position is kept only in the text of lbTel1 and lbTel2, and every branch
         ' compares that text as an exact string. Sentence slot N is "N" in the first set, "1N" in
@@ -59,7 +58,7 @@ Partial Public Class pv_vt_herhaling
 
     End Sub
 
-    Private Sub lb2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb2.Click
 
         ' With lbTel1 = "12", a click here shows "Werkte" / "mijn zus ?". The same slot gives a
         ' different hint in each set of ten.
@@ -104,7 +103,7 @@ Partial Public Class pv_vt_herhaling
         End If
     End Sub
 
-    Private Sub lb3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb3.Click
 
         If lbTel1.Text = "3" Then
             lb3.BackColor = Color.LightSkyBlue
@@ -147,7 +146,7 @@ Partial Public Class pv_vt_herhaling
         End If
     End Sub
 
-    Private Sub lb4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb4.Click
 
         If lbTel1.Text = "4" Then
             lb4.BackColor = Color.LightSkyBlue
@@ -190,7 +189,7 @@ Partial Public Class pv_vt_herhaling
         End If
     End Sub
 
-    Private Sub lb5_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb5_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb5.Click
 
         If lbTel1.Text = "5" Then
             lb5.BackColor = Color.LightSkyBlue
@@ -233,7 +232,7 @@ Partial Public Class pv_vt_herhaling
         End If
     End Sub
 
-    Private Sub lb6_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb6_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb6.Click
 
         If lbTel1.Text = "6" Then
             lb6.BackColor = Color.LightSkyBlue
@@ -276,7 +275,7 @@ Partial Public Class pv_vt_herhaling
         End If
     End Sub
 
-    Private Sub lb7_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb7_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb7.Click
 
         If lbTel1.Text = "7" Then
             lb7.BackColor = Color.LightSkyBlue
@@ -319,7 +318,7 @@ Partial Public Class pv_vt_herhaling
         End If
     End Sub
 
-    Private Sub lb8_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb8_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb8.Click
 
         If lbTel1.Text = "8" Then
             lb8.BackColor = Color.LightSkyBlue
@@ -362,7 +361,7 @@ Partial Public Class pv_vt_herhaling
         End If
     End Sub
 
-    Private Sub lb9_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb9_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb9.Click
 
         If lbTel1.Text = "9" Then
             lb9.BackColor = Color.LightSkyBlue
@@ -405,7 +404,7 @@ Partial Public Class pv_vt_herhaling
         End If
     End Sub
 
-    Private Sub lb10_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb10_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb10.Click
 
         ' Slot 10 is the last of each set of ten: "10", "20" and "30" are the final values of each
         ' counter's sets.
@@ -455,7 +454,7 @@ Partial Public Class pv_vt_herhaling
     ''' dash, e.g. "11-" becomes "12". After that, the next click is judged by the "12" branches of
     ''' lb2 and lb2a.
     ''' </summary>
-    Private Sub lb1a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb1a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb1a.Click
 
         If lbTel1.Text = "1" Then
             ' The counter is set before the colours change. This handler reads it only once at the
@@ -502,7 +501,7 @@ Partial Public Class pv_vt_herhaling
         End If
     End Sub
 
-    Private Sub lb2a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb2a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb2a.Click
 
         ' Slot 2 follows the same scheme. "2", "12" and "22" become "3", "13" and "23", handing
         ' the next click over to the lb3 branches.
@@ -547,7 +546,7 @@ Partial Public Class pv_vt_herhaling
         End If
     End Sub
 
-    Private Sub lb3a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb3a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb3a.Click
 
         If lbTel1.Text = "3" Then
             lbTel1.Text = "4"
@@ -595,7 +594,7 @@ Partial Public Class pv_vt_herhaling
     ''' Right answer for slot 4. "4", "14" and "24" become "5", "15" and "25", and goed2 is shown
     ''' because slot 4 is even.
     ''' </summary>
-    Private Sub lb4a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb4a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb4a.Click
 
         If lbTel1.Text = "4" Then
             lbTel1.Text = "5"

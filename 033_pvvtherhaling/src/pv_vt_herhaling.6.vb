@@ -7,7 +7,7 @@ Partial Public Class pv_vt_herhaling
     ''' its own step in one of the three rounds, for example 15 becomes 16, which then lets lb6a
     ''' accept the next click. A click at any other counter value changes nothing.
     ''' </summary>
-    Private Sub lb5a_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub lb5a_Click(sender As System.Object, e As System.EventArgs) Handles lb5a.Click
         If lbTel1.Text = "5" Then
             lbTel1.Text = "6"
             lb5.BackColor = Color.LemonChiffon
@@ -51,7 +51,7 @@ Partial Public Class pv_vt_herhaling
     ''' Same pattern, one step later: it accepts 6, 16 or 26 and writes 7, 17 or 27. Even-numbered
     ''' sentences show goed2 and odd-numbered ones show goed1.
     ''' </summary>
-    Private Sub lb6a_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub lb6a_Click(sender As System.Object, e As System.EventArgs) Handles lb6a.Click
         If lbTel1.Text = "6" Then
             lbTel1.Text = "7"
             lb6.BackColor = Color.LemonChiffon
@@ -91,7 +91,7 @@ Partial Public Class pv_vt_herhaling
         End If
     End Sub
 
-    Private Sub lb7a_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub lb7a_Click(sender As System.Object, e As System.EventArgs) Handles lb7a.Click
         If lbTel1.Text = "7" Then
             lbTel1.Text = "8"
             lb7.BackColor = Color.LemonChiffon
@@ -133,7 +133,7 @@ Partial Public Class pv_vt_herhaling
         End If
     End Sub
 
-    Private Sub lb8a_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub lb8a_Click(sender As System.Object, e As System.EventArgs) Handles lb8a.Click
         If lbTel1.Text = "8" Then
             lbTel1.Text = "9"
             lb8.BackColor = Color.LemonChiffon
@@ -173,7 +173,7 @@ Partial Public Class pv_vt_herhaling
         End If
     End Sub
 
-    Private Sub lb9a_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub lb9a_Click(sender As System.Object, e As System.EventArgs) Handles lb9a.Click
         If lbTel1.Text = "9" Then
             lbTel1.Text = "10"
             lb9.BackColor = Color.LemonChiffon
@@ -218,7 +218,7 @@ Partial Public Class pv_vt_herhaling
     ''' accepts 11, 21 or 31, so the counter stops advancing in this code until its text is set to a
     ''' step that one of them accepts.
     ''' </summary>
-    Private Sub lb10a_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub lb10a_Click(sender As System.Object, e As System.EventArgs) Handles lb10a.Click
         If lbTel1.Text = "10" Then
             lbTel1.Text = "11"
             lb10.BackColor = Color.LemonChiffon
@@ -259,7 +259,7 @@ Partial Public Class pv_vt_herhaling
     End Sub
 
     'starten timer
-    Private Sub stam1a_Click_1(sender As Object, e As EventArgs)
+    Private Sub stam1a_Click_1(sender As Object, e As EventArgs) Handles stam1a.Click
         ' Setting Enabled to True while Timer80 is already running has no effect, so repeated
         ' clicks do not restart its interval.
         Timer80.Enabled = True
@@ -268,14 +268,14 @@ Partial Public Class pv_vt_herhaling
     ''' <summary>
     ''' Starts the same Timer80 as stam1a, so whichever of these buttons is clicked first starts it.
     ''' </summary>
-    Private Sub uitgang1a_Click_1(sender As Object, e As EventArgs)
+    Private Sub uitgang1a_Click_1(sender As Object, e As EventArgs) Handles uitgang1a.Click
         Timer80.Enabled = True
     End Sub
 
     ''' <summary>
     ''' Also starts Timer80. All three buttons share one timer and one Tick.
     ''' </summary>
-    Private Sub pv1a_Click(sender As Object, e As EventArgs)
+    Private Sub pv1a_Click(sender As Object, e As EventArgs) Handles pv1a.Click
         Timer80.Enabled = True
     End Sub
 

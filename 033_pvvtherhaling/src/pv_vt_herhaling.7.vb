@@ -1,7 +1,7 @@
 Partial Public Class pv_vt_herhaling
     Inherits System.Windows.Forms.Form
 
-    Private Sub btWissen_Click(sender As Object, e As EventArgs)
+    Private Sub btWissen_Click(sender As Object, e As EventArgs) Handles btWissen.Click
         ' Timer80 is enabled before any test, so it is switched on even when no counter matches
         ' and nothing is cleared.
         Timer80.Enabled = True

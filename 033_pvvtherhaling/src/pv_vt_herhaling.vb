@@ -8,7 +8,7 @@ Partial Public Class pv_vt_herhaling
     ''' Writes all seven labels, not just the active one, so a previous choice is always cleared.
     ''' mn4 to mn7 follow the same pattern.
     ''' </summary>
-    Private Sub mn3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mn3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn3.Click
         lbTel1.Text = "0"
         lbTel2.Text = "0"
         lbTel3.Text = "1+"
@@ -18,7 +18,7 @@ Partial Public Class pv_vt_herhaling
         lbTel7.Text = "0"
     End Sub
 
-    Private Sub mn4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mn4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn4.Click
         lbTel1.Text = "0"
         lbTel2.Text = "0"
         lbTel3.Text = "0"
@@ -28,7 +28,7 @@ Partial Public Class pv_vt_herhaling
         lbTel7.Text = "0"
     End Sub
 
-    Private Sub mn5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mn5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn5.Click
         lbTel1.Text = "0"
         lbTel2.Text = "0"
         lbTel3.Text = "0"
@@ -38,7 +38,7 @@ Partial Public Class pv_vt_herhaling
         lbTel7.Text = "0"
     End Sub
 
-    Private Sub mn6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mn6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn6.Click
         lbTel1.Text = "0"
         lbTel2.Text = "0"
         lbTel3.Text = "0"
@@ -48,7 +48,7 @@ Partial Public Class pv_vt_herhaling
         lbTel7.Text = "0"
     End Sub
 
-    Private Sub mn7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mn7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn7.Click
         lbTel1.Text = "0"
         lbTel2.Text = "0"
         lbTel3.Text = "0"
@@ -61,11 +61,11 @@ Partial Public Class pv_vt_herhaling
     ''' <summary>
     ''' End stops the process at once, so form closing events do not run.
     ''' </summary>
-    Private Sub mnStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnStop.Click
         End
     End Sub
 
-    Private Sub btStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btStop.Click
         End
     End Sub
 End Class

@@ -5,7 +5,7 @@ Partial Public Class pv_vt_herhaling
     ''' Four colour checks run in turn and each Focus call moves the cursor again, so the last check
     ''' that matches wins. If no box has any of these colours, focus stays where it was.
     ''' </summary>
-    Private Sub Timer80_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer80_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer80.Tick
 
         ' Disabling first keeps the timer from ticking again and pulling focus away while the
         ' learner types.
