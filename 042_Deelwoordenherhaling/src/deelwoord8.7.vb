@@ -530,7 +530,7 @@ Partial Public Class deelwoord8
     ''' Hides the three controls that mnAuteur_Click shows. Timer80 is enabled first, whichever
     ''' branch follows.
     ''' </summary>
-    Private Sub btSluiten_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btSluiten_Click(sender As System.Object, e As System.EventArgs) Handles btSluiten.Click
         Timer80.Enabled = True
 
         ' This is a string comparison, not a numeric one. "10", "2" or "9" all sort at or above
