@@ -5,7 +5,7 @@ Partial Public Class werkwoordvormen
     ''' Runs on each tick of Timer80 and puts the caret in a highlighted answer box. If no box is
     ''' pale goldenrod or light sky blue, the focus stays where it was.
     ''' </summary>
-    Private Sub Timer80_Tick(sender As System.Object, e As System.EventArgs)
+    Private Sub Timer80_Tick(sender As System.Object, e As System.EventArgs) Handles Timer80.Tick
         ' Disabling the timer first makes each start give a single tick. Otherwise the caret would
         ' be pulled back to a highlighted box on every interval while the user types elsewhere.
         Timer80.Enabled = False

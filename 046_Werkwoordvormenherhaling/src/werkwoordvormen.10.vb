@@ -135,7 +135,7 @@ Partial Public Class werkwoordvormen
     ''' lbTel6. Most boxes answer to two codes: for question n and letter k the codes are (n-1)*10+k
     ''' and 100 more. For example, "32" or "132" both pick tb4b.
     ''' </summary>
-    Private Sub btWissen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btWissen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btWissen.Click
         ' Runs before the chain, so Timer80 is enabled even when no code matches and nothing is
         ' cleared.
         Timer80.Enabled = True
@@ -389,7 +389,7 @@ Partial Public Class werkwoordvormen
     ''' <summary>
     ''' Hides the author panel again. Timer80 is enabled whether or not the panels are hidden.
     ''' </summary>
-    Private Sub btSluiten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btSluiten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSluiten.Click
         Timer80.Enabled = True
         ' This compares text, not numbers. "9", "10" and "1" all pass. An empty label is neither
         ' at least "1" nor "0", so the panels stay open.
@@ -403,6 +403,112 @@ Partial Public Class werkwoordvormen
             auteurspanel.Visible = False
 
         End If
+    End Sub
+
+    Private Sub btSluit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSluit.Click
+        If tbNaam.Text <> "" And tbNaam.Text <> "zot" And tbNaam.Text <> "gek" And tbNaam.Text <> "ezel" And tbNaam.Text <> "x" And tbNaam.Text <> "nar" And tbNaam.Text <> "domoor" And tbNaam.Text <> "dommerik" And tbNaam.Text <> "Zot" And tbNaam.Text <> "Gek" And tbNaam.Text <> "Ezel" And tbNaam.Text <> "Nar" And tbNaam.Text <> "Domoor" And tbNaam.Text <> "Dommerik" And tbNaam.Text <> "xxx" And tbNaam.Text <> "clown" And tbNaam.Text <> "Clown" And tbNaam.Text <> "kwibus" And tbNaam.Text <> "Kwibus" And tbNaam.Text <> "aap" And tbNaam.Text <> "Aap" And tbNaam.Text <> "kalf" And tbNaam.Text <> "Kalf" And tbNaam.Text <> "koe" And tbNaam.Text <> "Koe" And tbNaam.Text <> "geit" And tbFam.Text <> "" Then
+            btSluit.Visible = False
+            naampanel.Visible = False
+            lbTel1.Text = "1+"
+            lbTel2.Text = "0"
+            lbTel3.Text = "0"
+            lbTel4.Text = "0"
+            lbTel5.Text = "0"
+            lbTel6.Text = "0"
+            lbEv2.Text = tbNaam.Text + " !"
+        Else
+            btOK.Visible = True
+            Raad.Visible = True
+        End If
+    End Sub
+
+    Private Sub btOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btOK.Click
+        Raad.Visible = False
+        btOK.Visible = False
+        If tbNaam.Text <> "" Then
+            tbFam.Focus()
+        End If
+    End Sub
+
+    Private Sub mn1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn1.Click
+        lbTel1.Text = "1+" : lbTel2.Text = "0" : lbTel3.Text = "0" : lbTel4.Text = "0" : lbTel5.Text = "0" : lbTel6.Text = "0"
+    End Sub
+
+    Private Sub mn2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn2.Click
+        lbTel1.Text = "0" : lbTel2.Text = "1+" : lbTel3.Text = "0" : lbTel4.Text = "0" : lbTel5.Text = "0" : lbTel6.Text = "0"
+    End Sub
+
+    Private Sub mn3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn3.Click
+        lbTel1.Text = "0" : lbTel2.Text = "0" : lbTel3.Text = "1+" : lbTel4.Text = "0" : lbTel5.Text = "0" : lbTel6.Text = "0"
+    End Sub
+
+    Private Sub mn4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn4.Click
+        lbTel1.Text = "0" : lbTel2.Text = "0" : lbTel3.Text = "0" : lbTel4.Text = "1+" : lbTel5.Text = "0" : lbTel6.Text = "0"
+    End Sub
+
+    Private Sub mn5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn5.Click
+        lbTel1.Text = "0" : lbTel2.Text = "0" : lbTel3.Text = "0" : lbTel4.Text = "0" : lbTel5.Text = "1+" : lbTel6.Text = "0"
+    End Sub
+
+    Private Sub mn6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn6.Click
+        lbTel1.Text = "0" : lbTel2.Text = "0" : lbTel3.Text = "0" : lbTel4.Text = "0" : lbTel5.Text = "0" : lbTel6.Text = "1+"
+    End Sub
+
+    Private Sub mnStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnStop.Click
+        End
+    End Sub
+
+    Private Sub btStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btStop.Click
+        End
+    End Sub
+
+    Private Sub Rapport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Rapport.Click
+        ProcessRapport.Start()
+    End Sub
+
+    Private Sub mnWebstek_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnWebstek.Click
+        Cyrono.Navigate(tbCyrono.Text)
+        btCyronoStop.Visible = True
+        webpanel.Visible = True
+    End Sub
+
+    Private Sub webstek_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles webstek.Click
+        Cyrono.Navigate(tbCyrono.Text)
+        btCyronoStop.Visible = True
+        webpanel.Visible = True
+    End Sub
+
+    Private Sub btCyronoStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btCyronoStop.Click
+        btCyronoStop.Visible = False
+        webpanel.Visible = False
+        Timer80.Enabled = True
+    End Sub
+
+    Private Sub btAan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btAan.Click
+        btUit.Visible = True
+        btAan.Visible = False
+        uit.Visible = True
+        aan.Visible = False
+        Timer80.Enabled = True
+    End Sub
+
+    Private Sub btUit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btUit.Click
+        btAan.Visible = True
+        btUit.Visible = False
+        uit.Visible = False
+        aan.Visible = True
+        Timer80.Enabled = True
+    End Sub
+
+    Private Sub btUitleg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btUitleg.Click
+        uitleg.Visible = True
+        auteurspanel.Visible = True
+    End Sub
+
+    Private Sub btgesloten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btgesloten.Click
+        uitleg.Visible = False
+        Timer80.Enabled = True
+        auteurspanel.Visible = False
     End Sub
 
 End Class

@@ -11,7 +11,7 @@ Partial Public Class werkwoordvormen
     ''' non-empty answer paints the box, fills the pv labels with the split form, and leaves the
     ''' counter as it was.
     ''' </summary>
-    Private Sub btVerbeter_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btVerbeter_Click(sender As System.Object, e As System.EventArgs) Handles btVerbeter.Click
         ' The timer is started before any check. It therefore runs on every click, including
         ' clicks where the box is empty and nothing is marked.
         Timer80.Enabled = True
