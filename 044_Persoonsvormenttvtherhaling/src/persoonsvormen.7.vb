@@ -394,7 +394,7 @@ Partial Public Class persoonsvormen
             auteurspanel.Visible = True
         End If
     End Sub
-    Private Sub btSluiten_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btSluiten_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSluiten.Click
         Timer80.Enabled = True 'voor aan/uit
         ' This is a string comparison. Both branches hide the same controls, so an lbTel1 that is
         ' neither "0" nor at or after "1" as a string, such as "", keeps the panels open.
@@ -409,7 +409,7 @@ Partial Public Class persoonsvormen
         End If
     End Sub
 
-    Private Sub btSluit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btSluit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSluit.Click
         ' The name is accepted only when tbNaam is filled and is not one of the listed words, and
         ' tbFam is filled as well. Refused words are listed one spelling at a time, mostly in
         ' lower case and with a capital; "geit" appears in lower case only.
@@ -434,7 +434,7 @@ Partial Public Class persoonsvormen
             Raad.Visible = True
         End If
     End Sub
-    Private Sub btOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btOK.Click
         Raad.Visible = False
         btOK.Visible = False
         ' With an empty first name the focus is left unchanged.
@@ -451,7 +451,7 @@ Partial Public Class persoonsvormen
         webpanel.Visible = True
     End Sub
 
-    Private Sub btCyronoStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btCyronoStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btCyronoStop.Click
         btCyronoStop.Visible = False
         webpanel.Visible = False
         Timer80.Enabled = True    'voor aan/uit
@@ -477,5 +477,105 @@ Partial Public Class persoonsvormen
         Timer80.Enabled = True
     End Sub
 
+    Private Sub mn1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn1.Click
+        lbTel1.Text = "1+"
+        lbTel2.Text = "0"
+        lbTel3.Text = "0"
+        lbTel4.Text = "0"
+        lbTel5.Text = "0"
+        lbTel6.Text = "0"
+        lbTel7.Text = "0"
+    End Sub
+
+    Private Sub mn2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn2.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "1+"
+        lbTel3.Text = "0"
+        lbTel4.Text = "0"
+        lbTel5.Text = "0"
+        lbTel6.Text = "0"
+        lbTel7.Text = "0"
+    End Sub
+
+    Private Sub mn3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn3.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "0"
+        lbTel3.Text = "1+"
+        lbTel4.Text = "0"
+        lbTel5.Text = "0"
+        lbTel6.Text = "0"
+        lbTel7.Text = "0"
+    End Sub
+
+    Private Sub mn4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn4.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "0"
+        lbTel3.Text = "0"
+        lbTel4.Text = "1+"
+        lbTel5.Text = "0"
+        lbTel6.Text = "0"
+        lbTel7.Text = "0"
+    End Sub
+
+    Private Sub mn5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn5.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "0"
+        lbTel3.Text = "0"
+        lbTel4.Text = "0"
+        lbTel5.Text = "1+"
+        lbTel6.Text = "0"
+        lbTel7.Text = "0"
+    End Sub
+
+    Private Sub mn6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn6.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "0"
+        lbTel3.Text = "0"
+        lbTel4.Text = "0"
+        lbTel5.Text = "0"
+        lbTel6.Text = "1+"
+        lbTel7.Text = "0"
+    End Sub
+
+    Private Sub mn7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn7.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "0"
+        lbTel3.Text = "0"
+        lbTel4.Text = "0"
+        lbTel5.Text = "0"
+        lbTel6.Text = "0"
+        lbTel7.Text = "1+"
+    End Sub
+
+    Private Sub mnStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnStop.Click
+        End
+    End Sub
+
+    Private Sub btStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btStop.Click
+        End
+    End Sub
+
+    Private Sub Rapport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Rapport.Click
+        ProcessRapport.Start()
+    End Sub
+
+    Private Sub btUit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btUit.Click
+        btAan.Visible = True
+        btUit.Visible = False
+        uit.Visible = False
+        aan.Visible = True
+        Timer80.Enabled = True
+    End Sub
+
+    Private Sub btUitleg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btUitleg.Click
+        uitleg.Visible = True
+        auteurspanel.Visible = True
+    End Sub
+
+    Private Sub btgesloten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btgesloten.Click
+        uitleg.Visible = False
+        auteurspanel.Visible = False
+        Timer80.Enabled = True
+    End Sub
 
 End Class
