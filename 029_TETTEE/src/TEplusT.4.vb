@@ -2,7 +2,7 @@ Partial Public Class TEplusT
     Inherits System.Windows.Forms.Form
 
 
-    Private Sub Timer100_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer100_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer100.Tick
         evaluatiepanel.Location = New Point(10, 30)
         webpanel.Location = New Point(10, 0)
         naampanel.Location = New Point(0, 0)
@@ -823,9 +823,9 @@ Partial Public Class TEplusT
             een2a.Visible = True
             een3a.Visible = True
             een4a.Visible = True
-            tien1b.Visible = False
-            tien2b.Visible = False
-            tien3b.Visible = False
+            een1b.Visible = False
+            een2b.Visible = False
+            een3b.Visible = False
 
             een2a.BackColor = Color.Blue
             een3a.BackColor = Color.Blue

@@ -93,7 +93,7 @@ Partial Public Class TEplusT
     Friend WithEvents goed3c As System.Windows.Forms.PictureBox
 
     'Timer check vertraging aantal seconden
-    Private Sub Timer3000_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer3000_Tick(sender As Object, e As EventArgs) Handles Timer3000.Tick
         ' Stopping the timer first means each start gives a single tick, so there is one sum
         ' update and one check-mark change per start.
         Timer3000.Enabled = False
@@ -272,14 +272,14 @@ Partial Public Class TEplusT
     End Sub
 
     'klikken  fout
-    Private Sub lb1_Click(sender As Object, e As EventArgs)
+    Private Sub lb1_Click(sender As Object, e As EventArgs) Handles lb1.Click
         ' No step of either counter has lb1 as its answer, so this click always shows the cross
         ' and never advances.
         fout1.Visible = True
         foutx.Visible = True
     End Sub
 
-    Private Sub lb2_Click(sender As Object, e As EventArgs)
+    Private Sub lb2_Click(sender As Object, e As EventArgs) Handles lb2.Click
         ' Each answer handler tests lbTel1 before lbTel6, so when both counters match a branch,
         ' only lbTel1 advances. A right click moves the counter one step and shows a check mark,
         ' which the tick handler later hides before writing the sum for the new step.
@@ -310,7 +310,7 @@ Partial Public Class TEplusT
         End If
     End Sub
 
-    Private Sub lb3_Click(sender As Object, e As EventArgs)
+    Private Sub lb3_Click(sender As Object, e As EventArgs) Handles lb3.Click
         If lbTel1.Text = "18" Then
             lbTel1.Text = "19"
             goed2.Visible = True
@@ -321,7 +321,7 @@ Partial Public Class TEplusT
         End If
     End Sub
 
-    Private Sub lb4_Click(sender As Object, e As EventArgs)
+    Private Sub lb4_Click(sender As Object, e As EventArgs) Handles lb4.Click
         If lbTel1.Text = "1" Then
             lbTel1.Text = "2"
             goed1.Visible = True
@@ -342,7 +342,7 @@ Partial Public Class TEplusT
         End If
     End Sub
 
-    Private Sub lb5_Click(sender As Object, e As EventArgs)
+    Private Sub lb5_Click(sender As Object, e As EventArgs) Handles lb5.Click
         If lbTel1.Text = "12" Then
             lbTel1.Text = "13"
             goed2.Visible = True
@@ -353,7 +353,7 @@ Partial Public Class TEplusT
         End If
     End Sub
 
-    Private Sub lb6_Click(sender As Object, e As EventArgs)
+    Private Sub lb6_Click(sender As Object, e As EventArgs) Handles lb6.Click
         If lbTel1.Text = "6" Then
             lbTel1.Text = "7"
             goed2.Visible = True
@@ -379,7 +379,7 @@ Partial Public Class TEplusT
         End If
     End Sub
 
-    Private Sub lb7_Click(sender As Object, e As EventArgs)
+    Private Sub lb7_Click(sender As Object, e As EventArgs) Handles lb7.Click
         If lbTel1.Text = "7" Then
             lbTel1.Text = "8"
             goed1.Visible = True
@@ -397,7 +397,7 @@ Partial Public Class TEplusT
         End If
     End Sub
 
-    Private Sub lb8_Click(sender As Object, e As EventArgs)
+    Private Sub lb8_Click(sender As Object, e As EventArgs) Handles lb8.Click
         If lbTel1.Text = "5" Then
             lbTel1.Text = "6"
             goed1.Visible = True
@@ -423,7 +423,7 @@ Partial Public Class TEplusT
         End If
     End Sub
 
-    Private Sub lb9_Click(sender As Object, e As EventArgs)
+    Private Sub lb9_Click(sender As Object, e As EventArgs) Handles lb9.Click
         If lbTel1.Text = "8" Then
             lbTel1.Text = "9"
             goed2.Visible = True
@@ -442,7 +442,7 @@ Partial Public Class TEplusT
         End If
     End Sub
 
-    Private Sub lb10_Click(sender As Object, e As EventArgs)
+    Private Sub lb10_Click(sender As Object, e As EventArgs) Handles lb10.Click
         If lbTel1.Text = "10" Then
             lbTel1.Text = "11"
             goed2.Visible = True
@@ -459,7 +459,7 @@ Partial Public Class TEplusT
         End If
     End Sub
 
-    Private Sub lb11_Click(sender As Object, e As EventArgs)
+    Private Sub lb11_Click(sender As Object, e As EventArgs) Handles lb11.Click
         ' Step 20 is the last lbTel1 sum. The tick handler has no branch for "21", so no new sum
         ' is written, and this step shows goed3 instead of goed1 or goed2.
         If lbTel1.Text = "20" Then
@@ -485,7 +485,7 @@ Partial Public Class TEplusT
         End If
     End Sub
 
-    Private Sub lb12_Click(sender As Object, e As EventArgs)
+    Private Sub lb12_Click(sender As Object, e As EventArgs) Handles lb12.Click
         If lbTel6.Text = "6" Then
             lbTel6.Text = "7"
             goed2.Visible = True
@@ -502,7 +502,7 @@ Partial Public Class TEplusT
         End If
     End Sub
 
-    Private Sub lb13_Click(sender As Object, e As EventArgs)
+    Private Sub lb13_Click(sender As Object, e As EventArgs) Handles lb13.Click
         If lbTel6.Text = "17" Then
             lbTel6.Text = "18"
             goed1.Visible = True
@@ -513,7 +513,7 @@ Partial Public Class TEplusT
         End If
     End Sub
 
-    Private Sub lb14_Click(sender As Object, e As EventArgs)
+    Private Sub lb14_Click(sender As Object, e As EventArgs) Handles lb14.Click
         If lbTel1.Text = "15" Then
             lbTel1.Text = "16"
             goed1.Visible = True
@@ -533,7 +533,7 @@ Partial Public Class TEplusT
     End Sub
 
 
-    Private Sub lb15_Click(sender As Object, e As EventArgs)
+    Private Sub lb15_Click(sender As Object, e As EventArgs) Handles lb15.Click
         If lbTel1.Text = "9" Then
             lbTel1.Text = "10"
             goed1.Visible = True
@@ -558,7 +558,7 @@ Partial Public Class TEplusT
         End If
     End Sub
 
-    Private Sub lb16_Click(sender As Object, e As EventArgs)
+    Private Sub lb16_Click(sender As Object, e As EventArgs) Handles lb16.Click
         If lbTel1.Text = "16" Then
             lbTel1.Text = "17"
             goed2.Visible = True
@@ -580,7 +580,7 @@ Partial Public Class TEplusT
         End If
     End Sub
 
-    Private Sub Klik1_Click(sender As Object, e As EventArgs)
+    Private Sub Klik1_Click(sender As Object, e As EventArgs) Handles Klik1.Click
         ' This handler serves two counters, testing the lbTel3 branches first and then lbTel4. A
         ' right step writes "1" into the label tied to that step and advances the counter.
         If lbTel3.Text = "62" Then

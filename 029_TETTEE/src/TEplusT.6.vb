@@ -6,7 +6,7 @@ Partial Public Class TEplusT
     ''' matching counter, and shows one right mark plus goedx. Counters are label texts compared as
     ''' exact strings, so "03" or " 3" matches nothing and counts as wrong.
     ''' </summary>
-    Private Sub Klik2_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Klik2_Click(sender As System.Object, e As System.EventArgs) Handles Klik2.Click
         ' Order of this chain is a rule: lbTel2 is tested first, then lbTel3, lbTel4, lbTel5 and
         ' lbTel7, and only the first match runs. If lbTel2 and lbTel3 both hold "3", only the
         ' lbTel2 step is answered. Counters that are not in use must hold values that no branch
@@ -15,8 +15,8 @@ Partial Public Class TEplusT
             lbTel2.Text = "4"
             somT2.Text = "2"
             goed1b.Visible = True
-            ' These handlers only ever show marks and never hide one. A right or wrong mark shown
-            ' earlier stays visible through later steps.
+            ' These handlers only ever show marks and never hide one; Timer1500 hides the right
+            ' marks again.
             goedx.Visible = True
         ElseIf lbTel2.Text = "5" Then
             lbTel2.Text = "6"
@@ -253,7 +253,7 @@ Partial Public Class TEplusT
             foutx.Visible = True
         End If
     End Sub
-    Private Sub Klik3_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Klik3_Click(sender As System.Object, e As System.EventArgs) Handles Klik3.Click
         ' Accepts the digit 3, with the same chain order and exact-string rules as Klik2_Click.
         ' Worked chain: lbTel2 "7" becomes "8" with T4 = 3, then "8" becomes "9" with E4 = 3, and
         ' Klik2 then takes "9" to "10" with somT3 = 2.
@@ -514,7 +514,7 @@ Partial Public Class TEplusT
             foutx.Visible = True
         End If
     End Sub
-    Private Sub Klik4_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Klik4_Click(sender As System.Object, e As System.EventArgs) Handles Klik4.Click
         ' Accepts the digit 4, with the same chain order and exact-string rules as Klik2_Click.
         If lbTel2.Text = "43" Then
             lbTel2.Text = "44"

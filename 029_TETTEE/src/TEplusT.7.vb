@@ -43,11 +43,10 @@ Partial Public Class TEplusT
     Friend WithEvents tien As System.Windows.Forms.Label
 
     ''' <summary>
-    ''' Runs for the digit 5. It has no Handles clause, so it runs only when attached to a Click
-    ''' event with AddHandler. Each listed step says which label takes the 5 and which mark appears.
+    ''' Runs for the digit 5. Each listed step says which label takes the 5 and which mark appears.
     ''' Any other step counts as a wrong answer.
     ''' </summary>
-    Private Sub Klik5_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Klik5_Click(sender As System.Object, e As System.EventArgs) Handles Klik5.Click
         ' Counters are tried in a fixed order: lbTel2, lbTel3, lbTel4, lbTel5, then lbTel7. Only
         ' the first match advances. If two counters sit on listed steps at once, only the earlier
         ' one moves. All three digit handlers keep this order.
@@ -151,7 +150,7 @@ Partial Public Class TEplusT
     ''' Runs for the digit 6, with the same counter order and the same wrong-answer handling as the
     ''' digit 5.
     ''' </summary>
-    Private Sub Klik6_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Klik6_Click(sender As System.Object, e As System.EventArgs) Handles Klik6.Click
         If lbTel2.Text = "83" Then
             lbTel2.Text = "84" : somT2.Text = "6" : goed1b.Visible = True : goedx.Visible = True
         ElseIf lbTel2.Text = "85" Then
@@ -205,7 +204,7 @@ Partial Public Class TEplusT
     ''' Runs for the digit 7, with the same counter order and the same wrong-answer handling as the
     ''' other digits.
     ''' </summary>
-    Private Sub Klik7_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Klik7_Click(sender As System.Object, e As System.EventArgs) Handles Klik7.Click
         ' Steps 12 and 13 both expect 7. The first press fills somT1 and sets "13"; the second
         ' fills somT2 and sets "14". Steps 52 and 53 repeat this pattern.
         If lbTel2.Text = "12" Then

@@ -9,7 +9,7 @@ Partial Class TEplusT
     ''' moves on. The chain is tested top to bottom and stops at the first match, so when two
     ''' counters hold listed values at once, the earlier label takes the digit.
     ''' </summary>
-    Private Sub Klik8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik8.Click
 
 
         ' Matching is on the exact label text, so "2" matches but " 2" or "02" falls through to
@@ -281,7 +281,7 @@ Partial Class TEplusT
     ''' Handles the 9 digit button with the same counter scheme as the 8 button; only the step
     ''' values and the target boxes differ.
     ''' </summary>
-    Private Sub Klik9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik9.Click
 
         If lbTel2.Text = "82" Then
             lbTel2.Text = "83"
@@ -479,7 +479,7 @@ Partial Class TEplusT
     ''' Handles the 0 digit button. Only lbTel2 and lbTel3 have steps that expect 0, so a 0 pressed
     ''' during an lbTel4, lbTel5 or lbTel7 step always shows the wrong marks.
     ''' </summary>
-    Private Sub Klik0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik0.Click
 
         If lbTel2.Text = "16" Then
             lbTel2.Text = "17"
@@ -547,19 +547,19 @@ Partial Class TEplusT
         End If
     End Sub
 
-    Private Sub mnAuteur_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnAuteur_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnAuteur.Click
         ' The close button is shown together with the panel, and btSluiten_Click hides both again.
         btSluiten.Visible = True
         auteurspanel.Visible = True
 
     End Sub
 
-    Private Sub btSluiten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btSluiten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSluiten.Click
         btSluiten.Visible = False
         auteurspanel.Visible = False
     End Sub
 
-    Private Sub btSluit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btSluit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSluit.Click
         ' The name is accepted only if tbNaam is not empty, is none of the listed words, and tbFam
         ' is not empty. Matching is exact and case-sensitive, so only the listed spellings are
         ' caught. A listed word in all capitals or with surrounding spaces passes, and "geit", "x"
@@ -579,7 +579,7 @@ Partial Class TEplusT
 
     End Sub
 
-    Private Sub btOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btOK.Click
         Raad.Visible = False
         btOK.Visible = False
         ' Focus moves to the family name box only when a first name was typed. With an empty first
@@ -589,7 +589,7 @@ Partial Class TEplusT
         End If
     End Sub
 
-    Private Sub mnWebstek_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnWebstek_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnWebstek.Click
         ' The browser control loads whatever address is currently in tbCyrono. webstek_Click does
         ' the same thing, so a change here belongs in both.
         Cyrono.Navigate(tbCyrono.Text)
@@ -598,18 +598,18 @@ Partial Class TEplusT
 
     End Sub
 
-    Private Sub btCyronoStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btCyronoStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btCyronoStop.Click
         btCyronoStop.Visible = False
         webpanel.Visible = False
     End Sub
 
-    Private Sub webstek_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub webstek_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles webstek.Click
         Cyrono.Navigate(tbCyrono.Text)
         btCyronoStop.Visible = True
         webpanel.Visible = True
     End Sub
 
-    Private Sub btAan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btAan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btAan.Click
         ' The sound buttons form a pair: exactly one of btAan and btUit is visible at a time, and
         ' the images aan and uit swap with them. These handlers change only visibility.
         btUit.Visible = True
@@ -618,14 +618,14 @@ Partial Class TEplusT
         aan.Visible = False
     End Sub
 
-    Private Sub btUit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btUit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btUit.Click
         btAan.Visible = True
         btUit.Visible = False
         uit.Visible = False
         aan.Visible = True
     End Sub
 
-    Private Sub Rapport_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Rapport_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Rapport.Click
         ' Starts the program configured on the ProcessRapport component, calling Start again on
         ' every click.
         ProcessRapport.Start()
