@@ -7,7 +7,7 @@ Partial Public Class maaltafels_7_8
     ''' one of the listed values, which all end in 2 or 4. Each of those values has exactly one
     ''' right two-character answer.
     ''' </summary>
-    Private Sub T1_TextChanged_1(sender As Object, e As EventArgs)
+    Private Sub T1_TextChanged_1(sender As Object, e As EventArgs) Handles T1.TextChanged
         ' The whole text must equal the answer exactly, so " 14" or "014" is never taken as right.
         If lbTel3.Text = "2" And T1.Text = "14" Then
             ' Moving the counter off a checked value, here from "2" to "3", means the answer still

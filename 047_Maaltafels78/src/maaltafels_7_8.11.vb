@@ -11,7 +11,7 @@ Partial Public Class maaltafels_7_8
     ''' So if lbTel3 holds a step value, the same value in lbTel4 or lbTel5 is never reached.
     ''' Answers are compared as exact text, so "014" or " 14" does not equal "14".
     ''' </summary>
-    Private Sub T2_TextChanged_1(sender As Object, e As EventArgs)
+    Private Sub T2_TextChanged_1(sender As Object, e As EventArgs) Handles T2.TextChanged
         ' Example: with lbTel3 at "3", typing "1" matches no branch and is left in the box. Adding
         ' "4" gives "14", which is right, so lbTel3 becomes "4". Adding "5" instead gives "15",
         ' which is wrong and is cleared.

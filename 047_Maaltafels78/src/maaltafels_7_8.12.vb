@@ -7,7 +7,7 @@ Partial Public Class maaltafels_7_8
     ''' two labels hold a waiting value at the same time, only the earlier one is checked. An empty
     ''' box matches no branch, so deleting the sign changes nothing.
     ''' </summary>
-    Private Sub teken_TextChanged_1(sender As System.Object, e As System.EventArgs)
+    Private Sub teken_TextChanged_1(sender As System.Object, e As System.EventArgs) Handles teken.TextChanged
         ' A step waits while its label holds one of the listed values. A right sign moves the
         ' label on by one, e.g. "14" becomes "15", so this branch no longer matches. The sign
         ' stays in the box, and the next change to the box is checked only against labels that are

@@ -7,7 +7,7 @@ Partial Public Class maaltafels_7_8
     ''' including the change this handler makes itself, so single-digit answers are judged on the
     ''' first key pressed.
     ''' </summary>
-    Private Sub groep_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub groep_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles groep.TextChanged
         ' The ElseIf chain stops at the first match. lbTel4 is only checked when lbTel3 holds none
         ' of its step values, and lbTel5 only when neither of the others does, so reordering the
         ' blocks changes which step is answered.

@@ -14,7 +14,7 @@ Partial Public Class maaltafels_7_8
     ''' and shows the wrong pictures. Because the comparisons are on strings, "021" or " 21" do not
     ''' match "21".
     ''' </summary>
-    Private Sub T3_TextChanged_1(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub T3_TextChanged_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles T3.TextChanged
         ' The ElseIf chain stops at the first true test. If more than one counter holds a listed
         ' value, the lbTel3 branches win over lbTel4, and lbTel4 wins over lbTel5.
         If lbTel3.Text = "6" And T3.Text = "21" Then

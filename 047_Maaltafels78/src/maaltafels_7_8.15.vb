@@ -9,7 +9,7 @@ Partial Public Class maaltafels_7_8
     ''' value, tested in that order. A label that holds none of its listed values lets checking fall
     ''' through to the next label, so only the first label with a listed value is checked.
     ''' </summary>
-    Private Sub T4_TextChanged_1(sender As System.Object, e As System.EventArgs)
+    Private Sub T4_TextChanged_1(sender As System.Object, e As System.EventArgs) Handles T4.TextChanged
 
         ' A right answer moves the label off its awaited value (7 becomes 10), so no branch for it
         ' matches again and further typing is ignored until that label holds an awaited value
@@ -239,62 +239,62 @@ Partial Public Class maaltafels_7_8
     ''' is already running, setting Enabled to True again does not restart its interval, so repeated
     ''' clicks do not delay the tick.
     ''' </summary>
-    Private Sub fac1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub fac1_Click(sender As System.Object, e As System.EventArgs) Handles fac1.Click
         Timer80.Enabled = True
     End Sub
-    Private Sub keer1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub keer1_Click(sender As System.Object, e As System.EventArgs) Handles keer1.Click
         Timer80.Enabled = True
     End Sub
-    Private Sub fac2_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub fac2_Click(sender As System.Object, e As System.EventArgs) Handles fac2.Click
         Timer80.Enabled = True
     End Sub
-    Private Sub keer3_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub keer3_Click(sender As System.Object, e As System.EventArgs) Handles keer3.Click
         Timer80.Enabled = True
     End Sub
-    Private Sub fac6_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub fac6_Click(sender As System.Object, e As System.EventArgs) Handles fac6.Click
         Timer80.Enabled = True
     End Sub
-    Private Sub fac7_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub fac7_Click(sender As System.Object, e As System.EventArgs) Handles fac7.Click
         Timer80.Enabled = True
     End Sub
-    Private Sub keer4_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub keer4_Click(sender As System.Object, e As System.EventArgs) Handles keer4.Click
         Timer80.Enabled = True
     End Sub
-    Private Sub fac8_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub fac8_Click(sender As System.Object, e As System.EventArgs) Handles fac8.Click
         Timer80.Enabled = True
     End Sub
-    Private Sub keer2_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub keer2_Click(sender As System.Object, e As System.EventArgs) Handles keer2.Click
         Timer80.Enabled = True
     End Sub
-    Private Sub fac3_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub fac3_Click(sender As System.Object, e As System.EventArgs) Handles fac3.Click
         Timer80.Enabled = True
     End Sub
-    Private Sub fac4_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub fac4_Click(sender As System.Object, e As System.EventArgs) Handles fac4.Click
         Timer80.Enabled = True
     End Sub
-    Private Sub fac5_Click(sender As System.Object, e As System.EventArgs)
-        Timer80.Enabled = True
-    End Sub
-
-
-    Private Sub T1_Click(sender As System.Object, e As System.EventArgs)
-        Timer80.Enabled = True
-    End Sub
-    Private Sub T2_Click(sender As System.Object, e As System.EventArgs)
-        Timer80.Enabled = True
-    End Sub
-    Private Sub teken_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub fac5_Click(sender As System.Object, e As System.EventArgs) Handles fac5.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub groep_Click(sender As System.Object, e As System.EventArgs)
+
+    Private Sub T1_Click(sender As System.Object, e As System.EventArgs) Handles T1.Click
+        Timer80.Enabled = True
+    End Sub
+    Private Sub T2_Click(sender As System.Object, e As System.EventArgs) Handles T2.Click
+        Timer80.Enabled = True
+    End Sub
+    Private Sub teken_Click(sender As System.Object, e As System.EventArgs) Handles teken.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub T3_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub groep_Click(sender As System.Object, e As System.EventArgs) Handles groep.Click
         Timer80.Enabled = True
     End Sub
-    Private Sub T4_Click(sender As System.Object, e As System.EventArgs)
+
+    Private Sub T3_Click(sender As System.Object, e As System.EventArgs) Handles T3.Click
+        Timer80.Enabled = True
+    End Sub
+    Private Sub T4_Click(sender As System.Object, e As System.EventArgs) Handles T4.Click
         Timer80.Enabled = True
     End Sub
 
@@ -303,7 +303,7 @@ Partial Public Class maaltafels_7_8
     ''' Clicking it marks the first of lbTel1 and lbTel2 that shows exactly that number by appending
     ''' "-".
     ''' </summary>
-    Private Sub lb1b_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub lb1b_Click(sender As System.Object, e As System.EventArgs) Handles lb1b.Click
 
         ' lbTel1 is tested first, so if both labels show the same number one click marks only
         ' lbTel1. A second click then marks lbTel2, because lbTel1 no longer equals the plain
@@ -324,7 +324,7 @@ Partial Public Class maaltafels_7_8
             foutx.Visible = True
         End If
     End Sub
-    Private Sub lb2b_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub lb2b_Click(sender As System.Object, e As System.EventArgs) Handles lb2b.Click
 
         If lbTel1.Text = "8" Then
             lbTel1.Text = "8-"
@@ -340,7 +340,7 @@ Partial Public Class maaltafels_7_8
             foutx.Visible = True
         End If
     End Sub
-    Private Sub lb3b_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub lb3b_Click(sender As System.Object, e As System.EventArgs) Handles lb3b.Click
 
         If lbTel1.Text = "1" Then
             lbTel1.Text = "1-"
@@ -356,7 +356,7 @@ Partial Public Class maaltafels_7_8
             foutx.Visible = True
         End If
     End Sub
-    Private Sub lb4b_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub lb4b_Click(sender As System.Object, e As System.EventArgs) Handles lb4b.Click
 
         If lbTel1.Text = "5" Then
             lbTel1.Text = "5-"
@@ -372,7 +372,7 @@ Partial Public Class maaltafels_7_8
             foutx.Visible = True
         End If
     End Sub
-    Private Sub lb5b_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub lb5b_Click(sender As System.Object, e As System.EventArgs) Handles lb5b.Click
 
         If lbTel1.Text = "2" Then
             lbTel1.Text = "2-"
@@ -388,7 +388,7 @@ Partial Public Class maaltafels_7_8
             foutx.Visible = True
         End If
     End Sub
-    Private Sub lb6b_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub lb6b_Click(sender As System.Object, e As System.EventArgs) Handles lb6b.Click
 
         If lbTel1.Text = "10" Then
             lbTel1.Text = "10-"
@@ -404,7 +404,7 @@ Partial Public Class maaltafels_7_8
             foutx.Visible = True
         End If
     End Sub
-    Private Sub lb7b_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub lb7b_Click(sender As System.Object, e As System.EventArgs) Handles lb7b.Click
 
         If lbTel1.Text = "7" Then
             lbTel1.Text = "7-"
@@ -420,7 +420,7 @@ Partial Public Class maaltafels_7_8
             foutx.Visible = True
         End If
     End Sub
-    Private Sub lb8b_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub lb8b_Click(sender As System.Object, e As System.EventArgs) Handles lb8b.Click
 
         If lbTel1.Text = "3" Then
             lbTel1.Text = "3-"
@@ -436,7 +436,7 @@ Partial Public Class maaltafels_7_8
             foutx.Visible = True
         End If
     End Sub
-    Private Sub lb9b_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub lb9b_Click(sender As System.Object, e As System.EventArgs) Handles lb9b.Click
 
         If lbTel1.Text = "6" Then
             lbTel1.Text = "6-"
@@ -452,7 +452,7 @@ Partial Public Class maaltafels_7_8
             foutx.Visible = True
         End If
     End Sub
-    Private Sub lb10b_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub lb10b_Click(sender As System.Object, e As System.EventArgs) Handles lb10b.Click
 
         If lbTel1.Text = "9" Then
             lbTel1.Text = "9-"
@@ -474,7 +474,7 @@ Partial Public Class maaltafels_7_8
     ''' first step, "9-", and replaces it with the next number, "10". Unmarked labels never match
     ''' here.
     ''' </summary>
-    Private Sub lb11b_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub lb11b_Click(sender As System.Object, e As System.EventArgs) Handles lb11b.Click
 
         If lbTel1.Text = "9-" Then
             ' The new value can be picked up again by a first-step tile. "10" is exactly what lb6b
@@ -494,7 +494,7 @@ Partial Public Class maaltafels_7_8
             foutx.Visible = True
         End If
     End Sub
-    Private Sub lb12b_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub lb12b_Click(sender As System.Object, e As System.EventArgs) Handles lb12b.Click
 
         ' "6-" becomes "7", which lb7b can then mark as "7-".
         If lbTel1.Text = "6-" Then
@@ -511,7 +511,7 @@ Partial Public Class maaltafels_7_8
             foutx.Visible = True
         End If
     End Sub
-    Private Sub lb13b_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub lb13b_Click(sender As System.Object, e As System.EventArgs) Handles lb13b.Click
 
         ' "3-" becomes "4", which lb1b can then mark as "4-".
         If lbTel1.Text = "3-" Then

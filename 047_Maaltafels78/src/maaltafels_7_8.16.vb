@@ -14,7 +14,7 @@ Partial Public Class maaltafels_7_8
     ''' counts as wrong.
     ''' </summary>
     Private Sub lb14b_Click(ByVal sender As System.Object, _
-    ByVal e As System.EventArgs)
+    ByVal e As System.EventArgs) Handles lb14b.Click
         If lbTel1.Text = "7-" Then
             lbTel1.Text = "8"
             goed2b.Visible = True
@@ -39,7 +39,7 @@ Partial Public Class maaltafels_7_8
     ''' Same check with "10-" becoming "11", but it shows goed3b instead of goed2b.
     ''' </summary>
     Private Sub lb15b_Click(ByVal sender As System.Object, _
-    ByVal e As System.EventArgs)
+    ByVal e As System.EventArgs) Handles lb15b.Click
         If lbTel1.Text = "10-" Then
             lbTel1.Text = "11"
             goed3b.Visible = True
@@ -62,7 +62,7 @@ Partial Public Class maaltafels_7_8
     ''' Same check with "2-" becoming "3".
     ''' </summary>
     Private Sub lb16b_Click(ByVal sender As System.Object, _
-    ByVal e As System.EventArgs)
+    ByVal e As System.EventArgs) Handles lb16b.Click
         If lbTel1.Text = "2-" Then
             lbTel1.Text = "3"
             goed2b.Visible = True
@@ -85,7 +85,7 @@ Partial Public Class maaltafels_7_8
     ''' Same check with "5-" becoming "6".
     ''' </summary>
     Private Sub lb17b_Click(ByVal sender As System.Object, _
-    ByVal e As System.EventArgs)
+    ByVal e As System.EventArgs) Handles lb17b.Click
         If lbTel1.Text = "5-" Then
             lbTel1.Text = "6"
             goed2b.Visible = True
@@ -108,7 +108,7 @@ Partial Public Class maaltafels_7_8
     ''' Same check with "1-" becoming "2".
     ''' </summary>
     Private Sub lb18b_Click(ByVal sender As System.Object, _
-    ByVal e As System.EventArgs)
+    ByVal e As System.EventArgs) Handles lb18b.Click
         If lbTel1.Text = "1-" Then
             lbTel1.Text = "2"
             goed2b.Visible = True
@@ -131,7 +131,7 @@ Partial Public Class maaltafels_7_8
     ''' Same check with "8-" becoming "9".
     ''' </summary>
     Private Sub lb19b_Click(ByVal sender As System.Object, _
-    ByVal e As System.EventArgs)
+    ByVal e As System.EventArgs) Handles lb19b.Click
         If lbTel1.Text = "8-" Then
             lbTel1.Text = "9"
             goed2b.Visible = True
@@ -154,7 +154,7 @@ Partial Public Class maaltafels_7_8
     ''' Same check with "4-" becoming "5".
     ''' </summary>
     Private Sub lb20b_Click(ByVal sender As System.Object, _
-    ByVal e As System.EventArgs)
+    ByVal e As System.EventArgs) Handles lb20b.Click
 
         If lbTel1.Text = "4-" Then
             lbTel1.Text = "5"
@@ -175,7 +175,7 @@ Partial Public Class maaltafels_7_8
 
 #Region "naammenu-bladen"
 
-    Private Sub mnAuteur_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnAuteur_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnAuteur.Click
         btSluiten.Visible = True
         auteurspanel.Visible = True
     End Sub
@@ -227,7 +227,7 @@ Partial Public Class maaltafels_7_8
     ''' <summary>
     ''' Navigates to whatever text is in tbCyrono, without any check on it.
     ''' </summary>
-    Private Sub mnWebstek_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnWebstek_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnWebstek.Click
         Cyrono.Navigate(tbCyrono.Text)
         btCyronoStop.Visible = True
         webpanel.Visible = True
@@ -245,7 +245,7 @@ Partial Public Class maaltafels_7_8
     ''' <summary>
     ''' Same steps as mnWebstek_Click.
     ''' </summary>
-    Private Sub webstek_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub webstek_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles webstek.Click
         Cyrono.Navigate(tbCyrono.Text)
         btCyronoStop.Visible = True
         webpanel.Visible = True
@@ -255,7 +255,7 @@ Partial Public Class maaltafels_7_8
     ''' Shows btUit and uit and hides btAan and aan; btUit_Click reverses this, so exactly one of
     ''' each pair stays visible.
     ''' </summary>
-    Private Sub btAan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btAan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btAan.Click
         btUit.Visible = True
         btAan.Visible = False
         uit.Visible = True
@@ -263,7 +263,7 @@ Partial Public Class maaltafels_7_8
         Timer80.Enabled = True
     End Sub
 
-    Private Sub btUit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btUit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btUit.Click
         btAan.Visible = True
         btUit.Visible = False
         uit.Visible = False
@@ -277,7 +277,7 @@ Partial Public Class maaltafels_7_8
     ''' <summary>
     ''' Uses the start settings already set on ProcessRapport; with no file name set, Start throws.
     ''' </summary>
-    Private Sub Rapport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Rapport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Rapport.Click
         ProcessRapport.Start()
     End Sub
 End Class

@@ -7,7 +7,7 @@ Partial Public Class maaltafels_7_8
     ''' current values into what is shown on screen. Statements later in the method overwrite
     ''' earlier ones in the same tick, so the order of the blocks matters.
     ''' </summary>
-    Private Sub Timer100_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer100_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer100.Tick
         ' These positions and sizes are set again on every tick. Moving the panels or the lbEv
         ' labels in the designer has no effect while this timer runs.
         evaluatiepanel.Location = New Point(10, 30)

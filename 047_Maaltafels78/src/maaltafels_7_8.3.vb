@@ -12,7 +12,7 @@ Partial Public Class maaltafels_7_8
     Friend WithEvents T2 As System.Windows.Forms.TextBox
     Friend WithEvents fac5 As System.Windows.Forms.TextBox
 
-    Private Sub Timer80_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer80_Tick(sender As Object, e As EventArgs) Handles Timer80.Tick
         ' Switched off first, so each start of the timer gives exactly one tick.
         Timer80.Enabled = False
         ' Only the first matching box in this order gets the focus. teken is matched on Gold, not

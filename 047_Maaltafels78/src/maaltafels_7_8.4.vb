@@ -6,7 +6,7 @@ Partial Public Class maaltafels_7_8
     ''' also refreshes the product lists and, once a counter reads "100", shows and stores the end
     ''' evaluation.
     ''' </summary>
-    Private Sub Timer1500_Tick(sender As System.Object, e As System.EventArgs)
+    Private Sub Timer1500_Tick(sender As System.Object, e As System.EventArgs) Handles Timer1500.Tick
         ' Switching the timer off first makes each start produce a single tick. Without it the
         ' step logic below would run again on every interval and move the counters on more than
         ' once.

@@ -195,7 +195,7 @@ Partial Public Class maaltafels_7_8
     ''' only to the first counter whose text matches, so the order of the branches decides which
     ''' exercise takes it when several counters are active.
     ''' </summary>
-    Private Sub Klik0_Click(sender As Object, e As EventArgs)
+    Private Sub Klik0_Click(sender As Object, e As EventArgs) Handles Klik0.Click
 
 
         'TEKEN WEG - 0 x 7 = 0
@@ -307,7 +307,7 @@ Partial Public Class maaltafels_7_8
         End If
     End Sub
 
-    Private Sub Klik1_Click(sender As Object, e As EventArgs)
+    Private Sub Klik1_Click(sender As Object, e As EventArgs) Handles Klik1.Click
         'TEKEN WEG - 1 x 7 = 7
         If lbTel6.Text = "9" Then
             lbTel6.Text = "10"
@@ -414,7 +414,7 @@ Partial Public Class maaltafels_7_8
     ''' Checks a press of 2 against the same counters, in the same first-match order as the other
     ''' digit handlers.
     ''' </summary>
-    Private Sub Klik2_Click(sender As Object, e As EventArgs)
+    Private Sub Klik2_Click(sender As Object, e As EventArgs) Handles Klik2.Click
         'TEKEN WEG - 2 x 7 = 14
         If lbTel6.Text = "3" Then
             lbTel6.Text = "4"

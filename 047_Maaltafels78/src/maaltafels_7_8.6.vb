@@ -6,7 +6,7 @@ Partial Public Class maaltafels_7_8
     ''' counter moves, so one press advances at most one step. If two counters ever matched at the
     ''' same time, the later one would wait for another press.
     ''' </summary>
-    Private Sub Klik3_Click(sender As Object, e As EventArgs)
+    Private Sub Klik3_Click(sender As Object, e As EventArgs) Handles Klik3.Click
         ' lbTel6 and lbTel8 take the factor in one press and then write the full equation.
         ' Example: counter "5" plus a 3 writes "3 x 7 = 21" into lb5 and moves the counter to "6".
         If lbTel6.Text = "5" Then
@@ -117,7 +117,7 @@ Partial Public Class maaltafels_7_8
     ''' Handles the digit 4. The branch order and the "N"/"N-" counter states follow the same rules
     ''' as the digit 3 handler.
     ''' </summary>
-    Private Sub Klik4_Click(sender As Object, e As EventArgs)
+    Private Sub Klik4_Click(sender As Object, e As EventArgs) Handles Klik4.Click
         If lbTel6.Text = "10" Then
             lbTel6.Text = "11"
             lb10.Text = "4 x 7 = 28"
@@ -359,7 +359,7 @@ Partial Public Class maaltafels_7_8
     ''' Handles the digit 5. The branch order and counter states follow the same rules as the other
     ''' digit handlers.
     ''' </summary>
-    Private Sub Klik5_Click(sender As Object, e As EventArgs)
+    Private Sub Klik5_Click(sender As Object, e As EventArgs) Handles Klik5.Click
         If lbTel6.Text = "8" Then
             lbTel6.Text = "9"
             lb8.Text = "5 x 7 = 35"

@@ -6,7 +6,7 @@ Partial Public Class maaltafels_7_8
     ''' and only the first match advances. If two counters both hold a matching value, the earlier
     ''' counter in this order takes the click.
     ''' </summary>
-    Private Sub Klik6_Click(sender As Object, e As EventArgs)
+    Private Sub Klik6_Click(sender As Object, e As EventArgs) Handles Klik6.Click
         ' Counters are compared as exact strings, so "2" and "12" are separate states. Any other
         ' text in a counter, such as a stray space, falls through to the wrong-answer branch.
         If lbTel6.Text = "2" Then
@@ -191,7 +191,7 @@ Partial Public Class maaltafels_7_8
     ''' handlers. A step such as lbTel7 "17" finishes in one click because its answer is a single
     ''' digit: it writes "7" into lb17 and advances to "18".
     ''' </summary>
-    Private Sub Klik7_Click(sender As Object, e As EventArgs)
+    Private Sub Klik7_Click(sender As Object, e As EventArgs) Handles Klik7.Click
         If lbTel6.Text = "4" Then
             lbTel6.Text = "5"
             lb4.Text = "7 x 7 = 49"
@@ -268,7 +268,7 @@ Partial Public Class maaltafels_7_8
     ''' Handles the digit 8. Most branches here complete a "-" step, where the 8 is the second digit
     ''' of the answer, as in lbTel9 "3-" becoming "4" with lb3 showing "48".
     ''' </summary>
-    Private Sub Klik8_Click(sender As Object, e As EventArgs)
+    Private Sub Klik8_Click(sender As Object, e As EventArgs) Handles Klik8.Click
         If lbTel6.Text = "6" Then
             lbTel6.Text = "7"
             lb6.Text = "8 x 7 = 56"
@@ -380,7 +380,7 @@ Partial Public Class maaltafels_7_8
     ''' Handles the digit 9, either as the factor of a whole equation for lbTel6 and lbTel8 or as
     ''' the second digit of 49.
     ''' </summary>
-    Private Sub Klik9_Click(sender As Object, e As EventArgs)
+    Private Sub Klik9_Click(sender As Object, e As EventArgs) Handles Klik9.Click
         If lbTel6.Text = "1" Then
             lbTel6.Text = "2"
             lb1.Text = "9 x 7 = 63"
@@ -464,7 +464,7 @@ Partial Public Class maaltafels_7_8
     ''' Handles the 10 button. Only lbTel6 at "11" and lbTel8 at "11" accept it; every other state
     ''' shows the wrong pictures.
     ''' </summary>
-    Private Sub klik10_Click(sender As Object, e As EventArgs)
+    Private Sub klik10_Click(sender As Object, e As EventArgs) Handles klik10.Click
         ' These handlers only ever make the right and wrong pictures visible and never hide them,
         ' so after the first wrong click foutx and fout1 stay shown alongside later right ones.
         If lbTel6.Text = "11" Then

@@ -18,7 +18,7 @@ Partial Public Class maaltafels_7_8
     ''' text ending in 1 means fac3 is awaited, and ending in 2 means fac4 is awaited. The
     ''' comparisons are exact strings, so " 3" or "33" does not match "3".
     ''' </summary>
-    Private Sub fac3_TextChanged_1(sender As System.Object, e As System.EventArgs)
+    Private Sub fac3_TextChanged_1(sender As System.Object, e As System.EventArgs) Handles fac3.TextChanged
         ' Only the first matching branch runs. lbTel3 is tested before lbTel4, and lbTel4 before
         ' lbTel5, so if two labels hold a waiting step, lbTel3 takes the digit.
         If lbTel3.Text = "41" And fac3.Text = "3" Then
@@ -87,7 +87,7 @@ Partial Public Class maaltafels_7_8
     ''' Second digit of the answer. It only reacts once fac3 has moved a label to a step ending in
     ''' 2. Example: lbTel3 "41", fac3 "3" gives "42", then fac4 "7" gives "43" and fac6 shows "7".
     ''' </summary>
-    Private Sub fac4_TextChanged_1(sender As System.Object, e As System.EventArgs)
+    Private Sub fac4_TextChanged_1(sender As System.Object, e As System.EventArgs) Handles fac4.TextChanged
         If lbTel3.Text = "42" And fac4.Text = "7" Then
             ' fac6 is a label, so the accepted digit is copied there as display text. It is not an
             ' input.

@@ -7,7 +7,7 @@ Partial Public Class maaltafels_7_8
     ''' order, so when several counters hold a tested value at once, lbTel3 goes before lbTel4, and
     ''' lbTel4 before lbTel5.
     ''' </summary>
-    Private Sub fac5_TextChanged_1(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub fac5_TextChanged_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles fac5.TextChanged
 
         ' Comparisons are exact string matches, so "02" or " 2" does not equal "2" and is handled
         ' as a wrong answer.

@@ -88,7 +88,7 @@ Partial Public Class maaltafels_7_8
     ''' Every one of the ten labels has to be written, or a mark left by an earlier choice would
     ''' remain.
     ''' </summary>
-    Private Sub mn1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mn1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn1.Click
         ' The counters are stored as label text, not numbers. Any code that reads them back as
         ' integers has to cope with the "+" in "1+".
         lbTel1.Text = "1+"
@@ -106,7 +106,7 @@ Partial Public Class maaltafels_7_8
     ''' <summary>
     ''' Same rule as mn1_Click, with the mark moved to the second label.
     ''' </summary>
-    Private Sub mn2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mn2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn2.Click
         lbTel1.Text = "0"
         lbTel2.Text = "1+"
         lbTel3.Text = "0"
@@ -119,7 +119,7 @@ Partial Public Class maaltafels_7_8
         lbTel10.Text = "0"
     End Sub
 
-    Private Sub mn3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mn3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn3.Click
         lbTel1.Text = "0"
         lbTel2.Text = "0"
         lbTel3.Text = "1+"
@@ -132,7 +132,7 @@ Partial Public Class maaltafels_7_8
         lbTel10.Text = "0"
     End Sub
 
-    Private Sub mn4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mn4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn4.Click
         lbTel1.Text = "0"
         lbTel2.Text = "0"
         lbTel3.Text = "0"
@@ -145,7 +145,7 @@ Partial Public Class maaltafels_7_8
         lbTel10.Text = "0"
     End Sub
 
-    Private Sub mn5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mn5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn5.Click
         lbTel1.Text = "0"
         lbTel2.Text = "0"
         lbTel3.Text = "0"
@@ -158,7 +158,7 @@ Partial Public Class maaltafels_7_8
         lbTel10.Text = "0"
     End Sub
 
-    Private Sub mn6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mn6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn6.Click
         lbTel1.Text = "0"
         lbTel2.Text = "0"
         lbTel3.Text = "0"
@@ -171,7 +171,7 @@ Partial Public Class maaltafels_7_8
         lbTel10.Text = "0"
     End Sub
 
-    Private Sub mn7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mn7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn7.Click
         lbTel1.Text = "0"
         lbTel2.Text = "0"
         lbTel3.Text = "0"
@@ -188,7 +188,7 @@ Partial Public Class maaltafels_7_8
     ''' Same rule as mn1_Click, with the mark on the eighth label. Writing the tenth label a second
     ''' time changes nothing.
     ''' </summary>
-    Private Sub mn8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mn8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn8.Click
         lbTel1.Text = "0"
         lbTel2.Text = "0"
         lbTel3.Text = "0"
@@ -202,7 +202,7 @@ Partial Public Class maaltafels_7_8
         lbTel10.Text = "0"
     End Sub
 
-    Private Sub mn9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mn9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn9.Click
         lbTel1.Text = "0"
         lbTel2.Text = "0"
         lbTel3.Text = "0"
@@ -218,7 +218,7 @@ Partial Public Class maaltafels_7_8
     ''' <summary>
     ''' Same rule as mn1_Click, with the mark on the tenth and last label.
     ''' </summary>
-    Private Sub mn10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mn10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn10.Click
         lbTel1.Text = "0"
         lbTel2.Text = "0"
         lbTel3.Text = "0"
@@ -237,7 +237,7 @@ Partial Public Class maaltafels_7_8
     ''' run, and Dispose is not called on the form or its controls. Any work that must happen on
     ''' exit cannot rely on those events when this path is used.
     ''' </summary>
-    Private Sub mnStop_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub mnStop_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnStop.Click
         End
     End Sub
 
@@ -245,7 +245,7 @@ Partial Public Class maaltafels_7_8
     ''' Ends the program the same way as mnStop_Click, so the same rules about skipped close events
     ''' and cleanup apply here.
     ''' </summary>
-    Private Sub btStop_Click_1(sender As Object, e As EventArgs)
+    Private Sub btStop_Click_1(sender As Object, e As EventArgs) Handles btStop.Click
         End
     End Sub
 
