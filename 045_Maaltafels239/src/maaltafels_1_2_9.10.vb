@@ -5,7 +5,7 @@ Partial Public Class maaltafels_1_2_9
     ''' Only the first matching branch runs. lbTel3 is tested first, so an lbTel6 step is checked
     ''' only while lbTel3 holds none of the values listed here. Both counters share this one box.
     ''' </summary>
-    Private Sub T2_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub T2_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T2.TextChanged
         If lbTel3.Text = "3" And T2.Text = "10" Then
             ' On success the counter moves on to a value that only the sign handler reacts to. T2
             ' keeps its text. Neither handler ever hides a mark.
@@ -222,7 +222,7 @@ Partial Public Class maaltafels_1_2_9
     ''' and moves the counter to a value no branch here handles, so later edits to teken are ignored
     ''' for that step.
     ''' </summary>
-    Private Sub teken_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub teken_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles teken.TextChanged
         If lbTel3.Text = "4" And teken.Text = "+" Then
             lbTel3.Text = "5"
             teken.BackColor = Color.Khaki

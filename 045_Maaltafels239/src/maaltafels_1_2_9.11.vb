@@ -8,7 +8,7 @@ Partial Public Class maaltafels_1_2_9
     ''' moves to N+1, where T3_TextChanged_1 checks the product. Counter values that are not listed
     ''' are ignored.
     ''' </summary>
-    Private Sub groep_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub groep_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles groep.TextChanged
         ' The lbTel3 branches come first in the ElseIf chain, so while lbTel3 sits on a listed
         ' value the lbTel6 branches are never reached.
         If lbTel3.Text = "5" And groep.Text = "5" Then

@@ -199,72 +199,72 @@ Partial Public Class maaltafels_1_2_9
     End Sub
     'Timer doen starten bij T4
 
-    Private Sub fac1_Click_1(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub fac1_Click_1(ByVal sender As Object, ByVal e As EventArgs) Handles fac1.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub keer1_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub keer1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles keer1.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub fac2_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub fac2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles fac2.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub keer3_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub keer3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles keer3.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub fac6_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub fac6_Click(ByVal sender As Object, ByVal e As EventArgs) Handles fac6.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub fac7_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub fac7_Click(ByVal sender As Object, ByVal e As EventArgs) Handles fac7.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub keer4_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub keer4_Click(ByVal sender As Object, ByVal e As EventArgs) Handles keer4.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub fac8_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub fac8_Click(ByVal sender As Object, ByVal e As EventArgs) Handles fac8.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub keer2_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub keer2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles keer2.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub fac3_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub fac3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles fac3.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub fac4_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub fac4_Click(ByVal sender As Object, ByVal e As EventArgs) Handles fac4.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub fac5_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub fac5_Click(ByVal sender As Object, ByVal e As EventArgs) Handles fac5.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub T1_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub T1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles T1.Click
         Timer80.Enabled = True
     End Sub
-    Private Sub T2_Click(ByVal sender As Object, ByVal e As EventArgs)
-        Timer80.Enabled = True
-    End Sub
-
-    Private Sub teken_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub T2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles T2.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub groep_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub teken_Click(ByVal sender As Object, ByVal e As EventArgs) Handles teken.Click
         Timer80.Enabled = True
     End Sub
-    Private Sub T3_Click(ByVal sender As Object, ByVal e As EventArgs)
+
+    Private Sub groep_Click(ByVal sender As Object, ByVal e As EventArgs) Handles groep.Click
         Timer80.Enabled = True
     End Sub
-    Private Sub T4_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub T3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles T3.Click
+        Timer80.Enabled = True
+    End Sub
+    Private Sub T4_Click(ByVal sender As Object, ByVal e As EventArgs) Handles T4.Click
         Timer80.Enabled = True
     End Sub
 
@@ -276,12 +276,12 @@ Partial Public Class maaltafels_1_2_9
         auteurspanel.Visible = True
     End Sub
 
-    Private Sub btSluiten_Click_1(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub btSluiten_Click_1(ByVal sender As Object, ByVal e As EventArgs) Handles btSluiten.Click
         btSluiten.Visible = False
         auteurspanel.Visible = False
     End Sub
 
-    Private Sub btSluit_Click_1(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub btSluit_Click_1(ByVal sender As Object, ByVal e As EventArgs) Handles btSluit.Click
         ' A first name is refused when it is empty or exactly equals one of the listed words,
         ' since each word is compared against the whole name. A name that only contains such a
         ' word passes. The surname only has to be non-empty.
@@ -298,7 +298,7 @@ Partial Public Class maaltafels_1_2_9
         End If
     End Sub
 
-    Private Sub btOK_Click_1(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub btOK_Click_1(ByVal sender As Object, ByVal e As EventArgs) Handles btOK.Click
         Raad.Visible = False
         btOK.Visible = False
         ' When a first name is present, focus moves to the surname box. Otherwise focus stays
@@ -315,7 +315,7 @@ Partial Public Class maaltafels_1_2_9
         webpanel.Visible = True
     End Sub
 
-    Private Sub btCyronoStop_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub btCyronoStop_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btCyronoStop.Click
         btCyronoStop.Visible = False
         webpanel.Visible = False
         ' Closing the web panel enables Timer80 again, as the two sound buttons also do.
@@ -349,6 +349,144 @@ Partial Public Class maaltafels_1_2_9
         ' Each click starts a new process from the StartInfo set on ProcessRapport. Process.Start
         ' throws if no file name is set there.
         ProcessRapport.Start()
+    End Sub
+
+    Private Sub mn1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn1.Click
+        lbTel1.Text = "1+"
+        lbTel2.Text = "0"
+        lbTel3.Text = "0"
+        lbTel4.Text = "0"
+        lbTel5.Text = "0"
+        lbTel6.Text = "0"
+        lbTel7.Text = "0"
+        lbTel8.Text = "0"
+        lbTel9.Text = "0"
+        lbTel10.Text = "0"
+    End Sub
+
+    Private Sub mn2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn2.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "1+"
+        lbTel3.Text = "0"
+        lbTel4.Text = "0"
+        lbTel5.Text = "0"
+        lbTel6.Text = "0"
+        lbTel7.Text = "0"
+        lbTel8.Text = "0"
+        lbTel9.Text = "0"
+        lbTel10.Text = "0"
+    End Sub
+
+    Private Sub mn3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn3.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "0"
+        lbTel3.Text = "1+"
+        lbTel4.Text = "0"
+        lbTel5.Text = "0"
+        lbTel6.Text = "0"
+        lbTel7.Text = "0"
+        lbTel8.Text = "0"
+        lbTel9.Text = "0"
+        lbTel10.Text = "0"
+    End Sub
+
+    Private Sub mn4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn4.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "0"
+        lbTel3.Text = "0"
+        lbTel4.Text = "1+"
+        lbTel5.Text = "0"
+        lbTel6.Text = "0"
+        lbTel7.Text = "0"
+        lbTel8.Text = "0"
+        lbTel9.Text = "0"
+        lbTel10.Text = "0"
+    End Sub
+
+    Private Sub mn5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn5.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "0"
+        lbTel3.Text = "0"
+        lbTel4.Text = "0"
+        lbTel5.Text = "1+"
+        lbTel6.Text = "0"
+        lbTel7.Text = "0"
+        lbTel8.Text = "0"
+        lbTel9.Text = "0"
+        lbTel10.Text = "0"
+    End Sub
+
+    Private Sub mn6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn6.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "0"
+        lbTel3.Text = "0"
+        lbTel4.Text = "0"
+        lbTel5.Text = "0"
+        lbTel6.Text = "1+"
+        lbTel7.Text = "0"
+        lbTel8.Text = "0"
+        lbTel9.Text = "0"
+        lbTel10.Text = "0"
+    End Sub
+
+    Private Sub mn7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn7.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "0"
+        lbTel3.Text = "0"
+        lbTel4.Text = "0"
+        lbTel5.Text = "0"
+        lbTel6.Text = "0"
+        lbTel7.Text = "1+"
+        lbTel8.Text = "0"
+        lbTel9.Text = "0"
+        lbTel10.Text = "0"
+    End Sub
+
+    Private Sub mn8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn8.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "0"
+        lbTel3.Text = "0"
+        lbTel4.Text = "0"
+        lbTel5.Text = "0"
+        lbTel6.Text = "0"
+        lbTel7.Text = "0"
+        lbTel8.Text = "1+"
+        lbTel9.Text = "0"
+        lbTel10.Text = "0"
+    End Sub
+
+    Private Sub mn9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn9.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "0"
+        lbTel3.Text = "0"
+        lbTel4.Text = "0"
+        lbTel5.Text = "0"
+        lbTel6.Text = "0"
+        lbTel7.Text = "0"
+        lbTel8.Text = "0"
+        lbTel9.Text = "1+"
+        lbTel10.Text = "0"
+    End Sub
+
+    Private Sub mn10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn10.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "0"
+        lbTel3.Text = "0"
+        lbTel4.Text = "0"
+        lbTel5.Text = "0"
+        lbTel6.Text = "0"
+        lbTel7.Text = "0"
+        lbTel8.Text = "0"
+        lbTel9.Text = "0"
+        lbTel10.Text = "1+"
+    End Sub
+
+    Private Sub mnStop_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnStop.Click
+        End
+    End Sub
+
+    Private Sub btStop_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btStop.Click
+        End
     End Sub
 
 End Class

@@ -181,7 +181,7 @@ Partial Public Class maaltafels_1_2_9
         End If
     End Sub
 
-    Private Sub fac5_TextChanged_1(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub fac5_TextChanged_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles fac5.TextChanged
         ' At lbTel3 values 1, 11, 21, 31 and 41 the step starts at fac5, so those runs never pass
         ' through fac3 or fac4.
         If lbTel3.Text = "1" And fac5.Text = "2" Then

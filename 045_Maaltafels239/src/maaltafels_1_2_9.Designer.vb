@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class maaltafels_1_2_9
     Inherits System.Windows.Forms.Form
 
