@@ -330,231 +330,231 @@ Partial Public Class gelijke_deeltallen
     ''' interval, so repeated clicks in different boxes do not reset the count. None of these
     ''' handlers stops the timer.
     ''' </summary>
-    Private Sub deeltal1d_Click(sender As Object, e As EventArgs)
+    Private Sub deeltal1d_Click(sender As Object, e As EventArgs) Handles deeltal1d.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub deler1d_Click(sender As Object, e As EventArgs)
+    Private Sub deler1d_Click(sender As Object, e As EventArgs) Handles deler1d.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub deler1b_Click(sender As Object, e As EventArgs)
+    Private Sub deler1b_Click(sender As Object, e As EventArgs) Handles deler1b.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub deeltal1b_Click(sender As Object, e As EventArgs)
+    Private Sub deeltal1b_Click(sender As Object, e As EventArgs) Handles deeltal1b.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub prod1b_Click(sender As Object, e As EventArgs)
+    Private Sub prod1b_Click(sender As Object, e As EventArgs) Handles prod1b.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub deeltal2b_Click(sender As Object, e As EventArgs)
+    Private Sub deeltal2b_Click(sender As Object, e As EventArgs) Handles deeltal2b.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub prod02b_Click(sender As Object, e As EventArgs)
+    Private Sub prod02b_Click(sender As Object, e As EventArgs) Handles prod02b.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub deeltal3b_Click(sender As Object, e As EventArgs)
+    Private Sub deeltal3b_Click(sender As Object, e As EventArgs) Handles deeltal3b.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub prod3b_Click(sender As Object, e As EventArgs)
+    Private Sub prod3b_Click(sender As Object, e As EventArgs) Handles prod3b.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub deeltal4b_Click(sender As Object, e As EventArgs)
+    Private Sub deeltal4b_Click(sender As Object, e As EventArgs) Handles deeltal4b.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub prod4b_Click(sender As Object, e As EventArgs)
+    Private Sub prod4b_Click(sender As Object, e As EventArgs) Handles prod4b.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub quot1a_Click(sender As Object, e As EventArgs)
+    Private Sub quot1a_Click(sender As Object, e As EventArgs) Handles quot1a.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub fac1a1_Click(sender As Object, e As EventArgs)
+    Private Sub fac1a1_Click(sender As Object, e As EventArgs) Handles fac1a1.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub fac1a2_Click(sender As Object, e As EventArgs)
+    Private Sub fac1a2_Click(sender As Object, e As EventArgs) Handles fac1a2.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub deler2a_Click(sender As Object, e As EventArgs)
+    Private Sub deler2a_Click(sender As Object, e As EventArgs) Handles deler2a.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub quot2a_Click(sender As Object, e As EventArgs)
+    Private Sub quot2a_Click(sender As Object, e As EventArgs) Handles quot2a.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub fac2a1_Click(sender As Object, e As EventArgs)
+    Private Sub fac2a1_Click(sender As Object, e As EventArgs) Handles fac2a1.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub fac2a2_Click(sender As Object, e As EventArgs)
+    Private Sub fac2a2_Click(sender As Object, e As EventArgs) Handles fac2a2.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub deler3a_Click(sender As Object, e As EventArgs)
+    Private Sub deler3a_Click(sender As Object, e As EventArgs) Handles deler3a.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub quot3a_Click(sender As Object, e As EventArgs)
+    Private Sub quot3a_Click(sender As Object, e As EventArgs) Handles quot3a.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub fac3a1_Click(sender As Object, e As EventArgs)
+    Private Sub fac3a1_Click(sender As Object, e As EventArgs) Handles fac3a1.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub fac3a2_Click(sender As Object, e As EventArgs)
+    Private Sub fac3a2_Click(sender As Object, e As EventArgs) Handles fac3a2.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub deler4a_Click(sender As Object, e As EventArgs)
+    Private Sub deler4a_Click(sender As Object, e As EventArgs) Handles deler4a.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub quot4a_Click(sender As Object, e As EventArgs)
+    Private Sub quot4a_Click(sender As Object, e As EventArgs) Handles quot4a.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub fac4a1_Click(sender As Object, e As EventArgs)
+    Private Sub fac4a1_Click(sender As Object, e As EventArgs) Handles fac4a1.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub fac4a2_Click(sender As Object, e As EventArgs)
+    Private Sub fac4a2_Click(sender As Object, e As EventArgs) Handles fac4a2.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub quot1b_Click(sender As Object, e As EventArgs)
+    Private Sub quot1b_Click(sender As Object, e As EventArgs) Handles quot1b.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub fac1b1_Click(sender As Object, e As EventArgs)
+    Private Sub fac1b1_Click(sender As Object, e As EventArgs) Handles fac1b1.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub fac1b2_Click(sender As Object, e As EventArgs)
+    Private Sub fac1b2_Click(sender As Object, e As EventArgs) Handles fac1b2.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub deler2b_Click(sender As Object, e As EventArgs)
+    Private Sub deler2b_Click(sender As Object, e As EventArgs) Handles deler2b.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub quot2b_Click(sender As Object, e As EventArgs)
+    Private Sub quot2b_Click(sender As Object, e As EventArgs) Handles quot2b.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub fac2b1_Click(sender As Object, e As EventArgs)
+    Private Sub fac2b1_Click(sender As Object, e As EventArgs) Handles fac2b1.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub fac2b2_Click(sender As Object, e As EventArgs)
+    Private Sub fac2b2_Click(sender As Object, e As EventArgs) Handles fac2b2.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub deler3b_Click(sender As Object, e As EventArgs)
+    Private Sub deler3b_Click(sender As Object, e As EventArgs) Handles deler3b.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub quot3b_Click(sender As Object, e As EventArgs)
+    Private Sub quot3b_Click(sender As Object, e As EventArgs) Handles quot3b.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub fac3b1_Click(sender As Object, e As EventArgs)
+    Private Sub fac3b1_Click(sender As Object, e As EventArgs) Handles fac3b1.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub fac3b2_Click(sender As Object, e As EventArgs)
+    Private Sub fac3b2_Click(sender As Object, e As EventArgs) Handles fac3b2.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub deler4b_Click(sender As Object, e As EventArgs)
+    Private Sub deler4b_Click(sender As Object, e As EventArgs) Handles deler4b.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub quot4b_Click(sender As Object, e As EventArgs)
+    Private Sub quot4b_Click(sender As Object, e As EventArgs) Handles quot4b.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub fac4b1_Click(sender As Object, e As EventArgs)
+    Private Sub fac4b1_Click(sender As Object, e As EventArgs) Handles fac4b1.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub fac4b2_Click(sender As Object, e As EventArgs)
+    Private Sub fac4b2_Click(sender As Object, e As EventArgs) Handles fac4b2.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub quot1d_Click(sender As Object, e As EventArgs)
+    Private Sub quot1d_Click(sender As Object, e As EventArgs) Handles quot1d.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub deeltal2d_Click(sender As Object, e As EventArgs)
+    Private Sub deeltal2d_Click(sender As Object, e As EventArgs) Handles deeltal2d.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub deler2d_Click(sender As Object, e As EventArgs)
+    Private Sub deler2d_Click(sender As Object, e As EventArgs) Handles deler2d.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub quot2d_Click(sender As Object, e As EventArgs)
+    Private Sub quot2d_Click(sender As Object, e As EventArgs) Handles quot2d.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub deeltal3d_Click(sender As Object, e As EventArgs)
+    Private Sub deeltal3d_Click(sender As Object, e As EventArgs) Handles deeltal3d.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub deler3d_Click(sender As Object, e As EventArgs)
+    Private Sub deler3d_Click(sender As Object, e As EventArgs) Handles deler3d.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub quot3d_Click(sender As Object, e As EventArgs)
+    Private Sub quot3d_Click(sender As Object, e As EventArgs) Handles quot3d.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub deeltal4d_Click(sender As Object, e As EventArgs)
+    Private Sub deeltal4d_Click(sender As Object, e As EventArgs) Handles deeltal4d.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub deler4d_Click(sender As Object, e As EventArgs)
+    Private Sub deler4d_Click(sender As Object, e As EventArgs) Handles deler4d.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub quot4d_Click(sender As Object, e As EventArgs)
+    Private Sub quot4d_Click(sender As Object, e As EventArgs) Handles quot4d.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub deeltal1a_Click(sender As Object, e As EventArgs)
+    Private Sub deeltal1a_Click(sender As Object, e As EventArgs) Handles deeltal1a.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub deeltal2a_Click(sender As Object, e As EventArgs)
+    Private Sub deeltal2a_Click(sender As Object, e As EventArgs) Handles deeltal2a.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub deeltal3a_Click(sender As Object, e As EventArgs)
+    Private Sub deeltal3a_Click(sender As Object, e As EventArgs) Handles deeltal3a.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub deeltal4a_Click(sender As Object, e As EventArgs)
+    Private Sub deeltal4a_Click(sender As Object, e As EventArgs) Handles deeltal4a.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub prod1a_Click(sender As Object, e As EventArgs)
+    Private Sub prod1a_Click(sender As Object, e As EventArgs) Handles prod1a.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub prod2a_Click(sender As Object, e As EventArgs)
+    Private Sub prod2a_Click(sender As Object, e As EventArgs) Handles prod2a.Click
         Timer80.Enabled = True
     End Sub
 
