@@ -37,93 +37,6 @@ Partial Public Class productenveld_1
             goed1.Visible = True
 
 
-        ElseIf lbTel2.Text = "58" Then
-            lbTel2.Text = "59"
-            Som1.Text = "8"
-            goed1.Visible = True
-
-        ElseIf lbTel2.Text = "118" Then
-            lbTel2.Text = "119"
-            Som1.Text = "8"
-            goed1.Visible = True
-
-
-        ElseIf lbTel2.Text = "4" Then
-            ' Where the answer has one digit, the counter moves on by two, here from "4" to "6"
-            ' for 2 x 4 = 8. Where the press completes a two-digit answer, it moves on by one, as
-            ' from "20" to "21" for 7 x 4 = 28.
-            lbTel2.Text = "6"
-            ' The lb label named in each Som2 branch receives the full product, and raadx repeats
-            ' the whole sum next to the goedx tick.
-            lb14.Text = "8"
-            Som2.Text = "8"
-            goed2.Visible = True
-            raadx.Text = "2 x 4   =   8"
-            goedx.Visible = True
-
-
-        ElseIf lbTel2.Text = "20" Then
-            lbTel2.Text = "21"
-            lb64.Text = "28"
-            Som2.Text = "8"
-            goed2.Visible = True
-            raadx.Text = "7 x 4   =   28"
-            goedx.Visible = True
-
-
-        ElseIf lbTel2.Text = "31" Then
-            lbTel2.Text = "33"
-            lb8.Text = "8"
-            Som2.Text = "8"
-            goed2.Visible = True
-            raadx.Text = "1 x 8   =   8"
-            goedx.Visible = True
-
-
-        ElseIf lbTel2.Text = "47" Then
-            lbTel2.Text = "48"
-            lb58.Text = "48"
-            Som2.Text = "8"
-            goed2.Visible = True
-            raadx.Text = "6 x 8   =   48"
-            goedx.Visible = True
-
-
-        ElseIf lbTel2.Text = "64" Then
-            lbTel2.Text = "66"
-            lb32.Text = "8"
-            Som2.Text = "8"
-            goed2.Visible = True
-            raadx.Text = "4 x 2   =   8"
-            goedx.Visible = True
-
-
-        ElseIf lbTel2.Text = "80" Then
-            lbTel2.Text = "81"
-            lb37.Text = "28"
-            Som2.Text = "8"
-            goed2.Visible = True
-            raadx.Text = "4 x 7   =   28"
-            goedx.Visible = True
-
-
-        ElseIf lbTel2.Text = "91" Then
-            lbTel2.Text = "93"
-            lb71.Text = "8"
-            Som2.Text = "8"
-            goed2.Visible = True
-            raadx.Text = "8 x 1   =   8"
-            goedx.Visible = True
-
-
-        ElseIf lbTel2.Text = "107" Then
-            lbTel2.Text = "108"
-            lb76.Text = "48"
-            Som2.Text = "8"
-            goed2.Visible = True
-            raadx.Text = "8 x 6   =   48"
-            goedx.Visible = True
-
         ElseIf lbTel3.Text = "26" Then
             lbTel3.Text = "27"
             lb83.Text = "27"
@@ -813,6 +726,173 @@ Partial Public Class productenveld_1
             btOK.Visible = True
             Raad.Visible = True
 
+        End If
+    End Sub
+
+    Private Sub btOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btOK.Click
+        Raad.Visible = False
+        btOK.Visible = False
+        If tbNaam.Text <> "" Then
+            tbFam.Focus()
+        End If
+    End Sub
+
+    Private Sub mnWebstek_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnWebstek.Click
+        Cyrono.Navigate(tbCyrono.Text)
+        btCyronoStop.Visible = True
+        webpanel.Visible = True
+    End Sub
+
+    Private Sub webstek_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles webstek.Click
+        Cyrono.Navigate(tbCyrono.Text)
+        btCyronoStop.Visible = True
+        webpanel.Visible = True
+    End Sub
+
+    Private Sub btCyronoStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btCyronoStop.Click
+        btCyronoStop.Visible = False
+        webpanel.Visible = False
+    End Sub
+
+    Private Sub btAan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btAan.Click
+        btUit.Visible = True
+        btAan.Visible = False
+        uit.Visible = True
+        aan.Visible = False
+    End Sub
+
+    Private Sub btUit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btUit.Click
+        btAan.Visible = True
+        btUit.Visible = False
+        uit.Visible = False
+        aan.Visible = True
+    End Sub
+
+    Private Sub Rapport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Rapport.Click
+        ProcessRapport.Start()
+    End Sub
+
+    Private Sub Timer100_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer100.Tick
+        naampanel.Location = New Point(0, 0)
+        evaluatiepanel.Location = New Point(10, 30)
+        webpanel.Location = New Point(0, 0)
+        auteurspanel.Location = New Point(0, 0)
+        If tbNaam.Text = "" Then
+            tbNaam.Focus()
+        End If
+
+        'nieuwe oefening: alles terug op beginwaarde
+        If lbTel1.Text = "1+" Or lbTel2.Text = "1+" Or lbTel3.Text = "1+" Or lbTel4.Text = "1+" Or lbTel5.Text = "1+" Or lbTel6.Text = "1+" Or lbTel7.Text = "1+" Then
+            raad0.Text = "Kijk  naar  het productenveld, " + tbNaam.Text + "."
+            raad1.Text = "Fantastisch, " + tbNaam.Text + " !"
+            raad2.Text = "Fantastisch, " + tbNaam.Text + " !"
+            raad3.Text = "Fout, " + tbNaam.Text + "."
+            For i As Integer = 1 To 100
+                Panel1a.Controls("lb" & i).Text = ""
+                Panel1a.Controls("lb" & i).BackColor = Color.LemonChiffon
+            Next
+            Som1.Text = "" : Som2.Text = "" : Hon1.Text = "" : Hon2.Text = "" : Hon3.Text = ""
+            Panel1a1.Visible = True
+            Panel1a2.Visible = False
+            vraagteken.Visible = False
+            Info.Visible = False
+            Info1.Visible = False
+            Info2.Visible = False
+            raad0.Visible = True
+            raad1.Visible = False
+            raad2.Visible = False
+            raad3.Visible = False
+            raad4.Visible = False
+            raadx.Visible = False
+            goed1.Visible = False
+            goed2.Visible = False
+            fout1.Visible = False
+            KlikX.Visible = False
+            lbGoed.Text = "0"
+            lbFout.Text = "0"
+            lbTot.Text = "0"
+            lbOp.Text = "0"
+            Goed = 0
+            Fout = 0
+            Totaal = 0
+            op = 0
+            evaluatiepanel.Visible = False
+            picBlij.Visible = False
+            picFier.Visible = False
+            picSip.Visible = False
+        End If
+
+        'oefeningen 1 tot 4: het eerste vakje krijgt het vraagteken; 5 tot 7: de eerste som
+        If lbTel1.Text = "1+" Then
+            lbTel1.Text = "1"
+            titel.Text = "Tellen met sprongen van vijf en van tien"
+            lb5.Text = "?" : lb5.BackColor = Color.Aqua
+        ElseIf lbTel2.Text = "1+" Then
+            lbTel2.Text = "1"
+            titel.Text = "Tellen met sprongen van vier en van acht"
+            lb4.Text = "?" : lb4.BackColor = Color.Aqua
+        ElseIf lbTel3.Text = "1+" Then
+            lbTel3.Text = "1"
+            titel.Text = "Tellen met sprongen van drie en van zes"
+            lb3.Text = "?" : lb3.BackColor = Color.Aqua
+        ElseIf lbTel4.Text = "1+" Then
+            lbTel4.Text = "1"
+            titel.Text = "Tellen met sprongen van zeven en van negen"
+            lb7.Text = "?" : lb7.BackColor = Color.Aqua
+        ElseIf lbTel5.Text = "1+" Then
+            lbTel5.Text = "1"
+            titel.Text = "De maaltafels van 2, 4 en 8 plus de omkeringen"
+            vraagteken.Location = New Point(91, 134) : vraagteken.Visible = True
+            Info1.Text = "3 x 2   =    ?" : Info1.Visible = True
+        ElseIf lbTel6.Text = "1+" Then
+            lbTel6.Text = "1"
+            titel.Text = "De maaltafels van 3, 6 en 9 plus de omkeringen"
+            vraagteken.Location = New Point(134, 91) : vraagteken.Visible = True
+            Info1.Text = "2 x 3   =    ?" : Info1.Visible = True
+        ElseIf lbTel7.Text = "1+" Then
+            lbTel7.Text = "1"
+            titel.Text = "De maaltafels van 5, 10 en 7 plus de omkeringen"
+            vraagteken.Location = New Point(439, 91) : vraagteken.Visible = True
+            Info1.Text = "  2 x 10   =    ?" : Info1.Visible = True
+        End If
+
+        'score
+        If goedx.Visible = True Then
+            goedx.Visible = False
+            lbGoed.Text = CInt(GoedScore())
+            lbTot.Text = CInt(TotaalScore())
+            lbOp.Text = CInt(OpScore())
+        ElseIf foutx.Visible = True Then
+            foutx.Visible = False
+            raad1.Visible = False
+            raad2.Visible = False
+            goed1.Visible = False
+            lbFout.Text = CInt(FoutScore())
+            lbTot.Text = CInt(TotaalScore())
+            lbOp.Text = CInt(OpScore())
+        End If
+
+        'goed2: het getal is af; Timer2400 toont het volgende. goed1: eerste cijfer juist; Timer1200 ruimt op
+        If goed2.Visible = True Then
+            raad0.Visible = False
+            raad1.Visible = False
+            raad3.Visible = False
+            fout1.Visible = False
+            raad2.Visible = True
+            raadx.Visible = True
+            KlikX.Visible = True
+            Timer2400.Enabled = True
+        ElseIf goed1.Visible = True Then
+            raad0.Visible = False
+            raad3.Visible = False
+            fout1.Visible = False
+            raad1.Visible = True
+            Timer1200.Enabled = True
+        ElseIf fout1.Visible = True Then
+            raad0.Visible = False
+            raad3.Visible = True
+        Else
+            raad0.Visible = True
         End If
     End Sub
 
