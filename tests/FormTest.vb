@@ -73,7 +73,8 @@ Public Module FormTest
             Application.DoEvents()
             Threading.Thread.Sleep(10)
         End While
-        Dim actions As New List(Of String)()
+        Dim middle = form.PointToScreen(New Point(form.ClientSize.Width \ 2, form.ClientSize.Height \ 2))
+        Dim actions As New List(Of String) From {"mousemove " & middle.X & " " & middle.Y}  ' X gives the keys to the window under the mouse
         For Each stepOf In steps
             Dim target = stepOf(form)
             If TypeOf target Is Control Then

@@ -8,7 +8,7 @@ Partial Public Class breuk
     ''' lbTel1 to lbTel4 asks for a fresh set, goedx and foutx signal a checked answer, and the text
     ''' of lbTel4 selects which worked row to reveal.
     ''' </summary>
-    Private Sub Timer100_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer100_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer100.Tick
         ' Positions and sizes are set again on every tick, so a change made to them elsewhere
         ' lasts only until the next tick.
         evaluatiepanel.Location = New Point(10, 30)

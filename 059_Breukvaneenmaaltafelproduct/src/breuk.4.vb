@@ -3,7 +3,7 @@ Imports System.Math
 Partial Public Class breuk
     Inherits System.Windows.Forms.Form
 
-    Private Sub Timer1500_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer1500_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1500.Tick
         ' Switching the timer off first means each start gives a single tick. Whatever shows the
         ' next feedback must enable it again.
         Timer1500.Enabled = False

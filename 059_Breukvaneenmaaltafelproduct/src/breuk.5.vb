@@ -4,7 +4,7 @@ Partial Public Class breuk
     Inherits System.Windows.Forms.Form
 
     'Lesfase na de verwoording
-    Private Sub Timer5000_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer5000_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer5000.Tick
         ' Disabled first, so each tick handles one step and the timer stays off until something
         ' enables it again.
         Timer5000.Enabled = False
@@ -206,7 +206,7 @@ Partial Public Class breuk
     ''' Each branch is one expected state of a counter. The ElseIf chain checks lbTel1, then lbTel2,
     ''' then lbTel3, then lbTel4, so the first counter holding a matching value takes the click.
     ''' </summary>
-    Private Sub Klik0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik0.Click
         ' The last digit of an exercise jumps the counter to the start of the next block ("5" goes
         ' to "11") instead of adding one.
         If lbTel1.Text = "5" Then
@@ -274,7 +274,7 @@ Partial Public Class breuk
     ''' Same state table as Klik0, for the digit 1. Every counter value listed here expects a 1 as
     ''' its next digit.
     ''' </summary>
-    Private Sub Klik1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik1.Click
         If lbTel1.Text = "2" Then
             lbTel1.Text = "3"
             teller1a1.Text = "1"
@@ -427,7 +427,7 @@ Partial Public Class breuk
     ''' Same state table as Klik0 and Klik1, for the digit 2. A counter value appears in at most one
     ''' key's handler for its expected digit.
     ''' </summary>
-    Private Sub Klik2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik2.Click
         If lbTel1.Text = "14" Then
             lbTel1.Text = "15"
             prod1a1.Text = "2"
@@ -491,16 +491,6 @@ Partial Public Class breuk
         ElseIf lbTel3.Text = "62" Then
             lbTel3.Text = "63"
             deeltal3a2.Text = "2"
-            goed2c.Visible = True
-            goedx.Visible = True
-        ElseIf lbTel3.Text = "46" Then
-            lbTel3.Text = "47"
-            fac3a1.Text = "3"
-            goed2c.Visible = True
-            goedx.Visible = True
-        ElseIf lbTel3.Text = "86" Then
-            lbTel3.Text = "87"
-            fac3a1.Text = "3"
             goed2c.Visible = True
             goedx.Visible = True
         ElseIf lbTel3.Text = "49" Then

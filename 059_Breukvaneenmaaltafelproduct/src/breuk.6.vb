@@ -6,7 +6,7 @@ Partial Public Class breuk
     ''' digit into that step's box, moves the counter on and shows the check marks. A counter value
     ''' not listed here is taken as a wrong answer.
     ''' </summary>
-    Private Sub Klik3_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Klik3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Klik3.Click
         ' The chain tests lbTel1, then lbTel2, lbTel3 and lbTel4, and stops at the first match, so
         ' one click fills at most one box. A counter that is not in use must hold a value no
         ' branch tests. With lbTel1 at "4" and lbTel3 also at "4", the click fills prod1a1 and
@@ -221,7 +221,7 @@ Partial Public Class breuk
     ''' counter value that belongs under another digit's handler lands in the Else branch here and
     ''' shows the crosses.
     ''' </summary>
-    Private Sub Klik4_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Klik4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Klik4.Click
         If lbTel1.Text = "11" Then
             lbTel1.Text = "12"
             deler1a1.Text = "4"
@@ -394,7 +394,7 @@ Partial Public Class breuk
     ''' lbTel2 tests "1", "2" and "3", and lbTel3 tests "2", "5" and "8". By the chain order, lbTel1
     ''' at "1" takes the click even when lbTel2 is also "1".
     ''' </summary>
-    Private Sub Klik5_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Klik5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Klik5.Click
         If lbTel1.Text = "1" Then
             lbTel1.Text = "2"
             deler1a1.Text = "5"

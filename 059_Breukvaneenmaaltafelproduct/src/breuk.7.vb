@@ -7,7 +7,7 @@ Partial Public Class breuk
     ''' step 1 of exercise 3. A correct key writes its symbol into the next blank, shows a tick and
     ''' advances the counter by one step.
     ''' </summary>
-    Private Sub Klik6_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Klik6_Click(sender As System.Object, e As System.EventArgs) Handles Klik6.Click
 
         ' Conditions compare exact text, not numbers, so a counter must be written with no spaces
         ' or leading zeros. The branches test lbTel1 before lbTel2, lbTel3 and lbTel4 and stop at
@@ -206,7 +206,7 @@ Partial Public Class breuk
     ''' Same scheme as Klik6_Click for the digit 7. The branch order again decides which counter
     ''' advances when more than one could match.
     ''' </summary>
-    Private Sub Klik7_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Klik7_Click(sender As System.Object, e As System.EventArgs) Handles Klik7.Click
         If lbTel1.Text = "51" Then
             lbTel1.Text = "52"
             deler1a1.Text = "7"
@@ -414,7 +414,7 @@ Partial Public Class breuk
     ''' Same scheme for the digit 8. Several exercises end on an 8, so this handler holds many of
     ''' the jumps to the next ten.
     ''' </summary>
-    Private Sub Klik8_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Klik8_Click(sender As System.Object, e As System.EventArgs) Handles Klik8.Click
         If lbTel1.Text = "41" Then
             lbTel1.Text = "42"
             deler1a1.Text = "8"
@@ -615,7 +615,7 @@ Partial Public Class breuk
     ''' <summary>
     ''' Same scheme for the digit 9.
     ''' </summary>
-    Private Sub Klik9_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Klik9_Click(sender As System.Object, e As System.EventArgs) Handles Klik9.Click
         If lbTel1.Text = "71" Then
             lbTel1.Text = "72"
             deler1a1.Text = "9"
@@ -701,7 +701,7 @@ Partial Public Class breuk
     ''' No counter state accepts +, so every press counts as wrong and leaves all counters
     ''' unchanged.
     ''' </summary>
-    Private Sub Klikplus_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Klikplus_Click(sender As System.Object, e As System.EventArgs) Handles Klikplus.Click
         fout1.Visible = True
         fout1b.Visible = True
         fout1c.Visible = True
@@ -712,7 +712,7 @@ Partial Public Class breuk
     ''' No counter state accepts -, so every press counts as wrong and leaves all counters
     ''' unchanged.
     ''' </summary>
-    Private Sub Klikmin_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Klikmin_Click(sender As System.Object, e As System.EventArgs) Handles Klikmin.Click
         fout1.Visible = True
         fout1b.Visible = True
         fout1c.Visible = True
@@ -724,7 +724,7 @@ Partial Public Class breuk
     ''' The times sign is accepted only on lbTel3, at step 7 of exercises 0, 2, 4 up to 18 ("7",
     ''' "27" up to "187"). The counter then moves to step 8 of the same exercise.
     ''' </summary>
-    Private Sub Klikmaal_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Klikmaal_Click(sender As System.Object, e As System.EventArgs) Handles Klikmaal.Click
         If lbTel3.Text = "7" Then
             lbTel3.Text = "8"
             maal3a1.Text = "x"
@@ -800,7 +800,7 @@ Partial Public Class breuk
     ''' to "183"). In each of those exercises it is entered four steps before the times sign. For
     ''' example, "23" moves to "24" here, and "27" is the step that takes "x".
     ''' </summary>
-    Private Sub Klikdeel_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Klikdeel_Click(sender As System.Object, e As System.EventArgs) Handles Klikdeel.Click
         If lbTel3.Text = "3" Then
             lbTel3.Text = "4"
             deel3a1.Text = ":"
@@ -875,14 +875,83 @@ Partial Public Class breuk
     ''' The close button and the author panel are shown together here and hidden together in
     ''' btSluiten_Click. The button is therefore visible only while the panel is.
     ''' </summary>
-    Private Sub mnAuteur_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub mnAuteur_Click(sender As System.Object, e As System.EventArgs) Handles mnAuteur.Click
         btSluiten.Visible = True
         auteurspanel.Visible = True
     End Sub
 
-    Private Sub btSluiten_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btSluiten_Click(sender As System.Object, e As System.EventArgs) Handles btSluiten.Click
         btSluiten.Visible = False
         auteurspanel.Visible = False
+    End Sub
+
+    Private Sub btSluit_Click(sender As System.Object, e As System.EventArgs) Handles btSluit.Click
+        If tbNaam.Text <> "" And tbNaam.Text <> "zot" And tbNaam.Text <> "gek" And tbNaam.Text <> "ezel" And tbNaam.Text <> "x" And tbNaam.Text <> "nar" And tbNaam.Text <> "domoor" And tbNaam.Text <> "dommerik" And tbNaam.Text <> "Zot" And tbNaam.Text <> "Gek" And tbNaam.Text <> "Ezel" And tbNaam.Text <> "Nar" And tbNaam.Text <> "Domoor" And tbNaam.Text <> "Dommerik" And tbNaam.Text <> "xxx" And tbNaam.Text <> "clown" And tbNaam.Text <> "Clown" And tbNaam.Text <> "kwibus" And tbNaam.Text <> "Kwibus" And tbNaam.Text <> "aap" And tbNaam.Text <> "Aap" And tbNaam.Text <> "kalf" And tbNaam.Text <> "Kalf" And tbNaam.Text <> "koe" And tbNaam.Text <> "Koe" And tbNaam.Text <> "geit" And tbFam.Text <> "" Then
+            btSluit.Visible = False
+            naampanel.Visible = False
+            lbTel1.Text = "1+"
+            lbEv2.Text = tbNaam.Text & " !"
+        Else
+            btOK.Visible = True
+            Raad.Visible = True
+        End If
+    End Sub
+
+    Private Sub btOK_Click(sender As System.Object, e As System.EventArgs) Handles btOK.Click
+        Raad.Visible = False
+        btOK.Visible = False
+        If tbNaam.Text <> "" Then
+            tbFam.Focus()
+        End If
+    End Sub
+
+    Private Sub mnWebstek_Click(sender As System.Object, e As System.EventArgs) Handles mnWebstek.Click, webstek.Click
+        Cyrono.Navigate(tbCyrono.Text)
+        btCyronoStop.Visible = True
+        webpanel.Visible = True
+    End Sub
+
+    Private Sub btCyronoStop_Click(sender As System.Object, e As System.EventArgs) Handles btCyronoStop.Click
+        btCyronoStop.Visible = False
+        webpanel.Visible = False
+    End Sub
+
+    Private Sub btAan_Click(sender As System.Object, e As System.EventArgs) Handles btAan.Click
+        btUit.Visible = True
+        btAan.Visible = False
+        uit.Visible = True
+        aan.Visible = False
+    End Sub
+
+    Private Sub btUit_Click(sender As System.Object, e As System.EventArgs) Handles btUit.Click
+        btAan.Visible = True
+        btUit.Visible = False
+        uit.Visible = False
+        aan.Visible = True
+    End Sub
+
+    Private Sub Rapport_Click(sender As System.Object, e As System.EventArgs) Handles Rapport.Click
+        ProcessRapport.Start()
+    End Sub
+
+    Private Sub mn1_Click(sender As System.Object, e As System.EventArgs) Handles mn1.Click
+        lbTel1.Text = "1+" : lbTel2.Text = "0" : lbTel3.Text = "0" : lbTel4.Text = "0"
+    End Sub
+
+    Private Sub mn2_Click(sender As System.Object, e As System.EventArgs) Handles mn2.Click
+        lbTel1.Text = "0" : lbTel2.Text = "1+" : lbTel3.Text = "0" : lbTel4.Text = "0"
+    End Sub
+
+    Private Sub mn3_Click(sender As System.Object, e As System.EventArgs) Handles mn3.Click
+        lbTel1.Text = "0" : lbTel2.Text = "0" : lbTel3.Text = "1+" : lbTel4.Text = "0"
+    End Sub
+
+    Private Sub mn4_Click(sender As System.Object, e As System.EventArgs) Handles mn4.Click
+        lbTel1.Text = "0" : lbTel2.Text = "0" : lbTel3.Text = "0" : lbTel4.Text = "1+"
+    End Sub
+
+    Private Sub mnStop_Click(sender As System.Object, e As System.EventArgs) Handles mnStop.Click, btStop.Click
+        End
     End Sub
 
 End Class
