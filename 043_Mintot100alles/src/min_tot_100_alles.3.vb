@@ -1,7 +1,7 @@
 Partial Public Class min_tot_100_alles
     Inherits System.Windows.Forms.Form
 
-    Private Sub Timer100_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer100_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer100.Tick
         ' resultaat geven na klik
         '**********************
 

@@ -7,7 +7,7 @@ Partial Public Class min_tot_100_alles
     ''' rates, saves and shows the result. The blocks run in order, so a single tick can both
     ''' advance a round and then finish the exercise.
     ''' </summary>
-    Private Sub Timer1500_Tick(sender As System.Object, e As System.EventArgs)
+    Private Sub Timer1500_Tick(sender As System.Object, e As System.EventArgs) Handles Timer1500.Tick
         ' The timer is switched off first, so each start gives exactly one step. The next step
         ' only comes when the timer is enabled again.
         Timer1500.Enabled = False

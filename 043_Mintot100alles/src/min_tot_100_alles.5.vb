@@ -7,7 +7,7 @@ Partial Public Class min_tot_100_alles
     ''' holds one level's step as text. All checks are exact string matches, so "11" never matches
     ''' "11+".
     ''' </summary>
-    Private Sub Timer3000_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer3000_Tick(sender As Object, e As EventArgs) Handles Timer3000.Tick
         ' The timer is switched off first so each tick acts as a one-shot delay. Whatever starts
         ' the next pause must enable the timer again.
         Timer3000.Enabled = False

@@ -10,7 +10,7 @@ Partial Public Class min_tot_100_alles
 
     'Beurt 1
     'Van 0 tot 10
-    Private Sub Klik0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik0.Click
 
         ' Branches are tested top to bottom and only the first match runs, so one click advances
         ' exactly one exercise. lbTel1 wins over lbTel4, which wins over lbTel6, even when several
@@ -390,7 +390,7 @@ Partial Public Class min_tot_100_alles
 
     End Sub
     'Van 10 tot 20
-    Private Sub Klik1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik1.Click
 
         ' A 1 as tens digit turns a bare step such as "5" into "5-", so that exercise's next click
         ' must supply the units digit. Only the steps listed here accept 1 as tens; lbTel1 at "6",

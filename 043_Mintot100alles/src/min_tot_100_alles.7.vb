@@ -8,7 +8,7 @@ Partial Public Class min_tot_100_alles
     ''' and only the first branch whose whole text matches runs, so at most one label changes per
     ''' click. Texts are compared as strings and never parsed, so "04" or "4 " matches nothing.
     ''' </summary>
-    Private Sub Klik2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik2.Click
         'Controle tientallen met 2
         If lbTel1.Text = "4" Then
             ' The trailing "-" is the mark that a later branch of either handler looks for, so
@@ -378,7 +378,7 @@ Partial Public Class min_tot_100_alles
     ''' order, first match wins, one label per click. Some "-" texts left by one handler are
     ''' finished only by the other.
     ''' </summary>
-    Private Sub Klik3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik3.Click
         'Controle tientallen met 3
         If lbTel1.Text = "6" Then
             lbTel1.Text = "6-"

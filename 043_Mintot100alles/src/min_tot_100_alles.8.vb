@@ -7,7 +7,7 @@ Partial Public Class min_tot_100_alles
     ''' label still showing a listed value takes the click. For example, if lbTel1 shows "16" and
     ''' lbTel2 shows "5", only lbTel1 changes.
     ''' </summary>
-    Private Sub Klik4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik4.Click
 
 
         ' Each test compares the whole text exactly, so "16", "16-" and "16+" are separate states.
@@ -226,7 +226,7 @@ Partial Public Class min_tot_100_alles
     ''' Uses the same scheme as Klik4_Click for the digit 5, with its own table of accepted values
     ''' per label. The label order again decides which row takes the click.
     ''' </summary>
-    Private Sub Klik5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik5.Click
 
 
         If lbTel1.Text = "1" Then

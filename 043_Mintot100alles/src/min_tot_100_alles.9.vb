@@ -6,7 +6,7 @@ Partial Public Class min_tot_100_alles
     ''' one press moves at most one exercise. Labels are tested from lbTel1 to lbTel11. Reordering
     ''' branches changes which exercise takes the answer when several labels wait on 6 at once.
     ''' </summary>
-    Private Sub Klik6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik6.Click
         ' Matches are exact string comparisons on Label.Text. A label holding anything other than
         ' a listed value, such as a padded or differently formatted number, never matches, and the
         ' press counts as wrong.
@@ -123,7 +123,7 @@ Partial Public Class min_tot_100_alles
     ''' "N" becomes "N-" with t0, "N-" becomes the next number with e0, and lbTel10 and lbTel11 just
     ''' add one.
     ''' </summary>
-    Private Sub Klik7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik7.Click
         If lbTel1.Text = "2" Then
             lbTel1.Text = "2-" : t0.Text = "7" : goed1a.Visible = True : goedx.Visible = True
         ElseIf lbTel1.Text = "11+" Then
@@ -223,7 +223,7 @@ Partial Public Class min_tot_100_alles
     ''' Handler for the 8 button, following the same rules. It has no branch at all for lbTel1,
     ''' lbTel7 or lbTel11, so those exercises never advance on 8.
     ''' </summary>
-    Private Sub Klik8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik8.Click
         If lbTel2.Text = "1" Then
             lbTel2.Text = "1-" : t0.Text = "8" : goed1a.Visible = True : goedx.Visible = True
         ElseIf lbTel2.Text = "10" Then
