@@ -5,7 +5,7 @@ Partial Public Class negen_in_honderdtachtig
     ''' This runs every tick and rebuilds the screen from label texts and visibility flags. Other
     ''' handlers only set those flags, so the order of the blocks below matters.
     ''' </summary>
-    Private Sub Timer100_Tick(sender As System.Object, e As System.EventArgs)
+    Private Sub Timer100_Tick(sender As System.Object, e As System.EventArgs) Handles Timer100.Tick
         '___________________________________________________________________________________
         '------------------------------------------------------------------------ begin timer100
         '.... elke 100 ms naar beneden plaatsen van formulieren

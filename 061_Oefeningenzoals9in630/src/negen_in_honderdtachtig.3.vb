@@ -1,7 +1,7 @@
 Partial Public Class negen_in_honderdtachtig
     Inherits System.Windows.Forms.Form
 
-    Private Sub Timer1500_Tick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Timer1500_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer1500.Tick
         ' The timer is switched off first, so each tick runs this step once. Some other handler
         ' has to enable it again for the next step.
         Timer1500.Enabled = False

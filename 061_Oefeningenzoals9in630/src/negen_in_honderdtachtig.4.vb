@@ -5,7 +5,7 @@ Partial Public Class negen_in_honderdtachtig
     ''' Handles the 0 button. The ElseIf chain tests lbTel1, then lbTel2, then lbTel3, then lbTel4.
     ''' If two counters hold matching values, only the first one in this order takes the click.
     ''' </summary>
-    Private Sub Klik0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik0.Click
         ' Within a block the lbTel1 counter rises by one per step. The step that closes a block
         ' jumps to the next ten plus one, e.g. "25" becomes "31" and "95" becomes "101". The 0 in
         ' prod2e is the last digit of every lbTel1 block.
@@ -227,7 +227,7 @@ Partial Public Class negen_in_honderdtachtig
     ''' Handles the 1 button with the same pattern. The first counter whose value matches advances
     ''' one step and receives the digit. Every other state shows the wrong marks.
     ''' </summary>
-    Private Sub Klik1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik1.Click
         If lbTel1.Text = "51" Then
             lbTel1.Text = "52"
             deeltal1t.Text = "1"
@@ -276,7 +276,7 @@ Partial Public Class negen_in_honderdtachtig
     ''' Handles the 2 button. Several states here are consecutive steps of the same counter that
     ''' both expect a 2, such as lbTel3 "72" and "73".
     ''' </summary>
-    Private Sub Klik2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik2.Click
         If lbTel1.Text = "2" Then
             lbTel1.Text = "3"
             deeltal1e.Text = "2"
@@ -364,7 +364,7 @@ Partial Public Class negen_in_honderdtachtig
     ''' Handles the 3 button. lbTel3 "14" and "15" are consecutive steps that both expect a 3: first
     ''' into prod1e, then into prod2t.
     ''' </summary>
-    Private Sub Klik3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik3.Click
         If lbTel1.Text = "41" Then
             lbTel1.Text = "42"
             deeltal1t.Text = "3"
@@ -443,7 +443,7 @@ Partial Public Class negen_in_honderdtachtig
     ''' Handles the 4 button. This handler has the most consecutive same-digit pairs: lbTel1
     ''' "83"/"84", lbTel2 "4"/"5" and lbTel3 "4"/"5". Each needs its own click.
     ''' </summary>
-    Private Sub Klik4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik4.Click
         If lbTel1.Text = "1" Then
             lbTel1.Text = "2"
             deeltal1t.Text = "4"
@@ -551,7 +551,7 @@ Partial Public Class negen_in_honderdtachtig
     ''' Handles the 5 button. Only three counters have steps answered with 5; lbTel4 has none here,
     ''' so a 5 in any lbTel4 state shows the wrong marks.
     ''' </summary>
-    Private Sub Klik5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik5.Click
         If lbTel1.Text = "62" Then
             lbTel1.Text = "63"
             deeltal1e.Text = "5"

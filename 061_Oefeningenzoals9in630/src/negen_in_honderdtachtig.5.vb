@@ -6,7 +6,7 @@ Partial Public Class negen_in_honderdtachtig
     ''' lbTel4, and only the first matching branch runs. A matching code in an earlier counter
     ''' therefore wins over a later one, and one click advances at most one step.
     ''' </summary>
-    Private Sub Klik6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik6.Click
         If lbTel1.Text = "3" Then
             lbTel1.Text = "4"
             prod1e.Text = "6"
@@ -130,7 +130,7 @@ Partial Public Class negen_in_honderdtachtig
     ''' the buttons is: 52 needs 9 (deeltal1e), 53 needs 7 (deler), 54 needs 7 (prod1e), 55 needs 7
     ''' (prod2e), and then the code becomes 61.
     ''' </summary>
-    Private Sub Klik7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik7.Click
         If lbTel1.Text = "92" Then
             lbTel1.Text = "93"
             deeltal1e.Text = "7"
@@ -311,7 +311,7 @@ Partial Public Class negen_in_honderdtachtig
     ''' goes 13 to 14 to 15 by pressing 8 twice: the first press fills prod1e and the second fills
     ''' prod2t.
     ''' </summary>
-    Private Sub Klik8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik8.Click
         If lbTel1.Text = "21" Then
             lbTel1.Text = "22"
             deeltal1t.Text = "8"
@@ -474,7 +474,7 @@ Partial Public Class negen_in_honderdtachtig
     ''' come in pairs (23/24, 33/34, 43/44, 93/94), filling prod1e and then prod2t with 9 on two
     ''' separate presses.
     ''' </summary>
-    Private Sub Klik9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik9.Click
         If lbTel1.Text = "23" Then
             lbTel1.Text = "24"
             prod1e.Text = "9"
@@ -626,7 +626,7 @@ Partial Public Class negen_in_honderdtachtig
     ''' <summary>
     ''' Shows the author panel together with its close button, so the panel can be dismissed again.
     ''' </summary>
-    Private Sub mnAuteur_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnAuteur_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnAuteur.Click
         btSluiten.Visible = True
         auteurspanel.Visible = True
     End Sub
@@ -635,8 +635,68 @@ Partial Public Class negen_in_honderdtachtig
     ''' Hides the close button and the author panel together, so neither stays visible without the
     ''' other.
     ''' </summary>
-    Private Sub btSluiten_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btSluiten_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSluiten.Click
         btSluiten.Visible = False
         auteurspanel.Visible = False
+    End Sub
+    Private Sub btSluit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSluit.Click
+        If tbNaam.Text <> "" And tbFam.Text <> "" Then
+            btSluit.Visible = False
+            naampanel.Visible = False
+            lbTel1.Text = "1+"
+            lbEv2.Text = tbNaam.Text + " !"
+        Else
+            btOK.Visible = True
+            Raad.Visible = True
+        End If
+    End Sub
+
+    Private Sub btOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btOK.Click
+        Raad.Visible = False
+        btOK.Visible = False
+        If tbNaam.Text <> "" Then
+            tbFam.Focus()
+        End If
+    End Sub
+
+    Private Sub mnWebstek_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnWebstek.Click, webstek.Click
+        Cyrono.Navigate(tbCyrono.Text)
+        btCyronoStop.Visible = True
+        webpanel.Visible = True
+    End Sub
+
+    Private Sub btCyronoStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btCyronoStop.Click
+        btCyronoStop.Visible = False
+        webpanel.Visible = False
+    End Sub
+
+    Private Sub btAan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btAan.Click
+        btUit.Visible = True
+        btAan.Visible = False
+        uit.Visible = True
+        aan.Visible = False
+    End Sub
+
+    Private Sub btUit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btUit.Click
+        btAan.Visible = True
+        btUit.Visible = False
+        uit.Visible = False
+        aan.Visible = True
+    End Sub
+
+    Private Sub Rapport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Rapport.Click
+        ProcessRapport.Start()
+    End Sub
+
+    Private Sub mn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn1.Click, mn2.Click, mn3.Click, mn4.Click
+        Dim menu() As ToolStripMenuItem = {mn1, mn2, mn3, mn4}
+        Dim tellers() As Label = {lbTel1, lbTel2, lbTel3, lbTel4}
+        For i As Integer = 0 To 3
+            tellers(i).Text = If(menu(i) Is sender, "1+", "0")
+        Next
+    End Sub
+
+    Private Sub mnStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnStop.Click, btStop.Click
+        End
     End Sub
 End Class
