@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class gelijke_producten
     Inherits System.Windows.Forms.Form
 
@@ -95,4 +96,98 @@ Partial Class gelijke_producten
     Friend WithEvents maal1d As System.Windows.Forms.Label
     Friend WithEvents goed1b As System.Windows.Forms.PictureBox
     Friend WithEvents fout1b As System.Windows.Forms.PictureBox
+    Private components As System.ComponentModel.IContainer
+    Friend WithEvents Rapport As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Panel01 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1a As System.Windows.Forms.Panel
+    Friend WithEvents titel As System.Windows.Forms.Label
+    Friend WithEvents Panel2a As System.Windows.Forms.Panel
+    Friend WithEvents hulp2a As System.Windows.Forms.Label
+    Friend WithEvents oef0c As System.Windows.Forms.Label
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents vb5 As System.Windows.Forms.Label
+    Friend WithEvents vb4 As System.Windows.Forms.Label
+    Friend WithEvents vb3 As System.Windows.Forms.Label
+    Friend WithEvents vb2 As System.Windows.Forms.Label
+    Friend WithEvents vb1 As System.Windows.Forms.Label
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents fac7c As System.Windows.Forms.Label
+    Friend WithEvents fac8c As System.Windows.Forms.Label
+    Friend WithEvents maal4c As System.Windows.Forms.Label
+    Friend WithEvents Panel2a3 As System.Windows.Forms.Panel
+    Friend WithEvents fac5c As System.Windows.Forms.Label
+    Friend WithEvents fac6c As System.Windows.Forms.Label
+    Friend WithEvents maal3c As System.Windows.Forms.Label
+    Friend WithEvents Panel2a2 As System.Windows.Forms.Panel
+    Friend WithEvents fac3c As System.Windows.Forms.Label
+    Friend WithEvents fac4c As System.Windows.Forms.Label
+    Friend WithEvents maal2c As System.Windows.Forms.Label
+    Friend WithEvents Panel2a1 As System.Windows.Forms.Panel
+    Friend WithEvents fac1c As System.Windows.Forms.Label
+    Friend WithEvents fac2c As System.Windows.Forms.Label
+    Friend WithEvents maal1c As System.Windows.Forms.Label
+    Friend WithEvents Panel8 As System.Windows.Forms.Panel
+    Friend WithEvents fac7d As System.Windows.Forms.Label
+    Friend WithEvents fac8d As System.Windows.Forms.Label
+    Friend WithEvents maal4d As System.Windows.Forms.Label
+    Friend WithEvents uit As System.Windows.Forms.Label
+    Friend WithEvents aan As System.Windows.Forms.PictureBox
+    Friend WithEvents btUit As System.Windows.Forms.Button
+    Friend WithEvents btAan As System.Windows.Forms.Button
+    Friend WithEvents ProcessRapport As System.Diagnostics.Process
+    Friend WithEvents punten As System.Windows.Forms.Panel
+    Friend WithEvents lbTel11 As System.Windows.Forms.Label
+    Friend WithEvents lbTel10 As System.Windows.Forms.Label
+    Friend WithEvents lbTel8 As System.Windows.Forms.Label
+    Friend WithEvents lbTel9 As System.Windows.Forms.Label
+    Friend WithEvents lbTel6 As System.Windows.Forms.Label
+    Friend WithEvents lbTel7 As System.Windows.Forms.Label
+    Friend WithEvents Label54 As System.Windows.Forms.Label
+    Friend WithEvents lbOp As System.Windows.Forms.Label
+    Friend WithEvents Label52 As System.Windows.Forms.Label
+    Friend WithEvents Label55 As System.Windows.Forms.Label
+    Friend WithEvents lbTot As System.Windows.Forms.Label
+    Friend WithEvents lbGoed As System.Windows.Forms.Label
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents lbFout As System.Windows.Forms.Label
+    Friend WithEvents evaluatiepanel As System.Windows.Forms.Panel
+    Friend WithEvents picBlij As System.Windows.Forms.PictureBox
+    Friend WithEvents picFier As System.Windows.Forms.PictureBox
+    Friend WithEvents picSip As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents lbEv1 As System.Windows.Forms.Label
+    Friend WithEvents lbEv2 As System.Windows.Forms.Label
+    Friend WithEvents lbEv3 As System.Windows.Forms.Label
+    Friend WithEvents webpanel As System.Windows.Forms.Panel
+    Friend WithEvents audio As AxWMPLib.AxWindowsMediaPlayer
+    Friend WithEvents btCyronoStop As System.Windows.Forms.Button
+    Friend WithEvents tbCyrono As System.Windows.Forms.TextBox
+    Friend WithEvents Cyrono As System.Windows.Forms.WebBrowser
+    Friend WithEvents naampanel As System.Windows.Forms.Panel
+    Friend WithEvents tijd As System.Windows.Forms.Label
+    Friend WithEvents tempo As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Panelx As System.Windows.Forms.Panel
+    Friend WithEvents btOK As System.Windows.Forms.Button
+    Friend WithEvents btSluit As System.Windows.Forms.Button
+    Friend WithEvents Raad As System.Windows.Forms.Label
+    Friend WithEvents Naam1 As System.Windows.Forms.Label
+    Friend WithEvents Naam4 As System.Windows.Forms.Label
+    Friend WithEvents Naam0 As System.Windows.Forms.Label
+    Friend WithEvents tbNaam As System.Windows.Forms.TextBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Naam3 As System.Windows.Forms.Label
+    Friend WithEvents tbFam As System.Windows.Forms.TextBox
+    Friend WithEvents Naam5 As System.Windows.Forms.Label
+    Friend WithEvents Naam2 As System.Windows.Forms.Label
+    Friend WithEvents Panely As System.Windows.Forms.Panel
+    Friend WithEvents pic As System.Windows.Forms.PictureBox
+    Friend WithEvents voldoende As System.Windows.Forms.Label
+    Friend WithEvents auteurspanel As System.Windows.Forms.Panel
+    Friend WithEvents infopanel As System.Windows.Forms.Panel
+    Friend WithEvents btSluiten As System.Windows.Forms.Button
+    Friend WithEvents lbInfo1 As System.Windows.Forms.Label
+    Friend WithEvents lbInfo3 As System.Windows.Forms.Label
+    Friend WithEvents lbInfo2 As System.Windows.Forms.Label
+    Friend WithEvents lbInfo4 As System.Windows.Forms.Label
 End Class
