@@ -2,53 +2,10 @@ Imports System.Data.SqlServerCe
 Partial Public Class pv_tt_rijden
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents Panel0 As System.Windows.Forms.Panel
-    Friend WithEvents Panel1 As System.Windows.Forms.Panel
-    Friend WithEvents pv1a As System.Windows.Forms.TextBox
-    Friend WithEvents uitgang2a As System.Windows.Forms.TextBox
-    Friend WithEvents stam2a As System.Windows.Forms.TextBox
-    Friend WithEvents uitgang1a As System.Windows.Forms.TextBox
-    Friend WithEvents stam1a As System.Windows.Forms.TextBox
-    Friend WithEvents tb10 As System.Windows.Forms.TextBox
-    Friend WithEvents tb9 As System.Windows.Forms.TextBox
-    Friend WithEvents tb8 As System.Windows.Forms.TextBox
-    Friend WithEvents tb7 As System.Windows.Forms.TextBox
-    Friend WithEvents tb6 As System.Windows.Forms.TextBox
-    Friend WithEvents tb5 As System.Windows.Forms.TextBox
-    Friend WithEvents tb4 As System.Windows.Forms.TextBox
-    Friend WithEvents tb3 As System.Windows.Forms.TextBox
-    Friend WithEvents tb2 As System.Windows.Forms.TextBox
-    Friend WithEvents tb1 As System.Windows.Forms.TextBox
-    Friend WithEvents uit As System.Windows.Forms.Label
-    Friend WithEvents aan As System.Windows.Forms.PictureBox
-    Friend WithEvents btUit As System.Windows.Forms.Button
-    Friend WithEvents btAan As System.Windows.Forms.Button
-    Friend WithEvents Timer80 As System.Windows.Forms.Timer
-    Friend WithEvents ProcessRapport As System.Diagnostics.Process
-    Friend WithEvents webpanel As System.Windows.Forms.Panel
-    Friend WithEvents btCyronoStop As System.Windows.Forms.Button
-    Friend WithEvents tbCyrono As System.Windows.Forms.TextBox
-    Friend WithEvents Cyrono As System.Windows.Forms.WebBrowser
-    Friend WithEvents lbEv2 As System.Windows.Forms.Label
-    Friend WithEvents lbTel4 As System.Windows.Forms.Label
-    Friend WithEvents lbTel1 As System.Windows.Forms.Label
-    Friend WithEvents lbTel2 As System.Windows.Forms.Label
-    Friend WithEvents lbTel3 As System.Windows.Forms.Label
-    Friend WithEvents naampanel As System.Windows.Forms.Panel
-    Friend WithEvents btOK As System.Windows.Forms.Button
-    Friend WithEvents btSluit As System.Windows.Forms.Button
-    Friend WithEvents Raad As System.Windows.Forms.Label
-    Friend WithEvents tbNaam As System.Windows.Forms.TextBox
-    Friend WithEvents tbFam As System.Windows.Forms.TextBox
-    Friend WithEvents auteurspanel As System.Windows.Forms.Panel
-    Friend WithEvents uitleg As System.Windows.Forms.Panel
-    Friend WithEvents infopanel As System.Windows.Forms.Panel
-    Friend WithEvents btSluiten As System.Windows.Forms.Button
-
 #Region "alle bewerkingen"
 
 
-    Private Sub btWissen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btWissen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btWissen.Click
         Timer80.Enabled = True
 
         ' lbTel4 is checked first, so while it holds a listed value the lbTel2/lbTel3 branches
@@ -218,7 +175,7 @@ Partial Public Class pv_tt_rijden
         End If
     End Sub
 
-    Private Sub btSluiten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btSluiten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSluiten.Click
         Timer80.Enabled = True
         ' This is a text comparison, not a numeric one. "1+" passes, "0" falls through to the next
         ' branch, and any other text below "1", such as an empty label, leaves the panels shown.
@@ -233,7 +190,7 @@ Partial Public Class pv_tt_rijden
         End If
     End Sub
 
-    Private Sub btSluit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btSluit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSluit.Click
         ' Every comparison is exact, so a refused word with other casing or with surrounding
         ' spaces is accepted. The first name must be non-empty and not in the list, and the
         ' surname must be non-empty.
@@ -261,7 +218,7 @@ Partial Public Class pv_tt_rijden
         End If
     End Sub
 
-    Private Sub btOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btOK.Click
         Raad.Visible = False
         btOK.Visible = False
         ' Focus moves to the surname box only once a first name exists; otherwise it stays where
@@ -279,7 +236,7 @@ Partial Public Class pv_tt_rijden
         webpanel.Visible = True
     End Sub
 
-    Private Sub btCyronoStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btCyronoStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btCyronoStop.Click
         btCyronoStop.Visible = False
         webpanel.Visible = False
         Timer80.Enabled = True
@@ -314,15 +271,46 @@ Partial Public Class pv_tt_rijden
         auteurspanel.Visible = True
     End Sub
 
-    Private Sub btgesloten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btgesloten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btgesloten.Click
         uitleg.Visible = False
         Timer80.Enabled = True
         auteurspanel.Visible = False
     End Sub
 
 
-    Private Sub mnRapport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnRapport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnRapport.Click
         ProcessRapport.Start()
+    End Sub
+
+    Private Sub mn1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn1.Click
+        lbTel1.Text = "1+"
+        lbTel2.Text = "0"
+        lbTel3.Text = "0"
+        lbTel4.Text = "0"
+    End Sub
+    Private Sub mn2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn2.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "1+"
+        lbTel3.Text = "0"
+        lbTel4.Text = "0"
+    End Sub
+    Private Sub mn3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn3.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "0"
+        lbTel3.Text = "1+"
+        lbTel4.Text = "0"
+    End Sub
+    Private Sub mn4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn4.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "0"
+        lbTel3.Text = "0"
+        lbTel4.Text = "1+"
+    End Sub
+    Private Sub mnStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnStop.Click
+        End
+    End Sub
+    Private Sub btStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btStop.Click
+        End
     End Sub
 
     Private Sub tb1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tb1.TextChanged

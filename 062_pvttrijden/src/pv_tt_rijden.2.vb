@@ -7,7 +7,7 @@ Partial Public Class pv_tt_rijden
     ''' correct answer advances the counter and marks the field as accepted. A wrong answer leaves
     ''' the counter unchanged, so the same field is checked again on the next click.
     ''' </summary>
-    Private Sub btVerbeter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btVerbeter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btVerbeter.Click
         ' Enabled before any check, so the timer starts on every click, including clicks that
         ' match no branch.
         Timer80.Enabled = True

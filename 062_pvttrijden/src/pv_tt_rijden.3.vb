@@ -196,7 +196,7 @@ Partial Class pv_tt_rijden
     ''' so afterwards only the next sentence responds. The counter is written before the visuals
     ''' change, but nothing here reads it again.
     ''' </summary>
-    Private Sub lb1a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb1a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb1a.Click
         If lbTel1.Text = "1" Then
             lbTel1.Text = "2"
 
@@ -222,7 +222,7 @@ Partial Class pv_tt_rijden
     ''' Even-numbered sentences show goed2 and odd ones goed1, so the approval picture alternates
     ''' from one sentence to the next.
     ''' </summary>
-    Private Sub lb2a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb2a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb2a.Click
         If lbTel1.Text = "2" Then
             lbTel1.Text = "3"
             lb2.BackColor = Color.LemonChiffon
@@ -239,7 +239,7 @@ Partial Class pv_tt_rijden
             goedx.Visible = True
         End If
     End Sub
-    Private Sub lb3a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb3a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb3a.Click
         If lbTel1.Text = "3" Then
             lbTel1.Text = "4"
             lb3.BackColor = Color.LemonChiffon
@@ -256,7 +256,7 @@ Partial Class pv_tt_rijden
             goedx.Visible = True
         End If
     End Sub
-    Private Sub lb4a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb4a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb4a.Click
         If lbTel1.Text = "4" Then
             lbTel1.Text = "5"
             lb4.BackColor = Color.LemonChiffon
@@ -274,7 +274,7 @@ Partial Class pv_tt_rijden
             goedx.Visible = True
         End If
     End Sub
-    Private Sub lb5a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb5a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb5a.Click
         If lbTel1.Text = "5" Then
             lbTel1.Text = "6"
             lb5.BackColor = Color.LemonChiffon
@@ -291,7 +291,7 @@ Partial Class pv_tt_rijden
             goedx.Visible = True
         End If
     End Sub
-    Private Sub lb6a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb6a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb6a.Click
         If lbTel1.Text = "6" Then
             lbTel1.Text = "7"
             lb6.BackColor = Color.LemonChiffon
@@ -306,7 +306,7 @@ Partial Class pv_tt_rijden
             goedx.Visible = True
         End If
     End Sub
-    Private Sub lb7a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb7a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb7a.Click
         If lbTel1.Text = "7" Then
             lbTel1.Text = "8"
             lb7.BackColor = Color.LemonChiffon
@@ -321,7 +321,7 @@ Partial Class pv_tt_rijden
             goedx.Visible = True
         End If
     End Sub
-    Private Sub lb8a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb8a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb8a.Click
         If lbTel1.Text = "8" Then
             lbTel1.Text = "9"
             lb8.BackColor = Color.LemonChiffon
@@ -336,7 +336,7 @@ Partial Class pv_tt_rijden
             goedx.Visible = True
         End If
     End Sub
-    Private Sub lb9a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb9a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb9a.Click
         If lbTel1.Text = "9" Then
             lbTel1.Text = "10"
             lb9.BackColor = Color.LemonChiffon
@@ -355,7 +355,7 @@ Partial Class pv_tt_rijden
     ''' The last sentence sets the counter to "11" after round one and to "21" after round two. None
     ''' of the handlers here compares against either value, so no sentence reacts after that.
     ''' </summary>
-    Private Sub lb10a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb10a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb10a.Click
         If lbTel1.Text = "10" Then
             lbTel1.Text = "11"
             lb10.BackColor = Color.LemonChiffon
