@@ -8,7 +8,7 @@ Partial Public Class negentienmaal
     ''' Runs once per start of Timer4000. It hides the right-answer hints and writes the next
     ''' exercise into the results column, depending on the lbTel3 and lbTel6 counters.
     ''' </summary>
-    Private Sub Timer4000_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer4000_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer4000.Tick
         ' Disabled first, so each start of the timer gives exactly one tick.
         Timer4000.Enabled = False
 
@@ -182,7 +182,7 @@ Partial Public Class negentienmaal
     ''' lbTel2, lbTel4, lbTel5 and lbTel6, in that order. Only the first counter whose text equals a
     ''' listed step is advanced, so one click never moves two counters.
     ''' </summary>
-    Private Sub Klik0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik0.Click
 
         ' Counter texts are compared as exact strings. A step ending in 2 moves to the one ending
         ' in 3, and a step ending in 4 moves to the one ending in 5. Any other text, such as "3",

@@ -7,7 +7,7 @@ Partial Public Class negentienmaal
     ''' counter moves to its next step, the 1 is written into the answer label for that step, and
     ''' the right marks are shown.
     ''' </summary>
-    Private Sub Klik1_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Klik1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Klik1.Click
         ' The ElseIf order matters. lbTel1 is tested first, then lbTel2, lbTel4, lbTel5 and
         ' lbTel6, and only the first matching branch runs. If two counters held listed values at
         ' the same time, only the earlier one would move on this press. Tests are exact string
@@ -257,7 +257,7 @@ Partial Public Class negentienmaal
     ''' are the steps whose right digit is 2. For the same label, no value tested here is also
     ''' tested in Klik1_Click, so at most one of these two buttons can move a given step.
     ''' </summary>
-    Private Sub Klik2_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Klik2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Klik2.Click
 
         If lbTel1.Text = "1" Then
             lbTel1.Text = "2"

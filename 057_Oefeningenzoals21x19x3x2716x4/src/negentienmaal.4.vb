@@ -6,7 +6,7 @@ Partial Public Class negentienmaal
     ''' one counter to its next step, and shows goedx plus one row tick. A press can advance at most
     ''' one counter.
     ''' </summary>
-    Private Sub Klik3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik3.Click
         ' Only the first matching branch runs. Counters are checked in the order lbTel1, lbTel2,
         ' lbTel4, lbTel5, then lbTel3. If two counters both hold a value this button accepts, only
         ' the earlier one in that order advances. Reordering the branches changes which exercise
@@ -145,7 +145,7 @@ Partial Public Class negentienmaal
         End If
     End Sub
 
-    Private Sub Klik4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik4.Click
         ' Handles the 4 button. Every accepting branch writes "4". The same first-match order
         ' applies as for the 3 button, and lbTel6 is added as a last check after lbTel3.
         If lbTel1.Text = "3" Then
@@ -341,7 +341,7 @@ Partial Public Class negentienmaal
     ''' lbTel2, lbTel4, lbTel5, lbTel3, lbTel6. lbTel1 is never tested by this button, so any lbTel1
     ''' step reaches the cross here.
     ''' </summary>
-    Private Sub Klik5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik5.Click
         If lbTel2.Text = "7" Then
             lbTel2.Text = "8"
             prod3t.Text = "5"
@@ -435,7 +435,7 @@ Partial Public Class negentienmaal
             t0.Text = "5"
             g1.Visible = True
             goedx.Visible = True
-        ElseIf lbTel3.Text = "101" Then
+        ElseIf lbTel3.Text = "101-" Then
             lbTel3.Text = "102"
             t0.Text = "5"
             g1.Visible = True
@@ -475,7 +475,7 @@ Partial Public Class negentienmaal
     ''' states. Checks run in the order lbTel1, lbTel2, lbTel4, lbTel5, lbTel3, lbTel6, and the
     ''' first match wins.
     ''' </summary>
-    Private Sub Klik6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik6.Click
         If lbTel1.Text = "23" Then
             lbTel1.Text = "24"
             prod1t.Text = "6"

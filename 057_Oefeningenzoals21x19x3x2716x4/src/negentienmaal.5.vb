@@ -7,7 +7,7 @@ Partial Public Class negentienmaal
     ''' label and shows the right marks. Only the first matching branch runs, so one click advances
     ''' at most one counter. Reordering the branches changes which counter moves when several match.
     ''' </summary>
-    Private Sub Klik7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik7.Click
 
         ' States chain across the digit buttons. For example, lbTel2 at "37" takes a 7 here and
         ' becomes "38". At "38" it takes an 8 in Klik8_Click and becomes "41".
@@ -169,7 +169,7 @@ Partial Public Class negentienmaal
     ''' <summary>
     ''' Digit 8, with the same first-match rule and state-chaining as Klik7_Click.
     ''' </summary>
-    Private Sub Klik8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik8.Click
 
         If lbTel1.Text = "13" Then
             lbTel1.Text = "14"
@@ -438,7 +438,7 @@ Partial Public Class negentienmaal
     ''' <summary>
     ''' Digit 9, with the same first-match rule. The 9 branches only advance by one and never jump.
     ''' </summary>
-    Private Sub Klik9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik9.Click
 
         If lbTel1.Text = "43" Then
             lbTel1.Text = "44"
@@ -555,7 +555,7 @@ Partial Public Class negentienmaal
             t0.Text = "9"
             g1.Visible = True
             goedx.Visible = True
-        ElseIf lbTel6.Text = "101" Then
+        ElseIf lbTel6.Text = "101-" Then
             lbTel6.Text = "102"
             t0.Text = "9"
             g1.Visible = True
@@ -588,7 +588,7 @@ Partial Public Class negentienmaal
     ''' must be wide enough to show both characters. It accepts only four states, in lbTel2 and
     ''' lbTel4.
     ''' </summary>
-    Private Sub Klik10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik10.Click
 
         ' lbTel2 is checked first here as well. If lbTel4 is at "18" or "58" while lbTel2 is at
         ' "13" or "83", only lbTel2 advances.
@@ -624,7 +624,7 @@ Partial Public Class negentienmaal
     ''' The close button is shown together with the panel, so it is only available while the author
     ''' panel is open.
     ''' </summary>
-    Private Sub mnAuteur_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub mnAuteur_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnAuteur.Click
 
         btSluiten.Visible = True
         auteurspanel.Visible = True
@@ -635,11 +635,84 @@ Partial Public Class negentienmaal
     ''' This hides the panel and its close button together. That keeps them in step for the next
     ''' time mnAuteur_Click opens the panel.
     ''' </summary>
-    Private Sub btSluiten_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btSluiten_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btSluiten.Click
 
         btSluiten.Visible = False
         auteurspanel.Visible = False
 
+    End Sub
+
+    ''' <summary>
+    ''' Menu item N sets its counter lbTelN to "1+", which Timer100 reads as the start of set N, and
+    ''' the other counters to "0".
+    ''' </summary>
+    Private Sub mn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn1.Click, mn2.Click, mn3.Click, mn4.Click, mn5.Click, mn6.Click
+        Dim menu() As ToolStripMenuItem = {mn1, mn2, mn3, mn4, mn5, mn6}
+        Dim tellers() As Label = {lbTel1, lbTel2, lbTel3, lbTel4, lbTel5, lbTel6}
+        For i As Integer = 0 To 5
+            tellers(i).Text = If(menu(i) Is sender, "1+", "0")
+        Next
+    End Sub
+
+    Private Sub mnStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnStop.Click, btStop.Click
+        End
+    End Sub
+
+    ''' <summary>
+    ''' Accepts the pupil's name only if it passes the word list and both name fields are filled in,
+    ''' then starts set 1.
+    ''' </summary>
+    Private Sub btSluit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSluit.Click
+        If tbNaam.Text <> "" And tbNaam.Text <> "zot" And tbNaam.Text <> "gek" And tbNaam.Text <> "ezel" And tbNaam.Text <> "x" And tbNaam.Text <> "nar" And tbNaam.Text <> "domoor" And tbNaam.Text <> "dommerik" And tbNaam.Text <> "Zot" And tbNaam.Text <> "Gek" And tbNaam.Text <> "Ezel" And tbNaam.Text <> "Nar" And tbNaam.Text <> "Domoor" And tbNaam.Text <> "Dommerik" And tbNaam.Text <> "xxx" And tbNaam.Text <> "clown" And tbNaam.Text <> "Clown" And tbNaam.Text <> "kwibus" And tbNaam.Text <> "Kwibus" And tbNaam.Text <> "aap" And tbNaam.Text <> "Aap" And tbNaam.Text <> "kalf" And tbNaam.Text <> "Kalf" And tbNaam.Text <> "koe" And tbNaam.Text <> "Koe" And tbNaam.Text <> "geit" And tbFam.Text <> "" Then
+            btSluit.Visible = False
+            naampanel.Visible = False
+            lbTel1.Text = "1+"
+            lbEv2.Text = tbNaam.Text & " !"
+        Else
+            btOK.Visible = True
+            Raad.Visible = True
+        End If
+    End Sub
+
+    Private Sub btOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btOK.Click
+        Raad.Visible = False
+        btOK.Visible = False
+        If tbNaam.Text <> "" Then
+            tbFam.Focus()
+        End If
+    End Sub
+
+    Private Sub mnWebstek_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnWebstek.Click
+        Cyrono.Navigate(tbCyrono.Text)
+        btCyronoStop.Visible = True
+        webpanel.Visible = True
+    End Sub
+
+    Private Sub btCyronoStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btCyronoStop.Click
+        btCyronoStop.Visible = False
+        webpanel.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' btAan and btUit swap with each other, and so do aan and uit. The correction sound plays
+    ''' only while aan is visible.
+    ''' </summary>
+    Private Sub btAan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btAan.Click
+        btUit.Visible = True
+        btAan.Visible = False
+        uit.Visible = True
+        aan.Visible = False
+    End Sub
+
+    Private Sub btUit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btUit.Click
+        btAan.Visible = True
+        btUit.Visible = False
+        uit.Visible = False
+        aan.Visible = True
+    End Sub
+
+    Private Sub Rapport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Rapport.Click
+        ProcessRapport.Start()
     End Sub
 
 End Class

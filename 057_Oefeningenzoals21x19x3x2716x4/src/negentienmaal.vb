@@ -1,7 +1,116 @@
 Partial Public Class negentienmaal
     Inherits System.Windows.Forms.Form
 
-    Private Sub Timer1500_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    ''' <summary>
+    ''' Polls the form on each tick. A counter reading "1+" sets up its set once; the goedx and
+    ''' foutx flags become sound and scores; a right-answer mark starts the timer that moves on.
+    ''' </summary>
+    Private Sub Timer100_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer100.Tick
+        evaluatiepanel.Location = New Point(10, 30)
+        webpanel.Location = New Point(10, 0)
+        naampanel.Location = New Point(0, 0)
+        auteurspanel.Location = New Point(0, 0)
+
+        If tbNaam.Text = "" Then tbNaam.Focus()
+
+        ' A new choice clears the sheet and the scores before the chosen set is built below.
+        If lbTel1.Text = "1+" Or lbTel2.Text = "1+" Or lbTel3.Text = "1+" Or lbTel4.Text = "1+" Or lbTel5.Text = "1+" Or lbTel6.Text = "1+" Then
+            btAan.Visible = True : aan.Visible = True : btUit.Visible = False : uit.Visible = False
+            auteurspanel.Visible = False : Panel1.Visible = False : Panel2.Visible = False
+            raad0.Visible = True : raad1.Visible = False : raad2.Visible = False : raad3.Visible = False : hulp.Visible = False
+            fout1.Visible = False : f1.Visible = False : goed1.Visible = False : goed2.Visible = False : goed3.Visible = False
+            g1.Visible = False : g2.Visible = False : g3.Visible = False : KlikX.Visible = False
+            Klik0.Text = "0" : Klik1.Text = "1" : Klik10.Text = "10"
+            lb1a.Text = "" : lb2a.Text = "" : lb3a.Text = "" : lb4a.Text = "" : lb5a.Text = "" : lb6a.Text = "" : lb7a.Text = "" : lb8a.Text = "" : lb9a.Text = "" : lb10a.Text = ""
+            fac2t.Text = "?" : fac2e.Text = "" : fac3.Text = "" : fac4.Text = "" : oef0.Text = ""
+            prod1t.Text = "" : prod1e.Text = "" : prod2t.Text = "" : prod2e.Text = "" : prod3t.Text = "" : prod3e.Text = ""
+            t0.Text = "?" : e0.Text = ""
+            lbGoed.Text = "0" : lbFout.Text = "0" : lbTot.Text = "0" : lbOp.Text = "0" : Goed = 0 : Fout = 0 : Totaal = 0 : op = 0
+            evaluatiepanel.Visible = False : picBlij.Visible = False : picFier.Visible = False : picSip.Visible = False
+            raad0.Text = "Vul in bij het vraagteken, " & tbNaam.Text & "."
+            raad1.Text = "Goed zo, " & tbNaam.Text & " !  Doe zo voort."
+            raad2.Text = "Fijn zo, " & tbNaam.Text & " !  Je bent goed bezig."
+            raad3.Text = "Fout, " & tbNaam.Text & " !   Kijk naar het voorbeeld en probeer opnieuw."
+        End If
+
+        ' Sets 1, 2, 4 and 5 work in steps on Panel1; sets 3 and 6 answer a list on Panel2. The
+        ' first exercise is set here, the next ones by Timer1500 and Timer4000.
+        If lbTel1.Text = "1+" Then
+            lbTel1.Text = "1"
+            Panel1.Visible = True
+            titel.Text = "Zoek in twee stappen  en  tel op."
+            oef.Text = "2 x 21" : fac1e.Text = "2"
+        ElseIf lbTel2.Text = "1+" Then
+            lbTel2.Text = "1"
+            Panel1.Visible = True
+            titel.Text = "Zoek in twee stappen  en  trek af."
+            oef.Text = "3 x 19" : fac1e.Text = "3"
+        ElseIf lbTel3.Text = "1+" Then
+            lbTel3.Text = "1"
+            Panel2.Visible = True
+            lb1a.Text = "2 x 21"
+        ElseIf lbTel4.Text = "1+" Then
+            lbTel4.Text = "1"
+            Panel1.Visible = True
+            titel.Text = "Zoek in twee stappen  en  tel op."
+            oef.Text = "3 x 25" : fac1e.Text = "3"
+        ElseIf lbTel5.Text = "1+" Then
+            lbTel5.Text = "1"
+            Panel1.Visible = True
+            titel.Text = "Zoek in twee stappen  en  tel op."
+            oef.Text = "14 x 6" : fac1e.Text = "6" : Klik10.Text = ""
+        ElseIf lbTel6.Text = "1+" Then
+            lbTel6.Text = "1"
+            Panel2.Visible = True
+            lb1a.Text = "5 x 12"
+        End If
+
+        ' The sound is chosen before the flags are hidden below.
+        If goedx.Visible And aan.Visible Then
+            audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed4.wav"
+        ElseIf foutx.Visible And aan.Visible Then
+            audio.URL = "C:\Cyrono-cd\Geluiden\Media\fout4.wav"
+        End If
+
+        ' goedx and foutx are one-shot flags, hidden as soon as the score is counted.
+        If goedx.Visible Then
+            goedx.Visible = False : fout1.Visible = False : f1.Visible = False : hulp.Visible = False
+            lbGoed.Text = GoedScore() : lbTot.Text = TotaalScore() : lbOp.Text = OpScore()
+        ElseIf foutx.Visible Then
+            foutx.Visible = False : raad3.Visible = True : hulp.Visible = True
+            goed1.Visible = False : goed2.Visible = False : goed3.Visible = False : g1.Visible = False : g2.Visible = False : g3.Visible = False
+            lbFout.Text = FoutScore() : lbTot.Text = TotaalScore() : lbOp.Text = OpScore()
+        End If
+
+        ' A finished line of the list (g2, g3) waits for Timer4000, every other right answer for
+        ' Timer1500. KlikX covers the digits meanwhile.
+        If g2.Visible Or g3.Visible Then
+            raad1.Visible = False : raad2.Visible = True : raad3.Visible = False : Timer4000.Enabled = True : KlikX.Visible = True
+        ElseIf goed1.Visible Or g1.Visible Then
+            raad1.Visible = True : raad2.Visible = False : raad3.Visible = False : Timer1500.Enabled = True : KlikX.Visible = True
+        ElseIf goed2.Visible Or goed3.Visible Then
+            raad1.Visible = False : raad2.Visible = True : raad3.Visible = False : Timer1500.Enabled = True : KlikX.Visible = True
+        End If
+
+        ' The 0 of the tens in the first step (2 x 20) is taken by Klik0, which writes no box.
+        If goed2.Visible And fac2e.Text = "" Then fac2e.Text = "0"
+
+        ' After the tenth line the list starts again from the top: Timer4000 clears it on "101-".
+        If lbTel3.Text = "101" Then lbTel3.Text = "101-"
+        If lbTel6.Text = "101" Then lbTel6.Text = "101-"
+
+        If fout1.Visible And lbTel1.Text <> "0" Then
+            vb1.Text = "VOORBEELD :   4 x 21" : vb2.Text = "4 x 20  =  80" : vb3.Text = "4 x 1  =  4" : vb4.Text = "4 x 21  =  84"
+        ElseIf fout1.Visible And lbTel4.Text <> "0" Then
+            vb1.Text = "VOORBEELD :   3 x 27" : vb2.Text = "3 x 20  =  60" : vb3.Text = "3 x 7  =  21" : vb4.Text = "3 x 27  =  81"
+        ElseIf fout1.Visible And lbTel2.Text <> "0" Then
+            vb1.Text = "VOORBEELD :   4 x 19" : vb2.Text = "4 x 20  =  80" : vb3.Text = "4 x 1  =  4" : vb4.Text = "4 x 19  =  76"
+        ElseIf fout1.Visible And lbTel5.Text <> "0" Then
+            vb1.Text = "VOORBEELD :   16 x 4" : vb2.Text = "4 x 10  =  40" : vb3.Text = "4 x 6  =  24" : vb4.Text = "16 x 4  =  64"
+        End If
+    End Sub
+
+    Private Sub Timer1500_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1500.Tick
         ' Stopping the timer first means each tick runs this handler once; nothing advances until
         ' the timer is enabled again.
         Timer1500.Enabled = False
