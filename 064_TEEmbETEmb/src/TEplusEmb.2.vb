@@ -16,7 +16,7 @@ Partial Public Class TEplusEmb
     ''' Each lb handler tries lbTel4 before lbTel5, so one click advances at most one counter. If
     ''' both counters sit at values this button accepts, only lbTel4 moves.
     ''' </summary>
-    Private Sub lb1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb1.Click
         If lbTel4.Text = "4" Then
             lbTel4.Text = "5"
             goed2.Visible = True
@@ -33,7 +33,7 @@ Partial Public Class TEplusEmb
         End If
     End Sub
 
-    Private Sub lb2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb2.Click
         If lbTel4.Text = "12" Then
             lbTel4.Text = "13"
             goed2.Visible = True
@@ -48,7 +48,7 @@ Partial Public Class TEplusEmb
         End If
     End Sub
 
-    Private Sub lb3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb3.Click
         If lbTel4.Text = "3" Then
             lbTel4.Text = "4"
             goed1.Visible = True
@@ -67,7 +67,7 @@ Partial Public Class TEplusEmb
         End If
     End Sub
 
-    Private Sub lb4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb4.Click
         If lbTel4.Text = "10" Then
             lbTel4.Text = "11"
             goed3.Visible = True
@@ -82,7 +82,7 @@ Partial Public Class TEplusEmb
         End If
     End Sub
 
-    Private Sub lb5_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb5_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb5.Click
         If lbTel4.Text = "9" Then
             lbTel4.Text = "10"
             goed1.Visible = True
@@ -97,7 +97,7 @@ Partial Public Class TEplusEmb
         End If
     End Sub
 
-    Private Sub lb6_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb6_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb6.Click
         If lbTel4.Text = "16" Then
             lbTel4.Text = "17"
             goed2.Visible = True
@@ -116,7 +116,7 @@ Partial Public Class TEplusEmb
         End If
     End Sub
 
-    Private Sub lb7_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb7_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb7.Click
         If lbTel4.Text = "13" Then
             lbTel4.Text = "14"
             goed1.Visible = True
@@ -131,7 +131,7 @@ Partial Public Class TEplusEmb
         End If
     End Sub
 
-    Private Sub lb8_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb8_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb8.Click
         If lbTel4.Text = "6" Then
             lbTel4.Text = "7"
             goed2.Visible = True
@@ -150,7 +150,7 @@ Partial Public Class TEplusEmb
         End If
     End Sub
 
-    Private Sub lb9_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb9_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb9.Click
         If lbTel4.Text = "1" Then
             lbTel4.Text = "2"
             goed2.Visible = True
@@ -165,7 +165,7 @@ Partial Public Class TEplusEmb
         End If
     End Sub
 
-    Private Sub lb10_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb10_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb10.Click
         If lbTel4.Text = "7" Then
             lbTel4.Text = "8"
             goed1.Visible = True
@@ -184,7 +184,7 @@ Partial Public Class TEplusEmb
         End If
     End Sub
 
-    Private Sub lb11_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb11_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb11.Click
         If lbTel4.Text = "5" Then
             lbTel4.Text = "6"
             goed1.Visible = True
@@ -198,7 +198,7 @@ Partial Public Class TEplusEmb
             foutx.Visible = True
         End If
     End Sub
-    Private Sub lb12_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb12_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb12.Click
         ' The exact text "11-" is required here. A plain "11" in lbTel4 falls through to the
         ' lbTel5 test and then to the error branch.
         If lbTel4.Text = "11-" Then
@@ -214,7 +214,7 @@ Partial Public Class TEplusEmb
             foutx.Visible = True
         End If
     End Sub
-    Private Sub lb13_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb13_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb13.Click
         If lbTel4.Text = "2" Then
             lbTel4.Text = "3"
             goed2.Visible = True
@@ -232,7 +232,7 @@ Partial Public Class TEplusEmb
             foutx.Visible = True
         End If
     End Sub
-    Private Sub lb14_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb14_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb14.Click
         If lbTel4.Text = "20" Then
             lbTel4.Text = "21"
             goed3.Visible = True
@@ -250,7 +250,7 @@ Partial Public Class TEplusEmb
             foutx.Visible = True
         End If
     End Sub
-    Private Sub lb15_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb15_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb15.Click
         If lbTel4.Text = "15" Then
             lbTel4.Text = "16"
             goed1.Visible = True
@@ -268,7 +268,7 @@ Partial Public Class TEplusEmb
             foutx.Visible = True
         End If
     End Sub
-    Private Sub lb16_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb16_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb16.Click
         ' The same step is accepted by lb13. Changing the answer for lbTel4 "17" means changing
         ' both handlers.
         If lbTel4.Text = "17" Then

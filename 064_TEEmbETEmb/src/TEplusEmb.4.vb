@@ -455,12 +455,12 @@ Partial Public Class TEplusEmb
         auteurspanel.Visible = True
     End Sub
 
-    Private Sub btSluiten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btSluiten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSluiten.Click
         btSluiten.Visible = False
         auteurspanel.Visible = False
     End Sub
 
-    Private Sub btSluit_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btSluit_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSluit.Click
         ' The name is refused when it is empty, when it equals one of the listed words, or when
         ' tbFam is empty. The comparison is exact and case-sensitive, so only the spellings listed
         ' are refused; "GEK", or "gek" with a trailing space, passes.
@@ -477,7 +477,7 @@ Partial Public Class TEplusEmb
         End If
     End Sub
 
-    Private Sub btOK_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btOK_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btOK.Click
         Raad.Visible = False
         btOK.Visible = False
         ' Focus moves to the family-name box only when a first name is present, so an empty first

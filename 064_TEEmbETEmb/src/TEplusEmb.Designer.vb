@@ -1,6 +1,222 @@
 Partial Class TEplusEmb
     Inherits System.Windows.Forms.Form
 
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents Panel03 As System.Windows.Forms.Panel
+    Friend WithEvents Panel3c4 As System.Windows.Forms.Panel
+    Friend WithEvents Is40 As System.Windows.Forms.Label
+    Friend WithEvents Is39 As System.Windows.Forms.Label
+    Friend WithEvents Is38 As System.Windows.Forms.Label
+    Friend WithEvents Is37 As System.Windows.Forms.Label
+    Friend WithEvents Is36 As System.Windows.Forms.Label
+    Friend WithEvents Is35 As System.Windows.Forms.Label
+    Friend WithEvents Is34 As System.Windows.Forms.Label
+    Friend WithEvents Is33 As System.Windows.Forms.Label
+    Friend WithEvents Is32 As System.Windows.Forms.Label
+    Friend WithEvents Is31 As System.Windows.Forms.Label
+    Friend WithEvents Panel3c3 As System.Windows.Forms.Panel
+    Friend WithEvents Is30 As System.Windows.Forms.Label
+    Friend WithEvents Is29 As System.Windows.Forms.Label
+    Friend WithEvents Is28 As System.Windows.Forms.Label
+    Friend WithEvents Is27 As System.Windows.Forms.Label
+    Friend WithEvents Is26 As System.Windows.Forms.Label
+    Friend WithEvents Is25 As System.Windows.Forms.Label
+    Friend WithEvents Is24 As System.Windows.Forms.Label
+    Friend WithEvents Is23 As System.Windows.Forms.Label
+    Friend WithEvents Is22 As System.Windows.Forms.Label
+    Friend WithEvents Is21 As System.Windows.Forms.Label
+    Friend WithEvents Panel3c2 As System.Windows.Forms.Panel
+    Friend WithEvents Is20 As System.Windows.Forms.Label
+    Friend WithEvents Is19 As System.Windows.Forms.Label
+    Friend WithEvents Is18 As System.Windows.Forms.Label
+    Friend WithEvents Is17 As System.Windows.Forms.Label
+    Friend WithEvents Is16 As System.Windows.Forms.Label
+    Friend WithEvents Is15 As System.Windows.Forms.Label
+    Friend WithEvents Is14 As System.Windows.Forms.Label
+    Friend WithEvents Is13 As System.Windows.Forms.Label
+    Friend WithEvents Is12 As System.Windows.Forms.Label
+    Friend WithEvents Is11 As System.Windows.Forms.Label
+    Friend WithEvents Panel3c1 As System.Windows.Forms.Panel
+    Friend WithEvents Is10 As System.Windows.Forms.Label
+    Friend WithEvents Is9 As System.Windows.Forms.Label
+    Friend WithEvents Is8 As System.Windows.Forms.Label
+    Friend WithEvents Is7 As System.Windows.Forms.Label
+    Friend WithEvents Is6 As System.Windows.Forms.Label
+    Friend WithEvents Is5 As System.Windows.Forms.Label
+    Friend WithEvents Is4 As System.Windows.Forms.Label
+    Friend WithEvents Is3 As System.Windows.Forms.Label
+    Friend WithEvents Is2 As System.Windows.Forms.Label
+    Friend WithEvents Is01 As System.Windows.Forms.Label
+    Friend WithEvents Oef40 As System.Windows.Forms.Label
+    Friend WithEvents Oef39 As System.Windows.Forms.Label
+    Friend WithEvents Oef38 As System.Windows.Forms.Label
+    Friend WithEvents Oef37 As System.Windows.Forms.Label
+    Friend WithEvents Oef30 As System.Windows.Forms.Label
+    Friend WithEvents Oef29 As System.Windows.Forms.Label
+    Friend WithEvents Oef28 As System.Windows.Forms.Label
+    Friend WithEvents Oef27 As System.Windows.Forms.Label
+    Friend WithEvents Oef20 As System.Windows.Forms.Label
+    Friend WithEvents Oef19 As System.Windows.Forms.Label
+    Friend WithEvents Oef18 As System.Windows.Forms.Label
+    Friend WithEvents Oef17 As System.Windows.Forms.Label
+    Friend WithEvents Oef10 As System.Windows.Forms.Label
+    Friend WithEvents Oef9 As System.Windows.Forms.Label
+    Friend WithEvents Oef8 As System.Windows.Forms.Label
+    Friend WithEvents Oef7 As System.Windows.Forms.Label
+    Friend WithEvents Oef36 As System.Windows.Forms.Label
+    Friend WithEvents Oef35 As System.Windows.Forms.Label
+    Friend WithEvents Oef34 As System.Windows.Forms.Label
+    Friend WithEvents Oef33 As System.Windows.Forms.Label
+    Friend WithEvents Oef32 As System.Windows.Forms.Label
+    Friend WithEvents Oef26 As System.Windows.Forms.Label
+    Friend WithEvents Oef25 As System.Windows.Forms.Label
+    Friend WithEvents Oef24 As System.Windows.Forms.Label
+    Friend WithEvents Oef23 As System.Windows.Forms.Label
+    Friend WithEvents Oef22 As System.Windows.Forms.Label
+    Friend WithEvents Oef16 As System.Windows.Forms.Label
+    Friend WithEvents Oef15 As System.Windows.Forms.Label
+    Friend WithEvents Oef14 As System.Windows.Forms.Label
+    Friend WithEvents Oef13 As System.Windows.Forms.Label
+    Friend WithEvents Oef12 As System.Windows.Forms.Label
+    Friend WithEvents Oef6 As System.Windows.Forms.Label
+    Friend WithEvents Oef5 As System.Windows.Forms.Label
+    Friend WithEvents Oef4 As System.Windows.Forms.Label
+    Friend WithEvents Oef3 As System.Windows.Forms.Label
+    Friend WithEvents Oef2 As System.Windows.Forms.Label
+    Friend WithEvents Oef31 As System.Windows.Forms.Label
+    Friend WithEvents Oef21 As System.Windows.Forms.Label
+    Friend WithEvents Oef11 As System.Windows.Forms.Label
+    Friend WithEvents Oef1 As System.Windows.Forms.Label
+    Friend WithEvents Panel10 As System.Windows.Forms.Panel
+    Friend WithEvents hulp4 As System.Windows.Forms.Label
+    Friend WithEvents hulp3 As System.Windows.Forms.Label
+    Friend WithEvents hulp2 As System.Windows.Forms.Label
+    Friend WithEvents hulp1 As System.Windows.Forms.Label
+    Friend WithEvents goed3c As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel3a As System.Windows.Forms.Panel
+    Friend WithEvents hon As System.Windows.Forms.Label
+    Friend WithEvents som1b As System.Windows.Forms.Label
+    Friend WithEvents som1a As System.Windows.Forms.Label
+    Friend WithEvents raad3a As System.Windows.Forms.Label
+    Friend WithEvents raad2a As System.Windows.Forms.Label
+    Friend WithEvents raad1a As System.Windows.Forms.Label
+    Friend WithEvents info1 As System.Windows.Forms.Label
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1a As System.Windows.Forms.Panel
+    Friend WithEvents vb1 As System.Windows.Forms.Label
+    Friend WithEvents lb10a2 As System.Windows.Forms.Label
+    Friend WithEvents lb10a3 As System.Windows.Forms.Label
+    Friend WithEvents lb10a1 As System.Windows.Forms.Label
+    Friend WithEvents lb9a2 As System.Windows.Forms.Label
+    Friend WithEvents lb9a3 As System.Windows.Forms.Label
+    Friend WithEvents lb9a1 As System.Windows.Forms.Label
+    Friend WithEvents lb8a2 As System.Windows.Forms.Label
+    Friend WithEvents lb8a3 As System.Windows.Forms.Label
+    Friend WithEvents lb8a1 As System.Windows.Forms.Label
+    Friend WithEvents lb7a2 As System.Windows.Forms.Label
+    Friend WithEvents lb7a3 As System.Windows.Forms.Label
+    Friend WithEvents lb7a1 As System.Windows.Forms.Label
+    Friend WithEvents lb6a2 As System.Windows.Forms.Label
+    Friend WithEvents lb6a3 As System.Windows.Forms.Label
+    Friend WithEvents lb6a1 As System.Windows.Forms.Label
+    Friend WithEvents lb5a2 As System.Windows.Forms.Label
+    Friend WithEvents lb5a3 As System.Windows.Forms.Label
+    Friend WithEvents lb5a1 As System.Windows.Forms.Label
+    Friend WithEvents lb4a2 As System.Windows.Forms.Label
+    Friend WithEvents lb4a3 As System.Windows.Forms.Label
+    Friend WithEvents lb4a1 As System.Windows.Forms.Label
+    Friend WithEvents lb3a2 As System.Windows.Forms.Label
+    Friend WithEvents lb3a3 As System.Windows.Forms.Label
+    Friend WithEvents lb3a1 As System.Windows.Forms.Label
+    Friend WithEvents lb2a2 As System.Windows.Forms.Label
+    Friend WithEvents lb2a3 As System.Windows.Forms.Label
+    Friend WithEvents lb2a1 As System.Windows.Forms.Label
+    Friend WithEvents lb1a2 As System.Windows.Forms.Label
+    Friend WithEvents lb1a3 As System.Windows.Forms.Label
+    Friend WithEvents lb1a1 As System.Windows.Forms.Label
+    Friend WithEvents lb4a As System.Windows.Forms.Label
+    Friend WithEvents lb3a As System.Windows.Forms.Label
+    Friend WithEvents lb6a As System.Windows.Forms.Label
+    Friend WithEvents lb5a As System.Windows.Forms.Label
+    Friend WithEvents lb10a As System.Windows.Forms.Label
+    Friend WithEvents lb9a As System.Windows.Forms.Label
+    Friend WithEvents lb8a As System.Windows.Forms.Label
+    Friend WithEvents lb7a As System.Windows.Forms.Label
+    Friend WithEvents lb2a As System.Windows.Forms.Label
+    Friend WithEvents lb1a As System.Windows.Forms.Label
+    Friend WithEvents lb16 As System.Windows.Forms.Label
+    Friend WithEvents info As System.Windows.Forms.Label
+    Friend WithEvents lb7 As System.Windows.Forms.Label
+    Friend WithEvents lb14 As System.Windows.Forms.Label
+    Friend WithEvents lb6 As System.Windows.Forms.Label
+    Friend WithEvents lb8 As System.Windows.Forms.Label
+    Friend WithEvents lb9 As System.Windows.Forms.Label
+    Friend WithEvents lb15 As System.Windows.Forms.Label
+    Friend WithEvents lb2 As System.Windows.Forms.Label
+    Friend WithEvents lb10 As System.Windows.Forms.Label
+    Friend WithEvents lb11 As System.Windows.Forms.Label
+    Friend WithEvents lb3 As System.Windows.Forms.Label
+    Friend WithEvents lb4 As System.Windows.Forms.Label
+    Friend WithEvents lb5 As System.Windows.Forms.Label
+    Friend WithEvents lb12 As System.Windows.Forms.Label
+    Friend WithEvents lb13 As System.Windows.Forms.Label
+    Friend WithEvents lb1 As System.Windows.Forms.Label
+    Friend WithEvents plus3 As System.Windows.Forms.Label
+    Friend WithEvents Panel2a2 As System.Windows.Forms.Panel
+    Friend WithEvents E3a As System.Windows.Forms.Label
+    Friend WithEvents T3a As System.Windows.Forms.Label
+    Friend WithEvents E3b As System.Windows.Forms.Label
+    Friend WithEvents T3b As System.Windows.Forms.Label
+    Friend WithEvents plus2 As System.Windows.Forms.Label
+    Friend WithEvents Panel2a1 As System.Windows.Forms.Panel
+    Friend WithEvents E1a As System.Windows.Forms.Label
+    Friend WithEvents T1a As System.Windows.Forms.Label
+    Friend WithEvents T1b As System.Windows.Forms.Label
+    Friend WithEvents plus1 As System.Windows.Forms.Label
+    Friend WithEvents naampanel As System.Windows.Forms.Panel
+    Friend WithEvents tijd As System.Windows.Forms.Label
+    Friend WithEvents tempo As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Panelx As System.Windows.Forms.Panel
+    Friend WithEvents btOK As System.Windows.Forms.Button
+    Friend WithEvents btSluit As System.Windows.Forms.Button
+    Friend WithEvents Raad As System.Windows.Forms.Label
+    Friend WithEvents Naam1 As System.Windows.Forms.Label
+    Friend WithEvents Naam4 As System.Windows.Forms.Label
+    Friend WithEvents Naam0 As System.Windows.Forms.Label
+    Friend WithEvents tbNaam As System.Windows.Forms.TextBox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Naam3 As System.Windows.Forms.Label
+    Friend WithEvents tbFam As System.Windows.Forms.TextBox
+    Friend WithEvents Naam5 As System.Windows.Forms.Label
+    Friend WithEvents Naam2 As System.Windows.Forms.Label
+    Friend WithEvents Panely As System.Windows.Forms.Panel
+    Friend WithEvents pic As System.Windows.Forms.PictureBox
+    Friend WithEvents voldoende As System.Windows.Forms.Label
+    Friend WithEvents auteurspanel As System.Windows.Forms.Panel
+    Friend WithEvents Panel14 As System.Windows.Forms.Panel
+    Friend WithEvents btSluiten As System.Windows.Forms.Button
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
