@@ -6,7 +6,7 @@ Partial Public Class dubbel
 	''' the next exercise, chosen by the value lbTel2 holds after a correct answer. For example, a 0
 	''' at step "2" leaves "3", and this tick then fills lb2a with "4 x 20".
 	''' </summary>
-	Private Sub Timer3000_Tick(ByVal sender As Object, ByVal e As EventArgs)
+	Private Sub Timer3000_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer3000.Tick
 		' Disabling first makes the timer fire once per start. Without this, the clearing and
 		' exercise writing would repeat every interval.
 		Timer3000.Enabled = False
@@ -120,7 +120,7 @@ Partial Public Class dubbel
 	''' This follows the same flow as Timer3000_Tick, but it is driven by lbTel4 and the "het dubbel
 	''' van" exercises.
 	''' </summary>
-	Private Sub Timer4000_Tick(ByVal sender As Object, ByVal e As EventArgs)
+	Private Sub Timer4000_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer4000.Tick
 		Timer4000.Enabled = False
 		If lbTel4.Text = "41" Then Timer1500.Enabled = True
 		If g2.Visible = True Then
@@ -227,7 +227,7 @@ Partial Public Class dubbel
 	''' then lbTel4. Only the first match advances. If lbTel3 and lbTel2 both read "12", only lbTel3
 	''' moves.
 	''' </summary>
-	Private Sub Klik0_Click(ByVal sender As Object, ByVal e As EventArgs)
+	Private Sub Klik0_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Klik0.Click
 
 		' A correct 0 moves lbTel1 from a value ending in 5 to the next value ending in 1, adding
 		' six, e.g. "5" to "11". The exception is "195", which goes to "200".
@@ -531,7 +531,7 @@ Partial Public Class dubbel
 	End Sub
 
 	'	 Algemene sub KLIK 1
-	Private Sub Klik1_Click(ByVal sender As Object, ByVal e As EventArgs)
+	Private Sub Klik1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Klik1.Click
 
 		' Digit 1 is checked against lbTel3 only. A 1 at any step of lbTel1, lbTel2 or lbTel4
 		' always lands in the wrong-answer branch.

@@ -2,12 +2,11 @@ Partial Public Class dubbel
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Runs when the 2 button is clicked. It has no Handles clause, so it runs only if it is
-    ''' attached with AddHandler. The counters are tested in a fixed order: lbTel1 first, then
+    ''' Runs when the 2 button is clicked. The counters are tested in a fixed order: lbTel1 first, then
     ''' lbTel3, then lbTel4. The first match wins, so when lbTel1 and lbTel3 both hold "1", only
     ''' lbTel1 moves on.
     ''' </summary>
-    Private Sub Klik2_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Klik2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Klik2.Click
         ' Each correct branch writes this button's digit into one cell, moves the counter to the
         ' next step and shows a check. For example, lbTel1 goes "1" to "2" here, and then "2" to
         ' "3" in Klik3_Click.
@@ -209,7 +208,7 @@ Partial Public Class dubbel
     ''' Runs when the 3 button is clicked and follows the same scheme as Klik2_Click: the first
     ''' match wins, and anything not listed is wrong.
     ''' </summary>
-    Private Sub Klik3_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Klik3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Klik3.Click
         If lbTel1.Text = "2" Then
             lbTel1.Text = "3"
             fac2.Text = "3"
@@ -305,7 +304,7 @@ Partial Public Class dubbel
     ''' Runs when the 4 button is clicked. This is the only handler here that reads lbTel2, and it
     ''' tests it between lbTel3 and lbTel4.
     ''' </summary>
-    Private Sub Klik4_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Klik4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Klik4.Click
         If lbTel1.Text = "11" Then
             lbTel1.Text = "12"
             fac1.Text = "4"
@@ -479,7 +478,7 @@ Partial Public Class dubbel
             t0.Text = "4"
             g1.Visible = True
             goedx.Visible = True
-        ElseIf lbTel4.Text = "21" Then
+        ElseIf lbTel4.Text = "21-" Then
             lbTel4.Text = "22"
             t0.Text = "4"
             g1.Visible = True
@@ -494,15 +493,8 @@ Partial Public Class dubbel
     ''' Runs when the 5 button is clicked and follows the same first-match order: lbTel1, then
     ''' lbTel3, then lbTel4.
     ''' </summary>
-    Private Sub Klik5_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        ' "3", which Klik3_Click produces, has no branch in any of these handlers. That leaves
-        ' lbTel1 at "3" with no right button here, while "4" continues at this branch.
-        If lbTel1.Text = "4" Then
-            lbTel1.Text = "5"
-            fac1.Text = "5"
-            goed2.Visible = True
-            goedx.Visible = True
-        ElseIf lbTel1.Text = "81" Then
+    Private Sub Klik5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Klik5.Click
+        If lbTel1.Text = "81" Then
             lbTel1.Text = "82"
             fac1.Text = "5"
             goed1.Visible = True
@@ -551,8 +543,8 @@ Partial Public Class dubbel
             g1.Visible = True
             goedx.Visible = True
         ElseIf lbTel4.Text = "19" Then
-            ' Value "20" continues in Klik2_Click, which fills e0 and moves to "21". "21" is then
-            ' a key in Klik4_Click for t0.
+            ' Value "20" continues in Klik2_Click, which fills e0 and moves to "21". Timer100 turns
+            ' "21" into "21-", which is then a key in Klik4_Click for t0.
             lbTel4.Text = "20"
             t0.Text = "5"
             g1.Visible = True

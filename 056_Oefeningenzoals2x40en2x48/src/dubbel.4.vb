@@ -7,7 +7,7 @@ Partial Public Class dubbel
     ''' into one answer label, moves the counter on and shows the ticks. For example, with lbTel1 at
     ''' "3", a click puts "6" in prod1 and sets lbTel1 to "4".
     ''' </summary>
-    Private Sub Klik6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik6.Click
         ' Checks run in order: lbTel1 first, then lbTel3, lbTel2 and lbTel4. Only the first match
         ' runs, so if two counters both sit on a value that expects a 6, only the earlier one
         ' advances.
@@ -200,7 +200,7 @@ Partial Public Class dubbel
     ''' This handler has no lbTel1 or lbTel2 steps. While only those counters expect input, a 7
     ''' always shows the cross.
     ''' </summary>
-    Private Sub Klik7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik7.Click
         If lbTel3.Text = "75" Then
             lbTel3.Text = "76"
             fac4.Text = "7"
@@ -246,7 +246,7 @@ Partial Public Class dubbel
     ''' <summary>
     ''' Same scheme as the 6 button, but only for the steps whose right answer is 8.
     ''' </summary>
-    Private Sub Klik8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik8.Click
         If lbTel1.Text = "13" Then
             lbTel1.Text = "14"
             prod1.Text = "8"
@@ -430,7 +430,7 @@ Partial Public Class dubbel
     ''' Same scheme for the steps whose right answer is 9. The lbTel1 steps again come in pairs:
     ''' prod1 first, then prod3t.
     ''' </summary>
-    Private Sub Klik9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik9.Click
         If lbTel1.Text = "103" Then
             lbTel1.Text = "104"
             prod1.Text = "9"
@@ -504,7 +504,7 @@ Partial Public Class dubbel
     ''' Here the digit written into the answer label is the two-character text "10". The layout of
     ''' prod1, prod3t and t0 must leave room for it.
     ''' </summary>
-    Private Sub Klik10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik10.Click
         If lbTel1.Text = "33" Then
             lbTel1.Text = "34"
             prod1.Text = "10"
@@ -593,15 +593,51 @@ Partial Public Class dubbel
         End If
     End Sub
 
+    Private Sub mn1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn1.Click
+        lbTel1.Text = "1+"
+        lbTel2.Text = "0"
+        lbTel3.Text = "0"
+        lbTel4.Text = "0"
+    End Sub
+
+    Private Sub mn2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn2.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "1+"
+        lbTel3.Text = "0"
+        lbTel4.Text = "0"
+    End Sub
+
+    Private Sub mn3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn3.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "0"
+        lbTel3.Text = "1+"
+        lbTel4.Text = "0"
+    End Sub
+
+    Private Sub mn4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn4.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "0"
+        lbTel3.Text = "0"
+        lbTel4.Text = "1+"
+    End Sub
+
+    Private Sub mnStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnStop.Click
+        End
+    End Sub
+
+    Private Sub btStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btStop.Click
+        End
+    End Sub
+
     ''' <summary>
     ''' Shows the author panel together with its close button. btSluiten_Click hides both again.
     ''' </summary>
-    Private Sub mnAuteur_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnAuteur_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnAuteur.Click
         btSluiten.Visible = True
         auteurspanel.Visible = True
     End Sub
 
-    Private Sub btSluiten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btSluiten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSluiten.Click
         btSluiten.Visible = False
         auteurspanel.Visible = False
     End Sub
@@ -610,7 +646,7 @@ Partial Public Class dubbel
     ''' Accepts the pupil's name and starts the exercise, or shows the hint when the name is
     ''' refused.
     ''' </summary>
-    Private Sub btSluit_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btSluit_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSluit.Click
         ' The name must be non-empty and must not be one of the listed words. The family name must
         ' also be non-empty. The comparison is exact and case-sensitive, so only the spellings
         ' written here are refused. "And" evaluates every comparison; it does not short-circuit.
@@ -633,7 +669,7 @@ Partial Public Class dubbel
     ''' <summary>
     ''' Hides the hint so the pupil can try the name again.
     ''' </summary>
-    Private Sub btOK_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btOK_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btOK.Click
         Raad.Visible = False
         btOK.Visible = False
         ' Focus moves to the family name only when a first name is already filled in. Otherwise
@@ -647,7 +683,7 @@ Partial Public Class dubbel
     ''' Loads whatever address is in tbCyrono into the browser and then shows the web panel.
     ''' auteur2_Click does the same.
     ''' </summary>
-    Private Sub mnWebstek_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnWebstek_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnWebstek.Click
         Cyrono.Navigate(tbCyrono.Text)
         btCyronoStop.Visible = True
         webpanel.Visible = True
@@ -656,12 +692,12 @@ Partial Public Class dubbel
     ''' <summary>
     ''' Only hides the panel. The browser keeps the page it loaded.
     ''' </summary>
-    Private Sub btCyronoStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btCyronoStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btCyronoStop.Click
         btCyronoStop.Visible = False
         webpanel.Visible = False
     End Sub
 
-    Private Sub auteur2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub auteur2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles webstek.Click
         Cyrono.Navigate(tbCyrono.Text)
         btCyronoStop.Visible = True
         webpanel.Visible = True
@@ -671,14 +707,14 @@ Partial Public Class dubbel
     ''' btAan and btUit swap places. After either click exactly one of each pair (btAan/btUit,
     ''' aan/uit) is visible.
     ''' </summary>
-    Private Sub btAan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btAan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btAan.Click
         btUit.Visible = True
         btAan.Visible = False
         uit.Visible = True
         aan.Visible = False
     End Sub
 
-    Private Sub btUit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btUit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btUit.Click
         btAan.Visible = True
         btUit.Visible = False
         uit.Visible = False
@@ -689,7 +725,7 @@ Partial Public Class dubbel
     ''' Opens the report by starting the process configured on ProcessRapport. Process.Start throws
     ''' if its StartInfo has no file name set.
     ''' </summary>
-    Private Sub Rapport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Rapport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Rapport.Click
         ProcessRapport.Start() 'de listing/rapport verschijnt nu op scherm
     End Sub
 

@@ -8,7 +8,7 @@ Partial Public Class dubbel
     ''' the answer sound and updates the score. It then picks the feedback timer and fills in hints
     ''' and example rows from the current lbTel2 or lbTel4 counter.
     ''' </summary>
-    Private Sub Timer100_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer100_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer100.Tick
 
         ' Positions and sizes are reapplied on every tick, so any change made to them elsewhere
         ' lasts only until the next tick.

@@ -1,7 +1,7 @@
 Partial Public Class dubbel
     Inherits System.Windows.Forms.Form
 
-    Private Sub Timer1500_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer1500_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1500.Tick
         ' The timer is switched off first so that each tick runs only once; the next tick waits
         ' until the timer is enabled again.
         Timer1500.Enabled = False 'deze timer onderbreken
