@@ -171,10 +171,7 @@ Partial Public Class TEplusEisT
         btSluiten.Visible = True
         auteurspanel.Visible = True
     End Sub
-    ''' <summary>
-    ''' Has no Handles clause, so it runs only once it is attached to a Click event.
-    ''' </summary>
-    Private Sub btSluiten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btSluiten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSluiten.Click
 
         btSluiten.Visible = False
         auteurspanel.Visible = False
@@ -185,7 +182,7 @@ Partial Public Class TEplusEisT
     ''' Accepts the entry only when tbFam is not empty and tbNaam is neither empty nor one of the
     ''' listed words.
     ''' </summary>
-    Private Sub btSluit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btSluit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSluit.Click
         ' Each word is an exact text test, so lowercase and capitalised forms are listed one by
         ' one. "geit" has only its lowercase form here. With And, every test is evaluated even
         ' after one has failed.

@@ -10,7 +10,7 @@ Partial Public Class TEplusEisT
     ''' shows one of goed1 to goed3 plus goedx, and leaves. The test is an exact string match on
     ''' Text, so a counter holding "19 " or "019" matches nothing and the click counts as wrong.
     ''' </summary>
-    Private Sub lb1_Click_1(sender As System.Object, e As System.EventArgs)
+    Private Sub lb1_Click_1(sender As System.Object, e As System.EventArgs) Handles lb1.Click
         ' lbTel5 is tested before lbTel6, so if both counters hold values this button accepts,
         ' only lbTel5 moves.
         If lbTel5.Text = "19" Then
@@ -44,7 +44,7 @@ Partial Public Class TEplusEisT
     ''' lbTel5 steps come first, then lbTel6. The order decides which counter moves when both hold
     ''' accepted values.
     ''' </summary>
-    Private Sub lb2_Click_1(sender As System.Object, e As System.EventArgs)
+    Private Sub lb2_Click_1(sender As System.Object, e As System.EventArgs) Handles lb2.Click
         If lbTel5.Text = "2" Then
             lbTel5.Text = "3"
             goed2.Visible = True
@@ -103,7 +103,7 @@ Partial Public Class TEplusEisT
     ''' The tests run lbTel4, then lbTel5, then lbTel6. The first counter with a matching value is
     ''' the only one advanced.
     ''' </summary>
-    Private Sub lb3_Click_1(sender As System.Object, e As System.EventArgs)
+    Private Sub lb3_Click_1(sender As System.Object, e As System.EventArgs) Handles lb3.Click
         If lbTel4.Text = "5" Then
             lbTel4.Text = "6"
             goed1.Visible = True
@@ -164,7 +164,7 @@ Partial Public Class TEplusEisT
         foutx.Visible = True
     End Sub
 
-    Private Sub lb4_Click_1(sender As System.Object, e As System.EventArgs)
+    Private Sub lb4_Click_1(sender As System.Object, e As System.EventArgs) Handles lb4.Click
         If lbTel5.Text = "10" Then
             lbTel5.Text = "11"
             goed2.Visible = True
@@ -200,7 +200,7 @@ Partial Public Class TEplusEisT
         foutx.Visible = True
     End Sub
 
-    Private Sub lb5_Click_1(sender As System.Object, e As System.EventArgs)
+    Private Sub lb5_Click_1(sender As System.Object, e As System.EventArgs) Handles lb5.Click
         If lbTel4.Text = "4" Then
             lbTel4.Text = "5"
             goed2.Visible = True
@@ -267,7 +267,7 @@ Partial Public Class TEplusEisT
         foutx.Visible = True
     End Sub
 
-    Private Sub lb6_Click_1(sender As System.Object, e As System.EventArgs)
+    Private Sub lb6_Click_1(sender As System.Object, e As System.EventArgs) Handles lb6.Click
         ' lb8 accepts lbTel4 "1" too, so either button takes lbTel4 from 1 to 2 and counts as
         ' right.
         If lbTel4.Text = "1" Then
@@ -324,7 +324,7 @@ Partial Public Class TEplusEisT
         foutx.Visible = True
     End Sub
 
-    Private Sub lb7_Click_1(sender As System.Object, e As System.EventArgs)
+    Private Sub lb7_Click_1(sender As System.Object, e As System.EventArgs) Handles lb7.Click
         If lbTel4.Text = "3" Then
             lbTel4.Text = "4"
             goed1.Visible = True
@@ -389,7 +389,7 @@ Partial Public Class TEplusEisT
         foutx.Visible = True
     End Sub
 
-    Private Sub lb8_Click_1(sender As System.Object, e As System.EventArgs)
+    Private Sub lb8_Click_1(sender As System.Object, e As System.EventArgs) Handles lb8.Click
         ' Same step as in lb6; whichever of the two buttons is clicked first advances lbTel4, and
         ' the other then no longer matches "1".
         If lbTel4.Text = "1" Then
@@ -444,7 +444,7 @@ Partial Public Class TEplusEisT
         foutx.Visible = True
     End Sub
 
-    Private Sub lb9_Click_1(sender As System.Object, e As System.EventArgs)
+    Private Sub lb9_Click_1(sender As System.Object, e As System.EventArgs) Handles lb9.Click
         If lbTel5.Text = "15" Then
             lbTel5.Text = "16"
             goed1.Visible = True
@@ -467,7 +467,7 @@ Partial Public Class TEplusEisT
         foutx.Visible = True
     End Sub
 
-    Private Sub lb10_Click_1(sender As System.Object, e As System.EventArgs)
+    Private Sub lb10_Click_1(sender As System.Object, e As System.EventArgs) Handles lb10.Click
         If lbTel4.Text = "8" Then
             lbTel4.Text = "9"
             goed2.Visible = True
@@ -516,7 +516,7 @@ Partial Public Class TEplusEisT
         foutx.Visible = True
     End Sub
 
-    Private Sub lb11_Click_1(sender As System.Object, e As System.EventArgs)
+    Private Sub lb11_Click_1(sender As System.Object, e As System.EventArgs) Handles lb11.Click
         ' Steps 1 to 4 of lbTel6 are all answered here. Four clicks move it from "1" to "5", and a
         ' fifth click falls through to the wrong picture unless lbTel6 is then "5"-keyed
         ' elsewhere.
@@ -548,7 +548,7 @@ Partial Public Class TEplusEisT
         foutx.Visible = True
     End Sub
 
-    Private Sub lb12_Click_1(sender As System.Object, e As System.EventArgs)
+    Private Sub lb12_Click_1(sender As System.Object, e As System.EventArgs) Handles lb12.Click
         If lbTel4.Text = "2" Then
             lbTel4.Text = "3"
             goed2.Visible = True
@@ -598,7 +598,7 @@ Partial Public Class TEplusEisT
         foutx.Visible = True
     End Sub
 
-    Private Sub lb13_Click_1(sender As System.Object, e As System.EventArgs)
+    Private Sub lb13_Click_1(sender As System.Object, e As System.EventArgs) Handles lb13.Click
         ' Steps 11 to 14 are consecutive on this button; four clicks move lbTel6 from "11" to
         ' "15".
         If lbTel6.Text = "11" Then
@@ -629,7 +629,7 @@ Partial Public Class TEplusEisT
         foutx.Visible = True
     End Sub
 
-    Private Sub lb14_Click_1(sender As System.Object, e As System.EventArgs)
+    Private Sub lb14_Click_1(sender As System.Object, e As System.EventArgs) Handles lb14.Click
         If lbTel4.Text = "6" Then
             lbTel4.Text = "7"
             goed1.Visible = True
@@ -652,7 +652,7 @@ Partial Public Class TEplusEisT
         foutx.Visible = True
     End Sub
 
-    Private Sub lb15_Click_1(sender As System.Object, e As System.EventArgs)
+    Private Sub lb15_Click_1(sender As System.Object, e As System.EventArgs) Handles lb15.Click
         If lbTel6.Text = "61" Then
             lbTel6.Text = "62"
             goed1.Visible = True
@@ -669,7 +669,7 @@ Partial Public Class TEplusEisT
         foutx.Visible = True
     End Sub
 
-    Private Sub lb16_Click_1(sender As System.Object, e As System.EventArgs)
+    Private Sub lb16_Click_1(sender As System.Object, e As System.EventArgs) Handles lb16.Click
         If lbTel4.Text = "9" Then
             lbTel4.Text = "10"
             goed1.Visible = True
@@ -896,14 +896,6 @@ Partial Public Class TEplusEisT
         If lbTel3.Text = "82" Then
             lbTel3.Text = "83"
             somT1.Text = "1"
-            goed2b.Visible = True
-            goedx.Visible = True
-            Exit Sub
-        End If
-        ' "44" fills somT2, not somT1, even though it is tested in the same block.
-        If lbTel3.Text = "44" Then
-            lbTel3.Text = "45"
-            somT2.Text = "1"
             goed2b.Visible = True
             goedx.Visible = True
             Exit Sub
