@@ -1,5 +1,22 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class structuurreeksen_kaas
     Inherits System.Windows.Forms.Form
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
 
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
@@ -92,5 +109,33 @@ Partial Class structuurreeksen_kaas
     Friend WithEvents tbFam As System.Windows.Forms.TextBox
     Friend WithEvents Naam5 As System.Windows.Forms.Label
     Friend WithEvents Naam2 As System.Windows.Forms.Label
+    Friend WithEvents Cyrono As System.Windows.Forms.WebBrowser
+    Friend WithEvents Label52 As System.Windows.Forms.Label
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents Label54 As System.Windows.Forms.Label
+    Friend WithEvents Label55 As System.Windows.Forms.Label
+    Friend WithEvents Panely As System.Windows.Forms.Panel
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents btCyronoStop As System.Windows.Forms.Button
+    Friend WithEvents evaluatiepanel As System.Windows.Forms.Panel
+    Friend WithEvents lbEv1 As System.Windows.Forms.Label
+    Friend WithEvents lbEv2 As System.Windows.Forms.Label
+    Friend WithEvents lbEv3 As System.Windows.Forms.Label
+    Friend WithEvents lbFout As System.Windows.Forms.Label
+    Friend WithEvents lbGoed As System.Windows.Forms.Label
+    Friend WithEvents lbOp As System.Windows.Forms.Label
+    Friend WithEvents lbTel7 As System.Windows.Forms.Label
+    Friend WithEvents lbTel8 As System.Windows.Forms.Label
+    Friend WithEvents lbTel9 As System.Windows.Forms.Label
+    Friend WithEvents lbTel10 As System.Windows.Forms.Label
+    Friend WithEvents lbTot As System.Windows.Forms.Label
+    Friend WithEvents pic As System.Windows.Forms.PictureBox
+    Friend WithEvents picBlij As System.Windows.Forms.PictureBox
+    Friend WithEvents picFier As System.Windows.Forms.PictureBox
+    Friend WithEvents picSip As System.Windows.Forms.PictureBox
+    Friend WithEvents punten As System.Windows.Forms.Panel
+    Friend WithEvents tbCyrono As System.Windows.Forms.TextBox
+    Friend WithEvents voldoende As System.Windows.Forms.Label
+    Friend WithEvents webpanel As System.Windows.Forms.Panel
 
 End Class
