@@ -264,9 +264,7 @@ Partial Public Class overige_producten
         ElseIf lbTel4.Text = "9" Then
             lbTel4.Text = "10" : goed1.Visible = True : goedx.Visible = True
         ElseIf lbTel4.Text = "20" Then
-            ' No button tests for "20-". After this step, lbTel4 no longer advances from these
-            ' handlers, and any click that no earlier track accepts shows the wrong pictures.
-            lbTel4.Text = "20-" : goed3.Visible = True : goedx.Visible = True
+            lbTel4.Text = "70" : goed3.Visible = True : goedx.Visible = True
         ElseIf lbTel4.Text = "30" Then
             lbTel4.Text = "31" : goed2.Visible = True : goedx.Visible = True
         Else

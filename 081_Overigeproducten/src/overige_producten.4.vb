@@ -267,7 +267,7 @@ Partial Public Class overige_producten
             goed2.Visible = True
             goedx.Visible = True
         ElseIf lbTel4.Text = "40" Then
-            lbTel4.Text = "40-"
+            lbTel4.Text = "80"
             goed2.Visible = True
             goedx.Visible = True
         ElseIf lbTel4.Text = "54" Then
@@ -304,7 +304,7 @@ Partial Public Class overige_producten
             goed1.Visible = True
             goedx.Visible = True
         ElseIf lbTel1.Text = "40" Then
-            lbTel1.Text = "40-"
+            lbTel1.Text = "80"
             goed3.Visible = True
             goedx.Visible = True
         ElseIf lbTel1.Text = "44" Then
@@ -510,7 +510,7 @@ Partial Public Class overige_producten
             goed2.Visible = True
             goedx.Visible = True
         ElseIf lbTel1.Text = "60" Then
-            lbTel1.Text = "60-"
+            lbTel1.Text = "61"
             goed3.Visible = True
             goedx.Visible = True
 

@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class overige_producten
     Inherits System.Windows.Forms.Form
 
@@ -1085,7 +1086,7 @@ Partial Class overige_producten
         'ProcessRapport
         '
         Me.ProcessRapport.StartInfo.Domain = ""
-        Me.ProcessRapport.StartInfo.FileName = "C:\Rekenhoek-cd\Rapport-w.exe"
+        Me.ProcessRapport.StartInfo.FileName = "C:\Cyrono-cd\Rapport-w.exe"
         Me.ProcessRapport.StartInfo.LoadUserProfile = False
         Me.ProcessRapport.StartInfo.Password = Nothing
         Me.ProcessRapport.StartInfo.StandardErrorEncoding = Nothing
@@ -2302,4 +2303,71 @@ Partial Class overige_producten
 
     End Sub
 
+    Private components As System.ComponentModel.IContainer
+    Friend WithEvents AxWindowsMediaPlayer1 As AxWMPLib.AxWindowsMediaPlayer
+    Friend WithEvents Cyrono As System.Windows.Forms.WebBrowser
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Naam0 As System.Windows.Forms.Label
+    Friend WithEvents Naam1 As System.Windows.Forms.Label
+    Friend WithEvents Naam2 As System.Windows.Forms.Label
+    Friend WithEvents Naam3 As System.Windows.Forms.Label
+    Friend WithEvents Naam4 As System.Windows.Forms.Label
+    Friend WithEvents Naam5 As System.Windows.Forms.Label
+    Friend WithEvents Panel01 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1a As System.Windows.Forms.Panel
+    Friend WithEvents Panelx As System.Windows.Forms.Panel
+    Friend WithEvents Panely As System.Windows.Forms.Panel
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Raad As System.Windows.Forms.Label
+    Friend WithEvents auteurspanel As System.Windows.Forms.Panel
+    Friend WithEvents btCyronoStop As System.Windows.Forms.Button
+    Friend WithEvents btOK As System.Windows.Forms.Button
+    Friend WithEvents btSluit As System.Windows.Forms.Button
+    Friend WithEvents btSluiten As System.Windows.Forms.Button
+    Friend WithEvents evaluatiepanel As System.Windows.Forms.Panel
+    Friend WithEvents infopanel As System.Windows.Forms.Panel
+    Friend WithEvents lb1 As System.Windows.Forms.Label
+    Friend WithEvents lb10 As System.Windows.Forms.Label
+    Friend WithEvents lb11 As System.Windows.Forms.Label
+    Friend WithEvents lb12 As System.Windows.Forms.Label
+    Friend WithEvents lb13 As System.Windows.Forms.Label
+    Friend WithEvents lb14 As System.Windows.Forms.Label
+    Friend WithEvents lb15 As System.Windows.Forms.Label
+    Friend WithEvents lb16 As System.Windows.Forms.Label
+    Friend WithEvents lb17 As System.Windows.Forms.Label
+    Friend WithEvents lb18 As System.Windows.Forms.Label
+    Friend WithEvents lb19 As System.Windows.Forms.Label
+    Friend WithEvents lb2 As System.Windows.Forms.Label
+    Friend WithEvents lb20 As System.Windows.Forms.Label
+    Friend WithEvents lb3 As System.Windows.Forms.Label
+    Friend WithEvents lb4 As System.Windows.Forms.Label
+    Friend WithEvents lb5 As System.Windows.Forms.Label
+    Friend WithEvents lb6 As System.Windows.Forms.Label
+    Friend WithEvents lb7 As System.Windows.Forms.Label
+    Friend WithEvents lb8 As System.Windows.Forms.Label
+    Friend WithEvents lb9 As System.Windows.Forms.Label
+    Friend WithEvents lbEv1 As System.Windows.Forms.Label
+    Friend WithEvents lbEv2 As System.Windows.Forms.Label
+    Friend WithEvents lbEv3 As System.Windows.Forms.Label
+    Friend WithEvents lbFout As System.Windows.Forms.Label
+    Friend WithEvents lbInfo1 As System.Windows.Forms.Label
+    Friend WithEvents lbInfo2 As System.Windows.Forms.Label
+    Friend WithEvents lbInfo3 As System.Windows.Forms.Label
+    Friend WithEvents lbInfo4 As System.Windows.Forms.Label
+    Friend WithEvents lbKlik As System.Windows.Forms.Label
+    Friend WithEvents naampanel As System.Windows.Forms.Panel
+    Friend WithEvents pic As System.Windows.Forms.PictureBox
+    Friend WithEvents picBlij As System.Windows.Forms.PictureBox
+    Friend WithEvents picFier As System.Windows.Forms.PictureBox
+    Friend WithEvents picSip As System.Windows.Forms.PictureBox
+    Friend WithEvents tbCyrono As System.Windows.Forms.TextBox
+    Friend WithEvents tbFam As System.Windows.Forms.TextBox
+    Friend WithEvents tbNaam As System.Windows.Forms.TextBox
+    Friend WithEvents tempo As System.Windows.Forms.Label
+    Friend WithEvents tijd As System.Windows.Forms.Label
+    Friend WithEvents titel As System.Windows.Forms.Label
+    Friend WithEvents voldoende As System.Windows.Forms.Label
+    Friend WithEvents webpanel As System.Windows.Forms.Panel
 End Class

@@ -9,7 +9,7 @@ Partial Public Class maaltafels_4_5_6
     ''' lbTel3, then lbTel6. All comparisons are plain string equality, so "020" or " 20" count as
     ''' wrong. This method only ever sets the pictures visible and never hides them again.
     ''' </summary>
-    Private Sub T1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub T1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T1.TextChanged
         ' lbTel3 is tested before lbTel6, so the lbTel6 steps are only reached while lbTel3 holds
         ' none of its checked values.
         If lbTel3.Text = "2" And T1.Text = "20" Then

@@ -179,7 +179,7 @@ Partial Public Class maaltafels_4_5_6
     ''' Checks the product for the step after a correct grouping. For lbTel3 the product is the
     ''' grouping times 6: at step 5 the grouping is 4, so step 6 expects 4 × 6 = 24.
     ''' </summary>
-    Private Sub T3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub T3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T3.TextChanged
         If (lbTel3.Text = "6" And T3.Text = "24") Then
             ' The correct product stays in the box. The step moves to 7, which no branch here
             ' matches, so the box stops reacting until a later grouping sets the next product

@@ -24,7 +24,7 @@ Partial Public Class maaltafels_4_5_6
     ''' answer. A right answer moves that counter from a value ending in 7 or 9 to the next multiple
     ''' of ten. For example, "7" with "24" becomes "10", and after that the pair no longer matches.
     ''' </summary>
-    Private Sub T4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub T4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T4.TextChanged
 
         ' Branches are tried in order and only the first match runs, so the lbTel6 checks are
         ' reached only when no lbTel3 branch matched. Answers are compared as exact strings, so
@@ -243,7 +243,7 @@ Partial Public Class maaltafels_4_5_6
         Timer80.Enabled = True
     End Sub
 
-    Private Sub T1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub T1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T1.Click
         Timer80.Enabled = True
     End Sub
 
@@ -259,11 +259,11 @@ Partial Public Class maaltafels_4_5_6
         Timer80.Enabled = True
     End Sub
 
-    Private Sub T3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub T3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T3.Click
         Timer80.Enabled = True
     End Sub
 
-    Private Sub T4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub T4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T4.Click
         Timer80.Enabled = True
     End Sub
 
@@ -279,7 +279,7 @@ Partial Public Class maaltafels_4_5_6
         Timer80.Enabled = True
     End Sub
 
-    Private Sub keer2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub keer2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles keer2.Click
         Timer80.Enabled = True
     End Sub
 
@@ -291,13 +291,13 @@ Partial Public Class maaltafels_4_5_6
     ''' <summary>
     ''' Closing the author panel is the only place in this file that stops Timer80.
     ''' </summary>
-    Private Sub btSluiten_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btSluiten_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSluiten.Click
         Timer80.Enabled = False
         btSluiten.Visible = False
         auteurspanel.Visible = False
     End Sub
 
-    Private Sub btSluit_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btSluit_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSluit.Click
         ' These are exact, case-sensitive comparisons, so only the listed spellings are refused.
         ' "ZOT" or " zot" still pass, and "geit" is refused only in lower case. The family name
         ' only has to be non-empty.
@@ -316,7 +316,7 @@ Partial Public Class maaltafels_4_5_6
     End Sub
 
 
-    Private Sub btOK_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btOK_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btOK.Click
         Raad.Visible = False
         btOK.Visible = False
         ' Focus moves to the family-name box only when a first name was typed; with an empty first
@@ -338,7 +338,7 @@ Partial Public Class maaltafels_4_5_6
     ''' <summary>
     ''' This hides the panel only; Cyrono keeps the page it loaded.
     ''' </summary>
-    Private Sub btCyronoStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btCyronoStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btCyronoStop.Click
         btCyronoStop.Visible = False
         webpanel.Visible = False
         Timer80.Enabled = True
@@ -354,7 +354,7 @@ Partial Public Class maaltafels_4_5_6
     ''' btAan and btUit swap places, and uit and aan swap with them. After either click, one of each
     ''' pair is visible and the other hidden.
     ''' </summary>
-    Private Sub btAan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btAan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btAan.Click
         btUit.Visible = True
         btAan.Visible = False
         uit.Visible = True
@@ -362,7 +362,7 @@ Partial Public Class maaltafels_4_5_6
         Timer80.Enabled = True
     End Sub
 
-    Private Sub btUit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btUit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btUit.Click
         btAan.Visible = True
         btUit.Visible = False
         uit.Visible = False
@@ -370,9 +370,147 @@ Partial Public Class maaltafels_4_5_6
         Timer80.Enabled = True
     End Sub
 
-    Private Sub Rapport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Rapport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Rapport.Click
         ' Starts whatever StartInfo ProcessRapport was given; Process.Start throws if no file name
         ' is set.
         ProcessRapport.Start()
+    End Sub
+
+    Private Sub mn1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn1.Click
+        lbTel1.Text = "1+"
+        lbTel2.Text = "0"
+        lbTel3.Text = "0"
+        lbTel4.Text = "0"
+        lbTel5.Text = "0"
+        lbTel6.Text = "0"
+        lbTel7.Text = "0"
+        lbTel8.Text = "0"
+        lbTel9.Text = "0"
+        lbTel10.Text = "0"
+    End Sub
+
+    Private Sub mn2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn2.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "1+"
+        lbTel3.Text = "0"
+        lbTel4.Text = "0"
+        lbTel5.Text = "0"
+        lbTel6.Text = "0"
+        lbTel7.Text = "0"
+        lbTel8.Text = "0"
+        lbTel9.Text = "0"
+        lbTel10.Text = "0"
+    End Sub
+
+    Private Sub mn3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn3.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "0"
+        lbTel3.Text = "1+"
+        lbTel4.Text = "0"
+        lbTel5.Text = "0"
+        lbTel6.Text = "0"
+        lbTel7.Text = "0"
+        lbTel8.Text = "0"
+        lbTel9.Text = "0"
+        lbTel10.Text = "0"
+    End Sub
+
+    Private Sub mn4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn4.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "0"
+        lbTel3.Text = "0"
+        lbTel4.Text = "1+"
+        lbTel5.Text = "0"
+        lbTel6.Text = "0"
+        lbTel7.Text = "0"
+        lbTel8.Text = "0"
+        lbTel9.Text = "0"
+        lbTel10.Text = "0"
+    End Sub
+
+    Private Sub mn5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn5.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "0"
+        lbTel3.Text = "0"
+        lbTel4.Text = "0"
+        lbTel5.Text = "1+"
+        lbTel6.Text = "0"
+        lbTel7.Text = "0"
+        lbTel8.Text = "0"
+        lbTel9.Text = "0"
+        lbTel10.Text = "0"
+    End Sub
+
+    Private Sub mn6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn6.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "0"
+        lbTel3.Text = "0"
+        lbTel4.Text = "0"
+        lbTel5.Text = "0"
+        lbTel6.Text = "1+"
+        lbTel7.Text = "0"
+        lbTel8.Text = "0"
+        lbTel9.Text = "0"
+        lbTel10.Text = "0"
+    End Sub
+
+    Private Sub mn7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn7.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "0"
+        lbTel3.Text = "0"
+        lbTel4.Text = "0"
+        lbTel5.Text = "0"
+        lbTel6.Text = "0"
+        lbTel7.Text = "1+"
+        lbTel8.Text = "0"
+        lbTel9.Text = "0"
+        lbTel10.Text = "0"
+    End Sub
+
+    Private Sub mn8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn8.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "0"
+        lbTel3.Text = "0"
+        lbTel4.Text = "0"
+        lbTel5.Text = "0"
+        lbTel6.Text = "0"
+        lbTel7.Text = "0"
+        lbTel8.Text = "1+"
+        lbTel9.Text = "0"
+        lbTel10.Text = "0"
+    End Sub
+
+    Private Sub mn9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn9.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "0"
+        lbTel3.Text = "0"
+        lbTel4.Text = "0"
+        lbTel5.Text = "0"
+        lbTel6.Text = "0"
+        lbTel7.Text = "0"
+        lbTel8.Text = "0"
+        lbTel9.Text = "1+"
+        lbTel10.Text = "0"
+    End Sub
+
+    Private Sub mn10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn10.Click
+        lbTel1.Text = "0"
+        lbTel2.Text = "0"
+        lbTel3.Text = "0"
+        lbTel4.Text = "0"
+        lbTel5.Text = "0"
+        lbTel6.Text = "0"
+        lbTel7.Text = "0"
+        lbTel8.Text = "0"
+        lbTel9.Text = "0"
+        lbTel10.Text = "1+"
+    End Sub
+
+    Private Sub mnStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnStop.Click
+        End
+    End Sub
+
+    Private Sub btStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btStop.Click
+        End
     End Sub
 End Class

@@ -6,7 +6,7 @@ Partial Public Class maaltafels_4_5_6
     Friend WithEvents T4 As System.Windows.Forms.TextBox
     Friend WithEvents Timer80 As System.Windows.Forms.Timer
 
-    Private Sub Timer80_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer80_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer80.Tick
 
         ' The timer stops itself, so focus moves once per start instead of on every interval.
         Timer80.Enabled = False

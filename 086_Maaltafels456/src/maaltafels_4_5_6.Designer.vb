@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class maaltafels_4_5_6
     Inherits System.Windows.Forms.Form
 
@@ -2451,4 +2452,48 @@ Partial Class maaltafels_4_5_6
 
     End Sub
 
+    Private components As System.ComponentModel.IContainer
+    Friend WithEvents AxWindowsMediaPlayer1 As AxWMPLib.AxWindowsMediaPlayer
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label52 As System.Windows.Forms.Label
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents Label54 As System.Windows.Forms.Label
+    Friend WithEvents Label55 As System.Windows.Forms.Label
+    Friend WithEvents Naam0 As System.Windows.Forms.Label
+    Friend WithEvents Naam1 As System.Windows.Forms.Label
+    Friend WithEvents Naam2 As System.Windows.Forms.Label
+    Friend WithEvents Naam3 As System.Windows.Forms.Label
+    Friend WithEvents Naam4 As System.Windows.Forms.Label
+    Friend WithEvents Naam5 As System.Windows.Forms.Label
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Panelx As System.Windows.Forms.Panel
+    Friend WithEvents Panely As System.Windows.Forms.Panel
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Rapport As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btStop As System.Windows.Forms.Button
+    Friend WithEvents evaluatiepanel As System.Windows.Forms.Panel
+    Friend WithEvents infopanel As System.Windows.Forms.Panel
+    Friend WithEvents keer2 As System.Windows.Forms.Label
+    Friend WithEvents lbEv1 As System.Windows.Forms.Label
+    Friend WithEvents lbEv3 As System.Windows.Forms.Label
+    Friend WithEvents lbFout As System.Windows.Forms.Label
+    Friend WithEvents lbGoed As System.Windows.Forms.Label
+    Friend WithEvents lbInfo1 As System.Windows.Forms.Label
+    Friend WithEvents lbInfo2 As System.Windows.Forms.Label
+    Friend WithEvents lbInfo3 As System.Windows.Forms.Label
+    Friend WithEvents lbInfo4 As System.Windows.Forms.Label
+    Friend WithEvents lbOp As System.Windows.Forms.Label
+    Friend WithEvents lbTel11 As System.Windows.Forms.Label
+    Friend WithEvents lbTot As System.Windows.Forms.Label
+    Friend WithEvents pic As System.Windows.Forms.PictureBox
+    Friend WithEvents picBlij As System.Windows.Forms.PictureBox
+    Friend WithEvents picFier As System.Windows.Forms.PictureBox
+    Friend WithEvents picSip As System.Windows.Forms.PictureBox
+    Friend WithEvents punten As System.Windows.Forms.Panel
+    Friend WithEvents tb0 As System.Windows.Forms.TextBox
+    Friend WithEvents tempo As System.Windows.Forms.Label
+    Friend WithEvents tijd As System.Windows.Forms.Label
+    Friend WithEvents titel As System.Windows.Forms.Label
+    Friend WithEvents voldoende As System.Windows.Forms.Label
 End Class
