@@ -8,7 +8,7 @@ Partial Public Class TEplusTEzb
     ''' Moves the drill on after a click. It clears the answer signs and writes the sum for the
     ''' current step of lbTel3 and of lbTel5 into that step's row label.
     ''' </summary>
-    Private Sub Timer4000_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer4000_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer4000.Tick
 
         ' The timer switches itself off first, so one tick handles one step. Nothing in this
         ' handler turns it back on.
@@ -267,7 +267,7 @@ Partial Public Class TEplusTEzb
     ''' This is an answer tile. A click counts as right only when lbTel3 is at "4": the counter then
     ''' moves on one step and the "correct" signs show. In any other state the error signs show.
     ''' </summary>
-    Private Sub lb1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb1.Click
 
         If lbTel3.Text = "4" Then
 
@@ -286,7 +286,7 @@ Partial Public Class TEplusTEzb
 
     End Sub
 
-    Private Sub lb2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb2.Click
 
         If lbTel3.Text = "8" Then
 
@@ -303,7 +303,7 @@ Partial Public Class TEplusTEzb
 
     End Sub
 
-    Private Sub lb3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb3.Click
 
         If lbTel3.Text = "11-" Then
 
@@ -324,7 +324,7 @@ Partial Public Class TEplusTEzb
     ''' lbTel3 is tested before lbTel5, and the first counter that matches is the one advanced. So
     ''' one click moves at most one counter, by exactly one step.
     ''' </summary>
-    Private Sub lb4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb4.Click
 
         If lbTel3.Text = "15" Then
 
@@ -357,7 +357,7 @@ Partial Public Class TEplusTEzb
     ''' <summary>
     ''' This is the only handler that takes lbTel3 from "1" to "2"; lb7 does the same for lbTel5.
     ''' </summary>
-    Private Sub lb5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb5.Click
 
         If lbTel3.Text = "1" Then
 
@@ -386,7 +386,7 @@ Partial Public Class TEplusTEzb
 
     End Sub
 
-    Private Sub lb6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb6.Click
 
         If lbTel3.Text = "13" Then
 
@@ -415,7 +415,7 @@ Partial Public Class TEplusTEzb
 
     End Sub
 
-    Private Sub lb7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb7.Click
 
         If lbTel3.Text = "6" Then
 
@@ -438,7 +438,7 @@ Partial Public Class TEplusTEzb
 
     End Sub
 
-    Private Sub lb8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb8.Click
 
         If lbTel3.Text = "5" Then
 
@@ -461,7 +461,7 @@ Partial Public Class TEplusTEzb
 
     End Sub
 
-    Private Sub lb9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb9.Click
 
         If lbTel3.Text = "2" Then
 
@@ -482,7 +482,7 @@ Partial Public Class TEplusTEzb
     ''' Step "10" moves on with goed3 rather than goed1 or goed2. The same happens at "20" in lb11
     ''' and lb12, and at lbTel5 "10" in lb16.
     ''' </summary>
-    Private Sub lb10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb10.Click
 
         If lbTel3.Text = "10" Then
 
@@ -505,7 +505,7 @@ Partial Public Class TEplusTEzb
 
     End Sub
 
-    Private Sub lb11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb11.Click
 
         If lbTel3.Text = "20" Then
 
@@ -532,7 +532,7 @@ Partial Public Class TEplusTEzb
     ''' This tile covers seven steps across both counters. Each branch advances only the counter it
     ''' tested, and the lbTel3 branches take priority.
     ''' </summary>
-    Private Sub lb12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb12.Click
 
         If lbTel3.Text = "3" Then
 
@@ -585,7 +585,7 @@ Partial Public Class TEplusTEzb
 
     End Sub
 
-    Private Sub lb13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb13.Click
 
         If lbTel3.Text = "9" Then
 
@@ -609,7 +609,7 @@ Partial Public Class TEplusTEzb
 
     End Sub
 
-    Private Sub lb14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb14.Click
 
         If lbTel3.Text = "7" Then
 
@@ -644,7 +644,7 @@ Partial Public Class TEplusTEzb
 
     End Sub
 
-    Private Sub lb15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb15.Click
 
         If lbTel3.Text = "19" Then
 
@@ -667,7 +667,7 @@ Partial Public Class TEplusTEzb
 
     End Sub
 
-    Private Sub lb16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb16.Click
 
         If lbTel3.Text = "16" Then
 
@@ -712,7 +712,7 @@ Partial Public Class TEplusTEzb
     ''' Digit button "1". At each listed step of lbTel1, lbTel2 or lbTel4, it writes "1" into the
     ''' matching digit label and moves that counter on by one.
     ''' </summary>
-    Private Sub Klik1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik1.Click
 
         ' The chain checks lbTel1, then lbTel2, then lbTel4, and the first match wins. So one
         ' click fills at most one digit label.
@@ -809,7 +809,7 @@ Partial Public Class TEplusTEzb
     ''' Digit button "2", which follows the same pattern as Klik1. One digit label can be filled at
     ''' several steps: tien2 at "63" and "103" here, and at "43" through Klik1.
     ''' </summary>
-    Private Sub Klik2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik2.Click
 
         If lbTel1.Text = "4" Then
 

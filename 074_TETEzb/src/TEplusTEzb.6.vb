@@ -50,7 +50,7 @@ Partial Public Class TEplusTEzb
     ''' counter to the next step number. Step values are hard-coded, so renumbering a step means
     ''' editing every digit handler that tests it.
     ''' </summary>
-    Private Sub Klik3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik3.Click
 
         ' Example: with lbTel1 at "3", pressing this digit puts 3 in tien2 and moves lbTel1 to
         ' "4". No branch in this handler tests "4", so pressing 3 again goes to the error branch.
@@ -171,7 +171,7 @@ Partial Public Class TEplusTEzb
     ''' <summary>
     ''' Places the digit 4, with the same counter order and first-match rule as Klik3_Click.
     ''' </summary>
-    Private Sub Klik4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik4.Click
 
         ' The values tested here are not in ascending order. Each branch checks one exact value,
         ' so their order within a single counter does not matter.
@@ -320,7 +320,7 @@ Partial Public Class TEplusTEzb
         End If
     End Sub
 
-    Private Sub Klik5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik5.Click
 
         ' Places the digit 5, with the same counter order and first-match rule as the other digit
         ' handlers.

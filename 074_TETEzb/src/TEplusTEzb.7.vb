@@ -18,7 +18,7 @@ Partial Public Class TEplusTEzb
     ''' digit into its answer label, advances the counter and shows the matching correct-answer
     ''' picture.
     ''' </summary>
-    Private Sub Klik6_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Klik6_Click(sender As System.Object, e As System.EventArgs) Handles Klik6.Click
         ' The counters are tested in a fixed order: lbTel1, then lbTel2, lbTel4 and lbTel6. Only
         ' the first match runs, so if two counters hold the same text (lbTel1 and lbTel4 can both
         ' be "1"), the earlier counter takes the press.
@@ -227,7 +227,7 @@ Partial Public Class TEplusTEzb
     ''' Handles a press of the 7 digit. It follows the same scheme as the 6 handler: each counter's
     ''' text is matched against the steps whose answer is 7.
     ''' </summary>
-    Private Sub Klik7_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Klik7_Click(sender As System.Object, e As System.EventArgs) Handles Klik7.Click
         If lbTel1.Text = "11" Then
             lbTel1.Text = "12"
             een6.Text = "7"

@@ -9,7 +9,7 @@ Partial Public Class TEplusTEzb
     ''' later one is left unchanged. A correct digit fills one answer box and advances that counter.
     ''' It also shows goedx and the mark for that part.
     ''' </summary>
-    Private Sub Klik8_Click(sender As Object, e As EventArgs)
+    Private Sub Klik8_Click(sender As Object, e As EventArgs) Handles Klik8.Click
         '<A>
         '<A>
         If lbTel1.Text = "31" Then
@@ -396,7 +396,7 @@ Partial Public Class TEplusTEzb
     ''' at that step. If a counter value were listed under two digit buttons, both digits would
     ''' count as correct at that step.
     ''' </summary>
-    Private Sub Klik9_Click(sender As Object, e As EventArgs)
+    Private Sub Klik9_Click(sender As Object, e As EventArgs) Handles Klik9.Click
         '<A> 
         If lbTel1.Text = "7" Then
             lbTel1.Text = "8"

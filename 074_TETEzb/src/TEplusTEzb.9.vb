@@ -22,7 +22,7 @@ Partial Public Class TEplusTEzb
     Friend WithEvents lbEv2 As System.Windows.Forms.Label
 
     'procedure: laatste optelsom: antwoord goed, naar 1e check visible
-    Private Sub Klik0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik0.Click
         'Telkens met 20
         If lbTel1.Text = "6" Then
             ' Counters are compared as text and advance by one from 6, 26, ..., 126, stepping 20,
@@ -113,15 +113,15 @@ Partial Public Class TEplusTEzb
         End If
     End Sub
 
-    Private Sub mnAuteur_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnAuteur_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnAuteur.Click
         btSluiten.Visible = True
         auteurspanel.Visible = True
     End Sub
-    Private Sub btSluiten_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btSluiten_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSluiten.Click
         btSluiten.Visible = False
         auteurspanel.Visible = False
     End Sub
-    Private Sub btSluit_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btSluit_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSluit.Click
         ' Accepts only a non-empty first name that is not one of the listed words, plus a
         ' non-empty family name. The comparison is exact and case-sensitive, so only the listed
         ' spellings are rejected.
@@ -136,7 +136,7 @@ Partial Public Class TEplusTEzb
             Raad.Visible = True
         End If
     End Sub
-    Private Sub btOK_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btOK_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btOK.Click
         Raad.Visible = False
         btOK.Visible = False
         ' Focus moves to the family name only when a first name exists, so an empty first name
@@ -146,24 +146,24 @@ Partial Public Class TEplusTEzb
         End If
     End Sub
 
-    Private Sub mnWebstek_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnWebstek_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnWebstek.Click
         ' Navigates to whatever text tbCyrono holds; webstek_Click does the same.
         Cyrono.Navigate(tbCyrono.Text)
         btCyronoStop.Visible = True
         webpanel.Visible = True
     End Sub
-    Private Sub btCyronoStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btCyronoStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btCyronoStop.Click
         btCyronoStop.Visible = False
         webpanel.Visible = False
     End Sub
 
 
-    Private Sub webstek_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub webstek_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles webstek.Click
         Cyrono.Navigate(tbCyrono.Text)
         btCyronoStop.Visible = True
         webpanel.Visible = True
     End Sub
-    Private Sub btAan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btAan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btAan.Click
         ' Each button and its picture or label are toggled as a pair, so exactly one of each pair
         ' stays visible.
         btUit.Visible = True
@@ -171,13 +171,13 @@ Partial Public Class TEplusTEzb
         uit.Visible = True
         aan.Visible = False
     End Sub
-    Private Sub btUit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btUit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btUit.Click
         btAan.Visible = True
         btUit.Visible = False
         uit.Visible = False
         aan.Visible = True
     End Sub
-    Private Sub Rapport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Rapport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Rapport.Click
         ' Starts whatever ProcessRapport is configured to run; a failure to start surfaces here as
         ' an exception.
         ProcessRapport.Start()
