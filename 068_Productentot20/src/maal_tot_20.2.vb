@@ -274,7 +274,7 @@ Partial Class maal_tot_20
             lb19.Text = "1"
             goed1.Visible = True
             goedx.Visible = True
-        ElseIf lbTel4.Text = "201-" Then
+        ElseIf lbTel4.Text = "201" Then
             lbTel4.Text = "202"
             lb1.Text = "1"
             goed1.Visible = True
