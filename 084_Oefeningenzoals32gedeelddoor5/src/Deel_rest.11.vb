@@ -6,7 +6,7 @@ Partial Public Class deel_rest
     ''' lbTel5 is never looked at. lbTel5 is consulted only when lbTel4 holds a value that no branch
     ''' lists. If neither counter matches, the click does nothing.
     ''' </summary>
-    Private Sub lb12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb12.Click
         ' Only this branch moves the counter on, by exactly one: "13" becomes "14". A second click
         ' then falls into the "14" branch and highlights lb1, the tile of question 14, as a wrong
         ' answer.
@@ -187,7 +187,7 @@ Partial Public Class deel_rest
     ''' Answer tile for question 4. The structure matches lb12_Click, except that lb12 takes the
     ''' place of lb13 in the tile list and g2 is shown instead of g1 on a right answer.
     ''' </summary>
-    Private Sub lb13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb13.Click
         ' Counter "4" becomes "5". A second click then lands in the "5" branch and highlights
         ' lb16, the tile of question 5.
         If lbTel4.Text = "4" Then

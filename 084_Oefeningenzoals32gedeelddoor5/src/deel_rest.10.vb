@@ -5,7 +5,7 @@ Partial Public Class deel_rest
     ''' Answer check for tile lb10. Step 10 is the only step where lb10 is right. Every other listed
     ''' step highlights the tile that belongs to that step and shows the "wrong" pictures.
     ''' </summary>
-    Private Sub lb10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb10.Click
         ' lbTel4 is tested first. lbTel5 is only consulted when lbTel4 holds none of the values
         ' listed here, so if both counters hold listed values, lbTel4 decides.
         If lbTel4.Text = "10" Then
@@ -197,7 +197,7 @@ Partial Public Class deel_rest
     ''' wrong-answer branch that highlights lb10. So each step value is right for exactly one tile
     ''' handler, and any new tile needs its entry added to every other handler.
     ''' </summary>
-    Private Sub lb11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb11.Click
         ' The same order rule applies as for lb10: lbTel4 first, then lbTel5 only when lbTel4
         ' matches none of its values.
         If lbTel4.Text = "17" Then

@@ -7,7 +7,7 @@ Partial Public Class deel_rest
     ''' right answer. Every other listed number takes the wrong-answer path. A number with no
     ''' branch, including empty text, does nothing.
     ''' </summary>
-    Private Sub lb14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb14.Click
         ' The comparisons are exact string matches, so the counter text must be the bare number. A
         ' value with spaces or other characters falls through to the next branch or matches
         ' nothing.
@@ -196,7 +196,7 @@ Partial Public Class deel_rest
     ''' lb14_Click, lbTel4 is checked first and lbTel5 only when lbTel4 matches nothing. Unlisted
     ''' text does nothing.
     ''' </summary>
-    Private Sub lb15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb15.Click
         ' The mapping from exercise number to highlighted label matches lb14_Click. For example,
         ' exercise 7 tints lb1 and exercise 19 tints lb6.
         If lbTel4.Text = "7" Then

@@ -6,7 +6,7 @@ Partial Public Class deel_rest
     ''' exercise from the series counters, and at the end of a series shows the rating, plays a
     ''' sound and saves the score.
     ''' </summary>
-    Private Sub Timer1500_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer1500_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1500.Tick
         ' The timer is switched off first so this handler runs only once per start. The next clear
         ' happens only when something starts the timer again.
         Timer1500.Enabled = False

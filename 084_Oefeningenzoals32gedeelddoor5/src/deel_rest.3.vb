@@ -1,7 +1,7 @@
 Partial Public Class deel_rest
     Inherits System.Windows.Forms.Form
 
-    Private Sub Timer5000_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer5000_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer5000.Tick
         ' Disabling the timer first makes each start run this body once; it does not repeat until
         ' something enables it again.
         Timer5000.Enabled = False
@@ -126,7 +126,7 @@ Partial Public Class deel_rest
     End Sub
 
     'KLIK0
-    Private Sub Klik0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik0.Click
         ' Each digit button works as a lookup on the step counters lbTel1, lbTel2 and lbTel3,
         ' tried in that order. The first match wins, so a counter not in use must hold a value
         ' that no branch lists. A match writes the digit, moves the counter on and shows a tick.
@@ -169,7 +169,7 @@ Partial Public Class deel_rest
         End If
     End Sub
     'KLIK1
-    Private Sub Klik1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik1.Click
         ' This button accepts only 1. The counter values it lists must not also appear in another
         ' digit's handler, or one step would accept two answers.
         If lbTel2.Text = "1" Then
@@ -209,7 +209,7 @@ Partial Public Class deel_rest
         End If
     End Sub
     'KLIK2
-    Private Sub Klik2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik2.Click
         If lbTel1.Text = "31" Then
             lbTel1.Text = "32" : t1.Text = "2" : goed1.Visible = True : goedx.Visible = True
         ElseIf lbTel1.Text = "37" Then
@@ -262,7 +262,7 @@ Partial Public Class deel_rest
         End If
     End Sub
     'KLIK3
-    Private Sub Klik3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik3.Click
         If lbTel1.Text = "1" Then
             lbTel1.Text = "2" : t1.Text = "3" : goed1.Visible = True : goedx.Visible = True
         ElseIf lbTel1.Text = "7" Then

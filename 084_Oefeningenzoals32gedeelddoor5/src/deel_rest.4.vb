@@ -9,7 +9,7 @@ Partial Public Class deel_rest
     ''' them. If a value is listed in two handlers, both digits are accepted. If it is listed in
     ''' none, every press falls to the error branch and that step can never be passed.
     ''' </summary>
-    Private Sub Klik4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik4.Click
         ' lbTel1 is tested before lbTel2, and lbTel2 before lbTel3, and the first match wins. A
         ' counter that is not in use must therefore hold a value that no branch lists, or it takes
         ' the press meant for the active counter. Values are compared as exact text, so "041" or a
@@ -231,7 +231,7 @@ Partial Public Class deel_rest
     ''' Handler for the 5 button. It uses the same counter order and error branch as the 4 button
     ''' and lists only the values whose answer is 5.
     ''' </summary>
-    Private Sub Klik5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik5.Click
         ' Single-digit values are block 0 under the same last-digit rule: "3" is quot, "4" is fac1
         ' and "6" is fac2.
         If lbTel1.Text = "4" Then
@@ -309,7 +309,7 @@ Partial Public Class deel_rest
     ''' <summary>
     ''' Handler for the 6 button, with the same layout and the values whose answer is 6.
     ''' </summary>
-    Private Sub Klik6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik6.Click
         If lbTel1.Text = "3" Then
             lbTel1.Text = "4"
             quot.Text = "6"
@@ -537,7 +537,7 @@ Partial Public Class deel_rest
     ''' <summary>
     ''' Handler for the 7 button, with the same layout and the values whose answer is 7.
     ''' </summary>
-    Private Sub Klik7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik7.Click
         If lbTel1.Text = "91" Then
             lbTel1.Text = "92"
             t1.Text = "7"
@@ -629,7 +629,7 @@ Partial Public Class deel_rest
     ''' <summary>
     ''' Handler for the 8 button, with the same layout and the values whose answer is 8.
     ''' </summary>
-    Private Sub Klik8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Klik8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik8.Click
         If lbTel1.Text = "72" Then
             lbTel1.Text = "73"
             e1.Text = "8"

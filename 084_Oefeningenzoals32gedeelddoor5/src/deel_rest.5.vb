@@ -6,7 +6,7 @@ Partial Public Class deel_rest
     ''' earlier counter stops the search, so each click advances at most one counter. A wrong click
     ''' leaves every counter unchanged and the child can retry the same step.
     ''' </summary>
-    Private Sub Klik9_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Klik9_Click(sender As System.Object, e As System.EventArgs) Handles Klik9.Click
         If lbTel1.Text = "42" Then
             lbTel1.Text = "43"
             e1.Text = "9"
@@ -104,7 +104,7 @@ Partial Public Class deel_rest
         End If
     End Sub
 
-    Private Sub Klik10_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Klik10_Click(sender As System.Object, e As System.EventArgs) Handles Klik10.Click
         If lbTel1.Text = "" Then
             lbTel1.Text = ""
             fac1.Text = "10"
@@ -126,7 +126,7 @@ Partial Public Class deel_rest
     ''' <summary>
     ''' No step accepts the plus sign, so every click shows the error images and no counter moves.
     ''' </summary>
-    Private Sub Klikplus_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Klikplus_Click(sender As System.Object, e As System.EventArgs) Handles Klikplus.Click
         fout1.Visible = True
         fout1b.Visible = True
         foutx.Visible = True
@@ -136,7 +136,7 @@ Partial Public Class deel_rest
     ''' Minus is accepted when lbTel2 is 6 + 20k for k = 0 to 9 (6, 26, ..., 186), once every 20
     ''' steps. An accepted click raises the counter by one, e.g. 26 becomes 27.
     ''' </summary>
-    Private Sub Klikmin_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Klikmin_Click(sender As System.Object, e As System.EventArgs) Handles Klikmin.Click
         If lbTel2.Text = "6" Then
             lbTel2.Text = "7"
             min.Text = "-"
@@ -198,7 +198,7 @@ Partial Public Class deel_rest
     ''' Times is accepted when lbTel1 is 5 + 10k for k = 0 to 9 (5, 15, ..., 95), once every ten
     ''' steps. An accepted click raises the counter by one, e.g. 45 becomes 46.
     ''' </summary>
-    Private Sub Klikmaal_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Klikmaal_Click(sender As System.Object, e As System.EventArgs) Handles Klikmaal.Click
         If lbTel1.Text = "5" Then
             lbTel1.Text = "6"
             maal1.Text = "x"
@@ -259,7 +259,7 @@ Partial Public Class deel_rest
     ''' <summary>
     ''' The division sign is never a correct answer on this screen, so every click counts as wrong.
     ''' </summary>
-    Private Sub Klikdeel_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Klikdeel_Click(sender As System.Object, e As System.EventArgs) Handles Klikdeel.Click
         fout1.Visible = True
         fout1b.Visible = True
         foutx.Visible = True
@@ -271,7 +271,7 @@ Partial Public Class deel_rest
     ''' of lb2 to lb16 is tinted LemonChiffon, and f1 and foutx appear. A value in neither list
     ''' falls through without an Else and leaves the form untouched.
     ''' </summary>
-    Private Sub lb1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub lb1_Click(sender As System.Object, e As System.EventArgs) Handles lb1.Click
         If lbTel4.Text = "7" Then
             lbTel4.Text = "8"
             g1.Visible = True

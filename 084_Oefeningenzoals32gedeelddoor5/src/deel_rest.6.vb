@@ -7,7 +7,7 @@ Partial Public Class deel_rest
     ''' belongs to that step is highlighted and the cross appears, and the counter stays put so the
     ''' same step is asked again.
     ''' </summary>
-    Private Sub lb2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb2.Click
 
         ' The counters hold text and are compared as exact strings, so a step must be stored as
         ' plain digits such as "3". A value like "03" or "3 " matches no branch, and the click
@@ -241,7 +241,7 @@ Partial Public Class deel_rest
     ''' Handles a click on tile lb3. It mirrors lb2_Click: lb3 is the expected tile at steps 9 and
     ''' 16, and every other listed step highlights its own tile.
     ''' </summary>
-    Private Sub lb3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb3.Click
         If lbTel4.Text = "9" Then
             ' Moving "9" to "10" hands the next click to step 10, where lb10 is the tile that gets
             ' highlighted on a miss.

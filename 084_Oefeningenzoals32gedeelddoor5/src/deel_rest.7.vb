@@ -8,7 +8,7 @@ Partial Public Class deel_rest
     ''' any listed step. Each matched step shows the wrong markers and highlights the tile that
     ''' answers that step.
     ''' </summary>
-    Private Sub lb4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb4.Click
 
 
         ' This is a single ElseIf chain, so only the first match runs. Every lbTel4 value is
@@ -192,7 +192,7 @@ Partial Public Class deel_rest
     ''' Click on tile lb5. This tile is the right answer at steps 1 and 12. At every other listed
     ''' step it is wrong and the tile for that step is highlighted.
     ''' </summary>
-    Private Sub lb5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb5.Click
 
         ' The right-answer tests come before the wrong-answer list. That list also leaves out 1
         ' and 12, so these two steps can only end up here.

@@ -6,7 +6,7 @@ Partial Public Class deel_rest
     ''' one. At other known steps it marks a label and shows the wrong picture. Any text not listed,
     ''' such as empty, "0" or "11", falls through every branch and the click does nothing.
     ''' </summary>
-    Private Sub lb6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb6.Click
         ' lbTel4 is tested first. The lbTel5 branches further down only run when lbTel4 holds none
         ' of the listed values. If both counters hold listed values, only lbTel4 is checked or
         ' advanced.
@@ -329,7 +329,7 @@ Partial Public Class deel_rest
     ''' correct picture. The same value can pass in one handler and fail in the other: at "7", lb6
     ''' accepts, but here lb1 is marked.
     ''' </summary>
-    Private Sub lb7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lb7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb7.Click
         ' The correct-step test comes before every wrong-step branch. Because an If/ElseIf chain
         ' stops at the first match, "8" advances the counter here instead of being handled as a
         ' wrong answer.

@@ -6,7 +6,7 @@ Partial Public Class deel_rest
     ''' Click on tile lb8. This is the right answer at step "11-" of lbTel4 or lbTel5, and any other
     ''' listed step counts as wrong. A step value that is not listed leaves the form unchanged.
     ''' </summary>
-    Private Sub lb8_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub lb8_Click(sender As System.Object, e As System.EventArgs) Handles lb8.Click
         ' All of lbTel4 is tested before lbTel5, so lbTel5 is only looked at when lbTel4 holds
         ' none of the listed values. Keep this order when adding branches, or a step on lbTel5 can
         ' be shadowed by a matching value on lbTel4.
@@ -204,7 +204,7 @@ Partial Public Class deel_rest
     ''' Click on tile lb9. It is right at step "2", which moves to "3" and shows g2. The wrong-step
     ''' branches follow lb8_Click, with "2" taken by the right answer here.
     ''' </summary>
-    Private Sub lb9_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub lb9_Click(sender As System.Object, e As System.EventArgs) Handles lb9.Click
         If lbTel4.Text = "2" Then
             ' Once the step is "3", a further click on lb9 lands in the "3" branch and highlights
             ' lb2 as wrong.
