@@ -7,7 +7,6 @@ using Microsoft.VisualBasic.CompilerServices;
 
 namespace Productenveld_2
 {
-    [DesignerGenerated()]
     public partial class productenveld_2 : Form
     {
 

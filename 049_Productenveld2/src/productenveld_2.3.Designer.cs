@@ -465,7 +465,7 @@ namespace Productenveld_2
             {
                 pic0.Visible = true;
             }
-            else if ((Som2.Text == "9") & (Conversions.ToDouble(lbTel2.Text) != 0))
+            else if ((Som1.Text == "") & (Som2.Text == "9") & (Conversions.ToDouble(lbTel2.Text) != 0))
             {
                 lb81.Text = "9";
                 zon.Visible = true;

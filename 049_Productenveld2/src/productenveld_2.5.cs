@@ -66,8 +66,8 @@ public partial class productenveld_2 : Form {
             }
 
             if ((lbTel1.Text == "15" & (vraagteken.Visible == true)) | (lbTel1.Text == "16" & (vraagteken.Visible == true))) {
-              lb174.Text ="35";
-              lb176.Text ="45";
+              lb165.Text ="35";
+              lb185.Text ="45";
             }
 
             if ((lbTel1.Text == "17" & (vraagteken.Visible == true)) | (lbTel1.Text == "18" & (vraagteken.Visible == true))) {
@@ -233,7 +233,7 @@ public partial class productenveld_2 : Form {
             }
 
             if ((lbTel1.Text == "75" & (vraagteken.Visible == true)) | (lbTel1.Text == "76" & (vraagteken.Visible == true))) {
-              lb104.Text ="3";
+              lb103.Text ="3";
               lb105.Text ="5";
             }
 
@@ -257,7 +257,7 @@ public partial class productenveld_2 : Form {
             // write the same number, so the order does not change what the pupil sees.
             if ((lbTel3.Text == "1" & (vraagteken.Visible == true)) | (lbTel3.Text == "2" & (vraagteken.Visible == true))) {
               lb102.Text ="2";
-              lb104.Text ="3";
+              lb103.Text ="3";
               lb111.Text ="2";
               lb121.Text ="3";
               // raady is made visible only in the lbTel3 branches. The lbTel1 branches never touch

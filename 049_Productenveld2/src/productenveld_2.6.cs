@@ -16,11 +16,11 @@ namespace Productenveld_2
                 pic0.Visible = true;
             }
 
-            else if (Som2.Text == "4" & Convert.ToDouble(lbTel2.Text) != 0)
+            else if (Som1.Text == "" & Som2.Text == "4" & Convert.ToDouble(lbTel2.Text) != 0)
             {
                 // The product is read from two digit labels: Som1 holds the tens digit and Som2
-                // the units digit. For 2 x 2 = 4 only Som2 is compared, because a one-digit
-                // product has no tens digit to check.
+                // the units digit. For 2 x 2 = 4 Som1 must be empty, because a one-digit
+                // product has no tens digit.
                 lb12.Text = "4";
                 zon.Visible = true;
                 Panel1b3.Visible = true;
@@ -34,7 +34,7 @@ namespace Productenveld_2
                 goedx.Visible = true;                
             }
 
-            else if (Som2.Text == "4" & Convert.ToDouble(lbTel4.Text) > 1)
+            else if (Som1.Text == "" & Som2.Text == "4" & Convert.ToDouble(lbTel4.Text) > 1)
             {
                 // This branch is only reached when the lbTel2 branch above did not match, so
                 // lbTel2 takes priority. It fills the cell and hides raady but leaves the factor
@@ -258,7 +258,7 @@ namespace Productenveld_2
                 pic0.Visible = true;
             }
 
-            else if (Som2.Text == "9" & Convert.ToDouble(lbTel2.Text) > 0)
+            else if (Som1.Text == "" & Som2.Text == "9" & Convert.ToDouble(lbTel2.Text) > 0)
             {
                 // This branch needs lbTel2 > 0, while the 2 x 2 and 4 x 1 cells test != 0. A
                 // negative count passes those cells but not this one.
@@ -272,7 +272,7 @@ namespace Productenveld_2
                 goedx.Visible = true;               
             }
 
-            else if (Som2.Text == "9" & Convert.ToDouble(lbTel4.Text) > 1)
+            else if (Som1.Text == "" & Som2.Text == "9" & Convert.ToDouble(lbTel4.Text) > 1)
             {
                 // This is the fallback when lbTel2 is not above zero: lbTel4 must be above 1. It
                 // hides raady and fills no panel.
@@ -472,10 +472,10 @@ namespace Productenveld_2
                 pic0.Visible = true;
             }
 
-            else if (Som2.Text == "4" & Convert.ToDouble(lbTel2.Text) != 0)
+            else if (Som1.Text == "" & Som2.Text == "4" & Convert.ToDouble(lbTel2.Text) != 0)
             {
-                // Only the units digit "4" and a nonzero lbTel2 are checked here, the same test as
-                // the first 2 x 2 branch. One shown product of 4 can fill both cells.
+                // An empty tens digit, the units digit "4" and a nonzero lbTel2 are checked here,
+                // the same test as the first 2 x 2 branch. One shown product of 4 can fill both cells.
                 lb31.Text = "4";
                 zon.Visible = true;
                 Panel1b2.Visible = true;

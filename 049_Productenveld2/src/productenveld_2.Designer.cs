@@ -130,8 +130,8 @@ namespace Productenveld_2
 				fact4a.Text = "  8";
 				fact4b.Text = "  5";
 				prod4.Text = "40";
-				lb174.Text = "";
-				lb176.Text = "";
+				lb165.Text = "";
+				lb185.Text = "";
 				goedx.Visible = true;
 			}
 			else if (lbTel1.Text == "18")
@@ -383,7 +383,7 @@ namespace Productenveld_2
 				goed2.Visible = true;
 				raadx.Text = "1 x 1   =   1";
 				lb102.Text = "";
-				lb104.Text = "";
+				lb103.Text = "";
 				lb111.Text = "";
 				lb121.Text = "";
 				goedx.Visible = true;
@@ -530,8 +530,8 @@ namespace Productenveld_2
 				fact1a.Text = " 2";
 				fact1b.Text = " 6";
 				prod1.Text = "12";
-				lb15.Text = "";
-				lb17.Text = "";
+				lb115.Text = "";
+				lb117.Text = "";
 				goedx.Visible = true;
 			}
 			else if (lbTel1.Text == "36")
