@@ -134,10 +134,6 @@ Namespace System.Data.SqlServerCe
         Public Sub New()
         End Sub
 
-        Public Sub New(commandText As String)
-            Me.CommandText = commandText
-        End Sub
-
         Public Sub New(commandText As String, connection As SqlCeConnection)
             Me.CommandText = commandText
             Me.Connection = connection
@@ -236,7 +232,6 @@ Namespace System.Data.SqlServerCe
                        isNullable As Boolean, precision As Byte, scale As Byte, sourceColumn As String,
                        sourceVersion As DataRowVersion, value As Object)
             Me.ParameterName = parameterName
-            Me.SqlDbType = dbType
             Me.Size = size
             Me.Direction = direction
             Me.IsNullable = isNullable
@@ -245,7 +240,6 @@ Namespace System.Data.SqlServerCe
             Me.Value = value
         End Sub
 
-        Public Property SqlDbType As SqlDbType
         Public Overrides Property DbType As DbType
         Public Overrides Property Direction As ParameterDirection = ParameterDirection.Input
         Public Overrides Property IsNullable As Boolean
