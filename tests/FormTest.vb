@@ -14,6 +14,23 @@ Public Module FormTest
         Return form
     End Function
 
+    ''' <summary>Opens the form, fills in the name panel as Tim Peeters, closes it and lets Timer100 start exercise one.</summary>
+    Public Function Begin(Of T As {Form, New})() As T
+        Dim form = Open(Of T)()
+        CType(Member(form, "tbNaam"), Control).Text = "Tim"
+        CType(Member(form, "tbFam"), Control).Text = "Peeters"
+        Click(Member(form, "btSluit"))
+        Tick(CType(Member(form, "Timer100"), Timer))
+        Return form
+    End Function
+
+    ''' <summary>A control or timer of the form, by the name the designer gives it.</summary>
+    Private Function Member(form As Form, name As String) As Object
+        Const anyAccess = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance
+        Dim declared = form.GetType().GetProperty(name, anyAccess)
+        Return If(declared IsNot Nothing, declared.GetValue(form), form.GetType().GetField(name, anyAccess).GetValue(form))
+    End Function
+
     ''' <summary>A click on a menu entry, button, label or picture: the control's own Click event.</summary>
     Public Sub Click(target As Object)
         If TypeOf target Is ToolStripItem Then

@@ -3,15 +3,6 @@ Imports Xunit
 
 Public Class SpiegelbeeldwoordenTests
 
-    Private Function Begin() As spiegelbeeldwoorden
-        Dim form = Open(Of spiegelbeeldwoorden)()
-        form.tbNaam.Text = "Tim"
-        form.tbFam.Text = "Peeters"
-        Click(form.btSluit)
-        Tick(form.Timer100)
-        Return form
-    End Function
-
     Private Function Menu(form As spiegelbeeldwoorden) As ToolStripMenuItem()
         Return {form.mn1, form.mn2, form.mn3, form.mn4, form.mn5, form.mn6, form.mn7, form.mn8}
     End Function
@@ -85,7 +76,7 @@ Public Class SpiegelbeeldwoordenTests
 
     <Fact>
     Public Sub EachMenuItemStartsItsExercise()
-        Dim form = Begin()
+        Dim form = Begin(Of spiegelbeeldwoorden)()
         Dim teller = {form.lbTel1, form.lbTel2, form.lbTel3, form.lbTel4, form.lbTel5, form.lbTel6, form.lbTel7, form.lbTel8}
         ' the menu's own example names the first word
         Dim woord = {"raam", "kat", "poes", "reep", "raam", "lam", "kuil", "riep"}
@@ -108,7 +99,7 @@ Public Class SpiegelbeeldwoordenTests
 
     <Fact>
     Public Sub WrongLetterCountsAMistakeRightLettersFormTheWordThenItsMirror()
-        Dim form = Begin()
+        Dim form = Begin(Of spiegelbeeldwoorden)()
         Click(form.puz3)  ' "m": raam begins with r
         Tick(form.Timer100)
         Assert.Equal("1", form.lbTel1.Text)
@@ -139,7 +130,7 @@ Public Class SpiegelbeeldwoordenTests
 
     <Fact>
     Public Sub WrongWordCountsAMistakeTheMirrorWordIsPlacedBesideTheWord()
-        Dim form = Begin()
+        Dim form = Begin(Of spiegelbeeldwoorden)()
         Click(form.mn5)
         Tick(form.Timer100)
         Click(form.lb1)  ' raap
@@ -171,7 +162,7 @@ Public Class SpiegelbeeldwoordenTests
     <InlineData(7)>
     <InlineData(8)>
     Public Sub EachExerciseRunsToItsEvaluationAndResult(nr As Integer)
-        Dim form = Begin()
+        Dim form = Begin(Of spiegelbeeldwoorden)()
         Click(Menu(form)(nr - 1))
         Tick(form.Timer100)
         If nr <= 4 Then SpeelLetters(form) Else SpeelWoorden(form, 0)
@@ -194,7 +185,7 @@ Public Class SpiegelbeeldwoordenTests
     <InlineData(3, "fier", "+")>
     <InlineData(4, "sip", "-")>
     Public Sub MistakesDecideTheEvaluation(fouten As Integer, gezicht As String, voldoende As String)
-        Dim form = Begin()
+        Dim form = Begin(Of spiegelbeeldwoorden)()
         Click(form.mn5)
         Tick(form.Timer100)
         SpeelWoorden(form, fouten)
@@ -210,7 +201,7 @@ Public Class SpiegelbeeldwoordenTests
 
     <Fact>
     Public Sub SoundButtonsTurnTheCorrectionSoundOffAndOn()
-        Dim form = Begin()
+        Dim form = Begin(Of spiegelbeeldwoorden)()
         Click(form.btAan)
         Assert.True(form.uit.Visible)
         Assert.True(form.btUit.Visible)
@@ -229,18 +220,18 @@ Public Class SpiegelbeeldwoordenTests
 
     <Fact>
     Public Sub ReportStartsRapportT()
-        Dim form = Begin()
+        Dim form = Begin(Of spiegelbeeldwoorden)()
         Assert.True(StartsOnClick(form.mnRapport, "Rapport-t.exe"))
         form.Close()
     End Sub
 
     <Fact>
     Public Sub WebsiteShowsTheWebPanelFromTheLabelAndTheMenuAndCloses()
-        Dim form = Begin()
+        Dim form = Begin(Of spiegelbeeldwoorden)()
         Click(form.webstek)
         Assert.True(form.webpanel.Visible)
         form.Close()
-        form = Begin()
+        form = Begin(Of spiegelbeeldwoorden)()
         Click(form.mnWebstek)
         Assert.True(form.webpanel.Visible)
         Click(form.btCyronoStop)
@@ -250,7 +241,7 @@ Public Class SpiegelbeeldwoordenTests
 
     <Fact>
     Public Sub AuthorPanelOpensAndCloses()
-        Dim form = Begin()
+        Dim form = Begin(Of spiegelbeeldwoorden)()
         Click(form.mnAuteur)
         Assert.True(form.auteurspanel.Visible)
         Assert.True(form.infopanel.Visible)

@@ -3,15 +3,6 @@ Imports Xunit
 
 Public Class SpiegelbeeldwoordenauditiefTests
 
-    Private Function Begin() As Spiegelbeeldwoorden_auditief.spiegelbeeldwoorden_auditief
-        Dim form = Open(Of Spiegelbeeldwoorden_auditief.spiegelbeeldwoorden_auditief)()
-        form.tbNaam.Text = "Tim"
-        form.tbFam.Text = "Peeters"
-        Click(form.btSluit)
-        Tick(form.Timer100)
-        Return form
-    End Function
-
     ' The word that the child hears, as the program has loaded it.
     Private Function Gehoord(form As Spiegelbeeldwoorden_auditief.spiegelbeeldwoorden_auditief) As String
         Return IO.Path.GetFileNameWithoutExtension(form.audio.URL.Replace("\", "/"))
@@ -58,7 +49,7 @@ Public Class SpiegelbeeldwoordenauditiefTests
 
     <Fact>
     Public Sub EachMenuItemStartsItsSeries()
-        Dim form = Begin()
+        Dim form = Begin(Of Spiegelbeeldwoorden_auditief.spiegelbeeldwoorden_auditief)()
         Dim menu = {form.mn1, form.mn2, form.mn3, form.mn4, form.mn5}
         Dim teller = {form.lbTel1, form.lbTel2, form.lbTel3, form.lbTel4, form.lbTel5}
         Dim woord = {"lig", "loop", "teug", "lat", "guit"}
@@ -75,7 +66,7 @@ Public Class SpiegelbeeldwoordenauditiefTests
 
     <Fact>
     Public Sub WrongWordCountsAMistakeHeardWordGoesToTheNextOne()
-        Dim form = Begin()
+        Dim form = Begin(Of Spiegelbeeldwoorden_auditief.spiegelbeeldwoorden_auditief)()
         Click(form.lb4)
         Tick(form.Timer100)
         Assert.Equal("1", form.lbTel1.Text)
@@ -99,7 +90,7 @@ Public Class SpiegelbeeldwoordenauditiefTests
 
     <Fact>
     Public Sub SeriesWithoutMistakesEndsInItsEvaluationAndResult()
-        Dim form = Begin()
+        Dim form = Begin(Of Spiegelbeeldwoorden_auditief.spiegelbeeldwoorden_auditief)()
         Click(form.mn2)
         Tick(form.Timer100)
         Speel(form, form.lbTel2, 0)
@@ -118,7 +109,7 @@ Public Class SpiegelbeeldwoordenauditiefTests
 
     <Fact>
     Public Sub OneMistakeIsHappyFourProudFiveMustRedoTheSeries()
-        Dim form = Begin()
+        Dim form = Begin(Of Spiegelbeeldwoorden_auditief.spiegelbeeldwoorden_auditief)()
         Speel(form, form.lbTel1, 1)
         Assert.True(form.picBlij.Visible)
         Click(form.mn1)
@@ -141,7 +132,7 @@ Public Class SpiegelbeeldwoordenauditiefTests
 
     <Fact>
     Public Sub SoundButtonsTurnTheCorrectionSoundOffAndOn()
-        Dim form = Begin()
+        Dim form = Begin(Of Spiegelbeeldwoorden_auditief.spiegelbeeldwoorden_auditief)()
         Click(form.btAan)
         Assert.True(form.uit.Visible)
         Assert.True(form.btUit.Visible)
@@ -160,14 +151,14 @@ Public Class SpiegelbeeldwoordenauditiefTests
 
     <Fact>
     Public Sub ReportStartsRapportT()
-        Dim form = Begin()
+        Dim form = Begin(Of Spiegelbeeldwoorden_auditief.spiegelbeeldwoorden_auditief)()
         Assert.True(StartsOnClick(form.btRapport, "Rapport-t.exe"))
         form.Close()
     End Sub
 
     <Fact>
     Public Sub AuthorAndWebsitePanelsOpenAndClose()
-        Dim form = Begin()
+        Dim form = Begin(Of Spiegelbeeldwoorden_auditief.spiegelbeeldwoorden_auditief)()
         Click(form.mnAuteur)
         Assert.True(form.auteurspanel.Visible)
         Click(form.btSluiten)
@@ -175,7 +166,7 @@ Public Class SpiegelbeeldwoordenauditiefTests
         Click(form.webstek)
         Assert.True(form.webpanel.Visible)
         form.Close()
-        form = Begin()
+        form = Begin(Of Spiegelbeeldwoorden_auditief.spiegelbeeldwoorden_auditief)()
         Click(form.mnWebstek)
         Assert.True(form.webpanel.Visible)
         Click(form.btCyronoStop)

@@ -3,15 +3,6 @@ Imports Xunit
 
 Public Class StructuurreeksenlatTests
 
-    Private Function Begin() As Structuurreeksen_lat.structuurreeksen_lat
-        Dim form = Open(Of Structuurreeksen_lat.structuurreeksen_lat)()
-        form.tbNaam.Text = "Tim"
-        form.tbFam.Text = "Peeters"
-        Click(form.btSluit)
-        Tick(form.Timer100)
-        Return form
-    End Function
-
     ' The letter tile lb1..lb8 that shows the first letter of the word (right), or another one (wrong).
     Private Function Tegel(form As Structuurreeksen_lat.structuurreeksen_lat, juist As Boolean) As Label
         For i As Integer = 1 To 8
@@ -63,7 +54,7 @@ Public Class StructuurreeksenlatTests
 
     <Fact>
     Public Sub EachMenuItemStartsItsSeriesTheLastFiveWithTheirSound()
-        Dim form = Begin()
+        Dim form = Begin(Of Structuurreeksen_lat.structuurreeksen_lat)()
         Dim menu = {form.mn1, form.mn2, form.mn3, form.mn4, form.mn5, form.mn6, form.mn7, form.mn8, form.mn9, form.mn10}
         Dim teller = {form.lbTel1, form.lbTel2, form.lbTel3, form.lbTel4, form.lbTel5, form.lbTel6, form.lbTel7, form.lbTel8, form.lbTel9, form.lbTel10}
         Dim woorden = {"bal", "bok", "dan", "pet", "bim"}
@@ -81,7 +72,7 @@ Public Class StructuurreeksenlatTests
 
     <Fact>
     Public Sub WrongLetterCountsAMistakeRightLetterStartsTheWordAndBringsTheNext()
-        Dim form = Begin()
+        Dim form = Begin(Of Structuurreeksen_lat.structuurreeksen_lat)()
         Click(form.lb1)
         Tick(form.Timer100)
         Assert.Equal("1", form.lbFout.Text)
@@ -103,7 +94,7 @@ Public Class StructuurreeksenlatTests
 
     <Fact>
     Public Sub SeriesOneWithoutMistakesEndsInItsEvaluationAndResult()
-        Dim form = Begin()
+        Dim form = Begin(Of Structuurreeksen_lat.structuurreeksen_lat)()
         For i As Integer = 1 To 48
             Antwoord(form, True)
             If i = 8 Then
@@ -128,7 +119,7 @@ Public Class StructuurreeksenlatTests
 
     <Fact>
     Public Sub LookedSeriesFailFromFiveMistakesListenedSeriesFromSeven()
-        Dim form = Begin()
+        Dim form = Begin(Of Structuurreeksen_lat.structuurreeksen_lat)()
         Speel(form, form.mn1, 4)
         Assert.True(form.picFier.Visible)
         Assert.Equal("+", LastResult("taalpunten.sdf")("voldoende"))
@@ -151,7 +142,7 @@ Public Class StructuurreeksenlatTests
 
     <Fact>
     Public Sub SoundButtonsTurnTheCorrectionSoundOffAndOn()
-        Dim form = Begin()
+        Dim form = Begin(Of Structuurreeksen_lat.structuurreeksen_lat)()
         Click(form.btAan)
         Assert.True(form.uit.Visible)
         Assert.True(form.btUit.Visible)
@@ -168,14 +159,14 @@ Public Class StructuurreeksenlatTests
 
     <Fact>
     Public Sub ReportStartsRapportT()
-        Dim form = Begin()
+        Dim form = Begin(Of Structuurreeksen_lat.structuurreeksen_lat)()
         Assert.True(StartsOnClick(form.mnRapport, "Rapport-t.exe"))
         form.Close()
     End Sub
 
     <Fact>
     Public Sub WebsiteAndAuthorPanelsOpenAndClose()
-        Dim form = Begin()
+        Dim form = Begin(Of Structuurreeksen_lat.structuurreeksen_lat)()
         Click(form.webstek)
         Assert.True(form.webpanel.Visible)
         Click(form.btCyronoStop)

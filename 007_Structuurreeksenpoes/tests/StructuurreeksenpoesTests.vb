@@ -3,15 +3,6 @@ Imports Poes = Structuurreeksen_poes.structuurreeksen_poes
 
 Public Class StructuurreeksenpoesTests
 
-    Private Function Begin() As Poes
-        Dim form = Open(Of Poes)()
-        form.tbNaam.Text = "Tim"
-        form.tbFam.Text = "Peeters"
-        Click(form.btSluit)
-        Tick(form.Timer100)
-        Return form
-    End Function
-
     ' The letter button that shows this letter.
     Private Function Knop(form As Poes, letter As String) As Label
         Return {form.lb1, form.lb2, form.lb3, form.lb4, form.lb5, form.lb6, form.lb7, form.lb8}.Single(Function(lb) lb.Text = letter)
@@ -59,7 +50,7 @@ Public Class StructuurreeksenpoesTests
 
     <Fact>
     Public Sub EachMenuItemStartsItsSeries()
-        Dim form = Begin()
+        Dim form = Begin(Of Poes)()
         Dim menu = {form.mn1, form.mn2, form.mn3, form.mn4, form.mn5, form.mn6}
         Dim teller = {form.lbTel1, form.lbTel2, form.lbTel3, form.lbTel4, form.lbTel5, form.lbTel6}
         Dim eerste = {"b o e l", "b u i s", "b o e k", "b o e l", "b u i s", "b o e k"}
@@ -84,7 +75,7 @@ Public Class StructuurreeksenpoesTests
 
     <Fact>
     Public Sub WrongLetterCountsAMistakeRightLetterFillsTheWord()
-        Dim form = Begin()
+        Dim form = Begin(Of Poes)()
         Click(form.lb1)
         Tick(form.Timer100)
         Assert.Equal("1", form.lbTel1.Text)
@@ -107,7 +98,7 @@ Public Class StructuurreeksenpoesTests
 
     <Fact>
     Public Sub SeriesOneWithoutMistakesEndsInItsEvaluationAndResult()
-        Dim form = Begin()
+        Dim form = Begin(Of Poes)()
         For i As Integer = 1 To 8
             Juist(form)
         Next
@@ -131,7 +122,7 @@ Public Class StructuurreeksenpoesTests
 
     <Fact>
     Public Sub SeeingAllowsFourMistakesHearingSix()
-        Dim form = Begin()
+        Dim form = Begin(Of Poes)()
         Speel(form, form.lbTel1, 4)
         Assert.True(form.picFier.Visible)
         Assert.Equal("+", LastResult("taalpunten.sdf")("voldoende"))
@@ -158,7 +149,7 @@ Public Class StructuurreeksenpoesTests
 
     <Fact>
     Public Sub SoundButtonsTurnTheCorrectionSoundOffAndOn()
-        Dim form = Begin()
+        Dim form = Begin(Of Poes)()
         Click(form.btAan)
         Assert.True(form.uit.Visible)
         Assert.True(form.btUit.Visible)
@@ -175,14 +166,14 @@ Public Class StructuurreeksenpoesTests
 
     <Fact>
     Public Sub ReportStartsRapportT()
-        Dim form = Begin()
+        Dim form = Begin(Of Poes)()
         Assert.True(StartsOnClick(form.mnRapport, "Rapport-t.exe"))
         form.Close()
     End Sub
 
     <Fact>
     Public Sub WebsiteAndAuthorPanelsOpenAndClose()
-        Dim form = Begin()
+        Dim form = Begin(Of Poes)()
         Click(form.webstek)
         Assert.True(form.webpanel.Visible)
         Click(form.btCyronoStop)

@@ -2,15 +2,6 @@ Imports Xunit
 
 Public Class TwintigreeksTests
 
-    Private Function Begin() As Global.Twintigreeks.twintigreeks
-        Dim form = Open(Of Global.Twintigreeks.twintigreeks)()
-        form.tbNaam.Text = "Tim"
-        form.tbFam.Text = "Peeters"
-        Click(form.btSluit)
-        Tick(form.Timer100)
-        Return form
-    End Function
-
     Private Sub Kies(form As Global.Twintigreeks.twintigreeks, menu As ToolStripMenuItem)
         Click(menu)
         Tick(form.Timer100)
@@ -85,7 +76,7 @@ Public Class TwintigreeksTests
 
     <Fact>
     Public Sub EachMenuItemStartsItsSeriesWithClearedScores()
-        Dim form = Begin()
+        Dim form = Begin(Of Global.Twintigreeks.twintigreeks)()
         Click(form.lb2)
         Tick(form.Timer100)
         Assert.Equal("1", form.lbFout.Text)
@@ -112,7 +103,7 @@ Public Class TwintigreeksTests
 
     <Fact>
     Public Sub WrongTileCountsAMistakeRightTileFillsTheSlot()
-        Dim form = Begin()
+        Dim form = Begin(Of Global.Twintigreeks.twintigreeks)()
         Click(form.lb5)
         Tick(form.Timer100)
         Assert.Equal("1", form.lbTel1.Text)
@@ -140,7 +131,7 @@ Public Class TwintigreeksTests
 
     <Fact>
     Public Sub SeriesOneAndTwoPlayTheirRoundsToTheEvaluationAndResult()
-        Dim form = Begin()
+        Dim form = Begin(Of Global.Twintigreeks.twintigreeks)()
         Tegels(form, "1 2 3 4 5 6 7 8 9 10 11 12 13 14 15 16 17 18 19 20" &
                      "|1 --- 3 --- 5 --- 7 --- 9 10 11 --- 13 --- 15 16 17 --- 19 20" &
                      "|--- 2 --- 4 --- --- --- 8 --- --- --- 12 --- 14 --- --- --- 18 --- 20" &
@@ -161,7 +152,7 @@ Public Class TwintigreeksTests
 
     <Fact>
     Public Sub SeriesFourToSixOrderWithTheSymbols()
-        Dim form = Begin()
+        Dim form = Begin(Of Global.Twintigreeks.twintigreeks)()
         Kies(form, form.mn4)
         Tegels(form, "13 < 15 < 16 < 18 < 20|11 < 13 < 14 < 16 < 18|13 < 15 < 16 < 18 < 20")
         AssertResult("4-TWINTIGREEKS", 27, 0, "+")
@@ -177,7 +168,7 @@ Public Class TwintigreeksTests
 
     <Fact>
     Public Sub ThreeMistakesStillPassFourDoNot()
-        Dim form = Begin()
+        Dim form = Begin(Of Global.Twintigreeks.twintigreeks)()
         For Each fouten In {3, 4}
             Kies(form, form.mn4)
             For i As Integer = 1 To fouten
@@ -194,7 +185,7 @@ Public Class TwintigreeksTests
 
     <Fact>
     Public Sub SeriesThreeFindsEachNumberOnTheTwintigveld()
-        Dim form = Begin()
+        Dim form = Begin(Of Global.Twintigreeks.twintigreeks)()
         Kies(form, form.mn3)
         Click(form.lb1a)
         Tick(form.Timer100)
@@ -212,7 +203,7 @@ Public Class TwintigreeksTests
 
     <Fact>
     Public Sub SeriesSevenFillsTheNumbersBeforeAfterAndBetween()
-        Dim form = Begin()
+        Dim form = Begin(Of Global.Twintigreeks.twintigreeks)()
         Kies(form, form.mn7)
         Assert.Equal(Color.LightYellow, form.tb1.BackColor)
         form.Timer80.Enabled = False
@@ -236,7 +227,7 @@ Public Class TwintigreeksTests
 
     <Fact>
     Public Sub SeriesEightFillsTheBoxesOverTheirMarksOnTheNumberLine()
-        Dim form = Begin()
+        Dim form = Begin(Of Global.Twintigreeks.twintigreeks)()
         Kies(form, form.mn8)
         ' forwards, backwards, backwards, forwards
         Dim getallen = {"12 14 16 18 11 13 15 17 19", "19 17 15 13 11 18 16 14 12 10", "19 16 13 20 15", "12 14 18 13 16 19"}
@@ -259,7 +250,7 @@ Public Class TwintigreeksTests
 
     <Fact>
     Public Sub SeriesNineAsksTensThenUnitsOfTheNumbers()
-        Dim form = Begin()
+        Dim form = Begin(Of Global.Twintigreeks.twintigreeks)()
         Kies(form, form.mn9)
         form.tb1b.Text = "3"
         Tick(form.Timer100)
@@ -278,7 +269,7 @@ Public Class TwintigreeksTests
 
     <Fact>
     Public Sub HelpShowsAndHidesTheSeriesDownward()
-        Dim form = Begin()
+        Dim form = Begin(Of Global.Twintigreeks.twintigreeks)()
         Assert.False(form.bthulp.Visible)
         Kies(form, form.mn2)
         Assert.True(form.bthulp.Visible)
@@ -291,7 +282,7 @@ Public Class TwintigreeksTests
 
     <Fact>
     Public Sub SoundButtonsTurnTheCorrectionSoundOffAndOn()
-        Dim form = Begin()
+        Dim form = Begin(Of Global.Twintigreeks.twintigreeks)()
         Click(form.btAan)
         Assert.True(form.uit.Visible)
         Assert.True(form.btUit.Visible)
@@ -308,14 +299,14 @@ Public Class TwintigreeksTests
 
     <Fact>
     Public Sub ReportStartsRapportW()
-        Dim form = Begin()
+        Dim form = Begin(Of Global.Twintigreeks.twintigreeks)()
         Assert.True(StartsOnClick(form.mnRapport, "Rapport-w.exe"))
         form.Close()
     End Sub
 
     <Fact>
     Public Sub WebsiteAndAuthorPanelsOpenAndClose()
-        Dim form = Begin()
+        Dim form = Begin(Of Global.Twintigreeks.twintigreeks)()
         Click(form.webstek)
         Assert.True(form.webpanel.Visible)
         Click(form.btCyronoStop)

@@ -7,15 +7,6 @@ Public Class PlaatjesdicteeTests
     Private ReadOnly Woorden1 As String() = {"kat", "bel", "kip", "zon", "put", "aap", "peer", "vier", "roos", "muur", "bijl", "geit", "boek", "deur", "duif", "pijl", "pauw", "voet", "hout", "muis"}
     Private ReadOnly Woorden2 As String() = {"zwaan", "hert", "bril", "fiets", "trein", "hond", "paard", "lamp", "tent", "broek", "schaar", "muts", "druif", "kaars", "slot", "kerk", "ring", "eend", "taart", "schoen"}
 
-    Private Function Begin() As Plaatjesdictee_1.plaatjesdictee_1
-        Dim form = Open(Of Plaatjesdictee_1.plaatjesdictee_1)()
-        form.tbNaam.Text = "Tim"
-        form.tbFam.Text = "Peeters"
-        Click(form.btSluit)
-        Tick(form.Timer100)
-        Return form
-    End Function
-
     ' The letters of a word as the tiles and boxes hold them: "ij" is one.
     Private Function Letters(woord As String) As List(Of String)
         Dim lijst As New List(Of String)()
@@ -114,7 +105,7 @@ Public Class PlaatjesdicteeTests
 
     <Fact>
     Public Sub EachMenuItemStartsItsExercise()
-        Dim form = Begin()
+        Dim form = Begin(Of Plaatjesdictee_1.plaatjesdictee_1)()
         Dim menu = {form.mn1, form.mn2, form.mn3, form.mn4}
         Dim teller = {form.lbTel1, form.lbTel2, form.lbTel3, form.lbTel4}
         For i As Integer = 0 To 3
@@ -133,7 +124,7 @@ Public Class PlaatjesdicteeTests
 
     <Fact>
     Public Sub WrongLetterCountsAMistakeRightLettersFormTheWord()
-        Dim form = Begin()
+        Dim form = Begin(Of Plaatjesdictee_1.plaatjesdictee_1)()
         Click(form.puz1)
         Tick(form.Timer100)
         Assert.True(form.raad3.Visible)
@@ -159,7 +150,7 @@ Public Class PlaatjesdicteeTests
 
     <Fact>
     Public Sub WrongTypedLetterIsClearedAndShownRightOnesMoveOn()
-        Dim form = Begin()
+        Dim form = Begin(Of Plaatjesdictee_1.plaatjesdictee_1)()
         Click(form.mn3)
         Tick(form.Timer100)
         form.tb1.Text = "b"
@@ -188,7 +179,7 @@ Public Class PlaatjesdicteeTests
 
     <Fact>
     Public Sub ExerciseOneWithOneMistakeIsStillAllRight()
-        Dim form = Begin()
+        Dim form = Begin(Of Plaatjesdictee_1.plaatjesdictee_1)()
         Klik(form, Woorden1, 1)
         Assert.True(form.evaluatiepanel.Visible)
         Assert.True(form.picBlij.Visible)
@@ -198,7 +189,7 @@ Public Class PlaatjesdicteeTests
 
     <Fact>
     Public Sub ExerciseTwoWithTwoMistakesIsProud()
-        Dim form = Begin()
+        Dim form = Begin(Of Plaatjesdictee_1.plaatjesdictee_1)()
         Click(form.mn2)
         Tick(form.Timer100)
         Klik(form, Woorden2, 2)
@@ -209,7 +200,7 @@ Public Class PlaatjesdicteeTests
 
     <Fact>
     Public Sub ThreeTypingMistakesStillPassFourDoNot()
-        Dim form = Begin()
+        Dim form = Begin(Of Plaatjesdictee_1.plaatjesdictee_1)()
         Click(form.mn3)
         Tick(form.Timer100)
         Typ(form, Woorden1, 3)
@@ -226,7 +217,7 @@ Public Class PlaatjesdicteeTests
 
     <Fact>
     Public Sub SoundButtonsTurnTheCorrectionSoundOffAndOn()
-        Dim form = Begin()
+        Dim form = Begin(Of Plaatjesdictee_1.plaatjesdictee_1)()
         Click(form.btAan)
         Assert.True(form.uit.Visible)
         Assert.True(form.btUit.Visible)
@@ -243,14 +234,14 @@ Public Class PlaatjesdicteeTests
 
     <Fact>
     Public Sub ReportStartsRapportT()
-        Dim form = Begin()
+        Dim form = Begin(Of Plaatjesdictee_1.plaatjesdictee_1)()
         Assert.True(StartsOnClick(form.mnRapport, "Rapport-t.exe"))
         form.Close()
     End Sub
 
     <Fact>
     Public Sub WebsiteAndAuthorPanelsOpenAndClose()
-        Dim form = Begin()
+        Dim form = Begin(Of Plaatjesdictee_1.plaatjesdictee_1)()
         Click(form.webstek)
         Assert.True(form.webpanel.Visible)
         Click(form.btCyronoStop)

@@ -9,15 +9,6 @@ Public Class DicteesneeuwTests
     Private ReadOnly Eu As String() = {"scheur", "nieuws", "dreun", "schreeuw", "schuw", "fruit", "thuis", "leuk", "buik", "geur",
         "sluwheid", "wijsneus", "sneeuwde", "nieuwtje", "geeuwen", "huismus", "neusbreuk", "duwde", "fluitje", "ruiker"}
 
-    Private Function Begin() As Dictee_sneeuw.dictee_sneeuw
-        Dim form = Open(Of Dictee_sneeuw.dictee_sneeuw)()
-        form.tbNaam.Text = "Tim"
-        form.tbFam.Text = "Peeters"
-        Click(form.btSluit)
-        Tick(form.Timer100)
-        Return form
-    End Function
-
     ' The tile that the rest of the word starts with ("ij" is one tile).
     Private Function Tegel(form As Dictee_sneeuw.dictee_sneeuw, rest As String) As Control
         Dim beste As Control = Nothing
@@ -98,7 +89,7 @@ Public Class DicteesneeuwTests
 
     <Fact>
     Public Sub EachMenuItemStartsItsExercise()
-        Dim form = Begin()
+        Dim form = Begin(Of Dictee_sneeuw.dictee_sneeuw)()
         Dim menu = {form.mn1, form.mn2, form.mn3, form.mn4, form.mn5, form.mn6, form.mn7, form.mn8, form.mn9}
         Dim teller = {form.lbTel1, form.lbTel2, form.lbTel3, form.lbTel4, form.lbTel5, form.lbTel6, form.lbTel7, form.lbTel8, form.lbTel9}
         Dim eerste = {"leeuw", "druif", "scheur"}
@@ -126,7 +117,7 @@ Public Class DicteesneeuwTests
 
     <Fact>
     Public Sub WrongLetterCountsAMistakeRightLettersFormTheWord()
-        Dim form = Begin()
+        Dim form = Begin(Of Dictee_sneeuw.dictee_sneeuw)()
         Click(form.puz1)
         Tick(form.Timer100)
         Assert.Equal("1", form.lbFout.Text)
@@ -153,7 +144,7 @@ Public Class DicteesneeuwTests
 
     <Fact>
     Public Sub ExerciseOneWithoutMistakesEndsInItsEvaluationAndResult()
-        Dim form = Begin()
+        Dim form = Begin(Of Dictee_sneeuw.dictee_sneeuw)()
         Assert.Equal(Eeuw, Puzzel(form, 0).ToArray())
         Assert.True(form.evaluatiepanel.Visible)
         Assert.True(form.picBlij.Visible)
@@ -170,7 +161,7 @@ Public Class DicteesneeuwTests
 
     <Fact>
     Public Sub LetterExercisesPassWithTwoMistakesNotThree()
-        Dim form = Begin()
+        Dim form = Begin(Of Dictee_sneeuw.dictee_sneeuw)()
         Click(form.mn3)
         Tick(form.Timer100)
         Assert.Equal(Eu, Puzzel(form, 2).ToArray())
@@ -190,7 +181,7 @@ Public Class DicteesneeuwTests
 
     <Fact>
     Public Sub VisualDicteeShowsTheWordMarksAWrongOneAndClearsIt()
-        Dim form = Begin()
+        Dim form = Begin(Of Dictee_sneeuw.dictee_sneeuw)()
         Click(form.mn4)
         Tick(form.Timer100)
         Click(form.btWoord)
@@ -224,7 +215,7 @@ Public Class DicteesneeuwTests
 
     <Fact>
     Public Sub DicteesPassWithThreeMistakesNotFour()
-        Dim form = Begin()
+        Dim form = Begin(Of Dictee_sneeuw.dictee_sneeuw)()
         Click(form.mn4)
         Tick(form.Timer100)
         Dictee(form, Eeuw, True, 3)
@@ -245,7 +236,7 @@ Public Class DicteesneeuwTests
 
     <Fact>
     Public Sub ListeningDicteePlaysEachWordToTheEnd()
-        Dim form = Begin()
+        Dim form = Begin(Of Dictee_sneeuw.dictee_sneeuw)()
         Click(form.mn9)
         Tick(form.Timer100)
         form.woord1.Text = Eu(0)
@@ -272,7 +263,7 @@ Public Class DicteesneeuwTests
 
     <Fact>
     Public Sub SoundButtonsTurnTheCorrectionSoundOffAndOn()
-        Dim form = Begin()
+        Dim form = Begin(Of Dictee_sneeuw.dictee_sneeuw)()
         Click(form.btAan)
         Assert.True(form.uit.Visible)
         Assert.True(form.btUit.Visible)
@@ -289,14 +280,14 @@ Public Class DicteesneeuwTests
 
     <Fact>
     Public Sub ReportStartsRapportT()
-        Dim form = Begin()
+        Dim form = Begin(Of Dictee_sneeuw.dictee_sneeuw)()
         Assert.True(StartsOnClick(form.btRapport, "Rapport-t.exe"))
         form.Close()
     End Sub
 
     <Fact>
     Public Sub WebsiteAuthorAndExplanationPanelsOpenAndClose()
-        Dim form = Begin()
+        Dim form = Begin(Of Dictee_sneeuw.dictee_sneeuw)()
         Click(form.mnWebstek)
         Assert.True(form.webpanel.Visible)
         Click(form.btCyronoStop)

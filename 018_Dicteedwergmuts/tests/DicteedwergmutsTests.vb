@@ -7,15 +7,6 @@ Public Class DicteedwergmutsTests
     Private ReadOnly Woorden1 As String() = {"melk", "fles", "dwerg", "muts", "fiets", "pomp", "fruit", "schaal", "nacht", "rust",
                                              "zwem", "broek", "verf", "kwast", "vilt", "stift", "klets", "praat", "schoon", "schrift"}
 
-    Private Function Begin() As Dictee_dwergmuts.dictee_dwergmuts
-        Dim form = Open(Of Dictee_dwergmuts.dictee_dwergmuts)()
-        form.tbNaam.Text = "Tim"
-        form.tbFam.Text = "Peeters"
-        Click(form.btSluit)
-        Tick(form.Timer100)
-        Return form
-    End Function
-
     Private Sub Kies(form As Dictee_dwergmuts.dictee_dwergmuts, menu As ToolStripMenuItem)
         Click(menu)
         Tick(form.Timer100)
@@ -119,7 +110,7 @@ Public Class DicteedwergmutsTests
 
     <Fact>
     Public Sub EachMenuItemStartsItsSet()
-        Dim form = Begin()
+        Dim form = Begin(Of Dictee_dwergmuts.dictee_dwergmuts)()
         Dim menu = {form.mn1, form.mn2, form.mn3, form.mn4, form.mn5, form.mn6, form.mn7, form.mn8, form.mn9}
         Dim teller = {form.lbTel1, form.lbTel2, form.lbTel3, form.lbTel4, form.lbTel5, form.lbTel6, form.lbTel7, form.lbTel8, form.lbTel9}
         For i As Integer = 0 To 8
@@ -146,7 +137,7 @@ Public Class DicteedwergmutsTests
 
     <Fact>
     Public Sub WrongTileCountsAMistakeRightTilesBuildTheWord()
-        Dim form = Begin()
+        Dim form = Begin(Of Dictee_dwergmuts.dictee_dwergmuts)()
         Click(form.puz1)                                         ' "k", the word starts with "m"
         Tick(form.Timer100)
         Assert.True(form.fout1.Visible)
@@ -183,7 +174,7 @@ Public Class DicteedwergmutsTests
 
     <Fact>
     Public Sub SetOneWithoutMistakesEndsInItsEvaluationAndResult()
-        Dim form = Begin()
+        Dim form = Begin(Of Dictee_dwergmuts.dictee_dwergmuts)()
         Puzzel(form, 0)
         Assert.Equal("100", form.lbTel1.Text)
         Assert.True(form.evaluatiepanel.Visible)
@@ -203,7 +194,7 @@ Public Class DicteedwergmutsTests
 
     <Fact>
     Public Sub LetterSetsPassWithThreeMistakesNotWithFour()
-        Dim form = Begin()
+        Dim form = Begin(Of Dictee_dwergmuts.dictee_dwergmuts)()
         Kies(form, form.mn3)
         Puzzel(form, 3)
         Assert.True(form.picFier.Visible)
@@ -224,7 +215,7 @@ Public Class DicteedwergmutsTests
 
     <Fact>
     Public Sub ShownWordDictationMarksAWrongPartAndCanBeClearedThenRunsToItsResult()
-        Dim form = Begin()
+        Dim form = Begin(Of Dictee_dwergmuts.dictee_dwergmuts)()
         Kies(form, form.mn4)
         Click(form.btWoord)
         Assert.True(form.woord.Visible)
@@ -268,7 +259,7 @@ Public Class DicteedwergmutsTests
 
     <Fact>
     Public Sub DictationSetsPassWithFourMistakesNotWithFive()
-        Dim form = Begin()
+        Dim form = Begin(Of Dictee_dwergmuts.dictee_dwergmuts)()
         Kies(form, form.mn4)
         Dictee(form, form.lbTel4, Woorden1, 4)
         Assert.True(form.picFier.Visible)
@@ -286,7 +277,7 @@ Public Class DicteedwergmutsTests
 
     <Fact>
     Public Sub HeardWordDictationPlaysEachWordAndRunsToItsResult()
-        Dim form = Begin()
+        Dim form = Begin(Of Dictee_dwergmuts.dictee_dwergmuts)()
         Kies(form, form.mn7)
         Assert.EndsWith("melkfles.mp3", form.audio.URL)
         Assert.False(form.btWoord.Visible)
@@ -312,7 +303,7 @@ Public Class DicteedwergmutsTests
 
     <Fact>
     Public Sub SoundButtonsTurnTheCorrectionSoundOffAndOn()
-        Dim form = Begin()
+        Dim form = Begin(Of Dictee_dwergmuts.dictee_dwergmuts)()
         Click(form.btAan)
         Assert.True(form.uit.Visible)
         Assert.True(form.btUit.Visible)
@@ -331,14 +322,14 @@ Public Class DicteedwergmutsTests
 
     <Fact>
     Public Sub ReportStartsRapportT()
-        Dim form = Begin()
+        Dim form = Begin(Of Dictee_dwergmuts.dictee_dwergmuts)()
         Assert.True(StartsOnClick(form.mnRapport, "Rapport-t.exe"))
         form.Close()
     End Sub
 
     <Fact>
     Public Sub WebsiteAuthorAndHelpPanelsOpenAndClose()
-        Dim form = Begin()
+        Dim form = Begin(Of Dictee_dwergmuts.dictee_dwergmuts)()
         Click(form.mnWebstek)
         Assert.True(form.webpanel.Visible)
         Click(form.btCyronoStop)

@@ -2,15 +2,6 @@ Imports Xunit
 
 Public Class HonderdveldTETests
 
-    Private Function Begin() As Honderdveld_TE.honderdveldTE
-        Dim form = Open(Of Honderdveld_TE.honderdveldTE)()
-        form.tbNaam.Text = "Tim"
-        form.tbFam.Text = "Peeters"
-        Click(form.btSluit)
-        Tick(form.Timer100)
-        Return form
-    End Function
-
     ' Plays exercise 2 to its end with this many wrong clicks (lb1) first; the right square is the number in Som1 Som2.
     Private Sub Speel2(form As Honderdveld_TE.honderdveldTE, fouten As Integer)
         Click(form.mn2)
@@ -52,7 +43,7 @@ Public Class HonderdveldTETests
 
     <Fact>
     Public Sub EachMenuItemStartsItsExercise()
-        Dim form = Begin()
+        Dim form = Begin(Of Honderdveld_TE.honderdveldTE)()
         Dim menu = {form.mn1, form.mn2, form.mn3, form.mn4, form.mn5}
         Dim teller = {form.lbTel1, form.lbTel2, form.lbTel3, form.lbTel4, form.lbTel5}
         Dim eerste = {"", "", "35", "21", "32"}
@@ -79,7 +70,7 @@ Public Class HonderdveldTETests
 
     <Fact>
     Public Sub ExerciseOneWrongDigitOffersHelpRightDigitFillsTheSquare()
-        Dim form = Begin()
+        Dim form = Begin(Of Honderdveld_TE.honderdveldTE)()
         Click(form.Klik5)
         Tick(form.Timer100)
         Assert.Equal("1", form.lbFout.Text)
@@ -111,7 +102,7 @@ Public Class HonderdveldTETests
 
     <Fact>
     Public Sub ExerciseThreeTakesTheTensThenTheUnits()
-        Dim form = Begin()
+        Dim form = Begin(Of Honderdveld_TE.honderdveldTE)()
         Click(form.mn3)
         Tick(form.Timer100)
         Click(form.KlikT3)
@@ -139,7 +130,7 @@ Public Class HonderdveldTETests
 
     <Fact>
     Public Sub ExerciseFiveCountsOnByClickingTheSquares()
-        Dim form = Begin()
+        Dim form = Begin(Of Honderdveld_TE.honderdveldTE)()
         Click(form.mn5)
         Tick(form.Timer100)
         Click(form.lb34)
@@ -161,7 +152,7 @@ Public Class HonderdveldTETests
 
     <Fact>
     Public Sub ExerciseTwoWithoutMistakesEndsInItsEvaluationAndResult()
-        Dim form = Begin()
+        Dim form = Begin(Of Honderdveld_TE.honderdveldTE)()
         Speel2(form, 0)
         Assert.Equal("41", form.lbTel2.Text)
         Assert.True(form.evaluatiepanel.Visible)
@@ -179,7 +170,7 @@ Public Class HonderdveldTETests
 
     <Fact>
     Public Sub ThreeMistakesStillPassFourDoNot()
-        Dim form = Begin()
+        Dim form = Begin(Of Honderdveld_TE.honderdveldTE)()
         Speel2(form, 3)
         Assert.True(form.picFier.Visible)
         Assert.Equal("+", LastResult("wiskundepunten.sdf")("voldoende"))
@@ -195,7 +186,7 @@ Public Class HonderdveldTETests
 
     <Fact>
     Public Sub SoundButtonsTurnTheCorrectionSoundOffAndOn()
-        Dim form = Begin()
+        Dim form = Begin(Of Honderdveld_TE.honderdveldTE)()
         Click(form.btAan)
         Assert.True(form.uit.Visible)
         Assert.True(form.btUit.Visible)
@@ -212,14 +203,14 @@ Public Class HonderdveldTETests
 
     <Fact>
     Public Sub ReportStartsRapportW()
-        Dim form = Begin()
+        Dim form = Begin(Of Honderdveld_TE.honderdveldTE)()
         Assert.True(StartsOnClick(form.mnRapport, "Rapport-w.exe"))
         form.Close()
     End Sub
 
     <Fact>
     Public Sub WebsiteAndAuthorPanelsOpenAndClose()
-        Dim form = Begin()
+        Dim form = Begin(Of Honderdveld_TE.honderdveldTE)()
         Click(form.webstek)
         Assert.True(form.webpanel.Visible)
         Assert.Equal(New Point(0, 0), form.webpanel.Location)

@@ -9,15 +9,6 @@ Public Class EnkelDubbel1Tests
     Private Const Sleutel3 As String = "lkoolllkokookklokklo"
     Private Const Sleutel5 As String = "lklklkkoooloklokkloo"
 
-    Private Function Begin() As Enkel_dubbel_1.enkel_dubbel_1
-        Dim form = Open(Of Enkel_dubbel_1.enkel_dubbel_1)()
-        form.tbNaam.Text = "Tim"
-        form.tbFam.Text = "Peeters"
-        Click(form.btSluit)
-        Tick(form.Timer100)
-        Return form
-    End Function
-
     Private Function Vak(form As Enkel_dubbel_1.enkel_dubbel_1, naam As String) As Control
         Return form.Controls.Find(naam, True)(0)
     End Function
@@ -86,7 +77,7 @@ Public Class EnkelDubbel1Tests
 
     <Fact>
     Public Sub EachMenuItemStartsItsExercise()
-        Dim form = Begin()
+        Dim form = Begin(Of Enkel_dubbel_1.enkel_dubbel_1)()
         Dim menu = {form.mn1, form.mn2, form.mn3, form.mn4, form.mn5, form.mn6, form.mn7, form.mn8}
         Dim teller = {form.lbTel1, form.lbTel2, form.lbTel3, form.lbTel4, form.lbTel5, form.lbTel6, form.lbTel7, form.lbTel8}
         Dim paneel = {form.Panel1, form.Panel2, form.Panel1a, form.Panel2, form.Panel1a, form.Panel2, form.Panel3, form.Panel4}
@@ -105,7 +96,7 @@ Public Class EnkelDubbel1Tests
 
     <Fact>
     Public Sub ExerciseOneJudgesTheVowelAndCounts()
-        Dim form = Begin()
+        Dim form = Begin(Of Enkel_dubbel_1.enkel_dubbel_1)()
         Click(form.kk)
         Tick(form.Timer100)
         Assert.Equal("1", form.lbTel1.Text)
@@ -128,7 +119,7 @@ Public Class EnkelDubbel1Tests
 
     <Fact>
     Public Sub ExerciseOneWithoutMistakesEndsInItsEvaluationAndResult()
-        Dim form = Begin()
+        Dim form = Begin(Of Enkel_dubbel_1.enkel_dubbel_1)()
         Speel(form, Sleutel1, 0)
         Assert.True(form.evaluatiepanel.Visible)
         Assert.False(form.Panel1.Visible)
@@ -140,7 +131,7 @@ Public Class EnkelDubbel1Tests
 
     <Fact>
     Public Sub TwoMistakesStillPassThreeDoNot()
-        Dim form = Begin()
+        Dim form = Begin(Of Enkel_dubbel_1.enkel_dubbel_1)()
         Speel(form, Sleutel1, 2)
         Assert.True(form.picFier.Visible)
         Uitslag("1-ENKEL-DUBBEL-1", 20, 2, "+")
@@ -154,7 +145,7 @@ Public Class EnkelDubbel1Tests
 
     <Fact>
     Public Sub ExerciseTwoTakesTenLongThenTenShortVowelWords()
-        Dim form = Begin()
+        Dim form = Begin(Of Enkel_dubbel_1.enkel_dubbel_1)()
         Start(form, form.mn2)
         Antwoord(form, form.lb1x)
         Assert.Equal("1", form.lbFout.Text)
@@ -179,7 +170,7 @@ Public Class EnkelDubbel1Tests
 
     <Fact>
     Public Sub ExercisesFourAndSixTakeThirteenLongThenSevenShortWords()
-        Dim form = Begin()
+        Dim form = Begin(Of Enkel_dubbel_1.enkel_dubbel_1)()
         Start(form, form.mn4)
         Raster(form, 1, 3, 4, 5, 6, 7, 9, 11, 12, 15, 16, 19, 20)
         Assert.Equal("2", form.lbTel4.Text)
@@ -197,7 +188,7 @@ Public Class EnkelDubbel1Tests
 
     <Fact>
     Public Sub ExercisesThreeAndFiveSortShortAndTwoKindsOfLongVowels()
-        Dim form = Begin()
+        Dim form = Begin(Of Enkel_dubbel_1.enkel_dubbel_1)()
         Start(form, form.mn3)
         Antwoord(form, form.lk4)
         Assert.Equal("1", form.lbTel3.Text)
@@ -214,7 +205,7 @@ Public Class EnkelDubbel1Tests
 
     <Fact>
     Public Sub ExerciseSevenPicksTheWordThatFitsEachSentence()
-        Dim form = Begin()
+        Dim form = Begin(Of Enkel_dubbel_1.enkel_dubbel_1)()
         Start(form, form.mn7)
         Antwoord(form, form.woord1)
         Assert.True(form.raad3.Visible)
@@ -233,7 +224,7 @@ Public Class EnkelDubbel1Tests
 
     <Fact>
     Public Sub ExerciseEightFillsInSingleOrDoubleLetters()
-        Dim form = Begin()
+        Dim form = Begin(Of Enkel_dubbel_1.enkel_dubbel_1)()
         Start(form, form.mn8)
         Antwoord(form, form.woord2a)
         Assert.Equal("1", form.lbFout.Text)
@@ -253,7 +244,7 @@ Public Class EnkelDubbel1Tests
 
     <Fact>
     Public Sub SoundButtonsTurnTheCorrectionSoundOffAndOn()
-        Dim form = Begin()
+        Dim form = Begin(Of Enkel_dubbel_1.enkel_dubbel_1)()
         Click(form.btAan)
         Assert.True(form.uit.Visible)
         Assert.True(form.btUit.Visible)
@@ -270,14 +261,14 @@ Public Class EnkelDubbel1Tests
 
     <Fact>
     Public Sub ReportStartsRapportT()
-        Dim form = Begin()
+        Dim form = Begin(Of Enkel_dubbel_1.enkel_dubbel_1)()
         Assert.True(StartsOnClick(form.mnRapport, "Rapport-t.exe"))
         form.Close()
     End Sub
 
     <Fact>
     Public Sub WebsiteAndAuthorPanelsOpenAndClose()
-        Dim form = Begin()
+        Dim form = Begin(Of Enkel_dubbel_1.enkel_dubbel_1)()
         Click(form.mnWebstek)
         Assert.True(form.webpanel.Visible)
         Click(form.btCyronoStop)

@@ -11,15 +11,6 @@ Public Class TTTETTests
     Private Const Cijfers6 As String = "10201080306090107050601030805020504070403020206030204010102030105030404010102020"
     Private Const Cijfers7 As String = "13271482296586147156641238775625534468473325215837294914122534164532443619131824"
 
-    Private Function Begin() As T_T__TE_T.TminT
-        Dim form = Open(Of T_T__TE_T.TminT)()
-        form.tbNaam.Text = "Tim"
-        form.tbFam.Text = "Peeters"
-        Click(form.btSluit)
-        Tick(form.Timer100)
-        Return form
-    End Function
-
     Private Sub Kies(form As T_T__TE_T.TminT, menu As ToolStripMenuItem)
         Click(menu)
         Tick(form.Timer100)
@@ -75,7 +66,7 @@ Public Class TTTETTests
 
     <Fact>
     Public Sub EachMenuItemStartsItsExercise()
-        Dim form = Begin()
+        Dim form = Begin(Of T_T__TE_T.TminT)()
         Dim menu = {form.mn1, form.mn2, form.mn3, form.mn4, form.mn5, form.mn6, form.mn7}
         Dim teller = {form.lbTel1, form.lbTel2, form.lbTel3, form.lbTel4, form.lbTel5, form.lbTel6, form.lbTel7}
         Dim paneel As Panel() = {form.Panel1, form.Panel2a, form.Panel2b, form.Panel2b, form.Panel1, form.Panel3, form.Panel3}
@@ -101,7 +92,7 @@ Public Class TTTETTests
 
     <Fact>
     Public Sub ExerciseOneCountsAWrongTileThenShowsTheRightOneAndTheNextSum()
-        Dim form = Begin()
+        Dim form = Begin(Of T_T__TE_T.TminT)()
         Click(form.lb1)
         Tick(form.Timer100)
         Assert.True(form.fout1.Visible)
@@ -124,7 +115,7 @@ Public Class TTTETTests
 
     <Fact>
     Public Sub ExerciseTwoFillsTheStepsThenTheNextSumFollows()
-        Dim form = Begin()
+        Dim form = Begin(Of T_T__TE_T.TminT)()
         Kies(form, form.mn2)
         ' 5 - 3 = 2, so 50 - 30 = 20, and 50 - 20 = 30
         Toets(form, "3220")
@@ -150,7 +141,7 @@ Public Class TTTETTests
 
     <Fact>
     Public Sub ExerciseFourShowsTheSecondNumberAndTheResultStepByStep()
-        Dim form = Begin()
+        Dim form = Begin(Of T_T__TE_T.TminT)()
         Kies(form, form.mn4)
         Toets(form, "8")
         Assert.False(form.Panel1a2.Visible)
@@ -181,7 +172,7 @@ Public Class TTTETTests
 
     <Fact>
     Public Sub ExerciseSixWritesTheResultBesideTheSumAndHelpsAfterAMistake()
-        Dim form = Begin()
+        Dim form = Begin(Of T_T__TE_T.TminT)()
         Kies(form, form.mn6)
         Click(form.Klik1)
         Tick(form.Timer100)
@@ -204,7 +195,7 @@ Public Class TTTETTests
 
     <Fact>
     Public Sub ExerciseSevenTakesTensThenOnes()
-        Dim form = Begin()
+        Dim form = Begin(Of T_T__TE_T.TminT)()
         Kies(form, form.mn7)
         Toets(form, "13")
         Assert.Equal("13", form.Is01.Text)
@@ -216,7 +207,7 @@ Public Class TTTETTests
 
     <Fact>
     Public Sub ExerciseOneWithoutMistakesEndsInItsEvaluationAndResult()
-        Dim form = Begin()
+        Dim form = Begin(Of T_T__TE_T.TminT)()
         Tegels(form, Tegels1)
         Assert.Equal("22", form.lbTel1.Text)
         Assert.True(form.evaluatiepanel.Visible)
@@ -235,7 +226,7 @@ Public Class TTTETTests
 
     <Fact>
     Public Sub ThreeMistakesStillPassFourDoNot()
-        Dim form = Begin()
+        Dim form = Begin(Of T_T__TE_T.TminT)()
         For i As Integer = 1 To 3
             Click(form.lb5)
             Tick(form.Timer100)
@@ -260,7 +251,7 @@ Public Class TTTETTests
 
     <Fact>
     Public Sub EveryOtherExerciseRunsToItsEvaluation()
-        Dim form = Begin()
+        Dim form = Begin(Of T_T__TE_T.TminT)()
         Dim menu = {form.mn2, form.mn3, form.mn4, form.mn5, form.mn6, form.mn7}
         Dim antwoorden = {Cijfers2, Cijfers3, Cijfers4, "", Cijfers6, Cijfers7}
         For i As Integer = 0 To 5
@@ -279,7 +270,7 @@ Public Class TTTETTests
 
     <Fact>
     Public Sub SoundButtonsTurnTheCorrectionSoundOffAndOn()
-        Dim form = Begin()
+        Dim form = Begin(Of T_T__TE_T.TminT)()
         Click(form.btAan)
         Assert.True(form.uit.Visible)
         Assert.True(form.btUit.Visible)
@@ -296,14 +287,14 @@ Public Class TTTETTests
 
     <Fact>
     Public Sub ReportStartsRapportW()
-        Dim form = Begin()
+        Dim form = Begin(Of T_T__TE_T.TminT)()
         Assert.True(StartsOnClick(form.Rapport, "Rapport-w.exe"))
         form.Close()
     End Sub
 
     <Fact>
     Public Sub WebsiteAndAuthorPanelsOpenAndClose()
-        Dim form = Begin()
+        Dim form = Begin(Of T_T__TE_T.TminT)()
         Click(form.webstek)
         Assert.True(form.webpanel.Visible)
         Click(form.btCyronoStop)

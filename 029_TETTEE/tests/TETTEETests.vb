@@ -11,15 +11,6 @@ Public Class TETTEETests
     Private Const Cijfers5 As String = "2828737337378282484875752929838359598686"
     Private Const Cijfers7 As String = "34525995254367854664498525526693467358943883486636722956499429833892294779882992"
 
-    Private Function Begin() As TE_T__TE_E.TEplusT
-        Dim form = Open(Of TE_T__TE_E.TEplusT)()
-        form.tbNaam.Text = "Tim"
-        form.tbFam.Text = "Peeters"
-        Click(form.btSluit)
-        Tick(form.Timer100)
-        Return form
-    End Function
-
     Private Sub Kies(form As TE_T__TE_E.TEplusT, menu As ToolStripMenuItem)
         Click(menu)
         Tick(form.Timer100)
@@ -75,7 +66,7 @@ Public Class TETTEETests
 
     <Fact>
     Public Sub EachMenuItemStartsItsExercise()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_T__TE_E.TEplusT)()
         Dim menu = {form.mn1, form.mn2, form.mn3, form.mn4, form.mn5, form.mn6, form.mn7}
         Dim teller = {form.lbTel1, form.lbTel2, form.lbTel3, form.lbTel4, form.lbTel5, form.lbTel6, form.lbTel7}
         Dim paneel As Panel() = {form.Panel1, form.Panel2a, form.Panel2b, form.Panel2c, form.Panel2c, form.Panel1, form.Panel3}
@@ -103,7 +94,7 @@ Public Class TETTEETests
 
     <Fact>
     Public Sub ExerciseOneCountsAWrongSumThenShowsTheRightOneAndTheNextSum()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_T__TE_E.TEplusT)()
         Click(form.lb1)
         Tick(form.Timer100)
         Assert.True(form.fout1.Visible)
@@ -126,7 +117,7 @@ Public Class TETTEETests
 
     <Fact>
     Public Sub ExerciseTwoFillsTheThreeRowsThenTheNextSumFollows()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_T__TE_E.TEplusT)()
         Kies(form, form.mn2)
         ' 3 + 5 = 8, so 23 + 5 = 28, and also 25 + 3 = 28
         Toets(form, "582")
@@ -153,7 +144,7 @@ Public Class TETTEETests
 
     <Fact>
     Public Sub ExerciseThreeShowsTheSecondNumberAndTheResultStepByStep()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_T__TE_E.TEplusT)()
         Kies(form, form.mn3)
         Toets(form, "4")
         Assert.False(form.Panel1a2.Visible)
@@ -190,7 +181,7 @@ Public Class TETTEETests
 
     <Fact>
     Public Sub ExerciseFourAsksTheTensOrOnesThenTheNextSum()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_T__TE_E.TEplusT)()
         Kies(form, form.mn4)
         Toets(form, "19279")
         Assert.Equal("19", form.somT1d.Text & form.somE1d.Text)
@@ -210,7 +201,7 @@ Public Class TETTEETests
 
     <Fact>
     Public Sub ExerciseFiveShowsEachSumWhenTheOneAboveIsDone()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_T__TE_E.TEplusT)()
         Kies(form, form.mn5)
         Toets(form, "2")
         Assert.Equal("", form.T3d.Text)
@@ -231,7 +222,7 @@ Public Class TETTEETests
 
     <Fact>
     Public Sub ExerciseSevenTakesTensThenOnesAndHelpsAfterAMistake()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_T__TE_E.TEplusT)()
         Kies(form, form.mn7)
         Toets(form, "3")
         Assert.Equal("3", form.tien.Text)
@@ -254,7 +245,7 @@ Public Class TETTEETests
 
     <Fact>
     Public Sub ExerciseOneWithoutMistakesEndsInItsEvaluationAndResult()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_T__TE_E.TEplusT)()
         Sommen(form, Sommen1)
         Assert.Equal("100", form.lbTel1.Text)
         Assert.True(form.evaluatiepanel.Visible)
@@ -273,7 +264,7 @@ Public Class TETTEETests
 
     <Fact>
     Public Sub ThreeMistakesStillPassFourDoNot()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_T__TE_E.TEplusT)()
         For i As Integer = 1 To 3
             Click(form.lb1)
             Tick(form.Timer100)
@@ -298,7 +289,7 @@ Public Class TETTEETests
 
     <Fact>
     Public Sub EveryOtherExerciseRunsToItsEvaluation()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_T__TE_E.TEplusT)()
         Dim menu = {form.mn2, form.mn3, form.mn4, form.mn5, form.mn6, form.mn7}
         Dim antwoorden = {Cijfers2, Cijfers3, Cijfers4, Cijfers5, "", Cijfers7}
         For i As Integer = 0 To 5
@@ -316,7 +307,7 @@ Public Class TETTEETests
 
     <Fact>
     Public Sub SoundButtonsTurnTheCorrectionSoundOffAndOn()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_T__TE_E.TEplusT)()
         Click(form.btAan)
         Assert.True(form.uit.Visible)
         Assert.True(form.btUit.Visible)
@@ -333,14 +324,14 @@ Public Class TETTEETests
 
     <Fact>
     Public Sub ReportStartsRapportW()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_T__TE_E.TEplusT)()
         Assert.True(StartsOnClick(form.Rapport, "Rapport-w.exe"))
         form.Close()
     End Sub
 
     <Fact>
     Public Sub WebsiteAndAuthorPanelsOpenAndClose()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_T__TE_E.TEplusT)()
         Click(form.webstek)
         Assert.True(form.webpanel.Visible)
         Click(form.btCyronoStop)

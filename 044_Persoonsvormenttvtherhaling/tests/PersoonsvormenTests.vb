@@ -10,15 +10,6 @@ Public Class PersoonsvormenTests
         New Integer() {2, 5, 6, 9, 10, 14, 15, 16, 19, 20},
         New Integer() {1, 3, 4, 7, 8, 11, 12, 13, 17, 18}}
 
-    Private Function Begin() As persoonsvormen
-        Dim form = Open(Of persoonsvormen)()
-        form.tbNaam.Text = "Tim"
-        form.tbFam.Text = "Peeters"
-        Click(form.btSluit)
-        Tick(form.Timer100)
-        Return form
-    End Function
-
     ' One answer as the program takes it: the click, Timer100 scores it, Timer2000 shows the next step.
     Private Sub Antwoord(form As persoonsvormen, target As Object)
         Click(target)
@@ -63,7 +54,7 @@ Public Class PersoonsvormenTests
 
     <Fact>
     Public Sub EachMenuItemStartsItsExercise()
-        Dim form = Begin()
+        Dim form = Begin(Of persoonsvormen)()
         Dim menu = {form.mn1, form.mn2, form.mn3, form.mn4, form.mn5, form.mn6, form.mn7}
         Dim teller = {form.lbTel1, form.lbTel2, form.lbTel3, form.lbTel4, form.lbTel5, form.lbTel6, form.lbTel7}
         Dim eerste = {"brandden", "rustten", "fietst", "liep", "houdt", "brandden", "rustten"}
@@ -94,7 +85,7 @@ Public Class PersoonsvormenTests
 
     <Fact>
     Public Sub ClickingBesideThePvAsksTheQuestionClickingItShowsTheNextSentence()
-        Dim form = Begin()
+        Dim form = Begin(Of persoonsvormen)()
         Click(form.lb1)
         Tick(form.Timer100)
         Assert.Equal("1", form.lbFout.Text)
@@ -125,7 +116,7 @@ Public Class PersoonsvormenTests
 
     <Fact>
     Public Sub SortingTakesOnlyTheTenseAskedThenTheOther()
-        Dim form = Begin()
+        Dim form = Begin(Of persoonsvormen)()
         Click(form.mn3)
         Tick(form.Timer100)
         Antwoord(form, form.lb2y)
@@ -147,7 +138,7 @@ Public Class PersoonsvormenTests
 
     <Fact>
     Public Sub TypingAWrongPvShowsItsPartsRightOneGoesToTheNextBox()
-        Dim form = Begin()
+        Dim form = Begin(Of persoonsvormen)()
         Click(form.mn6)
         Tick(form.Timer100)
         Assert.Equal("branden", form.infinitief.Text)
@@ -178,7 +169,7 @@ Public Class PersoonsvormenTests
 
     <Fact>
     Public Sub ExerciseThreeWithoutMistakesEndsInItsEvaluationAndResult()
-        Dim form = Begin()
+        Dim form = Begin(Of persoonsvormen)()
         Speel3(form, 0)
         Assert.Equal("5", form.lbTel3.Text)
         Assert.True(form.evaluatiepanel.Visible)
@@ -196,7 +187,7 @@ Public Class PersoonsvormenTests
 
     <Fact>
     Public Sub FourMistakesStillPassFiveDoNot()
-        Dim form = Begin()
+        Dim form = Begin(Of persoonsvormen)()
         Speel3(form, 4)
         Assert.True(form.picFier.Visible)
         Assert.Equal("+", LastResult("taalpunten.sdf")("voldoende"))
@@ -211,14 +202,14 @@ Public Class PersoonsvormenTests
 
     <Fact>
     Public Sub ReportStartsTheTaalReport()
-        Dim form = Begin()
+        Dim form = Begin(Of persoonsvormen)()
         Assert.True(StartsOnClick(form.Rapport, "Rapport-t.exe"))
         form.Close()
     End Sub
 
     <Fact>
     Public Sub WebsiteAuthorAndExplanationPanelsOpenAndClose()
-        Dim form = Begin()
+        Dim form = Begin(Of persoonsvormen)()
         Click(form.mnWebstek)
         Assert.True(form.webpanel.Visible)
         Click(form.btCyronoStop)
@@ -243,7 +234,7 @@ Public Class PersoonsvormenTests
 
     <Fact>
     Public Sub CorrectionSoundOffAndOnAgain()
-        Dim form = Begin()
+        Dim form = Begin(Of persoonsvormen)()
         Click(form.lb1)
         Tick(form.Timer100)
         Assert.Equal("C:\Cyrono-cd\Geluiden\Media\fout4.wav", form.audio.URL)

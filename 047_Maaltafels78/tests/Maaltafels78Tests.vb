@@ -6,15 +6,6 @@ Public Class Maaltafels78Tests
     ' Exercise 1, in its order of items (2, 4, 8, 0, 3, 9, 6, 1, 10, 5 times 7): the product tile, then the result tile.
     Private ReadOnly Paren1 As Integer(,) = {{3, 18}, {5, 16}, {8, 13}, {1, 20}, {4, 17}, {9, 12}, {7, 14}, {2, 19}, {10, 11}, {6, 15}}
 
-    Private Function Begin() As Maaltafels_7_8.maaltafels_7_8
-        Dim form = Open(Of Maaltafels_7_8.maaltafels_7_8)()
-        form.tbNaam.Text = "Tim"
-        form.tbFam.Text = "Peeters"
-        Click(form.btSluit)
-        Tick(form.Timer100)
-        Return form
-    End Function
-
     Private Sub Tegel(form As Maaltafels_7_8.maaltafels_7_8, n As Integer)
         Click(form.Panel1.Controls("lb" & n & "b"))
         Tick(form.Timer100)
@@ -57,7 +48,7 @@ Public Class Maaltafels78Tests
 
     <Fact>
     Public Sub EachMenuItemStartsItsExercise()
-        Dim form = Begin()
+        Dim form = Begin(Of Maaltafels_7_8.maaltafels_7_8)()
         Dim menu = {form.mn1, form.mn2, form.mn3, form.mn4, form.mn5, form.mn6, form.mn7, form.mn8, form.mn9, form.mn10}
         Dim teller = {form.lbTel1, form.lbTel2, form.lbTel3, form.lbTel4, form.lbTel5, form.lbTel6, form.lbTel7, form.lbTel8, form.lbTel9, form.lbTel10}
         Dim eerste = {"2 x 7", "2 x 8", "3 x 7", "4 x 7", "7 x 7", "9 x 7", "7 x 7", "9 x 8", "8 x 8", "8 x 2"}
@@ -89,7 +80,7 @@ Public Class Maaltafels78Tests
 
     <Fact>
     Public Sub ExerciseOnePairsTheProductThenItsResult()
-        Dim form = Begin()
+        Dim form = Begin(Of Maaltafels_7_8.maaltafels_7_8)()
         Tegel(form, 1)
         Assert.Equal("1", form.lbTel1.Text)
         Assert.Equal("1", form.lbFout.Text)
@@ -118,7 +109,7 @@ Public Class Maaltafels78Tests
 
     <Fact>
     Public Sub ExerciseOneWithoutMistakesEndsInItsEvaluationAndResult()
-        Dim form = Begin()
+        Dim form = Begin(Of Maaltafels_7_8.maaltafels_7_8)()
         Speel1(form, 0)
         Assert.Equal("100", form.lbTel1.Text)
         Assert.True(form.evaluatiepanel.Visible)
@@ -136,7 +127,7 @@ Public Class Maaltafels78Tests
 
     <Fact>
     Public Sub TwoMistakesStillPassThreeDoNot()
-        Dim form = Begin()
+        Dim form = Begin(Of Maaltafels_7_8.maaltafels_7_8)()
         Speel1(form, 2)
         Assert.True(form.picFier.Visible)
         Assert.Equal("+", LastResult("wiskundepunten.sdf")("voldoende"))
@@ -152,7 +143,7 @@ Public Class Maaltafels78Tests
 
     <Fact>
     Public Sub ExerciseThreeChecksEachTypedStepOfOneGroupMore()
-        Dim form = Begin()
+        Dim form = Begin(Of Maaltafels_7_8.maaltafels_7_8)()
         Click(form.mn3)
         Tick(form.Timer100)
         form.fac5.Text = "3"
@@ -179,7 +170,7 @@ Public Class Maaltafels78Tests
 
     <Fact>
     Public Sub NumberExercisesTakeTheWholeProductOrItsDigits()
-        Dim form = Begin()
+        Dim form = Begin(Of Maaltafels_7_8.maaltafels_7_8)()
         Click(form.mn6)
         Tick(form.Timer100)
         Click(form.Klik5)
@@ -208,7 +199,7 @@ Public Class Maaltafels78Tests
 
     <Fact>
     Public Sub SoundButtonsTurnTheCorrectionSoundOffAndOn()
-        Dim form = Begin()
+        Dim form = Begin(Of Maaltafels_7_8.maaltafels_7_8)()
         Click(form.btAan)
         Assert.True(form.uit.Visible)
         Assert.True(form.btUit.Visible)
@@ -223,14 +214,14 @@ Public Class Maaltafels78Tests
 
     <Fact>
     Public Sub ReportStartsRapportW()
-        Dim form = Begin()
+        Dim form = Begin(Of Maaltafels_7_8.maaltafels_7_8)()
         Assert.True(StartsOnClick(form.Rapport, "Rapport-w.exe"))
         form.Close()
     End Sub
 
     <Fact>
     Public Sub WebsiteAndAuthorPanelsOpenAndClose()
-        Dim form = Begin()
+        Dim form = Begin(Of Maaltafels_7_8.maaltafels_7_8)()
         Click(form.webstek)
         Assert.True(form.webpanel.Visible)
         Click(form.btCyronoStop)

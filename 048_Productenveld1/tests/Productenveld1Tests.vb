@@ -7,15 +7,6 @@ Public Class Productenveld1Tests
     Private Const Reeks1 As String = "51015202530354045505101520253035404550102030405060708090100102030405060708090100"
     Private Const Reeks7 As String = "202060609090101035354545141428285656151521214040636320202828254910063425635492542"
 
-    Private Function Begin() As Productenveld_1.productenveld_1
-        Dim form = Open(Of Productenveld_1.productenveld_1)()
-        form.tbNaam.Text = "Tim"
-        form.tbFam.Text = "Peeters"
-        Click(form.btSluit)
-        Tick(form.Timer100)
-        Return form
-    End Function
-
     ' A click on a digit, then the timers as they run out: the feedback, the next step and, at the end, the evaluation.
     Private Sub Toets(form As Productenveld_1.productenveld_1, cijfer As Char)
         Click(form.Klik.Controls("Klik" & cijfer))
@@ -59,7 +50,7 @@ Public Class Productenveld1Tests
 
     <Fact>
     Public Sub EachMenuItemStartsItsExercise()
-        Dim form = Begin()
+        Dim form = Begin(Of Productenveld_1.productenveld_1)()
         Dim menu = {form.mn1, form.mn2, form.mn3, form.mn4, form.mn5, form.mn6, form.mn7}
         Dim teller = {form.lbTel1, form.lbTel2, form.lbTel3, form.lbTel4, form.lbTel5, form.lbTel6, form.lbTel7}
         ' the first product: 1 x 5, 1 x 4, 1 x 3, 1 x 7; then 3 x 2, 2 x 3, 2 x 10 are asked beside the field
@@ -91,7 +82,7 @@ Public Class Productenveld1Tests
 
     <Fact>
     Public Sub WrongDigitCountsAMistakeRightDigitsFormTheProduct()
-        Dim form = Begin()
+        Dim form = Begin(Of Productenveld_1.productenveld_1)()
         Click(form.Klik3)
         Tick(form.Timer100)
         Assert.True(form.fout1.Visible)
@@ -135,7 +126,7 @@ Public Class Productenveld1Tests
 
     <Fact>
     Public Sub SevenIsNoRightDigitForEight()
-        Dim form = Begin()
+        Dim form = Begin(Of Productenveld_1.productenveld_1)()
         Click(form.mn2)
         Tick(form.Timer100)
         Toets(form, "4"c)
@@ -153,7 +144,7 @@ Public Class Productenveld1Tests
 
     <Fact>
     Public Sub ExerciseSevenWithoutMistakesEndsInItsEvaluationAndResult()
-        Dim form = Begin()
+        Dim form = Begin(Of Productenveld_1.productenveld_1)()
         Click(form.mn7)
         Tick(form.Timer100)
         Speel(form, Reeks7, 0)
@@ -174,7 +165,7 @@ Public Class Productenveld1Tests
 
     <Fact>
     Public Sub ThreeMistakesStillPassFourDoNot()
-        Dim form = Begin()
+        Dim form = Begin(Of Productenveld_1.productenveld_1)()
         Speel(form, Reeks1, 3)
         Assert.Equal("120", form.lbTel1.Text)
         Assert.True(form.evaluatiepanel.Visible)
@@ -202,7 +193,7 @@ Public Class Productenveld1Tests
 
     <Fact>
     Public Sub SoundOffKeepsTheAnswersSilent()
-        Dim form = Begin()
+        Dim form = Begin(Of Productenveld_1.productenveld_1)()
         Click(form.btAan)
         Assert.False(form.aan.Visible)
         Assert.True(form.uit.Visible)
@@ -219,14 +210,14 @@ Public Class Productenveld1Tests
 
     <Fact>
     Public Sub ReportStartsRapportW()
-        Dim form = Begin()
+        Dim form = Begin(Of Productenveld_1.productenveld_1)()
         Assert.True(StartsOnClick(form.Rapport, "Rapport-w.exe"))
         form.Close()
     End Sub
 
     <Fact>
     Public Sub WebsiteAndAuthorPanelsOpenAndClose()
-        Dim form = Begin()
+        Dim form = Begin(Of Productenveld_1.productenveld_1)()
         Click(form.webstek)
         Assert.True(form.webpanel.Visible)
         Click(form.btCyronoStop)

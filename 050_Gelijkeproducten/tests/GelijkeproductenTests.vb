@@ -24,15 +24,6 @@ Public Class GelijkeproductenTests
                 form.Klik8, form.Klik9, form.klik10, form.klik11, form.klik12}
     End Function
 
-    Private Function Begin() As Gelijke_producten.gelijke_producten
-        Dim form = Open(Of Gelijke_producten.gelijke_producten)()
-        form.tbNaam.Text = "Tim"
-        form.tbFam.Text = "Peeters"
-        Click(form.btSluit)
-        Tick(form.Timer100)
-        Return form
-    End Function
-
     ' One answer as the program takes it: the click, the 10 ms timer, then the 1.5 s timer.
     Private Sub Antwoord(form As Gelijke_producten.gelijke_producten, knop As Integer)
         Click(Knoppen(form)(knop))
@@ -74,7 +65,7 @@ Public Class GelijkeproductenTests
 
     <Fact>
     Public Sub EachMenuItemStartsItsSeries()
-        Dim form = Begin()
+        Dim form = Begin(Of Gelijke_producten.gelijke_producten)()
         Click(form.mn2)
         Tick(form.Timer100)
         Assert.Equal("1", form.lbTel2.Text)
@@ -110,7 +101,7 @@ Public Class GelijkeproductenTests
 
     <Fact>
     Public Sub WrongProductCountsAMistakeRightProductMovesOn()
-        Dim form = Begin()
+        Dim form = Begin(Of Gelijke_producten.gelijke_producten)()
         Click(form.Klik0)
         Tick(form.Timer100)
         Assert.Equal("1", form.lbTel1.Text)
@@ -135,7 +126,7 @@ Public Class GelijkeproductenTests
 
     <Fact>
     Public Sub EachSeriesPlaysToItsEvaluationAndResult()
-        Dim form = Begin()
+        Dim form = Begin(Of Gelijke_producten.gelijke_producten)()
         Dim menu = {form.mn1, form.mn2, form.mn3, form.mn4, form.mn5}
         Dim reeksen = {Reeks1, Reeks2, Reeks3, Reeks3, Reeks5}
         For i As Integer = 0 To 4
@@ -158,7 +149,7 @@ Public Class GelijkeproductenTests
 
     <Fact>
     Public Sub FourMistakesStillPassFiveDoNot()
-        Dim form = Begin()
+        Dim form = Begin(Of Gelijke_producten.gelijke_producten)()
         Speel(form, Reeks1, 4)
         Assert.True(form.picFier.Visible)
         Assert.Equal("+", LastResult("wiskundepunten.sdf")("voldoende"))
@@ -175,7 +166,7 @@ Public Class GelijkeproductenTests
 
     <Fact>
     Public Sub SoundButtonsTurnTheCorrectionSoundOffAndOn()
-        Dim form = Begin()
+        Dim form = Begin(Of Gelijke_producten.gelijke_producten)()
         Click(form.btAan)
         Assert.True(form.uit.Visible)
         Assert.True(form.btUit.Visible)
@@ -192,14 +183,14 @@ Public Class GelijkeproductenTests
 
     <Fact>
     Public Sub ReportStartsRapportW()
-        Dim form = Begin()
+        Dim form = Begin(Of Gelijke_producten.gelijke_producten)()
         Assert.True(StartsOnClick(form.Rapport, "Rapport-w.exe"))
         form.Close()
     End Sub
 
     <Fact>
     Public Sub WebsiteAndAuthorPanelsOpenAndClose()
-        Dim form = Begin()
+        Dim form = Begin(Of Gelijke_producten.gelijke_producten)()
         Click(form.mnWebstek)
         Assert.True(form.webpanel.Visible)
         Click(form.btCyronoStop)

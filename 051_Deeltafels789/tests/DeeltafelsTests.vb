@@ -3,15 +3,6 @@ Imports Xunit
 
 Public Class DeeltafelsTests
 
-    Private Function Begin() As deeltafels_7
-        Dim form = Open(Of deeltafels_7)()
-        form.tbNaam.Text = "Tim"
-        form.tbFam.Text = "Peeters"
-        Click(form.btSluit)
-        Tick(form.Timer100)
-        Return form
-    End Function
-
     Private Function Ctl(form As deeltafels_7, name As String) As Control
         Return form.Controls.Find(name, True)(0)
     End Function
@@ -82,7 +73,7 @@ Public Class DeeltafelsTests
 
     <Fact>
     Public Sub EachMenuItemStartsItsSheet()
-        Dim form = Begin()
+        Dim form = Begin(Of deeltafels_7)()
         Dim taken = {"21 : 7", "21 : 7", "16 : 8", "16 : 8", "18 : 9", "18 : 9", "14 : 7", "14 : ? = 2"}
         For blad As Integer = 1 To 8
             Click(Menu(form, blad))
@@ -104,7 +95,7 @@ Public Class DeeltafelsTests
 
     <Fact>
     Public Sub MatchingSheetCountsAWrongTileAndShowsTheSumsForTheRightOne()
-        Dim form = Begin()
+        Dim form = Begin(Of deeltafels_7)()
         Click(form.lb1b)
         Tick(form.Timer100)
         Assert.Equal("1", form.lbTel1.Text)
@@ -129,7 +120,7 @@ Public Class DeeltafelsTests
 
     <Fact>
     Public Sub QuotientSheetCountsAWrongButtonAndMarksTheRightOne()
-        Dim form = Begin()
+        Dim form = Begin(Of deeltafels_7)()
         Click(form.mn2)
         Tick(form.Timer100)
         Click(form.Klik1)
@@ -153,7 +144,7 @@ Public Class DeeltafelsTests
 
     <Fact>
     Public Sub DivisorSheetTakesOnlyTheDivisor()
-        Dim form = Begin()
+        Dim form = Begin(Of deeltafels_7)()
         Speel(form, 8, 0, 19)
         Assert.Equal("54 : ? = 6", form.lb20.Text.Trim())
         Click(form.Klik0)
@@ -181,7 +172,7 @@ Public Class DeeltafelsTests
     <InlineData(7)>
     <InlineData(8)>
     Public Sub EverySheetPlaysToItsEvaluationAndResult(blad As Integer)
-        Dim form = Begin()
+        Dim form = Begin(Of deeltafels_7)()
         Speel(form, blad, 0)
         Assert.Equal("100", Ctl(form, "lbTel" & blad).Text)
         Assert.True(form.evaluatiepanel.Visible)
@@ -199,7 +190,7 @@ Public Class DeeltafelsTests
 
     <Fact>
     Public Sub ThreeMistakesStillPassFourDoNotAndFourOnTheLongSheets()
-        Dim form = Begin()
+        Dim form = Begin(Of deeltafels_7)()
         Dim beeld = {form.picBlij, form.picFier, form.picFier, form.picSip}
         For fouten As Integer = 1 To 4
             Speel(form, 1, fouten)
@@ -222,7 +213,7 @@ Public Class DeeltafelsTests
 
     <Fact>
     Public Sub SoundButtonsTurnTheCorrectionSoundOffAndOn()
-        Dim form = Begin()
+        Dim form = Begin(Of deeltafels_7)()
         Click(form.btAan)
         Assert.True(form.uit.Visible)
         Assert.True(form.btUit.Visible)
@@ -239,14 +230,14 @@ Public Class DeeltafelsTests
 
     <Fact>
     Public Sub ReportStartsRapportW()
-        Dim form = Begin()
+        Dim form = Begin(Of deeltafels_7)()
         Assert.True(StartsOnClick(form.Rapport, "Rapport-w.exe"))
         form.Close()
     End Sub
 
     <Fact>
     Public Sub WebsiteAndAuthorPanelsOpenAndClose()
-        Dim form = Begin()
+        Dim form = Begin(Of deeltafels_7)()
         Click(form.webstek)
         Assert.True(form.webpanel.Visible)
         Click(form.btCyronoStop)

@@ -7,15 +7,6 @@ Public Class Deeltallenveld1Tests
     Private Const Reeks1 As String = "4040707010105050808030301001020209090606020205050353515154545303010102535554040"
     Private Const Reeks4 As String = "1863183648684886246424465469549630653056122612624267427648684886244624643666661"
 
-    Private Function Begin() As Deeltallenveld_1.deeltallenveld_1
-        Dim form = Open(Of Deeltallenveld_1.deeltallenveld_1)()
-        form.tbNaam.Text = "Tim"
-        form.tbFam.Text = "Peeters"
-        Click(form.btSluit)
-        Tick(form.Timer100)
-        Return form
-    End Function
-
     Private Sub Toets(form As Deeltallenveld_1.deeltallenveld_1, cijfer As Char)
         Click(form.Klik.Controls("Klik" & cijfer))
         Tick(form.Timer100)
@@ -56,7 +47,7 @@ Public Class Deeltallenveld1Tests
 
     <Fact>
     Public Sub EachMenuItemStartsItsExercise()
-        Dim form = Begin()
+        Dim form = Begin(Of Deeltallenveld_1.deeltallenveld_1)()
         Dim menu = {form.mn1, form.mn2, form.mn3, form.mn4, form.mn5, form.mn6, form.mn7}
         Dim teller = {form.lbTel1, form.lbTel2, form.lbTel3, form.lbTel4, form.lbTel5, form.lbTel6, form.lbTel7}
         ' the first cell: 40 = 4 x 10, 6 = 3 x 2, 5 = 5 x 1, then 18 = 3 x 6, 21 = 3 x 7, 24 = 3 x 8, 27 = 3 x 9
@@ -88,7 +79,7 @@ Public Class Deeltallenveld1Tests
 
     <Fact>
     Public Sub WrongDigitCountsAMistakeRightDigitsFormTheDividend()
-        Dim form = Begin()
+        Dim form = Begin(Of Deeltallenveld_1.deeltallenveld_1)()
         Click(form.Klik7)
         Tick(form.Timer100)
         Assert.True(form.fout1.Visible)
@@ -125,7 +116,7 @@ Public Class Deeltallenveld1Tests
 
     <Fact>
     Public Sub TwentyStartsWithTwoNotThree()
-        Dim form = Begin()
+        Dim form = Begin(Of Deeltallenveld_1.deeltallenveld_1)()
         For Each cijfer In Reeks1.Substring(0, 29)
             Toets(form, cijfer)
         Next
@@ -144,7 +135,7 @@ Public Class Deeltallenveld1Tests
 
     <Fact>
     Public Sub ExerciseFourShowsTheProductAndTheReverseDivision()
-        Dim form = Begin()
+        Dim form = Begin(Of Deeltallenveld_1.deeltallenveld_1)()
         Click(form.mn4)
         Tick(form.Timer100)
         For Each cijfer In "18"
@@ -180,7 +171,7 @@ Public Class Deeltallenveld1Tests
 
     <Fact>
     Public Sub ExerciseFourWithoutMistakesEndsInItsEvaluationAndResult()
-        Dim form = Begin()
+        Dim form = Begin(Of Deeltallenveld_1.deeltallenveld_1)()
         Click(form.mn4)
         Tick(form.Timer100)
         Speel(form, Reeks4, 0)
@@ -200,7 +191,7 @@ Public Class Deeltallenveld1Tests
 
     <Fact>
     Public Sub ThreeMistakesStillPassFourDoNot()
-        Dim form = Begin()
+        Dim form = Begin(Of Deeltallenveld_1.deeltallenveld_1)()
         Speel(form, Reeks1, 3)
         Assert.Equal("120", form.lbTel1.Text)
         Assert.True(form.picFier.Visible)
@@ -224,7 +215,7 @@ Public Class Deeltallenveld1Tests
 
     <Fact>
     Public Sub SoundOffKeepsTheAnswersSilent()
-        Dim form = Begin()
+        Dim form = Begin(Of Deeltallenveld_1.deeltallenveld_1)()
         Click(form.btAan)
         Assert.False(form.aan.Visible)
         Assert.True(form.btUit.Visible)
@@ -239,14 +230,14 @@ Public Class Deeltallenveld1Tests
 
     <Fact>
     Public Sub ReportStartsRapportW()
-        Dim form = Begin()
+        Dim form = Begin(Of Deeltallenveld_1.deeltallenveld_1)()
         Assert.True(StartsOnClick(form.Rapport, "Rapport-w.exe"))
         form.Close()
     End Sub
 
     <Fact>
     Public Sub WebsiteAndAuthorPanelsOpenAndClose()
-        Dim form = Begin()
+        Dim form = Begin(Of Deeltallenveld_1.deeltallenveld_1)()
         Click(form.webstek)
         Assert.True(form.webpanel.Visible)
         Click(form.btCyronoStop)

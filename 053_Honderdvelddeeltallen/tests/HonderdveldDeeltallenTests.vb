@@ -6,15 +6,6 @@ Public Class HonderdveldDeeltallenTests
     Private ReadOnly Deler As Integer() = {1, 5, 2, 6}
     Private ReadOnly Rest As Integer() = {0, 0, 1, 3}
 
-    Private Function Begin() As Honderdveld_deeltallen.honderdveld_deeltallen
-        Dim form = Open(Of Honderdveld_deeltallen.honderdveld_deeltallen)()
-        form.tbNaam.Text = "Tim"
-        form.tbFam.Text = "Peeters"
-        Click(form.btSluit)
-        Tick(form.Timer100)
-        Return form
-    End Function
-
     Private Function Cel(form As Honderdveld_deeltallen.honderdveld_deeltallen, n As Integer) As Label
         Return CType(form.Panel2a.Controls("lb" & n), Label)
     End Function
@@ -73,7 +64,7 @@ Public Class HonderdveldDeeltallenTests
 
     <Fact>
     Public Sub EachMenuItemStartsItsSet()
-        Dim form = Begin()
+        Dim form = Begin(Of Honderdveld_deeltallen.honderdveld_deeltallen)()
         Dim menu = {form.mn1, form.mn2, form.mn3, form.mn4}
         Dim teller = {form.lbTel1, form.lbTel2, form.lbTel3, form.lbTel4}
         Dim taak = {"je precies door 2 kan delen", "je precies door 6 kan delen", "1 als rest hebben als je ze door 3 deelt", "3 als rest hebben als je ze door 7 deelt"}
@@ -94,7 +85,7 @@ Public Class HonderdveldDeeltallenTests
 
     <Fact>
     Public Sub RightAndWrongClicksAreCountedWithTheirFeedback()
-        Dim form = Begin()
+        Dim form = Begin(Of Honderdveld_deeltallen.honderdveld_deeltallen)()
         Klik(form, 3)
         Assert.True(form.fout1.Visible)
         Assert.True(form.lbRaad0.Visible)
@@ -128,7 +119,7 @@ Public Class HonderdveldDeeltallenTests
 
     <Fact>
     Public Sub AtTheRoundsPointsTheMultiplesAreClearedInOrderThenTheNextRoundStarts()
-        Dim form = Begin()
+        Dim form = Begin(Of Honderdveld_deeltallen.honderdveld_deeltallen)()
         Kies(form, 0, 1)
         Assert.Equal("", Cel(form, 11).Text)
         Assert.Equal("12", Cel(form, 12).Text)
@@ -152,7 +143,7 @@ Public Class HonderdveldDeeltallenTests
 
     <Fact>
     Public Sub EachSetPlayedWithoutMistakesEndsInItsEvaluationAndResult()
-        Dim form = Begin()
+        Dim form = Begin(Of Honderdveld_deeltallen.honderdveld_deeltallen)()
         Dim menu = {form.mn1, form.mn2, form.mn3, form.mn4}
         For rij As Integer = 0 To 3
             Click(menu(rij))
@@ -173,7 +164,7 @@ Public Class HonderdveldDeeltallenTests
 
     <Fact>
     Public Sub ThreeMistakesStillPassFourDoNot()
-        Dim form = Begin()
+        Dim form = Begin(Of Honderdveld_deeltallen.honderdveld_deeltallen)()
         Speel(form, 0, 3)
         Assert.True(form.picFier.Visible)
         Assert.Equal("+", LastResult("wiskundepunten.sdf")("voldoende"))
@@ -190,7 +181,7 @@ Public Class HonderdveldDeeltallenTests
 
     <Fact>
     Public Sub SoundButtonsTurnTheCorrectionSoundOffAndOn()
-        Dim form = Begin()
+        Dim form = Begin(Of Honderdveld_deeltallen.honderdveld_deeltallen)()
         Click(form.btAan)
         Assert.True(form.uit.Visible)
         Assert.True(form.btUit.Visible)
@@ -207,14 +198,14 @@ Public Class HonderdveldDeeltallenTests
 
     <Fact>
     Public Sub ReportStartsRapportW()
-        Dim form = Begin()
+        Dim form = Begin(Of Honderdveld_deeltallen.honderdveld_deeltallen)()
         Assert.True(StartsOnClick(form.Rapport, "Rapport-w.exe"))
         form.Close()
     End Sub
 
     <Fact>
     Public Sub WebsiteAndAuthorPanelsOpenAndClose()
-        Dim form = Begin()
+        Dim form = Begin(Of Honderdveld_deeltallen.honderdveld_deeltallen)()
         Click(form.webstek)
         Assert.True(form.webpanel.Visible)
         Click(form.btCyronoStop)

@@ -7,15 +7,6 @@ Public Class GelijkedeeltallenTests
     Private ReadOnly Reeks1 As Integer() = {6, 1, 2, 3, 6, 2, 4, 3, 6, 4, 8, 3, 4, 1, 2, 8, 2, 4, 8, 1, 2, 4, 9, 2,
                                             6, 3, 10, 3, 6, 5, 9, 1, 3, 4, 9, 6, 10, 1, 2, 5, 10, 2, 4, 5, 10, 4, 8, 5}
 
-    Private Function Begin() As Gelijke_deeltallen.gelijke_deeltallen
-        Dim form = Open(Of Gelijke_deeltallen.gelijke_deeltallen)()
-        form.tbNaam.Text = "Tim"
-        form.tbFam.Text = "Peeters"
-        Click(form.btSluit)
-        Tick(form.Timer100)
-        Return form
-    End Function
-
     Private Sub Antwoord(form As Gelijke_deeltallen.gelijke_deeltallen, knop As Integer)
         Click(form.Klik.Controls("Klik" & knop))
         Tick(form.Timer100)
@@ -53,7 +44,7 @@ Public Class GelijkedeeltallenTests
 
     <Fact>
     Public Sub EachMenuItemStartsItsExercise()
-        Dim form = Begin()
+        Dim form = Begin(Of Gelijke_deeltallen.gelijke_deeltallen)()
         Dim menu = {form.mn1, form.mn2, form.mn3, form.mn4, form.mn5, form.mn6, form.mn7, form.mn8, form.mn9}
         Dim teller = {form.lbTel1, form.lbTel2, form.lbTel3, form.lbTel4, form.lbTel5, form.lbTel6, form.lbTel7, form.lbTel8, form.lbTel9}
         Dim paneel = {form.Panel1, form.Panel1, form.Panel1, form.Panel1a, form.Panel2, form.Panel2, form.Panel3a, form.Panel3b, form.Panel3c}
@@ -69,7 +60,7 @@ Public Class GelijkedeeltallenTests
 
     <Fact>
     Public Sub ClickingTheNumberPadCountsWrongAndRightAnswers()
-        Dim form = Begin()
+        Dim form = Begin(Of Gelijke_deeltallen.gelijke_deeltallen)()
         Antwoord(form, 3)
         Assert.Equal("1", form.lbTel1.Text)
         Assert.Equal("1", form.lbFout.Text)
@@ -90,7 +81,7 @@ Public Class GelijkedeeltallenTests
 
     <Fact>
     Public Sub ExerciseFivePairsTheDivisionWithItsMultiplication()
-        Dim form = Begin()
+        Dim form = Begin(Of Gelijke_deeltallen.gelijke_deeltallen)()
         Click(form.mn5)
         Tick(form.Timer100)
         Assert.Equal("1 x 6", form.lb5b.Text)
@@ -109,7 +100,7 @@ Public Class GelijkedeeltallenTests
 
     <Fact>
     Public Sub ExerciseSevenJudgesTypedAnswersAndAClickLeadsBackToTheBox()
-        Dim form = Begin()
+        Dim form = Begin(Of Gelijke_deeltallen.gelijke_deeltallen)()
         Click(form.mn7)
         Tick(form.Timer100)
         form.quot1a.Text = "10"
@@ -137,7 +128,7 @@ Public Class GelijkedeeltallenTests
 
     <Fact>
     Public Sub ExerciseOneWithoutMistakesEndsInItsEvaluationAndResult()
-        Dim form = Begin()
+        Dim form = Begin(Of Gelijke_deeltallen.gelijke_deeltallen)()
         Speel(form, 0)
         Assert.Equal("61", form.lbTel1.Text)
         Assert.True(form.evaluatiepanel.Visible)
@@ -155,7 +146,7 @@ Public Class GelijkedeeltallenTests
 
     <Fact>
     Public Sub FourMistakesStillPassFiveDoNot()
-        Dim form = Begin()
+        Dim form = Begin(Of Gelijke_deeltallen.gelijke_deeltallen)()
         Speel(form, 4)
         Assert.True(form.picFier.Visible)
         Assert.Equal("+", LastResult("wiskundepunten.sdf")("voldoende"))
@@ -171,7 +162,7 @@ Public Class GelijkedeeltallenTests
 
     <Fact>
     Public Sub SoundButtonsTurnTheCorrectionSoundOffAndOn()
-        Dim form = Begin()
+        Dim form = Begin(Of Gelijke_deeltallen.gelijke_deeltallen)()
         Click(form.btAan)
         Assert.True(form.uit.Visible)
         Assert.True(form.btUit.Visible)
@@ -186,14 +177,14 @@ Public Class GelijkedeeltallenTests
 
     <Fact>
     Public Sub ReportStartsRapportW()
-        Dim form = Begin()
+        Dim form = Begin(Of Gelijke_deeltallen.gelijke_deeltallen)()
         Assert.True(StartsOnClick(form.Rapport, "Rapport-w.exe"))
         form.Close()
     End Sub
 
     <Fact>
     Public Sub WebsiteAndAuthorPanelsOpenAndClose()
-        Dim form = Begin()
+        Dim form = Begin(Of Gelijke_deeltallen.gelijke_deeltallen)()
         Click(form.webstek)
         Assert.True(form.webpanel.Visible)
         Click(form.btCyronoStop)

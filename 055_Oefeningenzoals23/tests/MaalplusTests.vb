@@ -10,15 +10,6 @@ Public Class MaalplusTests
     Private ReadOnly Reeks4 As String = "2 1 8 1 8 plus 6 2 4 2 6 6 3 6 3 6 plus 3 3 9 6 3 9 5 4 5 4 plus 2 5 6 9 2 5 3 5 3 5 plus 4 3 9 5 4 7 4 2 4 2 plus 2 4 4 7 2 8 6 4 6 4 plus 4 6 8 8 4 2 1 4 1 4 plus 4 1 8 2 4 9 4 5 4 5 plus 3 4 8 9 3 8 7 2 7 2 plus 1 7 3 8 1 4 2 0 2 0 plus 3 2 3 4 3"
     Private ReadOnly Reeks5 As String = "8 3 4 2 9 1 7 2 8 1 5 2 6 2 8 3 7 3 6 4 7 1 7 1 2 6 6 3 3 2 8 4 7 3 9 4 7 1 8 6"
 
-    Private Function Begin() As maalplus
-        Dim form = Open(Of maalplus)()
-        form.tbNaam.Text = "Tim"
-        form.tbFam.Text = "Peeters"
-        Click(form.btSluit)
-        Tick(form.Timer100)
-        Return form
-    End Function
-
     Private Function Toets(form As maalplus, naam As String) As Label
         If naam = "plus" Then Return form.Klikplus
         Return CType(form.Klik.Controls("Klik" & naam), Label)
@@ -64,7 +55,7 @@ Public Class MaalplusTests
 
     <Fact>
     Public Sub EachMenuItemStartsItsExercise()
-        Dim form = Begin()
+        Dim form = Begin(Of maalplus)()
         Dim menu = {form.mn1, form.mn2, form.mn3, form.mn4}
         Dim teller = {form.lbTel1, form.lbTel2, form.lbTel3, form.lbTel4}
         Dim oef = {"6 x 4 + 3", "6 x 4 + 3", "24   =   ? x 9 + ?", "24   =   ? x 9 + ?"}
@@ -89,7 +80,7 @@ Public Class MaalplusTests
 
     <Fact>
     Public Sub WrongKeyShowsTheExampleRightKeyFillsTheBox()
-        Dim form = Begin()
+        Dim form = Begin(Of maalplus)()
         Antwoord(form, form.Klik3)
         Assert.Equal("1", form.lbFout.Text)
         Assert.True(form.raad3.Visible)
@@ -119,7 +110,7 @@ Public Class MaalplusTests
 
     <Fact>
     Public Sub EachExerciseRunsToItsEvaluationAndResult()
-        Dim form = Begin()
+        Dim form = Begin(Of maalplus)()
         Dim menu = {form.mn1, form.mn2, form.mn3, form.mn4, form.mn5}
         Dim reeks = {Reeks1, Reeks2, Reeks3, Reeks4, Reeks5}
         Dim goed = {80L, 100L, 80L, 110L, 40L}
@@ -142,7 +133,7 @@ Public Class MaalplusTests
 
     <Fact>
     Public Sub FourMistakesStillPassFiveDoNot()
-        Dim form = Begin()
+        Dim form = Begin(Of maalplus)()
         Speel(form, form.mn5, Reeks5, 4)
         Assert.True(form.picFier.Visible)
         Assert.Equal("+", LastResult("wiskundepunten.sdf")("voldoende"))
@@ -157,7 +148,7 @@ Public Class MaalplusTests
 
     <Fact>
     Public Sub SoundButtonsTurnTheCorrectionSoundOffAndOn()
-        Dim form = Begin()
+        Dim form = Begin(Of maalplus)()
         Click(form.btAan)
         Assert.True(form.uit.Visible)
         Assert.True(form.btUit.Visible)
@@ -174,14 +165,14 @@ Public Class MaalplusTests
 
     <Fact>
     Public Sub ReportStartsRapportW()
-        Dim form = Begin()
+        Dim form = Begin(Of maalplus)()
         Assert.True(StartsOnClick(form.Rapport, "Rapport-w.exe"))
         form.Close()
     End Sub
 
     <Fact>
     Public Sub WebsiteAndAuthorPanelsOpenAndClose()
-        Dim form = Begin()
+        Dim form = Begin(Of maalplus)()
         Click(form.webstek)
         Assert.True(form.webpanel.Visible)
         Click(form.btCyronoStop)

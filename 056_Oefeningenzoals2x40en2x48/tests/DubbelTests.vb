@@ -9,15 +9,6 @@ Public Class DubbelTests
     Private ReadOnly Reeks3 As String = "2 0 4 0 1 2 4 2 4 0 8 0 3 6 8 6 3 0 6 0 4 8 6 8 2 0 4 0 2 4 4 4 3 0 6 0 1 2 6 2 3 0 6 0 6 1 2 7 2 2 0 4 0 9 1 8 5 8 4 0 8 0 7 1 4 9 4 2 0 4 0 5 1 0 5 0 3 0 6 0 8 1 6 7 6"
     Private ReadOnly Reeks4 As String = "2 4 5 6 3 2 6 4 8 6 4 6 7 0 3 8 7 8 5 2 4 8 7 4 2 8 9 0 9 8 3 4 8 8 5 4 6 6 9 2"
 
-    Private Function Begin() As dubbel
-        Dim form = Open(Of dubbel)()
-        form.tbNaam.Text = "Tim"
-        form.tbFam.Text = "Peeters"
-        Click(form.btSluit)
-        Tick(form.Timer100)
-        Return form
-    End Function
-
     ' Answers one key as the pupil does: the click, the tick that scores it, and the delays that clear the feedback.
     Private Sub Antwoord(form As dubbel, toets As String)
         Click(form.Klik.Controls("Klik" & toets))
@@ -61,7 +52,7 @@ Public Class DubbelTests
 
     <Fact>
     Public Sub EachMenuItemStartsItsExercise()
-        Dim form = Begin()
+        Dim form = Begin(Of dubbel)()
         Antwoord(form, "1")
         Click(form.mn2)
         Tick(form.Timer100)
@@ -92,7 +83,7 @@ Public Class DubbelTests
 
     <Fact>
     Public Sub WrongKeyShowsTheExampleRightKeyFillsTheBox()
-        Dim form = Begin()
+        Dim form = Begin(Of dubbel)()
         Antwoord(form, "5")
         Assert.Equal("1", form.lbFout.Text)
         Assert.True(form.raad3.Visible)
@@ -127,7 +118,7 @@ Public Class DubbelTests
 
     <Fact>
     Public Sub EachExerciseRunsToItsEvaluationAndResult()
-        Dim form = Begin()
+        Dim form = Begin(Of dubbel)()
         Dim menu = {form.mn1, form.mn2, form.mn3, form.mn4}
         Dim reeks = {Reeks1, Reeks2, Reeks3, Reeks4}
         Dim goed = {100L, 40L, 85L, 40L}
@@ -151,7 +142,7 @@ Public Class DubbelTests
 
     <Fact>
     Public Sub FourMistakesStillPassFiveDoNot()
-        Dim form = Begin()
+        Dim form = Begin(Of dubbel)()
         Speel(form, form.mn2, Reeks2, 4)
         Assert.True(form.picFier.Visible)
         Assert.Equal("+", LastResult("wiskundepunten.sdf")("voldoende"))
@@ -166,7 +157,7 @@ Public Class DubbelTests
 
     <Fact>
     Public Sub SoundButtonsTurnTheCorrectionSoundOffAndOn()
-        Dim form = Begin()
+        Dim form = Begin(Of dubbel)()
         Click(form.btAan)
         Assert.True(form.uit.Visible)
         Assert.True(form.btUit.Visible)
@@ -183,14 +174,14 @@ Public Class DubbelTests
 
     <Fact>
     Public Sub ReportStartsRapportW()
-        Dim form = Begin()
+        Dim form = Begin(Of dubbel)()
         Assert.True(StartsOnClick(form.Rapport, "Rapport-w.exe"))
         form.Close()
     End Sub
 
     <Fact>
     Public Sub WebsiteAndAuthorPanelsOpenAndClose()
-        Dim form = Begin()
+        Dim form = Begin(Of dubbel)()
         Click(form.webstek)
         Assert.True(form.webpanel.Visible)
         Click(form.btCyronoStop)

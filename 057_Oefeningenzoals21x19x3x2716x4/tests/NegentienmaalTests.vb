@@ -15,15 +15,6 @@ Public Class NegentienmaalTests
     Private Const Reeks3 As String = "42845795938287786358" & "57954284877893825863"
     Private Const Reeks6 As String = "60729878907481969680" & "96857892747296849184"
 
-    Private Function Begin() As negentienmaal
-        Dim form = Open(Of negentienmaal)()
-        form.tbNaam.Text = "Tim"
-        form.tbFam.Text = "Peeters"
-        Click(form.btSluit)
-        Tick(form.Timer100)
-        Return form
-    End Function
-
     Private Sub Kies(form As negentienmaal, menu As ToolStripMenuItem)
         Click(menu)
         Tick(form.Timer100)
@@ -63,7 +54,7 @@ Public Class NegentienmaalTests
 
     <Fact>
     Public Sub EachMenuItemStartsItsSetOnACleanSheet()
-        Dim form = Begin()
+        Dim form = Begin(Of negentienmaal)()
         Antwoord(form, "25")
         Kies(form, form.mn2)
         Assert.Equal("1", form.lbTel2.Text)
@@ -99,7 +90,7 @@ Public Class NegentienmaalTests
 
     <Fact>
     Public Sub WrongDigitShowsTheExampleRightDigitsFillTheSteps()
-        Dim form = Begin()
+        Dim form = Begin(Of negentienmaal)()
         Antwoord(form, "5")
         Assert.Equal("1", form.lbTel1.Text)
         Assert.Equal("1", form.lbFout.Text)
@@ -138,7 +129,7 @@ Public Class NegentienmaalTests
 
     <Fact>
     Public Sub SetOneWithoutMistakesEndsInItsEvaluationAndResult()
-        Dim form = Begin()
+        Dim form = Begin(Of negentienmaal)()
         Antwoord(form, Reeks1)
         Assert.True(form.evaluatiepanel.Visible)
         Assert.True(form.picBlij.Visible)
@@ -156,7 +147,7 @@ Public Class NegentienmaalTests
 
     <Fact>
     Public Sub FourMistakesStillPassFiveDoNot()
-        Dim form = Begin()
+        Dim form = Begin(Of negentienmaal)()
         Kies(form, form.mn2)
         Antwoord(form, "0000" & Reeks2)
         Assert.True(form.picFier.Visible)
@@ -176,7 +167,7 @@ Public Class NegentienmaalTests
 
     <Fact>
     Public Sub SetThreeRunsThroughBothListsToItsEnd()
-        Dim form = Begin()
+        Dim form = Begin(Of negentienmaal)()
         Kies(form, form.mn3)
         Antwoord(form, "4")
         Assert.Equal("4", form.t0.Text)
@@ -200,7 +191,7 @@ Public Class NegentienmaalTests
 
     <Fact>
     Public Sub SetsFourFiveAndSixEndWithTheirOwnResult()
-        Dim form = Begin()
+        Dim form = Begin(Of negentienmaal)()
         For Each s In {New With {.Menu = form.mn4, .Cijfers = Reeks4, .Proef = "4-OEFN", .Goed = 90L},
                        New With {.Menu = form.mn5, .Cijfers = Reeks5, .Proef = "5-OEFN", .Goed = 90L},
                        New With {.Menu = form.mn6, .Cijfers = Reeks6, .Proef = "6-OEFN", .Goed = 40L}}
@@ -217,7 +208,7 @@ Public Class NegentienmaalTests
 
     <Fact>
     Public Sub SoundButtonsTurnTheCorrectionSoundOffAndOn()
-        Dim form = Begin()
+        Dim form = Begin(Of negentienmaal)()
         Click(form.btAan)
         Assert.True(form.uit.Visible)
         Assert.True(form.btUit.Visible)
@@ -234,14 +225,14 @@ Public Class NegentienmaalTests
 
     <Fact>
     Public Sub ReportStartsRapportW()
-        Dim form = Begin()
+        Dim form = Begin(Of negentienmaal)()
         Assert.True(StartsOnClick(form.Rapport, "Rapport-w.exe"))
         form.Close()
     End Sub
 
     <Fact>
     Public Sub WebsiteAndAuthorPanelsOpenAndClose()
-        Dim form = Begin()
+        Dim form = Begin(Of negentienmaal)()
         Click(form.mnWebstek)
         Assert.True(form.webpanel.Visible)
         Click(form.btCyronoStop)

@@ -9,15 +9,6 @@ Public Class HelftTests
     Private ReadOnly Reeks3 As Integer() = {4, 0, 2, 0, 2, 1, 2, 1, 8, 0, 4, 0, 6, 3, 4, 3, 6, 0, 3, 0, 8, 4, 3, 4, 4, 0, 2, 0, 4, 2, 2, 2, 6, 0, 3, 0, 2, 1, 3, 1, 6, 0, 3, 0, 1, 2, 6, 3, 6, 4, 0, 2, 0, 1, 8, 9, 2, 9, 8, 0, 4, 0, 1, 4, 7, 4, 7, 2, 0, 1, 0, 1, 4, 7, 1, 7, 6, 0, 3, 0, 1, 6, 8, 3, 8}
     Private ReadOnly Reeks4 As Integer() = {2, 1, 4, 3, 3, 4, 2, 2, 3, 1, 2, 4, 3, 3, 4, 2, 1, 3, 4, 4, 3, 6, 2, 9, 4, 7, 1, 7, 3, 8, 2, 5, 1, 6, 4, 9, 1, 8, 4, 5}
 
-    Private Function Begin() As helft
-        Dim form = Open(Of helft)()
-        form.tbNaam.Text = "Tim"
-        form.tbFam.Text = "Peeters"
-        Click(form.btSluit)
-        Tick(form.Timer100)
-        Return form
-    End Function
-
     Private Sub Kies(form As helft, menu As ToolStripMenuItem)
         Click(menu)
         Tick(form.Timer100)
@@ -68,7 +59,7 @@ Public Class HelftTests
 
     <Fact>
     Public Sub EachMenuItemStartsItsSet()
-        Dim form = Begin()
+        Dim form = Begin(Of helft)()
         Kies(form, form.mn2)
         Assert.Equal("1", form.lbTel2.Text)
         Assert.Equal("0", form.lbTel1.Text)
@@ -96,7 +87,7 @@ Public Class HelftTests
 
     <Fact>
     Public Sub WrongDigitShowsTheExampleRightDigitFillsTheStep()
-        Dim form = Begin()
+        Dim form = Begin(Of helft)()
         Click(form.Klik5)
         Tick(form.Timer100)
         Assert.Equal("1", form.lbTel1.Text)
@@ -125,7 +116,7 @@ Public Class HelftTests
 
     <Fact>
     Public Sub SetOneWithoutMistakesEndsInItsEvaluationAndResult()
-        Dim form = Begin()
+        Dim form = Begin(Of helft)()
         For i As Integer = 0 To Reeks1.Length - 1
             Antwoord(form, Reeks1(i))
             If i = 3 Then Assert.Equal("60 : 3", form.oef0.Text)
@@ -152,7 +143,7 @@ Public Class HelftTests
 
     <Fact>
     Public Sub SetTwoShowsEachSolutionRowAndGradesOneFourAndFiveMistakes()
-        Dim form = Begin()
+        Dim form = Begin(Of helft)()
         Kies(form, form.mn2)
         Antwoord(form, 7)
         Antwoord(form, 2)
@@ -195,7 +186,7 @@ Public Class HelftTests
 
     <Fact>
     Public Sub SetThreeHalvesInTwoStepsToItsResult()
-        Dim form = Begin()
+        Dim form = Begin(Of helft)()
         Kies(form, form.mn3)
         Antwoord(form, 5)
         Assert.Equal(" En    dus: 76 : 2  =  38", form.vb4.Text)
@@ -228,7 +219,7 @@ Public Class HelftTests
 
     <Fact>
     Public Sub SetFourHalvesInRowsToItsResult()
-        Dim form = Begin()
+        Dim form = Begin(Of helft)()
         Kies(form, form.mn4)
         Antwoord(form, 2)
         Antwoord(form, 1)
@@ -250,7 +241,7 @@ Public Class HelftTests
 
     <Fact>
     Public Sub SoundButtonsTurnTheCorrectionSoundOffAndOn()
-        Dim form = Begin()
+        Dim form = Begin(Of helft)()
         Click(form.btAan)
         Assert.True(form.uit.Visible)
         Assert.True(form.btUit.Visible)
@@ -269,14 +260,14 @@ Public Class HelftTests
 
     <Fact>
     Public Sub ReportStartsRapportW()
-        Dim form = Begin()
+        Dim form = Begin(Of helft)()
         Assert.True(StartsOnClick(form.Rapport, "Rapport-w.exe"))
         form.Close()
     End Sub
 
     <Fact>
     Public Sub WebsiteAndAuthorPanelsOpenAndClose()
-        Dim form = Begin()
+        Dim form = Begin(Of helft)()
         Click(form.webstek)
         Assert.True(form.webpanel.Visible)
         Click(form.btCyronoStop)

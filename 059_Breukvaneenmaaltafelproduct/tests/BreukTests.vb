@@ -9,15 +9,6 @@ Public Class BreukTests
     Private Const Reeks3 As String = "15:352x51010" & "72:986x84848" & "28:473x72121" & "42:675x73535" & "30:563x61818" & "56:784x83232" & "63:975x73535" & "35:756x53030" & "64:887x85656" & "36:664x62424"
     Private Const Reeks4 As String = "3535154021151824452710482135183235305624"
 
-    Private Function Begin() As breuk
-        Dim form = Open(Of breuk)()
-        form.tbNaam.Text = "Tim"
-        form.tbFam.Text = "Peeters"
-        Click(form.btSluit)
-        Tick(form.Timer100)
-        Return form
-    End Function
-
     Private Sub Kies(form As breuk, menu As ToolStripMenuItem)
         Click(menu)
         Tick(form.Timer100)
@@ -73,7 +64,7 @@ Public Class BreukTests
 
     <Fact>
     Public Sub EachMenuItemStartsItsSet()
-        Dim form = Begin()
+        Dim form = Begin(Of breuk)()
         Kies(form, form.mn2)
         Assert.Equal("1", form.lbTel2.Text)
         Assert.Equal("0", form.lbTel1.Text)
@@ -102,7 +93,7 @@ Public Class BreukTests
 
     <Fact>
     Public Sub WrongKeyShowsTheExampleRightDigitFillsTheStep()
-        Dim form = Begin()
+        Dim form = Begin(Of breuk)()
         Antwoord(form, "6"c)
         Assert.Equal("1", form.lbTel1.Text)
         Assert.Equal("?", form.deler1a1.Text)
@@ -131,7 +122,7 @@ Public Class BreukTests
 
     <Fact>
     Public Sub SetOneWithoutMistakesEndsInItsEvaluationAndResult()
-        Dim form = Begin()
+        Dim form = Begin(Of breuk)()
         For i As Integer = 0 To Reeks1.Length - 1
             Antwoord(form, Reeks1(i))
             If i = 4 Then
@@ -158,7 +149,7 @@ Public Class BreukTests
 
     <Fact>
     Public Sub SetTwoGradesOneMistakeBlijAndFiveMistakesSip()
-        Dim form = Begin()
+        Dim form = Begin(Of breuk)()
         Kies(form, form.mn2)
         Speel(form, Reeks2, 1)
         Assert.Equal("101", form.lbTel2.Text)
@@ -184,7 +175,7 @@ Public Class BreukTests
 
     <Fact>
     Public Sub SetThreeSolvesInStepsAndTwoMistakesGiveFier()
-        Dim form = Begin()
+        Dim form = Begin(Of breuk)()
         Kies(form, form.mn3)
         For i As Integer = 0 To Reeks3.Length - 1
             If i = 29 Then
@@ -218,7 +209,7 @@ Public Class BreukTests
 
     <Fact>
     Public Sub SetFourFillsItsRowsAndFourMistakesStillPass()
-        Dim form = Begin()
+        Dim form = Begin(Of breuk)()
         Kies(form, form.mn4)
         Speel(form, Reeks4.Substring(0, 2), 4)
         Assert.True(form.lb1a3.Visible)
@@ -248,7 +239,7 @@ Public Class BreukTests
 
     <Fact>
     Public Sub SoundButtonsTurnTheCorrectionSoundOffAndOn()
-        Dim form = Begin()
+        Dim form = Begin(Of breuk)()
         Click(form.btAan)
         Assert.True(form.uit.Visible)
         Assert.True(form.btUit.Visible)
@@ -267,14 +258,14 @@ Public Class BreukTests
 
     <Fact>
     Public Sub ReportStartsRapportW()
-        Dim form = Begin()
+        Dim form = Begin(Of breuk)()
         Assert.True(StartsOnClick(form.Rapport, "Rapport-w.exe"))
         form.Close()
     End Sub
 
     <Fact>
     Public Sub WebsiteAndAuthorPanelsOpenAndClose()
-        Dim form = Begin()
+        Dim form = Begin(Of breuk)()
         Click(form.webstek)
         Assert.True(form.webpanel.Visible)
         Click(form.btCyronoStop)

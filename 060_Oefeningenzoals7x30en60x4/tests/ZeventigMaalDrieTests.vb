@@ -13,15 +13,6 @@ Public Class ZeventigMaalDrieTests
     ' Set 4: the products of three blocks of ten.
     Private Const Reeks4 As String = "140280360180320720200270420630" & "3000120042002800180045003500490032002400" & "350560540480640210240250360720"
 
-    Private Function Begin() As zeventig_maal_drie
-        Dim form = Open(Of zeventig_maal_drie)()
-        form.tbNaam.Text = "Tim"
-        form.tbFam.Text = "Peeters"
-        Click(form.btSluit)
-        Tick(form.Timer100)
-        Return form
-    End Function
-
     ' Clicks the digits, each followed by the timers as the program runs them.
     Private Sub Antwoord(form As zeventig_maal_drie, cijfers As String)
         For Each c In cijfers
@@ -59,7 +50,7 @@ Public Class ZeventigMaalDrieTests
 
     <Fact>
     Public Sub EachMenuItemStartsItsSet()
-        Dim form = Begin()
+        Dim form = Begin(Of zeventig_maal_drie)()
         Kies(form, form.mn2)
         Assert.Equal("1", form.lbTel2.Text)
         Assert.Equal("0", form.lbTel1.Text)
@@ -84,7 +75,7 @@ Public Class ZeventigMaalDrieTests
 
     <Fact>
     Public Sub WrongDigitShowsTheExampleRightDigitFillsTheBox()
-        Dim form = Begin()
+        Dim form = Begin(Of zeventig_maal_drie)()
         Antwoord(form, "9")
         Assert.Equal("1", form.lbTel1.Text)
         Assert.Equal("1", form.lbFout.Text)
@@ -115,7 +106,7 @@ Public Class ZeventigMaalDrieTests
 
     <Fact>
     Public Sub SetOneWithoutMistakesEndsInItsEvaluationAndResult()
-        Dim form = Begin()
+        Dim form = Begin(Of zeventig_maal_drie)()
         Antwoord(form, Reeks1)
         Assert.True(form.evaluatiepanel.Visible)
         Assert.False(form.Panel1.Visible)
@@ -133,7 +124,7 @@ Public Class ZeventigMaalDrieTests
 
     <Fact>
     Public Sub FourMistakesStillPassFiveDoNot()
-        Dim form = Begin()
+        Dim form = Begin(Of zeventig_maal_drie)()
         Kies(form, form.mn2)
         Antwoord(form, "0000" & Reeks2)
         Assert.True(form.picFier.Visible)
@@ -152,7 +143,7 @@ Public Class ZeventigMaalDrieTests
 
     <Fact>
     Public Sub SetThreeRunsToItsEnd()
-        Dim form = Begin()
+        Dim form = Begin(Of zeventig_maal_drie)()
         Kies(form, form.mn3)
         Antwoord(form, Reeks3)
         Assert.True(form.evaluatiepanel.Visible)
@@ -166,7 +157,7 @@ Public Class ZeventigMaalDrieTests
 
     <Fact>
     Public Sub SetFourFillsThreeBlocksOfProductsToItsEnd()
-        Dim form = Begin()
+        Dim form = Begin(Of zeventig_maal_drie)()
         Kies(form, form.mn4)
         Antwoord(form, "140")
         Assert.Equal("11", form.lbTel4.Text)
@@ -191,7 +182,7 @@ Public Class ZeventigMaalDrieTests
 
     <Fact>
     Public Sub SoundButtonsTurnTheCorrectionSoundOffAndOn()
-        Dim form = Begin()
+        Dim form = Begin(Of zeventig_maal_drie)()
         Click(form.btAan)
         Assert.True(form.uit.Visible)
         Assert.True(form.btUit.Visible)
@@ -208,14 +199,14 @@ Public Class ZeventigMaalDrieTests
 
     <Fact>
     Public Sub ReportStartsRapportW()
-        Dim form = Begin()
+        Dim form = Begin(Of zeventig_maal_drie)()
         Assert.True(StartsOnClick(form.Rapport, "Rapport-w.exe"))
         form.Close()
     End Sub
 
     <Fact>
     Public Sub WebsiteAndAuthorPanelsOpenAndClose()
-        Dim form = Begin()
+        Dim form = Begin(Of zeventig_maal_drie)()
         Click(form.webstek)
         Assert.True(form.webpanel.Visible)
         Click(form.btCyronoStop)

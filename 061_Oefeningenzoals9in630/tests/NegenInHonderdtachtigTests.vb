@@ -13,15 +13,6 @@ Public Class NegenInHonderdtachtigTests
     ' Set 4: the quotients of three blocks of ten.
     Private Const Reeks4 As String = "60809090907070804090" & "40309080707070608090" & "4896978877"
 
-    Private Function Begin() As negen_in_honderdtachtig
-        Dim form = Open(Of negen_in_honderdtachtig)()
-        form.tbNaam.Text = "Tim"
-        form.tbFam.Text = "Peeters"
-        Click(form.btSluit)
-        Tick(form.Timer100)
-        Return form
-    End Function
-
     ' Clicks the digits, each followed by the timers as the program runs them.
     Private Sub Antwoord(form As negen_in_honderdtachtig, cijfers As String)
         For Each c In cijfers
@@ -60,7 +51,7 @@ Public Class NegenInHonderdtachtigTests
 
     <Fact>
     Public Sub EachMenuItemStartsItsSet()
-        Dim form = Begin()
+        Dim form = Begin(Of negen_in_honderdtachtig)()
         Kies(form, form.mn2)
         Assert.Equal("1", form.lbTel2.Text)
         Assert.Equal("0", form.lbTel1.Text)
@@ -84,7 +75,7 @@ Public Class NegenInHonderdtachtigTests
 
     <Fact>
     Public Sub WrongDigitShowsTheExampleRightDigitFillsTheBox()
-        Dim form = Begin()
+        Dim form = Begin(Of negen_in_honderdtachtig)()
         Antwoord(form, "9")
         Assert.Equal("1", form.lbTel1.Text)
         Assert.Equal("1", form.lbFout.Text)
@@ -119,7 +110,7 @@ Public Class NegenInHonderdtachtigTests
 
     <Fact>
     Public Sub SetOneWithoutMistakesEndsInItsEvaluationAndResult()
-        Dim form = Begin()
+        Dim form = Begin(Of negen_in_honderdtachtig)()
         Antwoord(form, Reeks1)
         Assert.True(form.evaluatiepanel.Visible)
         Assert.False(form.Panel1.Visible)
@@ -137,7 +128,7 @@ Public Class NegenInHonderdtachtigTests
 
     <Fact>
     Public Sub FourMistakesStillPassFiveDoNot()
-        Dim form = Begin()
+        Dim form = Begin(Of negen_in_honderdtachtig)()
         Kies(form, form.mn2)
         Antwoord(form, "0000" & Reeks2)
         Assert.True(form.picFier.Visible)
@@ -156,7 +147,7 @@ Public Class NegenInHonderdtachtigTests
 
     <Fact>
     Public Sub SetThreeRunsToItsEnd()
-        Dim form = Begin()
+        Dim form = Begin(Of negen_in_honderdtachtig)()
         Kies(form, form.mn3)
         Antwoord(form, Reeks3)
         Assert.True(form.evaluatiepanel.Visible)
@@ -170,7 +161,7 @@ Public Class NegenInHonderdtachtigTests
 
     <Fact>
     Public Sub SetFourFillsThreeBlocksOfQuotientsToItsEnd()
-        Dim form = Begin()
+        Dim form = Begin(Of negen_in_honderdtachtig)()
         Kies(form, form.mn4)
         Antwoord(form, "60")
         Assert.Equal("11", form.lbTel4.Text)
@@ -195,7 +186,7 @@ Public Class NegenInHonderdtachtigTests
 
     <Fact>
     Public Sub SoundButtonsTurnTheCorrectionSoundOffAndOn()
-        Dim form = Begin()
+        Dim form = Begin(Of negen_in_honderdtachtig)()
         Click(form.btAan)
         Assert.True(form.uit.Visible)
         Assert.True(form.btUit.Visible)
@@ -212,14 +203,14 @@ Public Class NegenInHonderdtachtigTests
 
     <Fact>
     Public Sub ReportStartsRapportW()
-        Dim form = Begin()
+        Dim form = Begin(Of negen_in_honderdtachtig)()
         Assert.True(StartsOnClick(form.Rapport, "Rapport-w.exe"))
         form.Close()
     End Sub
 
     <Fact>
     Public Sub WebsiteAndAuthorPanelsOpenAndClose()
-        Dim form = Begin()
+        Dim form = Begin(Of negen_in_honderdtachtig)()
         Click(form.webstek)
         Assert.True(form.webpanel.Visible)
         Click(form.btCyronoStop)

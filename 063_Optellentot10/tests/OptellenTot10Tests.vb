@@ -15,15 +15,6 @@ Public Class OptellenTot10Tests
     Private ReadOnly Reeks5 As Integer() = {5, 7, 9, 6, 10, 10, 6, 8, 6, 9, 3, 9, 7, 9, 9, 8, 10, 5, 2, 6,
                                             10, 5, 7, 10, 8, 7, 9, 10, 7, 4, 10, 5, 8, 6, 10, 9, 9, 10, 8, 8}
 
-    Private Function Begin() As Optellen_tot_10.plus_tot_10
-        Dim form = Open(Of Optellen_tot_10.plus_tot_10)()
-        form.tbNaam.Text = "Tim"
-        form.tbFam.Text = "Peeters"
-        Click(form.btSluit)
-        Tick(form.Timer100)
-        Return form
-    End Function
-
     ' One click on a number; a right one lets Timer1600 take the next step, and between two
     ' exercises the pupil clicks VOLGENDE OEFENING.
     Private Sub Antwoord(form As Optellen_tot_10.plus_tot_10, n As Integer)
@@ -69,7 +60,7 @@ Public Class OptellenTot10Tests
 
     <Fact>
     Public Sub EachMenuItemStartsItsSet()
-        Dim form = Begin()
+        Dim form = Begin(Of Optellen_tot_10.plus_tot_10)()
         Antwoord(form, 3)
         Dim menu = {form.mn1, form.mn2, form.mn3, form.mn4, form.mn5}
         Dim teller = {form.lbTel1, form.lbTel2, form.lbTel3, form.lbTel4, form.lbTel5}
@@ -108,7 +99,7 @@ Public Class OptellenTot10Tests
 
     <Fact>
     Public Sub WrongNumberCountsAMistakeRightNumberTakesTheNextStep()
-        Dim form = Begin()
+        Dim form = Begin(Of Optellen_tot_10.plus_tot_10)()
         Click(form.Klik1)
         Tick(form.Timer100)
         Assert.Equal("1", form.lbTel1.Text)
@@ -141,7 +132,7 @@ Public Class OptellenTot10Tests
 
     <Fact>
     Public Sub EachSetWithoutMistakesEndsInItsEvaluationAndResult()
-        Dim form = Begin()
+        Dim form = Begin(Of Optellen_tot_10.plus_tot_10)()
         Dim menu = {form.mn1, form.mn2, form.mn3, form.mn4, form.mn5}
         Dim reeksen = {Reeks1, Reeks2, Reeks3, Reeks4, Reeks5}
         For i As Integer = 0 To 4
@@ -164,7 +155,7 @@ Public Class OptellenTot10Tests
 
     <Fact>
     Public Sub ThreeMistakesStillPassFourDoNot()
-        Dim form = Begin()
+        Dim form = Begin(Of Optellen_tot_10.plus_tot_10)()
         Click(form.mn5)
         Tick(form.Timer100)
         Speel(form, Reeks5, 3)
@@ -182,7 +173,7 @@ Public Class OptellenTot10Tests
 
     <Fact>
     Public Sub SetFourShowsItsWorkedExampleOnRequest()
-        Dim form = Begin()
+        Dim form = Begin(Of Optellen_tot_10.plus_tot_10)()
         Click(form.mn4)
         Tick(form.Timer100)
         Assert.True(form.raad4.Visible)
@@ -215,7 +206,7 @@ Public Class OptellenTot10Tests
 
     <Fact>
     Public Sub SoundButtonsTurnTheCorrectionSoundOffAndOn()
-        Dim form = Begin()
+        Dim form = Begin(Of Optellen_tot_10.plus_tot_10)()
         Click(form.btAan)
         Assert.True(form.uit.Visible)
         Assert.True(form.btUit.Visible)
@@ -230,14 +221,14 @@ Public Class OptellenTot10Tests
 
     <Fact>
     Public Sub ReportStartsRapportW()
-        Dim form = Begin()
+        Dim form = Begin(Of Optellen_tot_10.plus_tot_10)()
         Assert.True(StartsOnClick(form.mnRapport, "Rapport-w.exe"))
         form.Close()
     End Sub
 
     <Fact>
     Public Sub WebsiteAndAuthorPanelsOpenAndClose()
-        Dim form = Begin()
+        Dim form = Begin(Of Optellen_tot_10.plus_tot_10)()
         Click(form.webstek)
         Assert.True(form.webpanel.Visible)
         Click(form.btCyronoStop)

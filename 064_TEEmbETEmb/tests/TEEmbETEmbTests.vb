@@ -11,15 +11,6 @@ Public Class TEEmbETEmbTests
     Private ReadOnly Vakken4 As Integer() = {9, 13, 3, 1, 11, 8, 10, 8, 5, 4, 12, 2, 7, 10, 15, 6, 13, 3, 15, 14}
     Private ReadOnly Vakken5 As Integer() = {1, 3, 6, 11, 13, 15, 16, 5, 2, 4, 7, 9, 14, 16, 16, 8, 14, 12, 6, 10}
 
-    Private Function Begin() As TE_E_mb__E_TE_mb.TEplusEmb
-        Dim form = Open(Of TE_E_mb__E_TE_mb.TEplusEmb)()
-        form.tbNaam.Text = "Tim"
-        form.tbFam.Text = "Peeters"
-        Click(form.btSluit)
-        Tick(form.Timer100)
-        Return form
-    End Function
-
     Private Sub Kies(form As TE_E_mb__E_TE_mb.TEplusEmb, menu As ToolStripMenuItem)
         Click(menu)
         Tick(form.Timer100)
@@ -76,7 +67,7 @@ Public Class TEEmbETEmbTests
 
     <Fact>
     Public Sub EachMenuItemStartsItsExercise()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_E_mb__E_TE_mb.TEplusEmb)()
         Dim menu = {form.mn1, form.mn2, form.mn3, form.mn4, form.mn5, form.mn6}
         Dim teller = {form.lbTel1, form.lbTel2, form.lbTel3, form.lbTel4, form.lbTel5, form.lbTel6}
         Dim paneel As Panel() = {form.Panel01a, form.Panel01a, form.Panel01b, form.Panel2, form.Panel2, form.Panel3}
@@ -106,7 +97,7 @@ Public Class TEEmbETEmbTests
 
     <Fact>
     Public Sub ExerciseOneCountsAWrongDigitThenFillsTheStepsAndShowsTheNextSum()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_E_mb__E_TE_mb.TEplusEmb)()
         Toets(form, "3")
         Assert.True(form.fout1a.Visible)
         Assert.True(form.raad4.Visible)
@@ -148,7 +139,7 @@ Public Class TEEmbETEmbTests
 
     <Fact>
     Public Sub ExerciseThreeFillsItsFourRowsThenTheNextSumFollows()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_E_mb__E_TE_mb.TEplusEmb)()
         Kies(form, form.mn3)
         Toets(form, Cijfers3.Substring(0, 14))
         Assert.Equal("86 + 4 = 90", form.T1a.Text & form.E1a.Text & " + " & form.E1b.Text & " = " & form.somT1.Text & form.somE1.Text)
@@ -166,7 +157,7 @@ Public Class TEEmbETEmbTests
 
     <Fact>
     Public Sub ExerciseSixTakesTensThenOnesAndWritesEachResult()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_E_mb__E_TE_mb.TEplusEmb)()
         Kies(form, form.mn6)
         Toets(form, "2")
         Assert.Equal("2", form.tien.Text)
@@ -186,7 +177,7 @@ Public Class TEEmbETEmbTests
 
     <Fact>
     Public Sub ExercisesFourAndFiveCountTheClickedSquares()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_E_mb__E_TE_mb.TEplusEmb)()
         Kies(form, form.mn4)
         Vakken(form, {1})
         Assert.Equal("1", form.lbFout.Text)
@@ -210,7 +201,7 @@ Public Class TEEmbETEmbTests
 
     <Fact>
     Public Sub ExerciseOneWithoutMistakesEndsInItsEvaluationAndResult()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_E_mb__E_TE_mb.TEplusEmb)()
         Toets(form, Cijfers1)
         Assert.Equal("100", form.lbTel1.Text)
         Assert.True(form.evaluatiepanel.Visible)
@@ -229,7 +220,7 @@ Public Class TEEmbETEmbTests
 
     <Fact>
     Public Sub ThreeMistakesStillPassFourDoNot()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_E_mb__E_TE_mb.TEplusEmb)()
         Kies(form, form.mn4)
         Vakken(form, {1, 1, 1})
         Vakken(form, Vakken4)
@@ -251,7 +242,7 @@ Public Class TEEmbETEmbTests
 
     <Fact>
     Public Sub EveryOtherExerciseRunsToItsEvaluation()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_E_mb__E_TE_mb.TEplusEmb)()
         Dim menu = {form.mn2, form.mn3, form.mn5, form.mn6}
         Dim nummer = {2, 3, 5, 6}
         Dim antwoorden = {Cijfers2, Cijfers3, "", Cijfers6}
@@ -271,7 +262,7 @@ Public Class TEEmbETEmbTests
 
     <Fact>
     Public Sub SoundButtonsTurnTheCorrectionSoundOffAndOn()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_E_mb__E_TE_mb.TEplusEmb)()
         Click(form.btAan)
         Assert.True(form.uit.Visible)
         Assert.True(form.btUit.Visible)
@@ -286,14 +277,14 @@ Public Class TEEmbETEmbTests
 
     <Fact>
     Public Sub ReportStartsRapportW()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_E_mb__E_TE_mb.TEplusEmb)()
         Assert.True(StartsOnClick(form.Rapport, "Rapport-w.exe"))
         form.Close()
     End Sub
 
     <Fact>
     Public Sub WebsiteAndAuthorPanelsOpenAndClose()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_E_mb__E_TE_mb.TEplusEmb)()
         Click(form.webstek)
         Assert.True(form.webpanel.Visible)
         Click(form.btCyronoStop)

@@ -12,15 +12,6 @@ Public Class TEETTests
     Private ReadOnly Sommen6 As Integer() = {11, 11, 11, 11, 8, 2, 2, 8, 13, 13, 13, 13, 6, 4, 4, 6, 10, 10, 10, 10, 7, 3, 3, 7, 16, 16, 16, 16, 9, 1, 1, 9,
                                              12, 12, 12, 12, 3, 7, 4, 7, 14, 2, 8, 6, 6, 2, 8, 2, 15, 5, 15, 5, 5, 7, 7, 5}
 
-    Private Function Begin() As TE_E_T.TEplusEisT
-        Dim form = Open(Of TE_E_T.TEplusEisT)()
-        form.tbNaam.Text = "Tim"
-        form.tbFam.Text = "Peeters"
-        Click(form.btSluit)
-        Tick(form.Timer100)
-        Return form
-    End Function
-
     Private Sub Kies(form As TE_E_T.TEplusEisT, menu As ToolStripMenuItem)
         Click(menu)
         Tick(form.Timer100)
@@ -90,7 +81,7 @@ Public Class TEETTests
 
     <Fact>
     Public Sub EachMenuItemStartsItsExercise()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_E_T.TEplusEisT)()
         Dim menu = {form.mn1, form.mn2, form.mn3, form.mn4, form.mn5, form.mn6, form.mn7}
         Dim teller = {form.lbTel1, form.lbTel2, form.lbTel3, form.lbTel4, form.lbTel5, form.lbTel6, form.lbTel7}
         Dim paneel As Panel() = {form.Panel01a, form.Panel01a, form.Panel01b, form.Panel1, form.Panel1, form.Panel1, form.Panel3}
@@ -124,7 +115,7 @@ Public Class TEETTests
 
     <Fact>
     Public Sub ExerciseOneCountsAWrongDigitThenFillsTheSumAndTheNextFollows()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_E_T.TEplusEisT)()
         Click(form.Klik3)
         Tick(form.Timer100)
         Assert.True(form.fout1a.Visible)
@@ -168,7 +159,7 @@ Public Class TEETTests
 
     <Fact>
     Public Sub ExerciseThreeFillsItsRowsAndTakesOnlyTheRightTens()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_E_T.TEplusEisT)()
         Kies(form, form.mn3)
         ' 34 + 6: I know 4 + 6 = 10, so 34 + 6 = 40, and also 6 + 34 = 40
         Toets(form, "6104")
@@ -198,7 +189,7 @@ Public Class TEETTests
 
     <Fact>
     Public Sub ExerciseFourShowsTheWorkedRowsAndTurnsToItsSecondTen()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_E_T.TEplusEisT)()
         Kies(form, form.mn4)
         Click(form.lb1)
         Tick(form.Timer100)
@@ -225,7 +216,7 @@ Public Class TEETTests
 
     <Fact>
     Public Sub ExerciseSixGoesOnToItsNextEightSums()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_E_T.TEplusEisT)()
         Kies(form, form.mn6)
         Sommen(form, form.lbTel6, {11, 11, 11, 11, 8, 2, 2, 8})
         Assert.Equal("11", form.lbTel6.Text)
@@ -236,7 +227,7 @@ Public Class TEETTests
 
     <Fact>
     Public Sub ExerciseOneWithoutMistakesEndsInItsEvaluationAndResult()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_E_T.TEplusEisT)()
         Toets(form, Cijfers1)
         Assert.Equal("100", form.lbTel1.Text)
         Assert.True(form.evaluatiepanel.Visible)
@@ -255,7 +246,7 @@ Public Class TEETTests
 
     <Fact>
     Public Sub ThreeMistakesStillPassFourDoNot()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_E_T.TEplusEisT)()
         For i As Integer = 1 To 3
             Click(form.Klik8)
             Tick(form.Timer100)
@@ -281,7 +272,7 @@ Public Class TEETTests
 
     <Fact>
     Public Sub EveryOtherExerciseRunsToItsEvaluation()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_E_T.TEplusEisT)()
         Dim menu = {form.mn2, form.mn3, form.mn4, form.mn5, form.mn6, form.mn7}
         Dim teller = {form.lbTel2, form.lbTel3, form.lbTel4, form.lbTel5, form.lbTel6, form.lbTel7}
         Dim cijfers = {Cijfers2, Cijfers3, "", "", "", Cijfers7}
@@ -303,7 +294,7 @@ Public Class TEETTests
 
     <Fact>
     Public Sub SoundButtonsTurnTheCorrectionSoundOffAndOn()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_E_T.TEplusEisT)()
         Click(form.btAan)
         Assert.True(form.uit.Visible)
         Assert.True(form.btUit.Visible)
@@ -320,14 +311,14 @@ Public Class TEETTests
 
     <Fact>
     Public Sub ReportStartsRapportW()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_E_T.TEplusEisT)()
         Assert.True(StartsOnClick(form.Rapport, "Rapport-w.exe"))
         form.Close()
     End Sub
 
     <Fact>
     Public Sub WebsiteAndAuthorPanelsOpenAndClose()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_E_T.TEplusEisT)()
         Click(form.webstek)
         Assert.True(form.webpanel.Visible)
         Click(form.btCyronoStop)

@@ -6,15 +6,6 @@ Public Class WalvisTests
     ' The right word of each of the 30 steps of exercise 1: lb5a at step 1, lb8a at step 2, ...
     Private ReadOnly Reeks1 As Integer() = {5, 8, 10, 12, 1, 4, 2, 3, 6, 7, 5, 2, 9, 11, 10, 7, 4, 6, 12, 1, 6, 9, 1, 5, 4, 11, 2, 7, 10, 8}
 
-    Private Function Begin() As Wal_vis.walvis
-        Dim form = Open(Of Wal_vis.walvis)()
-        form.tbNaam.Text = "Tim"
-        form.tbFam.Text = "Peeters"
-        Click(form.btSluit)
-        Tick(form.Timer100)
-        Return form
-    End Function
-
     ' Plays exercise 1 to its end with this many wrong clicks (lb11a at step 1) first.
     Private Sub Speel(form As Wal_vis.walvis, fouten As Integer)
         For i As Integer = 1 To fouten
@@ -49,7 +40,7 @@ Public Class WalvisTests
 
     <Fact>
     Public Sub EachMenuItemStartsItsExercise()
-        Dim form = Begin()
+        Dim form = Begin(Of Wal_vis.walvis)()
         Dim menu = {form.mn1, form.mn2, form.mn3, form.mn4, form.mn5, form.mn6, form.mn7, form.mn8, form.mn9}
         Dim teller = {form.lbTel1, form.lbTel2, form.lbTel3, form.lbTel4, form.lbTel5, form.lbTel6, form.lbTel7, form.lbTel8, form.lbTel9}
         For i As Integer = 0 To 8
@@ -72,7 +63,7 @@ Public Class WalvisTests
 
     <Fact>
     Public Sub WrongWordCountsAMistakeRightWordFormsTheNewWord()
-        Dim form = Begin()
+        Dim form = Begin(Of Wal_vis.walvis)()
         Click(form.lb11a)
         Tick(form.Timer100)
         Assert.Equal("1", form.lbTel1.Text)
@@ -93,7 +84,7 @@ Public Class WalvisTests
 
     <Fact>
     Public Sub ExerciseOneWithoutMistakesEndsInItsEvaluationAndResult()
-        Dim form = Begin()
+        Dim form = Begin(Of Wal_vis.walvis)()
         For i As Integer = 0 To 29
             Click(form.Panel1b.Controls("lb" & Reeks1(i) & "a"))
             Tick(form.Timer100)
@@ -119,7 +110,7 @@ Public Class WalvisTests
 
     <Fact>
     Public Sub FourMistakesStillPassFiveDoNot()
-        Dim form = Begin()
+        Dim form = Begin(Of Wal_vis.walvis)()
         Speel(form, 4)
         Assert.True(form.picFier.Visible)
         Assert.Equal("+", LastResult("taalpunten.sdf")("voldoende"))
@@ -135,7 +126,7 @@ Public Class WalvisTests
 
     <Fact>
     Public Sub ExerciseTenFormsTheNamesOfThePicturesToTheEnd()
-        Dim form = Begin()
+        Dim form = Begin(Of Wal_vis.walvis)()
         Click(form.mn10)
         Tick(form.Timer100)
         ' first part, then second part of each name: bad + kuip, fruit + taart, ...
@@ -170,7 +161,7 @@ Public Class WalvisTests
 
     <Fact>
     Public Sub SoundButtonsTurnTheCorrectionSoundOffAndOn()
-        Dim form = Begin()
+        Dim form = Begin(Of Wal_vis.walvis)()
         Click(form.btAan)
         Assert.True(form.uit.Visible)
         Assert.True(form.btUit.Visible)
@@ -187,14 +178,14 @@ Public Class WalvisTests
 
     <Fact>
     Public Sub ReportStartsRapportT()
-        Dim form = Begin()
+        Dim form = Begin(Of Wal_vis.walvis)()
         Assert.True(StartsOnClick(form.mnRapport, "Rapport-t.exe"))
         form.Close()
     End Sub
 
     <Fact>
     Public Sub WebsiteAndAuthorPanelsOpenAndClose()
-        Dim form = Begin()
+        Dim form = Begin(Of Wal_vis.walvis)()
         Click(form.webstek)
         Assert.True(form.webpanel.Visible)
         Click(form.btCyronoStop)

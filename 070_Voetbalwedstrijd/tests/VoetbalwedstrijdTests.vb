@@ -6,15 +6,6 @@ Public Class VoetbalwedstrijdTests
     ' The right word of each of the 30 steps of exercise 1: lb5a at step 1, lb8a at step 2, ...
     Private ReadOnly Reeks1 As Integer() = {5, 8, 11, 1, 12, 2, 9, 3, 10, 4, 6, 10, 9, 1, 12, 2, 5, 11, 3, 7, 8, 6, 12, 10, 1, 11, 2, 4, 5, 7}
 
-    Private Function Begin() As Voetbal_wedstrijd.voetbalwedstrijd
-        Dim form = Open(Of Voetbal_wedstrijd.voetbalwedstrijd)()
-        form.tbNaam.Text = "Tim"
-        form.tbFam.Text = "Peeters"
-        Click(form.btSluit)
-        Tick(form.Timer100)
-        Return form
-    End Function
-
     ' Plays exercise 1 to its end with this many wrong clicks (lb6a at step 1) first.
     Private Sub Speel(form As Voetbal_wedstrijd.voetbalwedstrijd, fouten As Integer)
         For i As Integer = 1 To fouten
@@ -55,7 +46,7 @@ Public Class VoetbalwedstrijdTests
 
     <Fact>
     Public Sub EachMenuItemStartsItsExercise()
-        Dim form = Begin()
+        Dim form = Begin(Of Voetbal_wedstrijd.voetbalwedstrijd)()
         Dim menu = {form.mn1, form.mn2, form.mn3, form.mn4, form.mn5, form.mn6}
         Dim teller = {form.lbTel1, form.lbTel2, form.lbTel3, form.lbTel4, form.lbTel5, form.lbTel6}
         For i As Integer = 0 To 5
@@ -79,7 +70,7 @@ Public Class VoetbalwedstrijdTests
 
     <Fact>
     Public Sub WrongWordCountsAMistakeRightWordFormsTheNewWord()
-        Dim form = Begin()
+        Dim form = Begin(Of Voetbal_wedstrijd.voetbalwedstrijd)()
         Click(form.lb6a)
         Tick(form.Timer100)
         Assert.Equal("1", form.lbTel1.Text)
@@ -103,7 +94,7 @@ Public Class VoetbalwedstrijdTests
 
     <Fact>
     Public Sub ExerciseOneWithoutMistakesEndsInItsEvaluationAndResult()
-        Dim form = Begin()
+        Dim form = Begin(Of Voetbal_wedstrijd.voetbalwedstrijd)()
         For i As Integer = 0 To 29
             Click(form.Panel4.Controls("lb" & Reeks1(i) & "a"))
             Tick(form.Timer100)
@@ -130,7 +121,7 @@ Public Class VoetbalwedstrijdTests
 
     <Fact>
     Public Sub FourMistakesStillPassFiveDoNot()
-        Dim form = Begin()
+        Dim form = Begin(Of Voetbal_wedstrijd.voetbalwedstrijd)()
         Speel(form, 4)
         Assert.True(form.picFier.Visible)
         Assert.Equal("+", LastResult("taalpunten.sdf")("voldoende"))
@@ -146,7 +137,7 @@ Public Class VoetbalwedstrijdTests
 
     <Fact>
     Public Sub ExerciseSevenFormsTheNamesOfThePicturesToTheEnd()
-        Dim form = Begin()
+        Dim form = Begin(Of Voetbal_wedstrijd.voetbalwedstrijd)()
         Click(form.mn7)
         Tick(form.Timer100)
         ' first part, then second part of each name: auto + bus, boeken + kast, ...
@@ -183,7 +174,7 @@ Public Class VoetbalwedstrijdTests
 
     <Fact>
     Public Sub SoundButtonsTurnTheCorrectionSoundOffAndOn()
-        Dim form = Begin()
+        Dim form = Begin(Of Voetbal_wedstrijd.voetbalwedstrijd)()
         Click(form.btAan)
         Assert.True(form.uit.Visible)
         Assert.True(form.btUit.Visible)
@@ -200,14 +191,14 @@ Public Class VoetbalwedstrijdTests
 
     <Fact>
     Public Sub ReportStartsRapportT()
-        Dim form = Begin()
+        Dim form = Begin(Of Voetbal_wedstrijd.voetbalwedstrijd)()
         Assert.True(StartsOnClick(form.mnRapport, "Rapport-t.exe"))
         form.Close()
     End Sub
 
     <Fact>
     Public Sub WebsiteAndAuthorPanelsOpenAndClose()
-        Dim form = Begin()
+        Dim form = Begin(Of Voetbal_wedstrijd.voetbalwedstrijd)()
         Click(form.webstek)
         Assert.True(form.webpanel.Visible)
         Click(form.btCyronoStop)

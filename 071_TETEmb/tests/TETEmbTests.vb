@@ -2,15 +2,6 @@ Imports Xunit
 
 Public Class TETEmbTests
 
-    Private Function Begin() As TE_TE_mb.TE_plus_TE_mb
-        Dim form = Open(Of TE_TE_mb.TE_plus_TE_mb)()
-        form.tbNaam.Text = "Tim"
-        form.tbFam.Text = "Peeters"
-        Click(form.btSluit)
-        Tick(form.Timer100)
-        Return form
-    End Function
-
     Private Sub Start(form As TE_TE_mb.TE_plus_TE_mb, menu As ToolStripMenuItem)
         Click(menu)
         Tick(form.Timer100)
@@ -61,7 +52,7 @@ Public Class TETEmbTests
 
     <Fact>
     Public Sub EachMenuItemStartsItsSeries()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_TE_mb.TE_plus_TE_mb)()
         Dim menu = {form.mn1, form.mn2, form.mn3, form.mn4, form.mn5, form.mn6, form.mn7, form.mn8, form.mn9}
         Dim teller = {form.lbTel1, form.lbTel2, form.lbTel3, form.lbTel4, form.lbTel5, form.lbTel6, form.lbTel7, form.lbTel8, form.lbTel9}
         Dim paneel As Panel() = {form.Panel01a, form.Panel01a, form.Panel01b, form.Panel01b, form.Panel01c, form.Panel01c, form.Panel02, form.Panel02, form.Panel3}
@@ -96,7 +87,7 @@ Public Class TETEmbTests
 
     <Fact>
     Public Sub WrongDigitCountsAMistakeRightDigitFillsTheStep()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_TE_mb.TE_plus_TE_mb)()
         Click(form.Klik5)
         Tick(form.Timer100)
         Assert.Equal("1", form.lbTel1.Text)
@@ -122,7 +113,7 @@ Public Class TETEmbTests
 
     <Fact>
     Public Sub SeriesOneFillsEachStepToItsEndAndSavesTheResult()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_TE_mb.TE_plus_TE_mb)()
         ' 67 + 20 = 87, 87 + 3 = 90, 90 + 5 = 95; the 0 of 20 and of 90 is typed as well
         Tik(form, "6728 20 87 8 3 90 5 95")
         Assert.Equal("20", form.stap1a.Text & form.stap1b.Text)
@@ -158,7 +149,7 @@ Public Class TETEmbTests
 
     <Fact>
     Public Sub SeriesFourTakesOffWhatItAddedTooMuch()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_TE_mb.TE_plus_TE_mb)()
         Start(form, form.mn4)
         Assert.Equal("-", form.plus1b.Text)
         Assert.False(form.Panel2a3.Visible)
@@ -175,7 +166,7 @@ Public Class TETEmbTests
 
     <Fact>
     Public Sub SeriesSevenLinksEachSumToItsGroup()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_TE_mb.TE_plus_TE_mb)()
         Start(form, form.mn7)
         Click(form.lb4)
         Tick(form.Timer100)
@@ -196,7 +187,7 @@ Public Class TETEmbTests
 
     <Fact>
     Public Sub SeriesNineWritesEachSumIntoTheList()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_TE_mb.TE_plus_TE_mb)()
         Start(form, form.mn9)
         Tik(form, "65")
         Assert.Equal("65", form.Is01.Text)
@@ -211,7 +202,7 @@ Public Class TETEmbTests
 
     <Fact>
     Public Sub ThreeMistakesStillPassFourDoNot()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_TE_mb.TE_plus_TE_mb)()
         Start(form, form.mn6)
         Tik(form, "111" & Reeks6)
         Tick(form.Timer100)
@@ -229,7 +220,7 @@ Public Class TETEmbTests
 
     <Fact>
     Public Sub SoundButtonsTurnTheCorrectionSoundOffAndOn()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_TE_mb.TE_plus_TE_mb)()
         Click(form.btAan)
         Assert.True(form.uit.Visible)
         Assert.True(form.btUit.Visible)
@@ -244,14 +235,14 @@ Public Class TETEmbTests
 
     <Fact>
     Public Sub ReportStartsRapportW()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_TE_mb.TE_plus_TE_mb)()
         Assert.True(StartsOnClick(form.Rapport, "Rapport-w.exe"))
         form.Close()
     End Sub
 
     <Fact>
     Public Sub WebsiteAndAuthorPanelsOpenAndClose()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_TE_mb.TE_plus_TE_mb)()
         Click(form.webstek)
         Assert.True(form.webpanel.Visible)
         Click(form.btCyronoStop)

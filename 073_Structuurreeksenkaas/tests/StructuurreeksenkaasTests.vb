@@ -3,15 +3,6 @@ Imports Kaas = Structuurreeksen_kaas.structuurreeksen_kaas
 
 Public Class StructuurreeksenkaasTests
 
-    Private Function Begin() As Kaas
-        Dim form = Open(Of Kaas)()
-        form.tbNaam.Text = "Tim"
-        form.tbFam.Text = "Peeters"
-        Click(form.btSluit)
-        Tick(form.Timer100)
-        Return form
-    End Function
-
     Private Function Knoppen(form As Kaas) As Label()
         Return {form.lb1, form.lb2, form.lb3, form.lb4, form.lb5, form.lb6, form.lb7, form.lb8}
     End Function
@@ -63,7 +54,7 @@ Public Class StructuurreeksenkaasTests
 
     <Fact>
     Public Sub EachMenuItemStartsItsSeries()
-        Dim form = Begin()
+        Dim form = Begin(Of Kaas)()
         Dim menu = {form.mn1, form.mn2, form.mn3, form.mn4, form.mn5, form.mn6}
         Dim teller = {form.lbTel1, form.lbTel2, form.lbTel3, form.lbTel4, form.lbTel5, form.lbTel6}
         Dim eerste = {"h a a k", "b u u r", "h i e l", "h a a k", "b u u r", "h i e l"}
@@ -88,7 +79,7 @@ Public Class StructuurreeksenkaasTests
 
     <Fact>
     Public Sub WrongLetterCountsAMistakeRightLetterFillsTheWord()
-        Dim form = Begin()
+        Dim form = Begin(Of Kaas)()
         Click(form.lb1)
         Tick(form.Timer100)
         Assert.Equal("1", form.lbTel1.Text)
@@ -111,7 +102,7 @@ Public Class StructuurreeksenkaasTests
 
     <Fact>
     Public Sub EachSeriesWithoutMistakesEndsInItsEvaluationAndResult()
-        Dim form = Begin()
+        Dim form = Begin(Of Kaas)()
         Dim menu = {form.mn1, form.mn2, form.mn3, form.mn4, form.mn5, form.mn6}
         Dim teller = {form.lbTel1, form.lbTel2, form.lbTel3, form.lbTel4, form.lbTel5, form.lbTel6}
         For i As Integer = 0 To 5
@@ -133,7 +124,7 @@ Public Class StructuurreeksenkaasTests
 
     <Fact>
     Public Sub EachSeriesHasItsLimitOfMistakes()
-        Dim form = Begin()
+        Dim form = Begin(Of Kaas)()
         ' series 1: three mistakes pass, four fail; series 2 and 4: four and five; series 5: five and six
         Dim gevallen = {Tuple.Create(form.mn1, form.lbTel1, 3), Tuple.Create(form.mn2, form.lbTel2, 4),
                         Tuple.Create(form.mn4, form.lbTel4, 4), Tuple.Create(form.mn5, form.lbTel5, 5)}
@@ -153,7 +144,7 @@ Public Class StructuurreeksenkaasTests
 
     <Fact>
     Public Sub SoundButtonsTurnTheCorrectionSoundOffAndOn()
-        Dim form = Begin()
+        Dim form = Begin(Of Kaas)()
         Click(form.btAan)
         Assert.True(form.uit.Visible)
         Assert.True(form.btUit.Visible)
@@ -170,14 +161,14 @@ Public Class StructuurreeksenkaasTests
 
     <Fact>
     Public Sub ReportStartsRapportT()
-        Dim form = Begin()
+        Dim form = Begin(Of Kaas)()
         Assert.True(StartsOnClick(form.mnRapport, "Rapport-t.exe"))
         form.Close()
     End Sub
 
     <Fact>
     Public Sub WebsiteAndAuthorPanelsOpenAndClose()
-        Dim form = Begin()
+        Dim form = Begin(Of Kaas)()
         Click(form.webstek)
         Assert.True(form.webpanel.Visible)
         Click(form.btCyronoStop)

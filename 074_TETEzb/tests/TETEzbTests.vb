@@ -10,15 +10,6 @@ Public Class TETEzbTests
     Private ReadOnly Tegels3 As Integer() = {5, 9, 12, 1, 8, 7, 14, 2, 13, 10, 3, 5, 6, 12, 4, 16, 12, 6, 15, 11}
     Private ReadOnly Tegels5 As Integer() = {7, 14, 16, 4, 16, 10, 16, 5, 12, 16, 4, 11, 14, 14, 6, 12, 12, 8, 15, 12}
 
-    Private Function Begin() As TE_TE_zb.TEplusTEzb
-        Dim form = Open(Of TE_TE_zb.TEplusTEzb)()
-        form.tbNaam.Text = "Tim"
-        form.tbFam.Text = "Peeters"
-        Click(form.btSluit)
-        Tick(form.Timer100)
-        Return form
-    End Function
-
     Private Sub Kies(form As TE_TE_zb.TEplusTEzb, menu As ToolStripMenuItem)
         Click(menu)
         Tick(form.Timer100)
@@ -74,7 +65,7 @@ Public Class TETEzbTests
 
     <Fact>
     Public Sub EachMenuItemStartsItsExercise()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_TE_zb.TEplusTEzb)()
         Dim menu = {form.mn1, form.mn2, form.mn3, form.mn4, form.mn5, form.mn6}
         Dim teller = {form.lbTel1, form.lbTel2, form.lbTel3, form.lbTel4, form.lbTel5, form.lbTel6}
         Dim paneel As Panel() = {form.Panel01a, form.Panel01b, form.Panel2, form.Panel03a, form.Panel2, form.Panel03b}
@@ -108,7 +99,7 @@ Public Class TETEzbTests
 
     <Fact>
     Public Sub ExerciseOneCountsAWrongDigitThenBuildsTheSumStepByStep()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_TE_zb.TEplusTEzb)()
         Click(form.Klik1)
         Tick(form.Timer100)
         Assert.True(form.fout1a.Visible)
@@ -161,7 +152,7 @@ Public Class TETEzbTests
 
     <Fact>
     Public Sub ExerciseTwoFillsBothStepsThenTheNextSumFollows()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_TE_zb.TEplusTEzb)()
         Kies(form, form.mn2)
         Assert.Equal("34 + 23", form.t1c.Text & form.e1c.Text & " + " & form.t2c.Text & form.e2c.Text)
         Toets(form, "342054")
@@ -180,7 +171,7 @@ Public Class TETEzbTests
 
     <Fact>
     Public Sub ExerciseThreeShowsTheStepsOfARightTileAndTheNextSum()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_TE_zb.TEplusTEzb)()
         Kies(form, form.mn3)
         Click(form.lb1)
         Tick(form.Timer100)
@@ -208,7 +199,7 @@ Public Class TETEzbTests
 
     <Fact>
     Public Sub ExerciseFourFillsBothInBetweenResultsRowByRow()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_TE_zb.TEplusTEzb)()
         Kies(form, form.mn4)
         Toets(form, "636")
         Assert.Equal("63", form.t1d.Text & form.e1d.Text)
@@ -222,7 +213,7 @@ Public Class TETEzbTests
 
     <Fact>
     Public Sub ExerciseSixTakesTensThenOnesAndWritesTheResultBesideTheSum()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_TE_zb.TEplusTEzb)()
         Kies(form, form.mn6)
         Toets(form, "5")
         Assert.Equal("5", form.tien.Text)
@@ -243,7 +234,7 @@ Public Class TETEzbTests
 
     <Fact>
     Public Sub ExerciseOneWithoutMistakesEndsInItsEvaluationAndResult()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_TE_zb.TEplusTEzb)()
         Toets(form, Cijfers1)
         Assert.Equal("200", form.lbTel1.Text)
         Assert.True(form.evaluatiepanel.Visible)
@@ -262,7 +253,7 @@ Public Class TETEzbTests
 
     <Fact>
     Public Sub ThreeMistakesStillPassFourDoNot()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_TE_zb.TEplusTEzb)()
         Kies(form, form.mn3)
         For i As Integer = 1 To 3
             Click(form.lb1)
@@ -288,7 +279,7 @@ Public Class TETEzbTests
 
     <Fact>
     Public Sub EveryOtherExerciseRunsToItsEvaluation()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_TE_zb.TEplusTEzb)()
         Dim menu = {form.mn2, form.mn3, form.mn4, form.mn5, form.mn6}
         Dim antwoorden = {Cijfers2, "", Cijfers4, "", Cijfers6}
         For i As Integer = 0 To 4
@@ -307,7 +298,7 @@ Public Class TETEzbTests
 
     <Fact>
     Public Sub SoundButtonsTurnTheCorrectionSoundOffAndOn()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_TE_zb.TEplusTEzb)()
         Click(form.btAan)
         Assert.True(form.uit.Visible)
         Assert.True(form.btUit.Visible)
@@ -324,14 +315,14 @@ Public Class TETEzbTests
 
     <Fact>
     Public Sub ReportStartsRapportW()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_TE_zb.TEplusTEzb)()
         Assert.True(StartsOnClick(form.Rapport, "Rapport-w.exe"))
         form.Close()
     End Sub
 
     <Fact>
     Public Sub WebsiteAndAuthorPanelsOpenAndClose()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_TE_zb.TEplusTEzb)()
         Click(form.webstek)
         Assert.True(form.webpanel.Visible)
         Click(form.btCyronoStop)

@@ -3,15 +3,6 @@ Imports Xunit
 
 Public Class DeeltafelsTests
 
-    Private Function Begin() As deeltafels_1
-        Dim form = Open(Of deeltafels_1)()
-        form.tbNaam.Text = "Tim"
-        form.tbFam.Text = "Peeters"
-        Click(form.btSluit)
-        Tick(form.Timer100)
-        Return form
-    End Function
-
     Private Function Ctl(form As deeltafels_1, name As String) As Control
         Return form.Controls.Find(name, True)(0)
     End Function
@@ -75,7 +66,7 @@ Public Class DeeltafelsTests
 
     <Fact>
     Public Sub EachMenuItemStartsItsSheet()
-        Dim form = Begin()
+        Dim form = Begin(Of deeltafels_1)()
         Dim taken = {"7 : 1", "7 : 1", "14 : 2", "14 : 2", "35 : 5", "35 : 5", "70 : 10", "70 : 10"}
         For blad As Integer = 1 To 8
             Click(Menu(form, blad))
@@ -94,7 +85,7 @@ Public Class DeeltafelsTests
 
     <Fact>
     Public Sub MatchingSheetCountsAWrongTileAndShowsTheSumsForTheRightOne()
-        Dim form = Begin()
+        Dim form = Begin(Of deeltafels_1)()
         Click(form.lb1b)
         Tick(form.Timer100)
         Assert.Equal("1", form.lbTel1.Text)
@@ -119,7 +110,7 @@ Public Class DeeltafelsTests
 
     <Fact>
     Public Sub QuotientSheetCountsAWrongButtonAndMarksTheRightOne()
-        Dim form = Begin()
+        Dim form = Begin(Of deeltafels_1)()
         Click(form.mn2)
         Tick(form.Timer100)
         Click(form.Klik1)
@@ -149,7 +140,7 @@ Public Class DeeltafelsTests
     <InlineData(7)>
     <InlineData(8)>
     Public Sub EverySheetPlaysToItsEvaluationAndResult(blad As Integer)
-        Dim form = Begin()
+        Dim form = Begin(Of deeltafels_1)()
         Speel(form, blad, 0)
         Assert.Equal("100", Ctl(form, "lbTel" & blad).Text)
         Assert.True(form.evaluatiepanel.Visible)
@@ -167,7 +158,7 @@ Public Class DeeltafelsTests
 
     <Fact>
     Public Sub ThreeMistakesStillPassFourDoNot()
-        Dim form = Begin()
+        Dim form = Begin(Of deeltafels_1)()
         Dim beeld = {form.picBlij, form.picFier, form.picFier, form.picSip}
         For fouten As Integer = 1 To 4
             Speel(form, 1, fouten)
@@ -182,7 +173,7 @@ Public Class DeeltafelsTests
 
     <Fact>
     Public Sub SoundButtonsTurnTheCorrectionSoundOffAndOn()
-        Dim form = Begin()
+        Dim form = Begin(Of deeltafels_1)()
         Click(form.btAan)
         Assert.True(form.uit.Visible)
         Assert.True(form.btUit.Visible)
@@ -199,14 +190,14 @@ Public Class DeeltafelsTests
 
     <Fact>
     Public Sub ReportStartsRapportW()
-        Dim form = Begin()
+        Dim form = Begin(Of deeltafels_1)()
         Assert.True(StartsOnClick(form.Rapport, "Rapport-w.exe"))
         form.Close()
     End Sub
 
     <Fact>
     Public Sub WebsiteAndAuthorPanelsOpenAndClose()
-        Dim form = Begin()
+        Dim form = Begin(Of deeltafels_1)()
         Click(form.webstek)
         Assert.True(form.webpanel.Visible)
         Click(form.btCyronoStop)

@@ -3,15 +3,6 @@ Imports Xunit
 
 Public Class DicteespeeltTests
 
-    Private Function Begin() As Dictee_speelt.dictee_speelt
-        Dim form = Open(Of Dictee_speelt.dictee_speelt)()
-        form.tbNaam.Text = "Tim"
-        form.tbFam.Text = "Peeters"
-        Click(form.btSluit)
-        Tick(form.Timer100)
-        Return form
-    End Function
-
     Private Function Tegels(form As Dictee_speelt.dictee_speelt) As Label()
         Return {form.puz1, form.puz2, form.puz3, form.puz4, form.puz5, form.puz6}
     End Function
@@ -83,7 +74,7 @@ Public Class DicteespeeltTests
 
     <Fact>
     Public Sub EachMenuItemStartsItsExercise()
-        Dim form = Begin()
+        Dim form = Begin(Of Dictee_speelt.dictee_speelt)()
         Dim menu = {form.mn1, form.mn2, form.mn3, form.mn4, form.mn5, form.mn6}
         Dim teller = {form.lbTel1, form.lbTel2, form.lbTel3, form.lbTel4, form.lbTel5, form.lbTel6}
         For i As Integer = 0 To 5
@@ -118,7 +109,7 @@ Public Class DicteespeeltTests
 
     <Fact>
     Public Sub WrongLetterCountsAMistakeRightLettersFormTheWord()
-        Dim form = Begin()
+        Dim form = Begin(Of Dictee_speelt.dictee_speelt)()
         Click(form.puz1) ' "a", but "klas" starts with k
         Tick(form.Timer100)
         Assert.Equal("1", form.lbTel1.Text)
@@ -149,7 +140,7 @@ Public Class DicteespeeltTests
 
     <Fact>
     Public Sub ExerciseOneWithoutMistakesEndsInItsEvaluationAndResult()
-        Dim form = Begin()
+        Dim form = Begin(Of Dictee_speelt.dictee_speelt)()
         SpeelLetters(form, 30)
         Assert.Equal("300", form.lbTel1.Text)
         Assert.True(form.evaluatiepanel.Visible)
@@ -167,7 +158,7 @@ Public Class DicteespeeltTests
 
     <Fact>
     Public Sub WrongTypedWordTurnsBlueShowsTheWordAndCanBeClearedAndMended()
-        Dim form = Begin()
+        Dim form = Begin(Of Dictee_speelt.dictee_speelt)()
         Click(form.mn3)
         Tick(form.Timer100)
         Click(form.btWoord)
@@ -200,7 +191,7 @@ Public Class DicteespeeltTests
 
     <Fact>
     Public Sub ThreeMistakesOfTwentyStillPassFourDoNot()
-        Dim form = Begin()
+        Dim form = Begin(Of Dictee_speelt.dictee_speelt)()
         Click(form.mn6)
         Tick(form.Timer100)
         SpeelTikken(form, 20, 3)
@@ -224,7 +215,7 @@ Public Class DicteespeeltTests
 
     <Fact>
     Public Sub SoundButtonsTurnTheCorrectionSoundOffAndOn()
-        Dim form = Begin()
+        Dim form = Begin(Of Dictee_speelt.dictee_speelt)()
         Click(form.btAan)
         Assert.True(form.uit.Visible)
         Assert.True(form.btUit.Visible)
@@ -241,14 +232,14 @@ Public Class DicteespeeltTests
 
     <Fact>
     Public Sub ReportStartsRapportT()
-        Dim form = Begin()
+        Dim form = Begin(Of Dictee_speelt.dictee_speelt)()
         Assert.True(StartsOnClick(form.mnRapport, "Rapport-t.exe"))
         form.Close()
     End Sub
 
     <Fact>
     Public Sub WebsiteAuthorAndExplanationPanelsOpenAndClose()
-        Dim form = Begin()
+        Dim form = Begin(Of Dictee_speelt.dictee_speelt)()
         Click(form.webstek)
         Assert.True(form.webpanel.Visible)
         Click(form.btCyronoStop)

@@ -6,15 +6,6 @@ Public Class TETEmbTests
     Private Const Reeks1 As String = "432820238320515512320313130228563930269620317634740237320416855650356530129722720527250545"
     Private Const Reeks6 As String = "5759262934353338181922274145555742481618"
 
-    Private Function Begin() As TE_TE_mb.TE_min_TE_mb
-        Dim form = Open(Of TE_TE_mb.TE_min_TE_mb)()
-        form.tbNaam.Text = "Tim"
-        form.tbFam.Text = "Peeters"
-        Click(form.btSluit)
-        Tick(form.Timer100)
-        Return form
-    End Function
-
     ' Clicks the digit keys one by one; after each answer the marks are cleared as Timer1500 does.
     Private Sub Toets(form As TE_TE_mb.TE_min_TE_mb, cijfers As String)
         For Each c As Char In cijfers
@@ -51,7 +42,7 @@ Public Class TETEmbTests
 
     <Fact>
     Public Sub EachMenuItemStartsItsSeries()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_TE_mb.TE_min_TE_mb)()
         Dim menu = {form.mn1, form.mn2, form.mn3, form.mn4, form.mn5, form.mn6, form.mn7, form.mn8, form.mn9}
         Dim teller = {form.lbTel1, form.lbTel2, form.lbTel3, form.lbTel4, form.lbTel5, form.lbTel6, form.lbTel7, form.lbTel8, form.lbTel9}
         Dim paneel = {form.Panel01a, form.Panel01a, form.Panel01b, form.Panel01b, form.Panel01c, form.Panel01c, form.Panel02, form.Panel02, form.Panel03}
@@ -72,7 +63,7 @@ Public Class TETEmbTests
 
     <Fact>
     Public Sub WrongDigitCountsAMistakeRightDigitFillsItsField()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_TE_mb.TE_min_TE_mb)()
         Click(form.Klik9)
         Tick(form.Timer100)
         Assert.Equal("1", form.lbTel1.Text)
@@ -96,7 +87,7 @@ Public Class TETEmbTests
 
     <Fact>
     Public Sub SeriesThreeFillsTheStepsThenTheNextSumFollows()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_TE_mb.TE_min_TE_mb)()
         Click(form.mn3)
         Tick(form.Timer100)
         Assert.Equal("7", form.t1a.Text)
@@ -121,7 +112,7 @@ Public Class TETEmbTests
 
     <Fact>
     Public Sub ExchangeButtonsChangeATenForTenOnesAndBack()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_TE_mb.TE_min_TE_mb)()
         ' 43 - 20 = 23, 23 - 3 = 20: now a ten must be changed to take away 5
         Toets(form, Reeks1.Substring(0, 12))
         Assert.True(form.btt.Visible)
@@ -142,7 +133,7 @@ Public Class TETEmbTests
 
     <Fact>
     Public Sub SeriesOneWithoutMistakesEndsInItsEvaluationAndResult()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_TE_mb.TE_min_TE_mb)()
         Toets(form, Reeks1.Substring(0, 15))
         Assert.Equal("51 - 23", form.oef.Text)
         Toets(form, Reeks1.Substring(15))
@@ -162,7 +153,7 @@ Public Class TETEmbTests
 
     <Fact>
     Public Sub FourMistakesStillPassFiveDoNot()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_TE_mb.TE_min_TE_mb)()
         Click(form.mn6)
         Tick(form.Timer100)
         Toets(form, "9999" & Reeks6)
@@ -183,7 +174,7 @@ Public Class TETEmbTests
 
     <Fact>
     Public Sub SeriesSevenLinksARowToItsGroupAndTheNextRowComes()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_TE_mb.TE_min_TE_mb)()
         Click(form.mn7)
         Tick(form.Timer100)
         Click(form.lb1)
@@ -201,7 +192,7 @@ Public Class TETEmbTests
 
     <Fact>
     Public Sub SeriesNineTakesTensThenOnesThenEmptiesForTheNextSum()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_TE_mb.TE_min_TE_mb)()
         Click(form.mn9)
         Tick(form.Timer100)
         Click(form.Klik2)
@@ -217,7 +208,7 @@ Public Class TETEmbTests
 
     <Fact>
     Public Sub SoundButtonsTurnTheCorrectionSoundOffAndOn()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_TE_mb.TE_min_TE_mb)()
         Click(form.btAan)
         Assert.True(form.uit.Visible)
         Assert.True(form.btUit.Visible)
@@ -234,14 +225,14 @@ Public Class TETEmbTests
 
     <Fact>
     Public Sub ReportStartsRapportW()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_TE_mb.TE_min_TE_mb)()
         Assert.True(StartsOnClick(form.Rapport, "Rapport-w.exe"))
         form.Close()
     End Sub
 
     <Fact>
     Public Sub WebsiteAndAuthorPanelsOpenAndClose()
-        Dim form = Begin()
+        Dim form = Begin(Of TE_TE_mb.TE_min_TE_mb)()
         Click(form.webstek)
         Assert.True(form.webpanel.Visible)
         Click(form.btCyronoStop)

@@ -13,15 +13,6 @@ Public Class OverigeproductenTests
                 form.Klik8, form.Klik9, form.klik10, form.klik11, form.klik12}
     End Function
 
-    Private Function Begin() As Overige_producten.overige_producten
-        Dim form = Open(Of Overige_producten.overige_producten)()
-        form.tbNaam.Text = "Tim"
-        form.tbFam.Text = "Peeters"
-        Click(form.btSluit)
-        Tick(form.Timer100)
-        Return form
-    End Function
-
     ' One answer as the program takes it: the click, the 10 ms timer, then the 1.5 s timer.
     Private Sub Antwoord(form As Overige_producten.overige_producten, knop As Label)
         Click(knop)
@@ -89,7 +80,7 @@ Public Class OverigeproductenTests
 
     <Fact>
     Public Sub EachMenuItemStartsItsExercise()
-        Dim form = Begin()
+        Dim form = Begin(Of Overige_producten.overige_producten)()
         Click(form.mn2)
         Tick(form.Timer100)
         Assert.Equal("1", form.lbTel2.Text)
@@ -120,7 +111,7 @@ Public Class OverigeproductenTests
 
     <Fact>
     Public Sub WrongProductCountsAMistakeRightProductMovesOn()
-        Dim form = Begin()
+        Dim form = Begin(Of Overige_producten.overige_producten)()
         Click(form.Klik0)
         Tick(form.Timer100)
         Assert.Equal("1", form.lbTel1.Text)
@@ -145,7 +136,7 @@ Public Class OverigeproductenTests
 
     <Fact>
     Public Sub ExerciseThreeFillsTheBoxesAndGoesOnToTheNextRows()
-        Dim form = Begin()
+        Dim form = Begin(Of Overige_producten.overige_producten)()
         Click(form.mn3)
         Tick(form.Timer100)
         For Each factor In {7, 7, 2}
@@ -164,7 +155,7 @@ Public Class OverigeproductenTests
 
     <Fact>
     Public Sub EachExercisePlaysToItsEvaluationAndResult()
-        Dim form = Begin()
+        Dim form = Begin(Of Overige_producten.overige_producten)()
         Dim menu = {form.mn1, form.mn2, form.mn3, form.mn4}
         Dim vragen = {60, 80, 60, 60}
         For i As Integer = 0 To 3
@@ -187,7 +178,7 @@ Public Class OverigeproductenTests
 
     <Fact>
     Public Sub FourMistakesStillPassFiveDoNot()
-        Dim form = Begin()
+        Dim form = Begin(Of Overige_producten.overige_producten)()
         Speel(form, 4)
         Assert.True(form.picFier.Visible)
         Assert.Contains("nummer 2", form.lbEv3.Text)
@@ -206,7 +197,7 @@ Public Class OverigeproductenTests
 
     <Fact>
     Public Sub SoundButtonsTurnTheCorrectionSoundOffAndOn()
-        Dim form = Begin()
+        Dim form = Begin(Of Overige_producten.overige_producten)()
         Click(form.btAan)
         Assert.True(form.uit.Visible)
         Assert.True(form.btUit.Visible)
@@ -223,14 +214,14 @@ Public Class OverigeproductenTests
 
     <Fact>
     Public Sub ReportStartsRapportW()
-        Dim form = Begin()
+        Dim form = Begin(Of Overige_producten.overige_producten)()
         Assert.True(StartsOnClick(form.Rapport, "Rapport-w.exe"))
         form.Close()
     End Sub
 
     <Fact>
     Public Sub WebsiteAndAuthorPanelsOpenAndClose()
-        Dim form = Begin()
+        Dim form = Begin(Of Overige_producten.overige_producten)()
         Click(form.mnWebstek)
         Assert.True(form.webpanel.Visible)
         Click(form.btCyronoStop)

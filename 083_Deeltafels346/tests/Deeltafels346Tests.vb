@@ -8,15 +8,6 @@ Public Class Deeltafels346Tests
     Private ReadOnly Getallen8 As Integer() = {4, 5, 8, 9, 7, 3, 4, 6, 3, 2, 3, 4, 6, 7, 8, 6, 4, 7, 6, 3,
                                                2, 3, 6, 9, 3, 6, 9, 8, 4, 5, 4, 6, 3, 2, 6, 4, 3, 6, 4, 5}
 
-    Private Function Begin() As deeltafels_3
-        Dim form = Open(Of deeltafels_3)()
-        form.tbNaam.Text = "Tim"
-        form.tbFam.Text = "Peeters"
-        Click(form.btSluit)
-        Tick(form.Timer100)
-        Return form
-    End Function
-
     ' The multiplication that goes with each step of exercise 1: 6 : 2 with 2 x 3, 15 : 3 with 3 x 5, ...
     Private Function Reeks1(form As deeltafels_3) As Label()
         Return {form.lb2b, form.lb15b, form.lb7b, form.lb12b, form.lb8b, form.lb16b, form.lb13b, form.lb19b, form.lb6b, form.lb1b,
@@ -84,7 +75,7 @@ Public Class Deeltafels346Tests
 
     <Fact>
     Public Sub EachMenuItemStartsItsExercise()
-        Dim form = Begin()
+        Dim form = Begin(Of deeltafels_3)()
         Dim menu = {form.mn1, form.mn2, form.mn3, form.mn4, form.mn5, form.mn6, form.mn7, form.mn8}
         Dim teller = {form.lbTel1, form.lbTel2, form.lbTel3, form.lbTel4, form.lbTel5, form.lbTel6, form.lbTel7, form.lbTel8}
         Dim eerste = {"6 : 2", "6 : 2", "12 : 3", "12 : 3", "12 : 2", "12 : 2", "12 : 4", "12 : ?  =  3"}
@@ -110,7 +101,7 @@ Public Class Deeltafels346Tests
 
     <Fact>
     Public Sub WrongMultiplicationCountsAMistakeRightOneShowsTheSumAndTheNextDivision()
-        Dim form = Begin()
+        Dim form = Begin(Of deeltafels_3)()
         Antwoord(form, form.lb1b)
         Assert.Equal("1", form.lbTel1.Text)
         Assert.Equal("1", form.lbFout.Text)
@@ -134,7 +125,7 @@ Public Class Deeltafels346Tests
 
     <Fact>
     Public Sub ExerciseOneWithoutMistakesEndsInItsEvaluationAndResult()
-        Dim form = Begin()
+        Dim form = Begin(Of deeltafels_3)()
         Dim reeks = Reeks1(form)
         For i As Integer = 0 To 19
             Antwoord(form, reeks(i))
@@ -161,7 +152,7 @@ Public Class Deeltafels346Tests
 
     <Fact>
     Public Sub NumberExerciseTakesOnlyTheQuotientAndShowsTheGridOnAMistake()
-        Dim form = Begin()
+        Dim form = Begin(Of deeltafels_3)()
         Click(form.mn2)
         Tick(form.Timer100)
         For i As Integer = 0 To 19
@@ -191,7 +182,7 @@ Public Class Deeltafels346Tests
 
     <Fact>
     Public Sub ThreeMistakesOfTwentyAndFourOfFortyStillPassOneMoreDoesNot()
-        Dim form = Begin()
+        Dim form = Begin(Of deeltafels_3)()
         Speel1(form, 3)
         Assert.True(form.picFier.Visible)
         Assert.Equal("+", LastResult("wiskundepunten.sdf")("voldoende"))
@@ -220,7 +211,7 @@ Public Class Deeltafels346Tests
 
     <Fact>
     Public Sub SoundButtonsTurnTheCorrectionSoundOffAndOn()
-        Dim form = Begin()
+        Dim form = Begin(Of deeltafels_3)()
         Click(form.btAan)
         Assert.True(form.uit.Visible)
         Assert.True(form.btUit.Visible)
@@ -239,14 +230,14 @@ Public Class Deeltafels346Tests
 
     <Fact>
     Public Sub ReportStartsRapportW()
-        Dim form = Begin()
+        Dim form = Begin(Of deeltafels_3)()
         Assert.True(StartsOnClick(form.Rapport, "Rapport-w.exe"))
         form.Close()
     End Sub
 
     <Fact>
     Public Sub WebsiteAndAuthorPanelsOpenAndClose()
-        Dim form = Begin()
+        Dim form = Begin(Of deeltafels_3)()
         Click(form.webstek)
         Assert.True(form.webpanel.Visible)
         Click(form.btCyronoStop)

@@ -12,15 +12,6 @@ Public Class DeelRestTests
     ' The right tile of each of the 20 steps of series 4 and 5.
     Private ReadOnly Tegels As Integer() = {5, 9, 2, 13, 16, 14, 1, 7, 3, 10, 8, 5, 12, 1, 14, 3, 11, 16, 6, 2}
 
-    Private Function Begin() As deel_rest
-        Dim form = Open(Of deel_rest)()
-        form.tbNaam.Text = "Tim"
-        form.tbFam.Text = "Peeters"
-        Click(form.btSluit)
-        Tick(form.Timer100)
-        Return form
-    End Function
-
     Private Function Toets(form As deel_rest, c As Char) As Control
         If c = "x"c Then Return form.Klikmaal
         If c = "-"c Then Return form.Klikmin
@@ -75,7 +66,7 @@ Public Class DeelRestTests
 
     <Fact>
     Public Sub EachMenuItemStartsItsSeries()
-        Dim form = Begin()
+        Dim form = Begin(Of deel_rest)()
         Dim menu = {form.mn1, form.mn2, form.mn3, form.mn4, form.mn5}
         Dim teller = {form.lbTel1, form.lbTel2, form.lbTel3, form.lbTel4, form.lbTel5}
         For i As Integer = 0 To 4
@@ -112,7 +103,7 @@ Public Class DeelRestTests
 
     <Fact>
     Public Sub WrongKeyCountsAMistakeRightKeyFillsTheStep()
-        Dim form = Begin()
+        Dim form = Begin(Of deel_rest)()
         Click(form.Klik9)
         Tick(form.Timer100)
         Assert.Equal("1", form.lbTel1.Text)
@@ -144,7 +135,7 @@ Public Class DeelRestTests
 
     <Fact>
     Public Sub SeriesOneFourMistakesPassFiveDoNot()
-        Dim form = Begin()
+        Dim form = Begin(Of deel_rest)()
         Speel(form, Reeks1.Substring(0, 8), 0)
         Assert.Equal("32 : 6  =  ? , rest ?", form.oef.Text)
         Assert.Equal("?", form.t1.Text)
@@ -173,7 +164,7 @@ Public Class DeelRestTests
 
     <Fact>
     Public Sub SeriesTwoAndThreeEndInTheirOwnResult()
-        Dim form = Begin()
+        Dim form = Begin(Of deel_rest)()
         Click(form.mn2)
         Tick(form.Timer100)
         Speel(form, Reeks2, 0)
@@ -196,7 +187,7 @@ Public Class DeelRestTests
 
     <Fact>
     Public Sub TileSeriesThreeMistakesPassFourDoNot()
-        Dim form = Begin()
+        Dim form = Begin(Of deel_rest)()
         Click(form.mn4)
         Tick(form.Timer100)
         For i As Integer = 0 To 9
@@ -230,7 +221,7 @@ Public Class DeelRestTests
 
     <Fact>
     Public Sub SoundButtonsTurnTheCorrectionSoundOffAndOn()
-        Dim form = Begin()
+        Dim form = Begin(Of deel_rest)()
         Click(form.btAan)
         Assert.True(form.uit.Visible)
         Assert.True(form.btUit.Visible)
@@ -247,14 +238,14 @@ Public Class DeelRestTests
 
     <Fact>
     Public Sub ReportStartsRapportW()
-        Dim form = Begin()
+        Dim form = Begin(Of deel_rest)()
         Assert.True(StartsOnClick(form.Rapport, "Rapport-w.exe"))
         form.Close()
     End Sub
 
     <Fact>
     Public Sub WebsiteAndAuthorPanelsOpenAndClose()
-        Dim form = Begin()
+        Dim form = Begin(Of deel_rest)()
         Click(form.webstek)
         Assert.True(form.webpanel.Visible)
         Click(form.btCyronoStop)
