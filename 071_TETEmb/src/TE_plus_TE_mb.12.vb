@@ -284,7 +284,6 @@ Partial Public Class TE_plus_TE_mb
         Next
         btOef.Visible = False
         evaluatiepanel.Visible = True
-        evaluatiepanel.BringToFront()
         Dim menu As ToolStripMenuItem() = {mn1, mn2, mn3, mn4, mn5, mn6, mn7, mn8, mn9}
         resultaat_invoegen(menu(r - 1).Text.Trim(), tbFam.Text, tbNaam.Text, Goed, Fout, voldoende.Text, tijd.Text, tempo.Text)
     End Sub
