@@ -28,6 +28,8 @@ Partial Public Class TE_min_TE_mb
             'nieuwe reeks
             If tel(n).Text = "1+" Then
                 tel(n).Text = "1"
+                'thuiswerk begint bij stap 2, de eerste die lb1 tot lb4 aanvaarden; Timer5000 toont haar som
+                If n = 7 Then tel(n).Text = "2"
                 Goed = 0
                 Fout = 0
                 Totaal = 0
@@ -65,6 +67,7 @@ Partial Public Class TE_min_TE_mb
                 spl2.Visible = True
                 spl3.Visible = True
                 NieuweOefening(n)
+                If n = 7 Then Timer5000_Tick(Timer5000, EventArgs.Empty)
             End If
         Next
 

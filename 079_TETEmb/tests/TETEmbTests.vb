@@ -50,7 +50,7 @@ Public Class TETEmbTests
         For i As Integer = 0 To 8
             Click(menu(i))
             Tick(form.Timer100)
-            Assert.Equal("1", teller(i).Text)
+            Assert.Equal(If(i = 7, "2", "1"), teller(i).Text)
             Assert.True(paneel(i).Visible)
             If i <= 3 Then Assert.Equal(som(i), form.oef.Text)
             Assert.Equal(i <= 3, form.oef.Visible)
@@ -187,6 +187,20 @@ Public Class TETEmbTests
         Tick(form.Timer5000)
         Assert.Equal("95 - 18", form.lb2a.Text)
         Assert.False(form.goed1.Visible)
+        form.Close()
+    End Sub
+
+    <Fact>
+    Public Sub SeriesEightShowsItsFirstSumAndTakesItsRightChoice()
+        Dim form = Begin(Of TE_TE_mb.TE_min_TE_mb)()
+        Click(form.mn8)
+        Tick(form.Timer100)
+        Assert.Equal("95 - 18", form.lb2a.Text)
+        Click(form.lb1)
+        Tick(form.Timer100)
+        Assert.Equal("3", form.lbTel8.Text)
+        Assert.Equal("1", form.lbGoed.Text)
+        Assert.Equal("0", form.lbFout.Text)
         form.Close()
     End Sub
 
