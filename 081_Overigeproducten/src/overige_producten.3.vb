@@ -3,7 +3,7 @@ Partial Public Class overige_producten
 
     ''' <summary>
     ''' Answer button for digit 0. Only the first branch whose label holds the exact step text runs,
-    ''' so the tracks are tried in the order lbTel1, lbTel2, lbTel4. When two tracks sit on steps
+    ''' so the tracks are tried in the order lbTel1, lbTel4. When two tracks sit on steps
     ''' this button accepts, only the earlier track moves on.
     ''' </summary>
     Private Sub Klik0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik0.Click
@@ -19,43 +19,6 @@ Partial Public Class overige_producten
             lbTel1.Text = "31" : goed2.Visible = True : goedx.Visible = True
         ElseIf lbTel1.Text = "43" Then
             lbTel1.Text = "44" : goed1.Visible = True : goedx.Visible = True
-        ElseIf lbTel2.Text = "2" Then
-            ' Each correct lbTel2 step also writes the clicked digit into t0 or e0, and this
-            ' button always writes "0" to e0. For example, lbTel2 at "2" becomes "3" and e0 shows
-            ' "0".
-            lbTel2.Text = "3" : e0.Text = "0" : goed2.Visible = True : goedx.Visible = True
-        ElseIf lbTel2.Text = "4" Then
-            lbTel2.Text = "5" : e0.Text = "0" : goed2.Visible = True : goedx.Visible = True
-        ElseIf lbTel2.Text = "6" Then
-            lbTel2.Text = "7" : e0.Text = "0" : goed2.Visible = True : goedx.Visible = True
-        ElseIf lbTel2.Text = "8" Then
-            ' A step value can appear under more than one button. lbTel2 at "8" is accepted here
-            ' and by the digit 1 button, and each writes its own digit to e0.
-            lbTel2.Text = "9" : e0.Text = "0" : goed2.Visible = True : goedx.Visible = True
-        ElseIf lbTel2.Text = "42" Then
-            lbTel2.Text = "43" : e0.Text = "0" : goed2.Visible = True : goedx.Visible = True
-        ElseIf lbTel2.Text = "44" Then
-            lbTel2.Text = "45" : e0.Text = "0" : goed2.Visible = True : goedx.Visible = True
-        ElseIf lbTel2.Text = "46" Then
-            lbTel2.Text = "47" : e0.Text = "0" : goed2.Visible = True : goedx.Visible = True
-        ElseIf lbTel2.Text = "48" Then
-            lbTel2.Text = "49" : e0.Text = "0" : goed2.Visible = True : goedx.Visible = True
-        ElseIf lbTel2.Text = "58" Then
-            lbTel2.Text = "59" : e0.Text = "0" : goed2.Visible = True : goedx.Visible = True
-        ElseIf lbTel2.Text = "60" Then
-            lbTel2.Text = "61" : e0.Text = "0" : goed2.Visible = True : goedx.Visible = True
-        ElseIf lbTel2.Text = "62" Then
-            lbTel2.Text = "63" : e0.Text = "0" : goed2.Visible = True : goedx.Visible = True
-        ElseIf lbTel2.Text = "64" Then
-            lbTel2.Text = "65" : e0.Text = "0" : goed2.Visible = True : goedx.Visible = True
-        ElseIf lbTel2.Text = "66" Then
-            lbTel2.Text = "67" : e0.Text = "0" : goed2.Visible = True : goedx.Visible = True
-        ElseIf lbTel2.Text = "68" Then
-            lbTel2.Text = "69" : e0.Text = "0" : goed2.Visible = True : goedx.Visible = True
-        ElseIf lbTel2.Text = "70" Then
-            lbTel2.Text = "71" : e0.Text = "0" : goed2.Visible = True : goedx.Visible = True
-        ElseIf lbTel2.Text = "72" Then
-            lbTel2.Text = "73" : e0.Text = "0" : goed2.Visible = True : goedx.Visible = True
         ElseIf lbTel4.Text = "11" Then
             lbTel4.Text = "12" : goed1.Visible = True : goedx.Visible = True
         ElseIf lbTel4.Text = "14" Then
@@ -68,8 +31,8 @@ Partial Public Class overige_producten
         End If
     End Sub
     ''' <summary>
-    ''' Answer button for digit 1. It uses the same first-match order as the digit 0 button: lbTel1,
-    ''' then lbTel2, then lbTel4.
+    ''' Answer button for digit 1. It uses the same first-match rule as the digit 0 button, in the
+    ''' order lbTel1, then lbTel2, then lbTel4.
     ''' </summary>
     Private Sub Klik1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik1.Click
         If lbTel1.Text = "7" Then

@@ -135,6 +135,19 @@ Public Class OverigeproductenTests
     End Sub
 
     <Fact>
+    Public Sub ZeroIsRefusedAsTheUnitsOfTwoTimesSeven()
+        Dim form = Begin(Of Overige_producten.overige_producten)()
+        Click(form.mn2)
+        Tick(form.Timer100)
+        Antwoord(form, form.Klik1)
+        Antwoord(form, form.Klik0)
+        Assert.Equal({"2", "1", "1"}, {form.lbTel2.Text, form.lbGoed.Text, form.lbFout.Text})
+        Antwoord(form, form.Klik4)
+        Assert.Equal({"3", "2"}, {form.lbTel2.Text, form.lbGoed.Text})
+        form.Close()
+    End Sub
+
+    <Fact>
     Public Sub ExerciseThreeFillsTheBoxesAndGoesOnToTheNextRows()
         Dim form = Begin(Of Overige_producten.overige_producten)()
         Click(form.mn3)

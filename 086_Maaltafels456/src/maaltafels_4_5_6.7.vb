@@ -117,18 +117,11 @@ Partial Public Class maaltafels_4_5_6
             lb17.Text = "4"
             goed1.Visible = True
             goedx.Visible = True
-        ElseIf lbTel5.Text = "3-" Then
             ''5 zoekt waarde gebruik: 24
-            lbTel5.Text = "4"
             ' An "N-" value means the factor is already in. This press writes the product, moves
-            ' the counter to the next whole number and colours the cell. Example: "3-" becomes "4"
-            ' and lb3 shows "24". The check is on exact text, so "3" and "3-" never match each
+            ' the counter to the next whole number and colours the cell. Example: "4-" becomes "5"
+            ' and lb4 shows "54". The check is on exact text, so "4" and "4-" never match each
             ' other.
-            lb3.Text = "24"
-            lb3.BackColor = Color.Aqua
-            lb3.ForeColor = Color.Red
-            goed2.Visible = True
-            goedx.Visible = True
         ElseIf lbTel5.Text = "4-" Then
             lbTel5.Text = "5"
             lb4.Text = "54"
@@ -293,13 +286,6 @@ Partial Public Class maaltafels_4_5_6
             lb20.Text = "36  =  9 x 4"
             lb20.BackColor = Color.Aqua
             lb20.ForeColor = Color.Red
-            goed2.Visible = True
-            goedx.Visible = True
-        ElseIf lbTel10.Text = "28" Then
-            lbTel10.Text = "29"
-            lb8.Text = "18  =  6 x 3"
-            lb8.BackColor = Color.Aqua
-            lb8.ForeColor = Color.Red
             goed2.Visible = True
             goedx.Visible = True
             '10 zoeken waarde gebruikt 24

@@ -120,6 +120,28 @@ Public Class Maaltafels456Tests
     End Sub
 
     <Fact>
+    Public Sub AWrongDigitOrFactorIsRefused()
+        Dim f = Named()
+        Click(f.mn5)
+        Tick(f.Timer100)
+        f.lbTel5.Text = "3"
+        Click(f.Klik3)
+        Tick(f.Timer100)
+        Click(f.Klik4)
+        Tick(f.Timer100)
+        Assert.Equal({"3-", "1"}, {f.lbTel5.Text, f.lbFout.Text})
+        Click(f.Klik6)
+        Tick(f.Timer100)
+        Assert.Equal({"4", "36"}, {f.lbTel5.Text, f.lb3.Text})
+        f.lbTel5.Text = "0"
+        f.lbTel10.Text = "28"
+        Click(f.Klik4)
+        Tick(f.Timer100)
+        Assert.Equal({"28", "2"}, {f.lbTel10.Text, f.lbFout.Text})
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub TypingTheStepsOfOneGroupMore()
         Dim f = Named()
         Click(f.mn3)
