@@ -1084,4 +1084,15 @@ Partial Public Class pv_vt_rusten
 
     End Sub
 
+    ' zet de cursor terug in het vak dat aan de beurt is: eerst een fout (blauw) vak, dan het gele
+    Private Sub Timer80_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer80.Tick
+        Timer80.Enabled = False
+        Dim vakken() As TextBox = {tb1, tb2, tb3, tb4, tb5, tb6, tb7, tb8, tb9, tb10, stam1a, uitgang1a, stam2a, uitgang2a, pv1a}
+        For Each kleur In {Color.LightSkyBlue, Color.PaleGoldenrod, Color.LightYellow}
+            For Each vak In vakken
+                If vak.BackColor = kleur AndAlso vak.Focus() Then Exit Sub
+            Next
+        Next
+    End Sub
+
 End Class

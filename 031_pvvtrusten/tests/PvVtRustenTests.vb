@@ -179,6 +179,11 @@ Public Class PvVtRustenTests
         Assert.Equal("haast", f.pv1.Text)
         Assert.Equal("ten", f.pv3.Text)
         Assert.Equal("1", f.lbTel4.Text)
+        ' a click on Verbeter takes the focus; Timer80 gives it back to the blue box
+        f.btVerbeter.Focus()
+        Click(f.btVerbeter)
+        Tick(f.Timer80)
+        Assert.Same(f.tb1, f.ActiveControl)
     End Sub
 
     <Theory>
