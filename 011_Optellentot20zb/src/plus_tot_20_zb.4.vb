@@ -13,14 +13,14 @@ Partial Public Class plus_tot_20_zb
 
     ''' <summary>
     ''' The stopwatch of exercise 6: one tick a second, shown in lbTijd1, which Timer1000 reads for
-    ''' the tempo.
+    ''' the tempo. It counts from the start but shows once the first sum is filled in (lbTel6 "2").
     ''' </summary>
     Private Sub tChrono_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tChrono.Tick
         If lbTel6.Text <> "0" Then
             Chrono = Chrono + 1
             lbTijd1.Text = Chrono
-            lbTijd1.Visible = True
-            lbSec.Visible = True
+            lbTijd1.Visible = Val(lbTel6.Text) > 1
+            lbSec.Visible = lbTijd1.Visible
         End If
     End Sub
 

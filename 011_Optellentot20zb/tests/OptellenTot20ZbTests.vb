@@ -187,11 +187,14 @@ Public Class OptellenTot20ZbTests
         Start()
         Click(f.mn6) : Run()
         f.tChrono.Stop()
-        For i As Integer = 1 To seconds
+        For i As Integer = 2 To seconds
             Tick(f.tChrono)
         Next
+        Assert.False(f.lbTijd1.Visible)
+        Play("1 7") : Tick(f.tChrono)
+        Assert.True(f.lbTijd1.Visible)
         Assert.Equal(CStr(seconds), f.lbTijd1.Text)
-        Play(Reeks6)
+        Play(Reeks6.Substring(4))
         Assert.True(f.evaluatiepanel1a.Visible)
         Assert.Equal(tempo, f.tempo.Text)
         Dim row = LastResult("wiskundepunten.sdf")
