@@ -392,6 +392,7 @@ namespace Deeltallenveld_2
 				// No step value matched the pressed digit. The step is left unchanged, so the same
 				// question can be answered again.
 				foutx.Visible = true;
+				return;
 			}
 
 			// aan0 being visible stands for sound switched on. Assigning URL to the Windows Media
@@ -658,6 +659,7 @@ namespace Deeltallenveld_2
 				//testvlak fout tonen
 				fout1.Visible = true;
 				foutx.Visible = true;
+				return;
 			}
 
 			if (aan0.Visible) {
@@ -978,6 +980,7 @@ namespace Deeltallenveld_2
 				//testvlak fout tonen
 				fout1.Visible = true;
 				foutx.Visible = true;
+				return;
 			}
 
 			if (aan0.Visible) {
@@ -1142,6 +1145,7 @@ namespace Deeltallenveld_2
 				//testvlak fout tonen
 				fout1.Visible = true;
 				foutx.Visible = true;
+				return;
 			}
 
 			if (aan0.Visible) {

@@ -244,10 +244,10 @@ namespace Deeltallenveld_2
 			} else {
 				fout1.Visible = true;
 				foutx.Visible = true;
-				
+				return;
 			}
 			
-			// The sound is set whenever aan0 is visible, after both right and wrong answers.
+			// The sound is set whenever aan0 is visible, after a right answer.
 			// Setting URL on the Media Player control starts that file. The path is absolute, so
 			// the sound only plays where that file exists.
 			if (aan0.Visible) {
@@ -356,7 +356,7 @@ namespace Deeltallenveld_2
 			} else {
 				fout1.Visible = true;
 				foutx.Visible = true;
-				
+				return;
 			}
 			
 			if (aan0.Visible) {
@@ -543,7 +543,7 @@ namespace Deeltallenveld_2
 			} else {
 				fout1.Visible = true;
 				foutx.Visible = true;
-				
+				return;
 			}
 			
 			if (aan0.Visible) {
@@ -592,7 +592,7 @@ namespace Deeltallenveld_2
 			} else {
 				fout1.Visible = true;
 				foutx.Visible = true;
-				
+				return;
 			}
 			
 			if (aan0.Visible) {
@@ -710,7 +710,7 @@ namespace Deeltallenveld_2
 			} else {
 				fout1.Visible = true;
 				foutx.Visible = true;
-				
+				return;
 			}
 			
 			if (aan0.Visible) {
@@ -799,7 +799,7 @@ namespace Deeltallenveld_2
 			} else {
 				fout1.Visible = true;
 				foutx.Visible = true;
-				
+				return;
 			}
 			
 			if (aan0.Visible) {

@@ -297,6 +297,9 @@ namespace Deeltallenveld2.Tests
         public void SoundOffKeepsTheAnswersSilent()
         {
             var form = Begin();
+            Click(form.Klik3);
+            Assert.True(string.IsNullOrEmpty(form.audio.URL));
+            Tick(form.Timer100);
             Click(form.btAan);
             Assert.False(form.aan.Visible);
             Assert.True(form.btUit.Visible);
