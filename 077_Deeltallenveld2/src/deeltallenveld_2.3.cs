@@ -46,8 +46,8 @@ namespace Deeltallenveld_2
                 lb147.Text = "35";
                 lb149.Text = "45";
             } else if (lbTel1.Text == "15" | lbTel1.Text == "16" & lb175.Text == "?") {
-                lb174.Text = "35";
-                lb176.Text = "45";
+                lb165.Text = "35";
+                lb185.Text = "45";
             } else if (lbTel1.Text == "17" | lbTel1.Text == "18" & lb110.Text == "?") {
                 lb120.Text = "20";
                 lb130.Text = "30";

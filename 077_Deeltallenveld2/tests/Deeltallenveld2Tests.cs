@@ -160,6 +160,12 @@ namespace Deeltallenveld2.Tests
             Assert.Equal("", form.lb110.Text);
             Start(form, form.mn1);
             Assert.True(form.btHulp.Visible);
+            // 40 at row 8, column 5: its neighbours in the column, 35 and 45
+            foreach (char cijfer in "20202020404040") Toets(form, cijfer);
+            Assert.Equal("15", form.lbTel1.Text);
+            Click(form.btHulp);
+            Assert.Equal("35", form.lb165.Text);
+            Assert.Equal("45", form.lb185.Text);
             form.Close();
         }
 
