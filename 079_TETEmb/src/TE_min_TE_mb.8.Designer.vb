@@ -1,4 +1,0 @@
-Partial Class TE_min_TE_mb
-    Inherits System.Windows.Forms.Form
-
-End Class
