@@ -1,4 +1,0 @@
-Partial Class tienreeks
-    Inherits System.Windows.Forms.Form
-
-End Class
