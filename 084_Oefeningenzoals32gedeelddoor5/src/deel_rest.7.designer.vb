@@ -1,4 +1,0 @@
-Partial Class deel_rest
-    Inherits System.Windows.Forms.Form
-
-End Class
