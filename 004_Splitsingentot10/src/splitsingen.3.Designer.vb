@@ -1,4 +1,0 @@
-Partial Class splitsingen
-    Inherits System.Windows.Forms.Form
-
-End Class
