@@ -1,4 +1,0 @@
-Partial Class twintigreeks
-    Inherits System.Windows.Forms.Form
-
-End Class
