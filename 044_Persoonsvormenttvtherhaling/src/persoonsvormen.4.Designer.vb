@@ -1,4 +1,0 @@
-Partial Class persoonsvormen
-    Inherits System.Windows.Forms.Form
-
-End Class
