@@ -1,4 +1,0 @@
-Partial Class werkwoordvormen
-    Inherits System.Windows.Forms.Form
-
-End Class
