@@ -1,4 +1,0 @@
-Partial Class walvis
-    Inherits System.Windows.Forms.Form
-
-End Class
