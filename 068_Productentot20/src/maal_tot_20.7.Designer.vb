@@ -1,4 +1,0 @@
-Partial Class maal_tot_20
-    Inherits System.Windows.Forms.Form
-
-End Class
