@@ -1,4 +1,0 @@
-Partial Class plus_tot_20_mb
-    Inherits System.Windows.Forms.Form
-
-End Class
