@@ -1,4 +1,0 @@
-Partial Public Class delen_tot_20
-    Inherits System.Windows.Forms.Form
-
-End Class
