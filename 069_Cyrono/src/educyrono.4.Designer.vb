@@ -1,4 +1,0 @@
-Partial Class educyrono
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,4 +1,0 @@
-Partial Public Class educyrono
-    Inherits System.Windows.Forms.Form
-
-End Class
