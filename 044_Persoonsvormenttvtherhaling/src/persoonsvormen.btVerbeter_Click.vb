@@ -145,8 +145,8 @@ Partial Public Class persoonsvormen
             ' so the stem follows it.
             pv2.TextAlign = ContentAlignment.MiddleLeft
             pv2.Location = New Point(150, 5)
-            ' Size(188, 5) converts to Point(188, 5), which puts pv3 at x = 188.
-            pv3.Location = CType(New System.Drawing.Size(188, 5), Point)
+            ' pv3 goes at x = 188, after the stem in pv2.
+            pv3.Location = New Point(188, 5)
             pv1.Text = "aan"
             pv2.Text = "bel" : pv3.Text = "de"
             tb10a.BackColor = Color.LightSkyBlue : fout1.Visible = True : foutx.Visible = True
