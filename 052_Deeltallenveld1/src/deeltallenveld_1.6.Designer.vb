@@ -1,4 +1,0 @@
-Partial Class deeltallenveld_1
-    Inherits System.Windows.Forms.Form
-
-End Class
