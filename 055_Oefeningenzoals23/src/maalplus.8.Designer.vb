@@ -1,4 +1,0 @@
-Partial Class maalplus
-    Inherits System.Windows.Forms.Form
-
-End Class
