@@ -213,23 +213,23 @@ public partial class honderdreeks
         // is still a pass. The same thresholds are repeated in the rating chain below, so both
         // places must be changed together.
         if (
-            (Operators.CompareString(lbTel1.Text, "81", TextCompare: false) == 0 & (Module_1.Totaal == Conversions.ToDouble("80"))
-             & (Module_1.op >= Conversions.ToDouble("84"))
+            (Operators.CompareString(lbTel1.Text, "81", TextCompare: false) == 0 & (Module_1.Totaal == 80.0)
+             & (Module_1.op >= 84.0)
             )
-            | (Operators.CompareString(lbTel2.Text, "81", TextCompare: false) == 0 & (Module_1.Totaal == Conversions.ToDouble("80"))
-               & (Module_1.op >= Conversions.ToDouble("84")))
-            | (Operators.CompareString(lbTel3.Text, "81", TextCompare: false) == 0 & (Module_1.Totaal == Conversions.ToDouble("80"))
-               & (Module_1.op >= Conversions.ToDouble("84")))
-            | (Operators.CompareString(lbTel4.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == Conversions.ToDouble("40"))
-               & (Module_1.op >= Conversions.ToDouble("44")))
-            | (Operators.CompareString(lbTel5.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == Conversions.ToDouble("40"))
-               & (Module_1.op >= Conversions.ToDouble("44")))
-            | (Operators.CompareString(lbTel6.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == Conversions.ToDouble("40"))
-               & (Module_1.op >= Conversions.ToDouble("44")))
-            | (Operators.CompareString(lbTel7.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == Conversions.ToDouble("40"))
-               & (Module_1.op >= Conversions.ToDouble("44")))
-            | (Operators.CompareString(lbTel8.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == Conversions.ToDouble("40"))
-               & (Module_1.op >= Conversions.ToDouble("44"))))
+            | (Operators.CompareString(lbTel2.Text, "81", TextCompare: false) == 0 & (Module_1.Totaal == 80.0)
+               & (Module_1.op >= 84.0))
+            | (Operators.CompareString(lbTel3.Text, "81", TextCompare: false) == 0 & (Module_1.Totaal == 80.0)
+               & (Module_1.op >= 84.0))
+            | (Operators.CompareString(lbTel4.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == 40.0)
+               & (Module_1.op >= 44.0))
+            | (Operators.CompareString(lbTel5.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == 40.0)
+               & (Module_1.op >= 44.0))
+            | (Operators.CompareString(lbTel6.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == 40.0)
+               & (Module_1.op >= 44.0))
+            | (Operators.CompareString(lbTel7.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == 40.0)
+               & (Module_1.op >= 44.0))
+            | (Operators.CompareString(lbTel8.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == 40.0)
+               & (Module_1.op >= 44.0)))
         {
             // A fail is stored as "-" and plays the log-off sound. tempo and tijd are reset to 0
             // before the result is saved, so the time saved is always 0 from this pass.
@@ -288,241 +288,241 @@ public partial class honderdreeks
         // shows picFier, and 4 or more shows picSip with an instruction to repeat. lbEv3 sends the
         // pupil on to the next menu number, or back to the same one after a fail. If op is below
         // Totaal, or Totaal does not match, no branch fires and no picture is shown.
-        if (Operators.CompareString(lbTel1.Text, "81", TextCompare: false) == 0 & (Module_1.Totaal == Conversions.ToDouble("80")) & (Module_1.op == Conversions.ToDouble("80")))
+        if (Operators.CompareString(lbTel1.Text, "81", TextCompare: false) == 0 & (Module_1.Totaal == 80.0) & (Module_1.op == 80.0))
         {
             picBlij.Visible = true;
             lbEv1.Text = "Alles   juist ! Bravo,";
             lbEv3.Text = "Kies nu in het menu  nummer 2.";
         }
-        else if (Operators.CompareString(lbTel1.Text, "81", TextCompare: false) == 0 & (Module_1.Totaal == Conversions.ToDouble("80")) & (Module_1.op == Conversions.ToDouble("81")))
+        else if (Operators.CompareString(lbTel1.Text, "81", TextCompare: false) == 0 & (Module_1.Totaal == 80.0) & (Module_1.op == 81.0))
         {
             picBlij.Visible = true;
             lbEv1.Text = "Maar één fout ! Flink zo,";
             lbEv3.Text = "Kies nu in het menu  nummer 2.";
         }
-        else if (Operators.CompareString(lbTel1.Text, "81", TextCompare: false) == 0 & (Module_1.Totaal == Conversions.ToDouble("80")) & (Module_1.op == Conversions.ToDouble("82")))
+        else if (Operators.CompareString(lbTel1.Text, "81", TextCompare: false) == 0 & (Module_1.Totaal == 80.0) & (Module_1.op == 82.0))
         {
             picFier.Visible = true;
             lbEv1.Text = "Twee fouten ! Toch goed gewerkt,";
             lbEv3.Text = "Kies nu in het menu  nummer 2.";
         }
-        else if (Operators.CompareString(lbTel1.Text, "81", TextCompare: false) == 0 & (Module_1.Totaal == Conversions.ToDouble("80")) & (Module_1.op == Conversions.ToDouble("83")))
+        else if (Operators.CompareString(lbTel1.Text, "81", TextCompare: false) == 0 & (Module_1.Totaal == 80.0) & (Module_1.op == 83.0))
         {
             picFier.Visible = true;
             lbEv1.Text = "Drie   fouten ! Toch goed gewerkt,";
             lbEv3.Text = "Kies nu in het menu  nummer 2.";
         }
-        else if (Operators.CompareString(lbTel1.Text, "81", TextCompare: false) == 0 & (Module_1.Totaal == Conversions.ToDouble("80")) & (Module_1.op >= Conversions.ToDouble("84")))
+        else if (Operators.CompareString(lbTel1.Text, "81", TextCompare: false) == 0 & (Module_1.Totaal == 80.0) & (Module_1.op >= 84.0))
         {
             picSip.Visible = true;
             lbEv1.Text = "Te veel fouten ! Goed nadenken,";
             lbEv3.Text = "Kies nu in het menu opnieuw  nummer 1.";
         }
-        else if (Operators.CompareString(lbTel2.Text, "81", TextCompare: false) == 0 & (Module_1.Totaal == Conversions.ToDouble("80")) & (Module_1.op == Conversions.ToDouble("80")))
+        else if (Operators.CompareString(lbTel2.Text, "81", TextCompare: false) == 0 & (Module_1.Totaal == 80.0) & (Module_1.op == 80.0))
         {
             picBlij.Visible = true;
             lbEv1.Text = "Alles   juist ! Bravo,";
             lbEv3.Text = "Kies nu in het menu  nummer 3.";
         }
-        else if (Operators.CompareString(lbTel2.Text, "81", TextCompare: false) == 0 & (Module_1.Totaal == Conversions.ToDouble("80")) & (Module_1.op == Conversions.ToDouble("81")))
+        else if (Operators.CompareString(lbTel2.Text, "81", TextCompare: false) == 0 & (Module_1.Totaal == 80.0) & (Module_1.op == 81.0))
         {
             picBlij.Visible = true;
             lbEv1.Text = "Maar één fout ! Flink zo,";
             lbEv3.Text = "Kies nu in het menu  nummer 3.";
         }
-        else if (Operators.CompareString(lbTel2.Text, "81", TextCompare: false) == 0 & (Module_1.Totaal == Conversions.ToDouble("80")) & (Module_1.op == Conversions.ToDouble("82")))
+        else if (Operators.CompareString(lbTel2.Text, "81", TextCompare: false) == 0 & (Module_1.Totaal == 80.0) & (Module_1.op == 82.0))
         {
             picFier.Visible = true;
             lbEv1.Text = "Twee fouten ! Toch goed gewerkt,";
             lbEv3.Text = "Kies nu in het menu  nummer 3.";
         }
-        else if (Operators.CompareString(lbTel2.Text, "81", TextCompare: false) == 0 & (Module_1.Totaal == Conversions.ToDouble("80")) & (Module_1.op == Conversions.ToDouble("83")))
+        else if (Operators.CompareString(lbTel2.Text, "81", TextCompare: false) == 0 & (Module_1.Totaal == 80.0) & (Module_1.op == 83.0))
         {
             picFier.Visible = true;
             lbEv1.Text = "Drie   fouten ! Toch goed gewerkt,";
             lbEv3.Text = "Kies nu in het menu  nummer 3.";
         }
-        else if (Operators.CompareString(lbTel2.Text, "81", TextCompare: false) == 0 & (Module_1.Totaal == Conversions.ToDouble("80")) & (Module_1.op >= Conversions.ToDouble("84")))
+        else if (Operators.CompareString(lbTel2.Text, "81", TextCompare: false) == 0 & (Module_1.Totaal == 80.0) & (Module_1.op >= 84.0))
         {
             picSip.Visible = true;
             lbEv1.Text = "Te veel fouten ! Goed nadenken,";
             lbEv3.Text = "Kies nu in het menu opnieuw  nummer 2.";
         }
-        else if (Operators.CompareString(lbTel3.Text, "81", TextCompare: false) == 0 & (Module_1.Totaal == Conversions.ToDouble("80")) & (Module_1.op == Conversions.ToDouble("80")))
+        else if (Operators.CompareString(lbTel3.Text, "81", TextCompare: false) == 0 & (Module_1.Totaal == 80.0) & (Module_1.op == 80.0))
         {
             picBlij.Visible = true;
             lbEv1.Text = "Alles   juist ! Bravo,";
             lbEv3.Text = "Kies nu in het menu  nummer 4.";
         }
-        else if (Operators.CompareString(lbTel3.Text, "81", TextCompare: false) == 0 & (Module_1.Totaal == Conversions.ToDouble("80")) & (Module_1.op == Conversions.ToDouble("81")))
+        else if (Operators.CompareString(lbTel3.Text, "81", TextCompare: false) == 0 & (Module_1.Totaal == 80.0) & (Module_1.op == 81.0))
         {
             picBlij.Visible = true;
             lbEv1.Text = "Maar één fout ! Flink zo,";
             lbEv3.Text = "Kies nu in het menu  nummer 4.";
         }
-        else if (Operators.CompareString(lbTel3.Text, "81", TextCompare: false) == 0 & (Module_1.Totaal == Conversions.ToDouble("80")) & (Module_1.op == Conversions.ToDouble("82")))
+        else if (Operators.CompareString(lbTel3.Text, "81", TextCompare: false) == 0 & (Module_1.Totaal == 80.0) & (Module_1.op == 82.0))
         {
             picFier.Visible = true;
             lbEv1.Text = "Twee fouten ! Toch goed gewerkt,";
             lbEv3.Text = "Kies nu in het menu  nummer 4.";
         }
-        else if (Operators.CompareString(lbTel3.Text, "81", TextCompare: false) == 0 & (Module_1.Totaal == Conversions.ToDouble("80")) & (Module_1.op == Conversions.ToDouble("83")))
+        else if (Operators.CompareString(lbTel3.Text, "81", TextCompare: false) == 0 & (Module_1.Totaal == 80.0) & (Module_1.op == 83.0))
         {
             picFier.Visible = true;
             lbEv1.Text = "Drie   fouten ! Toch goed gewerkt,";
             lbEv3.Text = "Kies nu in het menu  nummer 4.";
         }
-        else if (Operators.CompareString(lbTel3.Text, "81", TextCompare: false) == 0 & (Module_1.Totaal == Conversions.ToDouble("80")) & (Module_1.op >= Conversions.ToDouble("84")))
+        else if (Operators.CompareString(lbTel3.Text, "81", TextCompare: false) == 0 & (Module_1.Totaal == 80.0) & (Module_1.op >= 84.0))
         {
             picSip.Visible = true;
             lbEv1.Text = "Te veel fouten ! Goed nadenken,";
             lbEv3.Text = "Kies nu in het menu opnieuw  nummer 3." ;
         }
-        else if (Operators.CompareString(lbTel4.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == Conversions.ToDouble("40")) & (Module_1.op == Conversions.ToDouble("40")))
+        else if (Operators.CompareString(lbTel4.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == 40.0) & (Module_1.op == 40.0))
         {
             picBlij.Visible = true;
             lbEv1.Text = "Alles   juist ! Bravo,";
             lbEv3.Text = "Kies nu in het menu  nummer 5.";
         }
-        else if (Operators.CompareString(lbTel4.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == Conversions.ToDouble("40")) & (Module_1.op == Conversions.ToDouble("41")))
+        else if (Operators.CompareString(lbTel4.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == 40.0) & (Module_1.op == 41.0))
         {
             picBlij.Visible = true;
             lbEv1.Text = "Maar één fout ! Flink zo,";
             lbEv3.Text = "Kies nu in het menu  nummer 5.";
         }
-        else if (Operators.CompareString(lbTel4.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == Conversions.ToDouble("40")) & (Module_1.op == Conversions.ToDouble("42")))
+        else if (Operators.CompareString(lbTel4.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == 40.0) & (Module_1.op == 42.0))
         {
             picFier.Visible = true;
             lbEv1.Text = "Twee fouten ! Toch goed gewerkt,";
             lbEv3.Text = "Kies nu in het menu  nummer 5.";
         }
-        else if (Operators.CompareString(lbTel4.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == Conversions.ToDouble("40")) & (Module_1.op == Conversions.ToDouble("43")))
+        else if (Operators.CompareString(lbTel4.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == 40.0) & (Module_1.op == 43.0))
         {
             picFier.Visible = true;
             lbEv1.Text = "Drie   fouten ! Toch goed gewerkt,";
             lbEv3.Text = "Kies nu in het menu  nummer 5.";
         }
-        else if (Operators.CompareString(lbTel4.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == Conversions.ToDouble("40")) & (Module_1.op >= Conversions.ToDouble("44")))
+        else if (Operators.CompareString(lbTel4.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == 40.0) & (Module_1.op >= 44.0))
         {
             picSip.Visible = true;
             lbEv1.Text = "Te veel fouten ! Goed nadenken,";
             lbEv3.Text = "Kies nu in het menu opnieuw  nummer 4." ;
         }
-        else if (Operators.CompareString(lbTel5.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == Conversions.ToDouble("40")) & (Module_1.op == Conversions.ToDouble("40")))
+        else if (Operators.CompareString(lbTel5.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == 40.0) & (Module_1.op == 40.0))
         {
             picBlij.Visible = true;
             lbEv1.Text = "Alles   juist ! Bravo,";
             lbEv3.Text = "Kies nu in het menu  nummer 6.";
         }
-        else if (Operators.CompareString(lbTel5.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == Conversions.ToDouble("40")) & (Module_1.op == Conversions.ToDouble("41")))
+        else if (Operators.CompareString(lbTel5.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == 40.0) & (Module_1.op == 41.0))
         {
             picBlij.Visible = true;
             lbEv1.Text = "Maar één fout ! Flink zo,";
             lbEv3.Text = "Kies nu in het menu  nummer 6.";
         }
-        else if (Operators.CompareString(lbTel5.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == Conversions.ToDouble("40")) & (Module_1.op == Conversions.ToDouble("42")))
+        else if (Operators.CompareString(lbTel5.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == 40.0) & (Module_1.op == 42.0))
         {
             picFier.Visible = true;
             lbEv1.Text = "Twee fouten ! Toch goed gewerkt,";
             lbEv3.Text = "Kies nu in het menu  nummer 6.";
         }
-        else if (Operators.CompareString(lbTel5.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == Conversions.ToDouble("40")) & (Module_1.op == Conversions.ToDouble("43")))
+        else if (Operators.CompareString(lbTel5.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == 40.0) & (Module_1.op == 43.0))
         {
             picFier.Visible = true;
             lbEv1.Text = "Drie   fouten ! Toch goed gewerkt,";
             lbEv3.Text = "Kies nu in het menu  nummer 6.";
         }
-        else if (Operators.CompareString(lbTel5.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == Conversions.ToDouble("40")) & (Module_1.op >= Conversions.ToDouble("44")))
+        else if (Operators.CompareString(lbTel5.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == 40.0) & (Module_1.op >= 44.0))
         {
             picSip.Visible = true;
             lbEv1.Text = "Te veel fouten ! Goed nadenken,";
             lbEv3.Text = "Kies nu in het menu opnieuw  nummer 5." ;
         }
-        else if (Operators.CompareString(lbTel6.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == Conversions.ToDouble("40")) & (Module_1.op == Conversions.ToDouble("40")))
+        else if (Operators.CompareString(lbTel6.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == 40.0) & (Module_1.op == 40.0))
         {
             picBlij.Visible = true;
             lbEv1.Text = "Alles   juist ! Bravo,";
             lbEv3.Text = "Kies nu in het menu  nummer 7.";
         }
-        else if (Operators.CompareString(lbTel6.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == Conversions.ToDouble("40")) & (Module_1.op == Conversions.ToDouble("41")))
+        else if (Operators.CompareString(lbTel6.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == 40.0) & (Module_1.op == 41.0))
         {
             picBlij.Visible = true;
             lbEv1.Text = "Maar één fout ! Flink zo,";
             lbEv3.Text = "Kies nu in het menu  nummer 7.";
         }
-        else if (Operators.CompareString(lbTel6.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == Conversions.ToDouble("40")) & (Module_1.op == Conversions.ToDouble("42")))
+        else if (Operators.CompareString(lbTel6.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == 40.0) & (Module_1.op == 42.0))
         {
             picFier.Visible = true;
             lbEv1.Text = "Twee fouten ! Toch goed gewerkt,";
             lbEv3.Text = "Kies nu in het menu  nummer 7.";
         }
-        else if (Operators.CompareString(lbTel6.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == Conversions.ToDouble("40")) & (Module_1.op == Conversions.ToDouble("43")))
+        else if (Operators.CompareString(lbTel6.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == 40.0) & (Module_1.op == 43.0))
         {
             picFier.Visible = true;
             lbEv1.Text = "Drie   fouten ! Toch goed gewerkt,";
             lbEv3.Text = "Kies nu in het menu  nummer 7.";
         }
-        else if (Operators.CompareString(lbTel6.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == Conversions.ToDouble("40")) & (Module_1.op >= Conversions.ToDouble("44")))
+        else if (Operators.CompareString(lbTel6.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == 40.0) & (Module_1.op >= 44.0))
         {
             picSip.Visible = true;
             lbEv1.Text = "Te veel fouten ! Goed nadenken,";
             lbEv3.Text = "Kies nu in het menu opnieuw  nummer 6." ;
         }
-        else if (Operators.CompareString(lbTel7.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == Conversions.ToDouble("40")) & (Module_1.op == Conversions.ToDouble("40")))
+        else if (Operators.CompareString(lbTel7.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == 40.0) & (Module_1.op == 40.0))
         {
             picBlij.Visible = true;
             lbEv1.Text = "Alles   juist ! Bravo,";
             lbEv3.Text = "Kies nu in het menu  nummer 8.";
         }
-        else if (Operators.CompareString(lbTel7.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == Conversions.ToDouble("40")) & (Module_1.op == Conversions.ToDouble("41")))
+        else if (Operators.CompareString(lbTel7.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == 40.0) & (Module_1.op == 41.0))
         {
             picBlij.Visible = true;
             lbEv1.Text = "Maar één fout ! Flink zo,";
             lbEv3.Text = "Kies nu in het menu  nummer 8.";
         }
-        else if (Operators.CompareString(lbTel7.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == Conversions.ToDouble("40")) & (Module_1.op == Conversions.ToDouble("42")))
+        else if (Operators.CompareString(lbTel7.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == 40.0) & (Module_1.op == 42.0))
         {
             picFier.Visible = true;
             lbEv1.Text = "Twee fouten ! Toch goed gewerkt,";
             lbEv3.Text = "Kies nu in het menu  nummer 8.";
         }
-        else if (Operators.CompareString(lbTel7.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == Conversions.ToDouble("40")) & (Module_1.op == Conversions.ToDouble("43")))
+        else if (Operators.CompareString(lbTel7.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == 40.0) & (Module_1.op == 43.0))
         {
             picFier.Visible = true;
             lbEv1.Text = "Drie   fouten ! Toch goed gewerkt,";
             lbEv3.Text = "Kies nu in het menu  nummer 8.";
         }
-        else if (Operators.CompareString(lbTel7.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == Conversions.ToDouble("40")) & (Module_1.op >= Conversions.ToDouble("44")))
+        else if (Operators.CompareString(lbTel7.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == 40.0) & (Module_1.op >= 44.0))
         {
             picSip.Visible = true;
             lbEv1.Text = "Te veel fouten ! Goed nadenken,";
             lbEv3.Text = "Kies nu in het menu opnieuw  nummer 7." ;
         }
-        else if (Operators.CompareString(lbTel8.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == Conversions.ToDouble("40")) & (Module_1.op == Conversions.ToDouble("40")))
+        else if (Operators.CompareString(lbTel8.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == 40.0) & (Module_1.op == 40.0))
         {
             picBlij.Visible = true;
             lbEv1.Text = "Alles   juist ! Bravo,";
             lbEv3.Text = "Je mag stoppen.";
         }
-        else if (Operators.CompareString(lbTel8.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == Conversions.ToDouble("40")) & (Module_1.op == Conversions.ToDouble("41")))
+        else if (Operators.CompareString(lbTel8.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == 40.0) & (Module_1.op == 41.0))
         {
             picBlij.Visible = true;
             lbEv1.Text = "Maar één fout ! Flink zo,";
             lbEv3.Text = "Je mag stoppen.";
         }
-        else if (Operators.CompareString(lbTel8.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == Conversions.ToDouble("40")) & (Module_1.op == Conversions.ToDouble("42")))
+        else if (Operators.CompareString(lbTel8.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == 40.0) & (Module_1.op == 42.0))
         {
             picFier.Visible = true;
             lbEv1.Text = "Twee fouten ! Toch goed gewerkt,";
             lbEv3.Text = "Je mag stoppen.";
         }
-        else if (Operators.CompareString(lbTel8.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == Conversions.ToDouble("40")) & (Module_1.op == Conversions.ToDouble("43")))
+        else if (Operators.CompareString(lbTel8.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == 40.0) & (Module_1.op == 43.0))
         {
             picFier.Visible = true;
             lbEv1.Text = "Drie   fouten ! Toch goed gewerkt,";
             lbEv3.Text = "Je mag stoppen.";
         }
-        else if (Operators.CompareString(lbTel8.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == Conversions.ToDouble("40")) & (Module_1.op >= Conversions.ToDouble("44")))
+        else if (Operators.CompareString(lbTel8.Text, "51", TextCompare: false) == 0 & (Module_1.Totaal == 40.0) & (Module_1.op >= 44.0))
         {
             picSip.Visible = true;
             lbEv1.Text = "Te veel fouten ! Goed nadenken,";
