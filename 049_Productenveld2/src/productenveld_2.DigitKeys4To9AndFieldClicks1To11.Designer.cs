@@ -877,7 +877,7 @@ namespace Productenveld_2
             {
                 pic0.Visible = true;
             }
-            else if (Microsoft.VisualBasic.CompilerServices.Operators.CompareString(Som1.Text, "", false) == 0 & Microsoft.VisualBasic.CompilerServices.Operators.CompareString(Som2.Text, "4", false) == 0 & !(Microsoft.VisualBasic.CompilerServices.Conversions.ToDouble(lbTel2.Text) == (double)0))
+            else if (Microsoft.VisualBasic.CompilerServices.Operators.CompareString(Som1.Text, "", false) == 0 & Microsoft.VisualBasic.CompilerServices.Operators.CompareString(Som2.Text, "4", false) == 0 & !(Microsoft.VisualBasic.CompilerServices.Conversions.ToDouble(lbTel2.Text) == 0.0))
             {
                 lb4.Text = "4";
                 zon.Visible = true;
@@ -937,7 +937,7 @@ namespace Productenveld_2
             {
                 pic0.Visible = true;
             }
-            else if (Microsoft.VisualBasic.CompilerServices.Operators.CompareString(Som1.Text, "", false) == 0 & Microsoft.VisualBasic.CompilerServices.Operators.CompareString(Som2.Text, "9", false) == 0 & !(Microsoft.VisualBasic.CompilerServices.Conversions.ToDouble(lbTel2.Text) == (double)0))
+            else if (Microsoft.VisualBasic.CompilerServices.Operators.CompareString(Som1.Text, "", false) == 0 & Microsoft.VisualBasic.CompilerServices.Operators.CompareString(Som2.Text, "9", false) == 0 & !(Microsoft.VisualBasic.CompilerServices.Conversions.ToDouble(lbTel2.Text) == 0.0))
             {
                 lb9.Text = "9";
                 zon.Visible = true;

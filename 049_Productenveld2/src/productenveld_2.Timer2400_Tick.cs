@@ -1201,7 +1201,7 @@ namespace Productenveld_2
       // & binds tighter than |, so this is an OR of four groups. Each group says: this track is
       // finished, Totaal is 40, and op is 44 or more. Module_1.op appears to count attempts from a
       // base of 40, so op 44 means four or more errors.
-      if (Operators.CompareString(this.lbTel1.Text, "81", false) == 0 & Module_1.Totaal == Conversions.ToDouble("40") & (double) Module_1.op >= Conversions.ToDouble("44") | Operators.CompareString(this.lbTel2.Text, "41", false) == 0 & Module_1.Totaal == Conversions.ToDouble("40") & (double) Module_1.op >= Conversions.ToDouble("44") | Operators.CompareString(this.lbTel3.Text, "81", false) == 0 & Module_1.Totaal == Conversions.ToDouble("40") & (double) Module_1.op >= Conversions.ToDouble("44") | Operators.CompareString(this.lbTel4.Text, "41", false) == 0 & Module_1.Totaal == Conversions.ToDouble("40") & (double) Module_1.op >= Conversions.ToDouble("44"))
+      if (Operators.CompareString(this.lbTel1.Text, "81", false) == 0 & Module_1.Totaal == 40.0 & Module_1.op >= 44.0 | Operators.CompareString(this.lbTel2.Text, "41", false) == 0 & Module_1.Totaal == 40.0 & Module_1.op >= 44.0 | Operators.CompareString(this.lbTel3.Text, "81", false) == 0 & Module_1.Totaal == 40.0 & Module_1.op >= 44.0 | Operators.CompareString(this.lbTel4.Text, "41", false) == 0 & Module_1.Totaal == 40.0 & Module_1.op >= 44.0)
       {
         this.voldoende.Text = "-";
         // tempo and tijd are set to "0" before the result is stored below, so the stored time is
@@ -1237,7 +1237,7 @@ namespace Productenveld_2
       // Grading uses op minus 40 as the error count. For example, op 40 means no errors, op 41 one
       // error, op 42 or 43 two or three errors (picFier), and op 44 or more too many (picSip). No
       // message is chosen when Totaal is not 40.
-      if (Operators.CompareString(this.lbTel1.Text, "81", false) == 0 & Module_1.Totaal == Conversions.ToDouble("40") & (double) Module_1.op == Conversions.ToDouble("40"))
+      if (Operators.CompareString(this.lbTel1.Text, "81", false) == 0 & Module_1.Totaal == 40.0 & Module_1.op == 40.0)
       {
         this.picBlij.Visible = true;
         this.lbEv1.Text = "Alles   juist ! Bravo,";
@@ -1245,91 +1245,91 @@ namespace Productenveld_2
         // them back to the same number.
         this.lbEv3.Text = "Kies nu in het menu  nummer 2.";
       }
-      else if (Operators.CompareString(this.lbTel1.Text, "81", false) == 0 & Module_1.Totaal == Conversions.ToDouble("40") & (double) Module_1.op == Conversions.ToDouble("41"))
+      else if (Operators.CompareString(this.lbTel1.Text, "81", false) == 0 & Module_1.Totaal == 40.0 & Module_1.op == 41.0)
       {
         this.picBlij.Visible = true;
         this.lbEv1.Text = "Maar één fout ! Flink zo,";
         this.lbEv3.Text = "Kies nu in het menu  nummer 2.";
       }
-      else if (Operators.CompareString(this.lbTel1.Text, "81", false) == 0 & Module_1.Totaal == Conversions.ToDouble("40") & (double) Module_1.op == Conversions.ToDouble("42"))
+      else if (Operators.CompareString(this.lbTel1.Text, "81", false) == 0 & Module_1.Totaal == 40.0 & Module_1.op == 42.0)
       {
         this.picFier.Visible = true;
         this.lbEv1.Text = "Twee fouten ! Toch goed gewerkt,";
         this.lbEv3.Text = "Kies nu in het menu  nummer 2.";
       }
-      else if (Operators.CompareString(this.lbTel1.Text, "81", false) == 0 & Module_1.Totaal == Conversions.ToDouble("40") & (double) Module_1.op == Conversions.ToDouble("43"))
+      else if (Operators.CompareString(this.lbTel1.Text, "81", false) == 0 & Module_1.Totaal == 40.0 & Module_1.op == 43.0)
       {
         this.picFier.Visible = true;
         this.lbEv1.Text = "Drie   fouten ! Toch goed gewerkt,";
         this.lbEv3.Text = "Kies nu in het menu  nummer 2.";
       }
-      else if (Operators.CompareString(this.lbTel1.Text, "81", false) == 0 & Module_1.Totaal == Conversions.ToDouble("40") & (double) Module_1.op >= Conversions.ToDouble("44"))
+      else if (Operators.CompareString(this.lbTel1.Text, "81", false) == 0 & Module_1.Totaal == 40.0 & Module_1.op >= 44.0)
       {
         this.picSip.Visible = true;
         this.lbEv1.Text = "Te veel fouten ! Goed nadenken,";
         this.lbEv3.Text = "Kies nu in het menu opnieuw  nummer 1.";
       }
-      else if (Operators.CompareString(this.lbTel2.Text, "41", false) == 0 & Module_1.Totaal == Conversions.ToDouble("40") & (double) Module_1.op == Conversions.ToDouble("40"))
+      else if (Operators.CompareString(this.lbTel2.Text, "41", false) == 0 & Module_1.Totaal == 40.0 & Module_1.op == 40.0)
       {
         this.picBlij.Visible = true;
         this.lbEv1.Text = "Alles   juist ! Bravo,";
         this.lbEv3.Text = "Kies nu in het menu  nummer 3.";
       }
-      else if (Operators.CompareString(this.lbTel2.Text, "41", false) == 0 & Module_1.Totaal == Conversions.ToDouble("40") & (double) Module_1.op == Conversions.ToDouble("41"))
+      else if (Operators.CompareString(this.lbTel2.Text, "41", false) == 0 & Module_1.Totaal == 40.0 & Module_1.op == 41.0)
       {
         this.picBlij.Visible = true;
         this.lbEv1.Text = "Maar één fout ! Flink zo,";
         this.lbEv3.Text = "Kies nu in het menu  nummer 3.";
       }
-      else if (Operators.CompareString(this.lbTel2.Text, "41", false) == 0 & Module_1.Totaal == Conversions.ToDouble("40") & (double) Module_1.op == Conversions.ToDouble("42"))
+      else if (Operators.CompareString(this.lbTel2.Text, "41", false) == 0 & Module_1.Totaal == 40.0 & Module_1.op == 42.0)
       {
         this.picFier.Visible = true;
         this.lbEv1.Text = "Twee fouten ! Toch goed gewerkt,";
         this.lbEv3.Text = "Kies nu in het menu  nummer 3.";
       }
-      else if (Operators.CompareString(this.lbTel2.Text, "41", false) == 0 & Module_1.Totaal == Conversions.ToDouble("40") & (double) Module_1.op == Conversions.ToDouble("43"))
+      else if (Operators.CompareString(this.lbTel2.Text, "41", false) == 0 & Module_1.Totaal == 40.0 & Module_1.op == 43.0)
       {
         this.picFier.Visible = true;
         this.lbEv1.Text = "Drie   fouten ! Toch goed gewerkt,";
         this.lbEv3.Text = "Kies nu in het menu  nummer 3.";
       }
-      else if (Operators.CompareString(this.lbTel2.Text, "41", false) == 0 & Module_1.Totaal == Conversions.ToDouble("40") & (double) Module_1.op >= Conversions.ToDouble("44"))
+      else if (Operators.CompareString(this.lbTel2.Text, "41", false) == 0 & Module_1.Totaal == 40.0 & Module_1.op >= 44.0)
       {
         this.picSip.Visible = true;
         this.lbEv1.Text = "Te veel fouten ! Goed nadenken,";
         this.lbEv3.Text = "Kies nu in het menu opnieuw  nummer 2.";
       }
-      else if (Operators.CompareString(this.lbTel3.Text, "81", false) == 0 & Module_1.Totaal == Conversions.ToDouble("40") & (double) Module_1.op == Conversions.ToDouble("40"))
+      else if (Operators.CompareString(this.lbTel3.Text, "81", false) == 0 & Module_1.Totaal == 40.0 & Module_1.op == 40.0)
       {
         this.picBlij.Visible = true;
         this.lbEv1.Text = "Alles   juist ! Bravo,";
         this.lbEv3.Text = "Kies nu in het menu  nummer 4.";
       }
-      else if (Operators.CompareString(this.lbTel3.Text, "81", false) == 0 & Module_1.Totaal == Conversions.ToDouble("40") & (double) Module_1.op == Conversions.ToDouble("41"))
+      else if (Operators.CompareString(this.lbTel3.Text, "81", false) == 0 & Module_1.Totaal == 40.0 & Module_1.op == 41.0)
       {
         this.picBlij.Visible = true;
         this.lbEv1.Text = "Maar één fout ! Flink zo,";
         this.lbEv3.Text = "Kies nu in het menu  nummer 4.";
       }
-      else if (Operators.CompareString(this.lbTel3.Text, "81", false) == 0 & Module_1.Totaal == Conversions.ToDouble("40") & (double) Module_1.op == Conversions.ToDouble("42"))
+      else if (Operators.CompareString(this.lbTel3.Text, "81", false) == 0 & Module_1.Totaal == 40.0 & Module_1.op == 42.0)
       {
         this.picFier.Visible = true;
         this.lbEv1.Text = "Twee fouten ! Toch goed gewerkt,";
         this.lbEv3.Text = "Kies nu in het menu  nummer 4.";
       }
-      else if (Operators.CompareString(this.lbTel3.Text, "81", false) == 0 & Module_1.Totaal == Conversions.ToDouble("40") & (double) Module_1.op == Conversions.ToDouble("43"))
+      else if (Operators.CompareString(this.lbTel3.Text, "81", false) == 0 & Module_1.Totaal == 40.0 & Module_1.op == 43.0)
       {
         this.picFier.Visible = true;
         this.lbEv1.Text = "Drie   fouten ! Toch goed gewerkt,";
         this.lbEv3.Text = "Kies nu in het menu  nummer 4.";
       }
-      else if (Operators.CompareString(this.lbTel3.Text, "81", false) == 0 & Module_1.Totaal == Conversions.ToDouble("40") & (double) Module_1.op >= Conversions.ToDouble("44"))
+      else if (Operators.CompareString(this.lbTel3.Text, "81", false) == 0 & Module_1.Totaal == 40.0 & Module_1.op >= 44.0)
       {
         this.picSip.Visible = true;
         this.lbEv1.Text = "Te veel fouten ! Goed nadenken,";
         this.lbEv3.Text = "Kies nu in het menu opnieuw  nummer 3.";
       }
-      else if (Operators.CompareString(this.lbTel4.Text, "41", false) == 0 & Module_1.Totaal == Conversions.ToDouble("40") & (double) Module_1.op == Conversions.ToDouble("40"))
+      else if (Operators.CompareString(this.lbTel4.Text, "41", false) == 0 & Module_1.Totaal == 40.0 & Module_1.op == 40.0)
       {
         this.picBlij.Visible = true;
         this.lbEv1.Text = "Alles   juist ! Bravo,";
@@ -1337,25 +1337,25 @@ namespace Productenveld_2
         // menu number.
         this.lbEv3.Text = "Je mag stoppen.";
       }
-      else if (Operators.CompareString(this.lbTel4.Text, "41", false) == 0 & Module_1.Totaal == Conversions.ToDouble("40") & (double) Module_1.op == Conversions.ToDouble("41"))
+      else if (Operators.CompareString(this.lbTel4.Text, "41", false) == 0 & Module_1.Totaal == 40.0 & Module_1.op == 41.0)
       {
         this.picBlij.Visible = true;
         this.lbEv1.Text = "Maar één fout ! Flink zo,";
         this.lbEv3.Text = "Je mag stoppen.";
       }
-      else if (Operators.CompareString(this.lbTel4.Text, "41", false) == 0 & Module_1.Totaal == Conversions.ToDouble("40") & (double) Module_1.op == Conversions.ToDouble("42"))
+      else if (Operators.CompareString(this.lbTel4.Text, "41", false) == 0 & Module_1.Totaal == 40.0 & Module_1.op == 42.0)
       {
         this.picFier.Visible = true;
         this.lbEv1.Text = "Twee fouten ! Toch goed gewerkt,";
         this.lbEv3.Text = "Je mag stoppen.";
       }
-      else if (Operators.CompareString(this.lbTel4.Text, "41", false) == 0 & Module_1.Totaal == Conversions.ToDouble("40") & (double) Module_1.op == Conversions.ToDouble("43"))
+      else if (Operators.CompareString(this.lbTel4.Text, "41", false) == 0 & Module_1.Totaal == 40.0 & Module_1.op == 43.0)
       {
         this.picFier.Visible = true;
         this.lbEv1.Text = "Drie   fouten ! Toch goed gewerkt,";
         this.lbEv3.Text = "Je mag stoppen.";
       }
-      else if (Operators.CompareString(this.lbTel4.Text, "41", false) == 0 & Module_1.Totaal == Conversions.ToDouble("40") & (double) Module_1.op >= Conversions.ToDouble("44"))
+      else if (Operators.CompareString(this.lbTel4.Text, "41", false) == 0 & Module_1.Totaal == 40.0 & Module_1.op >= 44.0)
       {
         this.picSip.Visible = true;
         this.lbEv1.Text = "Te veel fouten ! Goed nadenken,";
