@@ -582,7 +582,7 @@ Partial Public Class zeventig_maal_drie
     ''' <summary>
     ''' Same effect as mnWebstek_Click. Both open the web panel and its stop button together.
     ''' </summary>
-    Private Sub auteur2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles webstek.Click
+    Private Sub webstek_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles webstek.Click
         Cyrono.Navigate(tbCyrono.Text)
         btCyronoStop.Visible = True
         webpanel.Visible = True
