@@ -1,4 +1,0 @@
-Partial Class dictee_telefoneren
-    Inherits System.Windows.Forms.Form
-
-End Class
