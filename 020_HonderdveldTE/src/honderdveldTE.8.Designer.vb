@@ -1,4 +1,0 @@
-Partial Class honderdveldTE
-    Inherits System.Windows.Forms.Form
-
-End Class
