@@ -1,4 +1,0 @@
-Partial Class deelwoord1
-    Inherits System.Windows.Forms.Form
-
-End Class
