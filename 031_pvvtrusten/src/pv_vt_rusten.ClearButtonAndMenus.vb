@@ -246,7 +246,7 @@ Partial Public Class pv_vt_rusten
         Timer80.Enabled = True
     End Sub
 
-    Private Sub awebstek_Click(ByVal sender As Object, ByVal e As EventArgs) Handles webstek.Click
+    Private Sub webstek_Click(ByVal sender As Object, ByVal e As EventArgs) Handles webstek.Click
         Cyrono.Navigate(tbCyrono.Text)
         btCyronoStop.Visible = True
         webpanel.Visible = True
