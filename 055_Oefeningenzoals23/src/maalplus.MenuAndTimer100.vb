@@ -426,10 +426,9 @@ Partial Public Class maalplus
             fout1.Visible = False
             fout1a.Visible = False
             hulp.Visible = False
-            ' CInt returns an Integer, which is turned back into text when it is assigned to Text.
-            lbGoed.Text = CInt(Module_1.GoedScore)
-            lbTot.Text = CInt(Module_1.TotaalScore)
-            lbOp.Text = CInt(Module_1.OpScore)
+            lbGoed.Text = Module_1.GoedScore
+            lbTot.Text = Module_1.TotaalScore
+            lbOp.Text = Module_1.OpScore
         ElseIf foutx.Visible = True Then
             foutx.Visible = False
             goed1.Visible = False
@@ -437,9 +436,9 @@ Partial Public Class maalplus
             goed3.Visible = False
             picG1.Visible = False
             picG2.Visible = False
-            lbFout.Text = CInt(Module_1.FoutScore)
-            lbTot.Text = CInt(Module_1.TotaalScore)
-            lbOp.Text = CInt(Module_1.OpScore)
+            lbFout.Text = Module_1.FoutScore
+            lbTot.Text = Module_1.TotaalScore
+            lbOp.Text = Module_1.OpScore
         End If
 
         ' Only the first visible marker in this chain is handled. goed1 to goed3 show raad praise
