@@ -179,12 +179,12 @@ Partial Public Class dubbel
         If goedx.Visible = True Then
             goedx.Visible = False
             fout1.Visible = False : f1.Visible = False : hulp.Visible = False
-            lbGoed.Text = CType(CInt(GoedScore()), String) : lbTot.Text = CType(CInt(TotaalScore()), String) : lbOp.Text = CType(CInt(OpScore()), String)
+            lbGoed.Text = CType(GoedScore(), String) : lbTot.Text = CType(TotaalScore(), String) : lbOp.Text = CType(OpScore(), String)
         ElseIf foutx.Visible = True Then
             raad3.Visible = True : hulp.Visible = True : foutx.Visible = False
             goed1.Visible = False : goed2.Visible = False : goed3.Visible = False
             g1.Visible = False : g2.Visible = False : g3.Visible = False
-            lbFout.Text = CType(CInt(FoutScore()), String) : lbTot.Text = CType(CInt(TotaalScore()), String) : lbOp.Text = CType(CInt(OpScore()), String)
+            lbFout.Text = CType(FoutScore(), String) : lbTot.Text = CType(TotaalScore(), String) : lbOp.Text = CType(OpScore(), String)
         End If
 
         ' The active exercise is recognised by its lbTel counter not being 0, and the text is
