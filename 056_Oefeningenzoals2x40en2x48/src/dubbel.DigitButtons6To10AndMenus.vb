@@ -681,7 +681,7 @@ Partial Public Class dubbel
 
     ''' <summary>
     ''' Loads whatever address is in tbCyrono into the browser and then shows the web panel.
-    ''' auteur2_Click does the same.
+    ''' webstek_Click does the same.
     ''' </summary>
     Private Sub mnWebstek_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnWebstek.Click
         Cyrono.Navigate(tbCyrono.Text)
@@ -697,7 +697,7 @@ Partial Public Class dubbel
         webpanel.Visible = False
     End Sub
 
-    Private Sub auteur2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles webstek.Click
+    Private Sub webstek_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles webstek.Click
         Cyrono.Navigate(tbCyrono.Text)
         btCyronoStop.Visible = True
         webpanel.Visible = True
