@@ -417,7 +417,7 @@ Partial Public Class helft
     End Sub
 
     Private Sub mnWebstek_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnWebstek.Click
-        ' This handler and auteur2_Click both navigate to whatever tbCyrono holds, so that text
+        ' This handler and webstek_Click both navigate to whatever tbCyrono holds, so that text
         ' box sets the site for both.
         Cyrono.Navigate(tbCyrono.Text)
         btCyronoStop.Visible = True
@@ -430,7 +430,7 @@ Partial Public Class helft
         webpanel.Visible = False
     End Sub
 
-    Private Sub auteur2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles webstek.Click
+    Private Sub webstek_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles webstek.Click
         Cyrono.Navigate(tbCyrono.Text)
         btCyronoStop.Visible = True
         webpanel.Visible = True

@@ -7,7 +7,7 @@ Partial Public Class helft
     ''' the pupil and saves the result. The If blocks below are separate, so one tick can run a
     ''' branch in several of them.
     ''' </summary>
-    Private Sub Timer1000_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1500.Tick
+    Private Sub Timer1500_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1500.Tick
         Timer1500.Enabled = False
         ' Only one feedback label is handled per tick, checked in this order. If goed1 and goed2
         ' are both visible, goed2 stays up until the next tick.
