@@ -37,10 +37,10 @@ Partial Public Class plus_tot_20_mb
             Fout = 0
             Totaal = 0
             op = 0
-            lbGoed.Text = CStr(0)
-            lbFout.Text = CStr(0)
-            lbTot.Text = CStr(0)
-            lbOp.Text = CStr(0)
+            lbGoed.Text = "0"
+            lbFout.Text = "0"
+            lbTot.Text = "0"
+            lbOp.Text = "0"
 
             evaluatiepanel.Visible = False
             picBlij.Visible = False
