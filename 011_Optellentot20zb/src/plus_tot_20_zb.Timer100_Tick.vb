@@ -245,10 +245,10 @@ Partial Public Class plus_tot_20_zb
 
             ' The labels and the Goed, Fout, Totaal and op fields are both zeroed, so they start
             ' the new exercise in agreement.
-            lbGoed.Text = CStr(0)
-            lbFout.Text = CStr(0)
-            lbTot.Text = CStr(0)
-            lbOp.Text = CStr(0)
+            lbGoed.Text = "0"
+            lbFout.Text = "0"
+            lbTot.Text = "0"
+            lbOp.Text = "0"
 
             Goed = 0
             Fout = 0
