@@ -197,7 +197,7 @@ Partial Public Class dictee_speelt
     ''' <summary>
     ''' This handles webstek.Click and does the same as the menu item mnWebstek.
     ''' </summary>
-    Private Sub auteur2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles webstek.Click
+    Private Sub webstek_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles webstek.Click
         Cyrono.Navigate(tbCyrono.Text)
         btCyronoStop.Visible = True
         webpanel.Visible = True
