@@ -245,15 +245,15 @@ Partial Public Class plaatjesdictee_1
             fout5.Visible = False
             fout6.Visible = False
             woord1.Text = ""
-            lbGoed.Text = CInt(GoedScore())
-            lbTot.Text = CInt(TotaalScore())
-            lbOp.Text = CInt(OpScore())
+            lbGoed.Text = GoedScore()
+            lbTot.Text = TotaalScore()
+            lbOp.Text = OpScore()
         ElseIf foutx.Visible = True Then
             foutx.Visible = False
             raad3.Visible = False
-            lbFout.Text = CInt(FoutScore())
-            lbTot.Text = CInt(TotaalScore())
-            lbOp.Text = CInt(OpScore())
+            lbFout.Text = FoutScore()
+            lbTot.Text = TotaalScore()
+            lbOp.Text = OpScore()
         End If
 
         ' Re-enabling an already running timer does not restart it. The praise delay therefore
