@@ -212,10 +212,9 @@ Partial Public Class negen_in_honderdtachtig
             fout1b.Visible = False
             hulp.Visible = False
 
-            ' CInt rounds the score to a whole number before it is shown.
-            lbGoed.Text = CStr(CInt(GoedScore()))
-            lbTot.Text = CStr(CInt(TotaalScore()))
-            lbOp.Text = CStr(CInt(OpScore()))
+            lbGoed.Text = CStr(GoedScore())
+            lbTot.Text = CStr(TotaalScore())
+            lbOp.Text = CStr(OpScore())
         ElseIf foutx.Visible Then
             ' A wrong answer opens the worked example in hulp and hides every praise picture.
             raad3.Visible = True
@@ -228,9 +227,9 @@ Partial Public Class negen_in_honderdtachtig
             goed2b.Visible = False
             goed3b.Visible = False
 
-            lbFout.Text = CStr(CInt(FoutScore()))
-            lbTot.Text = CStr(CInt(TotaalScore()))
-            lbOp.Text = CStr(CInt(OpScore()))
+            lbFout.Text = CStr(FoutScore())
+            lbTot.Text = CStr(TotaalScore())
+            lbOp.Text = CStr(OpScore())
         End If
 
         '---------------------------------------------------------------------visual na klik goed
