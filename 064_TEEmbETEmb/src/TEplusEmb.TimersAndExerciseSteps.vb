@@ -119,9 +119,9 @@ Partial Public Class TEplusEmb
             fout1c.Visible = False
             raad4.Visible = False
             raad3a.Visible = False
-            lbGoed.Text = CInt(GoedScore())
-            lbTot.Text = CInt(TotaalScore())
-            lbOp.Text = CInt(OpScore())
+            lbGoed.Text = GoedScore()
+            lbTot.Text = TotaalScore()
+            lbOp.Text = OpScore()
         ElseIf foutx.Visible Then
             foutx.Visible = False
             For Each c As Control In {raad1, raad2, raad3, raad1a, raad2a, goed1, goed2, goed3, goed1a, goed2a, goed3a, goed1b, goed2b, goed3b, goed1c, goed2c, goed3c}
@@ -129,9 +129,9 @@ Partial Public Class TEplusEmb
             Next
             raad4.Visible = Not Panel3.Visible
             raad3a.Visible = Panel3.Visible
-            lbFout.Text = CInt(FoutScore())
-            lbTot.Text = CInt(TotaalScore())
-            lbOp.Text = CInt(OpScore())
+            lbFout.Text = FoutScore()
+            lbTot.Text = TotaalScore()
+            lbOp.Text = OpScore()
         End If
 
         If goed3a.Visible Or goed3b.Visible Or goed3c.Visible Then
