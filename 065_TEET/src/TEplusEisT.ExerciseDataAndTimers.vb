@@ -70,9 +70,9 @@ Partial Public Class TEplusEisT
             fout1.Visible = False : fout1a.Visible = False : fout1b.Visible = False : fout1c.Visible = False
             raad4.Visible = False
             If aan.Visible Then audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed1.wav"
-            lbGoed.Text = CInt(GoedScore())
-            lbTot.Text = CInt(TotaalScore())
-            lbOp.Text = CInt(OpScore())
+            lbGoed.Text = GoedScore()
+            lbTot.Text = TotaalScore()
+            lbOp.Text = OpScore()
             raad1.Visible = goed1.Visible Or goed1a.Visible Or goed1b.Visible Or goed1c.Visible
             raad2.Visible = goed2.Visible Or goed2a.Visible Or goed2b.Visible Or goed2c.Visible
             raad3.Visible = goed3.Visible Or goed3a.Visible Or goed3b.Visible Or goed3c.Visible
@@ -87,9 +87,9 @@ Partial Public Class TEplusEisT
         ElseIf foutx.Visible Then
             foutx.Visible = False
             If aan.Visible Then audio.URL = "C:\Cyrono-cd\Geluiden\Media\fout1.wav"
-            lbFout.Text = CInt(FoutScore())
-            lbTot.Text = CInt(TotaalScore())
-            lbOp.Text = CInt(OpScore())
+            lbFout.Text = FoutScore()
+            lbTot.Text = TotaalScore()
+            lbOp.Text = OpScore()
             raad4.Visible = True
         End If
 
