@@ -494,10 +494,9 @@ Partial Public Class min_tot_20_mb_zb
     End Sub
 
     ''' <summary>
-    ''' This turns off Timer2400, not a timer of the name in the method, then hides the same hints
-    ''' and marks as the 4000 tick.
+    ''' This turns off Timer2400, then hides the same hints and marks as the 4000 tick.
     ''' </summary>
-    Private Sub Timer2000_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2400.Tick
+    Private Sub Timer2400_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2400.Tick
         Timer2400.Enabled = False
         Timer1200.Enabled = True
         raad1.Visible = False
