@@ -501,9 +501,8 @@ Partial Public Class voetbalwedstrijd
             goed1a.Visible = True
             goedx.Visible = True
             ' lbTot is refreshed only at word 10 of the lbTel7 sequence, not on every correct
-            ' answer. CInt converts the result to a whole number, rounding a fractional value,
-            ' before it is shown as text.
-            lbTot.Text = CStr(CInt(TotaalScore()))
+            ' answer.
+            lbTot.Text = CStr(TotaalScore())
         Else
             foutx.Visible = True
             fout1.Visible = True
