@@ -2,14 +2,14 @@ Partial Public Class PuzzleForm
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Each clue label is right only at certain steps of the exercise. CountLabel3, CountLabel6 and
-    ''' CountLabel9 hold the step as text and are compared as exact strings. The first branch that
-    ''' matches wins, so CountLabel3 is tested before CountLabel6 and CountLabel9. A match advances
+    ''' Each clue label is right only at certain steps of the exercise. SeriesCounter3, SeriesCounter6 and
+    ''' SeriesCounter9 hold the step as text and are compared as exact strings. The first branch that
+    ''' matches wins, so SeriesCounter3 is tested before SeriesCounter6 and SeriesCounter9. A match advances
     ''' that counter by one, writes the word into an answer label and empties the clue.
     ''' </summary>
     Private Sub lb14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClueLabel14.Click
-        If CountLabel3.Text = "25" Then
-            CountLabel3.Text = "26"
+        If SeriesCounter3.Text = "25" Then
+            SeriesCounter3.Text = "26"
             AnswerBottomLabel10.Text = "valk"
             ClueLabel14.Text = ""
             ' goed1a and goed2a are swapped so that exactly one of them shows after a correct
@@ -17,29 +17,29 @@ Partial Public Class PuzzleForm
             goed1a.Visible = False
             goed2a.Visible = True
             CorrectImage.Visible = True
-        ElseIf CountLabel6.Text = "10" Then
-            CountLabel6.Text = "11"
+        ElseIf SeriesCounter6.Text = "10" Then
+            SeriesCounter6.Text = "11"
             AnswerBottomLabel10.Text = "stoet"
             ClueLabel14.Text = ""
             goed1a.Visible = False
             goed2a.Visible = True
             CorrectImage.Visible = True
-        ElseIf CountLabel6.Text = "18" Then
-            CountLabel6.Text = "19"
+        ElseIf SeriesCounter6.Text = "18" Then
+            SeriesCounter6.Text = "19"
             AnswerBottomLabel3.Text = "twee"
             ClueLabel14.Text = ""
             goed2a.Visible = False
             goed1a.Visible = True
             CorrectImage.Visible = True
-        ElseIf CountLabel9.Text = "11" Then
-            CountLabel9.Text = "12"
+        ElseIf SeriesCounter9.Text = "11" Then
+            SeriesCounter9.Text = "12"
             AnswerBottomLabel11.Text = "part"
             ClueLabel14.Text = ""
             goed2a.Visible = False
             goed1a.Visible = True
             CorrectImage.Visible = True
-        ElseIf CountLabel9.Text = "21" Then
-            CountLabel9.Text = "22"
+        ElseIf SeriesCounter9.Text = "21" Then
+            SeriesCounter9.Text = "22"
             AnswerBottomLabel6.Text = "graat"
             ClueLabel14.Text = ""
             goed2a.Visible = False
@@ -52,40 +52,40 @@ Partial Public Class PuzzleForm
     End Sub
 
     ''' <summary>
-    ''' Same scheme as ClueLabel14. For example, with CountLabel3 at "1" a click sets it to "2" and
+    ''' Same scheme as ClueLabel14. For example, with SeriesCounter3 at "1" a click sets it to "2" and
     ''' puts the word in AnswerBottomLabel1.
     ''' </summary>
     Private Sub lb15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClueLabel15.Click
-        If CountLabel3.Text = "1" Then
-            CountLabel3.Text = "2"
+        If SeriesCounter3.Text = "1" Then
+            SeriesCounter3.Text = "2"
             AnswerBottomLabel1.Text = "pink"
             ClueLabel15.Text = ""
             goed2a.Visible = False
             goed1a.Visible = True
             CorrectImage.Visible = True
-        ElseIf CountLabel3.Text = "26" Then
-            CountLabel3.Text = "27"
+        ElseIf SeriesCounter3.Text = "26" Then
+            SeriesCounter3.Text = "27"
             AnswerBottomLabel11.Text = "volk"
             ClueLabel15.Text = ""
             goed2a.Visible = False
             goed1a.Visible = True
             CorrectImage.Visible = True
-        ElseIf CountLabel6.Text = "15" Then
-            CountLabel6.Text = "16"
+        ElseIf SeriesCounter6.Text = "15" Then
+            SeriesCounter6.Text = "16"
             AnswerBottomLabel15.Text = "slak"
             ClueLabel15.Text = ""
             goed2a.Visible = False
             goed1a.Visible = True
             CorrectImage.Visible = True
-        ElseIf CountLabel6.Text = "22" Then
-            CountLabel6.Text = "23"
+        ElseIf SeriesCounter6.Text = "22" Then
+            SeriesCounter6.Text = "23"
             AnswerBottomLabel7.Text = "kruit"
             ClueLabel15.Text = ""
             goed2a.Visible = False
             goed1a.Visible = True
             CorrectImage.Visible = True
-        ElseIf CountLabel9.Text = "4" Then
-            CountLabel9.Text = "5"
+        ElseIf SeriesCounter9.Text = "4" Then
+            SeriesCounter9.Text = "5"
             AnswerBottomLabel4.Text = "nipt"
             ClueLabel15.Text = ""
             goed1a.Visible = False
@@ -102,43 +102,43 @@ Partial Public Class PuzzleForm
     ''' click at a step that does not match is treated as wrong.
     ''' </summary>
     Private Sub lb16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClueLabel16.Click
-        If CountLabel3.Text = "13" Then
-            CountLabel3.Text = "14"
+        If SeriesCounter3.Text = "13" Then
+            SeriesCounter3.Text = "14"
             AnswerBottomLabel13.Text = "kust"
             ClueLabel16.Text = ""
             goed2a.Visible = False
             goed1a.Visible = True
             CorrectImage.Visible = True
-        ElseIf CountLabel3.Text = "30" Then
-            CountLabel3.Text = "31"
+        ElseIf SeriesCounter3.Text = "30" Then
+            SeriesCounter3.Text = "31"
             AnswerBottomLabel15.Text = "rept"
             ClueLabel16.Text = ""
             goed2a.Visible = False
             goed1a.Visible = True
             CorrectImage.Visible = True
-        ElseIf CountLabel6.Text = "8" Then
-            CountLabel6.Text = "9"
+        ElseIf SeriesCounter6.Text = "8" Then
+            SeriesCounter6.Text = "9"
             AnswerBottomLabel8.Text = "lamp"
             ClueLabel16.Text = ""
             goed1a.Visible = False
             goed2a.Visible = True
             CorrectImage.Visible = True
-        ElseIf CountLabel6.Text = "29" Then
-            CountLabel6.Text = "30"
+        ElseIf SeriesCounter6.Text = "29" Then
+            SeriesCounter6.Text = "30"
             AnswerBottomLabel14.Text = "pruik"
             ClueLabel16.Text = ""
             goed1a.Visible = False
             goed2a.Visible = True
             CorrectImage.Visible = True
-        ElseIf CountLabel9.Text = "12" Then
-            CountLabel9.Text = "13"
+        ElseIf SeriesCounter9.Text = "12" Then
+            SeriesCounter9.Text = "13"
             AnswerBottomLabel12.Text = "kast"
             ClueLabel16.Text = ""
             goed1a.Visible = False
             goed2a.Visible = True
             CorrectImage.Visible = True
-        ElseIf CountLabel9.Text = "19" Then
-            CountLabel9.Text = "20"
+        ElseIf SeriesCounter9.Text = "19" Then
+            SeriesCounter9.Text = "20"
             AnswerBottomLabel4.Text = "toets"
             ClueLabel16.Text = ""
             goed2a.Visible = False
@@ -173,12 +173,12 @@ Partial Public Class PuzzleForm
         ' This is a string comparison. "1+", written when the exercise starts, sorts at or above
         ' "1" and closes the panels, and "0" closes them as well. Empty text passes neither test,
         ' so the panels stay open.
-        If AnswerSlot1.Text >= "1" Then
+        If SeriesCounter1.Text >= "1" Then
             btSluiten.Visible = False
             infopanel.Visible = False
             auteurspanel.Visible = False
         Else
-            If AnswerSlot1.Text = "0" Then
+            If SeriesCounter1.Text = "0" Then
                 btSluiten.Visible = False
                 infopanel.Visible = False
                 auteurspanel.Visible = False
@@ -198,16 +198,16 @@ Partial Public Class PuzzleForm
             Panel1.Visible = True
             ' Starting the exercise resets all step counters and slots to "0"; the clue handlers
             ' count their steps up from there.
-            AnswerSlot1.Text = "1+"
-            AnswerSlot2.Text = "0"
-            CountLabel3.Text = "0"
-            AnswerSlot4.Text = "0"
-            AnswerSlot5.Text = "0"
-            CountLabel6.Text = "0"
-            AnswerSlot7.Text = "0"
-            AnswerSlot8.Text = "0"
-            CountLabel9.Text = "0"
-            AnswerSlot10.Text = "0"
+            SeriesCounter1.Text = "1+"
+            SeriesCounter2.Text = "0"
+            SeriesCounter3.Text = "0"
+            SeriesCounter4.Text = "0"
+            SeriesCounter5.Text = "0"
+            SeriesCounter6.Text = "0"
+            SeriesCounter7.Text = "0"
+            SeriesCounter8.Text = "0"
+            SeriesCounter9.Text = "0"
+            SeriesCounter10.Text = "0"
             EvaluationLabel2.Text = Me.NameTextBox.Text & " !"
         Else
             ' A refused name leaves the name panel open and shows the hint with its OK button.
@@ -255,19 +255,19 @@ Partial Public Class PuzzleForm
 
     ''' <summary>
     ''' On and Exit mirror each other: each shows the other's button and swaps the label and
-    ''' picture, so exactly one of OnButton and ExitButton is visible.
+    ''' picture, so exactly one of OnButton and OffButton is visible.
     ''' </summary>
     Private Sub btAan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OnButton.Click
-        ExitButton.Visible = True
+        OffButton.Visible = True
         OnButton.Visible = False
-        ExitLabel.Visible = True
+        OffLabel.Visible = True
         OnPicture.Visible = False
     End Sub
 
-    Private Sub btUit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitButton.Click
+    Private Sub btUit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OffButton.Click
         OnButton.Visible = True
-        ExitButton.Visible = False
-        ExitLabel.Visible = False
+        OffButton.Visible = False
+        OffLabel.Visible = False
         OnPicture.Visible = True
     End Sub
 

@@ -24,191 +24,191 @@ Partial Public Class PuzzleForm
             goed2a.Visible = False
             raad2.Visible = False
         End If
-        ' CountLabel3 drives exercise 3, CountLabel6 exercise 6 and CountLabel9 exercise 9, as the
+        ' SeriesCounter3 drives exercise 3, SeriesCounter6 exercise 6 and SeriesCounter9 exercise 9, as the
         ' result names below show. Counts 2 to 15 fill AnswerTopLabel2 to 15 on the first page,
         ' and counts 17 to 30 fill AnswerTopLabel2 to 15 again on the second page (label = count -
         ' 15). For example, count "20" writes AnswerTopLabel5. Count 16 has no word here because
         ' it is the page change below.
-        If CountLabel3.Text = "2" Then
+        If SeriesCounter3.Text = "2" Then
             AnswerTopLabel2.Text = "stop"
-        ElseIf CountLabel3.Text = "3" Then
+        ElseIf SeriesCounter3.Text = "3" Then
             AnswerTopLabel3.Text = "plus"
-        ElseIf CountLabel3.Text = "4" Then
+        ElseIf SeriesCounter3.Text = "4" Then
             AnswerTopLabel4.Text = "stem"
-        ElseIf CountLabel3.Text = "5" Then
+        ElseIf SeriesCounter3.Text = "5" Then
             AnswerTopLabel5.Text = "slot"
-        ElseIf CountLabel3.Text = "6" Then
+        ElseIf SeriesCounter3.Text = "6" Then
             AnswerTopLabel6.Text = "stip"
-        ElseIf CountLabel3.Text = "7" Then
+        ElseIf SeriesCounter3.Text = "7" Then
             AnswerTopLabel7.Text = "spar"
-        ElseIf CountLabel3.Text = "8" Then
+        ElseIf SeriesCounter3.Text = "8" Then
             AnswerTopLabel8.Text = "spat"
-        ElseIf CountLabel3.Text = "9" Then
+        ElseIf SeriesCounter3.Text = "9" Then
             AnswerTopLabel9.Text = "snel"
-        ElseIf CountLabel3.Text = "10" Then
+        ElseIf SeriesCounter3.Text = "10" Then
             AnswerTopLabel10.Text = "snep"
-        ElseIf CountLabel3.Text = "11" Then
+        ElseIf SeriesCounter3.Text = "11" Then
             AnswerTopLabel11.Text = "stok"
-        ElseIf CountLabel3.Text = "12" Then
+        ElseIf SeriesCounter3.Text = "12" Then
             AnswerTopLabel12.Text = "krip"
-        ElseIf CountLabel3.Text = "13" Then
+        ElseIf SeriesCounter3.Text = "13" Then
             AnswerTopLabel13.Text = "stuk"
-        ElseIf CountLabel3.Text = "14" Then
+        ElseIf SeriesCounter3.Text = "14" Then
             AnswerTopLabel14.Text = "stam"
-        ElseIf CountLabel3.Text = "15" Then
+        ElseIf SeriesCounter3.Text = "15" Then
             AnswerTopLabel15.Text = "slip"
-        ElseIf CountLabel3.Text = "17" Then
+        ElseIf SeriesCounter3.Text = "17" Then
             AnswerTopLabel2.Text = "dorp"
-        ElseIf CountLabel3.Text = "18" Then
+        ElseIf SeriesCounter3.Text = "18" Then
             AnswerTopLabel3.Text = "stak"
-        ElseIf CountLabel3.Text = "19" Then
+        ElseIf SeriesCounter3.Text = "19" Then
             AnswerTopLabel4.Text = "glas"
-        ElseIf CountLabel3.Text = "20" Then
+        ElseIf SeriesCounter3.Text = "20" Then
             AnswerTopLabel5.Text = "grot"
-        ElseIf CountLabel3.Text = "21" Then
+        ElseIf SeriesCounter3.Text = "21" Then
             AnswerTopLabel6.Text = "klap"
-        ElseIf CountLabel3.Text = "22" Then
+        ElseIf SeriesCounter3.Text = "22" Then
             AnswerTopLabel7.Text = "kram"
-        ElseIf CountLabel3.Text = "23" Then
+        ElseIf SeriesCounter3.Text = "23" Then
             AnswerTopLabel8.Text = "plas"
-        ElseIf CountLabel3.Text = "24" Then
+        ElseIf SeriesCounter3.Text = "24" Then
             AnswerTopLabel9.Text = "klem"
-        ElseIf CountLabel3.Text = "25" Then
+        ElseIf SeriesCounter3.Text = "25" Then
             AnswerTopLabel10.Text = "vlak"
-        ElseIf CountLabel3.Text = "26" Then
+        ElseIf SeriesCounter3.Text = "26" Then
             AnswerTopLabel11.Text = "vlok"
-        ElseIf CountLabel3.Text = "27" Then
+        ElseIf SeriesCounter3.Text = "27" Then
             AnswerTopLabel12.Text = "klom"
-        ElseIf CountLabel3.Text = "28" Then
+        ElseIf SeriesCounter3.Text = "28" Then
             AnswerTopLabel13.Text = "klis"
-        ElseIf CountLabel3.Text = "29" Then
+        ElseIf SeriesCounter3.Text = "29" Then
             AnswerTopLabel14.Text = "stik"
-        ElseIf CountLabel3.Text = "30" Then
+        ElseIf SeriesCounter3.Text = "30" Then
             AnswerTopLabel15.Text = "pret"
         End If
         ' This is an independent If, not an ElseIf of the block above. It writes only when
-        ' CountLabel6 holds one of these exact strings, so the "16-" marker and "31" match nothing
+        ' SeriesCounter6 holds one of these exact strings, so the "16-" marker and "31" match nothing
         ' here.
-        If CountLabel6.Text = "2" Then
+        If SeriesCounter6.Text = "2" Then
             AnswerTopLabel2.Text = "klos"
-        ElseIf CountLabel6.Text = "3" Then
+        ElseIf SeriesCounter6.Text = "3" Then
             AnswerTopLabel3.Text = "klep"
-        ElseIf CountLabel6.Text = "4" Then
+        ElseIf SeriesCounter6.Text = "4" Then
             AnswerTopLabel4.Text = "paars"
-        ElseIf CountLabel6.Text = "5" Then
+        ElseIf SeriesCounter6.Text = "5" Then
             AnswerTopLabel5.Text = "eens"
-        ElseIf CountLabel6.Text = "6" Then
+        ElseIf SeriesCounter6.Text = "6" Then
             AnswerTopLabel6.Text = "last"
-        ElseIf CountLabel6.Text = "7" Then
+        ElseIf SeriesCounter6.Text = "7" Then
             AnswerTopLabel7.Text = "truus"
-        ElseIf CountLabel6.Text = "8" Then
+        ElseIf SeriesCounter6.Text = "8" Then
             AnswerTopLabel8.Text = "palm"
-        ElseIf CountLabel6.Text = "9" Then
+        ElseIf SeriesCounter6.Text = "9" Then
             AnswerTopLabel9.Text = "nors"
-        ElseIf CountLabel6.Text = "10" Then
+        ElseIf SeriesCounter6.Text = "10" Then
             AnswerTopLabel10.Text = "toets"
-        ElseIf CountLabel6.Text = "11" Then
+        ElseIf SeriesCounter6.Text = "11" Then
             AnswerTopLabel11.Text = "trees"
-        ElseIf CountLabel6.Text = "12" Then
+        ElseIf SeriesCounter6.Text = "12" Then
             AnswerTopLabel12.Text = "glas"
-        ElseIf CountLabel6.Text = "13" Then
+        ElseIf SeriesCounter6.Text = "13" Then
             AnswerTopLabel13.Text = "rots"
-        ElseIf CountLabel6.Text = "14" Then
+        ElseIf SeriesCounter6.Text = "14" Then
             AnswerTopLabel14.Text = "graat"
-        ElseIf CountLabel6.Text = "15" Then
+        ElseIf SeriesCounter6.Text = "15" Then
             AnswerTopLabel15.Text = "klas"
-        ElseIf CountLabel6.Text = "17" Then
+        ElseIf SeriesCounter6.Text = "17" Then
             AnswerTopLabel2.Text = "blij"
-        ElseIf CountLabel6.Text = "18" Then
+        ElseIf SeriesCounter6.Text = "18" Then
             AnswerTopLabel3.Text = "weet"
-        ElseIf CountLabel6.Text = "19" Then
+        ElseIf SeriesCounter6.Text = "19" Then
             AnswerTopLabel4.Text = "roest"
-        ElseIf CountLabel6.Text = "20" Then
+        ElseIf SeriesCounter6.Text = "20" Then
             AnswerTopLabel5.Text = "bult"
-        ElseIf CountLabel6.Text = "21" Then
+        ElseIf SeriesCounter6.Text = "21" Then
             AnswerTopLabel6.Text = "kreet"
-        ElseIf CountLabel6.Text = "22" Then
+        ElseIf SeriesCounter6.Text = "22" Then
             AnswerTopLabel7.Text = "ruikt"
-        ElseIf CountLabel6.Text = "23" Then
+        ElseIf SeriesCounter6.Text = "23" Then
             AnswerTopLabel8.Text = "steel"
-        ElseIf CountLabel6.Text = "24" Then
+        ElseIf SeriesCounter6.Text = "24" Then
             AnswerTopLabel9.Text = "fort"
-        ElseIf CountLabel6.Text = "25" Then
+        ElseIf SeriesCounter6.Text = "25" Then
             AnswerTopLabel10.Text = "rekt"
-        ElseIf CountLabel6.Text = "26" Then
+        ElseIf SeriesCounter6.Text = "26" Then
             AnswerTopLabel11.Text = "rilt"
-        ElseIf CountLabel6.Text = "27" Then
+        ElseIf SeriesCounter6.Text = "27" Then
             AnswerTopLabel12.Text = "niets"
-        ElseIf CountLabel6.Text = "28" Then
+        ElseIf SeriesCounter6.Text = "28" Then
             AnswerTopLabel13.Text = "pels"
-        ElseIf CountLabel6.Text = "29" Then
+        ElseIf SeriesCounter6.Text = "29" Then
             AnswerTopLabel14.Text = "kruip"
-        ElseIf CountLabel6.Text = "30" Then
+        ElseIf SeriesCounter6.Text = "30" Then
             AnswerTopLabel15.Text = "ster"
         End If
         ' This has the same layout as the two blocks above, for exercise 9. If more than one
         ' counter matched, the later block would win because it writes to the same labels.
-        If CountLabel9.Text = "2" Then
+        If SeriesCounter9.Text = "2" Then
             AnswerTopLabel2.Text = "kerm"
-        ElseIf CountLabel9.Text = "3" Then
+        ElseIf SeriesCounter9.Text = "3" Then
             AnswerTopLabel3.Text = "rots"
-        ElseIf CountLabel9.Text = "4" Then
+        ElseIf SeriesCounter9.Text = "4" Then
             AnswerTopLabel4.Text = "pint"
-        ElseIf CountLabel9.Text = "5" Then
+        ElseIf SeriesCounter9.Text = "5" Then
             AnswerTopLabel5.Text = "kruk"
-        ElseIf CountLabel9.Text = "6" Then
+        ElseIf SeriesCounter9.Text = "6" Then
             AnswerTopLabel6.Text = "droom"
-        ElseIf CountLabel9.Text = "7" Then
+        ElseIf SeriesCounter9.Text = "7" Then
             AnswerTopLabel7.Text = "pest"
-        ElseIf CountLabel9.Text = "8" Then
+        ElseIf SeriesCounter9.Text = "8" Then
             AnswerTopLabel8.Text = "spat"
-        ElseIf CountLabel9.Text = "9" Then
+        ElseIf SeriesCounter9.Text = "9" Then
             AnswerTopLabel9.Text = "slot"
-        ElseIf CountLabel9.Text = "10" Then
+        ElseIf SeriesCounter9.Text = "10" Then
             AnswerTopLabel10.Text = "stel"
-        ElseIf CountLabel9.Text = "11" Then
+        ElseIf SeriesCounter9.Text = "11" Then
             AnswerTopLabel11.Text = "trap"
-        ElseIf CountLabel9.Text = "12" Then
+        ElseIf SeriesCounter9.Text = "12" Then
             AnswerTopLabel12.Text = "stak"
-        ElseIf CountLabel9.Text = "13" Then
+        ElseIf SeriesCounter9.Text = "13" Then
             AnswerTopLabel13.Text = "pink"
-        ElseIf CountLabel9.Text = "14" Then
+        ElseIf SeriesCounter9.Text = "14" Then
             AnswerTopLabel14.Text = "kost"
-        ElseIf CountLabel9.Text = "15" Then
+        ElseIf SeriesCounter9.Text = "15" Then
             AnswerTopLabel15.Text = "mast"
-        ElseIf CountLabel9.Text = "17" Then
+        ElseIf SeriesCounter9.Text = "17" Then
             AnswerTopLabel2.Text = "stuur"
-        ElseIf CountLabel9.Text = "18" Then
+        ElseIf SeriesCounter9.Text = "18" Then
             AnswerTopLabel3.Text = "speel"
-        ElseIf CountLabel9.Text = "19" Then
+        ElseIf SeriesCounter9.Text = "19" Then
             AnswerTopLabel4.Text = "stoet"
-        ElseIf CountLabel9.Text = "20" Then
+        ElseIf SeriesCounter9.Text = "20" Then
             AnswerTopLabel5.Text = "eerst"
-        ElseIf CountLabel9.Text = "21" Then
+        ElseIf SeriesCounter9.Text = "21" Then
             AnswerTopLabel6.Text = "traag"
-        ElseIf CountLabel9.Text = "22" Then
+        ElseIf SeriesCounter9.Text = "22" Then
             AnswerTopLabel7.Text = "twee"
-        ElseIf CountLabel9.Text = "23" Then
+        ElseIf SeriesCounter9.Text = "23" Then
             AnswerTopLabel8.Text = "stoer"
-        ElseIf CountLabel9.Text = "24" Then
+        ElseIf SeriesCounter9.Text = "24" Then
             AnswerTopLabel9.Text = "keert"
-        ElseIf CountLabel9.Text = "25" Then
+        ElseIf SeriesCounter9.Text = "25" Then
             AnswerTopLabel10.Text = "raakt"
-        ElseIf CountLabel9.Text = "26" Then
+        ElseIf SeriesCounter9.Text = "26" Then
             AnswerTopLabel11.Text = "kruit"
-        ElseIf CountLabel9.Text = "27" Then
+        ElseIf SeriesCounter9.Text = "27" Then
             AnswerTopLabel12.Text = "leest"
-        ElseIf CountLabel9.Text = "28" Then
+        ElseIf SeriesCounter9.Text = "28" Then
             AnswerTopLabel13.Text = "niest"
-        ElseIf CountLabel9.Text = "29" Then
+        ElseIf SeriesCounter9.Text = "29" Then
             AnswerTopLabel14.Text = "pruik"
-        ElseIf CountLabel9.Text = "30" Then
+        ElseIf SeriesCounter9.Text = "30" Then
             AnswerTopLabel15.Text = "poets"
         End If
         ' At count 16 the first page of 15 words is done. All answer labels and the guess and
         ' feedback pictures are cleared before the second word set is loaded below.
         ' AnswerTopLabel1 is not cleared because each branch below overwrites it.
-        If CountLabel3.Text = "16" Or CountLabel6.Text = "16" Or CountLabel9.Text = "16" Then
+        If SeriesCounter3.Text = "16" Or SeriesCounter6.Text = "16" Or SeriesCounter9.Text = "16" Then
             goed1a.Visible = False
             raad1.Visible = False
             raad2.Visible = False
@@ -245,11 +245,11 @@ Partial Public Class PuzzleForm
         End If
         ' This must run after the clearing above, or the new clue words and the first answer would
         ' be wiped on the same tick.
-        If CountLabel3.Text = "16" Then
+        If SeriesCounter3.Text = "16" Then
             ' The count is changed to "16-" so that a later tick neither clears the page again nor
             ' matches any word branch above. Until the counter is set to another value, this
             ' series stays on the loaded page.
-            CountLabel3.Text = "16-"
+            SeriesCounter3.Text = "16-"
             AnswerTopLabel1.Text = "brak"
             ClueLabel1.Text = "slag"
             ClueLabel2.Text = "drop"
@@ -270,8 +270,8 @@ Partial Public Class PuzzleForm
         End If
         ' This is the page change for exercise 6. The count again becomes "16-" so it runs only
         ' once.
-        If CountLabel6.Text = "16" Then
-            CountLabel6.Text = "16-"
+        If SeriesCounter6.Text = "16" Then
+            SeriesCounter6.Text = "16-"
             AnswerTopLabel1.Text = "kaart"
             ClueLabel1.Text = "blut"
             ClueLabel2.Text = "spel"
@@ -291,8 +291,8 @@ Partial Public Class PuzzleForm
             ClueLabel16.Text = "pruik"
         End If
         ' This is the page change for exercise 9. It uses the same "16-" guard.
-        If CountLabel9.Text = "16" Then
-            CountLabel9.Text = "16-"
+        If SeriesCounter9.Text = "16" Then
+            SeriesCounter9.Text = "16-"
             AnswerTopLabel1.Text = "spaar"
             ClueLabel1.Text = "sleep"
             ClueLabel2.Text = "roest"
@@ -317,7 +317,7 @@ Partial Public Class PuzzleForm
         ' 30 and op is 34 or more". Exercises 1, 2, 4, 5, 7 and 8 signal the end with AnswerSlotN
         ' = "121", and exercises 3, 6 and 9 with their counter at "31". This branch is the failing
         ' grade.
-        If AnswerSlot1.Text = "121" And Totaal = "30" And op >= "34" Or AnswerSlot2.Text = "121" And Totaal = "30" And op >= "34" Or CountLabel3.Text = "31" And Totaal = "30" And op >= "34" Or AnswerSlot4.Text = "121" And Totaal = "30" And op >= "34" Or AnswerSlot5.Text = "121" And Totaal = "30" And op >= "34" Or CountLabel6.Text = "31" And Totaal = "30" And op >= "34" Or AnswerSlot7.Text = "121" And Totaal = "30" And op >= "34" Or AnswerSlot8.Text = "121" And Totaal = "30" And op >= "34" Or CountLabel9.Text = "31" And Totaal = "30" And op >= "34" Then
+        If SeriesCounter1.Text = "121" And Totaal = "30" And op >= "34" Or SeriesCounter2.Text = "121" And Totaal = "30" And op >= "34" Or SeriesCounter3.Text = "31" And Totaal = "30" And op >= "34" Or SeriesCounter4.Text = "121" And Totaal = "30" And op >= "34" Or SeriesCounter5.Text = "121" And Totaal = "30" And op >= "34" Or SeriesCounter6.Text = "31" And Totaal = "30" And op >= "34" Or SeriesCounter7.Text = "121" And Totaal = "30" And op >= "34" Or SeriesCounter8.Text = "121" And Totaal = "30" And op >= "34" Or SeriesCounter9.Text = "31" And Totaal = "30" And op >= "34" Then
             voldoende.Text = "-"
             evaluatiepanel.Visible = True
             Panel1.Visible = False
@@ -325,7 +325,7 @@ Partial Public Class PuzzleForm
             ' Assigning URL hands the player the file to load. The path is absolute, so the sound
             ' is found only when the file sits at that location.
             audio1.URL = "C:\Cyrono-cd\Geluiden\Media\logoff.wav"
-        ElseIf AnswerSlot1.Text = "121" Or AnswerSlot2.Text = "121" Or CountLabel3.Text = "31" Or AnswerSlot4.Text = "121" Or AnswerSlot5.Text = "121" Or CountLabel6.Text = "31" Or AnswerSlot7.Text = "121" Or AnswerSlot8.Text = "121" Or CountLabel9.Text = "31" Then
+        ElseIf SeriesCounter1.Text = "121" Or SeriesCounter2.Text = "121" Or SeriesCounter3.Text = "31" Or SeriesCounter4.Text = "121" Or SeriesCounter5.Text = "121" Or SeriesCounter6.Text = "31" Or SeriesCounter7.Text = "121" Or SeriesCounter8.Text = "121" Or SeriesCounter9.Text = "31" Then
             ' Any other finished exercise gets "+", including one where Totaal is not "30". Only
             ' this first block opens the evaluation panel and hides the puzzle panels.
             voldoende.Text = "+"
@@ -335,226 +335,226 @@ Partial Public Class PuzzleForm
             audio1.URL = "C:\Cyrono-cd\Geluiden\Media\Clap.wav"
         End If
         ' Resultaat
-        If AnswerSlot1.Text = "121" And Totaal = "30" Then
+        If SeriesCounter1.Text = "121" And Totaal = "30" Then
             ' voldoende.Text has to be set above before this point, because it is stored as the
             ' grade. A result is stored only when Totaal is "30", and only for the first finished
             ' exercise in this order. The number at the start of each name matches the exercise
             ' number in the menu.
             resultaat_invoegen("1-WOORDPAREN-1 KNIP-PINK--letters aanklikken", tbFam.Text, NameTextBox.Text, Goed, Fout, voldoende.Text)
-        ElseIf AnswerSlot2.Text = "121" And Totaal = "30" Then
+        ElseIf SeriesCounter2.Text = "121" And Totaal = "30" Then
             resultaat_invoegen("2-WOORDPAREN-1 BRAK-KRAB--letters aanklikken", tbFam.Text, NameTextBox.Text, Goed, Fout, voldoende.Text)
-        ElseIf CountLabel3.Text = "31" And Totaal = "30" Then
+        ElseIf SeriesCounter3.Text = "31" And Totaal = "30" Then
             resultaat_invoegen("3-WOORDPAREN-1 KNIP--klikken op PINK", tbFam.Text, NameTextBox.Text, Goed, Fout, voldoende.Text)
-        ElseIf AnswerSlot4.Text = "121" And Totaal = "30" Then
+        ElseIf SeriesCounter4.Text = "121" And Totaal = "30" Then
             resultaat_invoegen("4-WOORDPAREN-1 SLEEP-SPEEL--letters aanklikken", tbFam.Text, NameTextBox.Text, Goed, Fout, voldoende.Text)
-        ElseIf AnswerSlot5.Text = "121" And Totaal = "30" Then
+        ElseIf SeriesCounter5.Text = "121" And Totaal = "30" Then
             resultaat_invoegen("5-WOORDPAREN-1 KAART-RAAKT--letters aanklikken", tbFam.Text, NameTextBox.Text, Goed, Fout, voldoende.Text)
-        ElseIf CountLabel6.Text = "31" And Totaal = "30" Then
+        ElseIf SeriesCounter6.Text = "31" And Totaal = "30" Then
             resultaat_invoegen("6-WOORDPAREN-1 SLEEP--klikken op SPEEL", tbFam.Text, NameTextBox.Text, Goed, Fout, voldoende.Text)
-        ElseIf AnswerSlot7.Text = "121" And Totaal = "30" Then
+        ElseIf SeriesCounter7.Text = "121" And Totaal = "30" Then
             resultaat_invoegen("7-WOORDPAREN-1 STOEP-POETS--letters aanklikken", tbFam.Text, NameTextBox.Text, Goed, Fout, voldoende.Text)
-        ElseIf AnswerSlot8.Text = "121" And Totaal = "30" Then
+        ElseIf SeriesCounter8.Text = "121" And Totaal = "30" Then
             resultaat_invoegen("8-WOORDPAREN-1 SPAAR-PAARS--letters aanklikken", tbFam.Text, NameTextBox.Text, Goed, Fout, voldoende.Text)
-        ElseIf CountLabel9.Text = "31" And Totaal = "30" Then
+        ElseIf SeriesCounter9.Text = "31" And Totaal = "30" Then
             resultaat_invoegen("9-WOORDPAREN-1 STOEP--klikken op POETS", tbFam.Text, NameTextBox.Text, Goed, Fout, voldoende.Text)
         End If
         ' Evaluatie
-        If AnswerSlot1.Text = "121" And Totaal = "30" And op = "30" Then
+        If SeriesCounter1.Text = "121" And Totaal = "30" And op = "30" Then
             ' op is read against Totaal = "30": op "30" means no mistakes, "31" one, "32" two and
             ' "33" three. For example, op "32" gives "Twee fouten" and sends the pupil on to the
             ' next exercise. The pictures are graded too: picBlij for 0 or 1 mistake, picFier for
-            ' 2 or 3, and SidePicture for more.
+            ' 2 or 3, and picSip for more.
             picBlij.Visible = True
             EvaluationLabel1.Text = "Alles  juist !  Bravo,"
             EvaluationLabel3.Text = "Kies nu in het menu  nummer 2."
-        ElseIf AnswerSlot1.Text = "121" And Totaal = "30" And op = "31" Then
+        ElseIf SeriesCounter1.Text = "121" And Totaal = "30" And op = "31" Then
             picBlij.Visible = True
             EvaluationLabel1.Text = "Maar één fout !  Flink zo,"
             EvaluationLabel3.Text = "Kies nu in het menu  nummer 2."
-        ElseIf AnswerSlot1.Text = "121" And Totaal = "30" And op = "32" Then
+        ElseIf SeriesCounter1.Text = "121" And Totaal = "30" And op = "32" Then
             picFier.Visible = True
             EvaluationLabel1.Text = "Twee fouten !  Goed gewerkt,"
             EvaluationLabel3.Text = "Kies nu in het menu  nummer 2."
-        ElseIf AnswerSlot1.Text = "121" And Totaal = "30" And op = "33" Then
+        ElseIf SeriesCounter1.Text = "121" And Totaal = "30" And op = "33" Then
             picFier.Visible = True
             EvaluationLabel1.Text = "Drie   fouten !  Toch goed gewerkt,"
             EvaluationLabel3.Text = "Kies nu in het menu  nummer 2."
-        ElseIf AnswerSlot1.Text = "121" And Totaal = "30" And op >= "34" Then
+        ElseIf SeriesCounter1.Text = "121" And Totaal = "30" And op >= "34" Then
             ' The repeat threshold ">= 34" is the same one that sets voldoende to "-" above. Keep
             ' the two in step, or the stored grade and the advice shown will disagree. A failing
             ' pupil is told to repeat the same exercise number.
-            SidePicture.Visible = True
+            picSip.Visible = True
             EvaluationLabel1.Text = "Te veel fouten ! Goed nadenken,"
             EvaluationLabel3.Text = "Kies nu in het menu opnieuw  nummer 1."
 
-        ElseIf AnswerSlot2.Text = "121" And Totaal = "30" And op = "30" Then
+        ElseIf SeriesCounter2.Text = "121" And Totaal = "30" And op = "30" Then
             picBlij.Visible = True
             EvaluationLabel1.Text = "Alles  juist !  Bravo,"
             EvaluationLabel3.Text = "Kies nu in het menu  nummer 3."
-        ElseIf AnswerSlot2.Text = "121" And Totaal = "30" And op = "31" Then
+        ElseIf SeriesCounter2.Text = "121" And Totaal = "30" And op = "31" Then
             picBlij.Visible = True
             EvaluationLabel1.Text = "Maar één fout !  Flink zo,"
             EvaluationLabel3.Text = "Kies nu in het menu  nummer 3."
-        ElseIf AnswerSlot2.Text = "121" And Totaal = "30" And op = "32" Then
+        ElseIf SeriesCounter2.Text = "121" And Totaal = "30" And op = "32" Then
             picFier.Visible = True
             EvaluationLabel1.Text = "Twee fouten !  Goed gewerkt,"
             EvaluationLabel3.Text = "Kies nu in het menu  nummer 3."
-        ElseIf AnswerSlot2.Text = "121" And Totaal = "30" And op = "33" Then
+        ElseIf SeriesCounter2.Text = "121" And Totaal = "30" And op = "33" Then
             picFier.Visible = True
             EvaluationLabel1.Text = "Drie   fouten !  Toch goed gewerkt,"
             EvaluationLabel3.Text = "Kies nu in het menu  nummer 3."
-        ElseIf AnswerSlot2.Text = "121" And Totaal = "30" And op >= "34" Then
-            SidePicture.Visible = True
+        ElseIf SeriesCounter2.Text = "121" And Totaal = "30" And op >= "34" Then
+            picSip.Visible = True
             EvaluationLabel1.Text = "Te veel fouten ! Goed nadenken,"
             EvaluationLabel3.Text = "Kies nu in het menu opnieuw  nummer 2."
 
-        ElseIf CountLabel3.Text = "31" And Totaal = "30" And op = "30" Then
+        ElseIf SeriesCounter3.Text = "31" And Totaal = "30" And op = "30" Then
             picBlij.Visible = True
             EvaluationLabel1.Text = "Alles  juist !  Bravo,"
             EvaluationLabel3.Text = "Kies nu in het menu  nummer 4."
-        ElseIf CountLabel3.Text = "31" And Totaal = "30" And op = "31" Then
+        ElseIf SeriesCounter3.Text = "31" And Totaal = "30" And op = "31" Then
             picBlij.Visible = True
             EvaluationLabel1.Text = "Maar één fout !  Flink zo,"
             EvaluationLabel3.Text = "Kies nu in het menu  nummer 4."
-        ElseIf CountLabel3.Text = "31" And Totaal = "30" And op = "32" Then
+        ElseIf SeriesCounter3.Text = "31" And Totaal = "30" And op = "32" Then
             picFier.Visible = True
             EvaluationLabel1.Text = "Twee fouten !  Goed gewerkt,"
             EvaluationLabel3.Text = "Kies nu in het menu  nummer 4."
-        ElseIf CountLabel3.Text = "31" And Totaal = "30" And op = "33" Then
+        ElseIf SeriesCounter3.Text = "31" And Totaal = "30" And op = "33" Then
             picFier.Visible = True
             EvaluationLabel1.Text = "Drie   fouten !  Toch goed gewerkt,"
             EvaluationLabel3.Text = "Kies nu in het menu  nummer 4."
-        ElseIf CountLabel3.Text = "31" And Totaal = "30" And op >= "34" Then
-            SidePicture.Visible = True
+        ElseIf SeriesCounter3.Text = "31" And Totaal = "30" And op >= "34" Then
+            picSip.Visible = True
             EvaluationLabel1.Text = "Te veel fouten ! Goed nadenken,"
             EvaluationLabel3.Text = "Kies nu in het menu opnieuw  nummer 3."
 
-        ElseIf AnswerSlot4.Text = "121" And Totaal = "30" And op = "30" Then
+        ElseIf SeriesCounter4.Text = "121" And Totaal = "30" And op = "30" Then
             picBlij.Visible = True
             EvaluationLabel1.Text = "Alles  juist !  Bravo,"
             EvaluationLabel3.Text = "Kies nu in het menu  nummer 5."
-        ElseIf AnswerSlot4.Text = "121" And Totaal = "30" And op = "31" Then
+        ElseIf SeriesCounter4.Text = "121" And Totaal = "30" And op = "31" Then
             picBlij.Visible = True
             EvaluationLabel1.Text = "Maar één fout !  Flink zo,"
             EvaluationLabel3.Text = "Kies nu in het menu  nummer 5."
-        ElseIf AnswerSlot4.Text = "121" And Totaal = "30" And op = "32" Then
+        ElseIf SeriesCounter4.Text = "121" And Totaal = "30" And op = "32" Then
             picFier.Visible = True
             EvaluationLabel1.Text = "Twee fouten !  Goed gewerkt,"
             EvaluationLabel3.Text = "Kies nu in het menu  nummer 5."
-        ElseIf AnswerSlot4.Text = "121" And Totaal = "30" And op = "33" Then
+        ElseIf SeriesCounter4.Text = "121" And Totaal = "30" And op = "33" Then
             picFier.Visible = True
             EvaluationLabel1.Text = "Drie   fouten !  Toch goed gewerkt,"
             EvaluationLabel3.Text = "Kies nu in het menu  nummer 5."
-        ElseIf AnswerSlot4.Text = "121" And Totaal = "30" And op >= "34" Then
-            SidePicture.Visible = True
+        ElseIf SeriesCounter4.Text = "121" And Totaal = "30" And op >= "34" Then
+            picSip.Visible = True
             EvaluationLabel1.Text = "Te veel fouten ! Goed nadenken,"
             EvaluationLabel3.Text = "Kies nu in het menu opnieuw  nummer 4."
 
-        ElseIf AnswerSlot5.Text = "121" And Totaal = "30" And op = "30" Then
+        ElseIf SeriesCounter5.Text = "121" And Totaal = "30" And op = "30" Then
             picBlij.Visible = True
             EvaluationLabel1.Text = "Alles  juist !  Bravo,"
             EvaluationLabel3.Text = "Kies nu in het menu  nummer 6."
-        ElseIf AnswerSlot5.Text = "121" And Totaal = "30" And op = "31" Then
+        ElseIf SeriesCounter5.Text = "121" And Totaal = "30" And op = "31" Then
             picBlij.Visible = True
             EvaluationLabel1.Text = "Maar één fout !  Flink zo,"
             EvaluationLabel3.Text = "Kies nu in het menu  nummer 6."
-        ElseIf AnswerSlot5.Text = "121" And Totaal = "30" And op = "32" Then
+        ElseIf SeriesCounter5.Text = "121" And Totaal = "30" And op = "32" Then
             picFier.Visible = True
             EvaluationLabel1.Text = "Twee fouten !  Goed gewerkt,"
             EvaluationLabel3.Text = "Kies nu in het menu  nummer 6."
-        ElseIf AnswerSlot5.Text = "121" And Totaal = "30" And op = "33" Then
+        ElseIf SeriesCounter5.Text = "121" And Totaal = "30" And op = "33" Then
             picFier.Visible = True
             EvaluationLabel1.Text = "Drie   fouten !  Toch goed gewerkt,"
             EvaluationLabel3.Text = "Kies nu in het menu  nummer 6."
-        ElseIf AnswerSlot5.Text = "121" And Totaal = "30" And op >= "34" Then
-            SidePicture.Visible = True
+        ElseIf SeriesCounter5.Text = "121" And Totaal = "30" And op >= "34" Then
+            picSip.Visible = True
             EvaluationLabel1.Text = "Te veel fouten ! Goed nadenken,"
             EvaluationLabel3.Text = "Kies nu in het menu opnieuw  nummer 5."
 
-        ElseIf CountLabel6.Text = "31" And Totaal = "30" And op = "30" Then
+        ElseIf SeriesCounter6.Text = "31" And Totaal = "30" And op = "30" Then
             picBlij.Visible = True
             EvaluationLabel1.Text = "Alles  juist !  Bravo,"
             EvaluationLabel3.Text = "Kies nu in het menu  nummer 7."
-        ElseIf CountLabel6.Text = "31" And Totaal = "30" And op = "31" Then
+        ElseIf SeriesCounter6.Text = "31" And Totaal = "30" And op = "31" Then
             picBlij.Visible = True
             EvaluationLabel1.Text = "Maar één fout !  Flink zo,"
             EvaluationLabel3.Text = "Kies nu in het menu  nummer 7."
-        ElseIf CountLabel6.Text = "31" And Totaal = "30" And op = "32" Then
+        ElseIf SeriesCounter6.Text = "31" And Totaal = "30" And op = "32" Then
             picFier.Visible = True
             EvaluationLabel1.Text = "Twee fouten !  Goed gewerkt,"
             EvaluationLabel3.Text = "Kies nu in het menu  nummer 7."
-        ElseIf CountLabel6.Text = "31" And Totaal = "30" And op = "33" Then
+        ElseIf SeriesCounter6.Text = "31" And Totaal = "30" And op = "33" Then
             picFier.Visible = True
             EvaluationLabel1.Text = "Drie   fouten !  Toch goed gewerkt,"
             EvaluationLabel3.Text = "Kies nu in het menu  nummer 7."
-        ElseIf CountLabel6.Text = "31" And Totaal = "30" And op >= "34" Then
-            SidePicture.Visible = True
+        ElseIf SeriesCounter6.Text = "31" And Totaal = "30" And op >= "34" Then
+            picSip.Visible = True
             EvaluationLabel1.Text = "Te veel fouten ! Goed nadenken,"
             EvaluationLabel3.Text = "Kies nu in het menu opnieuw  nummer 6."
 
-        ElseIf AnswerSlot7.Text = "121" And Totaal = "30" And op = "30" Then
+        ElseIf SeriesCounter7.Text = "121" And Totaal = "30" And op = "30" Then
             picBlij.Visible = True
             EvaluationLabel1.Text = "Alles  juist !  Bravo,"
             EvaluationLabel3.Text = "Kies nu in het menu  nummer 8."
-        ElseIf AnswerSlot7.Text = "121" And Totaal = "30" And op = "31" Then
+        ElseIf SeriesCounter7.Text = "121" And Totaal = "30" And op = "31" Then
             picBlij.Visible = True
             EvaluationLabel1.Text = "Maar één fout !  Flink zo,"
             EvaluationLabel3.Text = "Kies nu in het menu  nummer 8."
-        ElseIf AnswerSlot7.Text = "121" And Totaal = "30" And op = "32" Then
+        ElseIf SeriesCounter7.Text = "121" And Totaal = "30" And op = "32" Then
             picFier.Visible = True
             EvaluationLabel1.Text = "Twee fouten !  Goed gewerkt,"
             EvaluationLabel3.Text = "Kies nu in het menu  nummer 8."
-        ElseIf AnswerSlot7.Text = "121" And Totaal = "30" And op = "33" Then
+        ElseIf SeriesCounter7.Text = "121" And Totaal = "30" And op = "33" Then
             picFier.Visible = True
             EvaluationLabel1.Text = "Drie   fouten !  Toch goed gewerkt,"
             EvaluationLabel3.Text = "Kies nu in het menu  nummer 8."
-        ElseIf AnswerSlot7.Text = "121" And Totaal = "30" And op >= "34" Then
-            SidePicture.Visible = True
+        ElseIf SeriesCounter7.Text = "121" And Totaal = "30" And op >= "34" Then
+            picSip.Visible = True
             EvaluationLabel1.Text = "Te veel fouten ! Goed nadenken,"
             EvaluationLabel3.Text = "Kies nu in het menu opnieuw  nummer 7."
 
-        ElseIf AnswerSlot8.Text = "121" And Totaal = "30" And op = "30" Then
+        ElseIf SeriesCounter8.Text = "121" And Totaal = "30" And op = "30" Then
             picBlij.Visible = True
             EvaluationLabel1.Text = "Alles  juist !  Bravo,"
             EvaluationLabel3.Text = "Kies nu in het menu  nummer 9."
-        ElseIf AnswerSlot8.Text = "121" And Totaal = "30" And op = "31" Then
+        ElseIf SeriesCounter8.Text = "121" And Totaal = "30" And op = "31" Then
             picBlij.Visible = True
             EvaluationLabel1.Text = "Maar één fout !  Flink zo,"
             EvaluationLabel3.Text = "Kies nu in het menu  nummer 9."
-        ElseIf AnswerSlot8.Text = "121" And Totaal = "30" And op = "32" Then
+        ElseIf SeriesCounter8.Text = "121" And Totaal = "30" And op = "32" Then
             picFier.Visible = True
             EvaluationLabel1.Text = "Twee fouten !  Goed gewerkt,"
             EvaluationLabel3.Text = "Kies nu in het menu  nummer 9."
-        ElseIf AnswerSlot8.Text = "121" And Totaal = "30" And op = "33" Then
+        ElseIf SeriesCounter8.Text = "121" And Totaal = "30" And op = "33" Then
             picFier.Visible = True
             EvaluationLabel1.Text = "Drie   fouten !  Toch goed gewerkt,"
             EvaluationLabel3.Text = "Kies nu in het menu  nummer 9."
-        ElseIf AnswerSlot8.Text = "121" And Totaal = "30" And op >= "34" Then
-            SidePicture.Visible = True
+        ElseIf SeriesCounter8.Text = "121" And Totaal = "30" And op >= "34" Then
+            picSip.Visible = True
             EvaluationLabel1.Text = "Te veel fouten ! Goed nadenken,"
             EvaluationLabel3.Text = "Kies nu in het menu opnieuw  nummer 8."
 
-        ElseIf CountLabel9.Text = "31" And Totaal = "30" And op = "30" Then
+        ElseIf SeriesCounter9.Text = "31" And Totaal = "30" And op = "30" Then
             ' Exercise 9 has no next exercise, so a passing pupil is told they may stop instead of
             ' being given a menu number. If Totaal is not "30", none of the evaluation branches
             ' match, and no picture or text is set on this tick.
             picBlij.Visible = True
             EvaluationLabel1.Text = "Alles  juist !  Bravo,"
             EvaluationLabel3.Text = "Je mag stoppen."
-        ElseIf CountLabel9.Text = "31" And Totaal = "30" And op = "31" Then
+        ElseIf SeriesCounter9.Text = "31" And Totaal = "30" And op = "31" Then
             picBlij.Visible = True
             EvaluationLabel1.Text = "Maar één fout !  Flink zo,"
             EvaluationLabel3.Text = "Je mag stoppen."
-        ElseIf CountLabel9.Text = "31" And Totaal = "30" And op = "32" Then
+        ElseIf SeriesCounter9.Text = "31" And Totaal = "30" And op = "32" Then
             picFier.Visible = True
             EvaluationLabel1.Text = "Twee fouten !  Goed gewerkt,"
             EvaluationLabel3.Text = "Je mag stoppen."
-        ElseIf CountLabel9.Text = "31" And Totaal = "30" And op = "33" Then
+        ElseIf SeriesCounter9.Text = "31" And Totaal = "30" And op = "33" Then
             picFier.Visible = True
             EvaluationLabel1.Text = "Drie   fouten !  Toch goed gewerkt,"
             EvaluationLabel3.Text = "Je mag stoppen."
-        ElseIf CountLabel9.Text = "31" And Totaal = "30" And op >= "34" Then
-            SidePicture.Visible = True
+        ElseIf SeriesCounter9.Text = "31" And Totaal = "30" And op >= "34" Then
+            picSip.Visible = True
             EvaluationLabel1.Text = "Te veel fouten ! Goed nadenken,"
             EvaluationLabel3.Text = "Kies nu in het menu opnieuw  nummer 9."
         End If

@@ -36,7 +36,7 @@ Partial Public Class PuzzleForm
         ' accepted values run from 9 to 113 in steps of 8, which gives fourteen words per slot.
         ' Any other text, including an empty slot, matches no branch and leaves the previous
         ' word's tiles, word text and clip in place.
-        If AnswerSlot1.Text = "9" Then
+        If SeriesCounter1.Text = "9" Then
 
             ' Assigning URL makes the player load this file. Each clip sits at a fixed absolute
             ' path and is named after the word, so the file name and the PuzzleWordLabel text must
@@ -53,7 +53,7 @@ Partial Public Class PuzzleForm
             Puzzle3Label.Text = "s"
             Puzzle4Label.Text = "o"
 
-        ElseIf AnswerSlot1.Text = "17" Then
+        ElseIf SeriesCounter1.Text = "17" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\plus.mp3"
             PuzzleHintLabel.Visible = False
@@ -63,7 +63,7 @@ Partial Public Class PuzzleForm
             Puzzle3Label.Text = "p"
             Puzzle4Label.Text = "s"
 
-        ElseIf AnswerSlot1.Text = "25" Then
+        ElseIf SeriesCounter1.Text = "25" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\stem.mp3"
             PuzzleHintLabel.Visible = False
@@ -73,7 +73,7 @@ Partial Public Class PuzzleForm
             Puzzle3Label.Text = "m"
             Puzzle4Label.Text = "s"
 
-        ElseIf AnswerSlot1.Text = "33" Then
+        ElseIf SeriesCounter1.Text = "33" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\slot.mp3"
             PuzzleHintLabel.Visible = False
@@ -83,7 +83,7 @@ Partial Public Class PuzzleForm
             Puzzle3Label.Text = "t"
             Puzzle4Label.Text = "o"
 
-        ElseIf AnswerSlot1.Text = "41" Then
+        ElseIf SeriesCounter1.Text = "41" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\stip.mp3"
             PuzzleHintLabel.Visible = False
@@ -93,7 +93,7 @@ Partial Public Class PuzzleForm
             Puzzle3Label.Text = "i"
             Puzzle4Label.Text = "s"
 
-        ElseIf AnswerSlot1.Text = "49" Then
+        ElseIf SeriesCounter1.Text = "49" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\spar.mp3"
             PuzzleHintLabel.Visible = False
@@ -103,7 +103,7 @@ Partial Public Class PuzzleForm
             Puzzle3Label.Text = "a"
             Puzzle4Label.Text = "s"
 
-        ElseIf AnswerSlot1.Text = "57" Then
+        ElseIf SeriesCounter1.Text = "57" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\spat.mp3"
             PuzzleHintLabel.Visible = False
@@ -113,7 +113,7 @@ Partial Public Class PuzzleForm
             Puzzle3Label.Text = "t"
             Puzzle4Label.Text = "s"
 
-        ElseIf AnswerSlot1.Text = "65" Then
+        ElseIf SeriesCounter1.Text = "65" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\snel.mp3"
             PuzzleHintLabel.Visible = False
@@ -123,7 +123,7 @@ Partial Public Class PuzzleForm
             Puzzle3Label.Text = "n"
             Puzzle4Label.Text = "e"
 
-        ElseIf AnswerSlot1.Text = "73" Then
+        ElseIf SeriesCounter1.Text = "73" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\snep.mp3"
             PuzzleHintLabel.Visible = False
@@ -133,7 +133,7 @@ Partial Public Class PuzzleForm
             Puzzle3Label.Text = "p"
             Puzzle4Label.Text = "e"
 
-        ElseIf AnswerSlot1.Text = "81" Then
+        ElseIf SeriesCounter1.Text = "81" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\stok.mp3"
             PuzzleHintLabel.Visible = False
@@ -143,7 +143,7 @@ Partial Public Class PuzzleForm
             Puzzle3Label.Text = "o"
             Puzzle4Label.Text = "s"
 
-        ElseIf AnswerSlot1.Text = "89" Then
+        ElseIf SeriesCounter1.Text = "89" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\krip.mp3"
             PuzzleHintLabel.Visible = False
@@ -153,7 +153,7 @@ Partial Public Class PuzzleForm
             Puzzle3Label.Text = "p"
             Puzzle4Label.Text = "k"
 
-        ElseIf AnswerSlot1.Text = "97" Then
+        ElseIf SeriesCounter1.Text = "97" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\stuk.mp3"
             PuzzleHintLabel.Visible = False
@@ -163,7 +163,7 @@ Partial Public Class PuzzleForm
             Puzzle3Label.Text = "t"
             Puzzle4Label.Text = "s"
 
-        ElseIf AnswerSlot1.Text = "105" Then
+        ElseIf SeriesCounter1.Text = "105" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\stam.mp3"
             PuzzleHintLabel.Visible = False
@@ -173,7 +173,7 @@ Partial Public Class PuzzleForm
             Puzzle3Label.Text = "s"
             Puzzle4Label.Text = "a"
 
-        ElseIf AnswerSlot1.Text = "113" Then
+        ElseIf SeriesCounter1.Text = "113" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\slip.mp3"
             PuzzleHintLabel.Visible = False
@@ -186,9 +186,9 @@ Partial Public Class PuzzleForm
         End If
 
 
-        ' This is a separate If, so a match in AnswerSlot2 replaces everything a matching
-        ' AnswerSlot1 has just set, including the audio URL.
-        If AnswerSlot2.Text = "9" Then
+        ' This is a separate If, so a match in SeriesCounter2 replaces everything a matching
+        ' SeriesCounter1 has just set, including the audio URL.
+        If SeriesCounter2.Text = "9" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\dorp.mp3"
             PuzzleHintLabel.Visible = False
@@ -198,7 +198,7 @@ Partial Public Class PuzzleForm
             Puzzle3Label.Text = "d"
             Puzzle4Label.Text = "r"
 
-        ElseIf AnswerSlot2.Text = "17" Then
+        ElseIf SeriesCounter2.Text = "17" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\stak.mp3"
             PuzzleHintLabel.Visible = False
@@ -208,7 +208,7 @@ Partial Public Class PuzzleForm
             Puzzle3Label.Text = "s"
             Puzzle4Label.Text = "k"
 
-        ElseIf AnswerSlot2.Text = "25" Then
+        ElseIf SeriesCounter2.Text = "25" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\glas.mp3"
             PuzzleHintLabel.Visible = False
@@ -218,7 +218,7 @@ Partial Public Class PuzzleForm
             Puzzle3Label.Text = "a"
             Puzzle4Label.Text = "g"
 
-        ElseIf AnswerSlot2.Text = "33" Then
+        ElseIf SeriesCounter2.Text = "33" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\grot.mp3"
             PuzzleHintLabel.Visible = False
@@ -228,7 +228,7 @@ Partial Public Class PuzzleForm
             Puzzle3Label.Text = "t"
             Puzzle4Label.Text = "g"
 
-        ElseIf AnswerSlot2.Text = "41" Then
+        ElseIf SeriesCounter2.Text = "41" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\klap.mp3"
             PuzzleHintLabel.Visible = False
@@ -238,7 +238,7 @@ Partial Public Class PuzzleForm
             Puzzle3Label.Text = "k"
             Puzzle4Label.Text = "a"
 
-        ElseIf AnswerSlot2.Text = "49" Then
+        ElseIf SeriesCounter2.Text = "49" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\kram.mp3"
             PuzzleHintLabel.Visible = False
@@ -248,7 +248,7 @@ Partial Public Class PuzzleForm
             Puzzle3Label.Text = "r"
             Puzzle4Label.Text = "k"
 
-        ElseIf AnswerSlot2.Text = "57" Then
+        ElseIf SeriesCounter2.Text = "57" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\plas.mp3"
             PuzzleHintLabel.Visible = False
@@ -258,7 +258,7 @@ Partial Public Class PuzzleForm
             Puzzle3Label.Text = "a"
             Puzzle4Label.Text = "s"
 
-        ElseIf AnswerSlot2.Text = "65" Then
+        ElseIf SeriesCounter2.Text = "65" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\klem.mp3"
             PuzzleHintLabel.Visible = False
@@ -268,7 +268,7 @@ Partial Public Class PuzzleForm
             Puzzle3Label.Text = "l"
             Puzzle4Label.Text = "k"
 
-        ElseIf AnswerSlot2.Text = "73" Then
+        ElseIf SeriesCounter2.Text = "73" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\vlak.mp3"
             PuzzleHintLabel.Visible = False
@@ -278,7 +278,7 @@ Partial Public Class PuzzleForm
             Puzzle3Label.Text = "v"
             Puzzle4Label.Text = "l"
 
-        ElseIf AnswerSlot2.Text = "81" Then
+        ElseIf SeriesCounter2.Text = "81" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\vlok.mp3"
             PuzzleHintLabel.Visible = False
@@ -288,7 +288,7 @@ Partial Public Class PuzzleForm
             Puzzle3Label.Text = "o"
             Puzzle4Label.Text = "k"
 
-        ElseIf AnswerSlot2.Text = "89" Then
+        ElseIf SeriesCounter2.Text = "89" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\klom.mp3"
             PuzzleHintLabel.Visible = False
@@ -298,7 +298,7 @@ Partial Public Class PuzzleForm
             Puzzle3Label.Text = "k"
             Puzzle4Label.Text = "l"
 
-        ElseIf AnswerSlot2.Text = "97" Then
+        ElseIf SeriesCounter2.Text = "97" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\klis.mp3"
             PuzzleHintLabel.Visible = False
@@ -308,7 +308,7 @@ Partial Public Class PuzzleForm
             Puzzle3Label.Text = "i"
             Puzzle4Label.Text = "l"
 
-        ElseIf AnswerSlot2.Text = "105" Then
+        ElseIf SeriesCounter2.Text = "105" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\stik.mp3"
             PuzzleHintLabel.Visible = False
@@ -318,7 +318,7 @@ Partial Public Class PuzzleForm
             Puzzle3Label.Text = "t"
             Puzzle4Label.Text = "k"
 
-        ElseIf AnswerSlot2.Text = "113" Then
+        ElseIf SeriesCounter2.Text = "113" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\pret.mp3"
             PuzzleHintLabel.Visible = False
@@ -333,7 +333,7 @@ Partial Public Class PuzzleForm
 
         ' From this slot on, every branch also sets PuzzleLabel5, blanking it when the word has
         ' four or fewer distinct letters.
-        If AnswerSlot4.Text = "9" Then
+        If SeriesCounter4.Text = "9" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\klos.mp3"
             PuzzleHintLabel.Visible = False
@@ -344,7 +344,7 @@ Partial Public Class PuzzleForm
             Puzzle4Label.Text = "k"
             PuzzleLabel5.Text = ""
 
-        ElseIf AnswerSlot4.Text = "17" Then
+        ElseIf SeriesCounter4.Text = "17" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\klep.mp3"
             PuzzleHintLabel.Visible = False
@@ -355,7 +355,7 @@ Partial Public Class PuzzleForm
             Puzzle4Label.Text = "k"
             PuzzleLabel5.Text = ""
 
-        ElseIf AnswerSlot4.Text = "25" Then
+        ElseIf SeriesCounter4.Text = "25" Then
 
             ' Each distinct letter gets exactly one tile, so a repeated letter appears once. For
             ' example, p, a, a, r, s becomes the four tiles a, s, p, r, and PuzzleLabel5 is
@@ -369,7 +369,7 @@ Partial Public Class PuzzleForm
             Puzzle4Label.Text = "r"
             PuzzleLabel5.Text = ""
 
-        ElseIf AnswerSlot4.Text = "33" Then
+        ElseIf SeriesCounter4.Text = "33" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\eens.mp3"
             PuzzleHintLabel.Visible = False
@@ -382,7 +382,7 @@ Partial Public Class PuzzleForm
             Puzzle4Label.Text = ""
             PuzzleLabel5.Text = ""
 
-        ElseIf AnswerSlot4.Text = "41" Then
+        ElseIf SeriesCounter4.Text = "41" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\last.mp3"
             PuzzleHintLabel.Visible = False
@@ -393,7 +393,7 @@ Partial Public Class PuzzleForm
             Puzzle4Label.Text = "s"
             PuzzleLabel5.Text = ""
 
-        ElseIf AnswerSlot4.Text = "49" Then
+        ElseIf SeriesCounter4.Text = "49" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\truus.mp3"
             PuzzleHintLabel.Visible = False
@@ -405,7 +405,7 @@ Partial Public Class PuzzleForm
             Puzzle4Label.Text = "s"
             PuzzleLabel5.Text = ""
 
-        ElseIf AnswerSlot4.Text = "57" Then
+        ElseIf SeriesCounter4.Text = "57" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\palm.mp3"
             PuzzleHintLabel.Visible = False
@@ -416,7 +416,7 @@ Partial Public Class PuzzleForm
             Puzzle4Label.Text = "a"
             PuzzleLabel5.Text = ""
 
-        ElseIf AnswerSlot4.Text = "65" Then
+        ElseIf SeriesCounter4.Text = "65" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\nors.mp3"
             PuzzleHintLabel.Visible = False
@@ -427,7 +427,7 @@ Partial Public Class PuzzleForm
             Puzzle4Label.Text = "n"
             PuzzleLabel5.Text = ""
 
-        ElseIf AnswerSlot4.Text = "73" Then
+        ElseIf SeriesCounter4.Text = "73" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\toets.mp3"
             PuzzleHintLabel.Visible = False
@@ -438,7 +438,7 @@ Partial Public Class PuzzleForm
             Puzzle4Label.Text = "e"
             PuzzleLabel5.Text = ""
 
-        ElseIf AnswerSlot4.Text = "81" Then
+        ElseIf SeriesCounter4.Text = "81" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\trees.mp3"
             PuzzleHintLabel.Visible = False
@@ -449,9 +449,9 @@ Partial Public Class PuzzleForm
             Puzzle4Label.Text = "r"
             PuzzleLabel5.Text = ""
 
-        ElseIf AnswerSlot4.Text = "89" Then
+        ElseIf SeriesCounter4.Text = "89" Then
 
-            ' "glas" also appears under AnswerSlot2 = "25" with a different tile order. Both
+            ' "glas" also appears under SeriesCounter2 = "25" with a different tile order. Both
             ' branches point to the same clip file.
             audio.URL = "C:\Cyrono-cd\Geluiden\glas.mp3"
             PuzzleHintLabel.Visible = False
@@ -462,9 +462,9 @@ Partial Public Class PuzzleForm
             Puzzle4Label.Text = "s"
             PuzzleLabel5.Text = ""
 
-        ElseIf AnswerSlot4.Text = "97" Then
+        ElseIf SeriesCounter4.Text = "97" Then
 
-            ' "rots" is also used under AnswerSlot7 = "17". A change to this word or its clip must
+            ' "rots" is also used under SeriesCounter7 = "17". A change to this word or its clip must
             ' be made in both places.
             audio.URL = "C:\Cyrono-cd\Geluiden\rots.mp3"
             PuzzleHintLabel.Visible = False
@@ -475,7 +475,7 @@ Partial Public Class PuzzleForm
             Puzzle4Label.Text = "r"
             PuzzleLabel5.Text = ""
 
-        ElseIf AnswerSlot4.Text = "105" Then
+        ElseIf SeriesCounter4.Text = "105" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\graat.mp3"
             PuzzleHintLabel.Visible = False
@@ -486,7 +486,7 @@ Partial Public Class PuzzleForm
             Puzzle4Label.Text = "a"
             PuzzleLabel5.Text = ""
 
-        ElseIf AnswerSlot4.Text = "113" Then
+        ElseIf SeriesCounter4.Text = "113" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\klas.mp3"
             PuzzleHintLabel.Visible = False
@@ -502,7 +502,7 @@ Partial Public Class PuzzleForm
 
         ' In this slot, some words use all five tiles and others only three, so every tile is
         ' always assigned to avoid leftovers from the previous word.
-        If AnswerSlot5.Text = "9" Then
+        If SeriesCounter5.Text = "9" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\blij.mp3"
             PuzzleHintLabel.Visible = False
@@ -515,7 +515,7 @@ Partial Public Class PuzzleForm
             PuzzleLabel5.Text = ""
 
 
-        ElseIf AnswerSlot5.Text = "17" Then
+        ElseIf SeriesCounter5.Text = "17" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\weet.mp3"
             PuzzleHintLabel.Visible = False
@@ -526,7 +526,7 @@ Partial Public Class PuzzleForm
             Puzzle4Label.Text = ""
             PuzzleLabel5.Text = ""
 
-        ElseIf AnswerSlot5.Text = "25" Then
+        ElseIf SeriesCounter5.Text = "25" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\roest.mp3"
             PuzzleHintLabel.Visible = False
@@ -538,7 +538,7 @@ Partial Public Class PuzzleForm
             ' "roest" has five distinct letters, so the fifth tile is used: o, t, r, s, e.
             PuzzleLabel5.Text = "e"
 
-        ElseIf AnswerSlot5.Text = "33" Then
+        ElseIf SeriesCounter5.Text = "33" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\bult.mp3"
             PuzzleHintLabel.Visible = False
@@ -549,7 +549,7 @@ Partial Public Class PuzzleForm
             Puzzle4Label.Text = "t"
             PuzzleLabel5.Text = ""
 
-        ElseIf AnswerSlot5.Text = "41" Then
+        ElseIf SeriesCounter5.Text = "41" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\kreet.mp3"
             PuzzleHintLabel.Visible = False
@@ -560,7 +560,7 @@ Partial Public Class PuzzleForm
             Puzzle4Label.Text = "e"
             PuzzleLabel5.Text = ""
 
-        ElseIf AnswerSlot5.Text = "49" Then
+        ElseIf SeriesCounter5.Text = "49" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\ruikt.mp3"
             PuzzleHintLabel.Visible = False
@@ -571,7 +571,7 @@ Partial Public Class PuzzleForm
             Puzzle4Label.Text = "k"
             PuzzleLabel5.Text = "i"
 
-        ElseIf AnswerSlot5.Text = "57" Then
+        ElseIf SeriesCounter5.Text = "57" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\steel.mp3"
             PuzzleHintLabel.Visible = False
@@ -582,7 +582,7 @@ Partial Public Class PuzzleForm
             Puzzle4Label.Text = "s"
             PuzzleLabel5.Text = ""
 
-        ElseIf AnswerSlot5.Text = "65" Then
+        ElseIf SeriesCounter5.Text = "65" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\fort.mp3"
             PuzzleHintLabel.Visible = False
@@ -593,7 +593,7 @@ Partial Public Class PuzzleForm
             Puzzle4Label.Text = "t"
             PuzzleLabel5.Text = ""
 
-        ElseIf AnswerSlot5.Text = "73" Then
+        ElseIf SeriesCounter5.Text = "73" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\rekt.mp3"
             PuzzleHintLabel.Visible = False
@@ -604,7 +604,7 @@ Partial Public Class PuzzleForm
             Puzzle4Label.Text = "e"
             PuzzleLabel5.Text = ""
 
-        ElseIf AnswerSlot5.Text = "81" Then
+        ElseIf SeriesCounter5.Text = "81" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\rilt.mp3"
             PuzzleHintLabel.Visible = False
@@ -615,7 +615,7 @@ Partial Public Class PuzzleForm
             Puzzle4Label.Text = "r"
             PuzzleLabel5.Text = ""
 
-        ElseIf AnswerSlot5.Text = "89" Then
+        ElseIf SeriesCounter5.Text = "89" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\niets.mp3"
             PuzzleHintLabel.Visible = False
@@ -626,7 +626,7 @@ Partial Public Class PuzzleForm
             Puzzle4Label.Text = "s"
             PuzzleLabel5.Text = "e"
 
-        ElseIf AnswerSlot5.Text = "97" Then
+        ElseIf SeriesCounter5.Text = "97" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\pels.mp3"
             PuzzleHintLabel.Visible = False
@@ -637,7 +637,7 @@ Partial Public Class PuzzleForm
             Puzzle4Label.Text = "s"
             PuzzleLabel5.Text = ""
 
-        ElseIf AnswerSlot5.Text = "105" Then
+        ElseIf SeriesCounter5.Text = "105" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\kruip.mp3"
             PuzzleHintLabel.Visible = False
@@ -648,7 +648,7 @@ Partial Public Class PuzzleForm
             Puzzle4Label.Text = "i"
             PuzzleLabel5.Text = "u"
 
-        ElseIf AnswerSlot5.Text = "113" Then
+        ElseIf SeriesCounter5.Text = "113" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\ster.mp3"
             PuzzleHintLabel.Visible = False
@@ -662,7 +662,7 @@ Partial Public Class PuzzleForm
         End If
 
 
-        If AnswerSlot7.Text = "9" Then
+        If SeriesCounter7.Text = "9" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\kerm.mp3"
             PuzzleHintLabel.Visible = False
@@ -673,7 +673,7 @@ Partial Public Class PuzzleForm
             Puzzle4Label.Text = "r"
             PuzzleLabel5.Text = ""
 
-        ElseIf AnswerSlot7.Text = "17" Then
+        ElseIf SeriesCounter7.Text = "17" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\rots.mp3"
             PuzzleHintLabel.Visible = False
@@ -684,7 +684,7 @@ Partial Public Class PuzzleForm
             Puzzle4Label.Text = "s"
             PuzzleLabel5.Text = ""
 
-        ElseIf AnswerSlot7.Text = "25" Then
+        ElseIf SeriesCounter7.Text = "25" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\pint.mp3"
             PuzzleHintLabel.Visible = False
@@ -695,7 +695,7 @@ Partial Public Class PuzzleForm
             Puzzle4Label.Text = "n"
             PuzzleLabel5.Text = ""
 
-        ElseIf AnswerSlot7.Text = "33" Then
+        ElseIf SeriesCounter7.Text = "33" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\kruk.mp3"
             PuzzleHintLabel.Visible = False
@@ -707,7 +707,7 @@ Partial Public Class PuzzleForm
             Puzzle4Label.Text = ""
             PuzzleLabel5.Text = ""
 
-        ElseIf AnswerSlot7.Text = "41" Then
+        ElseIf SeriesCounter7.Text = "41" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\droom.mp3"
             PuzzleHintLabel.Visible = False
@@ -718,7 +718,7 @@ Partial Public Class PuzzleForm
             Puzzle4Label.Text = "d"
             PuzzleLabel5.Text = ""
 
-        ElseIf AnswerSlot7.Text = "49" Then
+        ElseIf SeriesCounter7.Text = "49" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\pest.mp3"
             PuzzleHintLabel.Visible = False
@@ -729,9 +729,9 @@ Partial Public Class PuzzleForm
             Puzzle4Label.Text = "e"
             PuzzleLabel5.Text = ""
 
-        ElseIf AnswerSlot7.Text = "57" Then
+        ElseIf SeriesCounter7.Text = "57" Then
 
-            ' "spat" is also used under AnswerSlot1 = "57" with a different tile order. "slot" and
+            ' "spat" is also used under SeriesCounter1 = "57" with a different tile order. "slot" and
             ' "stak" repeat across slots in the same way.
             audio.URL = "C:\Cyrono-cd\Geluiden\spat.mp3"
             PuzzleHintLabel.Visible = False
@@ -742,7 +742,7 @@ Partial Public Class PuzzleForm
             Puzzle4Label.Text = "p"
             PuzzleLabel5.Text = ""
 
-        ElseIf AnswerSlot7.Text = "65" Then
+        ElseIf SeriesCounter7.Text = "65" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\slot.mp3"
             PuzzleHintLabel.Visible = False
@@ -753,7 +753,7 @@ Partial Public Class PuzzleForm
             Puzzle4Label.Text = "s"
             PuzzleLabel5.Text = ""
 
-        ElseIf AnswerSlot7.Text = "73" Then
+        ElseIf SeriesCounter7.Text = "73" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\stel.mp3"
             PuzzleHintLabel.Visible = False
@@ -764,7 +764,7 @@ Partial Public Class PuzzleForm
             Puzzle4Label.Text = "s"
             PuzzleLabel5.Text = ""
 
-        ElseIf AnswerSlot7.Text = "81" Then
+        ElseIf SeriesCounter7.Text = "81" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\trap.mp3"
             PuzzleHintLabel.Visible = False
@@ -775,7 +775,7 @@ Partial Public Class PuzzleForm
             Puzzle4Label.Text = "t"
             PuzzleLabel5.Text = ""
 
-        ElseIf AnswerSlot7.Text = "89" Then
+        ElseIf SeriesCounter7.Text = "89" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\stak.mp3"
             PuzzleHintLabel.Visible = False
@@ -786,7 +786,7 @@ Partial Public Class PuzzleForm
             Puzzle4Label.Text = "a"
             PuzzleLabel5.Text = ""
 
-        ElseIf AnswerSlot7.Text = "97" Then
+        ElseIf SeriesCounter7.Text = "97" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\pink.mp3"
             PuzzleHintLabel.Visible = False
@@ -797,7 +797,7 @@ Partial Public Class PuzzleForm
             Puzzle4Label.Text = "k"
             PuzzleLabel5.Text = ""
 
-        ElseIf AnswerSlot7.Text = "105" Then
+        ElseIf SeriesCounter7.Text = "105" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\kost.mp3"
             PuzzleHintLabel.Visible = False
@@ -808,7 +808,7 @@ Partial Public Class PuzzleForm
             Puzzle4Label.Text = "k"
             PuzzleLabel5.Text = ""
 
-        ElseIf AnswerSlot7.Text = "113" Then
+        ElseIf SeriesCounter7.Text = "113" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\mast.mp3"
             PuzzleHintLabel.Visible = False
@@ -824,7 +824,7 @@ Partial Public Class PuzzleForm
 
         ' This is the last slot checked, so a match here overrides any word chosen by an earlier
         ' slot on the same click.
-        If AnswerSlot8.Text = "9" Then
+        If SeriesCounter8.Text = "9" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\stuur.mp3"
             PuzzleHintLabel.Visible = False
@@ -835,7 +835,7 @@ Partial Public Class PuzzleForm
             Puzzle4Label.Text = "r"
             PuzzleLabel5.Text = ""
 
-        ElseIf AnswerSlot8.Text = "17" Then
+        ElseIf SeriesCounter8.Text = "17" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\speel.mp3"
             PuzzleHintLabel.Visible = False
@@ -846,7 +846,7 @@ Partial Public Class PuzzleForm
             Puzzle4Label.Text = "s"
             PuzzleLabel5.Text = ""
 
-        ElseIf AnswerSlot8.Text = "25" Then
+        ElseIf SeriesCounter8.Text = "25" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\stoet.mp3"
             PuzzleHintLabel.Visible = False
@@ -857,7 +857,7 @@ Partial Public Class PuzzleForm
             Puzzle4Label.Text = "e"
             PuzzleLabel5.Text = ""
 
-        ElseIf AnswerSlot8.Text = "33" Then
+        ElseIf SeriesCounter8.Text = "33" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\eerst.mp3"
             PuzzleHintLabel.Visible = False
@@ -868,7 +868,7 @@ Partial Public Class PuzzleForm
             Puzzle4Label.Text = "s"
             PuzzleLabel5.Text = ""
 
-        ElseIf AnswerSlot8.Text = "41" Then
+        ElseIf SeriesCounter8.Text = "41" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\traag.mp3"
             PuzzleHintLabel.Visible = False
@@ -879,7 +879,7 @@ Partial Public Class PuzzleForm
             Puzzle4Label.Text = "r"
             PuzzleLabel5.Text = ""
 
-        ElseIf AnswerSlot8.Text = "49" Then
+        ElseIf SeriesCounter8.Text = "49" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\twee.mp3"
             PuzzleHintLabel.Visible = False
@@ -892,7 +892,7 @@ Partial Public Class PuzzleForm
             Puzzle4Label.Text = ""
             PuzzleLabel5.Text = ""
 
-        ElseIf AnswerSlot8.Text = "57" Then
+        ElseIf SeriesCounter8.Text = "57" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\stoer.mp3"
             PuzzleHintLabel.Visible = False
@@ -903,7 +903,7 @@ Partial Public Class PuzzleForm
             Puzzle4Label.Text = "s"
             PuzzleLabel5.Text = "e"
 
-        ElseIf AnswerSlot8.Text = "65" Then
+        ElseIf SeriesCounter8.Text = "65" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\keert.mp3"
             PuzzleHintLabel.Visible = False
@@ -914,7 +914,7 @@ Partial Public Class PuzzleForm
             Puzzle4Label.Text = "r"
             PuzzleLabel5.Text = ""
 
-        ElseIf AnswerSlot8.Text = "73" Then
+        ElseIf SeriesCounter8.Text = "73" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\raakt.mp3"
             PuzzleHintLabel.Visible = False
@@ -925,7 +925,7 @@ Partial Public Class PuzzleForm
             Puzzle4Label.Text = "k"
             PuzzleLabel5.Text = ""
 
-        ElseIf AnswerSlot8.Text = "81" Then
+        ElseIf SeriesCounter8.Text = "81" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\kruit.mp3"
             PuzzleHintLabel.Visible = False
@@ -936,7 +936,7 @@ Partial Public Class PuzzleForm
             Puzzle4Label.Text = "r"
             PuzzleLabel5.Text = "i"
 
-        ElseIf AnswerSlot8.Text = "89" Then
+        ElseIf SeriesCounter8.Text = "89" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\leest.mp3"
             PuzzleHintLabel.Visible = False
@@ -947,7 +947,7 @@ Partial Public Class PuzzleForm
             Puzzle4Label.Text = "l"
             PuzzleLabel5.Text = ""
 
-        ElseIf AnswerSlot8.Text = "97" Then
+        ElseIf SeriesCounter8.Text = "97" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\niest.mp3"
             PuzzleHintLabel.Visible = False
@@ -958,7 +958,7 @@ Partial Public Class PuzzleForm
             Puzzle4Label.Text = "n"
             PuzzleLabel5.Text = "e"
 
-        ElseIf AnswerSlot8.Text = "105" Then
+        ElseIf SeriesCounter8.Text = "105" Then
 
             audio.URL = "C:\Cyrono-cd\Geluiden\pruik.mp3"
             PuzzleHintLabel.Visible = False
@@ -969,7 +969,7 @@ Partial Public Class PuzzleForm
             Puzzle4Label.Text = "p"
             PuzzleLabel5.Text = "i"
 
-        ElseIf AnswerSlot8.Text = "113" Then
+        ElseIf SeriesCounter8.Text = "113" Then
 
             ' All five tiles are used here: t, p, s, e, o give back "poets".
             audio.URL = "C:\Cyrono-cd\Geluiden\poets.mp3"

@@ -135,25 +135,25 @@ Partial Class PuzzleForm
         Me.auteur1 = New System.Windows.Forms.Label()
         Me.webstek = New System.Windows.Forms.Label()
         Me.Timer4000 = New System.Windows.Forms.Timer(Me.components)
-        Me.ExitLabel = New System.Windows.Forms.Label()
+        Me.OffLabel = New System.Windows.Forms.Label()
         Me.OnPicture = New System.Windows.Forms.PictureBox()
-        Me.ExitButton = New System.Windows.Forms.Button()
+        Me.OffButton = New System.Windows.Forms.Button()
         Me.OnButton = New System.Windows.Forms.Button()
         Me.ProcessRapport = New System.Diagnostics.Process()
         Me.punten = New System.Windows.Forms.Panel()
-        Me.AnswerSlot10 = New System.Windows.Forms.Label()
-        Me.CountLabel9 = New System.Windows.Forms.Label()
-        Me.AnswerSlot8 = New System.Windows.Forms.Label()
-        Me.AnswerSlot5 = New System.Windows.Forms.Label()
-        Me.CountLabel6 = New System.Windows.Forms.Label()
-        Me.AnswerSlot7 = New System.Windows.Forms.Label()
-        Me.AnswerSlot4 = New System.Windows.Forms.Label()
+        Me.SeriesCounter10 = New System.Windows.Forms.Label()
+        Me.SeriesCounter9 = New System.Windows.Forms.Label()
+        Me.SeriesCounter8 = New System.Windows.Forms.Label()
+        Me.SeriesCounter5 = New System.Windows.Forms.Label()
+        Me.SeriesCounter6 = New System.Windows.Forms.Label()
+        Me.SeriesCounter7 = New System.Windows.Forms.Label()
+        Me.SeriesCounter4 = New System.Windows.Forms.Label()
         Me.Label54 = New System.Windows.Forms.Label()
         Me.OperationCountLabel = New System.Windows.Forms.Label()
-        Me.AnswerSlot1 = New System.Windows.Forms.Label()
+        Me.SeriesCounter1 = New System.Windows.Forms.Label()
         Me.Label52 = New System.Windows.Forms.Label()
-        Me.AnswerSlot2 = New System.Windows.Forms.Label()
-        Me.CountLabel3 = New System.Windows.Forms.Label()
+        Me.SeriesCounter2 = New System.Windows.Forms.Label()
+        Me.SeriesCounter3 = New System.Windows.Forms.Label()
         Me.Label55 = New System.Windows.Forms.Label()
         Me.TotalCountLabel = New System.Windows.Forms.Label()
         Me.lbGoed = New System.Windows.Forms.Label()
@@ -190,7 +190,7 @@ Partial Class PuzzleForm
         Me.evaluatiepanel = New System.Windows.Forms.Panel()
         Me.picBlij = New System.Windows.Forms.PictureBox()
         Me.picFier = New System.Windows.Forms.PictureBox()
-        Me.SidePicture = New System.Windows.Forms.PictureBox()
+        Me.picSip = New System.Windows.Forms.PictureBox()
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
         Me.EvaluationLabel1 = New System.Windows.Forms.Label()
         Me.EvaluationLabel2 = New System.Windows.Forms.Label()
@@ -222,7 +222,7 @@ Partial Class PuzzleForm
         Me.evaluatiepanel.SuspendLayout()
         CType(Me.picBlij, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.picFier, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.SidePicture, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.picSip, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.audio1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -1501,20 +1501,20 @@ Partial Class PuzzleForm
         '
         Me.Timer4000.Interval = 4000
         '
-        'ExitLabel
+        'OffLabel
         '
-        Me.ExitLabel.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
-        Me.ExitLabel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.ExitLabel.Cursor = System.Windows.Forms.Cursors.No
-        Me.ExitLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ExitLabel.ForeColor = System.Drawing.Color.Red
-        Me.ExitLabel.Location = New System.Drawing.Point(540, 3)
-        Me.ExitLabel.Name = "uit"
-        Me.ExitLabel.Size = New System.Drawing.Size(24, 24)
-        Me.ExitLabel.TabIndex = 4354
-        Me.ExitLabel.Text = "X"
-        Me.ExitLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitLabel.Visible = False
+        Me.OffLabel.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.OffLabel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.OffLabel.Cursor = System.Windows.Forms.Cursors.No
+        Me.OffLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.OffLabel.ForeColor = System.Drawing.Color.Red
+        Me.OffLabel.Location = New System.Drawing.Point(540, 3)
+        Me.OffLabel.Name = "uit"
+        Me.OffLabel.Size = New System.Drawing.Size(24, 24)
+        Me.OffLabel.TabIndex = 4354
+        Me.OffLabel.Text = "X"
+        Me.OffLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.OffLabel.Visible = False
         '
         'OnPicture
         '
@@ -1529,19 +1529,19 @@ Partial Class PuzzleForm
         Me.OnPicture.TabIndex = 4353
         Me.OnPicture.TabStop = False
         '
-        'ExitButton
+        'OffButton
         '
-        Me.ExitButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.ExitButton.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.ExitButton.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ExitButton.ForeColor = System.Drawing.Color.White
-        Me.ExitButton.Location = New System.Drawing.Point(368, 0)
-        Me.ExitButton.Name = "btUit"
-        Me.ExitButton.Size = New System.Drawing.Size(170, 29)
-        Me.ExitButton.TabIndex = 4352
-        Me.ExitButton.Text = "Verbetergeluid  uit"
-        Me.ExitButton.UseVisualStyleBackColor = False
-        Me.ExitButton.Visible = False
+        Me.OffButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.OffButton.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.OffButton.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.OffButton.ForeColor = System.Drawing.Color.White
+        Me.OffButton.Location = New System.Drawing.Point(368, 0)
+        Me.OffButton.Name = "btUit"
+        Me.OffButton.Size = New System.Drawing.Size(170, 29)
+        Me.OffButton.TabIndex = 4352
+        Me.OffButton.Text = "Verbetergeluid  uit"
+        Me.OffButton.UseVisualStyleBackColor = False
+        Me.OffButton.Visible = False
         '
         'OnButton
         '
@@ -1571,19 +1571,19 @@ Partial Class PuzzleForm
         '
         Me.punten.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(128, Byte), Integer))
         Me.punten.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.punten.Controls.Add(Me.AnswerSlot10)
-        Me.punten.Controls.Add(Me.CountLabel9)
-        Me.punten.Controls.Add(Me.AnswerSlot8)
-        Me.punten.Controls.Add(Me.AnswerSlot5)
-        Me.punten.Controls.Add(Me.CountLabel6)
-        Me.punten.Controls.Add(Me.AnswerSlot7)
-        Me.punten.Controls.Add(Me.AnswerSlot4)
+        Me.punten.Controls.Add(Me.SeriesCounter10)
+        Me.punten.Controls.Add(Me.SeriesCounter9)
+        Me.punten.Controls.Add(Me.SeriesCounter8)
+        Me.punten.Controls.Add(Me.SeriesCounter5)
+        Me.punten.Controls.Add(Me.SeriesCounter6)
+        Me.punten.Controls.Add(Me.SeriesCounter7)
+        Me.punten.Controls.Add(Me.SeriesCounter4)
         Me.punten.Controls.Add(Me.Label54)
         Me.punten.Controls.Add(Me.OperationCountLabel)
-        Me.punten.Controls.Add(Me.AnswerSlot1)
+        Me.punten.Controls.Add(Me.SeriesCounter1)
         Me.punten.Controls.Add(Me.Label52)
-        Me.punten.Controls.Add(Me.AnswerSlot2)
-        Me.punten.Controls.Add(Me.CountLabel3)
+        Me.punten.Controls.Add(Me.SeriesCounter2)
+        Me.punten.Controls.Add(Me.SeriesCounter3)
         Me.punten.Controls.Add(Me.Label55)
         Me.punten.Controls.Add(Me.TotalCountLabel)
         Me.punten.Controls.Add(Me.lbGoed)
@@ -1594,101 +1594,101 @@ Partial Class PuzzleForm
         Me.punten.Size = New System.Drawing.Size(850, 41)
         Me.punten.TabIndex = 4357
         '
-        'AnswerSlot10
+        'SeriesCounter10
         '
-        Me.AnswerSlot10.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
-        Me.AnswerSlot10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.AnswerSlot10.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.AnswerSlot10.Location = New System.Drawing.Point(554, 10)
-        Me.AnswerSlot10.Name = "lbTel10"
-        Me.AnswerSlot10.Size = New System.Drawing.Size(16, 16)
-        Me.AnswerSlot10.TabIndex = 4358
-        Me.AnswerSlot10.Text = "0"
-        Me.AnswerSlot10.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AnswerSlot10.Visible = False
+        Me.SeriesCounter10.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.SeriesCounter10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.SeriesCounter10.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SeriesCounter10.Location = New System.Drawing.Point(554, 10)
+        Me.SeriesCounter10.Name = "lbTel10"
+        Me.SeriesCounter10.Size = New System.Drawing.Size(16, 16)
+        Me.SeriesCounter10.TabIndex = 4358
+        Me.SeriesCounter10.Text = "0"
+        Me.SeriesCounter10.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.SeriesCounter10.Visible = False
         '
-        'CountLabel9
+        'SeriesCounter9
         '
-        Me.CountLabel9.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
-        Me.CountLabel9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.CountLabel9.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CountLabel9.Location = New System.Drawing.Point(504, 10)
-        Me.CountLabel9.Name = "lbTel9"
-        Me.CountLabel9.Size = New System.Drawing.Size(16, 16)
-        Me.CountLabel9.TabIndex = 4357
-        Me.CountLabel9.Text = "0"
-        Me.CountLabel9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CountLabel9.Visible = False
+        Me.SeriesCounter9.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.SeriesCounter9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.SeriesCounter9.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SeriesCounter9.Location = New System.Drawing.Point(504, 10)
+        Me.SeriesCounter9.Name = "lbTel9"
+        Me.SeriesCounter9.Size = New System.Drawing.Size(16, 16)
+        Me.SeriesCounter9.TabIndex = 4357
+        Me.SeriesCounter9.Text = "0"
+        Me.SeriesCounter9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.SeriesCounter9.Visible = False
         '
-        'AnswerSlot8
+        'SeriesCounter8
         '
-        Me.AnswerSlot8.AutoSize = True
-        Me.AnswerSlot8.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
-        Me.AnswerSlot8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.AnswerSlot8.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.AnswerSlot8.Location = New System.Drawing.Point(448, 9)
-        Me.AnswerSlot8.Name = "lbTel8"
-        Me.AnswerSlot8.Size = New System.Drawing.Size(15, 16)
-        Me.AnswerSlot8.TabIndex = 3702
-        Me.AnswerSlot8.Text = "0"
-        Me.AnswerSlot8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AnswerSlot8.Visible = False
+        Me.SeriesCounter8.AutoSize = True
+        Me.SeriesCounter8.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.SeriesCounter8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.SeriesCounter8.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SeriesCounter8.Location = New System.Drawing.Point(448, 9)
+        Me.SeriesCounter8.Name = "lbTel8"
+        Me.SeriesCounter8.Size = New System.Drawing.Size(15, 16)
+        Me.SeriesCounter8.TabIndex = 3702
+        Me.SeriesCounter8.Text = "0"
+        Me.SeriesCounter8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.SeriesCounter8.Visible = False
         '
-        'AnswerSlot5
+        'SeriesCounter5
         '
-        Me.AnswerSlot5.AutoSize = True
-        Me.AnswerSlot5.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
-        Me.AnswerSlot5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.AnswerSlot5.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.AnswerSlot5.Location = New System.Drawing.Point(246, 9)
-        Me.AnswerSlot5.Name = "lbTel5"
-        Me.AnswerSlot5.Size = New System.Drawing.Size(15, 16)
-        Me.AnswerSlot5.TabIndex = 3701
-        Me.AnswerSlot5.Text = "0"
-        Me.AnswerSlot5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AnswerSlot5.Visible = False
+        Me.SeriesCounter5.AutoSize = True
+        Me.SeriesCounter5.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.SeriesCounter5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.SeriesCounter5.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SeriesCounter5.Location = New System.Drawing.Point(246, 9)
+        Me.SeriesCounter5.Name = "lbTel5"
+        Me.SeriesCounter5.Size = New System.Drawing.Size(15, 16)
+        Me.SeriesCounter5.TabIndex = 3701
+        Me.SeriesCounter5.Text = "0"
+        Me.SeriesCounter5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.SeriesCounter5.Visible = False
         '
-        'CountLabel6
+        'SeriesCounter6
         '
-        Me.CountLabel6.AutoSize = True
-        Me.CountLabel6.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
-        Me.CountLabel6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.CountLabel6.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CountLabel6.Location = New System.Drawing.Point(348, 9)
-        Me.CountLabel6.Name = "lbTel6"
-        Me.CountLabel6.Size = New System.Drawing.Size(15, 16)
-        Me.CountLabel6.TabIndex = 3700
-        Me.CountLabel6.Text = "0"
-        Me.CountLabel6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CountLabel6.Visible = False
+        Me.SeriesCounter6.AutoSize = True
+        Me.SeriesCounter6.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.SeriesCounter6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.SeriesCounter6.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SeriesCounter6.Location = New System.Drawing.Point(348, 9)
+        Me.SeriesCounter6.Name = "lbTel6"
+        Me.SeriesCounter6.Size = New System.Drawing.Size(15, 16)
+        Me.SeriesCounter6.TabIndex = 3700
+        Me.SeriesCounter6.Text = "0"
+        Me.SeriesCounter6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.SeriesCounter6.Visible = False
         '
-        'AnswerSlot7
+        'SeriesCounter7
         '
-        Me.AnswerSlot7.AutoSize = True
-        Me.AnswerSlot7.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
-        Me.AnswerSlot7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.AnswerSlot7.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.AnswerSlot7.Location = New System.Drawing.Point(398, 9)
-        Me.AnswerSlot7.Name = "lbTel7"
-        Me.AnswerSlot7.Size = New System.Drawing.Size(15, 16)
-        Me.AnswerSlot7.TabIndex = 3699
-        Me.AnswerSlot7.Text = "0"
-        Me.AnswerSlot7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AnswerSlot7.Visible = False
+        Me.SeriesCounter7.AutoSize = True
+        Me.SeriesCounter7.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.SeriesCounter7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.SeriesCounter7.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SeriesCounter7.Location = New System.Drawing.Point(398, 9)
+        Me.SeriesCounter7.Name = "lbTel7"
+        Me.SeriesCounter7.Size = New System.Drawing.Size(15, 16)
+        Me.SeriesCounter7.TabIndex = 3699
+        Me.SeriesCounter7.Text = "0"
+        Me.SeriesCounter7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.SeriesCounter7.Visible = False
         '
-        'AnswerSlot4
+        'SeriesCounter4
         '
-        Me.AnswerSlot4.AutoSize = True
-        Me.AnswerSlot4.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
-        Me.AnswerSlot4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.AnswerSlot4.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.AnswerSlot4.Location = New System.Drawing.Point(196, 9)
-        Me.AnswerSlot4.Name = "lbTel4"
-        Me.AnswerSlot4.Size = New System.Drawing.Size(15, 16)
-        Me.AnswerSlot4.TabIndex = 3698
-        Me.AnswerSlot4.Text = "0"
-        Me.AnswerSlot4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AnswerSlot4.Visible = False
+        Me.SeriesCounter4.AutoSize = True
+        Me.SeriesCounter4.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.SeriesCounter4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.SeriesCounter4.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SeriesCounter4.Location = New System.Drawing.Point(196, 9)
+        Me.SeriesCounter4.Name = "lbTel4"
+        Me.SeriesCounter4.Size = New System.Drawing.Size(15, 16)
+        Me.SeriesCounter4.TabIndex = 3698
+        Me.SeriesCounter4.Text = "0"
+        Me.SeriesCounter4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.SeriesCounter4.Visible = False
         '
         'Label54
         '
@@ -1716,19 +1716,19 @@ Partial Class PuzzleForm
         Me.OperationCountLabel.Text = "100"
         Me.OperationCountLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'AnswerSlot1
+        'SeriesCounter1
         '
-        Me.AnswerSlot1.AutoSize = True
-        Me.AnswerSlot1.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
-        Me.AnswerSlot1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.AnswerSlot1.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.AnswerSlot1.Location = New System.Drawing.Point(0, 9)
-        Me.AnswerSlot1.Name = "lbTel1"
-        Me.AnswerSlot1.Size = New System.Drawing.Size(15, 16)
-        Me.AnswerSlot1.TabIndex = 3697
-        Me.AnswerSlot1.Text = "0"
-        Me.AnswerSlot1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AnswerSlot1.Visible = False
+        Me.SeriesCounter1.AutoSize = True
+        Me.SeriesCounter1.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.SeriesCounter1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.SeriesCounter1.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SeriesCounter1.Location = New System.Drawing.Point(0, 9)
+        Me.SeriesCounter1.Name = "lbTel1"
+        Me.SeriesCounter1.Size = New System.Drawing.Size(15, 16)
+        Me.SeriesCounter1.TabIndex = 3697
+        Me.SeriesCounter1.Text = "0"
+        Me.SeriesCounter1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.SeriesCounter1.Visible = False
         '
         'Label52
         '
@@ -1743,33 +1743,33 @@ Partial Class PuzzleForm
         Me.Label52.Text = "op"
         Me.Label52.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'AnswerSlot2
+        'SeriesCounter2
         '
-        Me.AnswerSlot2.AutoSize = True
-        Me.AnswerSlot2.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
-        Me.AnswerSlot2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.AnswerSlot2.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.AnswerSlot2.Location = New System.Drawing.Point(50, 9)
-        Me.AnswerSlot2.Name = "lbTel2"
-        Me.AnswerSlot2.Size = New System.Drawing.Size(15, 16)
-        Me.AnswerSlot2.TabIndex = 3696
-        Me.AnswerSlot2.Text = "0"
-        Me.AnswerSlot2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AnswerSlot2.Visible = False
+        Me.SeriesCounter2.AutoSize = True
+        Me.SeriesCounter2.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.SeriesCounter2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.SeriesCounter2.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SeriesCounter2.Location = New System.Drawing.Point(50, 9)
+        Me.SeriesCounter2.Name = "lbTel2"
+        Me.SeriesCounter2.Size = New System.Drawing.Size(15, 16)
+        Me.SeriesCounter2.TabIndex = 3696
+        Me.SeriesCounter2.Text = "0"
+        Me.SeriesCounter2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.SeriesCounter2.Visible = False
         '
-        'CountLabel3
+        'SeriesCounter3
         '
-        Me.CountLabel3.AutoSize = True
-        Me.CountLabel3.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
-        Me.CountLabel3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.CountLabel3.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CountLabel3.Location = New System.Drawing.Point(146, 9)
-        Me.CountLabel3.Name = "lbTel3"
-        Me.CountLabel3.Size = New System.Drawing.Size(15, 16)
-        Me.CountLabel3.TabIndex = 3695
-        Me.CountLabel3.Text = "0"
-        Me.CountLabel3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CountLabel3.Visible = False
+        Me.SeriesCounter3.AutoSize = True
+        Me.SeriesCounter3.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.SeriesCounter3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.SeriesCounter3.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SeriesCounter3.Location = New System.Drawing.Point(146, 9)
+        Me.SeriesCounter3.Name = "lbTel3"
+        Me.SeriesCounter3.Size = New System.Drawing.Size(15, 16)
+        Me.SeriesCounter3.TabIndex = 3695
+        Me.SeriesCounter3.Text = "0"
+        Me.SeriesCounter3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.SeriesCounter3.Visible = False
         '
         'Label55
         '
@@ -2173,7 +2173,7 @@ Partial Class PuzzleForm
         Me.evaluatiepanel.BackColor = System.Drawing.SystemColors.ActiveCaptionText
         Me.evaluatiepanel.Controls.Add(Me.picBlij)
         Me.evaluatiepanel.Controls.Add(Me.picFier)
-        Me.evaluatiepanel.Controls.Add(Me.SidePicture)
+        Me.evaluatiepanel.Controls.Add(Me.picSip)
         Me.evaluatiepanel.Controls.Add(Me.PictureBox1)
         Me.evaluatiepanel.Controls.Add(Me.EvaluationLabel1)
         Me.evaluatiepanel.Controls.Add(Me.EvaluationLabel2)
@@ -2208,17 +2208,17 @@ Partial Class PuzzleForm
         Me.picFier.TabStop = False
         Me.picFier.Visible = False
         '
-        'SidePicture
+        'picSip
         '
-        Me.SidePicture.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.SidePicture.Image = CType(resources.GetObject("picSip.Image"), System.Drawing.Image)
-        Me.SidePicture.Location = New System.Drawing.Point(2, 2)
-        Me.SidePicture.Name = "picSip"
-        Me.SidePicture.Size = New System.Drawing.Size(596, 596)
-        Me.SidePicture.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
-        Me.SidePicture.TabIndex = 3656
-        Me.SidePicture.TabStop = False
-        Me.SidePicture.Visible = False
+        Me.picSip.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.picSip.Image = CType(resources.GetObject("picSip.Image"), System.Drawing.Image)
+        Me.picSip.Location = New System.Drawing.Point(2, 2)
+        Me.picSip.Name = "picSip"
+        Me.picSip.Size = New System.Drawing.Size(596, 596)
+        Me.picSip.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.picSip.TabIndex = 3656
+        Me.picSip.TabStop = False
+        Me.picSip.Visible = False
         '
         'PictureBox1
         '
@@ -2284,9 +2284,9 @@ Partial Class PuzzleForm
         Me.Controls.Add(Me.webpanel)
         Me.Controls.Add(Me.evaluatiepanel)
         Me.Controls.Add(Me.punten)
-        Me.Controls.Add(Me.ExitLabel)
+        Me.Controls.Add(Me.OffLabel)
         Me.Controls.Add(Me.OnPicture)
-        Me.Controls.Add(Me.ExitButton)
+        Me.Controls.Add(Me.OffButton)
         Me.Controls.Add(Me.OnButton)
         Me.Controls.Add(Me.audio1)
         Me.Controls.Add(Me.auteur1)
@@ -2339,7 +2339,7 @@ Partial Class PuzzleForm
         Me.evaluatiepanel.ResumeLayout(False)
         CType(Me.picBlij, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.picFier, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.SidePicture, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.picSip, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.audio1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)

@@ -20,9 +20,9 @@ Partial Public Class PuzzleForm
     Friend WithEvents mnAudio As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ExtraMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents audio1 As AxWMPLib.AxWindowsMediaPlayer
-    Friend WithEvents ExitLabel As System.Windows.Forms.Label
+    Friend WithEvents OffLabel As System.Windows.Forms.Label
     Friend WithEvents OnPicture As System.Windows.Forms.PictureBox
-    Friend WithEvents ExitButton As System.Windows.Forms.Button
+    Friend WithEvents OffButton As System.Windows.Forms.Button
     Friend WithEvents OnButton As System.Windows.Forms.Button
     Friend WithEvents ProcessRapport As System.Diagnostics.Process
     Friend WithEvents mnRapport As System.Windows.Forms.ToolStripMenuItem
@@ -60,7 +60,7 @@ Partial Public Class PuzzleForm
     Friend WithEvents evaluatiepanel As System.Windows.Forms.Panel
     Friend WithEvents picBlij As System.Windows.Forms.PictureBox
     Friend WithEvents picFier As System.Windows.Forms.PictureBox
-    Friend WithEvents SidePicture As System.Windows.Forms.PictureBox
+    Friend WithEvents picSip As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents EvaluationLabel1 As System.Windows.Forms.Label
     Friend WithEvents EvaluationLabel2 As System.Windows.Forms.Label
@@ -68,22 +68,22 @@ Partial Public Class PuzzleForm
     Friend WithEvents punten As System.Windows.Forms.Panel
     ''' <summary>
     ''' These ten labels form the row that the level menu handlers write. The row runs from
-    ''' AnswerSlot1 to AnswerSlot10, with AnswerSlot2, CountLabel3, CountLabel6 and CountLabel9 in
+    ''' SeriesCounter1 to SeriesCounter10, with SeriesCounter2, SeriesCounter3, SeriesCounter6 and SeriesCounter9 in
     ''' between. The number at the end of each name gives its place in the row, whatever the prefix
     ''' says.
     ''' </summary>
-    Friend WithEvents AnswerSlot10 As System.Windows.Forms.Label
-    Friend WithEvents CountLabel9 As System.Windows.Forms.Label
-    Friend WithEvents AnswerSlot8 As System.Windows.Forms.Label
-    Friend WithEvents AnswerSlot5 As System.Windows.Forms.Label
-    Friend WithEvents CountLabel6 As System.Windows.Forms.Label
-    Friend WithEvents AnswerSlot7 As System.Windows.Forms.Label
-    Friend WithEvents AnswerSlot4 As System.Windows.Forms.Label
+    Friend WithEvents SeriesCounter10 As System.Windows.Forms.Label
+    Friend WithEvents SeriesCounter9 As System.Windows.Forms.Label
+    Friend WithEvents SeriesCounter8 As System.Windows.Forms.Label
+    Friend WithEvents SeriesCounter5 As System.Windows.Forms.Label
+    Friend WithEvents SeriesCounter6 As System.Windows.Forms.Label
+    Friend WithEvents SeriesCounter7 As System.Windows.Forms.Label
+    Friend WithEvents SeriesCounter4 As System.Windows.Forms.Label
     Friend WithEvents Label54 As System.Windows.Forms.Label
     Friend WithEvents OperationCountLabel As System.Windows.Forms.Label
-    Friend WithEvents AnswerSlot1 As System.Windows.Forms.Label
+    Friend WithEvents SeriesCounter1 As System.Windows.Forms.Label
     Friend WithEvents Label52 As System.Windows.Forms.Label
-    Friend WithEvents CountLabel3 As System.Windows.Forms.Label
+    Friend WithEvents SeriesCounter3 As System.Windows.Forms.Label
     Friend WithEvents Label55 As System.Windows.Forms.Label
     Friend WithEvents TotalCountLabel As System.Windows.Forms.Label
     Friend WithEvents lbGoed As System.Windows.Forms.Label
@@ -96,143 +96,143 @@ Partial Public Class PuzzleForm
     ''' marker text means editing all nine handlers.
     ''' </summary>
     Private Sub mn1_Click(sender As Object, e As EventArgs) Handles MenuItem1.Click
-        AnswerSlot1.Text = "1+"
-        AnswerSlot2.Text = "0"
-        CountLabel3.Text = "0"
-        AnswerSlot4.Text = "0"
-        AnswerSlot5.Text = "0"
-        CountLabel6.Text = "0"
-        AnswerSlot7.Text = "0"
-        AnswerSlot8.Text = "0"
-        CountLabel9.Text = "0"
-        AnswerSlot10.Text = "0"
+        SeriesCounter1.Text = "1+"
+        SeriesCounter2.Text = "0"
+        SeriesCounter3.Text = "0"
+        SeriesCounter4.Text = "0"
+        SeriesCounter5.Text = "0"
+        SeriesCounter6.Text = "0"
+        SeriesCounter7.Text = "0"
+        SeriesCounter8.Text = "0"
+        SeriesCounter9.Text = "0"
+        SeriesCounter10.Text = "0"
     End Sub
 
     ''' <summary>
-    ''' Level two marks the second place, AnswerSlot2, and writes "0" to the rest of the row.
+    ''' Level two marks the second place, SeriesCounter2, and writes "0" to the rest of the row.
     ''' </summary>
     Private Sub mn2_Click(sender As Object, e As EventArgs) Handles MenuItem2.Click
-        AnswerSlot1.Text = "0"
-        AnswerSlot2.Text = "1+"
-        CountLabel3.Text = "0"
-        AnswerSlot4.Text = "0"
-        AnswerSlot5.Text = "0"
-        CountLabel6.Text = "0"
-        AnswerSlot7.Text = "0"
-        AnswerSlot8.Text = "0"
-        CountLabel9.Text = "0"
-        AnswerSlot10.Text = "0"
+        SeriesCounter1.Text = "0"
+        SeriesCounter2.Text = "1+"
+        SeriesCounter3.Text = "0"
+        SeriesCounter4.Text = "0"
+        SeriesCounter5.Text = "0"
+        SeriesCounter6.Text = "0"
+        SeriesCounter7.Text = "0"
+        SeriesCounter8.Text = "0"
+        SeriesCounter9.Text = "0"
+        SeriesCounter10.Text = "0"
     End Sub
 
     ''' <summary>
-    ''' Level three marks the third place, CountLabel3.
+    ''' Level three marks the third place, SeriesCounter3.
     ''' </summary>
     Private Sub mn3_Click(sender As Object, e As EventArgs) Handles MenuItem3.Click
-        AnswerSlot1.Text = "0"
-        AnswerSlot2.Text = "0"
-        CountLabel3.Text = "1+"
-        AnswerSlot4.Text = "0"
-        AnswerSlot5.Text = "0"
-        CountLabel6.Text = "0"
-        AnswerSlot7.Text = "0"
-        AnswerSlot8.Text = "0"
-        CountLabel9.Text = "0"
+        SeriesCounter1.Text = "0"
+        SeriesCounter2.Text = "0"
+        SeriesCounter3.Text = "1+"
+        SeriesCounter4.Text = "0"
+        SeriesCounter5.Text = "0"
+        SeriesCounter6.Text = "0"
+        SeriesCounter7.Text = "0"
+        SeriesCounter8.Text = "0"
+        SeriesCounter9.Text = "0"
 
     End Sub
 
     ''' <summary>
-    ''' Level four marks the fourth place, AnswerSlot4.
+    ''' Level four marks the fourth place, SeriesCounter4.
     ''' </summary>
     Private Sub mn4_Click(sender As Object, e As EventArgs) Handles MenuItem4.Click
-        AnswerSlot1.Text = "0"
-        AnswerSlot2.Text = "0"
-        CountLabel3.Text = "0"
-        AnswerSlot4.Text = "1+"
-        AnswerSlot5.Text = "0"
-        CountLabel6.Text = "0"
-        AnswerSlot7.Text = "0"
-        AnswerSlot8.Text = "0"
-        CountLabel9.Text = "0"
-        AnswerSlot10.Text = "0"
+        SeriesCounter1.Text = "0"
+        SeriesCounter2.Text = "0"
+        SeriesCounter3.Text = "0"
+        SeriesCounter4.Text = "1+"
+        SeriesCounter5.Text = "0"
+        SeriesCounter6.Text = "0"
+        SeriesCounter7.Text = "0"
+        SeriesCounter8.Text = "0"
+        SeriesCounter9.Text = "0"
+        SeriesCounter10.Text = "0"
     End Sub
 
     ''' <summary>
-    ''' Level five marks the fifth place, AnswerSlot5.
+    ''' Level five marks the fifth place, SeriesCounter5.
     ''' </summary>
     Private Sub mn5_Click(sender As Object, e As EventArgs) Handles MenuItem5.Click
-        AnswerSlot1.Text = "0"
-        AnswerSlot2.Text = "0"
-        CountLabel3.Text = "0"
-        AnswerSlot4.Text = "0"
-        AnswerSlot5.Text = "1+"
-        CountLabel6.Text = "0"
-        AnswerSlot7.Text = "0"
-        AnswerSlot8.Text = "0"
-        CountLabel9.Text = "0"
-        AnswerSlot10.Text = "0"
+        SeriesCounter1.Text = "0"
+        SeriesCounter2.Text = "0"
+        SeriesCounter3.Text = "0"
+        SeriesCounter4.Text = "0"
+        SeriesCounter5.Text = "1+"
+        SeriesCounter6.Text = "0"
+        SeriesCounter7.Text = "0"
+        SeriesCounter8.Text = "0"
+        SeriesCounter9.Text = "0"
+        SeriesCounter10.Text = "0"
     End Sub
 
     ''' <summary>
-    ''' Level six marks the sixth place, CountLabel6.
+    ''' Level six marks the sixth place, SeriesCounter6.
     ''' </summary>
     Private Sub mn6_Click(sender As Object, e As EventArgs) Handles MenuItem6.Click
-        AnswerSlot1.Text = "0"
-        AnswerSlot2.Text = "0"
-        CountLabel3.Text = "0"
-        AnswerSlot4.Text = "0"
-        AnswerSlot5.Text = "0"
-        CountLabel6.Text = "1+"
-        AnswerSlot7.Text = "0"
-        AnswerSlot8.Text = "0"
-        CountLabel9.Text = "0"
+        SeriesCounter1.Text = "0"
+        SeriesCounter2.Text = "0"
+        SeriesCounter3.Text = "0"
+        SeriesCounter4.Text = "0"
+        SeriesCounter5.Text = "0"
+        SeriesCounter6.Text = "1+"
+        SeriesCounter7.Text = "0"
+        SeriesCounter8.Text = "0"
+        SeriesCounter9.Text = "0"
     End Sub
 
     ''' <summary>
-    ''' Level seven marks the seventh place, AnswerSlot7.
+    ''' Level seven marks the seventh place, SeriesCounter7.
     ''' </summary>
     Private Sub mn7_Click(sender As Object, e As EventArgs) Handles MenuItem7.Click
-        AnswerSlot1.Text = "0"
-        AnswerSlot2.Text = "0"
-        CountLabel3.Text = "0"
-        AnswerSlot4.Text = "0"
-        AnswerSlot5.Text = "0"
-        CountLabel6.Text = "0"
-        AnswerSlot7.Text = "1+"
-        AnswerSlot8.Text = "0"
-        CountLabel9.Text = "0"
-        AnswerSlot10.Text = "0"
+        SeriesCounter1.Text = "0"
+        SeriesCounter2.Text = "0"
+        SeriesCounter3.Text = "0"
+        SeriesCounter4.Text = "0"
+        SeriesCounter5.Text = "0"
+        SeriesCounter6.Text = "0"
+        SeriesCounter7.Text = "1+"
+        SeriesCounter8.Text = "0"
+        SeriesCounter9.Text = "0"
+        SeriesCounter10.Text = "0"
     End Sub
 
     ''' <summary>
-    ''' Level eight marks the eighth place, AnswerSlot8.
+    ''' Level eight marks the eighth place, SeriesCounter8.
     ''' </summary>
     Private Sub mn8_Click(sender As Object, e As EventArgs) Handles MenuItem8.Click
-        AnswerSlot1.Text = "0"
-        AnswerSlot2.Text = "0"
-        CountLabel3.Text = "0"
-        AnswerSlot4.Text = "0"
-        AnswerSlot5.Text = "0"
-        CountLabel6.Text = "0"
-        AnswerSlot7.Text = "0"
-        AnswerSlot8.Text = "1+"
-        CountLabel9.Text = "0"
-        AnswerSlot10.Text = "0"
+        SeriesCounter1.Text = "0"
+        SeriesCounter2.Text = "0"
+        SeriesCounter3.Text = "0"
+        SeriesCounter4.Text = "0"
+        SeriesCounter5.Text = "0"
+        SeriesCounter6.Text = "0"
+        SeriesCounter7.Text = "0"
+        SeriesCounter8.Text = "1+"
+        SeriesCounter9.Text = "0"
+        SeriesCounter10.Text = "0"
     End Sub
 
     ''' <summary>
-    ''' Level nine marks the ninth place, CountLabel9. No menu handler here ever writes "1+" to the
-    ''' tenth label, AnswerSlot10.
+    ''' Level nine marks the ninth place, SeriesCounter9. No menu handler here ever writes "1+" to the
+    ''' tenth label, SeriesCounter10.
     ''' </summary>
     Private Sub mn9_Click(sender As Object, e As EventArgs) Handles MenuItem9.Click
-        AnswerSlot1.Text = "0"
-        AnswerSlot2.Text = "0"
-        CountLabel3.Text = "0"
-        AnswerSlot4.Text = "0"
-        AnswerSlot5.Text = "0"
-        CountLabel6.Text = "0"
-        AnswerSlot7.Text = "0"
-        AnswerSlot8.Text = "0"
-        CountLabel9.Text = "1+"
+        SeriesCounter1.Text = "0"
+        SeriesCounter2.Text = "0"
+        SeriesCounter3.Text = "0"
+        SeriesCounter4.Text = "0"
+        SeriesCounter5.Text = "0"
+        SeriesCounter6.Text = "0"
+        SeriesCounter7.Text = "0"
+        SeriesCounter8.Text = "0"
+        SeriesCounter9.Text = "1+"
     End Sub
 
     ''' <summary>

@@ -64,7 +64,7 @@ Public Class KnippinkTests
         Tick(form.Timer100)
         Assert.False(form.naampanel.Visible)
         Assert.True(form.Panel1.Visible)
-        Assert.Equal("1", form.AnswerSlot1.Text)
+        Assert.Equal("1", form.SeriesCounter1.Text)
         Assert.Equal("knip", form.PuzzleWordLabel.Text)
         Assert.Contains("Tim", form.raad0.Text)
         form.Close()
@@ -74,7 +74,7 @@ Public Class KnippinkTests
     Public Sub EachMenuItemStartsItsExercise()
         Dim form = Begin()
         Dim menu = {form.MenuItem1, form.MenuItem2, form.MenuItem3, form.MenuItem4, form.MenuItem5, form.MenuItem6, form.MenuItem7, form.MenuItem8, form.MenuItem9}
-        Dim teller = {form.AnswerSlot1, form.AnswerSlot2, form.CountLabel3, form.AnswerSlot4, form.AnswerSlot5, form.CountLabel6, form.AnswerSlot7, form.AnswerSlot8, form.CountLabel9}
+        Dim teller = {form.SeriesCounter1, form.SeriesCounter2, form.SeriesCounter3, form.SeriesCounter4, form.SeriesCounter5, form.SeriesCounter6, form.SeriesCounter7, form.SeriesCounter8, form.SeriesCounter9}
         Dim woord = {"knip", "brak", "knip", "sleep", "kaart", "sleep", "stoep", "spaar", "stoep"}
         For i As Integer = 0 To 8
             Click(menu(i))
@@ -105,7 +105,7 @@ Public Class KnippinkTests
         Assert.Equal("1", form.lbFout.Text)
         Assert.True(form.fout1.Visible)
         Assert.True(form.raad3.Visible)
-        Assert.Equal("1", form.AnswerSlot1.Text)
+        Assert.Equal("1", form.SeriesCounter1.Text)
         For Each tegel In {form.Puzzle2Label, form.Puzzle4Label, form.Puzzle1Label, form.Puzzle3Label}
             Click(tegel)
             Tick(form.Timer100)
@@ -127,7 +127,7 @@ Public Class KnippinkTests
     Public Sub ExerciseOneWithoutMistakesEndsInItsEvaluationAndResult()
         Dim form = Begin()
         Speel(form, 0)
-        Assert.Equal("121", form.AnswerSlot1.Text)
+        Assert.Equal("121", form.SeriesCounter1.Text)
         Assert.True(form.evaluatiepanel.Visible)
         Assert.True(form.picBlij.Visible)
         Assert.Equal("Kies nu in het menu  nummer 2.", form.EvaluationLabel3.Text)
@@ -150,7 +150,7 @@ Public Class KnippinkTests
         Click(form.MenuItem1)
         Tick(form.Timer100)
         Speel(form, 4)
-        Assert.True(form.SidePicture.Visible)
+        Assert.True(form.picSip.Visible)
         Assert.Equal("Kies nu in het menu opnieuw  nummer 1.", form.EvaluationLabel3.Text)
         Dim row = LastResult("taalpunten.sdf")
         Assert.Equal("-", row("voldoende"))
@@ -188,7 +188,7 @@ Public Class KnippinkTests
             If i = 1 Then Assert.Equal("stop", form.AnswerTopLabel2.Text)
             If i = 15 Then Assert.Equal("brak", form.AnswerTopLabel1.Text)
         Next
-        Assert.Equal("31", form.CountLabel3.Text)
+        Assert.Equal("31", form.SeriesCounter3.Text)
         Assert.True(form.evaluatiepanel.Visible)
         Assert.True(form.picBlij.Visible)
         Dim row = LastResult("taalpunten.sdf")
@@ -203,13 +203,13 @@ Public Class KnippinkTests
     Public Sub SoundButtonsTurnTheCorrectionSoundOffAndOn()
         Dim form = Begin()
         Click(form.OnButton)
-        Assert.True(form.ExitButton.Visible)
-        Assert.True(form.ExitLabel.Visible)
+        Assert.True(form.OffButton.Visible)
+        Assert.True(form.OffLabel.Visible)
         Assert.False(form.OnPicture.Visible)
         Click(form.Puzzle1Label)
         Tick(form.Timer100)
         Assert.Equal("", form.audio1.URL)
-        Click(form.ExitButton)
+        Click(form.OffButton)
         Assert.True(form.OnButton.Visible)
         Assert.True(form.OnPicture.Visible)
         Click(form.Puzzle1Label)

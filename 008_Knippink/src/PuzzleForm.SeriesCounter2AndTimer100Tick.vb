@@ -1,7 +1,7 @@
 Partial Public Class PuzzleForm
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents AnswerSlot2 As System.Windows.Forms.Label
+    Friend WithEvents SeriesCounter2 As System.Windows.Forms.Label
 
     ''' <summary>
     ''' Runs on every tick of Timer100. It re-applies the layout, loads the round whose marker label
@@ -34,9 +34,9 @@ Partial Public Class PuzzleForm
 
         '-----------
         'reset puzzel
-        If AnswerSlot1.Text = "1+" Or AnswerSlot2.Text = "1+" Or CountLabel3.Text = "1+" Or AnswerSlot4.Text = "1+" Or
-            AnswerSlot5.Text = "1+" Or CountLabel6.Text = "1+" Or AnswerSlot7.Text = "1+" Or AnswerSlot8.Text = "1+" Or
-            CountLabel9.Text = "1+" Then 'af aan keuzeva
+        If SeriesCounter1.Text = "1+" Or SeriesCounter2.Text = "1+" Or SeriesCounter3.Text = "1+" Or SeriesCounter4.Text = "1+" Or
+            SeriesCounter5.Text = "1+" Or SeriesCounter6.Text = "1+" Or SeriesCounter7.Text = "1+" Or SeriesCounter8.Text = "1+" Or
+            SeriesCounter9.Text = "1+" Then 'af aan keuzeva
             ' The reset runs when any of the nine marker labels reads "1+". Only the first such
             ' marker in the ElseIf chain below is turned into "1" in this tick. If several read
             ' "1+", each tick resets again and loads the next one, so the last in the chain is the
@@ -44,8 +44,8 @@ Partial Public Class PuzzleForm
             InfoLabel.Text = NameTextBox.Text + ", klik op het woord met dezelfde  letters  als  het woord links."
             OnButton.Visible = True
             OnPicture.Visible = True
-            ExitButton.Visible = False
-            ExitLabel.Visible = False
+            OffButton.Visible = False
+            OffLabel.Visible = False
             mnAudio.Visible = True
             '-----------
             Panel1.Visible = False
@@ -123,14 +123,14 @@ Partial Public Class PuzzleForm
             evaluatiepanel.Visible = False
             picBlij.Visible = False
             picFier.Visible = False
-            SidePicture.Visible = False
+            picSip.Visible = False
         End If
         'reset puzzel bij toetsen opnieuw doen
         'puzzel in orde zetten
-        If AnswerSlot1.Text = "1+" Then 'af aan keuzeknip
+        If SeriesCounter1.Text = "1+" Then 'af aan keuzeknip
             ' Changing "1+" to "1" makes this round load once. Otherwise every tick would reset
             ' the scores and reload the round.
-            AnswerSlot1.Text = "1"
+            SeriesCounter1.Text = "1"
             '-----------
             raad0.Text = "Woorden met dezelfde letters.   Klik op de juiste, " + NameTextBox.Text + "."
             raad1.Text = "Juist, " + NameTextBox.Text + " !  Lees het woord."
@@ -152,8 +152,8 @@ Partial Public Class PuzzleForm
             Puzzle3Label.Text = "p"
             Puzzle4Label.Text = "n"
             PuzzleLabel5.Text = ""
-        ElseIf AnswerSlot2.Text = "1+" Then 'af aan keuzebrak
-            AnswerSlot2.Text = "1"
+        ElseIf SeriesCounter2.Text = "1+" Then 'af aan keuzebrak
+            SeriesCounter2.Text = "1"
             '-----------
             raad0.Text = "Woorden met dezelfde letters.   Klik op de juiste, " + NameTextBox.Text + "."
             raad1.Text = "Knap, " + NameTextBox.Text + " !  Lees het woord."
@@ -167,8 +167,8 @@ Partial Public Class PuzzleForm
             Puzzle3Label.Text = "b"
             Puzzle4Label.Text = "k"
             PuzzleLabel5.Text = ""
-        ElseIf CountLabel3.Text = "1+" Then 'af aan keuzewoord
-            CountLabel3.Text = "1"
+        ElseIf SeriesCounter3.Text = "1+" Then 'af aan keuzewoord
+            SeriesCounter3.Text = "1"
             '-----------
             mnAudio.Visible = False
             raad0.Text = "Woorden met dezelfde letters.  Bekijk ze goed, " + NameTextBox.Text + " !"
@@ -195,8 +195,8 @@ Partial Public Class PuzzleForm
             ClueLabel14.Text = "mist"
             ClueLabel15.Text = "pink"
             ClueLabel16.Text = "kust"
-        ElseIf AnswerSlot4.Text = "1+" Then 'af aan keuzesleep
-            AnswerSlot4.Text = "1"
+        ElseIf SeriesCounter4.Text = "1+" Then 'af aan keuzesleep
+            SeriesCounter4.Text = "1"
             '-----------
             raad0.Text = "Woorden met dezelfde letters.   Klik op de juiste, " + NameTextBox.Text + "."
             raad1.Text = "Prima, " + NameTextBox.Text + " !  Lees het woord."
@@ -212,8 +212,8 @@ Partial Public Class PuzzleForm
             Puzzle3Label.Text = "s"
             Puzzle4Label.Text = "e"
             PuzzleLabel5.Text = ""
-        ElseIf AnswerSlot5.Text = "1+" Then 'af aan keuzekaart
-            AnswerSlot5.Text = "1"
+        ElseIf SeriesCounter5.Text = "1+" Then 'af aan keuzekaart
+            SeriesCounter5.Text = "1"
             '-----------
             raad0.Text = "Woorden met dezelfde letters.   Klik op de juiste, " + NameTextBox.Text + "."
             raad1.Text = "Goed gezien, " + NameTextBox.Text + " !  Lees het woord."
@@ -227,8 +227,8 @@ Partial Public Class PuzzleForm
             Puzzle3Label.Text = "t"
             Puzzle4Label.Text = "a"
             PuzzleLabel5.Text = ""
-        ElseIf CountLabel6.Text = "1+" Then 'af aan keuzewoord
-            CountLabel6.Text = "1"
+        ElseIf SeriesCounter6.Text = "1+" Then 'af aan keuzewoord
+            SeriesCounter6.Text = "1"
             '-----------
             mnAudio.Visible = False
             raad0.Text = "Woorden met dezelfde letters.  Bekijk ze goed, " + NameTextBox.Text + " !"
@@ -255,8 +255,8 @@ Partial Public Class PuzzleForm
             ClueLabel14.Text = "stoet"
             ClueLabel15.Text = "slak"
             ClueLabel16.Text = "lamp"
-        ElseIf AnswerSlot7.Text = "1+" Then 'af aan keuzestoep
-            AnswerSlot7.Text = "1"
+        ElseIf SeriesCounter7.Text = "1+" Then 'af aan keuzestoep
+            SeriesCounter7.Text = "1"
             '-----------
             raad0.Text = "Woorden met dezelfde letters.   Klik op de juiste, " + NameTextBox.Text + "."
             raad1.Text = "Proficiat, " + NameTextBox.Text + " !  Lees het woord."
@@ -272,8 +272,8 @@ Partial Public Class PuzzleForm
             ' "stoep" has five distinct letters (s, t, o, e, p), so it is the only Panel1 round
             ' that fills PuzzleLabel5.
             PuzzleLabel5.Text = "e"
-        ElseIf AnswerSlot8.Text = "1+" Then 'af aan keuzespaar
-            AnswerSlot8.Text = "1"
+        ElseIf SeriesCounter8.Text = "1+" Then 'af aan keuzespaar
+            SeriesCounter8.Text = "1"
             '-----------
             raad0.Text = "Woorden met dezelfde letters.   Klik op de juiste, " + NameTextBox.Text + "."
             raad1.Text = "Uitstekend, " + NameTextBox.Text + " !  Lees het woord."
@@ -287,8 +287,8 @@ Partial Public Class PuzzleForm
             Puzzle3Label.Text = "s"
             Puzzle4Label.Text = "a"
             PuzzleLabel5.Text = ""
-        ElseIf CountLabel9.Text = "1+" Then 'af aan keuzewoord
-            CountLabel9.Text = "1"
+        ElseIf SeriesCounter9.Text = "1+" Then 'af aan keuzewoord
+            SeriesCounter9.Text = "1"
             '-----------
             mnAudio.Visible = False
             raad0.Text = "Woorden met dezelfde letters.  Bekijk ze goed, " + NameTextBox.Text + " !"
@@ -373,7 +373,7 @@ Partial Public Class PuzzleForm
             raad2.Visible = True
             raad3.Visible = False
             Timer4000.Enabled = True
-        ElseIf AnswerSlot10.Text = "1" And Puzzle1bLabel.Text = "" Then
+        ElseIf SeriesCounter10.Text = "1" And Puzzle1bLabel.Text = "" Then
             PuzzleHintLabel.Visible = False 'gunstig
         ElseIf fout1.Visible = True Or fout1a.Visible = True Then
             PuzzleHintLabel.Visible = False 'ongunstig
@@ -382,7 +382,7 @@ Partial Public Class PuzzleForm
             ' "And" binds tighter than "Or", so the condition reads (Puzzle1aLabel filled And
             ' fout1 hidden) Or (Puzzle1bLabel filled And fout1 hidden). The fout1a check is in the
             ' branch above, so it already blocks this one.
-            AnswerSlot10.Text = "0"
+            SeriesCounter10.Text = "0"
             PuzzleHintLabel.Visible = True
         End If
 
