@@ -276,12 +276,10 @@ Partial Public Class plus_tot_20_zb
         ' that counts as fast.
         If lbTel6.Text = "42" And Val(lbTijd1.Text) > 300 Then
             tempo.Text = "-"
-            ' CInt rounds a fractional Chrono to the nearest integer, with halves going to the
-            ' even number: 12.5 gives 12 and 13.5 gives 14.
-            lbTijd1.Text = CInt(Chrono)
+            lbTijd1.Text = Chrono
         ElseIf lbTel6.Text = "42" And Val(lbTijd1.Text) < 300 Then
             tempo.Text = "+"
-            lbTijd1.Text = CInt(Chrono)
+            lbTijd1.Text = Chrono
         End If
 
 
@@ -298,7 +296,7 @@ Partial Public Class plus_tot_20_zb
         ElseIf lbTel5.Text = "401" Then
             resultaat_invoegen("5-OPTELLEN TOT 20 ZB -- types 15 + 3 en 3 + 15 met reeksen en met tussenstappen", tbFam.Text, tbNaam.Text, Goed, Fout, voldoende.Text, tijd.Text, tempo.Text)
         ElseIf lbTel6.Text = "42" Then
-            ' Mode 6 stores lbTijd1, which was just replaced by the rounded Chrono, instead of
+            ' Mode 6 stores lbTijd1, which was just replaced by Chrono, instead of
             ' tijd, which is "0".
             resultaat_invoegen("6-OPTELLEN TOT 20 ZB -- types 15 + 3 en 3 + 15 met reeksen en met tijdopname", tbFam.Text, tbNaam.Text, Goed, Fout, voldoende.Text, lbTijd1.Text, tempo.Text)
         End If

@@ -368,12 +368,11 @@ Partial Public Class min_tot_20_zb
             ' Only series 7 is timed. A value above 300 gives "-" and below 300 gives "+". At
             ' exactly 300 neither branch runs, so tempo stays "0" and lbTijd1 keeps its text.
             tempo.Text = "-"
-            ' CInt rounds Chrono to the nearest whole number (halves go to the even number).
-            ' This rounded value replaces the label text and is what gets stored for series 7.
-            lbTijd1.Text = CStr(CInt(Chrono))
+            ' Chrono replaces the label text and is what gets stored for series 7.
+            lbTijd1.Text = CStr(Chrono)
         ElseIf lbTel7.Text = "42" And Val(lbTijd1.Text) < 300 Then
             tempo.Text = "+"
-            lbTijd1.Text = CStr(CInt(Chrono))
+            lbTijd1.Text = CStr(Chrono)
         End If
 
         '/////////////////////////////////////////////////////////////////////////////////////////////////////////////////////////////////////
@@ -396,7 +395,7 @@ Partial Public Class min_tot_20_zb
         ElseIf lbTel6.Text = "401" Then
             Call resultaat_invoegen("6-AFTREKKEN TOT 20 ZB -- types 18 - 3 en 18 - 13 met reeksen en met met tussenstappen", tbFam.Text, tbNaam.Text, Goed, Fout, voldoende.Text, tijd.Text, tempo.Text) 'oef 6
         ElseIf lbTel7.Text = "42" Then
-            ' Series 7 stores lbTijd1.Text, the rounded Chrono value, where the others store
+            ' Series 7 stores lbTijd1.Text, the Chrono value, where the others store
             ' tijd.Text.
             Call resultaat_invoegen("7-AFTREKKEN TOT 20 ZB -- types 18 - 3 en 18 - 13 met reeksen en met tijdopname", tbFam.Text, tbNaam.Text, Goed, Fout, voldoende.Text, lbTijd1.Text, tempo.Text)
         End If

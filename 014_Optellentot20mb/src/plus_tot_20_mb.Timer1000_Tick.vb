@@ -447,10 +447,10 @@ Partial Public Class plus_tot_20_mb
             tempo.Text = "-"
             ' lbTijd1 is replaced only after it has been compared. The save below stores this new
             ' value.
-            lbTijd1.Text = CInt(Chrono)
+            lbTijd1.Text = Chrono
         ElseIf ((lbTel6.Text) = "41") And (Val(lbTijd1.Text) < 300) Then
             tempo.Text = "+"
-            lbTijd1.Text = CInt(Chrono)
+            lbTijd1.Text = Chrono
         End If
 
         'bepaling van het leerkringnummer bij klasseren einde

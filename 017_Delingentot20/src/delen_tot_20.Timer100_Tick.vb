@@ -822,9 +822,7 @@ Partial Public Class delen_tot_20
             lbTel8.Text = "42"
             tChrono.Stop()
             lbTijd2.Visible = True
-            ' If Chrono holds a fraction, CInt rounds it to the nearest whole number, with halves
-            ' going to the even one, so 2.5 becomes 2.
-            lbTijd2.Text = CInt(Chrono)   'Tijd chronometer
+            lbTijd2.Text = Chrono   'Tijd chronometer
             lbTijd1.Visible = False
             Timer1000.Enabled = True
         End If

@@ -194,16 +194,16 @@ Partial Public Class delen_tot_20
 
 
         ' The pace verdict reads the old lbTijd1 value and only then replaces it with
-        ' CInt(Chrono). Val returns 0 for text that does not start with a number, and 0 counts as
+        ' Chrono. Val returns 0 for text that does not start with a number, and 0 counts as
         ' fast. At exactly 300 neither branch runs, so tempo stays "0" and lbTijd1 keeps its old
         ' value.
         If lbTel8.Text = "42" And Val(lbTijd1.Text) > 300 Then
             tempo.Text = "-"
-            lbTijd1.Text = CInt(Chrono)
+            lbTijd1.Text = Chrono
 
         ElseIf lbTel8.Text = "42" And Val(lbTijd1.Text) < 300 Then
             tempo.Text = "+"
-            lbTijd1.Text = CInt(Chrono)
+            lbTijd1.Text = Chrono
 
         End If
 
