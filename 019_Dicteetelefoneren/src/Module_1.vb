@@ -55,18 +55,18 @@ Module Module_1
         Using verbinding = New SqlCeConnection("Data Source=C:\Cyrono-cd\Databanken\taalpunten.sdf;Persist Security Info=False;")
             verbinding.Open()
 
-            Dim test = New SqlCeCommand("INSERT INTO Resultaten (proef, datum, goed, fout, voldoende, achternaam, voornaam)" & _
+            Dim cmd = New SqlCeCommand("INSERT INTO Resultaten (proef, datum, goed, fout, voldoende, achternaam, voornaam)" & _
                                        " VALUES(@proef, @datum, @goed, @fout, @voldoende, @achternaam, @voornaam)", verbinding)
 
-            test.Parameters.AddWithValue("@proef", proef)
-            test.Parameters.AddWithValue("@goed", goed)
-            test.Parameters.AddWithValue("@fout", fout)
+            cmd.Parameters.AddWithValue("@proef", proef)
+            cmd.Parameters.AddWithValue("@goed", goed)
+            cmd.Parameters.AddWithValue("@fout", fout)
             ' The stored date is the moment of the insert, not the Datum field.
-            test.Parameters.AddWithValue("@datum", DateTime.Now)
-            test.Parameters.AddWithValue("@achternaam", achternaam)
-            test.Parameters.AddWithValue("@voornaam", voornaam)
-            test.Parameters.AddWithValue("@voldoende", voldoende)
-            test.ExecuteNonQuery()
+            cmd.Parameters.AddWithValue("@datum", DateTime.Now)
+            cmd.Parameters.AddWithValue("@achternaam", achternaam)
+            cmd.Parameters.AddWithValue("@voornaam", voornaam)
+            cmd.Parameters.AddWithValue("@voldoende", voldoende)
+            cmd.ExecuteNonQuery()
         End Using
     End Sub
 
