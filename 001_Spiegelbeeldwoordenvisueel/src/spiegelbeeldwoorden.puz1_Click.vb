@@ -558,7 +558,7 @@ Partial Public Class spiegelbeeldwoorden
 
         ' The visibility of aan serves as the sound switch. This test comes after the If block, so
         ' it runs on every click.
-        If aan.Visible = True Then
+        If aan.Visible = True AndAlso fout1.Visible = False Then
             ' Setting URL loads the file into the player. With the player's autoStart setting on,
             ' which is its default, playback starts at once. The path is absolute, so the sound
             ' needs the file at exactly this location.
