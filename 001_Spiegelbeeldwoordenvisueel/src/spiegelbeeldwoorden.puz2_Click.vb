@@ -506,7 +506,7 @@ Partial Public Class spiegelbeeldwoorden
 
 
 
-        If aan.Visible = True Then
+        If aan.Visible = True AndAlso fout1.Visible = False Then
             ' The fixed absolute path means the sound is found only where the file sits at that
             ' location. The visibility of aan serves as the audio-on switch.
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed2.wav"
