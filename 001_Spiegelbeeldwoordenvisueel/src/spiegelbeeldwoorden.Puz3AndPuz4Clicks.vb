@@ -472,10 +472,10 @@ Partial Public Class spiegelbeeldwoorden
             foutx.Visible = True
         End If
 
-        ' The visibility of aan serves as the sound switch. The same file is assigned after a
-        ' correct press and after a wrong one. Assigning URL makes the Windows Media Player
+        ' The visibility of aan serves as the sound switch. The file is assigned only after a
+        ' correct press, when fout1 is hidden. Assigning URL makes the Windows Media Player
         ' control load the file, and with its default autoStart setting it begins playing at once.
-        If aan.Visible = True Then
+        If aan.Visible = True AndAlso fout1.Visible = False Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed2.wav"
         End If
     End Sub
@@ -659,7 +659,7 @@ Partial Public Class spiegelbeeldwoorden
             foutx.Visible = True
         End If
 
-        If aan.Visible = True Then
+        If aan.Visible = True AndAlso fout1.Visible = False Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed2.wav"
         End If
     End Sub
