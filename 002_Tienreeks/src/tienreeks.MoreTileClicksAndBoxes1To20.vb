@@ -352,7 +352,7 @@ Partial Public Class tienreeks
             tb9.BackColor = Color.LemonChiffon
             goed1.Visible = True
             goedx.Visible = True
-        ElseIf lbTel7.Text = "9" And Not tb9.Text = "1" And Not tb10.Text = "0" And Not tb9.Text = "" Then
+        ElseIf lbTel7.Text = "9" And Not tb9.Text = "1" And Not tb9.Text = "0" And Not tb9.Text = "" Then
             tb9.BackColor = Color.SkyBlue
             tb9.Text = ""
             getal.Text = "10"
