@@ -170,8 +170,8 @@ Partial Public Class tienreeks
             goed1.Visible = True
             goedx.Visible = True
         ElseIf lbTel8.Text = "1" And tb1a.Text <> "2" And tb1a.Text <> "" Then
-            tb1a.BackColor = SkyBlue
             tb1a.Text = ""
+            tb1a.BackColor = SkyBlue
             getal.Text = "2"
             fout1.Visible = True
             foutx.Visible = True
@@ -182,8 +182,8 @@ Partial Public Class tienreeks
             goed1.Visible = True
             goedx.Visible = True
         ElseIf lbTel8.Text = "11" And tb1a.Text <> "9" And tb1a.Text <> "" Then
-            tb1a.BackColor = SkyBlue
             tb1a.Text = ""
+            tb1a.BackColor = SkyBlue
             getal.Text = "9"
             fout1.Visible = True
             foutx.Visible = True
@@ -194,8 +194,8 @@ Partial Public Class tienreeks
             goed1.Visible = True
             goedx.Visible = True
         ElseIf lbTel8.Text = "21" And tb1a.Text <> "9" And tb1a.Text <> "" Then
-            tb1a.BackColor = SkyBlue
             tb1a.Text = ""
+            tb1a.BackColor = SkyBlue
             getal.Text = "9"
             fout1.Visible = True
             foutx.Visible = True
@@ -206,8 +206,8 @@ Partial Public Class tienreeks
             goed1.Visible = True
             goedx.Visible = True
         ElseIf lbTel8.Text = "31" And tb1a.Text <> "2" And tb1a.Text <> "" Then
-            tb1a.BackColor = SkyBlue
             tb1a.Text = ""
+            tb1a.BackColor = SkyBlue
             getal.Text = "2"
             fout1.Visible = True
             foutx.Visible = True
@@ -221,8 +221,8 @@ Partial Public Class tienreeks
             goed2.Visible = True
             goedx.Visible = True
         ElseIf lbTel8.Text = "2" And tb2a.Text <> "4" And tb2a.Text <> "" Then
-            tb2a.BackColor = SkyBlue
             tb2a.Text = ""
+            tb2a.BackColor = SkyBlue
             getal.Text = "4"
             fout1.Visible = True
             foutx.Visible = True
@@ -233,8 +233,8 @@ Partial Public Class tienreeks
             goed2.Visible = True
             goedx.Visible = True
         ElseIf lbTel8.Text = "12" And tb2a.Text <> "7" And tb2a.Text <> "" Then
-            tb2a.BackColor = SkyBlue
             tb2a.Text = ""
+            tb2a.BackColor = SkyBlue
             getal.Text = "7"
             fout1.Visible = True
             foutx.Visible = True
@@ -246,8 +246,8 @@ Partial Public Class tienreeks
             goed2.Visible = True
             goedx.Visible = True
         ElseIf lbTel8.Text = "22" And tb2a.Text <> "6" And tb2a.Text <> "" Then
-            tb2a.BackColor = SkyBlue
             tb2a.Text = ""
+            tb2a.BackColor = SkyBlue
             getal.Text = "6"
             fout1.Visible = True
             foutx.Visible = True
@@ -259,8 +259,8 @@ Partial Public Class tienreeks
             goed2.Visible = True
             goedx.Visible = True
         ElseIf lbTel8.Text = "32" And tb2a.Text <> "4" And tb2a.Text <> "" Then
-            tb2a.BackColor = SkyBlue
             tb2a.Text = ""
+            tb2a.BackColor = SkyBlue
             getal.Text = "4"
             fout1.Visible = True
             foutx.Visible = True
@@ -276,8 +276,8 @@ Partial Public Class tienreeks
             goed1.Visible = True
             goedx.Visible = True
         ElseIf lbTel8.Text = "3" And tb3a.Text <> "6" And tb3a.Text <> "" Then
-            tb3a.BackColor = SkyBlue
             tb3a.Text = ""
+            tb3a.BackColor = SkyBlue
             getal.Text = "6"
             fout1.Visible = True
             foutx.Visible = True
@@ -289,8 +289,8 @@ Partial Public Class tienreeks
             goed1.Visible = True
             goedx.Visible = True
         ElseIf lbTel8.Text = "13" And tb3a.Text <> "5" And tb3a.Text <> "" Then
-            tb3a.BackColor = SkyBlue
             tb3a.Text = ""
+            tb3a.BackColor = SkyBlue
             getal.Text = "5"
             fout1.Visible = True
             foutx.Visible = True
@@ -301,8 +301,8 @@ Partial Public Class tienreeks
             goed1.Visible = True
             goedx.Visible = True
         ElseIf lbTel8.Text = "23" And tb3a.Text <> "3" And tb3a.Text <> "" Then
-            tb3a.BackColor = SkyBlue
             tb3a.Text = ""
+            tb3a.BackColor = SkyBlue
             getal.Text = "3"
             fout1.Visible = True
             foutx.Visible = True
@@ -313,8 +313,8 @@ Partial Public Class tienreeks
             goed1.Visible = True
             goedx.Visible = True
         ElseIf lbTel8.Text = "33" And tb3a.Text <> "8" And tb3a.Text <> "" Then
-            tb3a.BackColor = SkyBlue
             tb3a.Text = ""
+            tb3a.BackColor = SkyBlue
             getal.Text = "8"
             fout1.Visible = True
             foutx.Visible = True
@@ -332,8 +332,8 @@ Partial Public Class tienreeks
             goed2.Visible = True
             goedx.Visible = True
         ElseIf lbTel8.Text = "4" And tb4a.Text <> "8" And tb4a.Text <> "" Then
-            tb4a.BackColor = SkyBlue
             tb4a.Text = ""
+            tb4a.BackColor = SkyBlue
             getal.Text = "8"
             fout1.Visible = True
             foutx.Visible = True
@@ -345,8 +345,8 @@ Partial Public Class tienreeks
             goed2.Visible = True
             goedx.Visible = True
         ElseIf lbTel8.Text = "14" And tb4a.Text <> "3" And tb4a.Text <> "" Then
-            tb4a.BackColor = SkyBlue
             tb4a.Text = ""
+            tb4a.BackColor = SkyBlue
             getal.Text = "3"
             fout1.Visible = True
             foutx.Visible = True
@@ -364,8 +364,8 @@ Partial Public Class tienreeks
             goed1.Visible = True
             goedx.Visible = True
         ElseIf lbTel8.Text = "15" And tb5a.Text <> "1" And tb5a.Text <> "" Then
-            tb5a.BackColor = SkyBlue
             tb5a.Text = ""
+            tb5a.BackColor = SkyBlue
             getal.Text = "1"
             fout1.Visible = True
             foutx.Visible = True
@@ -380,8 +380,8 @@ Partial Public Class tienreeks
             goed2.Visible = True
             goedx.Visible = True
         ElseIf lbTel8.Text = "5" And tb6a.Text <> "1" And tb6a.Text <> "" Then
-            tb6a.BackColor = SkyBlue
             tb6a.Text = ""
+            tb6a.BackColor = SkyBlue
             getal.Text = "1"
             fout1.Visible = True
             foutx.Visible = True
@@ -391,8 +391,8 @@ Partial Public Class tienreeks
             goed2.Visible = True
             goedx.Visible = True
         ElseIf lbTel8.Text = "16" And tb6a.Text <> "8" And tb6a.Text <> "" Then
-            tb6a.BackColor = SkyBlue
             tb6a.Text = ""
+            tb6a.BackColor = SkyBlue
             getal.Text = "8"
             fout1.Visible = True
             foutx.Visible = True
@@ -402,8 +402,8 @@ Partial Public Class tienreeks
             goed2.Visible = True
             goedx.Visible = True
         ElseIf lbTel8.Text = "24" And tb6a.Text <> "1" And tb6a.Text <> "0" And tb6a.Text <> "" Then
-            tb6a.BackColor = SkyBlue
             tb6a.Text = ""
+            tb6a.BackColor = SkyBlue
             getal.Text = "10"
             fout1.Visible = True
             foutx.Visible = True
@@ -413,8 +413,8 @@ Partial Public Class tienreeks
             goed2.Visible = True
             goedx.Visible = True
         ElseIf lbTel8.Text = "34" And tb6a.Text <> "3" And tb6a.Text <> "" Then
-            tb6a.BackColor = SkyBlue
             tb6a.Text = ""
+            tb6a.BackColor = SkyBlue
             getal.Text = "3"
             fout1.Visible = True
             foutx.Visible = True
@@ -428,8 +428,8 @@ Partial Public Class tienreeks
             goed1.Visible = True
             goedx.Visible = True
         ElseIf lbTel8.Text = "6" And tb7a.Text <> "3" And tb7a.Text <> "" Then
-            tb7a.BackColor = SkyBlue
             tb7a.Text = ""
+            tb7a.BackColor = SkyBlue
             getal.Text = "3"
             fout1.Visible = True
             foutx.Visible = True
@@ -439,8 +439,8 @@ Partial Public Class tienreeks
             goed1.Visible = True
             goedx.Visible = True
         ElseIf lbTel8.Text = "17" And tb7a.Text <> "6" And tb7a.Text <> "" Then
-            tb7a.BackColor = SkyBlue
             tb7a.Text = ""
+            tb7a.BackColor = SkyBlue
             getal.Text = "6"
             fout1.Visible = True
             foutx.Visible = True
@@ -450,8 +450,8 @@ Partial Public Class tienreeks
             goed1.Visible = True
             goedx.Visible = True
         ElseIf lbTel8.Text = "25" And tb7a.Text <> "5" And tb7a.Text <> "" Then
-            tb7a.BackColor = SkyBlue
             tb7a.Text = ""
+            tb7a.BackColor = SkyBlue
             getal.Text = "5"
             fout1.Visible = True
             foutx.Visible = True
@@ -461,8 +461,8 @@ Partial Public Class tienreeks
             goed1.Visible = True
             goedx.Visible = True
         ElseIf lbTel8.Text = "35" And tb7a.Text <> "6" And tb7a.Text <> "" Then
-            tb7a.BackColor = SkyBlue
             tb7a.Text = ""
+            tb7a.BackColor = SkyBlue
             getal.Text = "6"
             fout1.Visible = True
             foutx.Visible = True
@@ -476,8 +476,8 @@ Partial Public Class tienreeks
             goed2.Visible = True
             goedx.Visible = True
         ElseIf lbTel8.Text = "7" And tb8a.Text <> "5" And tb8a.Text <> "" Then
-            tb8a.BackColor = SkyBlue
             tb8a.Text = ""
+            tb8a.BackColor = SkyBlue
             getal.Text = "5"
             fout1.Visible = True
             foutx.Visible = True
@@ -487,8 +487,8 @@ Partial Public Class tienreeks
             goed2.Visible = True
             goedx.Visible = True
         ElseIf lbTel8.Text = "18" And tb8a.Text <> "4" And tb8a.Text <> "" Then
-            tb8a.BackColor = SkyBlue
             tb8a.Text = ""
+            tb8a.BackColor = SkyBlue
             getal.Text = "4"
             fout1.Visible = True
             foutx.Visible = True
@@ -498,8 +498,8 @@ Partial Public Class tienreeks
             goed2.Visible = True
             goedx.Visible = True
         ElseIf lbTel8.Text = "36" And tb8a.Text <> "9" And tb8a.Text <> "" Then
-            tb8a.BackColor = SkyBlue
             tb8a.Text = ""
+            tb8a.BackColor = SkyBlue
             getal.Text = "9"
             fout1.Visible = True
             foutx.Visible = True
@@ -513,8 +513,8 @@ Partial Public Class tienreeks
             goed1.Visible = True
             goedx.Visible = True
         ElseIf lbTel8.Text = "8" And tb9a.Text <> "7" And tb9a.Text <> "" Then
-            tb9a.BackColor = SkyBlue
             tb9a.Text = ""
+            tb9a.BackColor = SkyBlue
             getal.Text = "7"
             fout1.Visible = True
             foutx.Visible = True
@@ -524,8 +524,8 @@ Partial Public Class tienreeks
             goed1.Visible = True
             goedx.Visible = True
         ElseIf lbTel8.Text = "19" And tb9a.Text <> "2" And tb9a.Text <> "" Then
-            tb9a.BackColor = SkyBlue
             tb9a.Text = ""
+            tb9a.BackColor = SkyBlue
             getal.Text = "2"
             fout1.Visible = True
             foutx.Visible = True
@@ -539,8 +539,8 @@ Partial Public Class tienreeks
             goed2.Visible = True
             goedx.Visible = True
         ElseIf lbTel8.Text = "9" And tb10a.Text <> "9" And tb10a.Text <> "" Then
-            tb10a.BackColor = SkyBlue
             tb10a.Text = ""
+            tb10a.BackColor = SkyBlue
             getal.Text = "9"
             fout1.Visible = True
             foutx.Visible = True
@@ -550,8 +550,8 @@ Partial Public Class tienreeks
             goed2.Visible = True
             goedx.Visible = True
         ElseIf lbTel8.Text = "20" And tb10a.Text <> "0" And tb10a.Text <> "" Then
-            tb10a.BackColor = SkyBlue
             tb10a.Text = ""
+            tb10a.BackColor = SkyBlue
             getal.Text = "0"
             fout1.Visible = True
             foutx.Visible = True

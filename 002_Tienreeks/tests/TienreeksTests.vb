@@ -250,6 +250,7 @@ Public Class TienreeksTests
         form.tb6a.Text = "4"
         Tick(form.Timer100)
         Assert.Equal("", form.tb6a.Text)
+        Assert.Equal(Color.SkyBlue, form.tb6a.BackColor)
         Assert.Equal("1", form.getal.Text)
         Assert.Equal("1", form.lbFout.Text)
         Typ(form, form.Panel03, Antwoorden8.Skip(4).Take(5).ToArray())
