@@ -384,10 +384,9 @@ Partial Public Class spiegelbeeldwoorden_auditief
             goed1.Visible = True
             goedx.Visible = True
         ElseIf lbTel2.Text = "53" Then
-            lbTel2.Text = "54"
-            lb3a.Text = "naam"
-            goed1.Visible = True
-            goedx.Visible = True
+            fout1.Visible = True
+            foutx.Visible = True
+            lb1.BackColor = Color.LightSkyBlue
         ElseIf lbTel2.Text = "63" Then
             lbTel2.Text = "64"
             lb3a.Text = "moor"

@@ -157,10 +157,9 @@ Partial Public Class spiegelbeeldwoorden_auditief
             goedx.Visible = True
 
         ElseIf lbTel3.Text = "81" Then
-            lbTel3.Text = "82"
-            lb1a.Text = "teug"
-            goed1.Visible = True
-            goedx.Visible = True
+            fout1.Visible = True
+            foutx.Visible = True
+            lb3.BackColor = Color.LightSkyBlue
 
         ElseIf lbTel3.Text = "12" Then
             lbTel3.Text = "13"

@@ -88,6 +88,29 @@ Public Class SpiegelbeeldwoordenauditiefTests
         form.Close()
     End Sub
 
+    <Theory>
+    <InlineData(2)>
+    <InlineData(3)>
+    Public Sub OnlyTheHeardWordCountsAsRight(nr As Integer)
+        Dim form = Begin(Of Spiegelbeeldwoorden_auditief.spiegelbeeldwoorden_auditief)()
+        Dim teller = {form.lbTel2, form.lbTel3}(nr - 2)
+        Click({form.mn2, form.mn3}(nr - 2))
+        Tick(form.Timer100)
+        For i As Integer = 1 To 40
+            For Each woord In Woorden(form).Where(Function(l) l.Text <> Gehoord(form)).ToArray()
+                Dim stap = teller.Text
+                Click(woord)
+                Assert.Equal(stap, teller.Text)
+            Next
+            Click(Woorden(form).First(Function(l) l.Text = Gehoord(form)))
+            Tick(form.Timer100)
+            If form.Timer2000.Enabled Then Tick(form.Timer2000)
+            If form.Timer4000.Enabled Then Tick(form.Timer4000)
+        Next
+        Assert.Equal("101", teller.Text)
+        form.Close()
+    End Sub
+
     <Fact>
     Public Sub SeriesWithoutMistakesEndsInItsEvaluationAndResult()
         Dim form = Begin(Of Spiegelbeeldwoorden_auditief.spiegelbeeldwoorden_auditief)()
