@@ -71,7 +71,7 @@ Partial Public Class spiegelbeeldwoorden_auditief
         ElseIf lbTel1.Text = "94" Then
             lbTel1.Text = "101"
             lb4a.Text = "kir"
-            goed2.Visible = True
+            goed3.Visible = True
             goedx.Visible = True
 
             '________________________lbTel2
