@@ -53,13 +53,13 @@ Partial Public Class splitsingen
         ' numerically. Neither And nor Or short-circuits, so every lbTel label here must hold
         ' numeric text whenever the timer fires.
         If lbTel1.Text > 2 And lbTel1.Text < 9 And goed2.Visible = True _
-            Or lbTel2.Text > 2 And lbTel1.Text < 10 And goed2.Visible = True _
-            Or lbTel3.Text > 2 And lbTel1.Text < 11 And goed2.Visible = True _
-            Or lbTel4.Text > 2 And lbTel1.Text < 12 And goed2.Visible = True _
-            Or lbTel5.Text > 2 And lbTel1.Text < 13 And goed2.Visible = True _
-            Or lbTel6.Text > 2 And lbTel1.Text < 14 And goed2.Visible = True _
-            Or lbTel7.Text > 2 And lbTel1.Text < 15 And goed2.Visible = True _
-            Or lbTel8.Text > 2 And lbTel1.Text < 21 And goed2.Visible = True Then
+            Or lbTel2.Text > 2 And lbTel2.Text < 10 And goed2.Visible = True _
+            Or lbTel3.Text > 2 And lbTel3.Text < 11 And goed2.Visible = True _
+            Or lbTel4.Text > 2 And lbTel4.Text < 12 And goed2.Visible = True _
+            Or lbTel5.Text > 2 And lbTel5.Text < 13 And goed2.Visible = True _
+            Or lbTel6.Text > 2 And lbTel6.Text < 14 And goed2.Visible = True _
+            Or lbTel7.Text > 2 And lbTel7.Text < 15 And goed2.Visible = True _
+            Or lbTel8.Text > 2 And lbTel8.Text < 21 And goed2.Visible = True Then
             ' After a goed2 mark in a range where KlikA is the one shown, the getal2 side, both
             ' raad fields and the left prompt are cleared.
             getal2.Text = ""
