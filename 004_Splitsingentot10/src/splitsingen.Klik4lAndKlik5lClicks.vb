@@ -107,11 +107,11 @@ Partial Public Class splitsingen
             klik4.Visible = True
             goed1.Visible = True
             goedx.Visible = True
-            raad0.Text = "8    is    0  en  8"
-            Blauw1.Visible = True
-            Blauw2.Visible = True
-            Blauw3.Visible = True
-            Blauw4.Visible = True
+            raad0.Text = "8    is    4  en  4"
+            Paars1.Visible = True
+            Paars2.Visible = True
+            Paars3.Visible = True
+            Paars4.Visible = True
             Blauw5.Visible = True
             Blauw6.Visible = True
             Blauw7.Visible = True
