@@ -521,10 +521,9 @@ Partial Public Class structuurreeksen_lat
             goed1.Visible = True
             goedx.Visible = True
         ElseIf lbTel5.Text = "52" Then
-            lbTel5.Text = "53"
-            b2.Text = "w"
-            goed2.Visible = True
-            goedx.Visible = True
+            fout1.Visible = True
+            foutx.Visible = True
+            lb4.BackColor = Color.LightSkyBlue
 
 
             '----------- 2 --------------
@@ -681,10 +680,9 @@ Partial Public Class structuurreeksen_lat
             goed1.Visible = True
             goedx.Visible = True
         ElseIf lbTel10.Text = "52" Then
-            lbTel10.Text = "53"
-            b2.Text = "w"
-            goed2.Visible = True
-            goedx.Visible = True
+            fout1.Visible = True
+            foutx.Visible = True
+            lb4.BackColor = Color.LightSkyBlue
 
         Else
 

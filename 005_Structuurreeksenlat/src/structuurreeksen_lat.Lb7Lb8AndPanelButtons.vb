@@ -199,10 +199,9 @@ Partial Public Class structuurreeksen_lat
             goedx.Visible = True
 
         ElseIf lbTel5.Text = "57" Then
-            lbTel5.Text = "101"
-            b8.Text = "w"
-            goed3.Visible = True
-            goedx.Visible = True
+            fout1.Visible = True
+            foutx.Visible = True
+            lb7.BackColor = Color.LightSkyBlue
 
         ElseIf lbTel6.Text = "8" Then
             lbTel6.Text = "11"

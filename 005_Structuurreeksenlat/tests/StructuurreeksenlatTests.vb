@@ -92,6 +92,27 @@ Public Class StructuurreeksenlatTests
         form.Close()
     End Sub
 
+    <Theory>
+    <InlineData(5)>
+    <InlineData(10)>
+    Public Sub OnlyTheFirstLetterOfTheWordCountsAsRight(nr As Integer)
+        Dim form = Begin(Of Structuurreeksen_lat.structuurreeksen_lat)()
+        Dim teller = If(nr = 5, form.lbTel5, form.lbTel10)
+        Click(If(nr = 5, form.mn5, form.mn10))
+        Tick(form.Timer100)
+        For i As Integer = 1 To 48
+            For j As Integer = 1 To 8
+                Dim lb = form.Panel1.Controls.Find("lb" & j, True)(0)
+                Dim stap = teller.Text
+                If lb.Text <> form.woord.Text.Substring(0, 1) Then Click(lb)
+                Assert.Equal(stap, teller.Text)
+            Next
+            Antwoord(form, True)
+        Next
+        Assert.Equal("101", teller.Text)
+        form.Close()
+    End Sub
+
     <Fact>
     Public Sub SeriesOneWithoutMistakesEndsInItsEvaluationAndResult()
         Dim form = Begin(Of Structuurreeksen_lat.structuurreeksen_lat)()
