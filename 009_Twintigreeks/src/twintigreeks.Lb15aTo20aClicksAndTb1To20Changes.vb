@@ -180,7 +180,7 @@ Partial Public Class twintigreeks
             tb2.BackColor = Color.LemonChiffon
             goed2.Visible = True
             goedx.Visible = True
-        ElseIf lbTel7.Text = "2" And tb2.Text <> "1" And tb1.Text <> "8" And tb2.Text <> "" Then
+        ElseIf lbTel7.Text = "2" And tb2.Text <> "1" And tb2.Text <> "8" And tb2.Text <> "" Then
             tb2.BackColor = Color.SkyBlue
             tb2.Text = ""
             getal.Text = "18"
@@ -195,7 +195,7 @@ Partial Public Class twintigreeks
             tb3.BackColor = Color.LemonChiffon
             goed1.Visible = True
             goedx.Visible = True
-        ElseIf lbTel7.Text = "3" And tb3.Text <> "1" And tb1.Text <> "8" And tb3.Text <> "" Then
+        ElseIf lbTel7.Text = "3" And tb3.Text <> "1" And tb3.Text <> "8" And tb3.Text <> "" Then
             tb3.BackColor = Color.SkyBlue
             tb3.Text = ""
             getal.Text = "18"
@@ -210,7 +210,7 @@ Partial Public Class twintigreeks
             tb4.BackColor = Color.LemonChiffon
             goed2.Visible = True
             goedx.Visible = True
-        ElseIf lbTel7.Text = "4" And tb4.Text <> "1" And tb1.Text <> "5" And tb4.Text <> "" Then
+        ElseIf lbTel7.Text = "4" And tb4.Text <> "1" And tb4.Text <> "5" And tb4.Text <> "" Then
             tb4.BackColor = Color.SkyBlue
             tb4.Text = ""
             getal.Text = "15"
@@ -225,7 +225,7 @@ Partial Public Class twintigreeks
             tb5.BackColor = Color.LemonChiffon
             goed1.Visible = True
             goedx.Visible = True
-        ElseIf lbTel7.Text = "5" And tb5.Text <> "1" And tb1.Text <> "7" And tb5.Text <> "" Then
+        ElseIf lbTel7.Text = "5" And tb5.Text <> "1" And tb5.Text <> "7" And tb5.Text <> "" Then
             tb5.BackColor = Color.SkyBlue
             tb5.Text = ""
             getal.Text = "17"
@@ -240,7 +240,7 @@ Partial Public Class twintigreeks
             tb6.BackColor = Color.LemonChiffon
             goed2.Visible = True
             goedx.Visible = True
-        ElseIf lbTel7.Text = "6" And tb6.Text <> "1" And tb1.Text <> "6" And tb6.Text <> "" Then
+        ElseIf lbTel7.Text = "6" And tb6.Text <> "1" And tb6.Text <> "6" And tb6.Text <> "" Then
             tb6.BackColor = Color.SkyBlue
             tb6.Text = ""
             getal.Text = "16"
@@ -255,7 +255,7 @@ Partial Public Class twintigreeks
             tb7.BackColor = Color.LemonChiffon
             goed1.Visible = True
             goedx.Visible = True
-        ElseIf lbTel7.Text = "7" And tb7.Text <> "1" And tb1.Text <> "7" And tb7.Text <> "" Then
+        ElseIf lbTel7.Text = "7" And tb7.Text <> "1" And tb7.Text <> "7" And tb7.Text <> "" Then
             tb7.BackColor = Color.SkyBlue
             tb7.Text = ""
             getal.Text = "17"
@@ -270,7 +270,7 @@ Partial Public Class twintigreeks
             tb8.BackColor = Color.LemonChiffon
             goed2.Visible = True
             goedx.Visible = True
-        ElseIf lbTel7.Text = "8" And tb8.Text <> "1" And tb1.Text <> "9" And tb8.Text <> "" Then
+        ElseIf lbTel7.Text = "8" And tb8.Text <> "1" And tb8.Text <> "9" And tb8.Text <> "" Then
             tb8.BackColor = Color.SkyBlue
             tb8.Text = ""
             getal.Text = "19"
@@ -286,7 +286,7 @@ Partial Public Class twintigreeks
             tb9.BackColor = Color.LemonChiffon
             goed1.Visible = True
             goedx.Visible = True
-        ElseIf lbTel7.Text = "9" And tb9.Text <> "2" And tb10.Text <> "0" And tb9.Text <> "" Then
+        ElseIf lbTel7.Text = "9" And tb9.Text <> "2" And tb9.Text <> "0" And tb9.Text <> "" Then
             tb9.BackColor = Color.SkyBlue
             tb9.Text = ""
             getal.Text = "20"
@@ -318,7 +318,7 @@ Partial Public Class twintigreeks
             tb11.BackColor = Color.LemonChiffon
             goed1.Visible = True
             goedx.Visible = True
-        ElseIf lbTel7.Text = "11" And tb11.Text <> "1" And tb1.Text <> "8" And tb11.Text <> "" Then
+        ElseIf lbTel7.Text = "11" And tb11.Text <> "1" And tb11.Text <> "8" And tb11.Text <> "" Then
             tb11.BackColor = Color.SkyBlue
             tb11.Text = ""
             getal.Text = "18"
@@ -334,7 +334,7 @@ Partial Public Class twintigreeks
             tb12.BackColor = Color.LemonChiffon
             goed2.Visible = True
             goedx.Visible = True
-        ElseIf lbTel7.Text = "12" And tb12.Text <> "1" And tb1.Text <> "3" And tb12.Text <> "" Then
+        ElseIf lbTel7.Text = "12" And tb12.Text <> "1" And tb12.Text <> "3" And tb12.Text <> "" Then
             tb12.BackColor = Color.SkyBlue
             tb12.Text = ""
             getal.Text = "13"
@@ -349,7 +349,7 @@ Partial Public Class twintigreeks
             tb13.BackColor = Color.LemonChiffon
             goed1.Visible = True
             goedx.Visible = True
-        ElseIf lbTel7.Text = "13" And tb13.Text <> "1" And tb1.Text <> "4" And tb13.Text <> "" Then
+        ElseIf lbTel7.Text = "13" And tb13.Text <> "1" And tb13.Text <> "4" And tb13.Text <> "" Then
             tb13.BackColor = Color.SkyBlue
             tb13.Text = ""
             getal.Text = "14"
@@ -364,7 +364,7 @@ Partial Public Class twintigreeks
             tb14.BackColor = Color.LemonChiffon
             goed2.Visible = True
             goedx.Visible = True
-        ElseIf lbTel7.Text = "14" And tb14.Text <> "1" And tb1.Text <> "6" And tb14.Text <> "" Then
+        ElseIf lbTel7.Text = "14" And tb14.Text <> "1" And tb14.Text <> "6" And tb14.Text <> "" Then
             tb14.BackColor = Color.SkyBlue
             tb14.Text = ""
             getal.Text = "16"
@@ -380,7 +380,7 @@ Partial Public Class twintigreeks
             tb15.BackColor = Color.LemonChiffon
             goed1.Visible = True
             goedx.Visible = True
-        ElseIf lbTel7.Text = "15" And tb15.Text <> "1" And tb1.Text <> "7" And tb15.Text <> "" Then
+        ElseIf lbTel7.Text = "15" And tb15.Text <> "1" And tb15.Text <> "7" And tb15.Text <> "" Then
             tb15.BackColor = Color.SkyBlue
             tb15.Text = ""
             getal.Text = "17"
@@ -395,7 +395,7 @@ Partial Public Class twintigreeks
             tb16.BackColor = Color.LemonChiffon
             goed2.Visible = True
             goedx.Visible = True
-        ElseIf lbTel7.Text = "16" And tb16.Text <> "1" And tb1.Text <> "7" And tb16.Text <> "" Then
+        ElseIf lbTel7.Text = "16" And tb16.Text <> "1" And tb16.Text <> "7" And tb16.Text <> "" Then
             tb16.BackColor = Color.SkyBlue
             tb16.Text = ""
             getal.Text = "17"
@@ -410,7 +410,7 @@ Partial Public Class twintigreeks
             tb17.BackColor = Color.LemonChiffon
             goed1.Visible = True
             goedx.Visible = True
-        ElseIf lbTel7.Text = "17" And tb17.Text <> "1" And tb1.Text <> "9" And tb17.Text <> "" Then
+        ElseIf lbTel7.Text = "17" And tb17.Text <> "1" And tb17.Text <> "9" And tb17.Text <> "" Then
             tb17.BackColor = Color.SkyBlue
             tb17.Text = ""
             getal.Text = "19"
@@ -427,7 +427,7 @@ Partial Public Class twintigreeks
             tb18.BackColor = Color.LemonChiffon
             goed2.Visible = True
             goedx.Visible = True
-        ElseIf lbTel7.Text = "18" And tb18.Text <> "1" And tb1.Text <> "4" And tb18.Text <> "" Then
+        ElseIf lbTel7.Text = "18" And tb18.Text <> "1" And tb18.Text <> "4" And tb18.Text <> "" Then
             tb18.BackColor = Color.SkyBlue
             tb18.Text = ""
             getal.Text = "14"
@@ -442,7 +442,7 @@ Partial Public Class twintigreeks
             tb19.BackColor = Color.LemonChiffon
             goed1.Visible = True
             goedx.Visible = True
-        ElseIf lbTel7.Text = "19" And tb19.Text <> "1" And tb1.Text <> "5" And tb19.Text <> "" Then
+        ElseIf lbTel7.Text = "19" And tb19.Text <> "1" And tb19.Text <> "5" And tb19.Text <> "" Then
             tb19.BackColor = Color.SkyBlue
             tb19.Text = ""
             getal.Text = "15"
@@ -459,7 +459,7 @@ Partial Public Class twintigreeks
             tb20.BackColor = Color.LemonChiffon
             goed2.Visible = True
             goedx.Visible = True
-        ElseIf lbTel7.Text = "20" And tb20.Text <> "1" And tb1.Text <> "7" And tb20.Text <> "" Then
+        ElseIf lbTel7.Text = "20" And tb20.Text <> "1" And tb20.Text <> "7" And tb20.Text <> "" Then
             tb20.BackColor = Color.SkyBlue
             tb20.Text = ""
             getal.Text = "17"

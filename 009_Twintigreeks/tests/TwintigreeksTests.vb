@@ -215,7 +215,10 @@ Public Class TwintigreeksTests
         Assert.Equal("1", form.lbFout.Text)
         Dim antwoord = "16 18 18 15 17 16 17 19 20 20 18 13 14 16 17 17 19 14 15 17 15 16 17 16 18 19 12 13 15 16".Split(" "c)
         For i As Integer = 1 To 30
-            Zoek(form, "tb" & i).Text = antwoord(i - 1)
+            Dim vak = Zoek(form, "tb" & i)
+            vak.Text = antwoord(i - 1).Substring(1)  ' the units first are no wrong answer yet
+            Assert.Equal(antwoord(i - 1).Substring(1), vak.Text)
+            vak.Text = antwoord(i - 1)
             Tick(form.Timer100)
             Tick(form.Timer1500)
             If i < 30 Then Assert.Equal(Color.LightYellow, Zoek(form, "tb" & (i + 1)).BackColor)
