@@ -19,7 +19,7 @@ Partial Public Class twintigreeks
             ' visible.
             goed1.Visible = True
             goedx.Visible = True
-        ElseIf lbTel7.Text = "21" And tb21.Text <> "1" And tb1.Text <> "5" And tb21.Text <> "" Then
+        ElseIf lbTel7.Text = "21" And tb21.Text <> "1" And tb21.Text <> "5" And tb21.Text <> "" Then
             tb21.BackColor = Color.SkyBlue
             ' Setting Text raises TextChanged again inside this call. The empty text then matches
             ' neither branch, so nothing runs twice.
@@ -40,7 +40,7 @@ Partial Public Class twintigreeks
             tb22.BackColor = Color.LemonChiffon
             goed2.Visible = True
             goedx.Visible = True
-        ElseIf lbTel7.Text = "22" And tb22.Text <> "1" And tb1.Text <> "6" And tb22.Text <> "" Then
+        ElseIf lbTel7.Text = "22" And tb22.Text <> "1" And tb22.Text <> "6" And tb22.Text <> "" Then
             tb22.BackColor = Color.SkyBlue
             tb22.Text = ""
             getal.Text = "16"
@@ -57,7 +57,7 @@ Partial Public Class twintigreeks
             tb23.BackColor = Color.LemonChiffon
             goed1.Visible = True
             goedx.Visible = True
-        ElseIf lbTel7.Text = "23" And tb23.Text <> "1" And tb1.Text <> "7" And tb23.Text <> "" Then
+        ElseIf lbTel7.Text = "23" And tb23.Text <> "1" And tb23.Text <> "7" And tb23.Text <> "" Then
             tb23.BackColor = Color.SkyBlue
             tb23.Text = ""
             getal.Text = "17"
@@ -75,7 +75,7 @@ Partial Public Class twintigreeks
             tb24.BackColor = Color.LemonChiffon
             goed2.Visible = True
             goedx.Visible = True
-        ElseIf lbTel7.Text = "24" And tb24.Text <> "1" And tb1.Text <> "6" And tb24.Text <> "" Then
+        ElseIf lbTel7.Text = "24" And tb24.Text <> "1" And tb24.Text <> "6" And tb24.Text <> "" Then
             tb24.BackColor = Color.SkyBlue
             tb24.Text = ""
             getal.Text = "16"
@@ -92,7 +92,7 @@ Partial Public Class twintigreeks
             tb25.BackColor = Color.LemonChiffon
             goed1.Visible = True
             goedx.Visible = True
-        ElseIf lbTel7.Text = "25" And tb25.Text <> "1" And tb1.Text <> "8" And tb25.Text <> "" Then
+        ElseIf lbTel7.Text = "25" And tb25.Text <> "1" And tb25.Text <> "8" And tb25.Text <> "" Then
             tb25.BackColor = Color.SkyBlue
             tb25.Text = ""
             getal.Text = "18"
@@ -109,7 +109,7 @@ Partial Public Class twintigreeks
             tb26.BackColor = Color.LemonChiffon
             goed2.Visible = True
             goedx.Visible = True
-        ElseIf lbTel7.Text = "26" And tb26.Text <> "1" And tb1.Text <> "9" And tb26.Text <> "" Then
+        ElseIf lbTel7.Text = "26" And tb26.Text <> "1" And tb26.Text <> "9" And tb26.Text <> "" Then
             tb26.BackColor = Color.SkyBlue
             tb26.Text = ""
             getal.Text = "19"
@@ -126,7 +126,7 @@ Partial Public Class twintigreeks
             tb27.BackColor = Color.LemonChiffon
             goed1.Visible = True
             goedx.Visible = True
-        ElseIf lbTel7.Text = "27" And tb27.Text <> "1" And tb1.Text <> "2" And tb27.Text <> "" Then
+        ElseIf lbTel7.Text = "27" And tb27.Text <> "1" And tb27.Text <> "2" And tb27.Text <> "" Then
             tb27.BackColor = Color.SkyBlue
             tb27.Text = ""
             getal.Text = "12"
@@ -143,7 +143,7 @@ Partial Public Class twintigreeks
             tb28.BackColor = Color.LemonChiffon
             goed2.Visible = True
             goedx.Visible = True
-        ElseIf lbTel7.Text = "28" And tb28.Text <> "1" And tb1.Text <> "3" And tb28.Text <> "" Then
+        ElseIf lbTel7.Text = "28" And tb28.Text <> "1" And tb28.Text <> "3" And tb28.Text <> "" Then
             tb28.BackColor = Color.SkyBlue
             tb28.Text = ""
             getal.Text = "13"
@@ -160,7 +160,7 @@ Partial Public Class twintigreeks
             tb29.BackColor = Color.LemonChiffon
             goed1.Visible = True
             goedx.Visible = True
-        ElseIf lbTel7.Text = "29" And tb29.Text <> "1" And tb1.Text <> "5" And tb29.Text <> "" Then
+        ElseIf lbTel7.Text = "29" And tb29.Text <> "1" And tb29.Text <> "5" And tb29.Text <> "" Then
             tb29.BackColor = Color.SkyBlue
             tb29.Text = ""
             getal.Text = "15"
@@ -179,7 +179,7 @@ Partial Public Class twintigreeks
             tb30.BackColor = Color.LemonChiffon
             goed2.Visible = True
             goedx.Visible = True
-        ElseIf lbTel7.Text = "30" And tb30.Text <> "1" And tb1.Text <> "6" And tb30.Text <> "" Then
+        ElseIf lbTel7.Text = "30" And tb30.Text <> "1" And tb30.Text <> "6" And tb30.Text <> "" Then
             tb30.BackColor = Color.SkyBlue
             tb30.Text = ""
             getal.Text = "16"
@@ -194,9 +194,9 @@ Partial Public Class twintigreeks
     ''' on to the next box's step.
     ''' </summary>
     Private Sub tb1a_TextChanged(sender As System.Object, e As System.EventArgs) Handles tb1a.TextChanged
-        ' Any edit first resets the colour. The correct branch then overrides it with
-        ' LemonChiffon.
-        tb1a.BackColor = Color.LightYellow
+        ' Any edit that leaves text in the box first resets the colour. The correct branch then
+        ' overrides it with LemonChiffon.
+        If tb1a.Text <> "" Then tb1a.BackColor = Color.LightYellow
         Dim kleur As System.Drawing.Color
         If lbTel8.Text = "1" And tb1a.Text = "12" Then
             lbTel8.Text = "2"
@@ -206,8 +206,8 @@ Partial Public Class twintigreeks
         ElseIf lbTel8.Text = "1" And tb1a.Text <> "1" And tb1a.Text <> "2" And tb1a.Text <> "" Then
             tb1a.BackColor = Color.SkyBlue
 
-            ' Clearing the box raises this handler again, and its first line sets LightYellow. The
-            ' SkyBlue set just above is therefore replaced before the box is seen.
+            ' Clearing the box raises this handler again, but its first line skips the reset for an
+            ' empty box. The SkyBlue set just above therefore stays visible.
             tb1a.Text = ""
             getal.Text = "12"
             fout1.Visible = True
@@ -256,7 +256,7 @@ Partial Public Class twintigreeks
     ''' hands over to tb3a.
     ''' </summary>
     Private Sub tb2a_TextChanged(sender As System.Object, e As System.EventArgs) Handles tb2a.TextChanged
-        tb2a.BackColor = Color.LightYellow
+        If tb2a.Text <> "" Then tb2a.BackColor = Color.LightYellow
         Dim kleur As System.Drawing.Color
         If lbTel8.Text = "2" And tb2a.Text = "14" Then
             lbTel8.Text = "3"
@@ -313,7 +313,7 @@ Partial Public Class twintigreeks
     ''' tb3a is live at steps 3, 13, 23 and 33 and expects 16, 15, 13 and 18.
     ''' </summary>
     Private Sub tb3a_TextChanged(sender As System.Object, e As System.EventArgs) Handles tb3a.TextChanged
-        tb3a.BackColor = Color.LightYellow
+        If tb3a.Text <> "" Then tb3a.BackColor = Color.LightYellow
         Dim kleur As System.Drawing.Color
         If lbTel8.Text = "3" And tb3a.Text = "16" Then
             lbTel8.Text = "4"
@@ -370,7 +370,7 @@ Partial Public Class twintigreeks
     ''' tb4a is live only at steps 4 and 14 and expects 18 and 13.
     ''' </summary>
     Private Sub tb4a_TextChanged(sender As System.Object, e As System.EventArgs) Handles tb4a.TextChanged
-        tb4a.BackColor = Color.LightYellow
+        If tb4a.Text <> "" Then tb4a.BackColor = Color.LightYellow
         Dim kleur As System.Drawing.Color
         If lbTel8.Text = "4" And tb4a.Text = "18" Then
             lbTel8.Text = "5"
@@ -403,7 +403,7 @@ Partial Public Class twintigreeks
     ''' tb5a is live only at step 15. A correct "11" moves lbTel8 to 16.
     ''' </summary>
     Private Sub tb5a_TextChanged(sender As System.Object, e As System.EventArgs) Handles tb5a.TextChanged
-        tb5a.BackColor = Color.LightYellow
+        If tb5a.Text <> "" Then tb5a.BackColor = Color.LightYellow
         Dim kleur As System.Drawing.Color
         ' Both digits of 11 are "1", so only a lone "1" is left without being taken as wrong.
         If lbTel8.Text = "15" And tb5a.Text = "11" Then
