@@ -11,7 +11,7 @@ Partial Public Class twintigreeks
     Private Sub tb6a_TextChanged(sender As Object, e As EventArgs) Handles tb6a.TextChanged
         ' LightYellow marks a box being typed in. A correct answer turns it LemonChiffon and a
         ' wrong one SkyBlue.
-        tb6a.BackColor = Color.LightYellow
+        If tb6a.Text <> "" Then tb6a.BackColor = Color.LightYellow
         ' Comparisons are exact string matches. A leading zero, a space or any other text for the
         ' step or the answer falls through to the next branch.
         If lbTel8.Text = "5" And tb6a.Text = "11" Then
@@ -76,7 +76,7 @@ Partial Public Class twintigreeks
     ''' tb6a.
     ''' </summary>
     Private Sub tb7a_TextChanged(sender As Object, e As EventArgs) Handles tb7a.TextChanged
-        tb7a.BackColor = Color.LightYellow
+        If tb7a.Text <> "" Then tb7a.BackColor = Color.LightYellow
         If lbTel8.Text = "6" And tb7a.Text = "13" Then
             lbTel8.Text = "7"
             tb7a.BackColor = Color.LemonChiffon
@@ -134,7 +134,7 @@ Partial Public Class twintigreeks
     ''' Third box. It answers at steps 7, 18 and 36.
     ''' </summary>
     Private Sub tb8a_TextChanged(sender As Object, e As EventArgs) Handles tb8a.TextChanged
-        tb8a.BackColor = Color.LightYellow
+        If tb8a.Text <> "" Then tb8a.BackColor = Color.LightYellow
         If lbTel8.Text = "7" And tb8a.Text = "15" Then
             lbTel8.Text = "8"
             tb8a.BackColor = Color.LemonChiffon
@@ -179,7 +179,7 @@ Partial Public Class twintigreeks
     ''' Fourth box. It answers only at steps 8 and 19.
     ''' </summary>
     Private Sub tb9a_TextChanged(sender As Object, e As EventArgs) Handles tb9a.TextChanged
-        tb9a.BackColor = Color.LightYellow
+        If tb9a.Text <> "" Then tb9a.BackColor = Color.LightYellow
         If lbTel8.Text = "8" And tb9a.Text = "17" Then
             lbTel8.Text = "9"
             tb9a.BackColor = Color.LemonChiffon
@@ -210,7 +210,7 @@ Partial Public Class twintigreeks
     ''' Fifth box. It answers at steps 9 and 20, each time ending a run of five boxes.
     ''' </summary>
     Private Sub tb10a_TextChanged(sender As Object, e As EventArgs) Handles tb10a.TextChanged
-        tb10a.BackColor = Color.LightYellow
+        If tb10a.Text <> "" Then tb10a.BackColor = Color.LightYellow
         If lbTel8.Text = "9" And tb10a.Text = "19" Then
             ' The step jumps from 9 to 11. None of these handlers tests for 11, so typing has no
             ' effect until the counter reaches 16.
