@@ -403,7 +403,7 @@ Partial Public Class twintigreeks
         ElseIf lbTel8.Text = "100" Then
             Call resultaat_invoegen("8-TWINTIGREEKS -- stijgend en dalend getallen vinden op een getallenas", tbFam.Text, tbNaam.Text, Goed, Fout, voldoende.Text, tijd.Text, tempo.Text)
         ElseIf lbTel9.Text = "100" Then
-            Call resultaat_invoegen("8-TWINTIGREEKS -- Bij een gegeven getal het aantal T of E invullen", tbFam.Text, tbNaam.Text, Goed, Fout, voldoende.Text, tijd.Text, tempo.Text)
+            Call resultaat_invoegen("9-TWINTIGREEKS -- Bij een gegeven getal het aantal T of E invullen", tbFam.Text, tbNaam.Text, Goed, Fout, voldoende.Text, tijd.Text, tempo.Text)
         End If
         '############################ aangepast beeldscherm naargelang van juistheid van antwoorden
         If lbTel1.Text = "81" And Totaal = "80" And op = "80" Then

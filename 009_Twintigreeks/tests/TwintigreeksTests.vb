@@ -266,7 +266,7 @@ Public Class TwintigreeksTests
                    Return CStr(If(r Mod 2 = 0, getal \ 10, getal Mod 10))
                End Function)
         Assert.Equal("100", form.lbTel9.Text)
-        AssertResult("8-TWINTIGREEKS -- Bij een gegeven getal", 40, 1, "+")
+        AssertResult("9-TWINTIGREEKS -- Bij een gegeven getal", 40, 1, "+")
         form.Close()
     End Sub
 
