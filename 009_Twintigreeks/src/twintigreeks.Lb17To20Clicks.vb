@@ -409,7 +409,7 @@ Partial Public Class twintigreeks
             goedx.Visible = True
         ElseIf lbTel2.Text = "37" Then
             lbTel2.Text = "38"
-            lb17a.Text = "--"
+            lb17a.Text = "---"
             goed1a.Visible = True
             goedx.Visible = True
         ElseIf lbTel2.Text = "39" Then
