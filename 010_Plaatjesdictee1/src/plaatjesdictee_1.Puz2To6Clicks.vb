@@ -398,10 +398,6 @@ Partial Public Class plaatjesdictee_1
             lbTel2.Text = "184"
             puz3a.Text = "a"
             fout0.Visible = False
-        ElseIf lbTel2.Text = "193" Then
-            lbTel2.Text = "194"
-            puz3a.Text = "h"
-            fout0.Visible = False
         ElseIf lbTel2.Text = "44" Then
             lbTel2.Text = "45"
             puz4a.Text = "i"
@@ -682,17 +678,11 @@ Partial Public Class plaatjesdictee_1
     End Sub
 
     ''' <summary>
-    ''' Handles the puz6 answer button. Only two lbTel2 steps are listed, so nearly every click here
+    ''' Handles the puz6 answer button. Only one lbTel2 step is listed, so nearly every click here
     ''' takes the Else branch.
     ''' </summary>
     Private Sub puz6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles puz6.Click
-        ' lbTel2 "1" is also listed in puz2. Whichever of the two buttons is clicked first moves
-        ' the counter to "2", and the other then no longer matches this step.
-        If lbTel2.Text = "1" Then
-            lbTel2.Text = "2"
-            puz1a.Text = ""
-            fout0.Visible = False
-        ElseIf lbTel2.Text = "192" Then
+        If lbTel2.Text = "192" Then
             lbTel2.Text = "193"
             puz2a.Text = "c"
             fout0.Visible = False

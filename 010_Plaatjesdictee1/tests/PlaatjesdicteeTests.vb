@@ -188,6 +188,29 @@ Public Class PlaatjesdicteeTests
     End Sub
 
     <Fact>
+    Public Sub OnlyTheTileWithTheNextLetterCountsAsRight()
+        Dim form = Begin(Of Plaatjesdictee_1.plaatjesdictee_1)()
+        Click(form.mn2)
+        Tick(form.Timer100)
+        For w As Integer = 0 To 19
+            For Each letter In Letters(Woorden2(w))
+                For n As Integer = 1 To 6
+                    Dim puz = form.Panel1b.Controls("puz" & n)
+                    Dim stap = form.lbTel2.Text
+                    If puz.Text <> letter Then Click(puz)
+                    Assert.Equal(stap, form.lbTel2.Text)
+                Next
+                Click(Tegel(form, letter, True))
+                Tick(form.Timer100)
+            Next
+            Tick(form.Timer2000)
+            Click(form.btOef)
+        Next
+        Assert.True(form.evaluatiepanel.Visible)
+        form.Close()
+    End Sub
+
+    <Fact>
     Public Sub ExerciseTwoWithTwoMistakesIsProud()
         Dim form = Begin(Of Plaatjesdictee_1.plaatjesdictee_1)()
         Click(form.mn2)
