@@ -889,9 +889,10 @@ Partial Public Class plus_tot_20_zb
             fout1b.Visible = True
             fout1c.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
-        ' This runs after every branch, the wrong path included, so with aan visible the same
-        ' sound file is set on a wrong click too. Here aan being visible acts as the sound-on
+        ' This runs after every matching branch; the wrong path leaves the method before it.
+        ' Here aan being visible acts as the sound-on
         ' switch.
         If aan.Visible = True Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed2.wav"

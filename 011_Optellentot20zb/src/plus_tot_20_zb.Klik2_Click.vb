@@ -417,10 +417,11 @@ Partial Public Class plus_tot_20_zb
             fout1b.Visible = True
             fout1c.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
 
-        ' This runs after every branch, including the wrong-answer and hint branches, so the same
-        ' sound plays whatever happened. The visibility of aan serves as the sound switch.
+        ' This runs after every branch but the wrong-answer one, hint branches included, so the
+        ' same sound plays on each of them. The visibility of aan serves as the sound switch.
         If aan.Visible = True Then audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed2.wav"
     End Sub
 

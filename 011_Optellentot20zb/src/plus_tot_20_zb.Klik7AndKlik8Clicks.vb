@@ -469,10 +469,11 @@ Partial Public Class plus_tot_20_zb
             ' A click that matches no state shows all four wrong marks and changes no counter, so
             ' the pupil stays on the same step. These marks are not hidden again here.
             fout1a.Visible = True : fout1b.Visible = True : fout1c.Visible = True : foutx.Visible = True
+            Exit Sub
 
         End If
 
-        ' This runs after every branch, the wrong-answer branch included, so whenever aan is
+        ' This runs after every branch but the wrong-answer one, so whenever aan is
         ' visible the same sound file is set. Assigning URL loads the file into the Windows Media
         ' Player control, which plays it when its autoStart setting is on. The path is absolute,
         ' so the file must exist at exactly that location.
@@ -795,6 +796,7 @@ Partial Public Class plus_tot_20_zb
 
         Else
             fout1a.Visible = True : fout1b.Visible = True : fout1c.Visible = True : foutx.Visible = True
+            Exit Sub
         End If
 
         If aan.Visible = True Then

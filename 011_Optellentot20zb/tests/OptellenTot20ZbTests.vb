@@ -233,6 +233,14 @@ Public Class OptellenTot20ZbTests
     <Fact>
     Public Sub SoundOffStopsTheCorrectionSound()
         Start()
+        f.Timer100.Stop() ' only the test's own ticks, so each key's own sound is seen
+        For Each k In {f.Klik2, f.Klik3, f.Klik4, f.Klik5, f.Klik6, f.Klik7, f.Klik8, f.Klik9, f.Klik1}
+            If k Is f.Klik1 Then Play("1")
+            f.audio.URL = ""
+            Click(k) ' a wrong key loads no right-answer sound
+            Assert.Equal("", f.audio.URL)
+        Next
+        f.Timer100.Start()
         Play("0")
         Assert.Equal("C:\Cyrono-cd\Geluiden\Media\fout2.wav", f.audio.URL)
         Click(f.btAan)
