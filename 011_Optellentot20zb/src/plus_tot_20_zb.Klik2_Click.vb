@@ -411,7 +411,7 @@ Partial Public Class plus_tot_20_zb
         ElseIf lbTel5.Text = "202" Then
             lbTel5.Text = "203"
             term3a2.Text = "2"
-            goed2c.Visible = False
+            goed2c.Visible = True
         Else
             fout1a.Visible = True
             fout1b.Visible = True
