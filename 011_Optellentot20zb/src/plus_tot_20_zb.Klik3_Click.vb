@@ -512,9 +512,10 @@ Partial Public Class plus_tot_20_zb
             fout1b.Visible = True
             fout1c.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
-        ' This line runs after every branch, including the error branch, so goed2.wav is set
-        ' whenever aan is visible. The visibility of aan is the only switch for sound here. The
+        ' This line runs after every branch except the error branch, so goed2.wav is set
+        ' whenever a code matched and aan is visible. The visibility of aan is the only switch for sound here. The
         ' path is fixed and absolute.
         If aan.Visible = True Then audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed2.wav"
     End Sub
