@@ -486,11 +486,12 @@ Partial Public Class plus_tot_20_zb
             fout1b.Visible = True
             fout1c.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
 
-        ' A visible aan picture acts as the sound-on switch. This check runs after every branch,
-        ' including wrong answers and hints, so the same sound file is set on each click while
-        ' sound is on.
+        ' A visible aan picture acts as the sound-on switch. This check runs after every branch
+        ' except wrong answers, including hints, so the same sound file is set on each such click
+        ' while sound is on.
         If aan.Visible = True Then
             ' The path is absolute, so the sound depends on that file being present at that
             ' location on the machine.
