@@ -564,11 +564,12 @@ Partial Public Class plus_tot_20_zb
             fout1b.Visible = True
             fout1c.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
 
         If aan.Visible = True Then
-            ' This runs after every branch, the Else included, and is gated only on aan being
-            ' visible. Setting URL on the Windows Media Player control loads the file, and with
+            ' This runs after every branch but the Else, hints included, and is gated only on
+            ' aan being visible. Setting URL on the Windows Media Player control loads the file, and with
             ' the control's default autoStart it starts playing straight away.
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed2.wav"
         End If
