@@ -8,6 +8,7 @@ Partial Public Class plus_tot_20_zb
     ''' value shadows every lbTel2 to lbTel6 case for that click.
     ''' </summary>
     Private Sub Klik6_Click(sender As Object, e As EventArgs) Handles Klik6.Click
+        Dim isFout As Boolean = False
 
         If lbTel1.Text = "52" Then
             lbTel1.Text = "53"
@@ -381,15 +382,16 @@ Partial Public Class plus_tot_20_zb
             goedx.Visible = True
 
         Else
+            isFout = True
             fout1a.Visible = True
             fout1b.Visible = True
             fout1c.Visible = True
             foutx.Visible = True
         End If
 
-        ' Runs after every click, right or wrong. The visibility of aan is what switches sound on.
+        ' Runs after every click that is not wrong. The visibility of aan is what switches sound on.
         ' The file path is absolute, so the sound depends on that folder existing on the machine.
-        If aan.Visible = True Then
+        If aan.Visible = True And Not isFout Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed2.wav"
         End If
     End Sub
