@@ -366,9 +366,10 @@ Partial Public Class plus_tot_20_zb
             fout1b.Visible = True
             fout1c.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
-        ' The sound depends only on aan being visible, which btAan and btUit toggle. It runs after
-        ' both the right and the wrong branch, and it uses an absolute path.
+        ' The sound depends only on aan being visible, which btAan and btUit toggle. It runs only
+        ' after a right branch, and it uses an absolute path.
         If aan.Visible = True Then audio.URL = ("C:\Cyrono-cd\Geluiden\Media\goed2.wav")
     End Sub
 
