@@ -842,7 +842,7 @@ Partial Public Class plus_tot_20_zb
                 goed2b.Visible And lbTel3.Text = "40" Or
                 goed2b.Visible And lbTel3.Text = "50" Then
             termT2a1.Text = "1"
-            raad1.Text = "Fantastisch, " & tbNaam.Text & " !"
+            raad3.Text = "Fantastisch, " & tbNaam.Text & " !"
 
         ElseIf goed1b.Visible And lbTel4.Text = "2" Or
             goed1b.Visible And lbTel4.Text = "12" Or
