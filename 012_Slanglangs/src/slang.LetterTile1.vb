@@ -500,6 +500,7 @@ Partial Public Class slang
             lbTel4.Text = "120"
             puz3c.Text = "r"
             fout1.Visible = False
+            raad3.Visible = False
         ElseIf lbTel5.Text = "17" Then
             lbTel5.Text = "18"
             puz2a.Text = "p"
