@@ -508,11 +508,12 @@ Partial Public Class min_tot_20_zb
                 fout1b.Visible = True
                 fout1c.Visible = True
                 foutx.Visible = True
+                Exit Sub
             End If
         End If
 
-        ' This block sits outside the chain, so it runs after every click, whichever branch was
-        ' taken. The visibility of aan is the only sound switch checked here.
+        ' This block sits outside the chain, so it runs after every click that matched a branch,
+        ' whichever branch was taken. The visibility of aan is the only sound switch checked here.
         If aan.Visible = True Then
             ' The path is absolute, so the sound file must exist at exactly this location on the
             ' machine. Assigning URL loads the file into the player, and playback then depends on
