@@ -486,8 +486,9 @@ Partial Public Class min_tot_20_zb
             fout1b.Visible = True
             fout1c.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
-        ' This runs after every click, correct or not. The visibility of aan is the sound-on
+        ' This runs after every correct click. The visibility of aan is the sound-on
         ' switch. The file path is absolute, so the sound plays only where that file exists.
         If aan.Visible = True Then audio.URL = ("C:\Cyrono-cd\Geluiden\Media\goed2.wav")
     End Sub
