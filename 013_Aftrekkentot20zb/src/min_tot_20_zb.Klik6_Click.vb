@@ -240,9 +240,10 @@ Partial Public Class min_tot_20_zb
         ElseIf lbTel7.Text = "29+" Then
             lbTel7.Text = "30" : verschil2c.Text = "6" : v29.Text = "16" : goed2c.Visible = True : goedx.Visible = True
 
-        Else : fout1a.Visible = True : fout1b.Visible = True : fout1c.Visible = True : foutx.Visible = True
+        Else : fout1a.Visible = True : fout1b.Visible = True : fout1c.Visible = True : foutx.Visible = True : Exit Sub
         End If
-        ' This line runs after the whole chain, so it fires on both a right and a wrong press. The
+        ' This line runs after the whole chain, and only on a right press, since a wrong press
+        ' leaves the sub early. The
         ' visibility of aan acts as the sound switch: when aan is hidden, no sound is loaded.
         If aan.Visible = True Then audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed2.wav"
     End Sub
