@@ -261,6 +261,7 @@ Partial Public Class min_tot_20_zb
             fout1b.Visible = True
             fout1c.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         ' The Visible flag of aan acts as the sound switch, toggled by btAan_Click and
         ' btUit_Click. With the player's default autoStart setting, assigning URL starts playing
