@@ -365,12 +365,11 @@ Partial Public Class min_tot_20_zb
         '/////////////////////////////////////////////////////////////////////////////////////////////////////////////////////////////////////
 
         If lbTel7.Text = "42" And Val(lbTijd1.Text) > 300 Then
-            ' Only series 7 is timed. A value above 300 gives "-" and below 300 gives "+". At
-            ' exactly 300 neither branch runs, so tempo stays "0" and lbTijd1 keeps its text.
+            ' Only series 7 is timed. A value above 300 gives "-" and 300 or below gives "+".
             tempo.Text = "-"
             ' Chrono replaces the label text and is what gets stored for series 7.
             lbTijd1.Text = CStr(Chrono)
-        ElseIf lbTel7.Text = "42" And Val(lbTijd1.Text) < 300 Then
+        ElseIf lbTel7.Text = "42" And Val(lbTijd1.Text) <= 300 Then
             tempo.Text = "+"
             lbTijd1.Text = CStr(Chrono)
         End If

@@ -182,6 +182,8 @@ Public Class AftrekkenTests
         Antwoord(form, "12")
         Assert.Equal("12", form.v1.Text)
         Assert.Equal("14 - 2", form.oefx.Text)
+        form.tChrono.Interval = 3600000 ' only the test's own tick counts
+        Chrono = 299 ' the next second is the last one that still counts as quick
         Tick(form.tChrono)
         Assert.True(form.lbTijd1.Visible)
         Assert.Equal(CStr(Chrono), form.lbTijd1.Text)
@@ -195,6 +197,7 @@ Public Class AftrekkenTests
         Assert.StartsWith("7-AFTREKKEN TOT 20 ZB", CStr(row("proef")))
         Assert.Equal(40L, CLng(row("goed")))
         Assert.Equal(CLng(Chrono), CLng(row("tijd")))
+        Assert.Equal(300L, CLng(row("tijd")))
         Assert.Equal("+", CStr(row("tempo")))
         form.Close()
     End Sub
