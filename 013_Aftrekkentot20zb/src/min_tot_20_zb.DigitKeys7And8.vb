@@ -430,9 +430,10 @@ Partial Public Class min_tot_20_zb
             fout1b.Visible = True
             fout1c.Visible = True
             foutx.Visible = True
+            Exit Sub
 
         End If
-        ' Runs after the correct and the error branch alike, so every press sets the same sound
+        ' Runs after a correct branch only, so every right press sets the same sound
         ' while aan is visible. Assigning URL to the Windows Media Player control loads the file,
         ' and with the default autoStart setting playback begins at once.
         If aan.Visible = True Then
@@ -692,9 +693,10 @@ Partial Public Class min_tot_20_zb
             fout1b.Visible = True
             fout1c.Visible = True
             foutx.Visible = True
+            Exit Sub
 
         End If
-        ' Same sound for correct and wrong presses while aan is visible.
+        ' Same sound for every correct press while aan is visible.
         If aan.Visible = True Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed2.wav"
         End If

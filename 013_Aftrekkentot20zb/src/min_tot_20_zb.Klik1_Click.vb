@@ -884,9 +884,10 @@ Partial Public Class min_tot_20_zb
             fout1b.Visible = True
             fout1c.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
 
-        ' This check runs after the whole chain, whichever branch ran, the error branch included.
+        ' This check runs after the whole chain, for every branch except the error branch.
         ' The visibility of aan is what switches the sound.
         If aan.Visible = True Then
             ' Assigning URL loads the file. Windows Media Player then starts playing it when its

@@ -828,8 +828,9 @@ Partial Public Class min_tot_20_zb
             fout1b.Visible = True
             fout1c.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
-        ' This runs after every outcome, the error branch included. When aan is hidden nothing is
+        ' This runs after every outcome but the error branch. When aan is hidden nothing is
         ' played. The path is absolute, so the sound needs that file at exactly that location on
         ' the machine.
         If aan.Visible = True Then

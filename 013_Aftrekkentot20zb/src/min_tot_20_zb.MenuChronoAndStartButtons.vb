@@ -89,6 +89,7 @@ Partial Public Class min_tot_20_zb
             fout1b.Visible = True
             fout1c.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible = True Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed2.wav"

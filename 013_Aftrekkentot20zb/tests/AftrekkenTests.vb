@@ -261,6 +261,14 @@ Public Class AftrekkenTests
     <Fact>
     Public Sub SoundCanBeSwitchedOffAndOn()
         Dim form = Start()
+        form.Timer100.Stop() ' only the test's own ticks, so each key's own sound is seen
+        For Each k As Char In "2345678901"
+            If k = "1"c Then Antwoord(form, "1")
+            form.audio.URL = ""
+            Click(form.Klik.Controls("Klik" & k)) ' a wrong key loads no right-answer sound
+            Assert.Equal("", form.audio.URL & "")
+        Next
+        form.Timer100.Start()
         Click(form.btAan)
         Assert.False(form.aan.Visible)
         Assert.True(form.btUit.Visible)
