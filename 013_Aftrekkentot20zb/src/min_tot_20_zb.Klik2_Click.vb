@@ -663,10 +663,11 @@ Partial Public Class min_tot_20_zb
             fout1b.Visible = True
             fout1c.Visible = True
             foutx.Visible = True
+            Exit Sub
 
         End If
 
-        ' Runs after every click, whichever branch ran, including the error branch. Setting URL
+        ' Runs after every click whose answer matched a listed step; the error branch exits first. Setting URL
         ' loads the file, and with the player's default autoStart it starts playing at once. The
         ' path is a fixed absolute path.
         If aan.Visible = True Then
