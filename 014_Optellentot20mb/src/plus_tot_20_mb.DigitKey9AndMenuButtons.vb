@@ -7,6 +7,7 @@ Partial Public Class plus_tot_20_mb
     ''' writes the next code, so the following click falls into a different branch.
     ''' </summary>
     Private Sub Klik9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik9.Click
+        Dim oudeTellers As String = TellersStand()
 
         If lbTel1.Text = "11" Then
             lbTel1.Text = "12"
@@ -165,9 +166,9 @@ Partial Public Class plus_tot_20_mb
             fout1c.Visible = True
             foutx.Visible = True
         End If
-        ' This runs after every branch, including hints and wrong answers. Sound is on while the
-        ' picture aan is visible: btUit shows it and btAan hides it.
-        If aan.Visible = True Then
+        ' This runs only when a step code moved on, so never after hints and wrong answers. Sound
+        ' is on while the picture aan is visible: btUit shows it and btAan hides it.
+        If aan.Visible = True AndAlso TellersStand() <> oudeTellers Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed2.wav"
 
         End If

@@ -8,6 +8,7 @@ Partial Public Class plus_tot_20_mb
     ''' matches.
     ''' </summary>
     Private Sub Klik7_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Klik7.Click
+        Dim oudeTellers As String = TellersStand()
         If lbTel1.Text = "41" Then
             lbTel1.Text = "42"
             lbTerm1.Text = "7"
@@ -287,10 +288,10 @@ Partial Public Class plus_tot_20_mb
             fout1c.Visible = True
             foutx.Visible = True
         End If
-        ' Runs after right and wrong answers alike and plays the same file. aan being visible is
+        ' Runs only when a counter moved on, so only after a right answer. aan being visible is
         ' the sound-on switch. The path is absolute, so the file must be at that location on the
         ' machine.
-        If aan.Visible = True Then
+        If aan.Visible = True AndAlso TellersStand() <> oudeTellers Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed2.wav"
         End If
     End Sub
@@ -300,6 +301,7 @@ Partial Public Class plus_tot_20_mb
     ''' step with Klik7's, except at codes where 8 is the right answer.
     ''' </summary>
     Private Sub Klik8_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Klik8.Click
+        Dim oudeTellers As String = TellersStand()
         If lbTel1.Text = "1" Then
             lbTel1.Text = "2"
             lbTerm1.Text = "8"
@@ -546,8 +548,8 @@ Partial Public Class plus_tot_20_mb
             fout1c.Visible = True
             foutx.Visible = True
         End If
-        ' Same sound rule as in Klik7. It plays after any press while sound is on.
-        If aan.Visible = True Then
+        ' Same sound rule as in Klik7. It plays after a right press while sound is on.
+        If aan.Visible = True AndAlso TellersStand() <> oudeTellers Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed2.wav"
         End If
     End Sub

@@ -7,6 +7,7 @@ Partial Public Class plus_tot_20_mb
     ''' and usually moves the counter on. One click never handles more than one step.
     ''' </summary>
     Private Sub Klik2_Click(sender As Object, e As EventArgs) Handles Klik2.Click
+        Dim oudeTellers As String = TellersStand()
         ' The counters are tested in order, lbTel1 first and lbTel6 last. A later counter's branch
         ' runs only when no earlier counter holds a listed value, so a new value added here can
         ' take clicks meant for another section. Matching is on the exact label text, so "03" or "
@@ -597,9 +598,9 @@ Partial Public Class plus_tot_20_mb
         End If
         '####################################################################################
 
-        If aan.Visible = True Then
-            ' This runs after every branch, both correct and wrong, because it sits outside the If
-            ' chain. Sound plays only while the aan control is visible.
+        If aan.Visible = True AndAlso TellersStand() <> oudeTellers Then
+            ' This runs only when a counter moved on, so only after a right answer. Sound plays
+            ' only while the aan control is visible.
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed2.wav"
         End If
     End Sub

@@ -9,6 +9,7 @@ Partial Public Class plus_tot_20_mb
     ''' counter hides the later ones.
     ''' </summary>
     Private Sub Klik4_Click(sender As System.Object, e As System.EventArgs) Handles Klik4.Click
+        Dim oudeTellers As String = TellersStand()
 
         'vraag 4a
         If lbTel1.Text = "72" Then 'start som 72 + 1
@@ -432,10 +433,10 @@ Partial Public Class plus_tot_20_mb
 
         End If
 
-        ' This runs after every branch, whether the step was right, hinted or wrong; the only
-        ' condition is that aan is visible. Assigning URL makes the player load the file and, with
-        ' its default autoStart, play it. The path is absolute.
-        If aan.Visible = True Then
+        ' This runs only when a counter moved on, so only after a right step, and only while aan
+        ' is visible. Assigning URL makes the player load the file and, with its default
+        ' autoStart, play it. The path is absolute.
+        If aan.Visible = True AndAlso TellersStand() <> oudeTellers Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed2.wav"
         End If
     End Sub

@@ -7,6 +7,7 @@ Partial Public Class plus_tot_20_mb
     ''' earlier one matches none of its values. Each click moves at most one counter on.
     ''' </summary>
     Private Sub Klik6_Click(sender As System.Object, e As System.EventArgs) Handles Klik6.Click
+        Dim oudeTellers As String = TellersStand()
         If lbTel1.Text = "21" Then
             lbTel1.Text = "22"
             lbTerm1.Text = "6"
@@ -275,12 +276,16 @@ Partial Public Class plus_tot_20_mb
             foutx.Visible = True
         End If
 
-        ' Runs after every branch, right or wrong, so goed2.wav plays on every pick while aan is
-        ' visible.
-        If aan.Visible = True Then
+        ' Runs after every branch, but goed2.wav plays only when a counter moved on, so only on a
+        ' right pick while aan is visible.
+        If aan.Visible = True AndAlso TellersStand() <> oudeTellers Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed2.wav"
         End If
 
     End Sub
+
+    Private Function TellersStand() As String
+        Return lbTel1.Text & "|" & lbTel2.Text & "|" & lbTel3.Text & "|" & lbTel4.Text & "|" & lbTel5.Text & "|" & lbTel6.Text
+    End Function
 
 End Class

@@ -272,9 +272,14 @@ Public Class OptellenTot20MbTests
         Assert.NotEqual("C:\Cyrono-cd\Geluiden\Media\fout2.wav", f.audio.URL)
         Click(f.btUit)
         Assert.True(f.aan.Visible)
-        Click(Knop(f, 3))
-        Tick(f.Timer100)
-        Assert.Equal("C:\Cyrono-cd\Geluiden\Media\fout2.wav", f.audio.URL)
+        For Each n In {1, 2, 3, 4, 5, 6, 7, 9, 10}
+            Click(Knop(f, n))
+            Assert.NotEqual("C:\Cyrono-cd\Geluiden\Media\goed2.wav", f.audio.URL)
+            Tick(f.Timer100)
+            Assert.Equal("C:\Cyrono-cd\Geluiden\Media\fout2.wav", f.audio.URL)
+        Next
+        Click(Knop(f, 8))
+        Assert.Equal("C:\Cyrono-cd\Geluiden\Media\goed2.wav", f.audio.URL)
         f.Close()
     End Sub
 
