@@ -234,11 +234,6 @@ Partial Public Class plus_tot_20_mb
             goed3b.Visible = True
             goedx.Visible = True
 
-        ElseIf lbTel5.Text = "71" Then
-            lbTel5.Text = "72"
-            lbStap2.Text = "6"
-            goed1c.Visible = True
-
         ElseIf lbTel5.Text = "97" Then
             lbTel5.Text = "98"
             lbStap4.Text = "7"

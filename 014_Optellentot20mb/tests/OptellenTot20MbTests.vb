@@ -202,6 +202,13 @@ Public Class OptellenTot20MbTests
         Tick(f.Timer1000)
         Assert.Equal("9 + 4 =", f.lbSom1.Text)
         Assert.Equal("1", f.lbGoed.Text)
+        f.lbTel5.Text = "70"
+        f.goed3c.Visible = True
+        Tick(f.Timer1000)
+        Assert.Equal("4 + 8 =", f.lbSom1.Text)
+        Click(Knop(f, 7))
+        Tick(f.Timer100)
+        Assert.Equal({"71", "1"}, {f.lbTel5.Text, f.lbFout.Text})
         f.Close()
     End Sub
 
