@@ -197,6 +197,7 @@ Partial Public Class plus_tot_20_mb
 
     ' Uitsclikken van de rode volgorde bij de 5 stappen
     Private Sub Klik0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik0.Click ' Veld 1
+        Dim oudeTellers As String = TellersStand()
         '  Veld 1 chronologische optelling
         If (lbTel1.Text = "5") Then
             ' One click advances at most one counter. The chain stops at the first match, so field
@@ -486,10 +487,11 @@ Partial Public Class plus_tot_20_mb
             fout1c.Visible = True
             foutx.Visible = True
         End If
-        ' The same sound is set after every click, right or wrong, as long as aan is visible.
+        ' The same sound is set only after a click that moved a counter on (a right answer), as
+        ' long as aan is visible.
         ' Hiding aan turns off the sound for this screen. The sound depends on this fixed absolute
         ' path.
-        If aan.Visible Then
+        If aan.Visible And TellersStand() <> oudeTellers Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed2.wav"
         End If
     End Sub
