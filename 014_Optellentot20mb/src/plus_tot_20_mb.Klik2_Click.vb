@@ -253,6 +253,7 @@ Partial Public Class plus_tot_20_mb
             ' before the correct-answer branches for lbTel4, so a value listed in both would
             ' always give the hint.
             fout1b.Visible = True
+            lbRaad5.Visible = True
             lbRaad5.Text = "Ik doe bij tot 10 !"
             foutx.Visible = True
         ElseIf lbTel4.Text = "4" And lTiental2.Text = "?" _
