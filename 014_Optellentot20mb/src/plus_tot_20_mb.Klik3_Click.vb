@@ -7,6 +7,7 @@ Partial Public Class plus_tot_20_mb
     ''' in that step's field, shows the check marks and moves the counter on.
     ''' </summary>
     Private Sub Klik3_Click(sender As Object, e As EventArgs) Handles Klik3.Click
+        Dim fout As Boolean = False
 
 
         ' This is one If/ElseIf chain, so at most one branch runs per click. A branch that sets
@@ -271,11 +272,13 @@ Partial Public Class plus_tot_20_mb
             fout1b.Visible = True
             lbRaad5.Visible = True
             lbRaad5.Text = "Ik doe bij tot 10 !"
+            fout = True
             foutx.Visible = True
         ElseIf lbTel4.Text = "4" And lTiental2.Text = "?" Or lbTel4.Text = "14" And lTiental2.Text = "?" Or lbTel4.Text = "24" And lTiental2.Text = "?" Or lbTel4.Text = "34" And lTiental2.Text = "?" Or lbTel4.Text = "44" And lTiental2.Text = "?" Or lbTel4.Text = "54" And lTiental2.Text = "?" Or lbTel4.Text = "64" And lTiental2.Text = "?" Or lbTel4.Text = "74" And lTiental2.Text = "?" Or lbTel4.Text = "84" And lTiental2.Text = "?" Or lbTel4.Text = "94" And lTiental2.Text = "?" Then
             fout1b.Visible = True
             lbRaad5.Visible = True
             lbRaad5.Text = "Ga verder met  10 !"
+            fout = True
             foutx.Visible = True
 
             'Splitsingen tot een tiental
@@ -289,41 +292,49 @@ Partial Public Class plus_tot_20_mb
             ' Each hint text is written out per step and is not derived from the exercise fields,
             ' so a changed exercise at this step needs its hint changed here too.
             lbRaad5.Text = "5  is  3  en  ?"
+            fout = True
             foutx.Visible = True
         ElseIf lbTel4.Text = "15" And lBij10.Text = "?" Then
             fout1b.Visible = True
             lbRaad5.Visible = True
             lbRaad5.Text = "6  is  1  en  ?"
+            fout = True
             foutx.Visible = True
         ElseIf lbTel4.Text = "25" And lBij10.Text = "?" Then
             fout1b.Visible = True
             lbRaad5.Visible = True
             lbRaad5.Text = "4  is  2  en  ?"
+            fout = True
             foutx.Visible = True
         ElseIf lbTel4.Text = "55" And lBij10.Text = "?" Then
             fout1b.Visible = True
             lbRaad5.Visible = True
             lbRaad5.Text = "9  is  2  en  ?"
+            fout = True
             foutx.Visible = True
         ElseIf lbTel4.Text = "65" And lBij10.Text = "?" Then
             fout1b.Visible = True
             lbRaad5.Visible = True
             lbRaad5.Text = "3  is  1  en  ?"
+            fout = True
             foutx.Visible = True
         ElseIf lbTel4.Text = "75" And lBij10.Text = "?" Then
             fout1b.Visible = True
             lbRaad5.Visible = True
             lbRaad5.Text = "4  is  3  en  ?"
+            fout = True
             foutx.Visible = True
         ElseIf lbTel4.Text = "85" And lBij10.Text = "?" Then
             fout1b.Visible = True
             lbRaad5.Visible = True
             lbRaad5.Text = "6  is  5  en  ?"
+            fout = True
             foutx.Visible = True
         ElseIf lbTel4.Text = "95" And lBij10.Text = "?" Then
             fout1b.Visible = True
             lbRaad5.Visible = True
             lbRaad5.Text = "5  is  1  en  ?"
+            fout = True
             foutx.Visible = True
 
             'splitsingen tot 20
@@ -427,16 +438,17 @@ Partial Public Class plus_tot_20_mb
             ' This branch is reached when no counter holds a step that accepts 3. It shows every
             ' error mark, gives no hint and leaves all counters unchanged, so the pupil can try
             ' again on the same step.
+            fout = True
             fout1a.Visible = True
             fout1b.Visible = True
             fout1c.Visible = True
             foutx.Visible = True
         End If
 
-        ' This line runs after the whole chain, so it runs for wrong answers as well as right
-        ' ones, and only when aan is visible. Assigning URL starts playback while the player's
+        ' This line runs after the whole chain and plays only for right answers, and only
+        ' when aan is visible. Assigning URL starts playback while the player's
         ' autoStart setting is on, which is its default.
-        If aan.Visible = True Then audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed2.wav"
+        If aan.Visible = True And Not fout Then audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed2.wav"
     End Sub
 
 End Class
