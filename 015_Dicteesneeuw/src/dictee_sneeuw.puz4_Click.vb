@@ -148,6 +148,7 @@ Partial Public Class dictee_sneeuw
             lbTel1.Text = "194"
             puz3a.Text = "e"
             fout1.Visible = False
+            raad3.Visible = False
         ElseIf lbTel1.Text = "196" Then
             lbTel1.Text = "197"
             puz6a.Text = "e"
