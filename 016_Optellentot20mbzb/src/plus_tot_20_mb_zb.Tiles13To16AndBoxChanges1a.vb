@@ -343,7 +343,7 @@ Partial Public Class plus_tot_20_mb_zb
             tb1a2.BackColor = Color.LemonChiffon
             goed2a.Visible = True
             goedx.Visible = True
-        ElseIf lbTel4.Text = "22" And tb1a1.Text <> "2" And tb1a2.Text <> "7" Or lbTel4.Text = "22" And tb1a1.Text = "7" And tb1a2.Text <> "2" Then
+        ElseIf lbTel4.Text = "22" And tb1a1.Text = "2" And tb1a2.Text <> "7" Or lbTel4.Text = "22" And tb1a1.Text = "7" And tb1a2.Text <> "2" Then
             vb.Text = "2 + 7 of 7 + 2"
             tb1a2.Text = ""
             tb1a2.BackColor = Color.LightSkyBlue
@@ -366,7 +366,7 @@ Partial Public Class plus_tot_20_mb_zb
             tb1a2.BackColor = Color.LemonChiffon
             goed2a.Visible = True
             goedx.Visible = True
-        ElseIf lbTel4.Text = "62" And tb1a2.Text <> "3" And tb1a2.Text <> "5" Or lbTel4.Text = "62" And tb1a1.Text = "5" And tb1a2.Text <> "3" Then
+        ElseIf lbTel4.Text = "62" And tb1a1.Text = "3" And tb1a2.Text <> "5" Or lbTel4.Text = "62" And tb1a1.Text = "5" And tb1a2.Text <> "3" Then
             vb.Text = "3 + 5 of 5 + 3"
             tb1a2.Text = ""
             tb1a2.BackColor = Color.LightSkyBlue

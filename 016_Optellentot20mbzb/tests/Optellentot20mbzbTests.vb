@@ -144,6 +144,11 @@ Public Class Optellentot20mbzbTests
             Assert.True(f.Timer1000.Enabled And f.raad1.Visible)
             Tick(f.Timer1000)
             Assert.False(f.goed1a.Visible Or f.raad1.Visible Or f.evaluatiepanel.Visible)
+            f.lbTel4.Text = "21"
+            Tick(f.Timer1000)
+            f.tb1a1.Text = "2"
+            f.tb1a2.Text = "5"
+            Assert.Equal({"22", "", "2 + 7 of 7 + 2"}, {f.lbTel4.Text, f.tb1a2.Text, f.vb.Text})
         End Using
     End Sub
 
