@@ -819,6 +819,7 @@ Partial Public Class delen_tot_20
         End If
         '********************************************************************************************************************************************************************************************************************************************************************
         If lbTel8.Text = "41" Then                                         'bij grafiek 0 verschil 3 sec ; dan tijd
+            If goed3.Visible = True Then v40.Text = "2"
             lbTel8.Text = "42"
             tChrono.Stop()
             lbTijd2.Visible = True

@@ -138,7 +138,7 @@ Public Class DelingenTot20Tests
         Click(f.Klik2)
         Tick(f.Timer100)
         Tick(f.Timer100)
-        Assert.Equal("42", f.lbTel8.Text)
+        Assert.Equal({"42", "2"}, {f.lbTel8.Text, f.v40.Text})
         Tick(f.Timer1000)
         Assert.True(f.evaluatiepanel1a.Visible)
         Dim row = LastResult("wiskundepunten.sdf")
