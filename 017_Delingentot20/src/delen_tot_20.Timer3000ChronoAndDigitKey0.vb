@@ -392,10 +392,11 @@ Partial Public Class delen_tot_20
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
 
-        ' The sound is gated only on aan being visible. It plays after both the right and the
-        ' wrong branch.
+        ' The sound is gated on aan being visible. It plays only after a right answer, since the
+        ' wrong branch leaves before it.
         If aan.Visible = True Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"
         End If
