@@ -454,9 +454,10 @@ Partial Public Class delen_tot_20
             ' next press.
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
-        ' This check runs after the whole If chain. The same sound file is loaded after every
-        ' press, whether the answer was right or wrong.
+        ' This check runs after the whole If chain. The sound file is loaded only after a right
+        ' press, since the wrong branch leaves before it.
         If aan.Visible = True Then
             ' This is a fixed absolute path. Playback depends on that file being present at
             ' exactly this location.
@@ -630,6 +631,7 @@ Partial Public Class delen_tot_20
 
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible = True Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"
@@ -698,6 +700,7 @@ Partial Public Class delen_tot_20
 
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible = True Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"

@@ -115,10 +115,11 @@ Partial Public Class delen_tot_20
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
 
-        ' aan being visible is the sound-on flag that btAan and btUit toggle. The wav path is
-        ' fixed, so the file must exist at that location.
+        ' aan being visible is the sound-on flag that btAan and btUit toggle; a wrong press has
+        ' left before this. The wav path is fixed, so the file must exist at that location.
         If aan.Visible Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"
         End If
@@ -156,6 +157,7 @@ Partial Public Class delen_tot_20
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
 
         If aan.Visible Then

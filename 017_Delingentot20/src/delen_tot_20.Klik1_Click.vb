@@ -475,9 +475,10 @@ Partial Public Class delen_tot_20
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
-        ' This runs after the whole If block, so the same file is assigned for a right answer and
-        ' a wrong one. The visibility of aan is the only condition.
+        ' This runs only after a right answer, since the wrong branch leaves before it. The
+        ' visibility of aan is the only condition.
         If aan.Visible = True Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"
         End If

@@ -497,8 +497,9 @@ Partial Public Class delen_tot_20
             ' counter as it was.
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
-        ' This runs after both outcomes, so sound follows a tick and a cross alike. Whether aan is
+        ' This runs only after a tick, so sound follows a right answer. Whether aan is
         ' visible is what decides if sound is on.
         If aan.Visible = True Then
             ' Setting URL loads the file, and with the player's default autoStart it plays at

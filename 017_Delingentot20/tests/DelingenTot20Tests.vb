@@ -205,6 +205,12 @@ Public Class DelingenTot20Tests
         Click(f.btUit)
         Assert.True(f.aan.Visible)
         Assert.False(f.uit.Visible)
+        For Each k In {f.Klik0, f.Klik2, f.Klik3, f.Klik4, f.Klik5, f.Klik6, f.Klik7, f.Klik8, f.Klik9}
+            Click(k)
+            Assert.NotEqual("C:\Cyrono-cd\Geluiden\Media\goed3.wav", f.audio.URL)
+        Next
+        Click(f.Klik1)
+        Assert.Equal("C:\Cyrono-cd\Geluiden\Media\goed3.wav", f.audio.URL)
         f.Close()
     End Sub
 
