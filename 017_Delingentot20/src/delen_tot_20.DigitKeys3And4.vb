@@ -20,6 +20,7 @@ Partial Public Class delen_tot_20
         ' lbTel2, lbTel3, and so on. If two counters hold matching values at the same time, only
         ' the earlier one advances; "17" and "28", for example, appear under both lbTel1 and
         ' lbTel2.
+        Dim fouteAntwoord As Boolean = False
         If lbTel1.Text = "15" Then
             lbTel1.Text = "16"
             deler1.Text = "3"
@@ -364,12 +365,13 @@ Partial Public Class delen_tot_20
             ' This handler only ever makes markers visible and never hides them.
             fout1.Visible = True
             foutx.Visible = True
+            fouteAntwoord = True
         End If
 
         ' The sound file is set only when aan is visible, and the empty Else does nothing. This
-        ' check runs after both the right-answer and wrong-answer branches, so it uses the same
-        ' file in either case. Nothing here checks that the file exists at that absolute path.
-        If aan.Visible = True Then
+        ' check runs after both branches, but the file is set only when the answer matched.
+        ' Nothing here checks that the file exists at that absolute path.
+        If aan.Visible = True And Not fouteAntwoord Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"
         Else
         End If
@@ -384,6 +386,7 @@ Partial Public Class delen_tot_20
 
         ' lbTel1 at "2" and lbTel2 at "2" both write prod1e. While lbTel1 is "2", the lbTel2
         ' branch cannot run.
+        Dim fouteAntwoord As Boolean = False
         If lbTel1.Text = "2" Then
             lbTel1.Text = "3"
             prod1e.Text = "4"
@@ -657,11 +660,12 @@ Partial Public Class delen_tot_20
         Else
             fout1.Visible = True
             foutx.Visible = True
+            fouteAntwoord = True
         End If
 
         ' The same rule applies as in the digit 3 handler: the file is set only when aan is
-        ' visible, whether or not the answer matched.
-        If aan.Visible = True Then
+        ' visible and the answer matched.
+        If aan.Visible = True And Not fouteAntwoord Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"
         Else
         End If
