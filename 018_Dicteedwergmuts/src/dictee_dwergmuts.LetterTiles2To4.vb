@@ -229,9 +229,10 @@ Partial Public Class dictee_dwergmuts
                 ' goedx.
                 fout1.Visible = True
                 foutx.Visible = True
+                Exit Sub
         End Select
 
-        ' This line runs after every click, matched or not, and always sets the same file. The
+        ' This line runs after every matched click, and always sets the same file. The
         ' path is absolute, so the file must be at exactly that location. aan being visible acts
         ' as the sound-on switch.
         If aan.Visible = True Then audio1.URL = "C:\Cyrono-cd\Geluiden\Media\goed1.wav"
@@ -451,8 +452,9 @@ Partial Public Class dictee_dwergmuts
             Case Else
                 fout1.Visible = True
                 foutx.Visible = True
+                Exit Sub
         End Select
-        ' Same sound step as in puz2_Click. It runs whether or not a case matched.
+        ' Same sound step as in puz2_Click. It runs only when a case matched.
         If aan.Visible = True Then audio1.URL = "C:\Cyrono-cd\Geluiden\Media\goed1.wav"
 
 
@@ -701,8 +703,9 @@ Partial Public Class dictee_dwergmuts
             Case Else
                 fout1.Visible = True
                 foutx.Visible = True
+                Exit Sub
         End Select
-        ' Same sound step as in the other tile handlers. It runs whether or not a case matched.
+        ' Same sound step as in the other tile handlers. It runs only when a case matched.
         If aan.Visible = True Then audio1.URL = "C:\Cyrono-cd\Geluiden\Media\goed1.wav"
     End Sub
 End Class

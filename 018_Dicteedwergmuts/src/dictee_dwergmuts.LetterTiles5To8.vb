@@ -230,10 +230,10 @@ Partial Public Class dictee_dwergmuts
         Else
             fout1.Visible = True
             foutx.Visible = True
-
+            Exit Sub
         End If
-        ' This test comes after End If, so the sound is set on every click, right or wrong, as
-        ' long as aan is visible. The visibility of aan acts as the audio switch. The path is
+        ' This test comes after End If and a wrong click leaves the Sub above, so the sound is set
+        ' on every right click, as long as aan is visible. The visibility of aan acts as the audio switch. The path is
         ' absolute, so the file has to exist at exactly that location.
         If aan.Visible = True Then
             audio1.URL = ("C:\Cyrono-cd\Geluiden\Media\goed1.wav")
@@ -473,7 +473,7 @@ Partial Public Class dictee_dwergmuts
         Else
             fout1.Visible = True
             foutx.Visible = True
-
+            Exit Sub
         End If
         If aan.Visible = True Then
             audio1.URL = ("C:\Cyrono-cd\Geluiden\Media\goed1.wav")
@@ -652,7 +652,7 @@ Partial Public Class dictee_dwergmuts
         Else
             fout1.Visible = True
             foutx.Visible = True
-
+            Exit Sub
         End If
         If aan.Visible = True Then
             audio1.URL = ("C:\Cyrono-cd\Geluiden\Media\goed1.wav")
@@ -764,7 +764,7 @@ Partial Public Class dictee_dwergmuts
         Else
             fout1.Visible = True
             foutx.Visible = True
-
+            Exit Sub
         End If
         If aan.Visible = True Then
             audio1.URL = ("C:\Cyrono-cd\Geluiden\Media\goed1.wav")
