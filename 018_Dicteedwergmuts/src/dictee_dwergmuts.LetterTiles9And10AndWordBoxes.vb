@@ -57,9 +57,10 @@ Partial Public Class dictee_dwergmuts
             ' left unchanged so the pupil stays on the same step.
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
-        ' This test runs after every branch, so the same file is set after both right and wrong
-        ' clicks whenever aan is visible. Setting URL on the Media Player control loads that file.
+        ' This test runs only after a right branch, since a wrong click leaves the Sub above, so
+        ' the file is set after right clicks whenever aan is visible. Setting URL on the Media Player control loads that file.
         If aan.Visible = True Then
             audio1.URL = "C:\Cyrono-cd\Geluiden\Media\goed1.wav"
         End If
@@ -85,6 +86,7 @@ Partial Public Class dictee_dwergmuts
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible = True Then
             audio1.URL = "C:\Cyrono-cd\Geluiden\Media\goed1.wav"
