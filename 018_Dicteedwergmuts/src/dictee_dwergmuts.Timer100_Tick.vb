@@ -454,7 +454,7 @@ Partial Public Class dictee_dwergmuts
         If fout1.Visible Or fout1a.Visible Then
             puz1y.Visible = False
 
-        ElseIf fout1.Visible = False And goed1.Visible = False And puz1a.Text <> "" Or fout1.Visible = False And goed2.Visible = False And puz1a.Text <> "" Then
+        ElseIf fout1.Visible = False And goed1.Visible = False And goed2.Visible = False And puz1a.Text <> "" Then
             puz1y.Visible = True
         End If
 
