@@ -428,10 +428,10 @@ Partial Public Class dictee_dwergmuts
             fout1.Visible = True
             ' This handler never hides foutx or goedx.
             foutx.Visible = True
-
+            Exit Sub
         End If
-        ' The sound depends only on aan being visible, not on which branch ran. The same file is
-        ' set after a wrong click as after a right one.
+        ' The sound depends on aan being visible and is only reached after a matched step. A
+        ' wrong click leaves the handler above without setting it.
         If aan.Visible = True Then
             ' The path is absolute, so the file must be at exactly this place on the machine
             ' running the game.

@@ -138,7 +138,10 @@ Public Class DicteedwergmutsTests
     <Fact>
     Public Sub WrongTileCountsAMistakeRightTilesBuildTheWord()
         Dim form = Begin(Of Dictee_dwergmuts.dictee_dwergmuts)()
-        Click(form.puz1)                                         ' "k", the word starts with "m"
+        For Each t In {form.puz1, form.puz2, form.puz5, form.puz9}    ' "k", "e", "l", none: the word starts with "m"
+            Click(t)
+        Next
+        Assert.Equal("", form.audio1.URL)                     ' no right-answer sound
         Tick(form.Timer100)
         Assert.True(form.fout1.Visible)
         Assert.True(form.raad3.Visible)
