@@ -256,9 +256,10 @@ Partial Public Class dictee_telefoneren
             ' counters are left unchanged, so the pupil stays on the same step.
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
 
-        ' This is gated only on aan being visible, not on whether the click was right. The file
+        ' This is reached only after a right click and is gated on aan being visible. The file
         ' path is fixed and absolute.
         If aan.Visible = True Then
             audio1.URL = "C:\Cyrono-cd\Geluiden\Media\goed1.wav"
@@ -488,9 +489,10 @@ Partial Public Class dictee_telefoneren
             ' The counters are left unchanged on a wrong click, as in puz1.
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
 
-        ' This plays the same file as puz1 and likewise depends only on aan being visible.
+        ' This plays the same file as puz1 and likewise runs only after a right click when aan is visible.
         If aan.Visible = True Then
             audio1.URL = "C:\Cyrono-cd\Geluiden\Media\goed1.wav"
         End If
