@@ -10,6 +10,7 @@ Partial Public Class dictee_telefoneren
     ''' For example, 35 becomes 41 and 104 becomes 111.
     ''' </summary>
     Private Sub puz3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles puz3.Click
+        Dim fout As Boolean = False
 
         ' lbTel1 is tested before lbTel2, so lbTel2 only advances when lbTel1 matches none of
         ' these values. If both held "4", only lbTel1 would move and puz4a would get "ne".
@@ -221,14 +222,15 @@ Partial Public Class dictee_telefoneren
             fout1.Visible = False
             raad3.Visible = False
         Else
+            fout = True
             fout1.Visible = True
             foutx.Visible = True
         End If
 
-        ' aan being visible is the sound-on switch. This runs after both the right and the wrong
-        ' outcome, so the same file is set in either case. The file has to exist at this fixed
+        ' aan being visible is the sound-on switch. This runs after the outcome and sets the file
+        ' only when the piece was right. The file has to exist at this fixed
         ' absolute path.
-        If aan.Visible = True Then
+        If aan.Visible = True And Not fout Then
             audio1.URL = "C:\Cyrono-cd\Geluiden\Media\goed1.wav"
 
         End If
@@ -448,6 +450,7 @@ Partial Public Class dictee_telefoneren
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
 
         If aan.Visible = True Then
@@ -534,6 +537,7 @@ Partial Public Class dictee_telefoneren
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible = True Then
             audio1.URL = "C:\Cyrono-cd\Geluiden\Media\goed1.wav"
@@ -556,6 +560,7 @@ Partial Public Class dictee_telefoneren
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible = True Then
             audio1.URL = "C:\Cyrono-cd\Geluiden\Media\goed1.wav"
