@@ -166,9 +166,8 @@ Partial Public Class dictee_telefoneren
             tb2.Text = "ve"
             tbx.Visible = True
         ElseIf lbTel4.Text = "39" Then
-            lbTel4.Text = "40"
-            tb2.Text = "verschrik"
-            tbx.Visible = True
+            fout1b.Visible = True
+            foutx.Visible = True
         ElseIf lbTel4.Text = "41" Then
             lbTel4.Text = "42"
             tb2.Text = "verschrikke"
@@ -570,9 +569,8 @@ Partial Public Class dictee_telefoneren
             tb2.Text = "ve"
             tbx.Visible = True
         ElseIf lbTel8.Text = "39" Then
-            lbTel8.Text = "40"
-            tb2.Text = "verschrik"
-            tbx.Visible = True
+            fout1b.Visible = True
+            foutx.Visible = True
         ElseIf lbTel8.Text = "41" Then
             lbTel8.Text = "42"
             tb2.Text = "verschrikke"

@@ -210,6 +210,30 @@ Public Class DicteetelefonerenTests
     End Sub
 
     <Fact>
+    Public Sub LetterKeyboardRefusesAnEWhereTheKOfVerschrikkelijkBelongs()
+        Dim f = Start()
+        Click(f.mn4)
+        Tick(f.Timer100)
+        For w = 1 To 10
+            ShowAndWrite(f, (w - 1) Mod 5 + 1)
+            Verbeter(f)
+            Tick(f.Timer2000)
+            Tick(f.Timer100)
+        Next
+        ShowAndType(f)
+        Click(f.btWoord)
+        Tick(f.Timer5000)
+        For Each key In {f.v, f.e, f.r, f.s, f.c, f.h, f.r, f.i, f.e}
+            Click(key)
+            Tick(f.Timer100)
+        Next
+        Assert.Equal("39", f.lbTel4.Text)
+        Assert.Equal("verschri", f.tb2.Text)
+        Assert.Equal("1", f.lbFout.Text)
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub EvaluationShowsTheScoreAndWritesAResultRow()
         ' Syllable clicking (menu 1): three mistakes are too many.
         Dim f = Start()
