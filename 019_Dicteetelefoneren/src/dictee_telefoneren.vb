@@ -24,7 +24,7 @@ Partial Public Class dictee_telefoneren
         lbEv3.Location = New System.Drawing.Point(599, 423)
 
         lbEv1.Size = New System.Drawing.Size(379, 300)
-        lbEv2.Size = New System.Drawing.Size(379, 127)
+        lbEv2.Size = New System.Drawing.Size(379, 121)
         lbEv3.Size = New System.Drawing.Size(379, 175)
 
         '''''''''''''''''''''''''''''''''
