@@ -363,13 +363,13 @@ Partial Public Class TminT
     ''' Handler for the digit 7, with the same scheme as the digit 5.
     ''' </summary>
     Private Sub Klik7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik7.Click
-        ' The tick shown is tied to the branch, not to the answer label. Here T3 gets goed2b,
-        ' while "35" and "65" give T3 goed1b. Keep each label and tick pair together when editing
+        ' The tick shown is tied to the branch, not to the answer label. Here T3 gets goed1b,
+        ' as "35" and "65" give T3 goed1b. Keep each label and tick pair together when editing
         ' a step.
         If lbTel2.Text = "25" Then
             lbTel2.Text = "26"
             T3.Text = "7"
-            goed2b.Visible = True
+            goed1b.Visible = True
             goedx.Visible = True
         ElseIf lbTel2.Text = "35" Then
             lbTel2.Text = "36"
