@@ -188,6 +188,7 @@ Partial Public Class pv_tt_herhaling
             fout1.Visible = False
             goed1.Visible = False
             goed2.Visible = False
+            goed3.Visible = False
             ' Scores and their counters return to zero only here, so every new round starts
             ' counting from nothing.
             lbGoed.Text = "0"
