@@ -64,7 +64,7 @@ Module Module_1
                                         "Persist Security Info=False;")
             cn.Open()
 
-            Dim cmd As New SqlCeCommand("INSERT INTO Resultaten " & _
+            Using cmd As New SqlCeCommand("INSERT INTO Resultaten " & _
                                 " (proef, datum, goed, fout, voldoende, achternaam, voornaam, tempo, tijd) " & _
                                 "VALUES" & _
                                 "(@proef, @datum, @goed, @fout, @voldoende, @achternaam, @voornaam, @tempo, @tijd)", cn)
@@ -84,6 +84,7 @@ Module Module_1
             cmd.Parameters.AddWithValue("@tempo", tempo)
 
             cmd.ExecuteNonQuery()
+            End Using
 
         End Using
     End Sub
