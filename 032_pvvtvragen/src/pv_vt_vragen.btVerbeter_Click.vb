@@ -797,7 +797,7 @@ Partial Public Class pv_vt_vragen
         ElseIf lbTel3.Text = "29" And uitgang2a.Text = "en" Then
             lbTel3.Text = "30"
             uitgang2a.BackColor = Color.LemonChiffon
-            goed3.Visible = True
+            goed2.Visible = True
             goedx.Visible = True
         ElseIf lbTel3.Text = "29" And uitgang2a.Text <> "en" Then
             uitgang2a.BackColor = Color.LightSkyBlue
