@@ -387,7 +387,7 @@ Module Module_1
             Dim rowsAffected As Integer
             ' The values are passed as parameters, so quotes in a pupil's name do not change the
             ' SQL text.
-            Dim cmdInsert = New _
+            Using cmdInsert = New _
             SqlCeCommand("INSERT INTO Resultaten (proef, datum, goed, fout, voldoende, achternaam, voornaam) VALUES(@proef, @datum, @goed, @fout, @voldoende, @achternaam, @voornaam)", cn)
             cmdInsert.Parameters.AddWithValue("@proef", proef)
             cmdInsert.Parameters.AddWithValue("@goed", goed)
@@ -398,6 +398,7 @@ Module Module_1
             cmdInsert.Parameters.AddWithValue("@voornaam", voornaam)
             cmdInsert.Parameters.AddWithValue("@voldoende", voldoende)
             rowsAffected = cmdInsert.ExecuteNonQuery()
+            End Using
 
         End Using
     End Sub
