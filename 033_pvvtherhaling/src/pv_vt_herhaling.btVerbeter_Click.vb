@@ -1455,7 +1455,7 @@ Partial Public Class pv_vt_herhaling
             stam1a.BackColor = Color.LemonChiffon
             goed1.Visible = True
             goedx.Visible = True
-        ElseIf lbTel5.Text = "9-" And stam1a.Text <> "vergroot Then" Then
+        ElseIf lbTel5.Text = "9-" And stam1a.Text <> "vergroot" Then
             vb.Text = "vergroot"
             stam1a.BackColor = Color.LightSkyBlue
             fout1.Visible = True
