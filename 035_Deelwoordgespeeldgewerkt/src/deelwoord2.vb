@@ -536,7 +536,7 @@ Partial Public Class deelwoord2
             infini.Text = "vonnissen"
             zin.Text = " 6.  De  gauwdief  werd  door  de  rechter  streng  gevonnist ."
             stam1a.Text = ""
-            deelwoord.Text = "Ik  ben"
+            deelwoord.Text = "Ik  heb"
         ElseIf lbTel3.Text = "60" Then
             lbTel3.Text = "61"
             pv1a.Location = New System.Drawing.Point(410, 330)
