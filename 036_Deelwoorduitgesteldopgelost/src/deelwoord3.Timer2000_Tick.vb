@@ -314,7 +314,7 @@ Partial Public Class deelwoord3
             infini.Text = "uitbranden"
             zin.Text = "   4.  Vannacht  is  de  schuur  van  die  boerderij  uitgebrand ."
             stam1a.Text = ""
-            deelwoord.Text = "Ik  heb"
+            deelwoord.Text = "Ik  ben"
         ElseIf lbTel2.Text = "40" Then
             lbTel2.Text = "41"
             pv1a.Location = New Point(476, 330)
