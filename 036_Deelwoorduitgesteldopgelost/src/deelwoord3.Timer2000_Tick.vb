@@ -39,6 +39,7 @@ Partial Public Class deelwoord3
             voor1.BackColor = Color.LightYellow
             voor2.BackColor = Color.LightYellow
             voor3.BackColor = Color.LightYellow
+            ge2.BackColor = Color.LightYellow
             pv1a.BackColor = Color.LightYellow
         End If
 

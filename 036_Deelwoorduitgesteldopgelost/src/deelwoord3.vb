@@ -172,6 +172,7 @@ Partial Public Class deelwoord3
             voor1.BackColor = Color.LightYellow
             voor2.BackColor = Color.LightYellow
             voor3.BackColor = Color.LightYellow
+            ge2.BackColor = Color.LightYellow
             pv1a.BackColor = Color.LightYellow
             uitgang1x.Visible = True
             uitgang2x.Visible = True
