@@ -488,7 +488,7 @@ Partial Public Class deelwoord4
 
         ElseIf lbTel2.Text = "71" Or lbTel3.Text = "71" Then
             stam1a.Text = ""
-        ElseIf (lbTel2.Text = "72" Or lbTel3.Text = "") Then
+        ElseIf (lbTel2.Text = "72") Then
             ge2.Text = ""
         ElseIf (lbTel2.Text = "73" Or lbTel3.Text = "72") Then
             stam2a.Text = ""
@@ -497,7 +497,7 @@ Partial Public Class deelwoord4
 
         ElseIf lbTel2.Text = "81" Or lbTel3.Text = "81" Then
             stam1a.Text = ""
-        ElseIf (lbTel2.Text = "82" Or lbTel3.Text = "") Then
+        ElseIf (lbTel2.Text = "82") Then
             ge2.Text = ""
         ElseIf (lbTel2.Text = "83" Or lbTel3.Text = "82") Then
             stam2a.Text = ""
@@ -506,7 +506,7 @@ Partial Public Class deelwoord4
 
         ElseIf lbTel2.Text = "91" Or lbTel3.Text = "91" Then
             stam1a.Text = ""
-        ElseIf (lbTel2.Text = "92" Or lbTel3.Text = "") Then
+        ElseIf (lbTel2.Text = "92") Then
             ge2.Text = ""
         ElseIf (lbTel2.Text = "93" Or lbTel3.Text = "92") Then
             stam2a.Text = ""
