@@ -90,7 +90,7 @@ Partial Public Class deelwoord5
             lb7a.Size = New System.Drawing.Size(98, 25)
             lb8a.Location = New System.Drawing.Point(441, 325)
             lb8a.Size = New System.Drawing.Size(102, 25)
-            lb9a.Location = New System.Drawing.Point(337, 370)
+            lb9a.Location = New System.Drawing.Point(351, 370)
             lb9a.Size = New System.Drawing.Size(90, 25)
             lb10a.Location = New System.Drawing.Point(136, 415)
             lb10a.Size = New System.Drawing.Size(104, 25)
