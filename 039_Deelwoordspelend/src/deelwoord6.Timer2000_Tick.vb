@@ -376,9 +376,10 @@ Partial Public Class deelwoord6
             pv1a.Size = New Size(82, 25)
             infini.Text = "zingen"
             zin.Text = " 9. Stapliederen  zingend  vergeten  de  meisjes  hun  vermoeidheid."
+            stam1a.Text = ""
         ElseIf lbTel3.Text = "90" Then
             lbTel3.Text = "91"
-            pv1a.Location = New Point(101, 330)
+            pv1a.Location = New Point(91, 330)
             pv1a.Size = New Size(76, 25)
             infini.Text = "hijgen"
             zin.Text = " 10. Nog  hijgend  van  de inspanning  ploft  Jan  neer  op  de  bank."
