@@ -406,10 +406,10 @@ Partial Public Class deelwoord7
             pv1a.Size = New Size(100, 25)
             infini.Text = "winnen"
             zin.Text = " 9. De  winnende  ploeg  was  vol  lof  over  de  scheidsrechter."
-
+            stam1a.Text = ""
         ElseIf lbTel3.Text = "90" Then
             lbTel3.Text = "91"
-            pv1a.Location = New Point(85, 330)
+            pv1a.Location = New Point(81, 330)
             pv1a.Size = New Size(115, 25)
             infini.Text = "genieten"
             zin.Text = "10. De  genietende  oudjes  koesteren  zich  in  het  lentezonnetje."
