@@ -61,8 +61,7 @@ Module Module_1
             verbinding.Open()
 
 
-            Dim command As SqlCeCommand
-            command = New SqlCeCommand(
+            Using command As New SqlCeCommand(
              "INSERT INTO Resultaten  (proef, datum, goed, fout, voldoende, achternaam, voornaam, tempo, tijd) " &
            "VALUES(@proef, @datum, @goed, @fout, @voldoende, @achternaam, @voornaam, @tempo, @tijd)", verbinding)
 
@@ -80,6 +79,7 @@ Module Module_1
 
 
             command.ExecuteNonQuery()
+            End Using
 
 
         End Using
