@@ -25,7 +25,7 @@ Partial Public Class plus_tot_100_alles
         lbEv2.Location = New Point(599, 302)
         lbEv3.Location = New Point(599, 423)
         lbEv1.Size = New Size(379, 300)
-        lbEv2.Size = New Size(379, 127)
+        lbEv2.Size = New Size(379, 121)
         lbEv3.Size = New Size(379, 175)
 
         ' While the name box is empty, it takes the focus back on every tick. The name is copied
