@@ -1031,7 +1031,7 @@ Partial Public Class deelwoord8
         Me.lb10.BackColor = System.Drawing.Color.LemonChiffon
         Me.lb10.Font = New System.Drawing.Font("Arial", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lb10.ForeColor = System.Drawing.Color.Blue
-        Me.lb10.Location = New System.Drawing.Point(-33, 405)
+        Me.lb10.Location = New System.Drawing.Point(0, 405)
         Me.lb10.Name = "lb10"
         Me.lb10.Size = New System.Drawing.Size(831, 45)
         Me.lb10.TabIndex = 2853
