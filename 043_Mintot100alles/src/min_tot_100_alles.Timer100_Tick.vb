@@ -2583,7 +2583,7 @@ Partial Public Class min_tot_100_alles
 
 
         ElseIf lbTel11.Text = "4" Then
-            lb3a.Text = "83 - 28   =   65"
+            lb3a.Text = "93 - 28   =   65"
             vb0.Text = "56"
 
             ' label kleuren anders
