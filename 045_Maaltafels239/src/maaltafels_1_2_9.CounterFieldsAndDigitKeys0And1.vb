@@ -142,10 +142,10 @@ Partial Public Class maaltafels_1_2_9
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
 
-        ' This runs after every branch, including the wrong-answer one, so the same file is
-        ' assigned whether the answer was right or wrong.
+        ' This runs after a right branch only; the wrong-answer branch leaves before it.
         If aan.Visible = True Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed4.wav"
         End If
@@ -454,10 +454,10 @@ Partial Public Class maaltafels_1_2_9
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
 
-        ' The sound is set after every click here too, whichever branch ran, and only while the
-        ' aan picture is visible.
+        ' The sound is set after a right click only, and only while the aan picture is visible.
         If aan.Visible = True Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed4.wav"
         End If

@@ -360,9 +360,10 @@ Partial Public Class maaltafels_1_2_9
             ' the same step is still expected on the next click.
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         ' aan being visible serves as the sound-on switch. This check runs after the whole chain,
-        ' on both the right and the wrong path.
+        ' on the right path only.
         If aan.Visible = True Then
             ' Assigning URL makes the player load this file. The path is absolute, so nothing is
             ' heard unless the file exists at exactly this location.
@@ -569,9 +570,10 @@ Partial Public Class maaltafels_1_2_9
             ' was, so the child can retry.
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
 
             End If
-        ' The same sound setting is checked after right and wrong answers alike.
+        ' The same sound setting is checked after right answers only.
         If aan.Visible = True Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed4.wav"
         end if

@@ -217,10 +217,10 @@ Partial Public Class maaltafels_1_2_9
             ' pictures from earlier presses stay as they are.
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
-        ' This line runs after every press, whether it matched or not, and it plays the same file
-        ' in both cases. The path is absolute, so the wav must exist in that exact folder on the
-        ' machine.
+        ' This line runs only after a press that matched. The path is absolute, so the wav must
+        ' exist in that exact folder on the machine.
         If aan.Visible = True Then audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed4.wav"
     End Sub
 
@@ -400,6 +400,7 @@ Partial Public Class maaltafels_1_2_9
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible = True Then audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed4.wav"
     End Sub
@@ -594,8 +595,9 @@ Partial Public Class maaltafels_1_2_9
             ' wrong-answer pictures are shown.
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
-        ' The 6 button plays the same file as the other buttons, on both right and wrong presses.
+        ' The 6 button plays the same file as the other buttons, on right presses only.
         If aan.Visible = True Then audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed4.wav"
     End Sub
 End Class

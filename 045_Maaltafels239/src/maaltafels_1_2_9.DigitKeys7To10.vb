@@ -165,8 +165,9 @@ Partial Public Class maaltafels_1_2_9
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
-        ' The sound is set after every press, right or wrong, and only while aan is visible. The
+        ' The sound is set after a right press only, and only while aan is visible. The
         ' path is absolute, so the file has to be at exactly that location for anything to play.
         If aan.Visible = True Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed4.wav"
@@ -355,6 +356,7 @@ Partial Public Class maaltafels_1_2_9
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible = True Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed4.wav"
@@ -524,6 +526,7 @@ Partial Public Class maaltafels_1_2_9
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible = True Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed4.wav"
@@ -566,6 +569,7 @@ Partial Public Class maaltafels_1_2_9
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible = True Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed4.wav"

@@ -289,6 +289,11 @@ Public Class Maaltafels239Tests
         Click(f.btUit)
         Assert.True(f.aan.Visible)
         Assert.False(f.uit.Visible)
+        ' with the sound on, a wrong button (set 1 asks for Klik9) gives no right-answer sound
+        For Each n In {0, 1, 2, 3, 4, 5, 6, 7, 8, 10}
+            Click(Klik(f, n))
+            Assert.NotEqual("C:\Cyrono-cd\Geluiden\Media\goed4.wav", f.audio.URL)
+        Next
         f.Close()
     End Sub
 
