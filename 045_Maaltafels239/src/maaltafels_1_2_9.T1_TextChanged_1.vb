@@ -178,7 +178,7 @@ Partial Public Class maaltafels_1_2_9
             T1.BackColor = Color.LemonChiffon
             goed2a.Visible = True
             goedx.Visible = True
-        ElseIf lbTel6.Text = "54" And T1.Text <> "3" And T1.Text <> "" And T1.Text <> "" Then
+        ElseIf lbTel6.Text = "54" And T1.Text <> "3" And T1.Text <> "0" And T1.Text <> "" Then
             T1.BackColor = Color.LightSkyBlue
             T1.Text = ""
             fout1.Visible = True
