@@ -82,7 +82,7 @@ Partial Public Class maaltafels_7_8
             goed1a.Visible = True
             goedx.Visible = True
 
-        ElseIf lbTel3.Text = "45" And T2.Text <> "1" And T1.Text <> "4" And T2.Text <> "" Then
+        ElseIf lbTel3.Text = "45" And T2.Text <> "1" And T2.Text <> "4" And T2.Text <> "" Then
             T2.BackColor = Color.LightSkyBlue
             T2.Text = ""
             fout1.Visible = True
@@ -94,7 +94,7 @@ Partial Public Class maaltafels_7_8
             goed1a.Visible = True
             goedx.Visible = True
 
-        ElseIf lbTel3.Text = "55" And T2.Text <> "3" And T1.Text <> "5" And T2.Text <> "" Then
+        ElseIf lbTel3.Text = "55" And T2.Text <> "3" And T2.Text <> "5" And T2.Text <> "" Then
             T2.BackColor = Color.LightSkyBlue
             T2.Text = ""
             fout1.Visible = True
@@ -179,7 +179,7 @@ Partial Public Class maaltafels_7_8
             goed1a.Visible = True
             goedx.Visible = True
 
-        ElseIf lbTel4.Text = "45" And T2.Text <> "3" And T1.Text <> "5" And T2.Text <> "" Then
+        ElseIf lbTel4.Text = "45" And T2.Text <> "3" And T2.Text <> "5" And T2.Text <> "" Then
             T2.BackColor = Color.LightSkyBlue
             T2.Text = ""
             fout1.Visible = True
@@ -191,7 +191,7 @@ Partial Public Class maaltafels_7_8
             goed1a.Visible = True
             goedx.Visible = True
 
-        ElseIf lbTel4.Text = "55" And T2.Text <> "7" And T1.Text <> "0" And T2.Text <> "" Then
+        ElseIf lbTel4.Text = "55" And T2.Text <> "7" And T2.Text <> "0" And T2.Text <> "" Then
             T2.BackColor = Color.LightSkyBlue
             T2.Text = ""
             fout1.Visible = True
@@ -276,7 +276,7 @@ Partial Public Class maaltafels_7_8
             goed1a.Visible = True
             goedx.Visible = True
 
-        ElseIf lbTel5.Text = "45" And T2.Text <> "7" And T1.Text <> "0" And T2.Text <> "" Then
+        ElseIf lbTel5.Text = "45" And T2.Text <> "7" And T2.Text <> "0" And T2.Text <> "" Then
             T2.BackColor = Color.LightSkyBlue
             T2.Text = ""
             fout1.Visible = True
