@@ -75,7 +75,7 @@ Partial Public Class maaltafels_7_8
             T3.BackColor = Color.LemonChiffon
             goed2a.Visible = True
             goedx.Visible = True
-        ElseIf lbTel3.Text = "48" And Not T3.Text = "2" And Not T1.Text = "1" And Not T3.Text = "" Then
+        ElseIf lbTel3.Text = "48" And Not T3.Text = "2" And Not T3.Text = "1" And Not T3.Text = "" Then
             T3.BackColor = Color.LightSkyBlue
             T3.Text = ""
             fout1.Visible = True
@@ -165,7 +165,7 @@ Partial Public Class maaltafels_7_8
             T3.BackColor = Color.LemonChiffon
             goed2a.Visible = True
             goedx.Visible = True
-        ElseIf lbTel4.Text = "48" And Not T3.Text = "2" And Not T1.Text = "8" And Not T3.Text = "" Then
+        ElseIf lbTel4.Text = "48" And Not T3.Text = "2" And Not T3.Text = "8" And Not T3.Text = "" Then
             T3.BackColor = Color.LightSkyBlue
             T3.Text = ""
             fout1.Visible = True
@@ -253,7 +253,7 @@ Partial Public Class maaltafels_7_8
             T3.BackColor = Color.LemonChiffon
             goed2a.Visible = True
             goedx.Visible = True
-        ElseIf lbTel5.Text = "48" And Not T3.Text = "5" And Not T1.Text = "6" And Not T3.Text = "" Then
+        ElseIf lbTel5.Text = "48" And Not T3.Text = "5" And Not T3.Text = "6" And Not T3.Text = "" Then
             T3.BackColor = Color.LightSkyBlue
             T3.Text = ""
             fout1.Visible = True
