@@ -104,8 +104,9 @@ Partial Public Class maaltafels_7_8
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
-        ' This runs after the whole chain, so it fires on every press, right or wrong. aan being
+        ' This runs after the whole chain for a right press only; a wrong press leaves before it. aan being
         ' visible serves as the sound-on switch. Setting URL hands the file to the player, which
         ' starts it with its default autoStart.
         If aan.Visible = True Then
@@ -349,6 +350,7 @@ Partial Public Class maaltafels_7_8
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible = True Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed4.wav"
@@ -463,8 +465,9 @@ Partial Public Class maaltafels_7_8
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
-        ' The same sound file plays whether the press was right or wrong.
+        ' The sound file plays only after a right press.
         If aan.Visible = True Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed4.wav"
         End If

@@ -399,11 +399,12 @@ Partial Public Class maaltafels_7_8
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
 
         End If
 
-        ' Sound plays only while the aan picture is visible. It is set after the check, so the
-        ' same file plays for a right or a wrong press. With the player's default autoStart,
+        ' Sound plays only while the aan picture is visible, and only after a right press; a
+        ' wrong press leaves before it. With the player's default autoStart,
         ' assigning URL starts playback at once.
         If aan.Visible Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed4.wav"
@@ -645,6 +646,7 @@ Partial Public Class maaltafels_7_8
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed4.wav"

@@ -209,6 +209,13 @@ Public Class Maaltafels78Tests
         Assert.True(form.aan.Visible)
         Tegel(form, 1)
         Assert.EndsWith("fout4.wav", form.audio.URL)
+        ' a wrong number key (exercise 6 asks for Klik9) gives no right-answer sound
+        Click(form.mn6)
+        Tick(form.Timer100)
+        For Each knop In {form.Klik1, form.Klik2, form.Klik3, form.Klik4, form.Klik5, form.Klik6, form.Klik7, form.Klik8, form.klik10}
+            Click(knop)
+            Assert.EndsWith("fout4.wav", form.audio.URL)
+        Next
         form.Close()
     End Sub
 
