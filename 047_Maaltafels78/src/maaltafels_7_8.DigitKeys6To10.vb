@@ -175,9 +175,10 @@ Partial Public Class maaltafels_7_8
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
-        ' The visibility of aan is the only sound switch read here. The sound is set after both
-        ' the right and the wrong branch, and the file must exist at this fixed path. Assigning
+        ' The visibility of aan is the only sound switch read here. The sound is set only after
+        ' a right branch, and the file must exist at this fixed path. Assigning
         ' URL to the Windows Media Player control loads the file and starts it when the control's
         ' autoStart is on, which is its default.
         If aan.Visible Then
@@ -258,6 +259,7 @@ Partial Public Class maaltafels_7_8
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed4.wav"
@@ -370,6 +372,7 @@ Partial Public Class maaltafels_7_8
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed4.wav"
@@ -454,6 +457,7 @@ Partial Public Class maaltafels_7_8
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed4.wav"
@@ -484,6 +488,7 @@ Partial Public Class maaltafels_7_8
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed4.wav"
