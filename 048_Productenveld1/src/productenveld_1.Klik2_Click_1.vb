@@ -11,6 +11,7 @@ Partial Public Class productenveld_1
         ' The order matters. lbTel1 is tested first, then lbTel2 through lbTel7. If two counters
         ' hold listed values at the same time, only the earlier one is advanced and marked; the
         ' other keeps its value.
+        Dim juist As Boolean = True
         If lbTel1.Text = "10" Then
             ' Adding one moves the counter off its listed value. A second click on the same step
             ' then no longer matches here and falls through to the later counters or to the wrong
@@ -536,14 +537,14 @@ Partial Public Class productenveld_1
             ' No counter is advanced here, so repeated wrong clicks stay on the same step.
             fout1.Visible = True
             foutx.Visible = True
+            juist = False
 
         End If
         'geluid link onder luidspreker
-        If aan.Visible = True Then
-            ' Runs after both the right and the wrong branch, because only the visibility of aan
-            ' decides whether the sound is set. The path is absolute and does not follow the
-            ' program's own folder. Setting URL starts playback when the player's autoStart
-            ' setting is on.
+        If aan.Visible = True AndAlso juist Then
+            ' Runs only after a right branch, and only when aan is visible. The path is
+            ' absolute and does not follow the program's own folder. Setting URL starts playback
+            ' when the player's autoStart setting is on.
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed4.wav"
 
         End If
