@@ -501,11 +501,11 @@ Partial Public Class productenveld_1
             lbTel5.Text = "4"
             ' The question mark's position follows the sum that carries the "?". For "a x b = ?",
             ' X comes from b and Y comes from a, using 2→91, 3→134, 4→177, 5→220, 6→268, 7→311,
-            ' 8→354, 9→397 and 10→439. Here "2 x 3 = ?" gives (134 for 3, 91 for 2)… as coded,
-            ' (91, 134) pairs with the factors in the order Info2 shows them. For example, "7 x 8
-            ' = ?" sits at (354, 311), and "9 x 2 = ?" at (91, 397). Change the point together
-            ' with the sum text, or the mark lands on the wrong product.
-            vraagteken.Location = New System.Drawing.Point(91, 134)
+            ' 8→354, 9→397 and 10→439. Here "2 x 3 = ?" gives (134 for 3, 91 for 2), so the
+            ' point is (134, 91). For example, "7 x 8 = ?" sits at (354, 311), and "9 x 2 = ?" at
+            ' (91, 397). Change the point together with the sum text, or the mark lands on the
+            ' wrong product.
+            vraagteken.Location = New System.Drawing.Point(134, 91)
             vraagteken.Visible = True
             Info2.Visible = True
             Info2.Text = "2 x 3   =   ?"
