@@ -640,11 +640,12 @@ Partial Public Class productenveld_1
             ' clicks.
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
 
         End If
 
-        ' Sits outside the chain, so it runs after every click, hit or miss. Only the visibility
-        ' of aan decides whether the player gets the file.
+        ' Sits outside the chain. A miss leaves the handler above, so this runs after a hit only.
+        ' Only the visibility of aan decides whether the player gets the file.
         If aan.Visible = True Then
             ' The path is absolute, so the sound is found only when the file sits at exactly this
             ' location.
