@@ -4,8 +4,8 @@ Partial Public Class productenveld_1
     ''' <summary>
     ''' Handles a click on Klik1. It finds the first counter label that holds a known step and moves
     ''' it on by one, for example "4" becomes "5". It then raises the matching flag label and shows
-    ''' a right mark. If no branch matches, it shows the wrong marks instead. Afterwards it may
-    ''' start the sound.
+    ''' a right mark. If no branch matches, it shows the wrong marks instead. After a right answer it
+    ''' may start the sound.
     ''' </summary>
     Private Sub Klik1_Click_1(sender As Object, e As EventArgs) Handles Klik1.Click
         ' The order of the branches matters. The counters are checked from lbTel1 to lbTel7, and
@@ -281,7 +281,7 @@ Partial Public Class productenveld_1
             lb89.Text = "81"
             Som2.Text = "1"
             goed2.Visible = True
-            raadx.Text = "4 x 8   =   32"
+            raadx.Text = "9 x 9   =   81"
             goedx.Visible = True
         ElseIf lbTel6.Text = "101" Then
             lbTel6.Text = "102"
@@ -338,11 +338,12 @@ Partial Public Class productenveld_1
             ' in "-".
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
 
         End If
 
-        ' The visibility of aan works as the audio switch. This check runs after the branches, so
-        ' the same file is set for both right and wrong answers.
+        ' The visibility of aan works as the audio switch. This check runs after the branches; the
+        ' wrong branch leaves the Sub before it, so the file is set for right answers only.
         If aan.Visible = True Then
             ' Assigning URL loads the file into the Windows Media Player control. With the
             ' control's default autoStart it starts playing at once. The path is absolute, so the
