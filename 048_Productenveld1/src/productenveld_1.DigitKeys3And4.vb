@@ -8,6 +8,7 @@ Partial Public Class productenveld_1
     ''' fills in its board label, shows the whole sum in raadx and shows goedx.
     ''' </summary>
     Private Sub Klik3_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles Klik3.Click
+        Dim foutGeklikt As Boolean = False
         ' The counters are compared as exact text. A value that matches no branch, for example one
         ' with a space, counts as a wrong answer.
         If lbTel1.Text = "16" Then
@@ -230,11 +231,11 @@ Partial Public Class productenveld_1
             ' on the same step to try again.
             fout1.Visible = True
             foutx.Visible = True
+            foutGeklikt = True
         End If
 
-        ' This runs after both outcomes, so the same sound follows a right and a wrong digit.
-        ' Whether it plays depends only on aan being visible.
-        If aan.Visible = True Then
+        ' This plays only after a right digit, and only when aan is visible.
+        If aan.Visible = True AndAlso Not foutGeklikt Then
             ' Setting URL loads the file. With the player's default autoStart it begins playing at
             ' once.
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed4.wav"
@@ -247,6 +248,7 @@ Partial Public Class productenveld_1
     ''' Som2, the board and raadx.
     ''' </summary>
     Private Sub Klik4_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles Klik4.Click
+        Dim foutGeklikt As Boolean = False
         If lbTel1.Text = "22" Then
             lbTel1.Text = "23"
             Som1.Text = "4"
@@ -646,12 +648,12 @@ Partial Public Class productenveld_1
                 ' Nothing advances on a wrong digit, so the pupil can retry the same step.
                 fout1.Visible = True
                 foutx.Visible = True
+                foutGeklikt = True
             End If
         End If
 
-        ' This sound follows both right and wrong clicks, and only the visibility of aan decides
-        ' whether it plays.
-        If aan.Visible = True Then
+        ' This sound follows only right clicks, and plays only when aan is visible.
+        If aan.Visible = True AndAlso Not foutGeklikt Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed4.wav"
         End If
     End Sub

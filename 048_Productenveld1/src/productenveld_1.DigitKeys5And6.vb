@@ -319,12 +319,12 @@ Partial Public Class productenveld_1
             raadx.Text = "5 x 5   =   25"
             goedx.Visible = True
 
-        Else : fout1.Visible = True : foutx.Visible = True
+        Else : fout1.Visible = True : foutx.Visible = True : Exit Sub
         End If
         ' Sound plays only while the aan picture is visible, so aan's visibility is the sound
-        ' switch. The test runs after the whole chain, so it follows both the right and the wrong
-        ' branch. The wave file is given as a fixed absolute path, so the sound depends on that
-        ' folder existing on the machine.
+        ' switch. The test runs after the whole chain; the wrong branch leaves the Sub before it,
+        ' so it follows only a right answer. The wave file is given as a fixed absolute path, so
+        ' the sound depends on that folder existing on the machine.
         If aan.Visible = True Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed4.wav"
         End If
@@ -690,10 +690,10 @@ Partial Public Class productenveld_1
             raadx.Text = "8 x 7   =   56"
             goedx.Visible = True
 
-        Else : fout1.Visible = True : foutx.Visible = True
+        Else : fout1.Visible = True : foutx.Visible = True : Exit Sub
         End If
         ' The same sound rule applies as for the 5 button: the file is set only when aan is
-        ' visible, after either outcome.
+        ' visible, after a right answer only.
         If aan.Visible = True Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed4.wav"
         End If

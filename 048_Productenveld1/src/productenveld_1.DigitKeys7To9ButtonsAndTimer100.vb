@@ -160,11 +160,12 @@ Partial Public Class productenveld_1
             ' step can be answered again.
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
 
         End If
 
-        ' This test sits outside the If chain, so it runs after a right press and a wrong press
-        ' alike. The visibility of aan is the sound-on switch.
+        ' This test sits outside the If chain; a wrong press leaves the Sub above, so it runs
+        ' after a right press only. The visibility of aan is the sound-on switch.
         If aan.Visible = True Then
             ' The file is loaded from this fixed absolute path, so it has to exist there on the
             ' machine running the program.
@@ -550,6 +551,7 @@ Partial Public Class productenveld_1
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
 
         End If
         If aan.Visible = True Then
@@ -683,6 +685,7 @@ Partial Public Class productenveld_1
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
 
         End If
         If aan.Visible = True Then

@@ -203,7 +203,13 @@ Public Class Productenveld1Tests
         Click(form.btUit)
         Assert.True(form.aan.Visible)
         Assert.True(form.btAan.Visible)
-        Click(form.Klik9)
+        ' while 1 x 5 = 5 waits for the next step every digit is wrong, and a wrong digit plays no sound
+        For Each cijfer In "0123456789"
+            Click(form.Klik.Controls("Klik" & cijfer))
+        Next
+        Assert.True(String.IsNullOrEmpty(form.audio.URL))
+        Tick(form.Timer2400)
+        Click(form.Klik1)
         Assert.EndsWith("goed4.wav", form.audio.URL)
         form.Close()
     End Sub
