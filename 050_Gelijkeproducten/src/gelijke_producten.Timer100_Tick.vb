@@ -20,7 +20,7 @@ Partial Public Class gelijke_producten
         lbEv2.Location = New System.Drawing.Point(599, 302)
         lbEv3.Location = New System.Drawing.Point(599, 423)
         lbEv1.Size = New System.Drawing.Size(379, 300)
-        lbEv2.Size = New System.Drawing.Size(379, 127)
+        lbEv2.Size = New System.Drawing.Size(379, 121)
         lbEv3.Size = New System.Drawing.Size(379, 175)
 
         ' Because this runs on every tick, focus is pulled back to the name box each time for as
@@ -213,6 +213,7 @@ Partial Public Class gelijke_producten
             lbTel3.Text = "1"
             Panel2.Visible = True
             Panel2a.Visible = True
+            Panel2b.Visible = False
             raad0.Text = "Vul in bij het vraagteken, " + tbNaam.Text + "."
             raad1.Text = "Proficiat, " + tbNaam.Text + " !  Doe zo voort."
             raad2.Text = "Prachtig, " + tbNaam.Text + " !  Je bent goed bezig."
@@ -243,6 +244,7 @@ Partial Public Class gelijke_producten
             raad2.Text = "Mooi zo, " & tbNaam.Text & " !  Je bent goed bezig."
             raad3.Text = "Fout, " & tbNaam.Text & " !      Probeer opnieuw."
             titel.Visible = True
+            hulp3a.Visible = False
             ' Same starting layout as series 3, written to prod1d and the d slots.
             prod1d.Text = "10"
             fac1d.Text = "1"
