@@ -222,7 +222,7 @@ Partial Public Class gelijke_producten
             lb17.Text = "2 x 8"
         ElseIf lbTel2.Text = "35" Then
             lb18.Text = "8 x 2"
-        ElseIf lbTel2.Text = "35" Then
+        ElseIf lbTel2.Text = "37" Then
             lb19.Text = "4 x 4"
 
 
