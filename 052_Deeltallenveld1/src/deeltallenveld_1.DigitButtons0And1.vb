@@ -356,11 +356,12 @@ Partial Public Class deeltallenveld_1
             ' at the same step. This handler never sets a tick or error mark back to hidden.
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
 
         End If
-        ' Runs after every branch, wrong answers included, while aan is visible. Setting URL on
-        ' the Media Player control loads that fixed file path; with autoStart on, it plays at
-        ' once.
+        ' Runs after every branch but the wrong answer, which leaves the Sub above, while aan is
+        ' visible. Setting URL on the Media Player control loads that fixed file path; with
+        ' autoStart on, it plays at once.
         If aan.Visible = True Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed2.wav"
         End If
@@ -635,9 +636,10 @@ Partial Public Class deeltallenveld_1
             ' retry at the same step.
             fout1.Visible = True
             foutx.Visible = True
-            
+            Exit Sub
         End If
-        ' Plays the same file for right and wrong clicks alike, only while aan is visible.
+        ' Plays the file only after a right click (a wrong click leaves the Sub above), and only
+        ' while aan is visible.
         If aan.Visible = True Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed2.wav"
         End If

@@ -423,11 +423,12 @@ Partial Public Class deeltallenveld_1
             ' here.
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
 
         End If
 
         ' aan being visible acts as the sound switch. This test comes after the whole chain, so it
-        ' runs whichever branch was taken, the error branch included.
+        ' runs whichever branch was taken; the error branch leaves the Sub before reaching it.
         If (aan.Visible = True) Then
             ' The path is absolute, so the sound only plays when the file sits at exactly this
             ' location.
@@ -694,8 +695,9 @@ Partial Public Class deeltallenveld_1
             ' where it was.
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
-        ' As in the 2 handler, the sound test runs after any branch, the error branch included,
+        ' As in the 2 handler, the sound test runs after any branch except the error branch,
         ' and needs the file at this absolute path.
         If (aan.Visible = True) Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed2.wav"

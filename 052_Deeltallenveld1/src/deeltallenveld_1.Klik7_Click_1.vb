@@ -320,11 +320,12 @@ Partial Public Class deeltallenveld_1
             ' already shown stay visible.
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
 
         End If
 
-        ' Sound counts as on only while aan is visible. Every branch, the hint and error branches
-        ' included, ends here and plays the same file.
+        ' Sound counts as on only while aan is visible. Every branch but the error branch, the hint
+        ' branches included, ends here and plays the same file.
         If aan.Visible = True Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed2.wav"
         End If

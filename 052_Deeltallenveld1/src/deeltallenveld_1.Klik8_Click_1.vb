@@ -375,8 +375,9 @@ Partial Public Class deeltallenveld_1
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
-        ' Runs after every press, right or wrong, whenever aan is visible. Assigning URL starts
+        ' Runs after every press but a wrong one, whenever aan is visible. Assigning URL starts
         ' playback as long as the player's autoStart setting is on, which is its default. The path
         ' is absolute, so the file has to be present at exactly that location.
         If aan.Visible = True Then

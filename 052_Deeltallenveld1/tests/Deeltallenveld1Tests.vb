@@ -223,6 +223,11 @@ Public Class Deeltallenveld1Tests
         Assert.True(String.IsNullOrEmpty(form.audio.URL))
         Click(form.btUit)
         Assert.True(form.aan.Visible)
+        ' 40 waits for its 0: every other digit is wrong and plays no sound
+        For Each cijfer In "123456789"
+            Click(form.Klik.Controls("Klik" & cijfer))
+        Next
+        Assert.True(String.IsNullOrEmpty(form.audio.URL))
         Click(form.Klik0)
         Assert.EndsWith("goed2.wav", form.audio.URL)
         form.Close()
