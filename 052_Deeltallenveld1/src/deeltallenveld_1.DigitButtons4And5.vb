@@ -360,9 +360,10 @@ Partial Public Class deeltallenveld_1
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         ' The visibility of aan works as the sound switch. This check sits after the whole
-        ' chain, so it runs whichever branch was taken. Setting the URL makes the Windows
+        ' chain, so it runs for every matched branch. Setting the URL makes the Windows
         ' Media Player control load the file, which plays it when the control's autoStart
         ' setting is on.
         If aan.Visible = True Then
@@ -631,9 +632,10 @@ Partial Public Class deeltallenveld_1
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
-        ' As in the 4 button, this runs after the whole chain, so the sound is set up whether
-        ' or not a branch matched.
+        ' As in the 4 button, this runs after the whole chain, so the sound is set up for every
+        ' matched branch.
         If aan.Visible = True Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed2.wav"
         End If
