@@ -398,9 +398,10 @@ Partial Public Class deeltallenveld_1
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         ' The visibility of aan serves as the sound setting. This check runs after the chain,
-        ' whichever branch was taken.
+        ' for every branch except the wrong-answer one.
         If aan.Visible = True Then
             ' The sound is loaded from a fixed absolute path, so the file has to be at exactly
             ' that location.
