@@ -307,9 +307,10 @@ Partial Public Class deeltallenveld_1
             ' Any step not listed marks the answer wrong, and so does an empty counter.
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
 
-        ' This runs after every branch, whether the answer was right or wrong. Only btUit shows
+        ' This runs after every branch except the wrong-answer one. Only btUit shows
         ' aan and only btAan hides it, so its visibility works as the sound switch. The sound file
         ' is a fixed path on drive C.
         If aan.Visible = True Then
