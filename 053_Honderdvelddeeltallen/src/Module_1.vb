@@ -49,7 +49,7 @@ Module Module_1
         Using conn As New SqlCeConnection("Data Source=C:\Cyrono-cd\Databanken\wiskundepunten.sdf;Persist Security Info=False;")
             conn.Open()
             Dim cmdText = "INSERT INTO Resultaten  (proef, datum, goed, fout, voldoende, achternaam, voornaam, tempo, tijd) VALUES(@proef, @datum, @goed, @fout, @voldoende, @achternaam, @voornaam, @tempo, @tijd)"
-            Dim cmd As New SqlCeCommand(cmdText, conn)
+            Using cmd As New SqlCeCommand(cmdText, conn)
             cmd.Parameters.AddWithValue("@proef", proef)
             cmd.Parameters.AddWithValue("@goed", goed)        '* punten
             cmd.Parameters.AddWithValue("@fout", fout)        '* fouten
@@ -60,6 +60,7 @@ Module Module_1
             cmd.Parameters.AddWithValue("@tijd", Tijd)            '*  Tijd
             cmd.Parameters.AddWithValue("@tempo", tempo)          '*  Tempo 
             cmd.ExecuteNonQuery()
+            End Using
         End Using
     End Sub
 End Module
