@@ -191,8 +191,8 @@ Partial Public Class honderdveld_deeltallen
 
         If lbTel1.Text = "2" And pic30.Visible = False Then
 
-            ' This branch leaves pic30 as it is, unlike the other correct branches for 30.
             lb30.ForeColor = Color.Blue
+            pic30.Visible = True
             lbKlik.Visible = False
             fout1.Visible = False
             goed3.Visible = True

@@ -313,6 +313,7 @@ Partial Public Class honderdveld_deeltallen
         ElseIf lbTel2.Text = "2" And pic70.Visible = False Then
             ' 70 is the last answer of this round, so goed3 is shown and lbKlik hidden.
             lb70.ForeColor = Color.Blue
+            pic70.Visible = True
             lbKlik.Visible = False
             fout1.Visible = False
             goed3.Visible = True

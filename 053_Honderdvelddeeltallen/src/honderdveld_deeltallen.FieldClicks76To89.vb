@@ -247,6 +247,7 @@ Partial Public Class honderdveld_deeltallen
         ' division in lbRaad4.
         If lbTel2.Text = "3" And pic80.Visible = False Then
             lb80.ForeColor = Color.Blue
+            pic80.Visible = True
             lbKlik.Visible = False
             fout1.Visible = False
             goed3.Visible = True

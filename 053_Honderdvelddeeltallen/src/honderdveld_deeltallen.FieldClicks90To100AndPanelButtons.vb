@@ -95,6 +95,7 @@ Partial Public Class honderdveld_deeltallen
         ' above exit for the other values. Worked example: 90 : 9 = 10 because 9 × 10 = 90.
         If lbTel2.Text = "4" And pic90.Visible = False Then
             lb90.ForeColor = Color.Blue
+            pic90.Visible = True
             lbKlik.Visible = False
             fout1.Visible = False
             goed3.Visible = True
