@@ -518,7 +518,7 @@ Partial Public Class honderdveld_deeltallen
         If lb9.Text = "" Then
             lbRaad2.Visible = True
             pic0.Visible = True
-        ElseIf lbTel1.Text = "2" And pic9.Visible = True Then
+        ElseIf lbTel1.Text = "2" And pic9.Visible = True Or lbTel2.Text = "4" And pic9.Visible = True Or lbTel3.Text = "2" And pic9.Visible = True Then
             lbKlik.Visible = True
             goed1.Visible = False
             goed2.Visible = False

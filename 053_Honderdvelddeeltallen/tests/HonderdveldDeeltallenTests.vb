@@ -114,6 +114,17 @@ Public Class HonderdveldDeeltallenTests
         Klik(form, 13)
         Assert.Equal("13 : 3    =    4 en rest 1", form.lbRaad2.Text)
         Assert.Equal("1", form.lbGoed.Text)
+        ' round 2 (rest 1 by 4): a second click on 9 is no mistake
+        Click(form.mn3)
+        Tick(form.Timer100)
+        Kies(form, 2, 1)
+        For m As Integer = 1 To 10
+            Klik(form, 3 * m)
+        Next
+        Klik(form, 9)
+        Klik(form, 9)
+        Assert.Equal("Op dat getal klikte je al.", form.lbRaad2.Text)
+        Assert.Equal("0", form.lbFout.Text)
         form.Close()
     End Sub
 
