@@ -113,7 +113,7 @@ Partial Public Class gelijke_deeltallen
         ElseIf lbTel7.Text = "333" And fac3a1.Text <> "6" And fac3a1.Text <> "" Then
             fac3a1.BackColor = Color.SkyBlue  'Achtergrond kleur van controlelabel
             fac3a1.Text = ""
-            hulp1a.Text = "Ik deelde 6 keer 2 uit,  dus   ... x 6"
+            hulp1a.Text = "Ik deelde 6 keer 6 uit,  dus   ... x 6"
             fout1a.Visible = True
             foutx.Visible = True
         End If
