@@ -342,7 +342,7 @@ Partial Public Class gelijke_deeltallen
         '
         Me.Panel31.BackColor = System.Drawing.Color.Black
         Me.Panel31.Controls.Add(Me.prod2b)
-        Me.Panel31.Location = New System.Drawing.Point(762, 281)
+        Me.Panel31.Location = New System.Drawing.Point(900, 281)
         Me.Panel31.Name = "Panel31"
         Me.Panel31.Size = New System.Drawing.Size(38, 37)
         Me.Panel31.TabIndex = 4429
@@ -352,7 +352,7 @@ Partial Public Class gelijke_deeltallen
         Me.prod2b.BackColor = System.Drawing.Color.LemonChiffon
         Me.prod2b.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.prod2b.ForeColor = System.Drawing.Color.Blue
-        Me.prod2b.Location = New System.Drawing.Point(1, 11)
+        Me.prod2b.Location = New System.Drawing.Point(1, 1)
         Me.prod2b.Name = "prod2b"
         Me.prod2b.Size = New System.Drawing.Size(36, 35)
         Me.prod2b.TabIndex = 3584
