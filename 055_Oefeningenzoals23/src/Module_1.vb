@@ -48,7 +48,7 @@ Module Module_1
         ' caller, and Using still closes the connection.
         Using connection As New SqlServerCe.SqlCeConnection("Data Source=C:\Cyrono-cd\Databanken\wiskundepunten.sdf;Persist Security Info=False;")
             connection.Open()
-            Dim command As New SqlServerCe.SqlCeCommand("INSERT INTO Resultaten  (proef, datum, goed, fout, voldoende, achternaam, voornaam, tempo, tijd) VALUES(@proef, @datum, @goed, @fout, @voldoende, @achternaam, @voornaam, @tempo, @tijd)", connection)
+            Using command As New SqlServerCe.SqlCeCommand("INSERT INTO Resultaten  (proef, datum, goed, fout, voldoende, achternaam, voornaam, tempo, tijd) VALUES(@proef, @datum, @goed, @fout, @voldoende, @achternaam, @voornaam, @tempo, @tijd)", connection)
 
             command.Parameters.AddWithValue("@proef", proef)
             command.Parameters.AddWithValue("@goed", goed)
@@ -62,6 +62,7 @@ Module Module_1
             command.Parameters.AddWithValue("@tempo", tempo)
 
             command.ExecuteNonQuery()
+            End Using
         End Using
 
     End Sub
