@@ -360,8 +360,8 @@ Partial Public Class zeventig_maal_drie
             lb8a1.Visible = True
             lb8a2.Visible = True
         ElseIf lbTel4.Text = "191" Then
-            lb9a1.Text = "4   x 8       =     48"
-            lb9a2.Text = "    40 x 80     =     4800"
+            lb9a1.Text = "4   x 8       =     32"
+            lb9a2.Text = "    40 x 80     =     3200"
             lb9a1.Visible = True
             lb9a2.Visible = True
         ElseIf lbTel4.Text = "201" Then
