@@ -199,7 +199,7 @@ Partial Public Class pv_tt_rijden
      And tbNaam.Text <> "Ezel" And tbNaam.Text <> "Nar" And tbNaam.Text <> "Domoor" And tbNaam.Text <> "Dommerik" And tbNaam.Text <> "xxx" _
      And tbNaam.Text <> "clown" And tbNaam.Text <> "Clown" And tbNaam.Text <> "kwibus" And tbNaam.Text <> "Kwibus" And tbNaam.Text <> "aap" _
      And tbNaam.Text <> "Aap" And tbNaam.Text <> "kalf" And tbNaam.Text <> "Kalf" And tbNaam.Text <> "koe" And tbNaam.Text <> "Koe" _
-     And tbNaam.Text <> "geit" And tbFam.Text <> "" Then
+     And tbNaam.Text <> "geit" And tbNaam.Text <> "Geit" And tbFam.Text <> "" Then
             btSluit.Visible = False
             naampanel.Visible = False
             Panel0.Visible = True
@@ -376,7 +376,7 @@ Module Module_1
 New SqlCeConnection("Data Source=C:\Cyrono-cd\Databanken\taalpunten.sdf;Persist Security Info=False;")
             connectie.Open()
 
-            Dim insert As New SqlCeCommand( _
+            Using insert As New SqlCeCommand( _
                 "INSERT INTO Resultaten (proef, datum, goed, fout, voldoende, achternaam, voornaam) VALUES(@proef, @datum, @goed, @fout, @voldoende, @achternaam, @voornaam)", _
                 connectie)
             insert.Parameters.AddWithValue("@proef", proef)
@@ -390,6 +390,7 @@ New SqlCeConnection("Data Source=C:\Cyrono-cd\Databanken\taalpunten.sdf;Persist 
             insert.Parameters.AddWithValue("@voldoende", voldoende)
 
             insert.ExecuteNonQuery()
+            End Using
         End Using
     End Sub
 
