@@ -805,7 +805,7 @@ Partial Public Class pv_tt_rijden
             lbTel3.Text = "20"
             uitgang2a.BackColor = Color.LemonChiffon
 
-            goed1.Visible = True
+            goed2.Visible = True
             goedx.Visible = True
         ElseIf (lbTel3.Text = "19") And (uitgang2a.Text <> "t") Then
             uitgang2a.BackColor = Color.LightSkyBlue
