@@ -847,7 +847,7 @@ Partial Public Class pv_tt_rijden
 
         ElseIf lbTel3.Text = "36" Then
             lbTel3.Text = "36-"
-            pv1a.Location = New Point(252, 330)
+            pv1a.Location = New Point(52, 330)
             pv1a.Size = New System.Drawing.Size(141, 28)
             infini.Text = "verzenden"
             zin.Text = "  8.  Verzenden  je  ouders  ook  nieuwjaarskaarten ?"
