@@ -232,9 +232,10 @@ Partial Public Class plus_tot_10
             ' stays on the same step.
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         ' The aan picture doubles as the sound switch: btAan hides it and btUit shows it
-        ' again. The same file plays whether the answer was right or wrong.
+        ' again. A wrong answer leaves the Sub before it, so no sound plays then.
         If aan.Visible = True Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed1.wav"
         End If

@@ -48,6 +48,7 @@ Partial Public Class plus_tot_10
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible = True Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed1.wav"
@@ -60,9 +61,6 @@ Partial Public Class plus_tot_10
     Private Sub Klik1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik1.Click
         fout1.Visible = True
         foutx.Visible = True
-        If aan.Visible = True Then
-            audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed1.wav"
-        End If
     End Sub
 
     ''' <summary>
@@ -190,6 +188,7 @@ Partial Public Class plus_tot_10
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible = True Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed1.wav"
@@ -391,9 +390,10 @@ Partial Public Class plus_tot_10
             ' and can try again.
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         ' The visibility of aan serves as the sound switch. The check sits after the whole If
-        ' chain, so it runs after every press, whichever branch was taken.
+        ' chain, and a wrong press leaves the Sub before it.
         If aan.Visible = True Then
             ' This is an absolute path, so the sound plays only if the file exists at exactly this
             ' location on the machine.
@@ -555,7 +555,7 @@ Partial Public Class plus_tot_10
         Else
             fout1.Visible = True
             foutx.Visible = True
-
+            Exit Sub
         End If
         If aan.Visible = True Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed1.wav"
@@ -712,6 +712,7 @@ Partial Public Class plus_tot_10
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible = True Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed1.wav"

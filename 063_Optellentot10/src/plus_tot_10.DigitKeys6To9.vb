@@ -209,9 +209,10 @@ Partial Public Class plus_tot_10
             goedx.Visible = True
         Else : fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
-        ' This check sits after the whole If, so goed1.wav plays after right and wrong answers
-        ' alike whenever aan is visible. Assigning URL makes the Media Player control load the
+        ' This check sits after the whole If, and wrong answers leave the Sub before it, so
+        ' goed1.wav plays after a right answer whenever aan is visible. Assigning URL makes the Media Player control load the
         ' file, and with its default auto-start it plays straight away. The file is read from a
         ' fixed absolute path.
         If aan.Visible = True Then
@@ -334,6 +335,7 @@ Partial Public Class plus_tot_10
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible = True Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed1.wav"
@@ -432,6 +434,7 @@ Partial Public Class plus_tot_10
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible = True Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed1.wav"
@@ -490,27 +493,32 @@ Partial Public Class plus_tot_10
             spl2_3.Visible = True
             goed2.Visible = False
             foutx.Visible = True
+            Exit Sub
         ElseIf lbTel4.Text = "21" Then
             spl4_6.Visible = True
             fout1.Visible = True
             goed1.Visible = False
             goed2.Visible = False
             foutx.Visible = True
+            Exit Sub
         ElseIf lbTel4.Text = "31" Then
             spl5_2.Visible = True
             goed1.Visible = False
             goed2.Visible = False
             foutx.Visible = True
+            Exit Sub
         ElseIf lbTel4.Text = "41" Then
             spl7_3.Visible = True
             goed1.Visible = False
             goed2.Visible = False
             foutx.Visible = True
+            Exit Sub
         ElseIf lbTel4.Text = "51" Then
             spl2_4.Visible = True
             goed1.Visible = False
             goed2.Visible = False
             foutx.Visible = True
+            Exit Sub
         ElseIf lbTel4.Text = "1" Then
             lbTel4.Text = "2"
             kop.Text = "9"
@@ -578,6 +586,7 @@ Partial Public Class plus_tot_10
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible = True Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed1.wav"

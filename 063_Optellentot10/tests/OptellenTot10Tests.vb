@@ -215,6 +215,9 @@ Public Class OptellenTot10Tests
         Click(form.btUit)
         Assert.True(form.aan.Visible)
         Click(form.Klik1)
+        Click(form.Klik9)
+        Assert.Equal("", form.audio.URL)
+        Click(form.Klik2)
         Assert.EndsWith("goed1.wav", form.audio.URL)
         form.Close()
     End Sub
