@@ -8,7 +8,7 @@ Partial Public Class plus_tot_20_mb
     ''' while an earlier one holds a listed value.
     ''' </summary>
     Private Sub Klik1_Click(sender As System.Object, e As System.EventArgs) Handles Klik1.Click
-        Dim standVoor As String = lbTel1.Text & "|" & lbTel2.Text & "|" & lbTel3.Text & "|" & lbTel4.Text & "|" & lbTel5.Text & "|" & lbTel6.Text
+        Dim oudeTellers As String = TellersStand()
         ' Within one counter the order of values doesn't matter, because each click tests the text
         ' once. Across counters the order decides which exercise moves.
         If lbTel1.Text = "4" Then
@@ -909,8 +909,7 @@ Partial Public Class plus_tot_20_mb
         End If
         ' Runs after every branch, the hint and Else branches included, but sound plays only when a
         ' counter moved on and only while the aan control is visible.
-        Dim standNa As String = lbTel1.Text & "|" & lbTel2.Text & "|" & lbTel3.Text & "|" & lbTel4.Text & "|" & lbTel5.Text & "|" & lbTel6.Text
-        If aan.Visible = True And standNa <> standVoor Then
+        If aan.Visible = True AndAlso TellersStand() <> oudeTellers Then
             ' Assigning URL starts playback when the player's autoStart setting is on. The file
             ' is played only when the click moved a counter one step.
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed2.wav"
