@@ -12,6 +12,14 @@ Public Class SpiegelbeeldwoordenauditiefTests
         Return {form.lb1, form.lb2, form.lb3, form.lb4}
     End Function
 
+    ' Clicks the heard word and lets the timers that it starts run.
+    Private Sub KiesGehoord(form As Spiegelbeeldwoorden_auditief.spiegelbeeldwoorden_auditief)
+        Click(Woorden(form).First(Function(l) l.Text = Gehoord(form)))
+        Tick(form.Timer100)
+        If form.Timer2000.Enabled Then Tick(form.Timer2000)
+        If form.Timer4000.Enabled Then Tick(form.Timer4000)
+    End Sub
+
     ' Plays the running series to its end: first this many clicks on a word that was not heard, then each heard word.
     Private Sub Speel(form As Spiegelbeeldwoorden_auditief.spiegelbeeldwoorden_auditief, teller As Label, fouten As Integer)
         For i As Integer = 1 To fouten
@@ -19,10 +27,7 @@ Public Class SpiegelbeeldwoordenauditiefTests
             Tick(form.Timer100)
         Next
         For i As Integer = 1 To 40
-            Click(Woorden(form).First(Function(l) l.Text = Gehoord(form)))
-            Tick(form.Timer100)
-            If form.Timer2000.Enabled Then Tick(form.Timer2000)
-            If form.Timer4000.Enabled Then Tick(form.Timer4000)
+            KiesGehoord(form)
         Next
         Assert.Equal("101", teller.Text)
     End Sub
@@ -102,10 +107,7 @@ Public Class SpiegelbeeldwoordenauditiefTests
                 Click(woord)
                 Assert.Equal(stap, teller.Text)
             Next
-            Click(Woorden(form).First(Function(l) l.Text = Gehoord(form)))
-            Tick(form.Timer100)
-            If form.Timer2000.Enabled Then Tick(form.Timer2000)
-            If form.Timer4000.Enabled Then Tick(form.Timer4000)
+            KiesGehoord(form)
         Next
         Assert.Equal("101", teller.Text)
         form.Close()

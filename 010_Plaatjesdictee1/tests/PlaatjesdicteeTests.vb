@@ -31,8 +31,9 @@ Public Class PlaatjesdicteeTests
         Return Nothing
     End Function
 
-    ' Plays a click exercise (1 or 2) that has just started, with this many wrong clicks on its first letter.
-    Private Sub Klik(form As Plaatjesdictee_1.plaatjesdictee_1, woorden As String(), fouten As Integer)
+    ' Plays a click exercise (1 or 2) that has just started, with this many wrong clicks on its first letter;
+    ' voorElkeLetter, where given, runs before each right tile is clicked.
+    Private Sub Klik(form As Plaatjesdictee_1.plaatjesdictee_1, woorden As String(), fouten As Integer, Optional voorElkeLetter As Action(Of String) = Nothing)
         For w As Integer = 0 To 19
             Assert.Equal(woorden(w), form.woord.Text)
             Dim lijst = Letters(woorden(w))
@@ -43,6 +44,7 @@ Public Class PlaatjesdicteeTests
                 Next
             End If
             For Each letter In lijst
+                If voorElkeLetter IsNot Nothing Then voorElkeLetter(letter)
                 Click(Tegel(form, letter, True))
                 Tick(form.Timer100)
             Next
@@ -192,20 +194,14 @@ Public Class PlaatjesdicteeTests
         Dim form = Begin(Of Plaatjesdictee_1.plaatjesdictee_1)()
         Click(form.mn2)
         Tick(form.Timer100)
-        For w As Integer = 0 To 19
-            For Each letter In Letters(Woorden2(w))
-                For n As Integer = 1 To 6
-                    Dim puz = form.Panel1b.Controls("puz" & n)
-                    Dim stap = form.lbTel2.Text
-                    If puz.Text <> letter Then Click(puz)
-                    Assert.Equal(stap, form.lbTel2.Text)
-                Next
-                Click(Tegel(form, letter, True))
-                Tick(form.Timer100)
-            Next
-            Tick(form.Timer2000)
-            Click(form.btOef)
-        Next
+        Klik(form, Woorden2, 0, Sub(letter)
+                                    For n As Integer = 1 To 6
+                                        Dim puz = form.Panel1b.Controls("puz" & n)
+                                        Dim stap = form.lbTel2.Text
+                                        If puz.Text <> letter Then Click(puz)
+                                        Assert.Equal(stap, form.lbTel2.Text)
+                                    Next
+                                End Sub)
         Assert.True(form.evaluatiepanel.Visible)
         form.Close()
     End Sub

@@ -65,6 +65,18 @@ Public Class DicteetelefonerenTests
         Tick(f.Timer100)
     End Sub
 
+    ''' <summary>Starts the set from its menu entry and writes its first ten words with the pieces.</summary>
+    Private Shared Sub WriteTheFirstTenWords(f As Dictee_telefoneren.dictee_telefoneren, menu As ToolStripMenuItem)
+        Click(menu)
+        Tick(f.Timer100)
+        For w = 1 To 10
+            ShowAndWrite(f, (w - 1) Mod 5 + 1)
+            Verbeter(f)
+            Tick(f.Timer2000)
+            Tick(f.Timer100)
+        Next
+    End Sub
+
     <Fact>
     Public Sub NameEntryRefusesAnEmptyOrListedNameAndStartsExercise1()
         Dim f = Open(Of Dictee_telefoneren.dictee_telefoneren)()
@@ -175,14 +187,7 @@ Public Class DicteetelefonerenTests
     <Fact>
     Public Sub LetterKeyboardWritesTheLastTenWords()
         Dim f = Start()
-        Click(f.mn3)
-        Tick(f.Timer100)
-        For w = 1 To 10
-            ShowAndWrite(f, (w - 1) Mod 5 + 1)
-            Verbeter(f)
-            Tick(f.Timer2000)
-            Tick(f.Timer100)
-        Next
+        WriteTheFirstTenWords(f, f.mn3)
         Assert.Equal("11+", f.lbTel3.Text)
         Assert.True(f.alfa.Visible)
         Click(f.btWoord)
@@ -212,14 +217,7 @@ Public Class DicteetelefonerenTests
     <Fact>
     Public Sub LetterKeyboardRefusesAnEWhereTheKOfVerschrikkelijkBelongs()
         Dim f = Start()
-        Click(f.mn4)
-        Tick(f.Timer100)
-        For w = 1 To 10
-            ShowAndWrite(f, (w - 1) Mod 5 + 1)
-            Verbeter(f)
-            Tick(f.Timer2000)
-            Tick(f.Timer100)
-        Next
+        WriteTheFirstTenWords(f, f.mn4)
         ShowAndType(f)
         Click(f.btWoord)
         Tick(f.Timer5000)
