@@ -37,7 +37,7 @@ Partial Public Class TEplusEmb
         lbTel2.Text = "0"
         lbTel3.Text = "0"
         lbTel4.Text = "0"
-        lbTel5.Text = ""
+        lbTel5.Text = "0"
         lbTel6.Text = "0"
         lbTel7.Text = "1+"
     End Sub
