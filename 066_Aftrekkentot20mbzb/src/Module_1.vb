@@ -45,7 +45,7 @@ Module Module_1
             cn.Open()
             ' Parameters are matched by name, so the order in which they are added below need not
             ' follow the column list.
-            Dim cm As New SqlCeCommand("INSERT INTO Resultaten  (proef, datum, goed, fout, voldoende, achternaam, voornaam, tempo, tijd) VALUES(@proef, @datum, @goed, @fout, @voldoende, @achternaam, @voornaam, @tempo, @tijd)", cn)
+            Using cm As New SqlCeCommand("INSERT INTO Resultaten  (proef, datum, goed, fout, voldoende, achternaam, voornaam, tempo, tijd) VALUES(@proef, @datum, @goed, @fout, @voldoende, @achternaam, @voornaam, @tempo, @tijd)", cn)
             cm.Parameters.AddWithValue("@proef", proef)
             cm.Parameters.AddWithValue("@goed", goed)
             cm.Parameters.AddWithValue("@fout", fout)
@@ -57,6 +57,7 @@ Module Module_1
             cm.Parameters.AddWithValue("@tijd", Tijd)
             cm.Parameters.AddWithValue("@tempo", tempo)
             cm.ExecuteNonQuery()
+            End Using
         End Using
     End Sub
 
