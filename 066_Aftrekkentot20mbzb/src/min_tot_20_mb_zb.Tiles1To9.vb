@@ -111,7 +111,7 @@ Partial Public Class min_tot_20_mb_zb
         ElseIf lbTel6.Text = "12-" And lb14.Text = "" Then
             lbTel6.Text = "13"
             lb2.Text = ""
-            goed1.Visible = True
+            goed2.Visible = True
             goedx.Visible = True
         ElseIf lbTel6.Text = "20" Then
             lbTel6.Text = "20-"
