@@ -128,9 +128,10 @@ Partial Public Class maal_tot_20
             ' The cross is only shown here. Nothing in these handlers hides it or the ticks again.
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
-        ' The visibility of aan serves as the sound switch. This runs after the whole chain, on
-        ' right and wrong answers alike.
+        ' The visibility of aan serves as the sound switch. This runs after the whole chain, and
+        ' only for a right answer.
         If aan.Visible = True Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"
         End If
@@ -254,6 +255,7 @@ Partial Public Class maal_tot_20
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible = True Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"
@@ -375,6 +377,7 @@ Partial Public Class maal_tot_20
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible = True Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"
@@ -466,6 +469,7 @@ Partial Public Class maal_tot_20
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible = True Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"
@@ -516,6 +520,7 @@ Partial Public Class maal_tot_20
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible = True Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"
@@ -618,6 +623,7 @@ Partial Public Class maal_tot_20
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible = True Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"
@@ -676,6 +682,7 @@ Partial Public Class maal_tot_20
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible = True Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"

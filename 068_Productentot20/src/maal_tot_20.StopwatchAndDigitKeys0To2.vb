@@ -128,9 +128,10 @@ Partial Class maal_tot_20
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
-        ' The sound is chosen after the right/wrong decision and plays for either outcome. It only
-        ' plays while the aan picture is visible. The path is absolute, so the file must be at
+        ' The sound is chosen after the right/wrong decision and plays only for a right answer. It
+        ' only plays while the aan picture is visible. The path is absolute, so the file must be at
         ' that location on the machine.
         If aan.Visible = True Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"
@@ -390,6 +391,7 @@ Partial Class maal_tot_20
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible = True Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"
@@ -575,6 +577,7 @@ Partial Class maal_tot_20
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible = True Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"
