@@ -171,7 +171,7 @@ Partial Public Class maal_tot_20
             ' The time check above reads lbTijd1 before this line replaces it with the
             ' Chrono value, and that replaced value is what section 5 stores as its time.
             lbTijd1.Text = Chrono
-        ElseIf lbTel5.Text = "402" And Val(lbTijd1.Text) < 300 Then ' 5 voor TIJD
+        ElseIf lbTel5.Text = "402" And Val(lbTijd1.Text) <= 300 Then ' 5 voor TIJD
             tempo.Text = "+"
             lbTijd1.Text = Chrono
         End If

@@ -257,6 +257,33 @@ Public Class ProductenTests
     End Sub
 
     <Fact>
+    Public Sub Series5FinishedInExactlyFiveMinutesGetsTheTempoMark()
+        Dim form = Start()
+        Kies(form, form.mn5)
+        Antwoord(form, "2")
+        Chrono = 299
+        Tick(form.tChrono)
+        Assert.Equal("300", form.lbTijd1.Text)
+        Antwoord(form, Reeks5.Substring(1))
+        Dim row = LastResult("wiskundepunten.sdf")
+        Assert.StartsWith("5-PRODUCTEN TOT 20", CStr(row("proef")))
+        Assert.Equal(300L, CLng(row("tijd")))
+        Assert.Equal("+", CStr(row("tempo")))
+        Sluit(form)
+    End Sub
+
+    <Fact>
+    Public Sub WrongKeyDoesNotSetTheRightAnswerSound()
+        Dim form = Start()
+        For Each key As Control In {form.Klik9, form.Klik0, form.maal}
+            Click(key)
+            Assert.True(form.foutx.Visible)
+            Assert.NotEqual("C:\Cyrono-cd\Geluiden\Media\goed3.wav", form.audio.URL)
+        Next
+        Sluit(form)
+    End Sub
+
+    <Fact>
     Public Sub ReportStartsTheReportProgram()
         Dim form = Start()
         Assert.True(StartsOnClick(form.mnRapport, "Rapport-w.exe"))
