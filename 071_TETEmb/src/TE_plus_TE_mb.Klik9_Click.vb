@@ -472,10 +472,11 @@ Partial Public Class TE_plus_TE_mb
             fout1c.Visible = True
             fout1d.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
 
         ' The visibility of aan serves as the sound-on switch. This check runs after the whole
-        ' chain, so the URL is set on every press, matched or not.
+        ' chain and is only reached when a listed step matched.
         If aan.Visible = True Then
             ' Fixed absolute path; the file has to exist at exactly this location.
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"
