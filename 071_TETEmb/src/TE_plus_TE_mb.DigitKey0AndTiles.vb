@@ -281,10 +281,10 @@ Partial Public Class TE_plus_TE_mb
             fout1c.Visible = True
             fout1d.Visible = True
             foutx.Visible = True
-
+            Exit Sub
         End If
 
-        ' This runs after a correct and a wrong click alike and loads the same file in both cases.
+        ' This runs after a correct click only (a wrong click leaves the Sub first).
         ' The path is absolute, so it only resolves where that folder exists.
         If aan.Visible = True Then audio.URL = ("C:\Cyrono-cd\Geluiden\Media\goed3.wav")
     End Sub

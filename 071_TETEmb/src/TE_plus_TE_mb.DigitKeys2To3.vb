@@ -354,10 +354,11 @@ Partial Public Class TE_plus_TE_mb
             fout1c.Visible = True
             fout1d.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
-        ' This runs after either outcome, so the sound plays whenever aan is visible, whether or
-        ' not the answer matched. Assigning URL starts playback when the player's autoStart
-        ' setting is on, which is its default.
+        ' This runs after a right answer only, as a wrong one leaves the Sub first, so the sound
+        ' plays whenever aan is visible and the answer matched. Assigning URL starts playback
+        ' when the player's autoStart setting is on, which is its default.
         If aan.Visible = True Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"
         End If
@@ -674,6 +675,7 @@ Partial Public Class TE_plus_TE_mb
             fout1c.Visible = True
             fout1d.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible = True Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"

@@ -245,10 +245,11 @@ Partial Public Class TE_plus_TE_mb
             ' working in. None of the counters change.
             fout1a.Visible = True : fout1b.Visible = True : fout1c.Visible = True : fout1d.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
-        ' This runs after every branch, including the wrong-answer one, so any press plays this
-        ' same file while aan is visible. aan serves as the sound-on switch. Assigning URL hands
-        ' the file to the Windows Media Player control, which loads it.
+        ' This runs after every correct branch, as the wrong-answer one leaves the Sub first, so any
+        ' correct press plays this same file while aan is visible. aan serves as the sound-on
+        ' switch. Assigning URL hands the file to the Windows Media Player control, which loads it.
         If aan.Visible = True Then audio.URL = ("C:\Cyrono-cd\Geluiden\Media\goed3.wav")
     End Sub
 
@@ -519,6 +520,7 @@ Partial Public Class TE_plus_TE_mb
         Else
             fout1a.Visible = True : fout1b.Visible = True : fout1c.Visible = True : fout1d.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible = True Then audio.URL = ("C:\Cyrono-cd\Geluiden\Media\goed3.wav")
     End Sub

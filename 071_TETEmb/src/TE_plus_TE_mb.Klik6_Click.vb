@@ -311,12 +311,12 @@ Partial Public Class TE_plus_TE_mb
             fout1c.Visible = True
             fout1d.Visible = True
             foutX.Visible = True
-
+            Exit Sub
 
         End If
-        ' aan being visible acts as the sound switch. The same file is set after both a right and
-        ' a wrong answer. Assigning URL hands the player a fixed absolute path, so the sound
-        ' depends on that file existing at that location.
+        ' aan being visible acts as the sound switch. The file is set after a right answer only
+        ' (a wrong one leaves the Sub first). Assigning URL hands the player a fixed absolute
+        ' path, so the sound depends on that file existing at that location.
         If aan.Visible = True Then audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"
 
 

@@ -257,15 +257,16 @@ Partial Public Class TE_plus_TE_mb
                 fout1c.Visible = True
                 fout1d.Visible = True
                 foutx.Visible = True
+                Exit Sub
             End If
         End If
         'begin controle **************************************************************************
 
         If aan.Visible = True Then
-            ' This runs after both the right and the wrong paths, and the visibility of aan is its
-            ' only condition. Assigning URL makes the Media Player control load this file and,
-            ' with autoStart on, play it. The path is absolute, so the sound depends on the file
-            ' being at exactly this location.
+            ' This runs after the right paths only (a wrong answer leaves the Sub first), and the
+            ' visibility of aan is its only condition. Assigning URL makes the Media Player control
+            ' load this file and, with autoStart on, play it. The path is absolute, so the sound
+            ' depends on the file being at exactly this location.
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"
         End If
 

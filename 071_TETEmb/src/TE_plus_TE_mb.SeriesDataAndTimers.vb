@@ -530,6 +530,7 @@ Partial Public Class TE_plus_TE_mb
             fout1c.Visible = True
             fout1d.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible = True Then audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"
     End Sub
