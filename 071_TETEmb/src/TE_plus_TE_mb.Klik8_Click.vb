@@ -8,6 +8,7 @@ Partial Public Class TE_plus_TE_mb
     ''' marks show.
     ''' </summary>
     Private Sub Klik8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik8.Click
+        Dim antwoordFout As Boolean = False
         'TE+TE mb
         If lbTel1.Text = "4" Then
             lbTel1.Text = "5"
@@ -449,6 +450,7 @@ Partial Public Class TE_plus_TE_mb
             'Telx
 
         Else
+            antwoordFout = True
             ' No counter changes here, so the pupil stays on the same step and can try again. This
             ' handler only ever makes marks visible and never hides a correct or wrong mark, so
             ' both kinds can be on screen after a mix of clicks.
@@ -459,9 +461,9 @@ Partial Public Class TE_plus_TE_mb
             foutx.Visible = True
         End If
 
-        ' This check runs after both the correct and the wrong branch, and it sets goed3.wav in
-        ' either case.
-        If aan.Visible = True Then
+        ' This check runs after both the correct and the wrong branch, and it sets goed3.wav only
+        ' after a correct branch.
+        If aan.Visible = True AndAlso Not antwoordFout Then
             ' The path is fixed and absolute, so the sound depends on the file being at exactly
             ' that place on the machine.
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"

@@ -234,6 +234,16 @@ Public Class TETEmbTests
     End Sub
 
     <Fact>
+    Public Sub WrongDigitsDoNotSetTheRightAnswerSound()
+        Dim form = Begin(Of TE_TE_mb.TE_plus_TE_mb)()
+        Assert.True(form.aan.Visible)
+        Tik(form, "012345789")
+        Assert.Equal("9", form.lbFout.Text)
+        Assert.Equal("", form.audio.URL)
+        form.Close()
+    End Sub
+
+    <Fact>
     Public Sub ReportStartsRapportW()
         Dim form = Begin(Of TE_TE_mb.TE_plus_TE_mb)()
         Assert.True(StartsOnClick(form.Rapport, "Rapport-w.exe"))
