@@ -192,7 +192,7 @@ Public Class ResultatenTableAdapter
         Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         Me._commandCollection(1) = New Global.System.Data.SqlServerCe.SqlCeCommand()
         Me._commandCollection(1).Connection = Me.Connection
-        Me._commandCollection(1).CommandText = "DELETE"
+        Me._commandCollection(1).CommandText = "DELETE FROM Resultaten"
         Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
     End Sub
 
