@@ -593,12 +593,6 @@ Partial Public Class TEplusTEzb
             goed1.Visible = True
             goedx.Visible = True
 
-        ElseIf lbTel5.Text = "7" Then
-
-            lbTel5.Text = "8"
-            goed1.Visible = True
-            goedx.Visible = True
-
         Else
 
             fout1.Visible = True

@@ -198,6 +198,20 @@ Public Class TETEzbTests
     End Sub
 
     <Fact>
+    Public Sub ExerciseFiveCountsAWrongResultTileAsAMistake()
+        Dim form = Begin(Of TE_TE_zb.TEplusTEzb)()
+        Kies(form, form.mn5)
+        Tegels(form, Tegels5.Take(6).ToArray())
+        Assert.Equal("32 + 67", form.lb7a.Text)
+        Click(form.lb13)   ' 89, not 99
+        Tick(form.Timer100)
+        Assert.True(form.fout1.Visible)
+        Assert.Equal("1", form.lbFout.Text)
+        Assert.Equal("7", form.lbTel5.Text)
+        form.Close()
+    End Sub
+
+    <Fact>
     Public Sub ExerciseFourFillsBothInBetweenResultsRowByRow()
         Dim form = Begin(Of TE_TE_zb.TEplusTEzb)()
         Kies(form, form.mn4)
