@@ -233,7 +233,7 @@ Partial Public Class TEplusTEzb
         ElseIf lbTel2.Text = "8" Then
             lbTel2.Text = "9"
             e1b.Text = "4"
-            goed1b.Visible = True
+            goed2b.Visible = True
             goedx.Visible = True
         ElseIf lbTel2.Text = "41" Then
             lbTel2.Text = "42"
