@@ -232,7 +232,7 @@ Module Module_1
         Using verbinding As New _
         System.Data.SqlServerCe.SqlCeConnection("Data Source=C:\Cyrono-cd\Databanken\wiskundepunten.sdf;Persist Security Info=False;")
             verbinding.Open()
-            Dim Commando As New System.Data.SqlServerCe. _
+            Using Commando As New System.Data.SqlServerCe. _
             SqlCeCommand("INSERT INTO Resultaten  (proef, datum, goed, fout, voldoende, achternaam, voornaam, tempo, tijd) VALUES(@proef, @datum, @goed, @fout, @voldoende, @achternaam, @voornaam, @tempo, @tijd)", verbinding)
             ' Parameters are bound by name, so their order need not follow the column list.
             Commando.Parameters.AddWithValue("@proef", proef)
@@ -247,6 +247,7 @@ Module Module_1
             Commando.Parameters.AddWithValue("@tempo", tempo)
             ' Each call adds one new row; nothing prevents a duplicate result for the same pupil.
             Commando.ExecuteNonQuery()
+            End Using
         End Using
     End Sub
 End Module
