@@ -1122,7 +1122,7 @@ Partial Public Class deeltafels_1
             lb16.ForeColor = System.Drawing.Color.Red
 
         ElseIf lbTel6.Text = "18" Then
-            lb17.Text = "   10 :  2 = 5    10 = 5 x 2"
+            lb17.Text = "   10 :  2 = 5    10 = 2 x 5"
             lb17.BackColor = System.Drawing.Color.Aqua
             lb17.ForeColor = System.Drawing.Color.Red
 
