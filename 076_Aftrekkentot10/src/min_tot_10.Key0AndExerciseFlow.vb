@@ -105,6 +105,7 @@ Partial Public Class min_tot_10
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible = True Then audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed1.wav"
     End Sub

@@ -86,8 +86,9 @@ Partial Public Class min_tot_10
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
-        ' This runs after every branch, right or wrong, whenever aan is visible. Assigning URL
+        ' This runs after every right answer or hint, whenever aan is visible. Assigning URL
         ' hands the file path to the Media Player control.
         If aan.Visible = True Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed1.wav"
@@ -324,6 +325,7 @@ Partial Public Class min_tot_10
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible = True Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed1.wav"
@@ -525,6 +527,7 @@ Partial Public Class min_tot_10
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible = True Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed1.wav"

@@ -267,6 +267,7 @@ Partial Public Class min_tot_10
             ' same step still waits for the right digit.
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
 
         ' Visibility of aan serves as the sound-on switch.
@@ -507,6 +508,7 @@ Partial Public Class min_tot_10
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
 
         If aan.Visible = True Then
@@ -683,6 +685,7 @@ Partial Public Class min_tot_10
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
 
         If aan.Visible = True Then
@@ -843,6 +846,7 @@ Partial Public Class min_tot_10
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
 
         If aan.Visible = True Then

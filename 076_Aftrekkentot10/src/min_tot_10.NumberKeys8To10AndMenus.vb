@@ -114,9 +114,10 @@ Partial Public Class min_tot_10
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
-        ' This line follows both branches, so the sound plays whenever aan is visible, matched or
-        ' not.
+        ' A wrong key has left the Sub above, so the sound plays for a matched key whenever aan is
+        ' visible.
         If aan.Visible = True Then audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed1.wav"
     End Sub
 
@@ -168,6 +169,7 @@ Partial Public Class min_tot_10
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible = True Then audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed1.wav"
     End Sub
@@ -257,6 +259,7 @@ Partial Public Class min_tot_10
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible = True Then audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed1.wav"
     End Sub

@@ -238,6 +238,16 @@ Public Class AftrekkenTests
     End Sub
 
     <Fact>
+    Public Sub AWrongKeyPlaysNoRightAnswerSound()
+        Dim form = Reeks(1)
+        Assert.True(form.aan.Visible)
+        Antwoord(form, "5")
+        Assert.True(form.raad2.Visible)
+        Assert.Equal("", form.audio.URL)
+        form.Close()
+    End Sub
+
+    <Fact>
     Public Sub ReportStartsRapportW()
         Dim form = Start()
         Assert.True(StartsOnClick(form.mnRapport, "Rapport-w.exe"))
