@@ -451,8 +451,9 @@ Partial Public Class dictee_speelt
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
-        ' Runs after every click, whether it matched or not, as long as the aan picture is
+        ' Runs after every click that matched a step, as long as the aan picture is
         ' visible. The visibility of aan acts as the sound switch. The path is fixed, so the sound
         ' depends on the file being at that location.
         If aan.Visible = True Then audio1.URL = "C:\Cyrono-cd\Geluiden\Media\goed1.wav"
