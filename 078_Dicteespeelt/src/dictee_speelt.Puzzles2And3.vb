@@ -324,10 +324,10 @@ Partial Public Class dictee_speelt
             foutx.Visible = True
 
         End If
-        ' This line runs after every branch, including the Else, whenever aan is visible; aan's
+        ' This line runs after every branch except the Else, whenever aan is visible; aan's
         ' visibility is the sound on/off switch. Assigning URL loads that file into the player.
         ' The folder is an absolute path fixed in code.
-        If aan.Visible Then audio1.URL = "C:\Cyrono-cd\Geluiden\Media\" & "goed1.wav"
+        If aan.Visible AndAlso Not fout1.Visible Then audio1.URL = "C:\Cyrono-cd\Geluiden\Media\" & "goed1.wav"
 
     End Sub
 
@@ -652,9 +652,9 @@ Partial Public Class dictee_speelt
             fout1.Visible = True
             foutx.Visible = True
         End If
-        ' Same sound rule as in puz2_Click: it runs after every branch, including the Else,
+        ' Same sound rule as in puz2_Click: it runs after every branch except the Else,
         ' whenever aan is visible.
-        If aan.Visible Then audio1.URL = "C:\Cyrono-cd\Geluiden\Media\" & "goed1.wav"
+        If aan.Visible AndAlso Not fout1.Visible Then audio1.URL = "C:\Cyrono-cd\Geluiden\Media\" & "goed1.wav"
     End Sub
 
 End Class

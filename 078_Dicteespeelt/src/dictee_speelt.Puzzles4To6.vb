@@ -285,8 +285,9 @@ Partial Public Class dictee_speelt
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
-        ' This line sits after the If block, so the sound follows both right and wrong clicks. aan
+        ' This line sits after the If block, so the sound follows every right click. aan
         ' being visible acts as the sound-on switch. The path is absolute, so the sound depends on
         ' the file existing at that location.
         If aan.Visible = True Then audio1.URL = "C:\Cyrono-cd\Geluiden\Media\goed1.wav"
@@ -439,6 +440,7 @@ Partial Public Class dictee_speelt
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible = True Then audio1.URL = "C:\Cyrono-cd\Geluiden\Media\goed1.wav"
     End Sub
@@ -462,6 +464,7 @@ Partial Public Class dictee_speelt
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible = True Then audio1.URL = "C:\Cyrono-cd\Geluiden\Media\goed1.wav"
     End Sub

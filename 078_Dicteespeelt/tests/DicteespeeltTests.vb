@@ -231,6 +231,18 @@ Public Class DicteespeeltTests
     End Sub
 
     <Fact>
+    Public Sub AWrongLetterPlaysNoRightAnswerSound()
+        Dim form = Begin(Of Dictee_speelt.dictee_speelt)()
+        Assert.True(form.aan.Visible)
+        For Each tegel In {form.puz1, form.puz3, form.puz4} ' a, s and l, but "klas" starts with k
+            Click(tegel)
+            Assert.False(form.audio1.URL.EndsWith("goed1.wav"))
+        Next
+        Assert.True(form.fout1.Visible)
+        form.Close()
+    End Sub
+
+    <Fact>
     Public Sub ReportStartsRapportT()
         Dim form = Begin(Of Dictee_speelt.dictee_speelt)()
         Assert.True(StartsOnClick(form.mnRapport, "Rapport-t.exe"))
