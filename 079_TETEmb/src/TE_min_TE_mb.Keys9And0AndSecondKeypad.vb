@@ -255,9 +255,10 @@ Partial Public Class TE_min_TE_mb
             fout1c.Visible = True
             fout1d.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
-        ' Runs after both the correct and the wrong branch. aan being visible is what marks sound
-        ' as switched on.
+        ' Runs only after a correct branch; a wrong one leaves the Sub first. aan being visible is
+        ' what marks sound as switched on.
         If aan.Visible Then
             ' Assigning URL makes the Windows Media Player control load the file. It starts
             ' playing when its autoStart setting is on, which is the default. The path is
@@ -613,6 +614,7 @@ Partial Public Class TE_min_TE_mb
             fout1c.Visible = True
             fout1d.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"
@@ -660,6 +662,7 @@ Partial Public Class TE_min_TE_mb
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
 
         End If
         If aan.Visible Then
@@ -710,6 +713,7 @@ Partial Public Class TE_min_TE_mb
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"
@@ -755,6 +759,7 @@ Partial Public Class TE_min_TE_mb
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"
@@ -797,6 +802,7 @@ Partial Public Class TE_min_TE_mb
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
 
         End If
         If aan.Visible Then

@@ -291,9 +291,10 @@ Partial Public Class TE_min_TE_mb
             fout1c.Visible = True
             fout1d.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
-        ' This check runs after the chain on every click, right or wrong. A visible aan stands for
-        ' sound switched on.
+        ' This check runs after the chain only on a right answer; a wrong one leaves the Sub before
+        ' it. A visible aan stands for sound switched on.
         If aan.Visible = True Then
             ' Setting URL makes the player load this file. With the control's default autoStart,
             ' playback begins at once.

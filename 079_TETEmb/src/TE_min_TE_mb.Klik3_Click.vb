@@ -500,9 +500,11 @@ Partial Public Class TE_min_TE_mb
             fout1c.Visible = True
             fout1d.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
-        ' This runs after every branch, the wrong-answer branch included, so the clip is set on
-        ' every click while aan is visible. The visibility of aan is the sound switch.
+        ' This runs after every right branch; the wrong-answer branch leaves the Sub first, so the
+        ' clip is set on every right click while aan is visible. The visibility of aan is the sound
+        ' switch.
         If aan.Visible = True Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"
         End If

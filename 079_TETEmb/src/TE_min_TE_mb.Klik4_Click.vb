@@ -346,10 +346,11 @@ Partial Public Class TE_min_TE_mb
             fout1c.Visible = True
             fout1d.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
 
-        ' Runs after either outcome. While aan is visible, the same file is set on every
-        ' press, so the sound does not depend on whether the answer was right.
+        ' Runs only after a right answer; a wrong one leaves the Sub in the Else branch. While
+        ' aan is visible, the file is set on every right press.
         If aan.Visible = True Then
             ' Setting URL on the Windows Media Player control loads the file from this fixed
             ' path. The answer handling above is already done whether or not the file loads.

@@ -396,11 +396,12 @@ Partial Public Class TE_min_TE_mb
             fout1c.Visible = True
             fout1d.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
-        ' This runs after the If chain whether the answer was right or wrong. The sound plays only
-        ' while the aan picture is visible. Setting URL on the Windows Media Player control loads
-        ' that file and starts playing it when autoStart is on. The path is absolute, so the file
-        ' must exist at exactly that location.
+        ' This runs after the If chain only for a right answer; a wrong one leaves the Sub first.
+        ' The sound plays only while the aan picture is visible. Setting URL on the Windows Media
+        ' Player control loads that file and starts playing it when autoStart is on. The path is
+        ' absolute, so the file must exist at exactly that location.
         If aan.Visible = True Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"
         End If
@@ -601,8 +602,9 @@ Partial Public Class TE_min_TE_mb
             fout1c.Visible = True
             fout1d.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
-        ' The sound rule is the same as in Klik5_Click: it plays on every click while aan is
+        ' The sound rule is the same as in Klik5_Click: it plays on every right click while aan is
         ' visible.
         If aan.Visible = True Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"

@@ -252,10 +252,11 @@ Partial Public Class TE_min_TE_mb
             fout1c.Visible = True
             fout1d.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
-        ' Runs after every press, right or wrong, and only when aan is visible, so aan's
-        ' visibility is the sound switch. Assigning URL makes the player load the file and, with
-        ' its default auto-start setting, play it.
+        ' Runs after every right press (a wrong one leaves the Sub first), and only when aan is
+        ' visible, so aan's visibility is the sound switch. Assigning URL makes the player load the
+        ' file and, with its default auto-start setting, play it.
         If aan.Visible = True Then audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"
     End Sub
 
@@ -551,9 +552,10 @@ Partial Public Class TE_min_TE_mb
             fout1c.Visible = True
             fout1d.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
-        ' Same file and same aan check as in Klik7_Click, so a cross is followed by the same sound
-        ' as a tick.
+        ' Same file and same aan check as in Klik7_Click, so a tick is followed by the sound
+        ' and a cross by none.
         If aan.Visible = True Then audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"
     End Sub
 
