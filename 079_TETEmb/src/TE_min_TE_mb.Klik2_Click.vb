@@ -535,9 +535,11 @@ Private Sub Klik2_Click(sender As Object, e As EventArgs) Handles Klik2.Click
             fout1c.Visible = True
             fout1d.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
-        ' This check sits after the whole If block, so goed3.wav is assigned for wrong picks as
-        ' well as correct ones. The aan picture's visibility acts as the sound-on switch.
+        ' This check sits after the whole If block; a wrong pick leaves the Sub before it, so
+        ' goed3.wav is assigned only for correct picks. The aan picture's visibility acts as the
+        ' sound-on switch.
         If aan.Visible = True Then
             ' The path is absolute, so the sound depends on that folder existing on the machine.
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"

@@ -238,6 +238,20 @@ Public Class TETEmbTests
     End Sub
 
     <Fact>
+    Public Sub WrongDigitWithSoundOnGetsNoRightAnswerSound()
+        Dim form = Begin(Of TE_TE_mb.TE_min_TE_mb)()
+        Assert.True(form.aan.Visible)
+        For Each key In {form.Klik1, form.Klik2}
+            Click(key)
+            Assert.True(form.foutx.Visible)
+            Assert.False(form.audio.URL.EndsWith("goed3.wav"))
+            Tick(form.Timer100)
+            Assert.EndsWith("fout1.wav", form.audio.URL)
+        Next
+        form.Close()
+    End Sub
+
+    <Fact>
     Public Sub ReportStartsRapportW()
         Dim form = Begin(Of TE_TE_mb.TE_min_TE_mb)()
         Assert.True(StartsOnClick(form.Rapport, "Rapport-w.exe"))
