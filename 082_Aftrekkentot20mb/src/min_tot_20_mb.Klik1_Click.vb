@@ -9,6 +9,7 @@ Partial Public Class min_tot_20_mb
     ''' only ever shows markers and never hides one.
     ''' </summary>
     Private Sub Klik1_Click(sender As Object, e As EventArgs) Handles Klik1.Click
+        Dim tellersVoor As String = Tellerstand()
         ' Labels are checked in order, lbTel1 first and lbTel6 last. A later label is only looked
         ' at when the earlier ones hold none of the listed values, so adding a value to an earlier
         ' label can hide a branch of a later one.
@@ -304,10 +305,9 @@ Partial Public Class min_tot_20_mb
             ' this handler does not track which row is active.
             fout1a.Visible = True : fout1b.Visible = True : fout1c.Visible = True : foutx.Visible = True ' fout
         End If
-        ' This runs after every branch, including the hint and Else branches, so the same file
-        ' plays whether the answer was right or wrong. When aan is hidden the click makes no
-        ' sound.
-        If aan.Visible Then audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"
+        ' This runs only after a right answer, which moves a counter on; the hint and Else
+        ' branches move none. When aan is hidden the click makes no sound.
+        If aan.Visible And Tellerstand() <> tellersVoor Then audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"
 
     End Sub
 End Class

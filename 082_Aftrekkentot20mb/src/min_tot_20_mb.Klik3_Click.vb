@@ -7,6 +7,7 @@ Partial Public Class min_tot_20_mb
     ''' field being answered and shows a check mark. At most one branch runs per click.
     ''' </summary>
     Private Sub Klik3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Klik3.Click
+        Dim tellersVoor As String = Tellerstand()
         ' The first match wins. lbTel1 is tested before lbTel2, lbTel2 before lbTel3, and so on,
         ' so a later counter is only examined when no earlier branch matches. Counters for other
         ' exercise parts must hold values that none of the earlier branches test. The comparisons
@@ -340,10 +341,10 @@ Partial Public Class min_tot_20_mb
             fout1c.Visible = True
             foutx.Visible = True
         End If
-        ' This runs after every branch, whether the answer was right, wrong or answered with a
-        ' hint, and it always loads the same file. Visibility of the aan picture is the only
-        ' audio-on switch. Nothing plays if the file is missing at this absolute path.
-        If aan.Visible Then
+        ' This runs only after a right answer, which moves a counter on, and it always loads the
+        ' same file. Visibility of the aan picture is the only audio-on switch. Nothing plays if
+        ' the file is missing at this absolute path.
+        If aan.Visible And Tellerstand() <> tellersVoor Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"
         End If
     End Sub

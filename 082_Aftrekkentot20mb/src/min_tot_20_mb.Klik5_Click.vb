@@ -10,6 +10,7 @@ Partial Public Class min_tot_20_mb
         ' counter that is not in use must hold none of the listed values, or it captures the press
         ' meant for a later line. A correct step writes "5" into its answer label, shows the tick
         ' marks and moves the counter on, so the same press cannot be scored twice.
+        Dim tellersVoor As String = Tellerstand()
         If lbTel1.Text = "2" Then
             lbTel1.Text = "3"
             AE.Text = "5"
@@ -323,13 +324,18 @@ Partial Public Class min_tot_20_mb
                 foutx.Visible = True
             End If
         End If
-        ' This sits outside the If chain, so the sound is set after every press, whether the press
-        ' was scored correct, got a hint or was marked wrong, as long as aan is visible.
-        If aan.Visible Then
+        ' This sits outside the If chain. The sound is set only when a step was scored correct,
+        ' which is seen from a counter having moved, and only as long as aan is visible.
+        If aan.Visible AndAlso Tellerstand() <> tellersVoor Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"
         End If
 
     End Sub
+
+    Private Function Tellerstand() As String
+        Return lbTel1.Text & "|" & lbTel2.Text & "|" & lbTel3.Text & "|" & lbTel4.Text & "|" &
+            lbTel5.Text & "|" & lbTel6.Text & "|" & lbTel7.Text
+    End Function
 
     ' Einde entertoets.
 

@@ -7,6 +7,8 @@ Partial Public Class min_tot_20_mb
     ''' value at once, the earlier label wins and the later one stays unchanged.
     ''' </summary>
     Private Sub Klik6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik6.Click
+        ' v40 is part of the check because the last sum of series 7 (lbTel7 "40") moves no counter.
+        Dim tellersVoor As String = Tellerstand() & "|" & v40.Text
 
         ' Counters are compared as text, so values must match exactly. Spaces or leading zeros
         ' match no branch, and the click ends in the Else.
@@ -403,9 +405,10 @@ Partial Public Class min_tot_20_mb
 
 
 
-        If aan.Visible = True Then
-            ' This is assigned after every click, right or wrong, whenever aan is visible. Setting
-            ' URL loads the file, and with the player's default autoStart it begins playing.
+        If aan.Visible = True And Tellerstand() & "|" & v40.Text <> tellersVoor Then
+            ' This is assigned only after a right answer, which moves a counter on (or fills v40),
+            ' whenever aan is visible. Setting URL loads the file, and with the player's default
+            ' autoStart it begins playing.
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"
 
         End If

@@ -9,6 +9,7 @@ Partial Public Class min_tot_20_mb
     ''' changes which exercise a click answers.
     ''' </summary>
     Private Sub Klik9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik9.Click
+        Dim tellersVoor As String = Tellerstand()
         If lbTel1.Text = "23" Then
             lbTel1.Text = "24"
             aftrekker.Text = "9"
@@ -291,9 +292,9 @@ Partial Public Class min_tot_20_mb
             fout1c.Visible = True
             foutx.Visible = True
         End If
-        ' aan.Visible is the only sound flag; btAan and btUit toggle it. The same file is played
-        ' whether the answer was right or wrong.
-        If aan.Visible = True Then
+        ' aan.Visible is the only sound flag; btAan and btUit toggle it. The file is played only
+        ' after a right answer, which moves a counter on.
+        If aan.Visible = True And Tellerstand() <> tellersVoor Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"
         End If
     End Sub

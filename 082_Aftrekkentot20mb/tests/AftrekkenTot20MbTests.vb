@@ -318,8 +318,17 @@ Public Class AftrekkenTot20MbTests
         Assert.NotEqual("C:\Cyrono-cd\Geluiden\Media\goed3.wav", f.audio.URL)
         Click(f.btUit)
         Assert.True(f.aan.Visible)
-        Click(Knop(f, 3))
+        Answer(f, 5, f.Timer1500)
         Assert.Equal("C:\Cyrono-cd\Geluiden\Media\goed3.wav", f.audio.URL)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub WrongAnswerPlaysNoCorrectSound()
+        Dim f = Begin()
+        Click(Knop(f, 5))
+        Assert.True(f.fout1a.Visible)
+        Assert.NotEqual("C:\Cyrono-cd\Geluiden\Media\goed3.wav", f.audio.URL)
         f.Close()
     End Sub
 
