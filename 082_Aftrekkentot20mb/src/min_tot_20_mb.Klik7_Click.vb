@@ -12,6 +12,7 @@ Partial Public Class min_tot_20_mb
     ''' lbTel7.
     ''' </summary>
     Private Sub Klik7_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Klik7.Click
+        Dim tellersVoor As String = Tellerstand()
         ' The comparisons are exact string matches, so a counter must hold these digits exactly,
         ' for example "9" and not "09" or " 9".
         If lbTel1.Text = "9" Then
@@ -302,9 +303,9 @@ Partial Public Class min_tot_20_mb
             fout1c.Visible = True
             foutx.Visible = True
         End If
-        ' This runs after every branch, right or wrong, and only while aan is visible. The same
-        ' file is set each time, and the path is absolute.
-        If aan.Visible = True Then
+        ' This runs only after a right answer, which moves a counter on, and only while aan is
+        ' visible. The same file is set each time, and the path is absolute.
+        If aan.Visible = True And Tellerstand() <> tellersVoor Then
             audio.URL = ("C:\Cyrono-cd\Geluiden\Media\goed3.wav")
         End If
     End Sub
