@@ -12,6 +12,7 @@ Partial Public Class min_tot_20_mb
     ''' to lbTel7, so a match on an earlier counter hides any match on a later one.
     ''' </summary>
     Private Sub Klik8_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Klik8.Click
+        Dim tellersVoor As String = Tellerstand()
 
         ' A correct branch fills in the answer, shows a goed mark and moves the counter off the
         ' value it matched. Because the counter has moved, a second click on 8 cannot take the
@@ -291,10 +292,10 @@ Partial Public Class min_tot_20_mb
             fout1c.Visible = True
             foutx.Visible = True
         End If
-        ' This check follows the whole If chain, so the same sound plays for right and wrong
-        ' answers alike. It plays only while aan is visible. The path is absolute, so the sound
-        ' file is looked up at that fixed location.
-        If aan.Visible = True Then
+        ' This check follows the whole If chain, and the sound plays only when a counter moved,
+        ' that is for a right answer. It plays only while aan is visible. The path is absolute,
+        ' so the sound file is looked up at that fixed location.
+        If aan.Visible = True And Tellerstand() <> tellersVoor Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"
         End If
     End Sub
