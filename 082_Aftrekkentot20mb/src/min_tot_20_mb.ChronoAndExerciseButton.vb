@@ -61,6 +61,16 @@ Partial Public Class min_tot_20_mb
             Rood8.BorderStyle = BorderStyle.None
             Rood9.BorderStyle = BorderStyle.None
             Rood10.BorderStyle = BorderStyle.None
+            Rood1.Visible = True
+            Rood2.Visible = True
+            Rood3.Visible = True
+            Rood4.Visible = True
+            Rood5.Visible = True
+            Rood6.Visible = True
+            Rood7.Visible = True
+            Rood8.Visible = True
+            Rood9.Visible = True
+            Rood10.Visible = True
             Geel1.BackColor = Color.SandyBrown
             Geel2.BackColor = Color.SandyBrown
             Geel3.BackColor = Color.SandyBrown
