@@ -7,6 +7,7 @@ Partial Public Class min_tot_20_mb
     ''' Reordering the blocks changes which label advances.
     ''' </summary>
     Private Sub Klik0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik0.Click
+        Dim tellersVoor As String = Tellerstand()
         If lbTel1.Text = "6" Then
             ' A matched value is stepped up by exactly one as text, e.g. "16" becomes "17".
             ' Comparisons are exact strings, so a label holding spaces or leading zeros falls
@@ -277,10 +278,11 @@ Partial Public Class min_tot_20_mb
         Or lbTel5.Text = "51" And tot10b.Text = "?" _
         Or lbTel5.Text = "61" And tot10b.Text = "?" _
         Or lbTel5.Text = "71" And tot10b.Text = "?" _
-        Or lbTel5.Text = "81" And tot10b.Text = "?" Then
+        Or lbTel5.Text = "81" And tot10b.Text = "?" _
+        Or lbTel5.Text = "91" And tot10b.Text = "?" Then
 
             ' And binds tighter than Or, so each line pairs one lbTel5 value with tot10b = "?".
-            ' Only 1 through 81 are listed. Both sides of And and Or are always evaluated, which
+            ' Only 1 through 91 are listed. Both sides of And and Or are always evaluated, which
             ' matters only if a side has effects; here they are plain comparisons.
             fout1b.Visible = True
             raadx.Text = "Ik doe af tot 10 !"
@@ -347,8 +349,8 @@ Partial Public Class min_tot_20_mb
         End If
 
         ' aan's visibility is the sound switch. This test sits after the whole chain, so goed3.wav
-        ' is assigned after right, hint and wrong outcomes alike.
-        If aan.Visible = True Then
+        ' is assigned only when a label was stepped.
+        If aan.Visible = True And Tellerstand() <> tellersVoor Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"
         End If
 

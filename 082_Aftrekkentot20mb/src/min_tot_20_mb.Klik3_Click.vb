@@ -191,7 +191,8 @@ Partial Public Class min_tot_20_mb
                lbTel5.Text = "41" And tot10b.Text = "?" Or
                lbTel5.Text = "61" And tot10b.Text = "?" Or
                lbTel5.Text = "71" And tot10b.Text = "?" Or
-               lbTel5.Text = "81" And tot10b.Text = "?" Then
+               lbTel5.Text = "81" And tot10b.Text = "?" Or
+               lbTel5.Text = "91" And tot10b.Text = "?" Then
             ' Because And binds tighter than Or, each counter value is paired with its own tot10b
             ' "?" test. The hint branches leave lbTel5 unchanged, so clicking "3" again shows the
             ' same hint.

@@ -195,7 +195,7 @@ Partial Public Class min_tot_20_mb
             verschil2b.Text = "4"
             goed3b.Visible = True
             goedx.Visible = True
-        ElseIf lbTel5.Text = "1" And tot10b.Text = "?" Or lbTel5.Text = "11" And tot10b.Text = "?" Or lbTel5.Text = "21" And tot10b.Text = "?" Or lbTel5.Text = "31" And tot10b.Text = "?" Or lbTel5.Text = "41" And tot10b.Text = "?" Or lbTel5.Text = "51" And tot10b.Text = "?" Or lbTel5.Text = "61" And tot10b.Text = "?" Or lbTel5.Text = "81" And tot10b.Text = "?" Then
+        ElseIf lbTel5.Text = "1" And tot10b.Text = "?" Or lbTel5.Text = "11" And tot10b.Text = "?" Or lbTel5.Text = "21" And tot10b.Text = "?" Or lbTel5.Text = "31" And tot10b.Text = "?" Or lbTel5.Text = "41" And tot10b.Text = "?" Or lbTel5.Text = "51" And tot10b.Text = "?" Or lbTel5.Text = "61" And tot10b.Text = "?" Or lbTel5.Text = "81" And tot10b.Text = "?" Or lbTel5.Text = "91" And tot10b.Text = "?" Then
             ' The condition above depends on And binding tighter than Or, so each lbTel5 value is
             ' paired with its own tot10b test. The hint only shows while tot10b still reads "?".
             ' And and Or evaluate both sides, which is harmless here because every operand is a

@@ -142,7 +142,8 @@ Partial Public Class min_tot_20_mb
             lbTel5.Text = "51" And tot10b.Text = "?" Or
             lbTel5.Text = "61" And tot10b.Text = "?" Or
             lbTel5.Text = "71" And tot10b.Text = "?" Or
-            lbTel5.Text = "81" And tot10b.Text = "?" Then
+            lbTel5.Text = "81" And tot10b.Text = "?" Or
+            lbTel5.Text = "91" And tot10b.Text = "?" Then
             ' In the condition above, And binds tighter than Or, so each line reads as one counter
             ' value paired with tot10b still showing "?". Once tot10b holds an answer, none of
             ' these values gives the hint. The hint leaves lbTel5 unchanged, so pressing five

@@ -213,7 +213,7 @@ Partial Public Class min_tot_20_mb
         ElseIf lbTel5.Text = "1" And tot10b.Text = "?" Or lbTel5.Text = "11" And tot10b.Text = "?" Or
             lbTel5.Text = "21" And tot10b.Text = "?" Or lbTel5.Text = "31" And tot10b.Text = "?" Or
              lbTel5.Text = "51" And tot10b.Text = "?" Or lbTel5.Text = "61" And tot10b.Text = "?" Or
-             lbTel5.Text = "71" And tot10b.Text = "?" Or lbTel5.Text = "81" And tot10b.Text = "?" Then
+             lbTel5.Text = "71" And tot10b.Text = "?" Or lbTel5.Text = "81" And tot10b.Text = "?" Or lbTel5.Text = "91" And tot10b.Text = "?" Then
             ' VB's And binds tighter than Or, so the condition above reads as pairs of a counter
             ' value and tot10b = "?". Because 16→21, 56→61 and 66→71 land on values in this list,
             ' a 6 clicked in those states gives this hint while tot10b still shows "?".

@@ -148,7 +148,7 @@ Partial Public Class min_tot_20_mb
             tot10b.Text = "7"
             goed1b.Visible = True
             goedx.Visible = True
-        ElseIf (lbTel5.Text = "1" And tot10b.Text = "?") Or (lbTel5.Text = "11" And tot10b.Text = "?") Or (lbTel5.Text = "31" And tot10b.Text = "?") Or (lbTel5.Text = "41" And tot10b.Text = "?") Or (lbTel5.Text = "51" And tot10b.Text = "?") Or (lbTel5.Text = "61" And tot10b.Text = "?") Or (lbTel5.Text = "71" And tot10b.Text = "?") Or (lbTel5.Text = "81" And tot10b.Text = "?") Then
+        ElseIf (lbTel5.Text = "1" And tot10b.Text = "?") Or (lbTel5.Text = "11" And tot10b.Text = "?") Or (lbTel5.Text = "31" And tot10b.Text = "?") Or (lbTel5.Text = "41" And tot10b.Text = "?") Or (lbTel5.Text = "51" And tot10b.Text = "?") Or (lbTel5.Text = "61" And tot10b.Text = "?") Or (lbTel5.Text = "71" And tot10b.Text = "?") Or (lbTel5.Text = "81" And tot10b.Text = "?") Or (lbTel5.Text = "91" And tot10b.Text = "?") Then
             fout1b.Visible = True
             raadx.Text = "Ik doe af tot 10 !"
             foutx.Visible = True

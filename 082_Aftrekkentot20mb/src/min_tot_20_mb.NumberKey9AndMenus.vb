@@ -109,7 +109,8 @@ Partial Public Class min_tot_20_mb
        lbTel5.Text = "51" And tot10b.Text = "?" Or _
        lbTel5.Text = "61" And tot10b.Text = "?" Or _
        lbTel5.Text = "71" And tot10b.Text = "?" Or _
-       lbTel5.Text = "81" And tot10b.Text = "?" Then
+       lbTel5.Text = "81" And tot10b.Text = "?" Or _
+       lbTel5.Text = "91" And tot10b.Text = "?" Then
             fout1b.Visible = True
             raadx.Text = "Ik doe af tot 10 !"
             foutx.Visible = True
