@@ -8,6 +8,7 @@ Partial Public Class min_tot_20_mb
     ''' row only advances when no earlier row holds one of its listed values.
     ''' </summary>
     Private Sub Klik2_Click(sender As Object, e As EventArgs) Handles Klik2.Click
+        Dim tellersVoor As String = Tellerstand()
 
         'Controles of opdrachten correct zijn 
 
@@ -383,12 +384,12 @@ Partial Public Class min_tot_20_mb
             foutx.Visible = True
 
         End If
-        ' The sound is set after correct and wrong clicks alike, and only while the aan picture is
-        ' visible.
-        If aan.Visible = True Then
-            ' This is a fixed absolute path to the same file for every outcome. With the player's
-            ' default autoStart, assigning URL starts playback, so the sound also plays when the
-            ' value is unchanged from the last click.
+        ' The sound is set only after a right answer, which moves a counter on (the hint and Else
+        ' branches move none), and only while the aan picture is visible.
+        If aan.Visible = True And Tellerstand() <> tellersVoor Then
+            ' This is a fixed absolute path to the same file for every right answer. With the
+            ' player's default autoStart, assigning URL starts playback, so the sound also plays
+            ' when the value is unchanged from the last click.
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"
         End If
     End Sub
