@@ -7,6 +7,7 @@ Partial Public Class min_tot_20_mb
     ''' mark for that box and sets the counter to the value of the next step.
     ''' </summary>
     Private Sub Klik4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik4.Click
+        Dim tellersVoor As String = Tellerstand()
         ' Branches are tried from top to bottom and only the first match runs, so lbTel1 is tested
         ' before lbTel2, and so on. A later counter is only reached when no earlier listed value
         ' matches. Values are compared as exact text, so "011" or " 11" never matches "11".
@@ -334,10 +335,10 @@ Partial Public Class min_tot_20_mb
             foutx.Visible = True
         End If
 
-        ' Sound counts as switched on while aan is visible. The same file is assigned after every
-        ' click, whether the answer was right or wrong. The path is absolute, so the file has to
+        ' Sound counts as switched on while aan is visible. The file is only assigned when a
+        ' counter moved on, so only after a right answer. The path is absolute, so the file has to
         ' exist at exactly that location.
-        If aan.Visible = True Then
+        If aan.Visible = True And Tellerstand() <> tellersVoor Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"
         End If
     End Sub
