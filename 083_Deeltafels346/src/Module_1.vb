@@ -52,7 +52,7 @@ Module Module_1
 
             ' Parameters are bound by name, so the AddWithValue order need not follow the column
             ' list.
-            Dim cmd As New SqlCeCommand("INSERT INTO Resultaten  (proef, datum, goed, fout, voldoende, achternaam, voornaam, tempo, tijd) VALUES(@proef, @datum, @goed, @fout, @voldoende, @achternaam, @voornaam, @tempo, @tijd)", conn)
+            Using cmd As New SqlCeCommand("INSERT INTO Resultaten  (proef, datum, goed, fout, voldoende, achternaam, voornaam, tempo, tijd) VALUES(@proef, @datum, @goed, @fout, @voldoende, @achternaam, @voornaam, @tempo, @tijd)", conn)
 
 
             cmd.Parameters.AddWithValue("@proef", proef)
@@ -70,6 +70,7 @@ Module Module_1
             ' Using closes the connection even if the insert throws. The exception still reaches
             ' the caller.
             cmd.ExecuteNonQuery()
+            End Using
 
         End Using
 
