@@ -69,7 +69,7 @@ Partial Public Class pv_vt_rijden
             uitgang2a.Text = ""
         ElseIf (lbTel2.Text = "10" Or lbTel3.Text = "10") Then
             pv1a.Text = ""
-        ElseIf (lbTel2.Text = "11-" Or lbTel3.Text = "11") Then
+        ElseIf (lbTel2.Text = "11-" Or lbTel3.Text = "11-") Then
             stam1a.Text = ""
         ElseIf (lbTel2.Text = "12" Or lbTel3.Text = "12") Then
             uitgang1a.Text = ""
