@@ -238,9 +238,10 @@ Partial Public Class maaltafels_4_5_6
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
-        ' aan being visible is the sound-on switch. This runs after every click, whichever branch
-        ' above was taken.
+        ' aan being visible is the sound-on switch. This runs after every click that one of the
+        ' branches above accepted.
         If aan.Visible = True Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed4.wav"
         End If
@@ -386,9 +387,11 @@ Partial Public Class maaltafels_4_5_6
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
 
-        ' Sound is requested for both right and wrong clicks whenever aan is visible.
+        ' Sound is requested for accepted clicks whenever aan is visible; a wrong click leaves the
+        ' Sub first.
         If aan.Visible = True Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed4.wav"
         End If
