@@ -315,10 +315,11 @@ Partial Public Class maaltafels_4_5_6
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         
-        ' This check runs after the If chain whichever branch was taken. With sound on, the same
-        ' file is assigned after a wrong click as after a right one.
+        ' This check runs only after a branch that accepted the click; a wrong click leaves the
+        ' handler in the Else branch before any sound is assigned.
         If aan.Visible = True Then
             ' The path is absolute, so the file has to exist at exactly this location on the
             ' machine running the program.
@@ -543,6 +544,7 @@ Partial Public Class maaltafels_4_5_6
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         ' Sound is handled the same way as in the "2" handler, using the same file and the same
         ' absolute path.

@@ -329,10 +329,11 @@ Partial Public Class maaltafels_4_5_6
             ' stay unchanged, so the same step is still open for another try.
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
 
-        ' aan being visible acts as the sound switch. This runs after every press, matched or not,
-        ' so the same sound file is set for right and wrong answers.
+        ' aan being visible acts as the sound switch. This runs only after a matched press; a press
+        ' that matches nothing leaves the Sub in the Else branch.
         If aan.Visible = True Then
             ' Assigning URL makes the Windows Media Player control load the file. With the
             ' control's default autoStart setting, it starts playing.
@@ -604,9 +605,10 @@ Partial Public Class maaltafels_4_5_6
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
 
-        ' This uses the same sound switch and file as the 4 button, and it runs whether or not the
+        ' This uses the same sound switch and file as the 4 button, and it runs only when the
         ' press matched.
         If aan.Visible = True Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed4.wav"

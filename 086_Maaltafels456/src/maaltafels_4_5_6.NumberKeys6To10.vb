@@ -238,10 +238,11 @@ Partial Public Class maaltafels_4_5_6
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
 
-        ' This check runs after the whole If chain, so the same sound follows a right and a wrong
-        ' answer alike.
+        ' This check runs after the whole If chain for a right answer only; a wrong one leaves the
+        ' Sub in the Else branch.
         If aan.Visible = True Then
             ' The path is absolute, so sound only plays when the file exists at exactly this
             ' location.
@@ -341,6 +342,7 @@ Partial Public Class maaltafels_4_5_6
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
 
         If aan.Visible = True Then
@@ -558,6 +560,7 @@ Partial Public Class maaltafels_4_5_6
             ' the next press.
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
 
         If aan.Visible = True Then
@@ -629,6 +632,7 @@ Partial Public Class maaltafels_4_5_6
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
 
         If aan.Visible = True Then
@@ -681,6 +685,7 @@ Partial Public Class maaltafels_4_5_6
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
 
         If aan.Visible = True Then

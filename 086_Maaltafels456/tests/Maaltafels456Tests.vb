@@ -98,6 +98,21 @@ Public Class Maaltafels456Tests
     End Sub
 
     <Fact>
+    Public Sub AWrongProductWithSoundOnGetsNoRightAnswerSound()
+        Dim f = Named()
+        Assert.True(f.aan.Visible)
+        For Each n In {0, 2, 3}
+            Click(Klik(f, n))
+            Assert.True(f.foutx.Visible)
+            Assert.False(f.audio.URL.EndsWith("goed4.wav"))
+            Tick(f.Timer100)
+            Assert.EndsWith("fout4.wav", f.audio.URL)
+        Next
+        Assert.Equal({"1", "3"}, {f.lbTel1.Text, f.lbFout.Text})
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub FormingTheProductTakesTwoDigits()
         Dim f = Named()
         Click(f.mn2)
