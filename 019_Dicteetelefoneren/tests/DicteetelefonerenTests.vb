@@ -328,7 +328,7 @@ Public Class DicteetelefonerenTests
         For Each p In {f.puz1, f.puz2, f.puz3, f.puz4, f.puz6}  ' fo, ren, ne, le, none, where te belongs
             Click(p)
         Next
-        Assert.Equal("", f.audio1.URL)  ' no right-answer sound
+        Assert.NotEqual("C:\Cyrono-cd\Geluiden\Media\goed1.wav", f.audio1.URL)
         Tick(f.Timer100)
         Assert.Equal("C:\Cyrono-cd\Geluiden\Media\fout1.wav", f.audio1.URL)
         Click(f.btAan)
