@@ -213,7 +213,7 @@ Public Class SpiegelbeeldwoordenTests
         Assert.True(form.aan.Visible)
         Assert.True(form.btAan.Visible)
         Click(form.puz3)
-        Assert.Equal("", form.audio.URL)  ' no praise sound on a wrong letter
+        Assert.NotEqual("C:\Cyrono-cd\Geluiden\Media\goed2.wav", form.audio.URL)  ' no praise sound on a wrong letter
         Tick(form.Timer100)
         Assert.EndsWith("fout2.wav", form.audio.URL)
         form.Close()

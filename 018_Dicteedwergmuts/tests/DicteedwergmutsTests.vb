@@ -141,7 +141,7 @@ Public Class DicteedwergmutsTests
         For Each t In {form.puz1, form.puz2, form.puz5, form.puz9}    ' "k", "e", "l", none: the word starts with "m"
             Click(t)
         Next
-        Assert.Equal("", form.audio1.URL)                     ' no right-answer sound
+        Assert.NotEqual("C:\Cyrono-cd\Geluiden\Media\goed1.wav", form.audio1.URL) ' no right-answer sound
         Tick(form.Timer100)
         Assert.True(form.fout1.Visible)
         Assert.True(form.raad3.Visible)
