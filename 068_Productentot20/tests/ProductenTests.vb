@@ -275,10 +275,12 @@ Public Class ProductenTests
     <Fact>
     Public Sub WrongKeyDoesNotSetTheRightAnswerSound()
         Dim form = Start()
+        form.Timer100.Stop()  ' its ticks come by hand, so none clears the cross before it is seen
         For Each key As Control In {form.Klik9, form.Klik0, form.maal}
             Click(key)
             Assert.True(form.foutx.Visible)
             Assert.NotEqual("C:\Cyrono-cd\Geluiden\Media\goed3.wav", form.audio.URL)
+            Tick(form.Timer100)
         Next
         Sluit(form)
     End Sub

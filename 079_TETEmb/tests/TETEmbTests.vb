@@ -240,6 +240,7 @@ Public Class TETEmbTests
     <Fact>
     Public Sub WrongDigitWithSoundOnGetsNoRightAnswerSound()
         Dim form = Begin(Of TE_TE_mb.TE_min_TE_mb)()
+        form.Timer100.Stop()  ' its ticks come by hand, so none clears the cross before it is seen
         Assert.True(form.aan.Visible)
         For Each key In {form.Klik1, form.Klik2}
             Click(key)
