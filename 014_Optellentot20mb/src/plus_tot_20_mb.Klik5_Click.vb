@@ -7,7 +7,7 @@ Partial Public Class plus_tot_20_mb
     ''' is shown and the counter stays put, so the pupil retries the same step.
     ''' </summary>
     Private Sub Klik5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Klik5.Click
-        Dim stapVoor As String = lbTel1.Text & "|" & lbTel2.Text & "|" & lbTel3.Text & "|" & lbTel4.Text & "|" & lbTel5.Text & "|" & lbTel6.Text
+        Dim oudeTellers As String = TellersStand()
 
         ' The ElseIf chain is tested in order and the first match wins. A counter earlier in the
         ' chain takes precedence over later ones if two happen to match at once. Comparisons are
@@ -405,7 +405,7 @@ Partial Public Class plus_tot_20_mb
 
         ' Sound plays only while the aan picture is visible. It runs only when a step counter
         ' advanced, so wrong answers stay silent, and the same file is assigned each time.
-        If aan.Visible = True AndAlso stapVoor <> (lbTel1.Text & "|" & lbTel2.Text & "|" & lbTel3.Text & "|" & lbTel4.Text & "|" & lbTel5.Text & "|" & lbTel6.Text) Then
+        If aan.Visible = True AndAlso TellersStand() <> oudeTellers Then
 
             ' Assigning URL makes the player load the file and start it when its autoStart setting
             ' is on, which is the default.
