@@ -184,7 +184,7 @@ Partial Public Class educyrono
     ''' <summary>
     ''' Handles btMenu1b. Hiding the second page is the step that returns to the menu.
     ''' </summary>
-    Private Sub btMenu1wb_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btMenu1b.Click
+    Private Sub btMenu1b_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btMenu1b.Click
         wispanel1b.Visible = False
     End Sub
 
