@@ -95,7 +95,7 @@ Partial Public Class plus_min_10
         End If
     End Sub
 
-    Private Sub mn1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn1.Click, mn2.Click, mn3.Click, mn4.Click, mn5.Click, mn6.Click
+    Private Sub mn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn1.Click, mn2.Click, mn3.Click, mn4.Click, mn5.Click, mn6.Click
         Begin(CInt(Mid(CType(sender, ToolStripMenuItem).Name, 3)))
     End Sub
 

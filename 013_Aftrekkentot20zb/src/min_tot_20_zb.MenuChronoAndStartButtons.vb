@@ -5,7 +5,7 @@ Partial Public Class min_tot_20_zb
     ''' Menu item mnN marks series N: its counter lbTelN gets "1+" and the other six go back to "0".
     ''' Timer100 then opens the series.
     ''' </summary>
-    Private Sub mn1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn1.Click, mn2.Click, mn3.Click, mn4.Click, mn5.Click, mn6.Click, mn7.Click
+    Private Sub mn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn1.Click, mn2.Click, mn3.Click, mn4.Click, mn5.Click, mn6.Click, mn7.Click
         Dim menu() As ToolStripMenuItem = {mn1, mn2, mn3, mn4, mn5, mn6, mn7}
         Dim teller() As Label = {lbTel1, lbTel2, lbTel3, lbTel4, lbTel5, lbTel6, lbTel7}
         For i As Integer = 0 To 6

@@ -620,7 +620,7 @@ Partial Public Class enkel_dubbel_1
         ProcessRapport.Start()
     End Sub
 
-    Private Sub mn1_Click(sender As Object, e As EventArgs) Handles mn1.Click, mn2.Click, mn3.Click, mn4.Click, mn5.Click, mn6.Click, mn7.Click, mn8.Click
+    Private Sub mn_Click(sender As Object, e As EventArgs) Handles mn1.Click, mn2.Click, mn3.Click, mn4.Click, mn5.Click, mn6.Click, mn7.Click, mn8.Click
         lbTel1.Text = If(sender Is mn1, "1+", "0")
         lbTel2.Text = If(sender Is mn2, "1+", "0")
         lbTel3.Text = If(sender Is mn3, "1+", "0")

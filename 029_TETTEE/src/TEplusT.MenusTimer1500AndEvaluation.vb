@@ -14,7 +14,7 @@ Partial Public Class TEplusT
     ' The counter value at which each exercise is done.
     Private ReadOnly einde() As String = {"100", "101", "100", "100", "100", "100", "100"}
 
-    Private Sub mn1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn1.Click, mn2.Click, mn3.Click, mn4.Click, mn5.Click, mn6.Click, mn7.Click
+    Private Sub mn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn1.Click, mn2.Click, mn3.Click, mn4.Click, mn5.Click, mn6.Click, mn7.Click
         ' Menu item N gives lbTelN "1+" and the other counters "0"; Timer100 then starts exercise N.
         Dim menu() As ToolStripMenuItem = {mn1, mn2, mn3, mn4, mn5, mn6, mn7}
         Dim tel() As Label = {lbTel1, lbTel2, lbTel3, lbTel4, lbTel5, lbTel6, lbTel7}

@@ -24,7 +24,7 @@ Partial Public Class TEplusEmb
     ''' Menu item N (1 to 5) marks counter N "1+" and zeroes the others, as mn6 does; Timer100 then
     ''' starts exercise N.
     ''' </summary>
-    Private Sub mn1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn1.Click, mn2.Click, mn3.Click, mn4.Click, mn5.Click
+    Private Sub mn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn1.Click, mn2.Click, mn3.Click, mn4.Click, mn5.Click
         Dim menu() As ToolStripMenuItem = {mn1, mn2, mn3, mn4, mn5, mn6, Nothing}
         Dim tel() As Label = {lbTel1, lbTel2, lbTel3, lbTel4, lbTel5, lbTel6, lbTel7}
         For i As Integer = 0 To 6

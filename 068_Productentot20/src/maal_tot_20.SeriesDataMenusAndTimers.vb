@@ -16,7 +16,7 @@ Partial Public Class maal_tot_20
     ''' Menu item mnN marks series N: its counter lbTelN gets "1+" and the other four go back to "0".
     ''' Timer100 then opens the series.
     ''' </summary>
-    Private Sub mn1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn1.Click, mn2.Click, mn3.Click, mn4.Click, mn5.Click
+    Private Sub mn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn1.Click, mn2.Click, mn3.Click, mn4.Click, mn5.Click
         Dim menu() As ToolStripMenuItem = {mn1, mn2, mn3, mn4, mn5}
         Dim teller() As Label = {lbTel1, lbTel2, lbTel3, lbTel4, lbTel5}
         For i As Integer = 0 To 4

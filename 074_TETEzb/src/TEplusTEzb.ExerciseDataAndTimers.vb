@@ -23,7 +23,7 @@ Partial Public Class TEplusTEzb
         Return {lbTel1, lbTel2, lbTel3, lbTel4, lbTel5, lbTel6}
     End Function
 
-    Private Sub mn1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn1.Click, mn2.Click, mn3.Click, mn4.Click, mn5.Click, mn6.Click
+    Private Sub mn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn1.Click, mn2.Click, mn3.Click, mn4.Click, mn5.Click, mn6.Click
         ' Menu item N gives lbTelN "1+" and the other counters "0"; Timer100 then starts exercise N.
         Dim menu() As ToolStripMenuItem = {mn1, mn2, mn3, mn4, mn5, mn6}
         Dim tel() As Label = Tellers()
