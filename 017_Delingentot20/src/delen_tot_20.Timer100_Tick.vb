@@ -724,10 +724,10 @@ Partial Public Class delen_tot_20
         If goedx.Visible = True Then
             goedx.Visible = False
             fout1.Visible = False
-            ' Assigning the Integer to Text turns it into its decimal string.
-            lbGoed.Text = CInt(GoedScore())                              'score lbGoed
-            lbTot.Text = CInt(TotaalScore())                              'score lbTot
-            lbOp.Text = CInt(OpScore())                                  'score lbOp
+            ' Assigning the Int16 score to Text turns it into its decimal string.
+            lbGoed.Text = GoedScore()                              'score lbGoed
+            lbTot.Text = TotaalScore()                              'score lbTot
+            lbOp.Text = OpScore()                                  'score lbOp
         ElseIf foutx.Visible = True Then
             ' A wrong answer clears the praise lines and the goed labels, so the text of an
             ' earlier correct answer does not stay on screen.
@@ -737,9 +737,9 @@ Partial Public Class delen_tot_20
             goed1.Visible = False
             goed2.Visible = False
             goed3.Visible = False
-            lbFout.Text = CInt(FoutScore())                              'score lbFout
-            lbTot.Text = CInt(TotaalScore())                              'score lbTot
-            lbOp.Text = CInt(OpScore())                                  'score lbOp
+            lbFout.Text = FoutScore()                              'score lbFout
+            lbTot.Text = TotaalScore()                              'score lbTot
+            lbOp.Text = OpScore()                                  'score lbOp
         End If
         '*******************************************************************************************************************************************************************************************************************************************************************************
 

@@ -65,17 +65,17 @@ Partial Public Class honderdveldTE
         If goedx.Visible = True Then
             goedx.Visible = False
             If aan.Visible = True Then audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed4.wav"
-            lbGoed.Text = CInt(GoedScore())
-            lbTot.Text = CInt(TotaalScore())
-            lbOp.Text = CInt(OpScore())
+            lbGoed.Text = GoedScore()
+            lbTot.Text = TotaalScore()
+            lbOp.Text = OpScore()
             fout1.Visible = False : pic0.Visible = False : raad1.Visible = False : raad2.Visible = False : btHulp.Visible = False
             Timer2000.Enabled = True
         ElseIf foutx.Visible = True Then
             foutx.Visible = False
             If aan.Visible = True Then audio.URL = "C:\Cyrono-cd\Geluiden\Media\fout4.wav"
-            lbFout.Text = CInt(FoutScore())
-            lbTot.Text = CInt(TotaalScore())
-            lbOp.Text = CInt(OpScore())
+            lbFout.Text = FoutScore()
+            lbTot.Text = TotaalScore()
+            lbOp.Text = OpScore()
             raad1.Visible = True
             If Panel2a.Visible = False Then raad2.Visible = True : btHulp.Visible = True
         End If

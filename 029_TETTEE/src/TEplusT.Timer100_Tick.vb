@@ -585,9 +585,9 @@ Partial Public Class TEplusT
             fout1c.Visible = False
             fout1d.Visible = False
 
-            lbGoed.Text = CInt(GoedScore())
-            lbTot.Text = CInt(TotaalScore())
-            lbOp.Text = CInt(OpScore())
+            lbGoed.Text = GoedScore()
+            lbTot.Text = TotaalScore()
+            lbOp.Text = OpScore()
 
         ElseIf foutx.Visible = True Then
             foutx.Visible = False
@@ -617,9 +617,9 @@ Partial Public Class TEplusT
             goed2d.Visible = False
             goed3d.Visible = False
 
-            lbFout.Text = CInt(FoutScore())
-            lbTot.Text = CInt(TotaalScore())
-            lbOp.Text = CInt(OpScore())
+            lbFout.Text = FoutScore()
+            lbTot.Text = TotaalScore()
+            lbOp.Text = OpScore()
 
 
         End If

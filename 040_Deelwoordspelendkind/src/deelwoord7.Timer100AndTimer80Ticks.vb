@@ -310,11 +310,9 @@ Partial Public Class deelwoord7
             fout1.Visible = False
             fout0.Visible = False
             btWissen.Visible = False
-            ' CInt results are assigned to Text, which relies on Visual Basic's implicit
-            ' conversion to String.
-            lbGoed.Text = CInt(GoedScore())
-            lbTot.Text = CInt(TotaalScore())
-            lbOp.Text = CInt(OpScore())
+            lbGoed.Text = GoedScore()
+            lbTot.Text = TotaalScore()
+            lbOp.Text = OpScore()
         ElseIf foutx.Visible Then
             foutx.Visible = False
             raad1.Visible = False
@@ -323,9 +321,9 @@ Partial Public Class deelwoord7
             goed1.Visible = False
             goed2.Visible = False
             goed3.Visible = False
-            lbFout.Text = CInt(FoutScore())
-            lbTot.Text = CInt(TotaalScore())
-            lbOp.Text = CInt(OpScore())
+            lbFout.Text = FoutScore()
+            lbTot.Text = TotaalScore()
+            lbOp.Text = OpScore()
         End If
 
         ' The first visible praise flag wins. goed1 and goed2 clear pv1 and pv2, while goed3

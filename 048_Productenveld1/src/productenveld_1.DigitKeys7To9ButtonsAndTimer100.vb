@@ -862,17 +862,17 @@ Partial Public Class productenveld_1
         'score
         If goedx.Visible = True Then
             goedx.Visible = False
-            lbGoed.Text = CInt(GoedScore())
-            lbTot.Text = CInt(TotaalScore())
-            lbOp.Text = CInt(OpScore())
+            lbGoed.Text = GoedScore()
+            lbTot.Text = TotaalScore()
+            lbOp.Text = OpScore()
         ElseIf foutx.Visible = True Then
             foutx.Visible = False
             raad1.Visible = False
             raad2.Visible = False
             goed1.Visible = False
-            lbFout.Text = CInt(FoutScore())
-            lbTot.Text = CInt(TotaalScore())
-            lbOp.Text = CInt(OpScore())
+            lbFout.Text = FoutScore()
+            lbTot.Text = TotaalScore()
+            lbOp.Text = OpScore()
         End If
 
         'goed2: het getal is af; Timer2400 toont het volgende. goed1: eerste cijfer juist; Timer1200 ruimt op
