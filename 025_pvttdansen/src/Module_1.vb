@@ -38,7 +38,7 @@ Module Module_1
     End Function
     Public Function OpScore() As Short
         ' Attempts made, e.g. Goed 7 and Fout 3 give op 10.
-        op = CShort(Goed + Fout)
+        op = Goed + Fout
         Return op
     End Function
     Public Sub resultaat_invoegen(ByVal proef As String, ByVal achternaam As String, ByVal voornaam As String, ByVal goed As Integer, ByVal fout As Integer, ByVal voldoende As String)
