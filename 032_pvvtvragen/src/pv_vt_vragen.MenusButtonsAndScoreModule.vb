@@ -384,7 +384,6 @@ Module Module_1
         ' exception reaches the caller and no row is written.
         Using cn = New SqlCeConnection("Data Source=C:\Cyrono-cd\Databanken\taalpunten.sdf;Persist Security Info=False;")
             cn.Open()
-            Dim rowsAffected As Integer
             ' The values are passed as parameters, so quotes in a pupil's name do not change the
             ' SQL text.
             Using cmdInsert = New _
@@ -397,7 +396,7 @@ Module Module_1
             cmdInsert.Parameters.AddWithValue("@achternaam", achternaam)
             cmdInsert.Parameters.AddWithValue("@voornaam", voornaam)
             cmdInsert.Parameters.AddWithValue("@voldoende", voldoende)
-            rowsAffected = cmdInsert.ExecuteNonQuery()
+            cmdInsert.ExecuteNonQuery()
             End Using
 
         End Using
