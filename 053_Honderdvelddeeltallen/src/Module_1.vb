@@ -48,8 +48,7 @@ Module Module_1
     Sub resultaat_invoegen(ByVal proef As String, ByVal achternaam As String, ByVal voornaam As String, ByVal goed As Integer, ByVal fout As Integer, ByVal voldoende As String, ByVal Tijd As Integer, ByVal tempo As String)
         Using conn As New SqlCeConnection("Data Source=C:\Cyrono-cd\Databanken\wiskundepunten.sdf;Persist Security Info=False;")
             conn.Open()
-            Dim cmdText = "INSERT INTO Resultaten  (proef, datum, goed, fout, voldoende, achternaam, voornaam, tempo, tijd) VALUES(@proef, @datum, @goed, @fout, @voldoende, @achternaam, @voornaam, @tempo, @tijd)"
-            Using cmd As New SqlCeCommand(cmdText, conn)
+            Using cmd As New SqlCeCommand("INSERT INTO Resultaten  (proef, datum, goed, fout, voldoende, achternaam, voornaam, tempo, tijd) VALUES(@proef, @datum, @goed, @fout, @voldoende, @achternaam, @voornaam, @tempo, @tijd)", conn)
             cmd.Parameters.AddWithValue("@proef", proef)
             cmd.Parameters.AddWithValue("@goed", goed)        '* punten
             cmd.Parameters.AddWithValue("@fout", fout)        '* fouten

@@ -49,8 +49,7 @@ Module Module_1
         Using connection As New SqlCeConnection("Data Source=C:\Cyrono-cd\Databanken\wiskundepunten.sdf;Persist Security Info=False;")
             connection.Open()
 
-            Dim sql As String = "INSERT INTO Resultaten  (proef, datum, goed, fout, voldoende, achternaam, voornaam, tempo, tijd) VALUES(@proef, @datum, @goed, @fout, @voldoende, @achternaam, @voornaam, @tempo, @tijd)"
-            Dim command As New SqlCeCommand(sql, connection)
+            Dim command As New SqlCeCommand("INSERT INTO Resultaten  (proef, datum, goed, fout, voldoende, achternaam, voornaam, tempo, tijd) VALUES(@proef, @datum, @goed, @fout, @voldoende, @achternaam, @voornaam, @tempo, @tijd)", connection)
             command.Parameters.AddWithValue("@proef", proef)
             command.Parameters.AddWithValue("@goed", goed)
             command.Parameters.AddWithValue("@fout", fout)
