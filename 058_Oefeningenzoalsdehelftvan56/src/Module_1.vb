@@ -44,17 +44,17 @@ Module Module_1
             verbinding.Open()
             ' Parameters are added in a different order from the VALUES list; they are bound by
             ' their @ names.
-            Dim zoek As New System.Data.SqlServerCe.SqlCeCommand("INSERT INTO Resultaten  (proef, datum, goed, fout, voldoende, achternaam, voornaam, tempo, tijd) VALUES(@proef, @datum, @goed, @fout, @voldoende, @achternaam, @voornaam, @tempo, @tijd)", verbinding)
-            zoek.Parameters.AddWithValue("@proef", proef)
-            zoek.Parameters.AddWithValue("@goed", goed)
-            zoek.Parameters.AddWithValue("@fout", fout)
-            zoek.Parameters.AddWithValue("@datum", Date.Now)
-            zoek.Parameters.AddWithValue("@achternaam", achternaam)
-            zoek.Parameters.AddWithValue("@voornaam", voornaam)
-            zoek.Parameters.AddWithValue("@voldoende", voldoende)
-            zoek.Parameters.AddWithValue("@tijd", Tijd)
-            zoek.Parameters.AddWithValue("@tempo", tempo)
-            zoek.ExecuteNonQuery()
+            Dim opdracht As New System.Data.SqlServerCe.SqlCeCommand("INSERT INTO Resultaten  (proef, datum, goed, fout, voldoende, achternaam, voornaam, tempo, tijd) VALUES(@proef, @datum, @goed, @fout, @voldoende, @achternaam, @voornaam, @tempo, @tijd)", verbinding)
+            opdracht.Parameters.AddWithValue("@proef", proef)
+            opdracht.Parameters.AddWithValue("@goed", goed)
+            opdracht.Parameters.AddWithValue("@fout", fout)
+            opdracht.Parameters.AddWithValue("@datum", Date.Now)
+            opdracht.Parameters.AddWithValue("@achternaam", achternaam)
+            opdracht.Parameters.AddWithValue("@voornaam", voornaam)
+            opdracht.Parameters.AddWithValue("@voldoende", voldoende)
+            opdracht.Parameters.AddWithValue("@tijd", Tijd)
+            opdracht.Parameters.AddWithValue("@tempo", tempo)
+            opdracht.ExecuteNonQuery()
         End Using
 
     End Sub
