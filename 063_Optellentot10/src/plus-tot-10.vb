@@ -48,9 +48,9 @@ Module Module_1
 
         ' Using closes the connection even when the insert throws. Open or insert errors reach
         ' the caller unhandled.
-        Using ConnectionUsing As New SqlCeConnection("Data Source=C:\Cyrono-cd\Databanken\wiskundepunten.sdf;Persist Security Info=False;")
-            ConnectionUsing.Open()
-            Dim Command As New SqlCeCommand("INSERT INTO Resultaten  (proef, datum, goed, fout, voldoende, achternaam, voornaam, tempo, tijd) VALUES(@proef, @datum, @goed, @fout, @voldoende, @achternaam, @voornaam, @tempo, @tijd)", ConnectionUsing)
+        Using Connection As New SqlCeConnection("Data Source=C:\Cyrono-cd\Databanken\wiskundepunten.sdf;Persist Security Info=False;")
+            Connection.Open()
+            Dim Command As New SqlCeCommand("INSERT INTO Resultaten  (proef, datum, goed, fout, voldoende, achternaam, voornaam, tempo, tijd) VALUES(@proef, @datum, @goed, @fout, @voldoende, @achternaam, @voornaam, @tempo, @tijd)", Connection)
 
             ' SqlCe binds parameters by name, so this order need not follow the column list.
             Command.Parameters.AddWithValue("@proef", proef)
