@@ -116,19 +116,19 @@ namespace Deeltallenveld_2
                 // Each set builds a fresh delegate from the same method on this form. Delegates
                 // with the same target and method compare equal, so the -= below removes the one
                 // an earlier set added.
-                EventHandler value2 = btHulp_Click_1;
+                EventHandler handler = btHulp_Click_1;
                 // Unhook before the field is overwritten. Afterwards the old button can no longer
                 // be reached, and it would keep calling btHulp_Click_1.
                 if (_btHulp != null)
                 {
-                    _btHulp.Click -= value2;
+                    _btHulp.Click -= handler;
                 }
                 // Assigning null only detaches and leaves the property null. Assigning the same
                 // button again unhooks and then rehooks, so it never holds two subscriptions.
                 _btHulp = value;
                 if (_btHulp != null)
                 {
-                    _btHulp.Click += value2;
+                    _btHulp.Click += handler;
                 }
             }
         }
@@ -172,15 +172,15 @@ namespace Deeltallenveld_2
             {
                 // Same detach-then-attach order as btHulp, so only the label held in _Klik8 raises
                 // Klik8_Click_1, once per click.
-                EventHandler value2 = Klik8_Click_1;
+                EventHandler handler = Klik8_Click_1;
                 if (_Klik8 != null)
                 {
-                    _Klik8.Click -= value2;
+                    _Klik8.Click -= handler;
                 }
                 _Klik8 = value;
                 if (_Klik8 != null)
                 {
-                    _Klik8.Click += value2;
+                    _Klik8.Click += handler;
                 }
             }
         }
@@ -195,15 +195,15 @@ namespace Deeltallenveld_2
             {
                 // Same pattern for Klik1. Klik1_Click_1 follows whichever label was assigned last,
                 // and the previous one is released.
-                EventHandler value2 = Klik1_Click_1;
+                EventHandler handler = Klik1_Click_1;
                 if (_Klik1 != null)
                 {
-                    _Klik1.Click -= value2;
+                    _Klik1.Click -= handler;
                 }
                 _Klik1 = value;
                 if (_Klik1 != null)
                 {
-                    _Klik1.Click += value2;
+                    _Klik1.Click += handler;
                 }
             }
         }
