@@ -4,7 +4,7 @@ Partial Public Class TEplusEisT
     ' The sums of each exercise, in the order of their counters, as the Klik and lb handlers take
     ' the answers as right.
     ' Exercise 1: the ones of the first number; the second makes ten with it (5 + 5, 3 + 7, ...).
-    Private ReadOnly een1v() As Integer = {5, 3, 6, 2, 1, 7, 4, 1, 9}
+    Private ReadOnly getal1() As Integer = {5, 3, 6, 2, 1, 7, 4, 1, 9}
     ' Exercise 2 (75 + 5 = 80, ...) and exercise 3 (34 + 6 = 40, ...): the first number.
     Private ReadOnly getal2() As Integer = {75, 63, 66, 22, 31, 87, 54, 41, 79}
     Private ReadOnly getal3() As Integer = {34, 87, 52, 78, 31, 56, 35, 33, 44}
@@ -139,7 +139,7 @@ Partial Public Class TEplusEisT
         Next
         If n <= 2 Then
             ' blocks: the first number red in Panel1c, the ones that make ten blue in Panel1b
-            Dim getal As Integer = If(n = 1, een1v(k), getal2(k))
+            Dim getal As Integer = If(n = 1, getal1(k), getal2(k))
             For i As Integer = 1 To 10
                 Panel1c.Controls("tien" & i & "a").Visible = i <= getal \ 10
                 Panel1c.Controls("een" & i & "a").Visible = i <= getal Mod 10
