@@ -261,6 +261,7 @@ Public Class ProductenTests
         Dim form = Start()
         Kies(form, form.mn5)
         Antwoord(form, "2")
+        form.tChrono.Stop()  ' its ticks come by hand, so no second passes while the rest is answered
         Chrono = 299
         Tick(form.tChrono)
         Assert.Equal("300", form.lbTijd1.Text)
