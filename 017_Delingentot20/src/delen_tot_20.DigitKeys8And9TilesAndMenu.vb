@@ -196,6 +196,7 @@ Partial Public Class delen_tot_20
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"
@@ -214,6 +215,7 @@ Partial Public Class delen_tot_20
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"
@@ -232,6 +234,7 @@ Partial Public Class delen_tot_20
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"
@@ -250,6 +253,7 @@ Partial Public Class delen_tot_20
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"
@@ -268,6 +272,7 @@ Partial Public Class delen_tot_20
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"
@@ -286,6 +291,7 @@ Partial Public Class delen_tot_20
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"
@@ -304,6 +310,7 @@ Partial Public Class delen_tot_20
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"
@@ -322,6 +329,7 @@ Partial Public Class delen_tot_20
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"
@@ -340,6 +348,7 @@ Partial Public Class delen_tot_20
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"
@@ -358,6 +367,7 @@ Partial Public Class delen_tot_20
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"
@@ -375,6 +385,7 @@ Partial Public Class delen_tot_20
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"
@@ -393,6 +404,7 @@ Partial Public Class delen_tot_20
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"
@@ -411,6 +423,7 @@ Partial Public Class delen_tot_20
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"
@@ -429,6 +442,7 @@ Partial Public Class delen_tot_20
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"
@@ -443,6 +457,7 @@ Partial Public Class delen_tot_20
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"
@@ -461,6 +476,7 @@ Partial Public Class delen_tot_20
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
         If aan.Visible Then
             audio.URL = "C:\Cyrono-cd\Geluiden\Media\goed3.wav"

@@ -205,7 +205,8 @@ Public Class DelingenTot20Tests
         Click(f.btUit)
         Assert.True(f.aan.Visible)
         Assert.False(f.uit.Visible)
-        For Each k In {f.Klik0, f.Klik2, f.Klik3, f.Klik4, f.Klik5, f.Klik6, f.Klik7, f.Klik8, f.Klik9}
+        For Each k In {f.Klik0, f.Klik2, f.Klik3, f.Klik4, f.Klik5, f.Klik6, f.Klik7, f.Klik8, f.Klik9,
+                        f.l1, f.l2, f.l3, f.l4, f.l5, f.l6, f.l7, f.l8, f.l9, f.l10, f.l11, f.l12, f.l13, f.l14, f.l15, f.l16}
             Click(k)
             Assert.NotEqual("C:\Cyrono-cd\Geluiden\Media\goed3.wav", f.audio.URL)
         Next
