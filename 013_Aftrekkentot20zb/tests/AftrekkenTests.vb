@@ -206,6 +206,7 @@ Public Class AftrekkenTests
     Public Sub Series6ShowsTheExampleOnRequest()
         Dim form = Start()
         Kies(form, form.mn6)
+        form.Timer1500.Interval = 3600000 ' only the test's own ticks play the example: a real one could move "500" on before it is checked
         Click(form.btHier)
         For i As Integer = 1 To 12
             If form.btHier2.Visible Then Exit For

@@ -106,6 +106,7 @@ Public Class OptellenTot20MbTests
     <Fact>
     Public Sub Series1RunsTenSumsToItsEvaluationAndResult()
         Dim f = Begin()
+        f.Timer1000.Interval = 3600000 ' only the test's own tick ends the series: a real one left from an earlier sum could end it before btOef is checked
         For oef = 1 To 10
             Dim a = Shown(f.panel1a1, "Rood")
             Answer(f, a, f.Timer1500)

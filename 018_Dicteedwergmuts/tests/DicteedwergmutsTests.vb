@@ -138,6 +138,7 @@ Public Class DicteedwergmutsTests
     <Fact>
     Public Sub WrongTileCountsAMistakeRightTilesBuildTheWord()
         Dim form = Begin(Of Dictee_dwergmuts.dictee_dwergmuts)()
+        form.Timer100.Stop() ' only the test's own ticks: a real one between the wrong tiles would count each of them
         For Each t In {form.puz1, form.puz2, form.puz5, form.puz9}    ' "k", "e", "l", none: the word starts with "m"
             Click(t)
         Next
