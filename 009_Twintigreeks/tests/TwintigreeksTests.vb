@@ -207,6 +207,7 @@ Public Class TwintigreeksTests
         Kies(form, form.mn7)
         Assert.Equal(Color.LightYellow, form.tb1.BackColor)
         form.Timer80.Enabled = False
+        form.Timer80.Interval = 3600000 ' only the test's own tick: a real one after 80 ms would switch it off before it is checked
         Click(form.tb1x)
         Assert.True(form.Timer80.Enabled)
         form.tb1.Text = "15"

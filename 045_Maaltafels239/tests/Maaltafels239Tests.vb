@@ -154,6 +154,7 @@ Public Class Maaltafels239Tests
         f.fac5.Text = "7"
         f.T1.Focus()
         Assert.True(f.T1.Focused)
+        f.Timer80.Interval = 3600000 ' only the test's own tick: a real one after 80 ms would switch it off before it is checked
         Click(f.keer1)
         Assert.True(f.Timer80.Enabled)
         Tick(f.Timer80)

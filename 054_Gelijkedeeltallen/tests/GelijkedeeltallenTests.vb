@@ -114,6 +114,7 @@ Public Class GelijkedeeltallenTests
         Assert.Equal(Color.SkyBlue, form.fac1a1.BackColor)
         Assert.Equal("1", form.lbFout.Text)
         ' a click in another box brings the cursor back to the box to answer
+        form.Timer80.Interval = 3600000 ' only the test's own tick: a real one after 80 ms would switch it off before it is checked
         Click(form.quot2a)
         Assert.True(form.Timer80.Enabled)
         Tick(form.Timer80)
