@@ -188,6 +188,20 @@ Public Class OptellenTot20MbTests
     End Sub
 
     <Fact>
+    Public Sub Series4Key2ShowsItsHintAtAWrongFirstStep()
+        Dim f = Begin()
+        Click(f.mn4)
+        Tick(f.Timer100)
+        Click(f.btNee)
+        Tick(f.Timer100)
+        Tick(f.Timer1500)
+        Click(Knop(f, 2))
+        Assert.True(f.lbRaad5.Visible)
+        Assert.Equal("Ik doe bij tot 10 !", f.lbRaad5.Text)
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub Series5ShowsTheStepsThenTheNextSum()
         Dim f = Begin()
         Click(f.mn5)

@@ -139,7 +139,7 @@ Public Class DicteedwergmutsTests
     Public Sub WrongTileCountsAMistakeRightTilesBuildTheWord()
         Dim form = Begin(Of Dictee_dwergmuts.dictee_dwergmuts)()
         form.Timer100.Stop() ' only the test's own ticks: a real one between the wrong tiles would count each of them
-        For Each t In {form.puz1, form.puz2, form.puz5, form.puz9}    ' "k", "e", "l", none: the word starts with "m"
+        For Each t In {form.puz1, form.puz2, form.puz5, form.puz9, form.puz10}    ' "k", "e", "l", none, none: the word starts with "m"
             Click(t)
         Next
         Assert.NotEqual("C:\Cyrono-cd\Geluiden\Media\goed1.wav", form.audio1.URL) ' no right-answer sound

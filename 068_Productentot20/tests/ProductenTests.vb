@@ -277,7 +277,7 @@ Public Class ProductenTests
     Public Sub WrongKeyDoesNotSetTheRightAnswerSound()
         Dim form = Start()
         form.Timer100.Stop()  ' its ticks come by hand, so none clears the cross before it is seen
-        For Each key As Control In {form.Klik9, form.Klik0, form.maal}
+        For Each key As Control In {form.Klik3, form.Klik9, form.Klik0, form.maal}
             Click(key)
             Assert.True(form.foutx.Visible)
             Assert.NotEqual("C:\Cyrono-cd\Geluiden\Media\goed3.wav", form.audio.URL)

@@ -332,6 +332,7 @@ Partial Public Class TE_plus_TE_mb
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
 
         If aan.Visible = True Then audio.URL = ("C:\Cyrono-cd\Geluiden\Media\goed3.wav")
@@ -373,6 +374,7 @@ Partial Public Class TE_plus_TE_mb
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
 
         If aan.Visible = True Then audio.URL = ("C:\Cyrono-cd\Geluiden\Media\goed3.wav")
@@ -413,6 +415,7 @@ Partial Public Class TE_plus_TE_mb
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
 
         If aan.Visible = True Then audio.URL = ("C:\Cyrono-cd\Geluiden\Media\goed3.wav")
@@ -443,6 +446,7 @@ Partial Public Class TE_plus_TE_mb
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
 
         If aan.Visible = True Then audio.URL = ("C:\Cyrono-cd\Geluiden\Media\goed3.wav")
@@ -483,6 +487,7 @@ Partial Public Class TE_plus_TE_mb
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
 
         If aan.Visible = True Then audio.URL = ("C:\Cyrono-cd\Geluiden\Media\goed3.wav")
@@ -525,6 +530,7 @@ Partial Public Class TE_plus_TE_mb
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
 
         If aan.Visible = True Then audio.URL = ("C:\Cyrono-cd\Geluiden\Media\goed3.wav")
@@ -567,6 +573,7 @@ Partial Public Class TE_plus_TE_mb
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
 
         If aan.Visible = True Then audio.URL = ("C:\Cyrono-cd\Geluiden\Media\goed3.wav")
@@ -608,6 +615,7 @@ Partial Public Class TE_plus_TE_mb
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
 
         If aan.Visible = True Then audio.URL = ("C:\Cyrono-cd\Geluiden\Media\goed3.wav")
@@ -631,6 +639,7 @@ Partial Public Class TE_plus_TE_mb
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
 
         If aan.Visible = True Then audio.URL = ("C:\Cyrono-cd\Geluiden\Media\goed3.wav")
@@ -671,6 +680,7 @@ Partial Public Class TE_plus_TE_mb
         Else
             fout1.Visible = True
             foutx.Visible = True
+            Exit Sub
         End If
 
         If aan.Visible = True Then audio.URL = ("C:\Cyrono-cd\Geluiden\Media\goed3.wav")

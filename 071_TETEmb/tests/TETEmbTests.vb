@@ -169,6 +169,7 @@ Public Class TETEmbTests
         Dim form = Begin(Of TE_TE_mb.TE_plus_TE_mb)()
         Start(form, form.mn7)
         Click(form.lb4)
+        Assert.Equal("", form.audio.URL)
         Tick(form.Timer100)
         Assert.Equal("1", form.lbFout.Text)
         Assert.Equal("1", form.lbTel7.Text)

@@ -241,7 +241,7 @@ Public Class AftrekkenTests
     Public Sub AWrongKeyPlaysNoRightAnswerSound()
         Dim form = Reeks(1)
         Assert.True(form.aan.Visible)
-        Antwoord(form, "5")
+        Antwoord(form, "5 4")
         Assert.True(form.raad2.Visible)
         Assert.Equal("", form.audio.URL)
         form.Close()

@@ -395,9 +395,10 @@ Partial Public Class maaltafels_4_5_6
             Timer1500.Enabled = True
         End If
 
-        ' This runs after the step chain. So on a tick where a code reads "51", the focus given to
-        ' fac5 moves to fac3. It is applied again on every tick while the code stays "51".
-        If (lbTel3.Text = "51") Or (lbTel6.Text = "51") Then
+        ' This runs after the step chain. So on a tick where a code reads "51" (or lbTel6 reads "41",
+        ' its first factor-swap exercise), the focus given to fac5 moves to fac3. It is applied
+        ' again on every tick while the code stays the same.
+        If (lbTel3.Text = "51") Or (lbTel6.Text = "41") Or (lbTel6.Text = "51") Then
             weet.Visible = True
             is1.Visible = True
             Panel2a1.Visible = True

@@ -184,6 +184,23 @@ Public Class Maaltafels456Tests
     End Sub
 
     <Fact>
+    Public Sub TheFirstSwapExerciseOfStep6KeepsTheCursorInItsBox()
+        Dim f = Named()
+        f.Timer1500.Interval = 3600000
+        Click(f.mn6)
+        Tick(f.Timer100)
+        f.lbTel6.Text = "37"
+        f.T4.Text = "32"
+        Tick(f.Timer100)
+        Tick(f.Timer1500)
+        Assert.Equal({"41", "8 x 4"}, {f.lbTel6.Text, f.oef.Text})
+        f.T1.Focus()
+        Tick(f.Timer100)
+        Assert.True(f.fac3.Focused)
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub ClickingAFieldBringsTheCursorBackToTheMarkedOne()
         Dim f = Named()
         Click(f.mn3)
