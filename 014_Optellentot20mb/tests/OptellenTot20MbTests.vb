@@ -25,6 +25,17 @@ Public Class OptellenTot20MbTests
         Tick(nextStep)
     End Sub
 
+    ''' <summary>Series 4 at its first step, after a click on btNee.</summary>
+    Private Shared Function Series4() As plus_tot_20_mb
+        Dim f = Begin()
+        Click(f.mn4)
+        Tick(f.Timer100)
+        Click(f.btNee)
+        Tick(f.Timer100)
+        Tick(f.Timer1500)
+        Return f
+    End Function
+
     Private Shared Function Shown(p As Panel, name As String) As Integer
         Return Enumerable.Range(1, 10).Count(Function(i) p.Controls(name & i).Visible)
     End Function
@@ -169,12 +180,7 @@ Public Class OptellenTot20MbTests
 
     <Fact>
     Public Sub Series4HintsAtAWrongFirstStep()
-        Dim f = Begin()
-        Click(f.mn4)
-        Tick(f.Timer100)
-        Click(f.btNee)
-        Tick(f.Timer100)
-        Tick(f.Timer1500)
+        Dim f = Series4()
         Click(Knop(f, 9))
         Tick(f.Timer100)
         Assert.Equal("Ik doe bij tot 10 !", f.lbRaad5.Text)
@@ -189,12 +195,7 @@ Public Class OptellenTot20MbTests
 
     <Fact>
     Public Sub Series4Key2ShowsItsHintAtAWrongFirstStep()
-        Dim f = Begin()
-        Click(f.mn4)
-        Tick(f.Timer100)
-        Click(f.btNee)
-        Tick(f.Timer100)
-        Tick(f.Timer1500)
+        Dim f = Series4()
         Click(Knop(f, 2))
         Assert.True(f.lbRaad5.Visible)
         Assert.Equal("Ik doe bij tot 10 !", f.lbRaad5.Text)
